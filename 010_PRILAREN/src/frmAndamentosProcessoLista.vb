@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls and layout come from the designer-generated half of this class.
+''' </summary>
+Public Class frmAndamentosProcessoLista
+
+End Class

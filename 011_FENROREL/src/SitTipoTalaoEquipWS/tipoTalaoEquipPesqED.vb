@@ -1,0 +1,51 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace SitTipoTalaoEquipWS
+    
+    ''' <summary>
+    ''' Search type that inherits every element of tipoTalaoEquipED. XmlSerializer writes those
+    ''' inherited elements before lista and propListaED.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8679"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.example/")>  _
+    Public Class tipoTalaoEquipPesqED
+        Inherits tipoTalaoEquipED
+        
+        Private listaField() As tipoTalaoEquipED
+        
+        Private propListaEDField As FENROREL.SitTipoTalaoEquipWS.propListaED
+        
+        ''' <summary>
+        ''' Each entry is its own lista element with no wrapper. A Nothing entry is written as
+        ''' xsi:nil, and a Nothing array writes nothing.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("lista", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=0)>  _
+        Public Property lista() As tipoTalaoEquipED()
+            Get
+                Return Me.listaField
+            End Get
+            Set
+                Me.listaField = Value
+                Me.RaisePropertyChanged("lista")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property propListaED() As FENROREL.SitTipoTalaoEquipWS.propListaED
+            Get
+                Return Me.propListaEDField
+            End Get
+            Set
+                Me.propListaEDField = Value
+                Me.RaisePropertyChanged("propListaED")
+            End Set
+        End Property
+    End Class
+End Namespace

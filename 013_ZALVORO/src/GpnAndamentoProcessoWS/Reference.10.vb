@@ -1,0 +1,1080 @@
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace GpnAndamentoProcessoWS
+
+    ''' <summary>
+    ''' Element names, Order values and this namespace must match the service schema exactly, or the
+    ''' service will not recognise the message.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.9149"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlInclude(GetType(ZALVORO.GpnAndamentoProcessoWS.impedimentosED)),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://andamentoprocesso.gpn.det.teltalix.com/"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class teltalixED
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        ''' <summary>
+        ''' A value type can never be Nothing, so the paired ...Specified flag is the only way to
+        ''' tell an absent element from a default value such as 0 or 0001-01-01.
+        ''' </summary>
+        Private ctrDthAltField As Date
+
+        Private ctrDthAltFieldSpecified As Boolean
+
+        Private ctrDthAtuField As Date
+
+        Private ctrDthAtuFieldSpecified As Boolean
+
+        Private ctrDthIncField As Date
+
+        Private ctrDthIncFieldSpecified As Boolean
+
+        Private ctrNroIpAltField As String
+
+        Private ctrNroIpAtuField As String
+
+        Private ctrNroIpIncField As String
+
+        Private ctrOpeAltField As Integer
+
+        Private ctrOpeAltFieldSpecified As Boolean
+
+        Private ctrOpeIncField As Integer
+
+        Private ctrOpeIncFieldSpecified As Boolean
+
+        Private ctrUsuAtuField As Integer
+
+        Private ctrUsuAtuFieldSpecified As Boolean
+
+        Private ctrUsuIncField As Integer
+
+        Private ctrUsuIncFieldSpecified As Boolean
+
+        Private indMaxLinhasField As Boolean
+
+        Private listaField() As Object
+
+        Private nroRequisicaoField As Long
+
+        Private nroRequisicaoFieldSpecified As Boolean
+
+        Private operacaoField As UShort
+
+        Private sessionEDField As sessionED
+
+        ''' <summary>
+        ''' Once Order is used on one serialized member, every serialized member of the type must
+        ''' carry it, or XmlSerializer rejects the type. Elements are written in this order.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ctrDthAlt() As Date
+            Get
+                Return Me.ctrDthAltField
+            End Get
+            Set
+                ' Assigning the value does not set ctrDthAltSpecified. Unless the caller also sets
+                ' that flag to True, XmlSerializer leaves the element out on write.
+                Me.ctrDthAltField = value
+                ' Raised on every assignment, even when the value is unchanged. The string must
+                ' match the property name exactly, or bound listeners will not refresh.
+                Me.RaisePropertyChanged("ctrDthAlt")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' XmlIgnore keeps the flag out of the XML. XmlSerializer links it to ctrDthAlt only
+        ''' through the name pattern &lt;member&gt;Specified, so renaming either one breaks the
+        ''' link. On read, the serializer sets it to True when the element is present.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrDthAltSpecified() As Boolean
+            Get
+                Return Me.ctrDthAltFieldSpecified
+            End Get
+            Set
+                Me.ctrDthAltFieldSpecified = value
+                Me.RaisePropertyChanged("ctrDthAltSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property ctrDthAtu() As Date
+            Get
+                Return Me.ctrDthAtuField
+            End Get
+            Set
+                Me.ctrDthAtuField = value
+                Me.RaisePropertyChanged("ctrDthAtu")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrDthAtuSpecified() As Boolean
+            Get
+                Return Me.ctrDthAtuFieldSpecified
+            End Get
+            Set
+                Me.ctrDthAtuFieldSpecified = value
+                Me.RaisePropertyChanged("ctrDthAtuSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property ctrDthInc() As Date
+            Get
+                Return Me.ctrDthIncField
+            End Get
+            Set
+                Me.ctrDthIncField = value
+                Me.RaisePropertyChanged("ctrDthInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrDthIncSpecified() As Boolean
+            Get
+                Return Me.ctrDthIncFieldSpecified
+            End Get
+            Set
+                Me.ctrDthIncFieldSpecified = value
+                Me.RaisePropertyChanged("ctrDthIncSpecified")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Strings have no Specified flag. Nothing omits the element, while an empty string is
+        ''' written as an empty element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property ctrNroIpAlt() As String
+            Get
+                Return Me.ctrNroIpAltField
+            End Get
+            Set
+                Me.ctrNroIpAltField = value
+                Me.RaisePropertyChanged("ctrNroIpAlt")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property ctrNroIpAtu() As String
+            Get
+                Return Me.ctrNroIpAtuField
+            End Get
+            Set
+                Me.ctrNroIpAtuField = value
+                Me.RaisePropertyChanged("ctrNroIpAtu")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property ctrNroIpInc() As String
+            Get
+                Return Me.ctrNroIpIncField
+            End Get
+            Set
+                Me.ctrNroIpIncField = value
+                Me.RaisePropertyChanged("ctrNroIpInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property ctrOpeAlt() As Integer
+            Get
+                Return Me.ctrOpeAltField
+            End Get
+            Set
+                Me.ctrOpeAltField = value
+                Me.RaisePropertyChanged("ctrOpeAlt")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrOpeAltSpecified() As Boolean
+            Get
+                Return Me.ctrOpeAltFieldSpecified
+            End Get
+            Set
+                Me.ctrOpeAltFieldSpecified = value
+                Me.RaisePropertyChanged("ctrOpeAltSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property ctrOpeInc() As Integer
+            Get
+                Return Me.ctrOpeIncField
+            End Get
+            Set
+                Me.ctrOpeIncField = value
+                Me.RaisePropertyChanged("ctrOpeInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrOpeIncSpecified() As Boolean
+            Get
+                Return Me.ctrOpeIncFieldSpecified
+            End Get
+            Set
+                Me.ctrOpeIncFieldSpecified = value
+                Me.RaisePropertyChanged("ctrOpeIncSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property ctrUsuAtu() As Integer
+            Get
+                Return Me.ctrUsuAtuField
+            End Get
+            Set
+                Me.ctrUsuAtuField = value
+                Me.RaisePropertyChanged("ctrUsuAtu")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrUsuAtuSpecified() As Boolean
+            Get
+                Return Me.ctrUsuAtuFieldSpecified
+            End Get
+            Set
+                Me.ctrUsuAtuFieldSpecified = value
+                Me.RaisePropertyChanged("ctrUsuAtuSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property ctrUsuInc() As Integer
+            Get
+                Return Me.ctrUsuIncField
+            End Get
+            Set
+                Me.ctrUsuIncField = value
+                Me.RaisePropertyChanged("ctrUsuInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrUsuIncSpecified() As Boolean
+            Get
+                Return Me.ctrUsuIncFieldSpecified
+            End Get
+            Set
+                Me.ctrUsuIncFieldSpecified = value
+                Me.RaisePropertyChanged("ctrUsuIncSpecified")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Like operacao, this has no Specified flag and is always sent. False goes out when it was
+        ''' never set.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property indMaxLinhas() As Boolean
+            Get
+                Return Me.indMaxLinhasField
+            End Get
+            Set
+                Me.indMaxLinhasField = value
+                Me.RaisePropertyChanged("indMaxLinhas")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Each item is written as its own sibling lista element, with no wrapper. IsNullable makes
+        ''' a Nothing item come out as xsi:nil="true" instead of being dropped. Because items are
+        ''' typed Object, each carries xsi:type, so only types known to the serializer can be placed
+        ''' here.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("lista", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=11)>  _
+        Public Property lista() As Object()
+            Get
+                Return Me.listaField
+            End Get
+            Set
+                Me.listaField = value
+                Me.RaisePropertyChanged("lista")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property nroRequisicao() As Long
+            Get
+                Return Me.nroRequisicaoField
+            End Get
+            Set
+                Me.nroRequisicaoField = value
+                Me.RaisePropertyChanged("nroRequisicao")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroRequisicaoSpecified() As Boolean
+            Get
+                Return Me.nroRequisicaoFieldSpecified
+            End Get
+            Set
+                Me.nroRequisicaoFieldSpecified = value
+                Me.RaisePropertyChanged("nroRequisicaoSpecified")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Always sent as 0 when never set. The range is 0 to 65535, and assigning a value outside
+        ''' that range through a conversion raises OverflowException.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=13)>  _
+        Public Property operacao() As UShort
+            Get
+                Return Me.operacaoField
+            End Get
+            Set
+                Me.operacaoField = value
+                Me.RaisePropertyChanged("operacao")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Written only when not Nothing. There is no IsNullable here, so Nothing produces no
+        ''' element at all.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+        Public Property sessionED() As sessionED
+            Get
+                Return Me.sessionEDField
+            End Get
+            Set
+                Me.sessionEDField = value
+                Me.RaisePropertyChanged("sessionED")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        ''' <summary>
+        ''' RaiseEvent does nothing when there are no subscribers, so setters need no null check.
+        ''' Handlers run synchronously on the thread that sets the property. That includes
+        ''' deserialization, since XmlSerializer assigns each property through its setter.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.9149"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://andamentoprocesso.gpn.det.teltalix.com/"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class impedimentosED
+        Inherits ZALVORO.GpnAndamentoProcessoWS.teltalixED
+
+        Private chaveField As Long
+
+        Private chaveFieldSpecified As Boolean
+
+        Private codIndivField As Long
+
+        Private codIndivFieldSpecified As Boolean
+
+        Private impCodOrgField As Short
+
+        Private impCodOrgFieldSpecified As Boolean
+
+        Private impDocGerField As String
+
+        Private impFimPenField As Integer
+
+        Private impFimPenFieldSpecified As Boolean
+
+        Private impIniPenField As Integer
+
+        Private impIniPenFieldSpecified As Boolean
+
+        Private impMotivoField As String
+
+        Private impSamdField As Integer
+
+        Private impSamdFieldSpecified As Boolean
+
+        Private libMotivoField As Integer
+
+        Private libMotivoFieldSpecified As Boolean
+
+        Private libMotivoCompField As Short
+
+        Private libMotivoCompFieldSpecified As Boolean
+
+        Private libSamdField As Integer
+
+        Private libSamdFieldSpecified As Boolean
+
+        Private seqImpedField As Integer
+
+        Private seqImpedFieldSpecified As Boolean
+
+        Private tipoImpedField As Short
+
+        Private tipoImpedFieldSpecified As Boolean
+
+        ''' <summary>
+        ''' Order restarts at 0 in this type. XmlSerializer still writes the base-class elements
+        ''' (Order 0 to 14) before any of these.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property chave() As Long
+            Get
+                Return Me.chaveField
+            End Get
+            Set
+                ' As in the base class, the value and chaveSpecified are set independently, so a
+                ' caller must set both for chave to be sent.
+                Me.chaveField = value
+                Me.RaisePropertyChanged("chave")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property chaveSpecified() As Boolean
+            Get
+                Return Me.chaveFieldSpecified
+            End Get
+            Set
+                Me.chaveFieldSpecified = value
+                Me.RaisePropertyChanged("chaveSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property codIndiv() As Long
+            Get
+                Return Me.codIndivField
+            End Get
+            Set
+                Me.codIndivField = value
+                Me.RaisePropertyChanged("codIndiv")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codIndivSpecified() As Boolean
+            Get
+                Return Me.codIndivFieldSpecified
+            End Get
+            Set
+                Me.codIndivFieldSpecified = value
+                Me.RaisePropertyChanged("codIndivSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property impCodOrg() As Short
+            Get
+                Return Me.impCodOrgField
+            End Get
+            Set
+                Me.impCodOrgField = value
+                Me.RaisePropertyChanged("impCodOrg")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property impCodOrgSpecified() As Boolean
+            Get
+                Return Me.impCodOrgFieldSpecified
+            End Get
+            Set
+                Me.impCodOrgFieldSpecified = value
+                Me.RaisePropertyChanged("impCodOrgSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property impDocGer() As String
+            Get
+                Return Me.impDocGerField
+            End Get
+            Set
+                Me.impDocGerField = value
+                Me.RaisePropertyChanged("impDocGer")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property impFimPen() As Integer
+            Get
+                Return Me.impFimPenField
+            End Get
+            Set
+                Me.impFimPenField = value
+                Me.RaisePropertyChanged("impFimPen")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property impFimPenSpecified() As Boolean
+            Get
+                Return Me.impFimPenFieldSpecified
+            End Get
+            Set
+                Me.impFimPenFieldSpecified = value
+                Me.RaisePropertyChanged("impFimPenSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property impIniPen() As Integer
+            Get
+                Return Me.impIniPenField
+            End Get
+            Set
+                Me.impIniPenField = value
+                Me.RaisePropertyChanged("impIniPen")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property impIniPenSpecified() As Boolean
+            Get
+                Return Me.impIniPenFieldSpecified
+            End Get
+            Set
+                Me.impIniPenFieldSpecified = value
+                Me.RaisePropertyChanged("impIniPenSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property impMotivo() As String
+            Get
+                Return Me.impMotivoField
+            End Get
+            Set
+                Me.impMotivoField = value
+                Me.RaisePropertyChanged("impMotivo")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property impSamd() As Integer
+            Get
+                Return Me.impSamdField
+            End Get
+            Set
+                Me.impSamdField = value
+                Me.RaisePropertyChanged("impSamd")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property impSamdSpecified() As Boolean
+            Get
+                Return Me.impSamdFieldSpecified
+            End Get
+            Set
+                Me.impSamdFieldSpecified = value
+                Me.RaisePropertyChanged("impSamdSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property libMotivo() As Integer
+            Get
+                Return Me.libMotivoField
+            End Get
+            Set
+                Me.libMotivoField = value
+                Me.RaisePropertyChanged("libMotivo")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property libMotivoSpecified() As Boolean
+            Get
+                Return Me.libMotivoFieldSpecified
+            End Get
+            Set
+                Me.libMotivoFieldSpecified = value
+                Me.RaisePropertyChanged("libMotivoSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property libMotivoComp() As Short
+            Get
+                Return Me.libMotivoCompField
+            End Get
+            Set
+                Me.libMotivoCompField = value
+                Me.RaisePropertyChanged("libMotivoComp")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property libMotivoCompSpecified() As Boolean
+            Get
+                Return Me.libMotivoCompFieldSpecified
+            End Get
+            Set
+                Me.libMotivoCompFieldSpecified = value
+                Me.RaisePropertyChanged("libMotivoCompSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property libSamd() As Integer
+            Get
+                Return Me.libSamdField
+            End Get
+            Set
+                Me.libSamdField = value
+                Me.RaisePropertyChanged("libSamd")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property libSamdSpecified() As Boolean
+            Get
+                Return Me.libSamdFieldSpecified
+            End Get
+            Set
+                Me.libSamdFieldSpecified = value
+                Me.RaisePropertyChanged("libSamdSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property seqImped() As Integer
+            Get
+                Return Me.seqImpedField
+            End Get
+            Set
+                Me.seqImpedField = value
+                Me.RaisePropertyChanged("seqImped")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqImpedSpecified() As Boolean
+            Get
+                Return Me.seqImpedFieldSpecified
+            End Get
+            Set
+                Me.seqImpedFieldSpecified = value
+                Me.RaisePropertyChanged("seqImpedSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property tipoImped() As Short
+            Get
+                Return Me.tipoImpedField
+            End Get
+            Set
+                Me.tipoImpedField = value
+                Me.RaisePropertyChanged("tipoImped")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tipoImpedSpecified() As Boolean
+            Get
+                Return Me.tipoImpedFieldSpecified
+            End Get
+            Set
+                Me.tipoImpedFieldSpecified = value
+                Me.RaisePropertyChanged("tipoImpedSpecified")
+            End Set
+        End Property
+    End Class
+
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.9149"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://andamentoprocesso.gpn.det.teltalix.com/"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class efeitoSuspensivoED
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private codGddMotEfeitoSuspField As Short
+
+        Private codGddMotEfeitoSuspFieldSpecified As Boolean
+
+        Private codGddMotLiberSuspField As Short
+
+        Private codGddMotLiberSuspFieldSpecified As Boolean
+
+        Private codProcessoPenalidadeField As Long
+
+        Private codProcessoPenalidadeFieldSpecified As Boolean
+
+        Private controlePropriedadesField As controlePropriedadesOrg
+
+        ''' <summary>
+        ''' Same sessionED type that teltalixED exposes as sessionED, but here it is serialized under
+        ''' the element name dadosSessao.
+        ''' </summary>
+        Private dadosSessaoField As sessionED
+
+        ''' <summary>
+        ''' XmlSerializer does not preserve object identity. If these three properties reference one
+        ''' instance, it is written three times and read back as three separate objects.
+        ''' </summary>
+        Private documentoExternoEDField As documentoExternoED
+
+        Private documentoExternoEDIncField As documentoExternoED
+
+        Private documentoExternoEDLibField As documentoExternoED
+
+        Private dthLiberacaoField As Date
+
+        Private dthLiberacaoFieldSpecified As Boolean
+
+        Private dthSuspensaoField As Date
+
+        Private dthSuspensaoFieldSpecified As Boolean
+
+        Private nroIntDocExtIncField As Integer
+
+        Private nroIntDocExtIncFieldSpecified As Boolean
+
+        Private nroIntDocExtLibField As Integer
+
+        Private nroIntDocExtLibFieldSpecified As Boolean
+
+        Private nroIntEfeitoSuspensivoField As Integer
+
+        Private nroIntEfeitoSuspensivoFieldSpecified As Boolean
+
+        Private observacaoEfeitoField As String
+
+        Private observacaoLiberacaoField As String
+
+        ''' <summary>
+        ''' SByte covers only -128 to 127. Assigning a wider value through a conversion raises
+        ''' OverflowException.
+        ''' </summary>
+        Private tpEfeitoSuspensivoField As SByte
+
+        Private tpEfeitoSuspensivoFieldSpecified As Boolean
+
+        Private tpSituacaoField As SByte
+
+        Private tpSituacaoFieldSpecified As Boolean
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property codGddMotEfeitoSusp() As Short
+            Get
+                Return Me.codGddMotEfeitoSuspField
+            End Get
+            Set
+                Me.codGddMotEfeitoSuspField = value
+                Me.RaisePropertyChanged("codGddMotEfeitoSusp")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codGddMotEfeitoSuspSpecified() As Boolean
+            Get
+                Return Me.codGddMotEfeitoSuspFieldSpecified
+            End Get
+            Set
+                Me.codGddMotEfeitoSuspFieldSpecified = value
+                Me.RaisePropertyChanged("codGddMotEfeitoSuspSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property codGddMotLiberSusp() As Short
+            Get
+                Return Me.codGddMotLiberSuspField
+            End Get
+            Set
+                Me.codGddMotLiberSuspField = value
+                Me.RaisePropertyChanged("codGddMotLiberSusp")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codGddMotLiberSuspSpecified() As Boolean
+            Get
+                Return Me.codGddMotLiberSuspFieldSpecified
+            End Get
+            Set
+                Me.codGddMotLiberSuspFieldSpecified = value
+                Me.RaisePropertyChanged("codGddMotLiberSuspSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property codProcessoPenalidade() As Long
+            Get
+                Return Me.codProcessoPenalidadeField
+            End Get
+            Set
+                Me.codProcessoPenalidadeField = value
+                Me.RaisePropertyChanged("codProcessoPenalidade")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codProcessoPenalidadeSpecified() As Boolean
+            Get
+                Return Me.codProcessoPenalidadeFieldSpecified
+            End Get
+            Set
+                Me.codProcessoPenalidadeFieldSpecified = value
+                Me.RaisePropertyChanged("codProcessoPenalidadeSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property controlePropriedades() As controlePropriedadesOrg
+            Get
+                Return Me.controlePropriedadesField
+            End Get
+            Set
+                Me.controlePropriedadesField = value
+                Me.RaisePropertyChanged("controlePropriedades")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property dadosSessao() As sessionED
+            Get
+                Return Me.dadosSessaoField
+            End Get
+            Set
+                Me.dadosSessaoField = value
+                Me.RaisePropertyChanged("dadosSessao")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property documentoExternoED() As documentoExternoED
+            Get
+                Return Me.documentoExternoEDField
+            End Get
+            Set
+                Me.documentoExternoEDField = value
+                Me.RaisePropertyChanged("documentoExternoED")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property documentoExternoEDInc() As documentoExternoED
+            Get
+                Return Me.documentoExternoEDIncField
+            End Get
+            Set
+                Me.documentoExternoEDIncField = value
+                Me.RaisePropertyChanged("documentoExternoEDInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property documentoExternoEDLib() As documentoExternoED
+            Get
+                Return Me.documentoExternoEDLibField
+            End Get
+            Set
+                Me.documentoExternoEDLibField = value
+                Me.RaisePropertyChanged("documentoExternoEDLib")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property dthLiberacao() As Date
+            Get
+                Return Me.dthLiberacaoField
+            End Get
+            Set
+                Me.dthLiberacaoField = value
+                Me.RaisePropertyChanged("dthLiberacao")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dthLiberacaoSpecified() As Boolean
+            Get
+                Return Me.dthLiberacaoFieldSpecified
+            End Get
+            Set
+                Me.dthLiberacaoFieldSpecified = value
+                Me.RaisePropertyChanged("dthLiberacaoSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property dthSuspensao() As Date
+            Get
+                Return Me.dthSuspensaoField
+            End Get
+            Set
+                Me.dthSuspensaoField = value
+                Me.RaisePropertyChanged("dthSuspensao")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dthSuspensaoSpecified() As Boolean
+            Get
+                Return Me.dthSuspensaoFieldSpecified
+            End Get
+            Set
+                Me.dthSuspensaoFieldSpecified = value
+                Me.RaisePropertyChanged("dthSuspensaoSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property nroIntDocExtInc() As Integer
+            Get
+                Return Me.nroIntDocExtIncField
+            End Get
+            Set
+                Me.nroIntDocExtIncField = value
+                Me.RaisePropertyChanged("nroIntDocExtInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntDocExtIncSpecified() As Boolean
+            Get
+                Return Me.nroIntDocExtIncFieldSpecified
+            End Get
+            Set
+                Me.nroIntDocExtIncFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntDocExtIncSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property nroIntDocExtLib() As Integer
+            Get
+                Return Me.nroIntDocExtLibField
+            End Get
+            Set
+                Me.nroIntDocExtLibField = value
+                Me.RaisePropertyChanged("nroIntDocExtLib")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntDocExtLibSpecified() As Boolean
+            Get
+                Return Me.nroIntDocExtLibFieldSpecified
+            End Get
+            Set
+                Me.nroIntDocExtLibFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntDocExtLibSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property nroIntEfeitoSuspensivo() As Integer
+            Get
+                Return Me.nroIntEfeitoSuspensivoField
+            End Get
+            Set
+                Me.nroIntEfeitoSuspensivoField = value
+                Me.RaisePropertyChanged("nroIntEfeitoSuspensivo")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntEfeitoSuspensivoSpecified() As Boolean
+            Get
+                Return Me.nroIntEfeitoSuspensivoFieldSpecified
+            End Get
+            Set
+                Me.nroIntEfeitoSuspensivoFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntEfeitoSuspensivoSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=13)>  _
+        Public Property observacaoEfeito() As String
+            Get
+                Return Me.observacaoEfeitoField
+            End Get
+            Set
+                Me.observacaoEfeitoField = value
+                Me.RaisePropertyChanged("observacaoEfeito")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+        Public Property observacaoLiberacao() As String
+            Get
+                Return Me.observacaoLiberacaoField
+            End Get
+            Set
+                Me.observacaoLiberacaoField = value
+                Me.RaisePropertyChanged("observacaoLiberacao")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=15)>  _
+        Public Property tpEfeitoSuspensivo() As SByte
+            Get
+                Return Me.tpEfeitoSuspensivoField
+            End Get
+            Set
+                Me.tpEfeitoSuspensivoField = value
+                Me.RaisePropertyChanged("tpEfeitoSuspensivo")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpEfeitoSuspensivoSpecified() As Boolean
+            Get
+                Return Me.tpEfeitoSuspensivoFieldSpecified
+            End Get
+            Set
+                Me.tpEfeitoSuspensivoFieldSpecified = value
+                Me.RaisePropertyChanged("tpEfeitoSuspensivoSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=16)>  _
+        Public Property tpSituacao() As SByte
+            Get
+                Return Me.tpSituacaoField
+            End Get
+            Set
+                Me.tpSituacaoField = value
+                Me.RaisePropertyChanged("tpSituacao")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpSituacaoSpecified() As Boolean
+            Get
+                Return Me.tpSituacaoFieldSpecified
+            End Get
+            Set
+                Me.tpSituacaoFieldSpecified = value
+                Me.RaisePropertyChanged("tpSituacaoSpecified")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        ''' <summary>
+        ''' Duplicates the base-class helper because this type has its own event. A property name
+        ''' passed here must match this class's properties.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+End Namespace

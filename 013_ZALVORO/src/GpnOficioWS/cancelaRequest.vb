@@ -1,0 +1,26 @@
+Imports System.Xml.Serialization
+
+Namespace GpnOficioWS
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancela", WrapperNamespace:="http://oficio.gpn.det.teltalix.com/", IsWrapped:=true)>  _
+    Public Class cancelaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://oficio.gpn.det.teltalix.com/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public arg0 As oficioED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        ''' <summary>
+        ''' arg0 is stored as given, with no check. A Nothing argument is accepted here and is not
+        ''' rejected before the message is sent.
+        ''' </summary>
+        Public Sub New(ByVal arg0 As oficioED)
+            MyBase.New
+            Me.arg0 = arg0
+        End Sub
+    End Class
+End Namespace

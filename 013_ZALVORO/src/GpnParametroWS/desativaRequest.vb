@@ -1,0 +1,26 @@
+Imports System.Xml.Serialization
+
+Namespace GpnParametroWS
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="desativa", WrapperNamespace:="http://parametro.gpn.det.teltalix.com/", IsWrapped:=true)>  _
+    Public Class desativaRequest
+        
+        ''' <summary>
+        ''' Unqualified form means arg0 carries no namespace while its wrapper sits in the parametro
+        ''' namespace. Qualifying the element would change the XML sent.
+        ''' </summary>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://parametro.gpn.det.teltalix.com/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public arg0 As parametroED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal arg0 As parametroED)
+            MyBase.New
+            Me.arg0 = arg0
+        End Sub
+    End Class
+End Namespace

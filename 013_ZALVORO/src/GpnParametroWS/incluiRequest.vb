@@ -1,0 +1,26 @@
+Imports System.Xml.Serialization
+
+Namespace GpnParametroWS
+    ''' <summary>
+    ''' Sends a parametroED wrapped in an "inclui" element. The element name must match the remote
+    ''' operation exactly, including letter case.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://parametro.gpn.det.teltalix.com/", IsWrapped:=true)>  _
+    Public Class incluiRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://parametro.gpn.det.teltalix.com/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public arg0 As parametroED
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal arg0 As parametroED)
+            MyBase.New
+            Me.arg0 = arg0
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,636 @@
+Imports System.Xml.Serialization
+
+Namespace GpnRelatoriosWS
+    
+    ''' <summary>
+    ''' Holds one postal delivery record for a penalty notice. Each number or date element is paired
+    ''' with a Boolean ...Specified flag, which XmlSerializer uses as a presence marker. The element
+    ''' is written only when its flag is True, and the flag is set True when the element is read.
+    ''' Strings and dadosSessao have no flag, so a Nothing value is simply left out of the XML.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.9149"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://relatorios.gpn.det.teltalix.com/"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class informacaoPostalED
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private areaSedexField As String
+        
+        Private arquivoField As String
+        
+        Private cepDestinatarioField As Integer
+        
+        ''' <summary>
+        ''' Boolean defaults to False, so a freshly created record sends none of its numbers or
+        ''' dates until each flag is set.
+        ''' </summary>
+        Private cepDestinatarioFieldSpecified As Boolean
+        
+        Private codGddOrigEndField As SByte
+        
+        Private codGddOrigEndFieldSpecified As Boolean
+        
+        Private codGddRetornoSedexField As Short
+        
+        Private codGddRetornoSedexFieldSpecified As Boolean
+        
+        ''' <summary>
+        ''' Long matches the width the service uses for this code. Narrowing it would overflow on
+        ''' values above Integer.MaxValue, 2147483647.
+        ''' </summary>
+        Private codProcessoPenalidadeField As Long
+        
+        Private codProcessoPenalidadeFieldSpecified As Boolean
+        
+        Private dadosSessaoField As sessionED
+        
+        Private dthArquivoField As Date
+        
+        Private dthArquivoFieldSpecified As Boolean
+        
+        Private dthPostagemField As Date
+        
+        Private dthPostagemFieldSpecified As Boolean
+        
+        Private dthRetornoField As Date
+        
+        Private dthRetornoFieldSpecified As Boolean
+        
+        Private dthSedexField As Date
+        
+        Private dthSedexFieldSpecified As Boolean
+        
+        Private enderecoDestinatarioField As String
+        
+        Private municipioDestinatarioField As String
+        
+        Private nomeDestinatarioField As String
+        
+        Private nrSequencialImpressaoField As Integer
+        
+        Private nrSequencialImpressaoFieldSpecified As Boolean
+        
+        Private nrSequencialImpressaoFinalField As Integer
+        
+        Private nrSequencialImpressaoFinalFieldSpecified As Boolean
+        
+        Private nroIntInfPostalField As Integer
+        
+        Private nroIntInfPostalFieldSpecified As Boolean
+        
+        Private nroPaginasField As SByte
+        
+        Private nroPaginasFieldSpecified As Boolean
+        
+        Private nroSedexField As Long
+        
+        Private nroSedexFieldSpecified As Boolean
+        
+        Private nsaField As Integer
+        
+        Private nsaFieldSpecified As Boolean
+        
+        Private placaVeicOrigEndField As String
+        
+        Private qtdTentativasField As SByte
+        
+        Private qtdTentativasFieldSpecified As Boolean
+        
+        Private sedexFormatadoField As String
+        
+        Private serieARField As String
+        
+        Private ufDestinatarioField As String
+        
+        ''' <summary>
+        ''' Order fixes the sequence of child elements, which must follow 0 to 24 as declared.
+        ''' XmlSerializer rejects a type where some serialized members carry an Order and others do
+        ''' not, so any new element needs one too. Unqualified writes the child elements without the
+        ''' type's namespace.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property areaSedex() As String
+            Get
+                Return Me.areaSedexField
+            End Get
+            Set
+                Me.areaSedexField = value
+                Me.RaisePropertyChanged("areaSedex")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property arquivo() As String
+            Get
+                Return Me.arquivoField
+            End Get
+            Set
+                Me.arquivoField = value
+                Me.RaisePropertyChanged("arquivo")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Setting cepDestinatario does not set cepDestinatarioSpecified. A caller must set both,
+        ''' or the value is silently dropped from the request. As an Integer it keeps no leading
+        ''' zeros, so 01310 travels and comes back as 1310.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property cepDestinatario() As Integer
+            Get
+                Return Me.cepDestinatarioField
+            End Get
+            Set
+                Me.cepDestinatarioField = value
+                Me.RaisePropertyChanged("cepDestinatario")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' XmlIgnore keeps the flag itself out of the XML. XmlSerializer pairs it with
+        ''' cepDestinatario only by the name plus the suffix "Specified". Renaming either one alone
+        ''' breaks the pairing, and the value is then always sent.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property cepDestinatarioSpecified() As Boolean
+            Get
+                Return Me.cepDestinatarioFieldSpecified
+            End Get
+            Set
+                Me.cepDestinatarioFieldSpecified = value
+                Me.RaisePropertyChanged("cepDestinatarioSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' SByte holds only -128 to 127. A larger number in the XML makes deserialization fail
+        ''' instead of wrapping around.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property codGddOrigEnd() As SByte
+            Get
+                Return Me.codGddOrigEndField
+            End Get
+            Set
+                Me.codGddOrigEndField = value
+                Me.RaisePropertyChanged("codGddOrigEnd")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codGddOrigEndSpecified() As Boolean
+            Get
+                Return Me.codGddOrigEndFieldSpecified
+            End Get
+            Set
+                Me.codGddOrigEndFieldSpecified = value
+                Me.RaisePropertyChanged("codGddOrigEndSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property codGddRetornoSedex() As Short
+            Get
+                Return Me.codGddRetornoSedexField
+            End Get
+            Set
+                Me.codGddRetornoSedexField = value
+                Me.RaisePropertyChanged("codGddRetornoSedex")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codGddRetornoSedexSpecified() As Boolean
+            Get
+                Return Me.codGddRetornoSedexFieldSpecified
+            End Get
+            Set
+                Me.codGddRetornoSedexFieldSpecified = value
+                Me.RaisePropertyChanged("codGddRetornoSedexSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property codProcessoPenalidade() As Long
+            Get
+                Return Me.codProcessoPenalidadeField
+            End Get
+            Set
+                Me.codProcessoPenalidadeField = value
+                Me.RaisePropertyChanged("codProcessoPenalidade")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codProcessoPenalidadeSpecified() As Boolean
+            Get
+                Return Me.codProcessoPenalidadeFieldSpecified
+            End Get
+            Set
+                Me.codProcessoPenalidadeFieldSpecified = value
+                Me.RaisePropertyChanged("codProcessoPenalidadeSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Reference type with no Specified flag. Leaving it Nothing omits the session element from
+        ''' the request entirely.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property dadosSessao() As sessionED
+            Get
+                Return Me.dadosSessaoField
+            End Get
+            Set
+                Me.dadosSessaoField = value
+                Me.RaisePropertyChanged("dadosSessao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' An absent element leaves dthArquivo at Date.MinValue with dthArquivoSpecified False.
+        ''' Test the flag before trusting the date, since MinValue is a real value and would
+        ''' otherwise be taken as one.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property dthArquivo() As Date
+            Get
+                Return Me.dthArquivoField
+            End Get
+            Set
+                Me.dthArquivoField = value
+                Me.RaisePropertyChanged("dthArquivo")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dthArquivoSpecified() As Boolean
+            Get
+                Return Me.dthArquivoFieldSpecified
+            End Get
+            Set
+                Me.dthArquivoFieldSpecified = value
+                Me.RaisePropertyChanged("dthArquivoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property dthPostagem() As Date
+            Get
+                Return Me.dthPostagemField
+            End Get
+            Set
+                Me.dthPostagemField = value
+                Me.RaisePropertyChanged("dthPostagem")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dthPostagemSpecified() As Boolean
+            Get
+                Return Me.dthPostagemFieldSpecified
+            End Get
+            Set
+                Me.dthPostagemFieldSpecified = value
+                Me.RaisePropertyChanged("dthPostagemSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property dthRetorno() As Date
+            Get
+                Return Me.dthRetornoField
+            End Get
+            Set
+                Me.dthRetornoField = value
+                Me.RaisePropertyChanged("dthRetorno")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dthRetornoSpecified() As Boolean
+            Get
+                Return Me.dthRetornoFieldSpecified
+            End Get
+            Set
+                Me.dthRetornoFieldSpecified = value
+                Me.RaisePropertyChanged("dthRetornoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property dthSedex() As Date
+            Get
+                Return Me.dthSedexField
+            End Get
+            Set
+                Me.dthSedexField = value
+                Me.RaisePropertyChanged("dthSedex")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dthSedexSpecified() As Boolean
+            Get
+                Return Me.dthSedexFieldSpecified
+            End Get
+            Set
+                Me.dthSedexFieldSpecified = value
+                Me.RaisePropertyChanged("dthSedexSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property enderecoDestinatario() As String
+            Get
+                Return Me.enderecoDestinatarioField
+            End Get
+            Set
+                Me.enderecoDestinatarioField = value
+                Me.RaisePropertyChanged("enderecoDestinatario")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property municipioDestinatario() As String
+            Get
+                Return Me.municipioDestinatarioField
+            End Get
+            Set
+                Me.municipioDestinatarioField = value
+                Me.RaisePropertyChanged("municipioDestinatario")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=13)>  _
+        Public Property nomeDestinatario() As String
+            Get
+                Return Me.nomeDestinatarioField
+            End Get
+            Set
+                Me.nomeDestinatarioField = value
+                Me.RaisePropertyChanged("nomeDestinatario")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+        Public Property nrSequencialImpressao() As Integer
+            Get
+                Return Me.nrSequencialImpressaoField
+            End Get
+            Set
+                Me.nrSequencialImpressaoField = value
+                Me.RaisePropertyChanged("nrSequencialImpressao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nrSequencialImpressaoSpecified() As Boolean
+            Get
+                Return Me.nrSequencialImpressaoFieldSpecified
+            End Get
+            Set
+                Me.nrSequencialImpressaoFieldSpecified = value
+                Me.RaisePropertyChanged("nrSequencialImpressaoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=15)>  _
+        Public Property nrSequencialImpressaoFinal() As Integer
+            Get
+                Return Me.nrSequencialImpressaoFinalField
+            End Get
+            Set
+                Me.nrSequencialImpressaoFinalField = value
+                Me.RaisePropertyChanged("nrSequencialImpressaoFinal")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nrSequencialImpressaoFinalSpecified() As Boolean
+            Get
+                Return Me.nrSequencialImpressaoFinalFieldSpecified
+            End Get
+            Set
+                Me.nrSequencialImpressaoFinalFieldSpecified = value
+                Me.RaisePropertyChanged("nrSequencialImpressaoFinalSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=16)>  _
+        Public Property nroIntInfPostal() As Integer
+            Get
+                Return Me.nroIntInfPostalField
+            End Get
+            Set
+                Me.nroIntInfPostalField = value
+                Me.RaisePropertyChanged("nroIntInfPostal")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroIntInfPostalSpecified() As Boolean
+            Get
+                Return Me.nroIntInfPostalFieldSpecified
+            End Get
+            Set
+                Me.nroIntInfPostalFieldSpecified = value
+                Me.RaisePropertyChanged("nroIntInfPostalSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The same SByte limit caps nroPaginas at 127. A page count above that cannot be received
+        ''' or sent.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=17)>  _
+        Public Property nroPaginas() As SByte
+            Get
+                Return Me.nroPaginasField
+            End Get
+            Set
+                Me.nroPaginasField = value
+                Me.RaisePropertyChanged("nroPaginas")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroPaginasSpecified() As Boolean
+            Get
+                Return Me.nroPaginasFieldSpecified
+            End Get
+            Set
+                Me.nroPaginasFieldSpecified = value
+                Me.RaisePropertyChanged("nroPaginasSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=18)>  _
+        Public Property nroSedex() As Long
+            Get
+                Return Me.nroSedexField
+            End Get
+            Set
+                Me.nroSedexField = value
+                Me.RaisePropertyChanged("nroSedex")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroSedexSpecified() As Boolean
+            Get
+                Return Me.nroSedexFieldSpecified
+            End Get
+            Set
+                Me.nroSedexFieldSpecified = value
+                Me.RaisePropertyChanged("nroSedexSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=19)>  _
+        Public Property nsa() As Integer
+            Get
+                Return Me.nsaField
+            End Get
+            Set
+                Me.nsaField = value
+                Me.RaisePropertyChanged("nsa")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nsaSpecified() As Boolean
+            Get
+                Return Me.nsaFieldSpecified
+            End Get
+            Set
+                Me.nsaFieldSpecified = value
+                Me.RaisePropertyChanged("nsaSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Plain string with no flag. Nothing omits the element, while an empty string still writes
+        ''' an empty element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=20)>  _
+        Public Property placaVeicOrigEnd() As String
+            Get
+                Return Me.placaVeicOrigEndField
+            End Get
+            Set
+                Me.placaVeicOrigEndField = value
+                Me.RaisePropertyChanged("placaVeicOrigEnd")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' SByte again, so at most 127 attempts can be represented.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=21)>  _
+        Public Property qtdTentativas() As SByte
+            Get
+                Return Me.qtdTentativasField
+            End Get
+            Set
+                Me.qtdTentativasField = value
+                Me.RaisePropertyChanged("qtdTentativas")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property qtdTentativasSpecified() As Boolean
+            Get
+                Return Me.qtdTentativasFieldSpecified
+            End Get
+            Set
+                Me.qtdTentativasFieldSpecified = value
+                Me.RaisePropertyChanged("qtdTentativasSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=22)>  _
+        Public Property sedexFormatado() As String
+            Get
+                Return Me.sedexFormatadoField
+            End Get
+            Set
+                Me.sedexFormatadoField = value
+                Me.RaisePropertyChanged("sedexFormatado")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=23)>  _
+        Public Property serieAR() As String
+            Get
+                Return Me.serieARField
+            End Get
+            Set
+                Me.serieARField = value
+                Me.RaisePropertyChanged("serieAR")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=24)>  _
+        Public Property ufDestinatario() As String
+            Get
+                Return Me.ufDestinatarioField
+            End Get
+            Set
+                Me.ufDestinatarioField = value
+                Me.RaisePropertyChanged("ufDestinatario")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        ''' <summary>
+        ''' Raised on every set, even when the new value equals the old one, and also while
+        ''' XmlSerializer fills the object from a response. Handlers therefore get one event per
+        ''' element read. The name passed must match the property name exactly, or bindings
+        ''' listening for that property never refresh. RaiseEvent does nothing when no handler is
+        ''' attached.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
+    ''' <summary>
+    ''' Request wrapper for the list of objects still waiting on the postal service's return. It
+    ''' carries a single relObjAguardaCorreiosED as the element arg0, and a Nothing arg0 sends the
+    ''' request with no element inside.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.9149"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://relatorios.gpn.det.teltalix.com/"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class listaObjetosAguardandoRetornoCorreios
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private arg0Field As relObjAguardaCorreiosED
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property arg0() As relObjAguardaCorreiosED
+            Get
+                Return Me.arg0Field
+            End Get
+            Set
+                Me.arg0Field = value
+                Me.RaisePropertyChanged("arg0")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        ''' <summary>
+        ''' Fires on every assignment to arg0, including assignment of the same instance.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,1748 @@
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace HabRecRecolhimentoCnhWS
+    
+    ''' <summary>
+    ''' Data record exchanged with the recolhimento service through XmlSerializer. Each value-type
+    ''' element (Long, Integer, Short) is paired with an XxxSpecified flag that decides whether the
+    ''' element is written at all. String elements and dadosSessao have no flag and are left out
+    ''' when they are Nothing. The element names, their Order values and the type namespace in
+    ''' XmlTypeAttribute together fix the XML the service sees, so renaming a property or
+    ''' renumbering an Order changes the message. Every setter raises PropertyChanged. This includes
+    ''' assignments XmlSerializer makes while reading a response, so listeners attached before
+    ''' deserialization receive one event per element present.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8679"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://recolhimentocnh.hab.det.teltalix.com/")>  _
+    Public Class recRecolhimentoCnhCobolED
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' A value field and its Specified flag are independent. A Long that is never assigned
+        ''' holds 0, so a 0 with arquivamentoFieldSpecified False means "not sent", not the number
+        ''' zero.
+        ''' </summary>
+        Private arquivamentoField As Long
+        
+        ''' <summary>
+        ''' Assigning arquivamento does not touch this flag. A caller who sets only the value still
+        ''' sends no arquivamento element.
+        ''' </summary>
+        Private arquivamentoFieldSpecified As Boolean
+        
+        Private cancelRecolGpnField As Long
+        
+        Private cancelRecolGpnFieldSpecified As Boolean
+        
+        Private clienteDevField As String
+        
+        Private clienteRecField As String
+        
+        Private cnhField As Long
+        
+        Private cnhFieldSpecified As Boolean
+        
+        Private cnhArquivadaField As Long
+        
+        Private cnhArquivadaFieldSpecified As Boolean
+        
+        Private codApreenField As Long
+        
+        Private codApreenFieldSpecified As Boolean
+        
+        Private codIndivField As Long
+        
+        Private codIndivFieldSpecified As Boolean
+        
+        Private cpfField As Long
+        
+        Private cpfFieldSpecified As Boolean
+        
+        Private dadosSessaoField As sessionED
+        
+        Private docsAnexosField As String
+        
+        Private funcaoTransacaoField As String
+        
+        Private homologacaoResultField As Long
+        
+        Private homologacaoResultFieldSpecified As Boolean
+        
+        Private identidadeField As String
+        
+        Private indNovoField As Long
+        
+        Private indNovoFieldSpecified As Boolean
+        
+        Private indRecolGpnField As Long
+        
+        Private indRecolGpnFieldSpecified As Boolean
+        
+        Private indRecolheField As Long
+        
+        Private indRecolheFieldSpecified As Boolean
+        
+        Private indTrocaPosseField As Integer
+        
+        Private indTrocaPosseFieldSpecified As Boolean
+        
+        Private jobField As String
+        
+        Private motivoField As String
+        
+        Private motivoRetField As String
+        
+        Private nomeField As String
+        
+        Private nomeTransacaoField As String
+        
+        Private nroDoctoField As String
+        
+        Private nroFormCnhField As Long
+        
+        Private nroFormCnhFieldSpecified As Boolean
+        
+        Private nroFormCnh9Field As Long
+        
+        Private nroFormCnh9FieldSpecified As Boolean
+        
+        Private nroRequerimentoField As Long
+        
+        Private nroRequerimentoFieldSpecified As Boolean
+        
+        Private operDevField As Long
+        
+        Private operDevFieldSpecified As Boolean
+        
+        Private operRecField As Long
+        
+        Private operRecFieldSpecified As Boolean
+        
+        Private orgaoDoctoField As String
+        
+        Private origemProtField As String
+        
+        Private pendenciaField As Long
+        
+        Private pendenciaFieldSpecified As Boolean
+        
+        Private podArqField As Long
+        
+        Private podArqFieldSpecified As Boolean
+        
+        Private posseAtualField As String
+        
+        Private programaField As String
+        
+        Private protocoloField As String
+        
+        Private qtdOcorField As Long
+        
+        Private qtdOcorFieldSpecified As Boolean
+        
+        Private registroField As Long
+        
+        Private registroFieldSpecified As Boolean
+        
+        Private samdDevField As Integer
+        
+        Private samdDevFieldSpecified As Boolean
+        
+        Private samdDoctoField As Integer
+        
+        Private samdDoctoFieldSpecified As Boolean
+        
+        Private samdEmissaoField As Integer
+        
+        Private samdEmissaoFieldSpecified As Boolean
+        
+        Private samdRecField As Integer
+        
+        Private samdRecFieldSpecified As Boolean
+        
+        Private samdRecolAntField As Integer
+        
+        Private samdRecolAntFieldSpecified As Boolean
+        
+        Private samdRecolNovField As Integer
+        
+        Private samdRecolNovFieldSpecified As Boolean
+        
+        Private samdRecolhField As Integer
+        
+        Private samdRecolhFieldSpecified As Boolean
+        
+        Private samdRectoField As Integer
+        
+        Private samdRectoFieldSpecified As Boolean
+        
+        Private seqArquivadaField As Integer
+        
+        Private seqArquivadaFieldSpecified As Boolean
+        
+        Private seqRecolAntField As Long
+        
+        Private seqRecolAntFieldSpecified As Boolean
+        
+        Private seqRecolNovField As Long
+        
+        Private seqRecolNovFieldSpecified As Boolean
+        
+        Private seqRecolhField As Long
+        
+        Private seqRecolhFieldSpecified As Boolean
+        
+        Private seqRecolhCField As Long
+        
+        Private seqRecolhCFieldSpecified As Boolean
+        
+        Private seqUniPenaField As Long
+        
+        Private seqUniPenaFieldSpecified As Boolean
+        
+        Private sistemaField As String
+        
+        Private sitCnhPendField As Long
+        
+        Private sitCnhPendFieldSpecified As Boolean
+        
+        Private sitFinalField As Long
+        
+        Private sitFinalFieldSpecified As Boolean
+        
+        Private subsRecolGpnField As Long
+        
+        Private subsRecolGpnFieldSpecified As Boolean
+        
+        Private tipoMotField As Long
+        
+        Private tipoMotFieldSpecified As Boolean
+        
+        Private tipoProtocolField As Long
+        
+        Private tipoProtocolFieldSpecified As Boolean
+        
+        Private tpCnhField As Long
+        
+        Private tpCnhFieldSpecified As Boolean
+        
+        Private tpDoctoField As Short
+        
+        Private tpDoctoFieldSpecified As Boolean
+        
+        Private tpDoctoRecField As Long
+        
+        Private tpDoctoRecFieldSpecified As Boolean
+        
+        Private tpRecolhField As Integer
+        
+        Private tpRecolhFieldSpecified As Boolean
+        
+        Private tpRegistroField As Long
+        
+        Private tpRegistroFieldSpecified As Boolean
+        
+        Private ufDominioField As String
+        
+        Private ufIdentField As String
+        
+        Private versaoLayoutField As String
+        
+        ''' <summary>
+        ''' XmlSerializer writes and expects elements in ascending Order, here 0 through 65. Once
+        ''' one member carries Order, every serialized member must carry it, or building the
+        ''' serializer for this type fails. Unqualified means the element is written without the
+        ''' type's namespace.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property arquivamento() As Long
+            Get
+                ' Returns the stored value even when arquivamentoSpecified is False. Read the flag
+                ' first to tell "absent" from a real 0.
+                Return Me.arquivamentoField
+            End Get
+            Set
+                ' The value is stored before the event is raised, so a handler that reads the
+                ' property sees the new value.
+                Me.arquivamentoField = value
+                ' Raised on every assignment, including one that repeats the current value.
+                Me.RaisePropertyChanged("arquivamento")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' XmlSerializer recognises the XxxSpecified naming: it writes arquivamento only when this
+        ''' is True, and sets it True when the element is read. XmlIgnore keeps the flag itself out
+        ''' of the XML. Renaming either member breaks the pairing silently, and the element is then
+        ''' always written.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property arquivamentoSpecified() As Boolean
+            Get
+                Return Me.arquivamentoFieldSpecified
+            End Get
+            Set
+                Me.arquivamentoFieldSpecified = value
+                ' The event name carries the "Specified" suffix, so a listener watching
+                ' "arquivamento" is not told when the element is switched on or off.
+                Me.RaisePropertyChanged("arquivamentoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Same value/flag pairing as arquivamento. cancelRecolGpn is sent only while
+        ''' cancelRecolGpnSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property cancelRecolGpn() As Long
+            Get
+                Return Me.cancelRecolGpnField
+            End Get
+            Set
+                Me.cancelRecolGpnField = value
+                Me.RaisePropertyChanged("cancelRecolGpn")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' False by default. Set it to True alongside cancelRecolGpn or the value is dropped from
+        ''' the request.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property cancelRecolGpnSpecified() As Boolean
+            Get
+                Return Me.cancelRecolGpnFieldSpecified
+            End Get
+            Set
+                Me.cancelRecolGpnFieldSpecified = value
+                Me.RaisePropertyChanged("cancelRecolGpnSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Strings have no Specified flag. Nothing omits the element, while an empty string writes
+        ''' an empty clienteDev element, so the two are not interchangeable.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property clienteDev() As String
+            Get
+                Return Me.clienteDevField
+            End Get
+            Set
+                Me.clienteDevField = value
+                Me.RaisePropertyChanged("clienteDev")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Same Nothing-versus-empty rule as clienteDev.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property clienteRec() As String
+            Get
+                Return Me.clienteRecField
+            End Get
+            Set
+                Me.clienteRecField = value
+                Me.RaisePropertyChanged("clienteRec")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Stored as a 64-bit Long. A value read from XML that is not an integer in that range
+        ''' makes deserialization fail rather than being truncated.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property cnh() As Long
+            Get
+                Return Me.cnhField
+            End Get
+            Set
+                Me.cnhField = value
+                Me.RaisePropertyChanged("cnh")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Absence of the cnh element on read leaves this False and cnh at whatever it held before,
+        ''' 0 on a fresh instance.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property cnhSpecified() As Boolean
+            Get
+                Return Me.cnhFieldSpecified
+            End Get
+            Set
+                Me.cnhFieldSpecified = value
+                Me.RaisePropertyChanged("cnhSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Another Long with its own flag. cnhArquivada is independent of cnh; setting one flag
+        ''' does not set the other.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property cnhArquivada() As Long
+            Get
+                Return Me.cnhArquivadaField
+            End Get
+            Set
+                Me.cnhArquivadaField = value
+                Me.RaisePropertyChanged("cnhArquivada")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property cnhArquivadaSpecified() As Boolean
+            Get
+                Return Me.cnhArquivadaFieldSpecified
+            End Get
+            Set
+                Me.cnhArquivadaFieldSpecified = value
+                Me.RaisePropertyChanged("cnhArquivadaSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while codApreenSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property codApreen() As Long
+            Get
+                Return Me.codApreenField
+            End Get
+            Set
+                Me.codApreenField = value
+                Me.RaisePropertyChanged("codApreen")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codApreenSpecified() As Boolean
+            Get
+                Return Me.codApreenFieldSpecified
+            End Get
+            Set
+                Me.codApreenFieldSpecified = value
+                Me.RaisePropertyChanged("codApreenSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while codIndivSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property codIndiv() As Long
+            Get
+                Return Me.codIndivField
+            End Get
+            Set
+                Me.codIndivField = value
+                Me.RaisePropertyChanged("codIndiv")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property codIndivSpecified() As Boolean
+            Get
+                Return Me.codIndivFieldSpecified
+            End Get
+            Set
+                Me.codIndivFieldSpecified = value
+                Me.RaisePropertyChanged("codIndivSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Held as a Long, so a number with leading zeros loses them both here and in the XML
+        ''' written from it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property cpf() As Long
+            Get
+                Return Me.cpfField
+            End Get
+            Set
+                Me.cpfField = value
+                Me.RaisePropertyChanged("cpf")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Must be set to True for cpf to reach the service. A cpf of 0 with the flag True is sent
+        ''' as an explicit 0.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property cpfSpecified() As Boolean
+            Get
+                Return Me.cpfFieldSpecified
+            End Get
+            Set
+                Me.cpfFieldSpecified = value
+                Me.RaisePropertyChanged("cpfSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Reference-type element with no Specified flag. Nothing omits it, and an instance is kept
+        ''' by reference, so changes made inside that instance raise no PropertyChanged on this
+        ''' record.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property dadosSessao() As sessionED
+            Get
+                Return Me.dadosSessaoField
+            End Get
+            Set
+                ' Only replacing the whole instance raises "dadosSessao".
+                Me.dadosSessaoField = value
+                Me.RaisePropertyChanged("dadosSessao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Nothing omits the element; an empty string sends an empty one.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property docsAnexos() As String
+            Get
+                Return Me.docsAnexosField
+            End Get
+            Set
+                Me.docsAnexosField = value
+                Me.RaisePropertyChanged("docsAnexos")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Same string rule as docsAnexos.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property funcaoTransacao() As String
+            Get
+                Return Me.funcaoTransacaoField
+            End Get
+            Set
+                Me.funcaoTransacaoField = value
+                Me.RaisePropertyChanged("funcaoTransacao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Also Long. A response lacking this element leaves homologacaoResultSpecified False,
+        ''' which is the only way to tell "no result" from a result of 0.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property homologacaoResult() As Long
+            Get
+                Return Me.homologacaoResultField
+            End Get
+            Set
+                Me.homologacaoResultField = value
+                Me.RaisePropertyChanged("homologacaoResult")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Set True by XmlSerializer when homologacaoResult is present in the XML being read.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property homologacaoResultSpecified() As Boolean
+            Get
+                Return Me.homologacaoResultFieldSpecified
+            End Get
+            Set
+                Me.homologacaoResultFieldSpecified = value
+                Me.RaisePropertyChanged("homologacaoResultSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=13)>  _
+        Public Property identidade() As String
+            Get
+                Return Me.identidadeField
+            End Get
+            Set
+                Me.identidadeField = value
+                Me.RaisePropertyChanged("identidade")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long indicator with its own flag; omitted unless indNovoSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+        Public Property indNovo() As Long
+            Get
+                Return Me.indNovoField
+            End Get
+            Set
+                Me.indNovoField = value
+                Me.RaisePropertyChanged("indNovo")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property indNovoSpecified() As Boolean
+            Get
+                Return Me.indNovoFieldSpecified
+            End Get
+            Set
+                Me.indNovoFieldSpecified = value
+                Me.RaisePropertyChanged("indNovoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Omitted unless indRecolGpnSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=15)>  _
+        Public Property indRecolGpn() As Long
+            Get
+                Return Me.indRecolGpnField
+            End Get
+            Set
+                Me.indRecolGpnField = value
+                Me.RaisePropertyChanged("indRecolGpn")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property indRecolGpnSpecified() As Boolean
+            Get
+                Return Me.indRecolGpnFieldSpecified
+            End Get
+            Set
+                Me.indRecolGpnFieldSpecified = value
+                Me.RaisePropertyChanged("indRecolGpnSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Omitted unless indRecolheSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=16)>  _
+        Public Property indRecolhe() As Long
+            Get
+                Return Me.indRecolheField
+            End Get
+            Set
+                Me.indRecolheField = value
+                Me.RaisePropertyChanged("indRecolhe")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property indRecolheSpecified() As Boolean
+            Get
+                Return Me.indRecolheFieldSpecified
+            End Get
+            Set
+                Me.indRecolheFieldSpecified = value
+                Me.RaisePropertyChanged("indRecolheSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer, not Long like the other ind fields. An XML value outside the 32-bit range fails
+        ''' deserialization, and a Long copied in from elsewhere must fit before assignment.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=17)>  _
+        Public Property indTrocaPosse() As Integer
+            Get
+                Return Me.indTrocaPosseField
+            End Get
+            Set
+                Me.indTrocaPosseField = value
+                Me.RaisePropertyChanged("indTrocaPosse")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Omitted unless True, like the other flags.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property indTrocaPosseSpecified() As Boolean
+            Get
+                Return Me.indTrocaPosseFieldSpecified
+            End Get
+            Set
+                Me.indTrocaPosseFieldSpecified = value
+                Me.RaisePropertyChanged("indTrocaPosseSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=18)>  _
+        Public Property job() As String
+            Get
+                Return Me.jobField
+            End Get
+            Set
+                Me.jobField = value
+                Me.RaisePropertyChanged("job")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it, and an empty string writes an empty element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=19)>  _
+        Public Property motivo() As String
+            Get
+                Return Me.motivoField
+            End Get
+            Set
+                Me.motivoField = value
+                Me.RaisePropertyChanged("motivo")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Separate from motivo; each is written only when not Nothing.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=20)>  _
+        Public Property motivoRet() As String
+            Get
+                Return Me.motivoRetField
+            End Get
+            Set
+                Me.motivoRetField = value
+                Me.RaisePropertyChanged("motivoRet")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=21)>  _
+        Public Property nome() As String
+            Get
+                Return Me.nomeField
+            End Get
+            Set
+                Me.nomeField = value
+                Me.RaisePropertyChanged("nome")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=22)>  _
+        Public Property nomeTransacao() As String
+            Get
+                Return Me.nomeTransacaoField
+            End Get
+            Set
+                Me.nomeTransacaoField = value
+                Me.RaisePropertyChanged("nomeTransacao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Kept as a String, unlike the numeric Long fields, so any leading zeros survive.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=23)>  _
+        Public Property nroDocto() As String
+            Get
+                Return Me.nroDoctoField
+            End Get
+            Set
+                Me.nroDoctoField = value
+                Me.RaisePropertyChanged("nroDocto")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long with its own flag; sent only while nroFormCnhSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=24)>  _
+        Public Property nroFormCnh() As Long
+            Get
+                Return Me.nroFormCnhField
+            End Get
+            Set
+                Me.nroFormCnhField = value
+                Me.RaisePropertyChanged("nroFormCnh")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroFormCnhSpecified() As Boolean
+            Get
+                Return Me.nroFormCnhFieldSpecified
+            End Get
+            Set
+                Me.nroFormCnhFieldSpecified = value
+                Me.RaisePropertyChanged("nroFormCnhSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' A distinct element from nroFormCnh with its own flag. Setting one flag leaves the other
+        ''' unchanged.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=25)>  _
+        Public Property nroFormCnh9() As Long
+            Get
+                Return Me.nroFormCnh9Field
+            End Get
+            Set
+                Me.nroFormCnh9Field = value
+                Me.RaisePropertyChanged("nroFormCnh9")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroFormCnh9Specified() As Boolean
+            Get
+                Return Me.nroFormCnh9FieldSpecified
+            End Get
+            Set
+                Me.nroFormCnh9FieldSpecified = value
+                Me.RaisePropertyChanged("nroFormCnh9Specified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while nroRequerimentoSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=26)>  _
+        Public Property nroRequerimento() As Long
+            Get
+                Return Me.nroRequerimentoField
+            End Get
+            Set
+                Me.nroRequerimentoField = value
+                Me.RaisePropertyChanged("nroRequerimento")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property nroRequerimentoSpecified() As Boolean
+            Get
+                Return Me.nroRequerimentoFieldSpecified
+            End Get
+            Set
+                Me.nroRequerimentoFieldSpecified = value
+                Me.RaisePropertyChanged("nroRequerimentoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while operDevSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=27)>  _
+        Public Property operDev() As Long
+            Get
+                Return Me.operDevField
+            End Get
+            Set
+                Me.operDevField = value
+                Me.RaisePropertyChanged("operDev")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property operDevSpecified() As Boolean
+            Get
+                Return Me.operDevFieldSpecified
+            End Get
+            Set
+                Me.operDevFieldSpecified = value
+                Me.RaisePropertyChanged("operDevSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while operRecSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=28)>  _
+        Public Property operRec() As Long
+            Get
+                Return Me.operRecField
+            End Get
+            Set
+                Me.operRecField = value
+                Me.RaisePropertyChanged("operRec")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property operRecSpecified() As Boolean
+            Get
+                Return Me.operRecFieldSpecified
+            End Get
+            Set
+                Me.operRecFieldSpecified = value
+                Me.RaisePropertyChanged("operRecSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=29)>  _
+        Public Property orgaoDocto() As String
+            Get
+                Return Me.orgaoDoctoField
+            End Get
+            Set
+                Me.orgaoDoctoField = value
+                Me.RaisePropertyChanged("orgaoDocto")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=30)>  _
+        Public Property origemProt() As String
+            Get
+                Return Me.origemProtField
+            End Get
+            Set
+                Me.origemProtField = value
+                Me.RaisePropertyChanged("origemProt")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while pendenciaSpecified is True. A response without it leaves the flag False.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=31)>  _
+        Public Property pendencia() As Long
+            Get
+                Return Me.pendenciaField
+            End Get
+            Set
+                Me.pendenciaField = value
+                Me.RaisePropertyChanged("pendencia")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property pendenciaSpecified() As Boolean
+            Get
+                Return Me.pendenciaFieldSpecified
+            End Get
+            Set
+                Me.pendenciaFieldSpecified = value
+                Me.RaisePropertyChanged("pendenciaSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while podArqSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=32)>  _
+        Public Property podArq() As Long
+            Get
+                Return Me.podArqField
+            End Get
+            Set
+                Me.podArqField = value
+                Me.RaisePropertyChanged("podArq")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property podArqSpecified() As Boolean
+            Get
+                Return Me.podArqFieldSpecified
+            End Get
+            Set
+                Me.podArqFieldSpecified = value
+                Me.RaisePropertyChanged("podArqSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=33)>  _
+        Public Property posseAtual() As String
+            Get
+                Return Me.posseAtualField
+            End Get
+            Set
+                Me.posseAtualField = value
+                Me.RaisePropertyChanged("posseAtual")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=34)>  _
+        Public Property programa() As String
+            Get
+                Return Me.programaField
+            End Get
+            Set
+                Me.programaField = value
+                Me.RaisePropertyChanged("programa")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String, so its content is sent exactly as stored with no numeric conversion.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=35)>  _
+        Public Property protocolo() As String
+            Get
+                Return Me.protocoloField
+            End Get
+            Set
+                Me.protocoloField = value
+                Me.RaisePropertyChanged("protocolo")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long with its own flag. A count of 0 is sent only when qtdOcorSpecified is True;
+        ''' otherwise the element is absent.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=36)>  _
+        Public Property qtdOcor() As Long
+            Get
+                Return Me.qtdOcorField
+            End Get
+            Set
+                Me.qtdOcorField = value
+                Me.RaisePropertyChanged("qtdOcor")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property qtdOcorSpecified() As Boolean
+            Get
+                Return Me.qtdOcorFieldSpecified
+            End Get
+            Set
+                Me.qtdOcorFieldSpecified = value
+                Me.RaisePropertyChanged("qtdOcorSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while registroSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=37)>  _
+        Public Property registro() As Long
+            Get
+                Return Me.registroField
+            End Get
+            Set
+                Me.registroField = value
+                Me.RaisePropertyChanged("registro")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property registroSpecified() As Boolean
+            Get
+                Return Me.registroFieldSpecified
+            End Get
+            Set
+                Me.registroFieldSpecified = value
+                Me.RaisePropertyChanged("registroSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer. An XML value outside the 32-bit range fails deserialization. The same holds for
+        ''' every Integer samd element below.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=38)>  _
+        Public Property samdDev() As Integer
+            Get
+                Return Me.samdDevField
+            End Get
+            Set
+                Me.samdDevField = value
+                Me.RaisePropertyChanged("samdDev")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Omitted unless True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdDevSpecified() As Boolean
+            Get
+                Return Me.samdDevFieldSpecified
+            End Get
+            Set
+                Me.samdDevFieldSpecified = value
+                Me.RaisePropertyChanged("samdDevSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element with its own flag, independent of samdDev.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=39)>  _
+        Public Property samdDocto() As Integer
+            Get
+                Return Me.samdDoctoField
+            End Get
+            Set
+                Me.samdDoctoField = value
+                Me.RaisePropertyChanged("samdDocto")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdDoctoSpecified() As Boolean
+            Get
+                Return Me.samdDoctoFieldSpecified
+            End Get
+            Set
+                Me.samdDoctoFieldSpecified = value
+                Me.RaisePropertyChanged("samdDoctoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element; omitted unless samdEmissaoSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=40)>  _
+        Public Property samdEmissao() As Integer
+            Get
+                Return Me.samdEmissaoField
+            End Get
+            Set
+                Me.samdEmissaoField = value
+                Me.RaisePropertyChanged("samdEmissao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdEmissaoSpecified() As Boolean
+            Get
+                Return Me.samdEmissaoFieldSpecified
+            End Get
+            Set
+                Me.samdEmissaoFieldSpecified = value
+                Me.RaisePropertyChanged("samdEmissaoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element; omitted unless samdRecSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=41)>  _
+        Public Property samdRec() As Integer
+            Get
+                Return Me.samdRecField
+            End Get
+            Set
+                Me.samdRecField = value
+                Me.RaisePropertyChanged("samdRec")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdRecSpecified() As Boolean
+            Get
+                Return Me.samdRecFieldSpecified
+            End Get
+            Set
+                Me.samdRecFieldSpecified = value
+                Me.RaisePropertyChanged("samdRecSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element; omitted unless samdRecolAntSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=42)>  _
+        Public Property samdRecolAnt() As Integer
+            Get
+                Return Me.samdRecolAntField
+            End Get
+            Set
+                Me.samdRecolAntField = value
+                Me.RaisePropertyChanged("samdRecolAnt")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdRecolAntSpecified() As Boolean
+            Get
+                Return Me.samdRecolAntFieldSpecified
+            End Get
+            Set
+                Me.samdRecolAntFieldSpecified = value
+                Me.RaisePropertyChanged("samdRecolAntSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element; omitted unless samdRecolNovSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=43)>  _
+        Public Property samdRecolNov() As Integer
+            Get
+                Return Me.samdRecolNovField
+            End Get
+            Set
+                Me.samdRecolNovField = value
+                Me.RaisePropertyChanged("samdRecolNov")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdRecolNovSpecified() As Boolean
+            Get
+                Return Me.samdRecolNovFieldSpecified
+            End Get
+            Set
+                Me.samdRecolNovFieldSpecified = value
+                Me.RaisePropertyChanged("samdRecolNovSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element; omitted unless samdRecolhSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=44)>  _
+        Public Property samdRecolh() As Integer
+            Get
+                Return Me.samdRecolhField
+            End Get
+            Set
+                Me.samdRecolhField = value
+                Me.RaisePropertyChanged("samdRecolh")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdRecolhSpecified() As Boolean
+            Get
+                Return Me.samdRecolhFieldSpecified
+            End Get
+            Set
+                Me.samdRecolhFieldSpecified = value
+                Me.RaisePropertyChanged("samdRecolhSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element; omitted unless samdRectoSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=45)>  _
+        Public Property samdRecto() As Integer
+            Get
+                Return Me.samdRectoField
+            End Get
+            Set
+                Me.samdRectoField = value
+                Me.RaisePropertyChanged("samdRecto")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property samdRectoSpecified() As Boolean
+            Get
+                Return Me.samdRectoFieldSpecified
+            End Get
+            Set
+                Me.samdRectoFieldSpecified = value
+                Me.RaisePropertyChanged("samdRectoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer, while the other seq elements below are Long. Values above 2147483647 fit
+        ''' seqRecolh but fail here.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=46)>  _
+        Public Property seqArquivada() As Integer
+            Get
+                Return Me.seqArquivadaField
+            End Get
+            Set
+                Me.seqArquivadaField = value
+                Me.RaisePropertyChanged("seqArquivada")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqArquivadaSpecified() As Boolean
+            Get
+                Return Me.seqArquivadaFieldSpecified
+            End Get
+            Set
+                Me.seqArquivadaFieldSpecified = value
+                Me.RaisePropertyChanged("seqArquivadaSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long with its own flag; omitted unless seqRecolAntSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=47)>  _
+        Public Property seqRecolAnt() As Long
+            Get
+                Return Me.seqRecolAntField
+            End Get
+            Set
+                Me.seqRecolAntField = value
+                Me.RaisePropertyChanged("seqRecolAnt")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqRecolAntSpecified() As Boolean
+            Get
+                Return Me.seqRecolAntFieldSpecified
+            End Get
+            Set
+                Me.seqRecolAntFieldSpecified = value
+                Me.RaisePropertyChanged("seqRecolAntSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long with its own flag; omitted unless seqRecolNovSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=48)>  _
+        Public Property seqRecolNov() As Long
+            Get
+                Return Me.seqRecolNovField
+            End Get
+            Set
+                Me.seqRecolNovField = value
+                Me.RaisePropertyChanged("seqRecolNov")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqRecolNovSpecified() As Boolean
+            Get
+                Return Me.seqRecolNovFieldSpecified
+            End Get
+            Set
+                Me.seqRecolNovFieldSpecified = value
+                Me.RaisePropertyChanged("seqRecolNovSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Independent of seqRecolhC; each has its own flag.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=49)>  _
+        Public Property seqRecolh() As Long
+            Get
+                Return Me.seqRecolhField
+            End Get
+            Set
+                Me.seqRecolhField = value
+                Me.RaisePropertyChanged("seqRecolh")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqRecolhSpecified() As Boolean
+            Get
+                Return Me.seqRecolhFieldSpecified
+            End Get
+            Set
+                Me.seqRecolhFieldSpecified = value
+                Me.RaisePropertyChanged("seqRecolhSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while seqRecolhCSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=50)>  _
+        Public Property seqRecolhC() As Long
+            Get
+                Return Me.seqRecolhCField
+            End Get
+            Set
+                Me.seqRecolhCField = value
+                Me.RaisePropertyChanged("seqRecolhC")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqRecolhCSpecified() As Boolean
+            Get
+                Return Me.seqRecolhCFieldSpecified
+            End Get
+            Set
+                Me.seqRecolhCFieldSpecified = value
+                Me.RaisePropertyChanged("seqRecolhCSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while seqUniPenaSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=51)>  _
+        Public Property seqUniPena() As Long
+            Get
+                Return Me.seqUniPenaField
+            End Get
+            Set
+                Me.seqUniPenaField = value
+                Me.RaisePropertyChanged("seqUniPena")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property seqUniPenaSpecified() As Boolean
+            Get
+                Return Me.seqUniPenaFieldSpecified
+            End Get
+            Set
+                Me.seqUniPenaFieldSpecified = value
+                Me.RaisePropertyChanged("seqUniPenaSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=52)>  _
+        Public Property sistema() As String
+            Get
+                Return Me.sistemaField
+            End Get
+            Set
+                Me.sistemaField = value
+                Me.RaisePropertyChanged("sistema")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while sitCnhPendSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=53)>  _
+        Public Property sitCnhPend() As Long
+            Get
+                Return Me.sitCnhPendField
+            End Get
+            Set
+                Me.sitCnhPendField = value
+                Me.RaisePropertyChanged("sitCnhPend")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property sitCnhPendSpecified() As Boolean
+            Get
+                Return Me.sitCnhPendFieldSpecified
+            End Get
+            Set
+                Me.sitCnhPendFieldSpecified = value
+                Me.RaisePropertyChanged("sitCnhPendSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while sitFinalSpecified is True. A response without it leaves the flag False.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=54)>  _
+        Public Property sitFinal() As Long
+            Get
+                Return Me.sitFinalField
+            End Get
+            Set
+                Me.sitFinalField = value
+                Me.RaisePropertyChanged("sitFinal")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property sitFinalSpecified() As Boolean
+            Get
+                Return Me.sitFinalFieldSpecified
+            End Get
+            Set
+                Me.sitFinalFieldSpecified = value
+                Me.RaisePropertyChanged("sitFinalSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while subsRecolGpnSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=55)>  _
+        Public Property subsRecolGpn() As Long
+            Get
+                Return Me.subsRecolGpnField
+            End Get
+            Set
+                Me.subsRecolGpnField = value
+                Me.RaisePropertyChanged("subsRecolGpn")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property subsRecolGpnSpecified() As Boolean
+            Get
+                Return Me.subsRecolGpnFieldSpecified
+            End Get
+            Set
+                Me.subsRecolGpnFieldSpecified = value
+                Me.RaisePropertyChanged("subsRecolGpnSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while tipoMotSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=56)>  _
+        Public Property tipoMot() As Long
+            Get
+                Return Me.tipoMotField
+            End Get
+            Set
+                Me.tipoMotField = value
+                Me.RaisePropertyChanged("tipoMot")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tipoMotSpecified() As Boolean
+            Get
+                Return Me.tipoMotFieldSpecified
+            End Get
+            Set
+                Me.tipoMotFieldSpecified = value
+                Me.RaisePropertyChanged("tipoMotSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while tipoProtocolSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=57)>  _
+        Public Property tipoProtocol() As Long
+            Get
+                Return Me.tipoProtocolField
+            End Get
+            Set
+                Me.tipoProtocolField = value
+                Me.RaisePropertyChanged("tipoProtocol")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tipoProtocolSpecified() As Boolean
+            Get
+                Return Me.tipoProtocolFieldSpecified
+            End Get
+            Set
+                Me.tipoProtocolFieldSpecified = value
+                Me.RaisePropertyChanged("tipoProtocolSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Sent only while tpCnhSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=58)>  _
+        Public Property tpCnh() As Long
+            Get
+                Return Me.tpCnhField
+            End Get
+            Set
+                Me.tpCnhField = value
+                Me.RaisePropertyChanged("tpCnh")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpCnhSpecified() As Boolean
+            Get
+                Return Me.tpCnhFieldSpecified
+            End Get
+            Set
+                Me.tpCnhFieldSpecified = value
+                Me.RaisePropertyChanged("tpCnhSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Short, the narrowest numeric here: -32768 to 32767. A larger value in the XML fails
+        ''' deserialization, and assigning from a wider variable needs a conversion that can
+        ''' overflow.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=59)>  _
+        Public Property tpDocto() As Short
+            Get
+                Return Me.tpDoctoField
+            End Get
+            Set
+                Me.tpDoctoField = value
+                Me.RaisePropertyChanged("tpDocto")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Omitted unless True, like the other flags.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpDoctoSpecified() As Boolean
+            Get
+                Return Me.tpDoctoFieldSpecified
+            End Get
+            Set
+                Me.tpDoctoFieldSpecified = value
+                Me.RaisePropertyChanged("tpDoctoSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long, unlike tpDocto's Short, though both carry a type code with its own flag.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=60)>  _
+        Public Property tpDoctoRec() As Long
+            Get
+                Return Me.tpDoctoRecField
+            End Get
+            Set
+                Me.tpDoctoRecField = value
+                Me.RaisePropertyChanged("tpDoctoRec")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpDoctoRecSpecified() As Boolean
+            Get
+                Return Me.tpDoctoRecFieldSpecified
+            End Get
+            Set
+                Me.tpDoctoRecFieldSpecified = value
+                Me.RaisePropertyChanged("tpDoctoRecSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer; omitted unless tpRecolhSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=61)>  _
+        Public Property tpRecolh() As Integer
+            Get
+                Return Me.tpRecolhField
+            End Get
+            Set
+                Me.tpRecolhField = value
+                Me.RaisePropertyChanged("tpRecolh")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpRecolhSpecified() As Boolean
+            Get
+                Return Me.tpRecolhFieldSpecified
+            End Get
+            Set
+                Me.tpRecolhFieldSpecified = value
+                Me.RaisePropertyChanged("tpRecolhSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Long; omitted unless tpRegistroSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=62)>  _
+        Public Property tpRegistro() As Long
+            Get
+                Return Me.tpRegistroField
+            End Get
+            Set
+                Me.tpRegistroField = value
+                Me.RaisePropertyChanged("tpRegistro")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tpRegistroSpecified() As Boolean
+            Get
+                Return Me.tpRegistroFieldSpecified
+            End Get
+            Set
+                Me.tpRegistroFieldSpecified = value
+                Me.RaisePropertyChanged("tpRegistroSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=63)>  _
+        Public Property ufDominio() As String
+            Get
+                Return Me.ufDominioField
+            End Get
+            Set
+                Me.ufDominioField = value
+                Me.RaisePropertyChanged("ufDominio")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' String element; Nothing omits it.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=64)>  _
+        Public Property ufIdent() As String
+            Get
+                Return Me.ufIdentField
+            End Get
+            Set
+                Me.ufIdentField = value
+                Me.RaisePropertyChanged("ufIdent")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Highest Order, 65. Any element added to this type needs its own Order value at the
+        ''' position the service expects.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=65)>  _
+        Public Property versaoLayout() As String
+            Get
+                Return Me.versaoLayoutField
+            End Get
+            Set
+                Me.versaoLayoutField = value
+                Me.RaisePropertyChanged("versaoLayout")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' With no handler attached, RaiseEvent does nothing, so setters work the same without
+        ''' listeners.
+        ''' </summary>
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        ''' <summary>
+        ''' Protected so a subclass can announce a change too. The name passed must match the
+        ''' property name exactly, including the "Specified" suffix, for binding listeners to react.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            ' Handlers run synchronously on the thread of the setter. An exception from a handler
+            ' comes out of the setter after the new value is already stored.
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,65 @@
+Imports Castle.DynamicProxy
+Imports System.Reflection
+Imports Teltalix.Infra.Seguranca
+Imports Teltalix.Infra.Util
+Imports Teltalix.Infra.ED
+Namespace Proxy
+Public Class DynProxyInterceptor
+    Implements IInterceptor
+
+    Private intApp As Type
+    Public Sub New(ByVal interf As Type)
+        intApp = interf
+    End Sub
+    Public Function Intercept(ByVal invocation As IInvocation, ByVal ParamArray args() As Object) As Object Implements Castle.DynamicProxy.IInterceptor.Intercept
+        Dim usuario As IUsuario = Nothing
+        Dim cred As IUsuario
+        Dim ed As BaseED = Nothing, i As Short
+
+        'Verifica se um dos parametros passados é um usuario ou te um usuario como capmpo
+        For i = 0 To args.Length - 1
+            If TypeOf (args(i)) Is BaseED Then
+                ed = CType(args(i), BaseED)
+                usuario = ed.Credencial
+                Exit For
+            ElseIf TypeOf (args(i)) Is IList Then
+                If TypeOf (args(i)(0)) Is BaseED Then
+                    ed = CType(args(i)(0), BaseED)
+                    usuario = ed.Credencial
+                    Exit For
+                End If
+            End If
+            If TypeOf (args(i)) Is IUsuario Then
+                usuario = CType(args(i), IUsuario)
+                Exit For
+            End If
+        Next
+
+        ' The security check runs even when no user was found, with usuario set to Nothing.
+        cred = ProxyUtil.VerificaSeguranca(invocation.Method, usuario)
+        If IsNothing(usuario) AndAlso Not (IsNothing(cred)) Then
+            If IsNothing(ed) Then
+                args(i) = cred
+            ElseIf TypeOf (cred) Is Credencial Then
+                ed.Credencial = CType(cred, Credencial)
+            End If
+        End If
+
+        Dim ret As Object
+        Try
+            ' Proceeds with args, including any credential set above.
+            ret = invocation.Proceed(args)
+        Catch rne As RNException
+            Dim trc As System.Diagnostics.TraceSource = Util.Trace.CreateTraceSource(invocation.Method.Module.Name)
+            trc.TraceData(Diagnostics.TraceEventType.Information, 1, rne)
+            Throw
+        Catch ex As Exception
+            Dim trc As System.Diagnostics.TraceSource = Util.Trace.CreateTraceSource(invocation.Method.Module.Name)
+            trc.TraceData(Diagnostics.TraceEventType.Error, 1, ex)
+            Throw
+        End Try
+
+        Return ret
+    End Function
+End Class
+End Namespace
