@@ -42,5 +42,9 @@ namespace ObveTra
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6003000b)]
         public virtual extern bool ValidaCNH([In, MarshalAs(UnmanagedType.BStr)] string sNro, [In] bool bModNovo = true);
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(0x68030000)]
+        public virtual extern GDDtrataBD pGDDtrataBD { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(0x68030000)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

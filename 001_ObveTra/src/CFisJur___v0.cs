@@ -9,7 +9,7 @@ namespace ObveTra
     /// keep the same order and DispIds as CFisJurClass.
     /// </summary>
     [ComImport, TypeLibType((short) 0x10), Guid("997214CA-23BD-11D7-ADEA-0040A70482AC")]
-    public interface CFisJur___v0
+    public interface _CFisJur
     {
         /// <summary>
         /// pGDDtrataBD is get-only and marshalled as an interface, so callers receive a COM

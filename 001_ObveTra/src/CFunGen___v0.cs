@@ -6,7 +6,6 @@ namespace ObveTra
     using System.Xml.Serialization;
     using VBA;
     using VBRUN;
-    using SHDocVw;
     
  
     
@@ -17,7 +16,7 @@ namespace ObveTra
     [ComImportAttribute()]
     [GuidAttribute("997214EB-23BD-11D7-ADEA-0040A70482AC")]
     [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
-    public interface CFunGen___v0
+    public interface _CFunGen
     {
         
         /// <summary>
@@ -323,5 +322,25 @@ namespace ObveTra
         [return: MarshalAsAttribute(UnmanagedType.BStr)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         string XMLToText([InAttribute()] [MarshalAsAttribute(UnmanagedType.BStr)] string sXML);
+        
+        /// <summary>
+        /// AppTitle and SetaAppSemMTM are called by JalsaRia's CFunGen and are in no build of the
+        /// type library in the tree; their DispIds follow the last ones above.
+        /// </summary>
+        [DispIdAttribute(1745027102)]
+        string AppTitle
+        {
+            [DispIdAttribute(1745027102)]
+            [return: MarshalAsAttribute(UnmanagedType.BStr)]
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            get;
+        }
+        
+        /// <summary>
+        /// Marks the application as one that runs without the mainframe connection.
+        /// </summary>
+        [DispIdAttribute(1610809410)]
+        [MethodImplAttribute(MethodImplOptions.InternalCall)]
+        void SetaAppSemMTM([InAttribute()] bool bSemMTM);
     }
 }

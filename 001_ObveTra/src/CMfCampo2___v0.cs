@@ -12,7 +12,7 @@ namespace ObveTra
     [Guid("C6314884-8C95-4E7E-9F07-0D2ED49D956B")]
     [ComImport]
     [TypeLibType(TypeLibTypeFlags.FHidden)]
-    public interface CMfCampo2___v0
+    public interface _CMfCampo2
     {
         /// <summary>
         /// DispIds must match the type library. Callers that bind late look members up by these

@@ -12,7 +12,7 @@ namespace ObveTra
     [Guid("997214DB-23BD-11d7-ADEA-0040A70482AC")]
     [ComImport]
     [TypeLibType(TypeLibTypeFlags.FHidden)]
-    public interface CPaths___v0
+    public interface _CPaths
     {
         /// <summary>
         /// No ComInterfaceType is given, so the interface is dual. Calls go through vtable slots in

@@ -24,6 +24,6 @@ namespace ObveTra
         /// </summary>
         [DispId(1610809351)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        public virtual extern bool Metodo([In] [Out] [MarshalAs(UnmanagedType.IDispatch)] ref object tela, [In] [MarshalAs(UnmanagedType.BStr)] string sMetodo, [In] [Out] params object[] parametros);
+        public virtual extern bool Metodo([In] [Out] [MarshalAs(UnmanagedType.IDispatch)] ref object tela, [In] [MarshalAs(UnmanagedType.BStr)] string sMetodo, [In] [Out] ref object[] parametros);
     }
 }

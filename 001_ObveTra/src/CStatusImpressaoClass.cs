@@ -50,6 +50,6 @@ namespace ObveTra
         /// </summary>
         [DispId(1610809354)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        public virtual extern bool ImprimirFrames([In] [Out] [MarshalAs(UnmanagedType.IDispatch)] ref object oPrev, [In] [Out] [MarshalAs(UnmanagedType.IDispatch)] ref object oForm, [In] [Out] ref Array sFramesSelecionados, [In] [Out] [MarshalAs(UnmanagedType.Struct)] ref object vCurX, [In] [Out] [MarshalAs(UnmanagedType.Struct)] ref object vCurY, [In] [Out] ref bool bRodape, [In] [Out] ref bool bImpSel, [In] [Out] params object[] objFrames);
+        public virtual extern bool ImprimirFrames([In] [Out] [MarshalAs(UnmanagedType.IDispatch)] ref object oPrev, [In] [Out] [MarshalAs(UnmanagedType.IDispatch)] ref object oForm, [In] [Out] ref Array sFramesSelecionados, [In] [Out] [MarshalAs(UnmanagedType.Struct)] ref object vCurX, [In] [Out] [MarshalAs(UnmanagedType.Struct)] ref object vCurY, [In] [Out] ref bool bRodape, [In] [Out] ref bool bImpSel, [In] [Out] ref object[] objFrames);
     }
 }

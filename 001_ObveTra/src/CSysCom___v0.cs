@@ -13,7 +13,7 @@ namespace ObveTra {
     [Guid("997214B5-23BD-11D7-ADEA-0040A70482AC")]
     [ComImport()]
     [TypeLibType(TypeLibTypeFlags.FHidden)]
-    public interface CSysCom___v0 {
+    public interface _CSysCom {
         /// <summary>
         /// The getter and setter share one DispId, as COM property accessors must; the same pattern
         /// holds for every read/write property below.

@@ -12,7 +12,7 @@ namespace ObveTra
     [TypeLibType(16)]
     [Guid("997214CE-23BD-11D7-ADEA-0040A70482AC")]
     [ComImport]
-    public interface GDDtrataBD___v0
+    public interface _GDDtrataBD
     {
         [DispId(1745027079)]
         bool pNaoEfetuaAutoCompactacao { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027079)] get; [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027079)] [param: In] set; }
@@ -140,10 +140,13 @@ namespace ObveTra
         [DispId(1610809396)]
         string PathPadraoBancosDados();
 
+        /// <summary>
+        /// Without an argument it opens the module's database (99), the one the other callers name.
+        /// </summary>
         [DispId(1610809397)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Interface)]
-        PRDataBase AbrePRBanco([In] enTipoMDB TipoBanco);
+        PRDataBase AbrePRBanco([In] enTipoMDB TipoBanco = (enTipoMDB)99);
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610809398)]

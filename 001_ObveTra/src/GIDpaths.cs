@@ -28,6 +28,14 @@ namespace ObveTra
 		PathBancodeDados,
 		PathAjuda,
 		PathComponentes,
-		pathtemp = 99
+		pathtemp = 99,
+		/// <summary>
+		/// Names JalsaRia reads the paths by: a module's folder, the shared components' folder and
+		/// the folder of an application (by its code name) are the same paths as PathModulo and
+		/// PathComponentes.
+		/// </summary>
+		gidModulo = PathModulo,
+		gidComponentesCompartilhados = PathComponentes,
+		hcmAppDesigner = PathModulo
 	}
 }

@@ -90,6 +90,18 @@ namespace ObveTra {
         [DispIdAttribute(1610809364)]
         [return: MarshalAsAttribute(UnmanagedType.Interface)]
         public virtual extern PRRecordSet OpenPRRecordSet([InAttribute()] [MarshalAsAttribute(UnmanagedType.BStr)] string Comando, [InAttribute()] [OptionalAttribute()] [MarshalAsAttribute(UnmanagedType.Struct)] object Tipo, [InAttribute()] [OptionalAttribute()] [MarshalAsAttribute(UnmanagedType.Struct)] object Opcoes, [InAttribute()] [OptionalAttribute()] [MarshalAsAttribute(UnmanagedType.Struct)] object LockEdit);
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(1745027076)]
+        public virtual extern bool BancoAberto { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027076)] get; }
+        [DispId(1745027075)]
+        public virtual extern string Name { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027075)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745027074)]
+        public virtual extern int RecordsAffected { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027074)] get; }
+        [DispId(1745027073)]
+        public virtual extern bool VerificarTabelasNoGDD { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027073)] get; [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027073)] [param: In] set; }
+        [DispId(1745027072)]
+        public virtual extern string UltimaMsgAviso { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027072)] [return: MarshalAs(UnmanagedType.BStr)] get; }
     }
     
     /// <summary>
@@ -100,7 +112,7 @@ namespace ObveTra {
     [ComImportAttribute()]
     [GuidAttribute("997214C6-23BD-11D7-ADEA-0040A70482AC")]
     [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
-    public interface PRDataBase___v0 {
+    public interface _PRDataBase {
         [DispIdAttribute(1610809354)]
         [return: MarshalAsAttribute(UnmanagedType.IDispatch)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
@@ -197,6 +209,14 @@ namespace ObveTra {
         [DispIdAttribute(1610809347)]
         [return: MarshalAsAttribute(UnmanagedType.Struct)]
         public virtual extern object GetChunk([InAttribute()] [OutAttribute()] ref int offSet, [InAttribute()] [OutAttribute()] ref int Bytes);
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(1745027072)]
+        public virtual extern object Name { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027072)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027072)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
+        [DispId(0)]
+        public virtual extern object Value { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(0)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] [DispId(0)] [param: In, MarshalAs(UnmanagedType.Struct)] set; }
+        [DispId(1745027074)]
+        public virtual extern int FieldSize { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027074)] get; }
     }
     
     /// <summary>
@@ -207,7 +227,7 @@ namespace ObveTra {
     [GuidAttribute("4F742926-7C92-11D7-AE33-0040A70482AC")]
     [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [DefaultMemberAttribute("Value")]
-    public interface PRField___v0 {
+    public interface _PRField {
         [DispIdAttribute(1745027072)]
         object Name {
             [DispIdAttribute(1745027072)]
@@ -258,6 +278,8 @@ namespace ObveTra {
         }
     }
     
+    // PRField___v1: another build of the class interface, left out (README).
+#if OBVETRA_OUTRAS_VERSOES
     /// <summary>
     /// Second hidden form of the field interface with a different GUID but the same members and
     /// dispatch ids as PRField___v0; keep the ids identical in both so late-bound calls resolve the
@@ -312,6 +334,7 @@ namespace ObveTra {
             get;
         }
     }
+#endif
     
     /// <summary>
     /// Every method here is an extern call into COM; positioning, editing and search calls act on
@@ -381,5 +404,13 @@ namespace ObveTra {
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(1610809369)]
         public virtual extern void AddNew();
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(1745027072)]
+        public virtual extern bool EOF { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027072)] get; }
+        [DispId(1745027073)]
+        public virtual extern int RecordCount { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027073)] get; }
+        [DispId(0), IndexerName("Fields")]
+        public virtual extern PRField this[[In, MarshalAs(UnmanagedType.Struct)] object Index] { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(0)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

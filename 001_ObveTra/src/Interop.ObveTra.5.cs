@@ -9,7 +9,7 @@ namespace ObveTra
     /// match the component's, since calls are bound by them.
     /// </summary>
     [ComImport, Guid("7BA0454E-17B3-4E3B-AC57-7D534C45388D"), TypeLibType((short) 0x10)]
-    public interface CMfCampo___v0
+    public interface _CMfCampo
     {
         /// <summary>
         /// UpperCase, SemAcentuacao and SemBrancos keep the flags given as the last three arguments

@@ -14,7 +14,7 @@ namespace ObveTra
     [ComImport()]
     [TypeLibType(((short)(16)))]
     [Guid("B454292D-D9AC-4753-99BB-90FA187801ED")]
-    public interface COCR___v0
+    public interface _COCR
     {
         
         [DispId(1745027084)]
@@ -260,7 +260,7 @@ namespace ObveTra
     [ComImport()]
     [TypeLibType(((short)(16)))]
     [Guid("A0DD4327-B467-4D1A-9143-7C3C77914B87")]
-    public interface CPRColecaoLabels___v0
+    public interface _CPRColecaoLabels
     {
         
         /// <summary>
@@ -426,5 +426,9 @@ namespace ObveTra
         [return: MarshalAs(UnmanagedType.Struct)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern object CriaCaminho([In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string sPath);
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(1745027072)]
+        public virtual extern object Modulos { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027072)] [return: MarshalAs(UnmanagedType.IDispatch)] get; }
     }
 }

@@ -9,7 +9,7 @@ namespace ObveTra
     /// even if the C# still compiles.
     /// </summary>
     [ComImport, Guid("7F7B5878-BC59-41EB-84E0-7DAD6ABB2550"), TypeLibType(TypeLibTypeFlags.FHidden)]
-    public interface CSitGen___v0
+    public interface _CSitGen
     {
         /// <summary>
         /// DispId 0x68030000 belongs to the property accessor range, which is separate from the
@@ -113,6 +113,8 @@ namespace ObveTra
         string BuscaArtigoInfracao2([In] int pCod);
     }
 
+    // CSitGen___v1: another build of the class interface, left out (README).
+#if OBVETRA_OUTRAS_VERSOES
     /// <summary>
     /// Second interface version, with the same DispIds as CSitGen___v0. Both must stay identical
     /// member for member, because the COM server answers by DispId whichever interface is used.
@@ -182,6 +184,7 @@ namespace ObveTra
         [return: MarshalAs(UnmanagedType.BStr)]
         string BuscaArtigoInfracao2([In] int pCod);
     }
+#endif
 
     /// <summary>
     /// Coclass backed by the registered COM object with the GUID shown. ClassInterfaceType.None
@@ -245,5 +248,9 @@ namespace ObveTra
         [DispId(1610809371), MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string BuscaArtigoInfracao2([In] int pCod);
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(0x68030000)]
+        public virtual extern GDDtrataBD pGDDtrataBD { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(0x68030000)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 }

@@ -235,6 +235,10 @@ namespace ObveTra {
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         [System.Runtime.InteropServices.DispIdAttribute(1610809372)]
         public virtual extern string DescrRestricao([System.Runtime.InteropServices.InAttribute()] short iCodRestr);
+
+        // The class interface's properties and events, which this class lacked.
+        [System.Runtime.InteropServices.DispId(1745027072)]
+        public virtual extern GDDtrataBD pGDDtrataBD { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [System.Runtime.InteropServices.DispId(1745027072)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; }
     }
     
     /// <summary>
@@ -243,7 +247,7 @@ namespace ObveTra {
     [System.Runtime.InteropServices.ComImport()]
     [System.Runtime.InteropServices.Guid("997214CC-23BD-11D7-ADEA-0040A70482AC")]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
-    public interface CVeiGen___v0 {
+    public interface _CVeiGen {
         
         /// <summary>
         /// Propriedade pGDDtrataBD

@@ -12,7 +12,7 @@ namespace ObveTra
     [ComImport]
     [Guid("997214B2-23BD-11D7-ADEA-0040A70482AC")]
     [TypeLibType(16)]
-    public interface GDD___v0
+    public interface _GDD
     {
         /// <summary>
         /// Read-only here; the transaction state is owned by the component and changes through
@@ -150,6 +150,8 @@ namespace ObveTra
         int GetSeqAtuDadosLocal([In][MarshalAs(UnmanagedType.BStr)] string sCodTabela, [In] short iVersaoTabela);
     }
 
+    // GDD___v1: another build of the class interface, left out (README).
+#if OBVETRA_OUTRAS_VERSOES
     /// <summary>
     /// Same members and DispIds as GDD___v0 under a different Guid; both must stay in step with the
     /// component, so a change to one member belongs in both interfaces and in GDDClass.
@@ -245,6 +247,7 @@ namespace ObveTra
         [DispId(1610809905)]
         int GetSeqAtuDadosLocal([In][MarshalAs(UnmanagedType.BStr)] string sCodTabela, [In] short iVersaoTabela);
     }
+#endif
 
     /// <summary>
     /// Coclass wrapper: its Guid must match the registered CLSID, or creating it through COM fails
@@ -324,6 +327,14 @@ namespace ObveTra
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610809905)]
         public virtual extern int GetSeqAtuDadosLocal([In][MarshalAs(UnmanagedType.BStr)] string sCodTabela, [In] short iVersaoTabela);
+
+        // The class interface's properties and events, which this class lacked.
+        [DispId(1745027223)]
+        public virtual extern bool pGDDemTransacao { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027223)] get; }
+        [DispId(1745027222)]
+        public virtual extern CSysCom pSysCom { [MethodImpl(MethodImplOptions.InternalCall)] [DispId(1745027222)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        public virtual extern event __GDD_BarraProgressoEventHandler BarraProgresso;
+        public virtual extern event __GDD_VerificaProgressoCanceladoEventHandler VerificaProgressoCancelado;
     }
 
     /// <summary>

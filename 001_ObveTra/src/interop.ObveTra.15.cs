@@ -5,6 +5,8 @@ namespace ObveTra {
     using System.Security;
     
     
+    // _CSitGen, without pGDDtrataBD: another build of the class interface, left out (README).
+#if OBVETRA_OUTRAS_VERSOES
     /// <summary>
     /// Members of a ComImport interface are bound by vtable slot in declaration order and by DispId
     /// for late binding. Reordering, inserting or removing members, or changing any DispId, makes
@@ -128,6 +130,7 @@ namespace ObveTra {
         [return:System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)]
         string BuscaArtigoInfracao2([System.Runtime.InteropServices.InAttribute()] int pCod);
     }
+#endif
     
     [System.Runtime.InteropServices.GuidAttribute("BC73FD72-3A72-489E-ABB9-40CB1F7EDD31")]
     [System.Runtime.InteropServices.ComImportAttribute()]
