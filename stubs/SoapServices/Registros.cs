@@ -1,0 +1,373 @@
+// Stand-in for the penalty system's SOAP back end (the real one can't be had): this file keeps
+// the records of each service in memory and answers an operation by its verb, from what the
+// client sent and what was stored before.
+using System;
+using System.Collections.Generic;
+using System.Globalization;
+using System.IO;
+using System.Linq;
+using System.Reflection;
+using System.Xml;
+using System.Xml.Linq;
+using System.Xml.Serialization;
+
+namespace SoapServices
+{
+    /// <summary>A stored record: the XML of an ED (element names without namespace) and its XML type name.</summary>
+    public sealed class Registro
+    {
+        public string Tipo;
+        public XElement Dados;
+    }
+
+    public static class Registros
+    {
+        static readonly Dictionary<string, List<Registro>> porServico = new Dictionary<string, List<Registro>>(StringComparer.OrdinalIgnoreCase);
+        static readonly XNamespace xsi = "http://www.w3.org/2001/XMLSchema-instance";
+
+        /// <summary>Session, paging and audit parts an ED carries: never a filter.</summary>
+        static readonly HashSet<string> ignorados = new HashSet<string>(StringComparer.OrdinalIgnoreCase)
+            { "dadosSessao", "sessionED", "controlePropriedades", "controle", "propsLista", "propListaED", "propriedadesLista", "controlePropriedadesOrg" };
+
+        /// <summary>Loads the data file: &lt;dados&gt;&lt;servico nome="GpnSetor"&gt;&lt;setorED&gt;…fields…&lt;/setorED&gt;…</summary>
+        public static void Carrega(string arquivo)
+        {
+            lock (porServico) porServico.Clear();
+            if (!File.Exists(arquivo)) { Log.Escreve("data file not found: " + arquivo); return; }
+            int n = 0;
+            foreach (var s in XDocument.Load(arquivo).Root.Elements("servico"))
+                foreach (var r in s.Elements())
+                {
+                    Lista((string)s.Attribute("nome")).Add(new Registro { Tipo = r.Name.LocalName, Dados = Limpa(r) });
+                    n++;
+                }
+            Log.Escreve(string.Format("{0}: {1} records", arquivo, n));
+        }
+
+        static List<Registro> Lista(string servico)
+        {
+            List<Registro> l;
+            if (!porServico.TryGetValue(servico, out l)) porServico[servico] = l = new List<Registro>();
+            return l;
+        }
+
+        /// <summary>Answers one request; returns the reply message and tells the log what was done.</summary>
+        public static object Executa(Operacao op, object pedido, out string feito)
+        {
+            var membros = Operacao.Membros(op.TipoPedido);
+            object ed = null;
+            var valores = new List<string>();
+            foreach (var m in membros)
+            {
+                var v = Valor(m, pedido);
+                if (v == null) continue;
+                if (Simples(v.GetType())) { var s = Texto(v); if (!Vazio(s)) valores.Add(s); }
+                else if (ed == null && !v.GetType().IsArray && !ignorados.Contains(NomeXml(TipoDe(m)))) ed = v;
+            }
+            var edTipo = ed == null ? null : TipoDe(membros.First(m => Valor(m, pedido) == ed));
+
+            var resposta = Activator.CreateInstance(op.TipoResposta);
+            var retorno = Operacao.Membros(op.TipoResposta).FirstOrDefault();
+            var tipoRetorno = retorno == null ? null : TipoDe(retorno);
+            object resultado = null;
+            lock (porServico)
+            {
+                var lista = Lista(op.Servico);
+                var verbo = Verbo(op.Nome);
+                if (verbo == "inclui" && ed != null)
+                {
+                    var chave = Chave(ed.GetType());
+                    if (chave != null && Vazio(Texto(Valor(chave, ed))))
+                    {
+                        var nomeChave = NomeXml(chave);
+                        var proximo = lista.Where(r => r.Tipo == NomeXml(edTipo)).Select(r => Numero((string)r.Dados.Element(nomeChave))).DefaultIfEmpty(0).Max() + 1;
+                        Atribui(chave, ed, proximo);
+                    }
+                    var novo = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
+                    lista.Add(novo);
+                    feito = "stored " + Mostra(novo);
+                    resultado = Converte(new[] { novo }, tipoRetorno, chave == null ? null : Valor(chave, ed));
+                }
+                else if (verbo == "altera" && ed != null)
+                {
+                    var novo = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
+                    var i = lista.FindIndex(r => MesmaChave(r, ed));
+                    if (i >= 0) lista[i] = novo; else lista.Add(novo);
+                    feito = (i >= 0 ? "replaced " : "stored ") + Mostra(novo);
+                    resultado = Converte(new[] { novo }, tipoRetorno, null);
+                }
+                else if (verbo == "desativa" && ed != null)
+                {
+                    var achados = lista.Where(r => MesmaChave(r, ed)).ToList();
+                    feito = achados.Count == 0 ? "no record with the key of " + Mostra(ParaXml(ed)) : "";
+                    foreach (var r in achados)
+                    {
+                        // Marked inactive where the record has the flag, removed otherwise; exclui always removes.
+                        var ativo = op.Nome.StartsWith("exclui") ? null : r.Dados.Element("indAtivo") ?? r.Dados.Element("ativo");
+                        if (ativo == null) lista.Remove(r); else ativo.Value = ativo.Name.LocalName == "ativo" ? "0" : "N";
+                        feito += (ativo == null ? "removed " : "marked ") + Mostra(r) + " ";
+                    }
+                    resultado = Converte(achados, tipoRetorno, null);
+                }
+                else if (verbo == "lista")
+                {
+                    var filtro = ed == null ? null : ParaXml(ed);
+                    var achados = lista.Where(r => (filtro == null || Casa(filtro, r.Dados)) && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
+                    resultado = Converte(achados, tipoRetorno, null, ed);
+                    feito = "returned " + Conta(resultado) + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
+                        + (achados.Count == 0 ? "" : ": " + string.Join(" ", achados.Take(5).Select(Mostra)) + (achados.Count > 5 ? " …" : ""));
+                }
+                else feito = "empty reply";
+            }
+            if (retorno != null && resultado != null) Atribui(retorno, resposta, resultado);
+            return resposta;
+        }
+
+        static string Verbo(string op)
+        {
+            foreach (var v in new[] { "inclui", "grava", "salva" }) if (op.StartsWith(v)) return "inclui";
+            if (op.StartsWith("altera")) return "altera";
+            foreach (var v in new[] { "desativa", "exclui", "cancela" }) if (op.StartsWith(v)) return "desativa";
+            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem" }) if (op.StartsWith(v)) return "lista";
+            return "";
+        }
+
+        /// <summary>
+        /// Turns the records found into the reply's type: an array gets them all, an ED the first
+        /// (or, when it holds an array of its own kind, like tipoTalaoPesqED.lista, the ED sent
+        /// with that array filled), a number the key given.
+        /// </summary>
+        static object Converte(IList<Registro> achados, Type tipo, object chave, object enviado = null)
+        {
+            if (tipo == null) return null;
+            if (tipo.IsArray)
+            {
+                var e = tipo.GetElementType();
+                var itens = achados.Where(r => DoTipo(r, e)).Select(r => DeXml(r.Dados, e)).ToList();
+                var arr = Array.CreateInstance(e, itens.Count);
+                for (int i = 0; i < itens.Count; i++) arr.SetValue(itens[i], i);
+                return arr;
+            }
+            if (Simples(tipo))
+                return chave != null && Simples(chave.GetType()) && !tipo.IsEnum && tipo != typeof(DateTime) ? Convert.ChangeType(chave, Nullable.GetUnderlyingType(tipo) ?? tipo, CultureInfo.InvariantCulture) : null;
+            var listaPropria = ListaPropria(tipo);
+            if (listaPropria != null && enviado != null)
+            {
+                var r = tipo.IsInstanceOfType(enviado) ? enviado : Activator.CreateInstance(tipo);
+                Atribui(listaPropria, r, Converte(achados, TipoDe(listaPropria), null));
+                return r;
+            }
+            var primeiro = achados.FirstOrDefault(r => DoTipo(r, tipo));
+            return primeiro == null ? null : DeXml(primeiro.Dados, tipo);
+        }
+
+        /// <summary>The array an ED holds of its own kind (tipoTalaoPesqED.lista of tipoTalaoED), if any.</summary>
+        static MemberInfo ListaPropria(Type tipo)
+        {
+            return Campos(tipo).FirstOrDefault(m => TipoDe(m).IsArray && Tipos(tipo).Contains(NomeXml(TipoDe(m).GetElementType())));
+        }
+
+        static int Conta(object resultado)
+        {
+            if (resultado == null) return 0;
+            if (resultado is Array) return ((Array)resultado).Length;
+            var lista = ListaPropria(resultado.GetType());
+            return lista == null ? 1 : Conta(Valor(lista, resultado));
+        }
+
+        /// <summary>A record fits a type when it was stored as that type or one of its bases.</summary>
+        static bool DoTipo(Registro r, Type t) { return Tipos(t).Contains(r.Tipo); }
+
+        static List<string> Tipos(Type t)
+        {
+            var l = new List<string>();
+            for (; t != null && t != typeof(object); t = t.BaseType) l.Add(NomeXml(t));
+            return l;
+        }
+
+        /// <summary>Every non-empty field of the filter is in the record with the same value (nested EDs alike).</summary>
+        static bool Casa(XElement filtro, XElement registro)
+        {
+            foreach (var f in filtro.Elements())
+            {
+                if (ignorados.Contains(f.Name.LocalName) || SemValor(f)) continue;
+                var nos = registro.Elements(f.Name.LocalName);
+                if (f.HasElements ? !nos.Any(r => Casa(f, r)) : !nos.Any(r => Igual(r.Value, f.Value))) return false;
+            }
+            return true;
+        }
+
+        /// <summary>A value sent alone: the field the operation names after "Por", else any field of the record.</summary>
+        static bool TemValor(XElement registro, string valor, string op)
+        {
+            var i = op.LastIndexOf("Por", StringComparison.Ordinal);
+            var campo = i < 0 || i + 3 >= op.Length ? null : char.ToLowerInvariant(op[i + 3]) + op.Substring(i + 4);
+            var nomeado = campo == null ? null : registro.Element(campo);
+            return nomeado != null ? Igual(nomeado.Value, valor) : registro.Elements().Any(e => !e.HasElements && Igual(e.Value, valor));
+        }
+
+        static bool SemValor(XElement e)
+        {
+            return e.HasElements ? e.Elements().All(c => ignorados.Contains(c.Name.LocalName) || SemValor(c)) : Vazio(e.Value);
+        }
+
+        /// <summary>Empty: not sent, blank, zero, false or the minimum date.</summary>
+        static bool Vazio(string s)
+        {
+            decimal d;
+            return string.IsNullOrWhiteSpace(s) || s == "false" || s.StartsWith("0001-01-01")
+                || (decimal.TryParse(s, NumberStyles.Float, CultureInfo.InvariantCulture, out d) && d == 0);
+        }
+
+        static bool Igual(string a, string b)
+        {
+            decimal x, y;
+            return string.Equals(a.Trim(), b.Trim(), StringComparison.OrdinalIgnoreCase)
+                || (decimal.TryParse(a, NumberStyles.Float, CultureInfo.InvariantCulture, out x) && decimal.TryParse(b, NumberStyles.Float, CultureInfo.InvariantCulture, out y) && x == y);
+        }
+
+        static decimal Numero(string s)
+        {
+            decimal d;
+            return decimal.TryParse(s, NumberStyles.Float, CultureInfo.InvariantCulture, out d) ? d : 0;
+        }
+
+        static bool MesmaChave(Registro r, object ed)
+        {
+            var chave = Chave(ed.GetType());
+            if (chave == null || !DoTipo(r, ed.GetType())) return false;
+            var v = Texto(Valor(chave, ed));
+            var el = r.Dados.Element(NomeXml(chave));
+            return !Vazio(v) && el != null && Igual(el.Value, v);
+        }
+
+        /// <summary>
+        /// The key of an ED: its first whole-number field named cod…/nroInt…/nro…/id…/seq… whose
+        /// rest abbreviates the ED's name (codTpProcPenl in tipoProcessoPenalidadeED,
+        /// nroIntSetor in setorED); failing that, its first such field.
+        /// </summary>
+        static MemberInfo Chave(Type t)
+        {
+            var nome = NomeXml(t);
+            if (nome.EndsWith("ED")) nome = nome.Substring(0, nome.Length - 2);
+            var candidatos = new List<KeyValuePair<MemberInfo, string>>();
+            foreach (var m in Campos(t))
+            {
+                var tipo = Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m);
+                if (tipo != typeof(short) && tipo != typeof(int) && tipo != typeof(long)) continue;
+                var prefixo = new[] { "nroInt", "cod", "nro", "id", "seq" }.FirstOrDefault(p => m.Name.StartsWith(p) && m.Name.Length > p.Length);
+                if (prefixo != null) candidatos.Add(new KeyValuePair<MemberInfo, string>(m, m.Name.Substring(prefixo.Length)));
+            }
+            var abreviado = candidatos.FirstOrDefault(c => Abrevia(c.Value, nome)).Key;
+            return abreviado ?? candidatos.Select(c => c.Key).FirstOrDefault();
+        }
+
+        static bool Abrevia(string abreviacao, string nome)
+        {
+            if (abreviacao.Length == 0 || nome.Length == 0 || char.ToLowerInvariant(abreviacao[0]) != char.ToLowerInvariant(nome[0])) return false;
+            int j = 0;
+            foreach (var c in nome) if (j < abreviacao.Length && char.ToLowerInvariant(c) == char.ToLowerInvariant(abreviacao[j])) j++;
+            return j == abreviacao.Length;
+        }
+
+        // --- reflection and XML helpers ---
+
+        static IEnumerable<MemberInfo> Campos(Type t)
+        {
+            return t.GetMembers(BindingFlags.Public | BindingFlags.Instance)
+                .Where(m => (m is PropertyInfo && ((PropertyInfo)m).CanWrite && ((PropertyInfo)m).GetIndexParameters().Length == 0) || m is FieldInfo)
+                .Where(m => !m.IsDefined(typeof(XmlIgnoreAttribute), true));
+        }
+
+        static Type TipoDe(MemberInfo m) { return m is FieldInfo ? ((FieldInfo)m).FieldType : ((PropertyInfo)m).PropertyType; }
+
+        static object Valor(MemberInfo m, object o) { return m is FieldInfo ? ((FieldInfo)m).GetValue(o) : ((PropertyInfo)m).GetValue(o, null); }
+
+        /// <summary>Sets a member (converting a number to its type) and its …Specified flag.</summary>
+        static void Atribui(MemberInfo m, object o, object v)
+        {
+            var tipo = Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m);
+            if (v is decimal) v = Convert.ChangeType(v, tipo, CultureInfo.InvariantCulture);
+            if (m is FieldInfo) ((FieldInfo)m).SetValue(o, v); else ((PropertyInfo)m).SetValue(o, v, null);
+            var especificado = o.GetType().GetMember(m.Name + "Specified").FirstOrDefault();
+            if (especificado != null) Atribui(especificado, o, true);
+        }
+
+        static bool Simples(Type t)
+        {
+            t = Nullable.GetUnderlyingType(t) ?? t;
+            return t.IsPrimitive || t.IsEnum || t == typeof(string) || t == typeof(decimal) || t == typeof(DateTime);
+        }
+
+        static string Texto(object v)
+        {
+            if (v == null) return null;
+            if (v is DateTime) return XmlConvert.ToString((DateTime)v, XmlDateTimeSerializationMode.RoundtripKind);
+            if (v is bool) return (bool)v ? "true" : "false";
+            return Convert.ToString(v, CultureInfo.InvariantCulture);
+        }
+
+        static string NomeXml(MemberInfo m)
+        {
+            var t = m as Type;
+            if (t != null)
+            {
+                var xt = (XmlTypeAttribute)t.GetCustomAttributes(typeof(XmlTypeAttribute), false).FirstOrDefault();
+                return xt != null && !string.IsNullOrEmpty(xt.TypeName) ? xt.TypeName : t.Name;
+            }
+            var xe = (XmlElementAttribute)m.GetCustomAttributes(typeof(XmlElementAttribute), true).FirstOrDefault();
+            return xe != null && !string.IsNullOrEmpty(xe.ElementName) ? xe.ElementName : m.Name;
+        }
+
+        static XElement ParaXml(object o)
+        {
+            var doc = new XDocument();
+            using (var w = doc.CreateWriter()) Contratos.Serializador(o.GetType(), "r", "").Serialize(w, o);
+            return Limpa(doc.Root);
+        }
+
+        static object DeXml(XElement e, Type t)
+        {
+            using (var r = Ordena(new XElement("r", e.Attributes(), e.Nodes()), t).CreateReader())
+                return Contratos.Serializador(t, "r", "").Deserialize(r);
+        }
+
+        /// <summary>Puts the fields in the order the type declares (base type first), as XmlSerializer reads them.</summary>
+        static XElement Ordena(XElement e, Type t)
+        {
+            t = t.IsArray ? t.GetElementType() : t;
+            if (Simples(t)) return e;
+            var ordem = new List<MemberInfo>();
+            for (var b = t; b != null && b != typeof(object); b = b.BaseType)
+                ordem.InsertRange(0, Campos(b).Where(m => m.DeclaringType == b).OrderBy(m =>
+                {
+                    var xe = (XmlElementAttribute)m.GetCustomAttributes(typeof(XmlElementAttribute), true).FirstOrDefault();
+                    return xe != null && xe.Order > 0 ? xe.Order : 0;
+                }));
+            var nomes = ordem.Select(NomeXml).ToList();
+            var filhos = e.Elements().OrderBy(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 ? int.MaxValue : i; })
+                .Select(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 || !c.HasElements ? c : Ordena(c, TipoDe(ordem[i])); }).ToList();
+            e.RemoveNodes();
+            e.Add(filhos);
+            return e;
+        }
+
+        /// <summary>A copy with element names stripped of their namespaces, and no xsi:type, xmlns or session parts.</summary>
+        static XElement Limpa(XElement e)
+        {
+            return new XElement(e.Name.LocalName,
+                e.Attributes().Where(a => !a.IsNamespaceDeclaration && a.Name != xsi + "type"),
+                e.Nodes().Where(n => !(n is XElement) || !ignorados.Contains(((XElement)n).Name.LocalName))
+                    .Select(n => n is XElement ? Limpa((XElement)n) : n));
+        }
+
+        static string Mostra(Registro r) { return r.Tipo + Mostra(r.Dados); }
+
+        static string Mostra(XElement e)
+        {
+            var s = string.Concat(e.Elements().Where(c => !SemValor(c) && !ignorados.Contains(c.Name.LocalName))
+                .Select(c => c.HasElements ? " " + c.Name.LocalName + "{" + Mostra(c).Trim() + "}" : " " + c.Name.LocalName + "=" + c.Value));
+            return "{" + (s.Length > 400 ? s.Substring(0, 400) + "…" : s.Trim()) + "}";
+        }
+    }
+}
