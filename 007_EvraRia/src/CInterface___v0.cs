@@ -9,7 +9,7 @@ namespace EvraRia {
     [global::System.Runtime.InteropServices.ComImportAttribute()]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     [global::System.Runtime.InteropServices.GuidAttribute("4FD2139E-3472-11D7-ADFC-0040A70482AC")]
-    public interface CInterface___v0 {
+    public interface _CInterface {
 
         /// <summary>
         /// Both arguments are passed by reference as IDispatch, so the callee may replace either
@@ -368,5 +368,14 @@ namespace EvraRia {
             [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
             [global::System.Runtime.InteropServices.DispIdAttribute(1745027171)]
             [param: global::System.Runtime.InteropServices.InAttribute()] set; }
+
+        /// <summary>
+        /// Returns the helper object whose frmParent the caller sets to a .NET MDI child, so a form
+        /// of the component can take that child as its parent.
+        /// </summary>
+        [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [global::System.Runtime.InteropServices.DispIdAttribute(1610809443)]
+        [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.IDispatch)]
+        object CreateInstanceFrmParent();
     }
 }

@@ -13,7 +13,7 @@ namespace EvraRia
     [ComImport()]
     [TypeLibType(TypeLibTypeFlags.FHidden)]
     [Guid("414FCF2A-D3D6-4428-A403-F19C2B651BD4")]
-    public interface CItemMenuLista___v0
+    public interface _CItemMenuLista
     {
         
         /// <summary>

@@ -11,7 +11,7 @@ namespace EvraRia
     /// the members below fixes their vtable slots. Do not reorder, insert or remove members.
     /// </summary>
     [ComImport, TypeLibType((short) 16), Guid("56AB5551-D3BC-11D7-AE48-0040A70482AC")]
-    public interface CPEndereco___v1
+    public interface _CPEndereco
     {
         /// <summary>
         /// Each property's getter and setter carry the same DispId as the property itself.

@@ -3,7 +3,7 @@ namespace EvraRia
     [global::System.Runtime.InteropServices.ComImport]
     [global::System.Runtime.InteropServices.TypeLibType((short)0x10)]
     [global::System.Runtime.InteropServices.Guid("2A89529A-3886-41F3-8B7E-B679FBE8F742")]
-    public interface CPVeiculo___v0
+    public interface _CPVeiculo
     {
         /// <summary>
         /// The property and both of its accessors carry the same DispId. IDispatch callers reach

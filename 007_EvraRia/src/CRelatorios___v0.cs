@@ -14,7 +14,7 @@ namespace EvraRia {
     [TypeLibType(TypeLibTypeFlags.FHidden)]
     [Guid("4FD2139B-3472-11D7-ADFC-0040A70482AC")]
     [ComImport()]
-    public interface CRelatorios___v0 {
+    public interface _CRelatorios {
         /// <summary>
         /// Late-bound callers find members by these DispId values. A getter and setter pair shares
         /// one value. Don't change or reuse a value independently of the component.

@@ -4,6 +4,7 @@ namespace EvraRia
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
+#if EVRARIA_OTHER_BUILDS // another build of _CPEndereco; the build takes CPEndereco___v1.cs
     /// <summary>
     /// Dispatch IDs fixed by the type library bind every member, so changing, reordering or
     /// renumbering a DispId breaks the calls made through this interface.
@@ -98,6 +99,7 @@ namespace EvraRia
         [DispId(0x68030023)]
         string Pais { [return: MarshalAs(UnmanagedType.BStr)] [MethodImpl(MethodImplOptions.InternalCall), DispId(0x68030023)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(0x68030023)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
     }
+#endif
 
     /// <summary>
     /// ClassInterface None means the class exposes no interface of its own, and callers reach its
@@ -188,5 +190,7 @@ namespace EvraRia
         public virtual extern bool ShowFormMultiSel([In, Out] ref Array sSelecao, [MarshalAs(UnmanagedType.Struct), In, Optional] object sCaption);
         [DispId(0x60030006), MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern bool Cancel();
+        public virtual extern event __CPMarca_RetornaEventHandler Retorna;
+        public virtual extern event __CPMarca_CanceladoEventHandler Cancelado;
     }
 }

@@ -5,6 +5,7 @@ namespace EvraRia
    using System.Runtime.InteropServices;
    using System.Runtime.CompilerServices;
 
+#if EVRARIA_OTHER_BUILDS // another build of _prCombo; the build takes Interop.EvraRia.dll.2.cs (prCombo___v0)
    /// <summary>
    /// Member order in a dual interface fixes the vtable slots. Reordering, inserting or removing
    /// members here breaks early-bound calls even when the DispIds still match.
@@ -84,6 +85,7 @@ namespace EvraRia
       [return: MarshalAs(UnmanagedType.BStr)]
       string Linha([In]  short indice);
    }
+#endif
    [Guid("337315A2-3176-44F9-A1E5-32EDEE85F4A0")]
    [ComImport]
    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible)]
@@ -92,6 +94,7 @@ namespace EvraRia
       [DispId(1610809365)]
       void Refresh();
    }
+#if EVRARIA_OTHER_BUILDS // another build of _prData; the build takes prData___v0.cs
    /// <summary>
    /// DefaultMember "Text" lets late-bound callers read the control without naming a property,
    /// though no Text member is declared in this interface.
@@ -221,6 +224,7 @@ namespace EvraRia
       [MethodImpl(MethodImplOptions.InternalCall)]
       void set_ReadOnly([In, Out] ref bool value);
    }
+#endif
    [Guid("DB6FD836-B0CF-4F58-9E42-DADBF605126C")]
    [ComImport]
    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible)]
@@ -234,6 +238,7 @@ namespace EvraRia
       [return: MarshalAs(UnmanagedType.Struct)]
       object LoadFile([MarshalAs(UnmanagedType.BStr), In]  string sCaminho);
    }
+#if EVRARIA_OTHER_BUILDS // another build of _prEndereco; the build takes prEndereco___v0.cs
    /// <summary>
    /// DefaultMember "PEnd" names a member not declared here, so default-member access depends on
    /// the control itself.
@@ -264,6 +269,8 @@ namespace EvraRia
       [MethodImpl(MethodImplOptions.InternalCall)]
       void set_Label([In, Out, MarshalAs(UnmanagedType.BStr)] ref string value);
    }
+#endif
+#if EVRARIA_OTHER_BUILDS // another build of _prFisJur; the build takes prFisJur.cs (prFisJur___v0)
    [Guid("32A90FC1-B1C7-49AA-BC89-D26C7E91274F")]
    [ComImport]
    [DefaultMember("pFisJur")]
@@ -281,6 +288,8 @@ namespace EvraRia
       [DispId(1610809361)]
       bool ObterImpressao([MarshalAs(UnmanagedType.IDispatch), In, Out]  ref object oObjImpressao);
    }
+#endif
+#if EVRARIA_OTHER_BUILDS // another build of _prFrame; the build takes prFrame___v0.cs
    /// <summary>
    /// The Frame's Label setter is declared before its getter. Keep that order, since vtable slots
    /// follow declaration order.
@@ -325,4 +334,5 @@ namespace EvraRia
       [MethodImpl(MethodImplOptions.InternalCall)]
       void set_BackColor([In, Out, ComAliasName("stdole.OLE_COLOR")] ref uint value);
    }
+#endif
 }

@@ -221,7 +221,7 @@ namespace EvraRia
     /// numbers in step across all three.
     /// </summary>
     [ComImport, Guid("60060A29-A702-11D7-AE46-0040A70482AC"), TypeLibType((short) 0x10)]
-    public interface prBarraStatus___v0
+    public interface _prBarraStatus
     {
         /// <summary>
         /// Niveis is a 16-bit count that pairs with the iNivel argument of
@@ -323,6 +323,7 @@ namespace EvraRia
         void Finaliza();
     }
 
+#if EVRARIA_OTHER_BUILDS // another build of _prBarraStatus; the build takes _prBarraStatus above (prBarraStatus___v0)
     [ComImport, TypeLibType((short) 0x10), Guid("AA14D274-A71D-11D7-AE47-0040A70482AC")]
     public interface prBarraStatus___v1
     {
@@ -399,7 +400,9 @@ namespace EvraRia
         [DispId(0x6003000e), MethodImpl(MethodImplOptions.InternalCall)]
         void Finaliza();
     }
+#endif
 
+#if EVRARIA_OTHER_BUILDS // another build of _prBarraStatus; the build takes _prBarraStatus above (prBarraStatus___v0)
     [TypeLibType((short) 0x10), ComImport, Guid("C4571AE9-B3D4-11D7-AE48-0040A70482AC")]
     public interface prBarraStatus___v2
     {
@@ -476,6 +479,7 @@ namespace EvraRia
         [DispId(0x6003000e), MethodImpl(MethodImplOptions.InternalCall)]
         void Finaliza();
     }
+#endif
 
     /// <summary>
     /// The ComSourceInterfaces string is a null-separated list, which is why it ends in two null
@@ -500,5 +504,60 @@ namespace EvraRia
         public virtual extern bool OperacaoCancelada();
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6003000e)]
         public virtual extern void Finaliza();
+        [DispId(0x68030002)]
+        public virtual extern short Niveis
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(0x68030002)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x68030002)]
+            [param: In]
+            set;
+        }
+        [DispId(0x68030001)]
+        public virtual extern enPrMonitorMemoria MonitorMemoria
+        {
+            [DispId(0x68030001), MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+            [DispId(0x68030001), MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+        [DispId(0x68030000)]
+        public virtual extern short PainelMonitorMemoria
+        {
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x68030000)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x68030000)]
+            [param: In]
+            set;
+        }
+        [DispId(0x68030008)]
+        public virtual extern bool PodeCancelar
+        {
+            [DispId(0x68030008), MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x68030008)]
+            [param: In]
+            set;
+        }
+        [DispId(0x6803000c)]
+        public virtual extern bool Desativado
+        {
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6803000c)]
+            get;
+            [DispId(0x6803000c), MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+        [DispId(0x6803000b)]
+        public virtual extern bool AtivarProgressaoNosPRControls
+        {
+            [DispId(0x6803000b), MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall), DispId(0x6803000b)]
+            [param: In]
+            set;
+        }
     }
 }

@@ -8,7 +8,7 @@ namespace EvraRia {
     [global::System.Runtime.InteropServices.GuidAttribute("C4571AEC-B3D4-11D7-AE48-0040A70482AC")]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [global::System.Runtime.InteropServices.ComConversionLossAttribute()]
-    public interface prPainel___v0 {
+    public interface _prPainel {
         
         /// <summary>
         /// Setter with no matching getter, indexed by indcontr. Both arguments are by reference, so
@@ -414,5 +414,10 @@ namespace EvraRia {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1610809374)]
         public virtual extern void RetornaCtrlsInt();
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        [global::System.Runtime.InteropServices.DispIdAttribute(1745027081)]
+        public virtual extern void set_SetaControle([global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.OutAttribute()] ref short indcontr, [global::System.Runtime.InteropServices.InAttribute()] [global::System.Runtime.InteropServices.OutAttribute()] [global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.IDispatch)] ref object p1);
+        public virtual extern event __prPainel_MouseUpEventHandler MouseUp;
     }
 }

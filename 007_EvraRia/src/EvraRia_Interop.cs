@@ -10,7 +10,7 @@ namespace EvraRia
     /// the DispId order.
     /// </summary>
     [ComImport, TypeLibType((short) 0x10), Guid("30BD925A-F77A-404D-B92D-78E6D8C3A053")]
-    public interface CTarifas___v0
+    public interface _CTarifas
     {
         /// <summary>
         /// The get and set accessors share one DispId; COM tells property get from put by the

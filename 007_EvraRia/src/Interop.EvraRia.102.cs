@@ -11,7 +11,7 @@ namespace EvraRia
     /// type library, which is why hosts reach it through a coclass rather than by name.
     /// </summary>
     [ComImport, Guid("4FD213A9-3472-11D7-ADFC-0040A70482AC"), TypeLibType((short) 0x10)]
-    public interface prList___v0
+    public interface _prList
     {
         /// <summary>
         /// Each DispId here must match the type library. A getter and setter always share one

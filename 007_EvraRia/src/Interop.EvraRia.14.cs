@@ -4,6 +4,7 @@ namespace EvraRia {
   using System.Runtime.CompilerServices;
   using System.Reflection;
 
+#if EVRARIA_OTHER_BUILDS // another build of _prUF; the build takes Interop.EvraRia.26.cs (prUF___v0)
   /// <summary>
   /// Hidden dual dispinterface for a control; the Guid must match the registered type library or
   /// QueryInterface fails. DefaultMember maps a bare reference to the control onto Text (DispId 0).
@@ -77,7 +78,9 @@ namespace EvraRia {
     [DispId(0x6800000e), MethodImpl(MethodImplOptions.InternalCall)]
     void set_UFsRENAINF([In, Out] ref bool p0);
   }
+#endif
 
+#if EVRARIA_OTHER_BUILDS // another build of _prValor; the build takes prValor___v0.cs
   /// <summary>
   /// DefaultMember names Valor, but no member called Valor is declared in this interface, so the
   /// default resolves only through the control's own dispatch table.
@@ -151,6 +154,7 @@ namespace EvraRia {
     [DispId(0x68000005), MethodImpl(MethodImplOptions.InternalCall)]
     void set_ReadOnly([In, Out] ref bool p0);
   }
+#endif
 
   /// <summary>
   /// The vehicle interfaces share a GUID stem and differ in their leading part. DefaultMember

@@ -5,6 +5,7 @@ using stdole;
 
 namespace EvraRia
 {
+#if EVRARIA_OTHER_BUILDS // another build of _prCombo (a ref indexer, not valid C#); the build takes prCombo___v0
 	[ComImport]
 	[Guid("88779D25-5AD8-4799-99CD-CCE0C1E4D73E")]
 	[TypeLibType(TypeLibTypeFlags.FHidden)]
@@ -483,6 +484,7 @@ namespace EvraRia
 			set;
 		}
 	}
+#endif
 	[Guid("81F23D9A-2C1A-45B8-A6C4-C622CA14409F")]
 	[ComImport]
 	[ComSourceInterfaces("EvraRia.__prCommand\0\0")]
@@ -497,5 +499,13 @@ namespace EvraRia
 		[DispId(1610809365)]
 		[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
 		public virtual extern void Refresh();
+		public virtual extern event __prCommand_ClickEventHandler Click;
+		public virtual extern event __prCommand_KeyDownEventHandler KeyDown;
+		public virtual extern event __prCommand_KeyPressEventHandler KeyPress;
+		public virtual extern event __prCommand_KeyUpEventHandler KeyUp;
+		public virtual extern event __prCommand_MouseDownEventHandler MouseDown;
+		public virtual extern event __prCommand_MouseMoveEventHandler MouseMove;
+		public virtual extern event __prCommand_MouseUpEventHandler MouseUp;
+		public virtual extern event __prCommand_ValidaClickEventHandler ValidaClick;
 	}
 }

@@ -21,6 +21,23 @@ namespace EvraRia
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0x60030005)]
         public virtual extern bool IsValid();
+        [DispId(0x68030002)]
+        public virtual extern prTipoDeProtocolo TipoDeProtocolo { [DispId(0x68030002), TypeLibFunc((short) 0x400)] get; [DispId(0x68030002), TypeLibFunc((short) 0x400)] [param: In] set; }
+        [DispId(0x68030001)]
+        public virtual extern string NroProtocolo { [DispId(0x68030001), TypeLibFunc((short) 0x400)] [return: MarshalAs(UnmanagedType.BStr)] get; [DispId(0x68030001), TypeLibFunc((short) 0x400)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x68030000)]
+        public virtual extern bool ReadOnly { [DispId(0x68030000)] get; [DispId(0x68030000)] [param: In] set; }
+        [DispId(0x68030006)]
+        public virtual extern bool TipoEmailCRD { [DispId(0x68030006)] get; [DispId(0x68030006)] [param: In] set; }
+        [DispId(0x6803000a)]
+        public virtual extern bool TipoSPD { [DispId(0x6803000a)] get; [DispId(0x6803000a)] [param: In] set; }
+        [DispId(0x68030009)]
+        public virtual extern bool TipoSPI { [DispId(0x68030009)] get; [DispId(0x68030009)] [param: In] set; }
+        [DispId(0x68030008)]
+        public virtual extern bool TipoGPD { [DispId(0x68030008)] get; [DispId(0x68030008)] [param: In] set; }
+        [DispId(0x68030007)]
+        public virtual extern bool DesprezaForcarEmail { [DispId(0x68030007)] get; [DispId(0x68030007)] [param: In] set; }
+        public virtual extern event __prProtocolo_ChangeEventHandler Change;
     }
 
     /// <summary>
@@ -29,7 +46,7 @@ namespace EvraRia
     /// and cannot be merged or have their GUIDs changed.
     /// </summary>
     [Guid("B949AE36-9F5E-4678-BA5D-084818ADFCB2"), TypeLibType((short) 0x10), ComImport]
-    public interface prProtocolo___v0
+    public interface _prProtocolo
     {
         /// <summary>
         /// TypeLibFunc 0x400 marks the accessor non-browsable. The DispId is repeated on each
@@ -62,6 +79,7 @@ namespace EvraRia
         bool DesprezaForcarEmail { [DispId(0x68030007)] get; [DispId(0x68030007)] [param: In] set; }
     }
 
+#if EVRARIA_OTHER_BUILDS // another build of _prProtocolo; the build takes _prProtocolo above (prProtocolo___v0)
     [Guid("B6BE3DDB-3B8A-404B-9E2C-C4306E4B535B"), TypeLibType((short) 0x10), ComImport]
     public interface prProtocolo___v1
     {
@@ -88,7 +106,9 @@ namespace EvraRia
         [DispId(0x68030007)]
         bool DesprezaForcarEmail { [DispId(0x68030007)] get; [DispId(0x68030007)] [param: In] set; }
     }
+#endif
 
+#if EVRARIA_OTHER_BUILDS // another build of _prProtocolo; the build takes _prProtocolo above (prProtocolo___v0)
     [Guid("BB92B79F-B72F-4B2A-8462-81A413BE0044"), ComImport, TypeLibType((short) 0x10)]
     public interface prProtocolo___v2
     {
@@ -114,6 +134,7 @@ namespace EvraRia
         [DispId(0x68030007)]
         bool DesprezaForcarEmail { [DispId(0x68030007)] get; [DispId(0x68030007)] [param: In] set; }
     }
+#endif
 
     [Guid("4FD213E7-3472-11D7-ADFC-0040A70482AC"), ComImport, TypeLibType((short) 0x20), ComSourceInterfaces("EvraRia.__prSoftButton\0\0"), ClassInterface((short) 0)]
     public class prSoftButtonClass : _prSoftButton, prSoftButton, __prSoftButton_Event
@@ -124,6 +145,7 @@ namespace EvraRia
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall), DispId(-552)]
         public virtual extern void About();
+        public virtual extern event __prSoftButton_ClickEventHandler Click;
     }
 
     /// <summary>
@@ -135,8 +157,15 @@ namespace EvraRia
     {
         [DispId(0x6003001a), MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Refresh();
+        public virtual extern event __prTextBox_KeyPressEventHandler KeyPress;
+        public virtual extern event __prTextBox_ChangeEventHandler Change;
+        public virtual extern event __prTextBox_ClickEventHandler Click;
+        public virtual extern event __prTextBox_DblClickEventHandler DblClick;
+        public virtual extern event __prTextBox_KeyDownEventHandler KeyDown;
+        public virtual extern event __prTextBox_KeyUpEventHandler KeyUp;
     }
 
+#if EVRARIA_OTHER_BUILDS // another build of _prPainel; the build takes EvraRia.7.cs (prPainel___v0)
     /// <summary>
     /// ComConversionLoss records that some type information was lost when the library was imported.
     /// Properties here appear as explicit get_ and set_ methods, each pair sharing one DispId.
@@ -223,6 +252,7 @@ namespace EvraRia
         [DispId(0x6003001e), MethodImpl(MethodImplOptions.InternalCall)]
         void RetornaCtrlsInt();
     }
+#endif
 
     /// <summary>
     /// COM passes enum members as their integer ordinals, starting at 0 in declaration order.

@@ -185,6 +185,48 @@ namespace EvraRia
         [SpecialName]
         [DispId(1745027086)]
         public virtual extern void set_UFsRENAINF([In, Out] ref bool p0);
+        [DispId(1745027083)]
+        public virtual extern stdole.StdFont Font
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027083)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027083)]
+            [param: In]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        [DispId(1745027082)]
+        public virtual extern bool HasFocus
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [TypeLibFunc(1024)]
+            [DispId(1745027082)]
+            get;
+        }
+        [DispId(1745027077)]
+        public virtual extern string ListaDeUF
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027077)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        [DispId(1745027073)]
+        public virtual extern bool UseDefaultColors
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027073)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027073)]
+            [param: In]
+            set;
+        }
+        public virtual extern event __prUF_ChangeEventHandler Change;
+        public virtual extern event __prUF_KeyDownEventHandler KeyDown;
     }
 
     /// <summary>
@@ -196,7 +238,7 @@ namespace EvraRia
     [TypeLibType(16)]
     [Guid("4FD213E2-3472-11D7-ADFC-0040A70482AC")]
     [DefaultMember("Text")]
-    public interface prUF___v0
+    public interface _prUF
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [SpecialName]

@@ -1,6 +1,6 @@
 namespace EvraRia
 {
-    internal sealed class __prVeiChassi_EventProvider : __prVeiChassi_Event, System.IDisposable
+    internal sealed partial class __prVeiChassi_EventProvider : __prVeiChassi_Event, System.IDisposable
     {
         private System.Runtime.InteropServices.ComTypes.IConnectionPointContainer m_ConnectionPointContainer;
 
@@ -207,7 +207,7 @@ namespace EvraRia
     /// Same pattern as the chassis provider, but with only the Change event and a different event
     /// interface.
     /// </summary>
-    internal sealed class __prVeiProcedencia_EventProvider : __prVeiProcedencia_Event, System.IDisposable
+    internal sealed partial class __prVeiProcedencia_EventProvider : __prVeiProcedencia_Event, System.IDisposable
     {
         private System.Runtime.InteropServices.ComTypes.IConnectionPointContainer m_ConnectionPointContainer;
 

@@ -14,7 +14,7 @@ namespace EvraRia
     [TypeLibType(((short)(16)))]
     [Guid("4FD213D6-3472-11D7-ADFC-0040A70482AC")]
     [ComImport()]
-    public interface prCombo___v0
+    public interface _prCombo
     {
         
         /// <summary>

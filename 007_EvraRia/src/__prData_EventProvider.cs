@@ -10,7 +10,7 @@ namespace EvraRia
 	/// Five events share one connection point and one sink list. A remaining handler of any one
 	/// event keeps the connection alive after all the others are gone.
 	/// </summary>
-	internal sealed class __prData_EventProvider : __prData_Event, IDisposable
+	internal sealed partial class __prData_EventProvider : __prData_Event, IDisposable
 	{
 		private IConnectionPointContainer m_ConnectionPointContainer;
 

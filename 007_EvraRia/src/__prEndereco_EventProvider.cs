@@ -10,7 +10,7 @@ namespace EvraRia
 	/// Provider with a single event, EntradaOK. The connection point is released as soon as its
 	/// last handler is removed.
 	/// </summary>
-	internal sealed class __prEndereco_EventProvider : __prEndereco_Event, IDisposable
+	internal sealed partial class __prEndereco_EventProvider : __prEndereco_Event, IDisposable
 	{
 		private IConnectionPointContainer m_ConnectionPointContainer;
 

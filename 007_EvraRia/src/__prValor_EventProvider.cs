@@ -11,7 +11,7 @@ namespace EvraRia
 	/// own sink object and Advise cookie. All sinks, whatever event they carry, share one
 	/// connection point and one list.
 	/// </summary>
-	internal sealed class __prValor_EventProvider : __prValor_Event, IDisposable
+	internal sealed partial class __prValor_EventProvider : __prValor_Event, IDisposable
 	{
 		private IConnectionPointContainer m_ConnectionPointContainer;
 

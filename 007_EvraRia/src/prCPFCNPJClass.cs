@@ -175,5 +175,9 @@ namespace EvraRia {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispId(-552)]
         public virtual extern void About();
+        public virtual extern event __prCPFCNPJ_ChangeEventHandler Change;
+        public virtual extern event __prCPFCNPJ_KeyDownEventHandler KeyDown;
+        public virtual extern event __prCPFCNPJ_KeyPressEventHandler KeyPress;
+        public virtual extern event __prCPFCNPJ_ClickEventHandler Click;
     }
 }

@@ -16,7 +16,7 @@ namespace EvraRia
   [TypeLibType((short) 16)]
   [DefaultMember("Text")]
   [Guid("4FD213F0-3472-11D7-ADFC-0040A70482AC")]
-  public interface prData___v0
+  public interface _prData
   {
     /// <summary>
     /// This takes no arguments and returns nothing, so a host can call it without any control

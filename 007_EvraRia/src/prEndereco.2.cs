@@ -5,6 +5,7 @@ namespace EvraRia
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
+#if EVRARIA_OTHER_BUILDS // another build of _prEndereco; the build takes prEndereco___v0.cs
     /// <summary>
     /// Interop declaration for the address control's default interface. The GUID must match the
     /// registered type library exactly, or the cast from the control object fails with
@@ -95,7 +96,9 @@ namespace EvraRia
         [DispId(0x68030027)]
         float LeftControl { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x68030027)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x68030027)] [param: In] set; }
     }
+#endif
 
+#if EVRARIA_OTHER_BUILDS // another build of _prEndereco; the build takes prEndereco___v0.cs
     /// <summary>
     /// Same member layout and DISPIDs as prEndereco___v7 under a different interface GUID. Changing
     /// a DISPID in one of these interfaces without the others makes them disagree.
@@ -142,7 +145,9 @@ namespace EvraRia
         [DispId(0x68030027)]
         float LeftControl { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x68030027)] get; [DispId(0x68030027), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [param: In] set; }
     }
+#endif
 
+#if EVRARIA_OTHER_BUILDS // another build of _prEndereco; the build takes prEndereco___v0.cs
     /// <summary>
     /// Same member layout as prEndereco___v8, bound through its own GUID.
     /// </summary>
@@ -192,6 +197,7 @@ namespace EvraRia
         [DispId(0x68030027)]
         float LeftControl { [DispId(0x68030027), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [DispId(0x68030027), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [param: In] set; }
     }
+#endif
 
     /// <summary>
     /// Editing-mode values are stored by the control as integers. Typing the address is 1 and

@@ -11,7 +11,7 @@ namespace EvraRia
     /// carries DispId 0.
     /// </summary>
     [ComImport, Guid("4FD21392-3472-11D7-ADFC-0040A70482AC"), DefaultMember("PEnd"), TypeLibType(TypeLibTypeFlags.FHidden)]
-    public interface prEndereco___v0
+    public interface _prEndereco
     {
         /// <summary>
         /// -552 is the standard OLE about-box dispatch ID, so a container's About command lands

@@ -11,7 +11,7 @@ namespace EvraRia
     /// </summary>
     [Guid("4FD213BC-3472-11D7-ADFC-0040A70482AC")]
     [DefaultMember("pFisJur"), TypeLibType(TypeLibTypeFlags.FHidden), ComImport]
-    public interface prFisJur___v0
+    public interface _prFisJur
     {
         [DispId(-552), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void About();
@@ -52,5 +52,11 @@ namespace EvraRia
         public virtual extern bool ObterImpressao([MarshalAs(UnmanagedType.IDispatch), In, Out] ref object oObjImpressao);
         [DispId(-552), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void About();
+        [DispId(0)]
+        public virtual extern CPFisJur pFisJur { [DispId(0), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x400)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        [DispId(0x68030001)]
+        public virtual extern prTipoCapturaFisJur TipoCapturaFisJur { [DispId(0x68030001), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x68030001)] [param: In] set; }
+        [DispId(0x68030000)]
+        public virtual extern bool Enabled { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x68030000)] get; [DispId(0x68030000), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [param: In] set; }
     }
 }

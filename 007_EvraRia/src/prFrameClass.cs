@@ -56,5 +56,35 @@ namespace EvraRia
 		[DispId(1745027076)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void set_BackColor([In][Out][ComAliasName("stdole.OLE_COLOR")] ref uint p0);
+		[DispId(1745027075)]
+		public virtual extern bool Enabled
+		{
+			[DispId(1745027075)]
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			get;
+			[param: In]
+			[DispId(1745027075)]
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			set;
+		}
+		[DispId(1745027073)]
+		public virtual extern PrCtrlBorderStyle BorderStyle
+		{
+			[DispId(1745027073)]
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			get;
+			[param: In]
+			[DispId(1745027073)]
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			set;
+		}
+		[DispId(1745027078)]
+		public virtual extern object hWnd
+		{
+			[DispId(1745027078)]
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[return: MarshalAs(UnmanagedType.Struct)]
+			get;
+		}
 	}
 }

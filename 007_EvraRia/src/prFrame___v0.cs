@@ -11,7 +11,7 @@ namespace EvraRia
 	[ComImport]
 	[Guid("4FD213CB-3472-11D7-ADFC-0040A70482AC")]
 	[TypeLibType(TypeLibTypeFlags.FHidden)]
-	public interface prFrame___v0
+	public interface _prFrame
 	{
 		[DispId(-552)]
 		[MethodImpl(MethodImplOptions.InternalCall)]

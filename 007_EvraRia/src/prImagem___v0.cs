@@ -11,7 +11,7 @@ namespace EvraRia
 /// </summary>
 [ComImport, Guid("18A06381-965A-425F-80D5-C2AE45A8C96B")]
 [TypeLibType(TypeLibTypeFlags.FHidden)]
-public interface prImagem___v0
+public interface _prImagem
 {
 /// <summary>
 /// The picture crosses as a COM interface pointer, so callers get and set a StdPicture object, not

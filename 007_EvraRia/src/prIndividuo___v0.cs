@@ -10,7 +10,7 @@ namespace EvraRia
   [Guid("7F7E4B0F-8A06-4097-96EA-8A7FB602E854")]
   [TypeLibType(16)]
   [ComImport]
-  public interface prIndividuo___v0
+  public interface _prIndividuo
   {
     /// <summary>
     /// Accessor DispIds must equal the property DispId, or the call reaches another member.

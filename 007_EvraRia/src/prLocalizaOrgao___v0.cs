@@ -10,7 +10,7 @@ namespace EvraRia
     /// late-bound calls reach the wrong property.
     /// </summary>
     [ComImport, TypeLibType(TypeLibTypeFlags.FHidden), Guid("A50B80FE-DC10-4848-B741-97A0F3848853")]
-    public interface prLocalizaOrgao___v0
+    public interface _prLocalizaOrgao
     {
         /// <summary>
         /// Getter and setter share one DispId, as COM property pairs do. Changing one without the

@@ -171,5 +171,9 @@ namespace EvraRia
         [DispId(0x60030030)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void TiraLabel();
+        public virtual extern event __prMask_ChangeEventHandler Change;
+        public virtual extern event __prMask_ClickEventHandler Click;
+        public virtual extern event __prMask_KeyDownEventHandler KeyDown;
+        public virtual extern event __prMask_KeyPressEventHandler KeyPress;
     }
 }

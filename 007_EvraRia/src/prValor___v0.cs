@@ -14,7 +14,7 @@ namespace EvraRia
 	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[Guid("4FD213F5-3472-11D7-ADFC-0040A70482AC")]
 	[DefaultMember("Valor")]
-	public interface prValor___v0
+	public interface _prValor
 	{
 		[DispId(1745027092)]
 		[MethodImpl(MethodImplOptions.InternalCall)]

@@ -101,5 +101,6 @@ namespace EvraRia
         [System.Runtime.CompilerServices.SpecialName()]
         [System.Runtime.InteropServices.DispId(1745027075)]
         public virtual extern void set_ReadOnly([System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool p0);
+        public virtual extern event __prVeiCarroceria_ChangeEventHandler Change;
     }
 }

@@ -39,5 +39,7 @@ namespace EvraRia
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(-552)]
         public virtual extern void About();
+        public virtual extern event __prVeiChassi_ChangeEventHandler Change;
+        public virtual extern event __prVeiChassi_KeyDownEventHandler KeyDown;
     }
 }

@@ -95,5 +95,6 @@ namespace EvraRia
         [System.Runtime.CompilerServices.SpecialName()]
         [System.Runtime.InteropServices.DispIdAttribute(1745027075)]
         public virtual extern void set_ReadOnly([System.Runtime.InteropServices.In(), System.Runtime.InteropServices.Out()] ref bool p0);
+        public virtual extern event __prVeiCor_ChangeEventHandler Change;
     }
 }

@@ -40,5 +40,59 @@ namespace EvraRia
         [DispId(1610809350)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void LimpaInformacoes();
+        [DispId(1745027074)]
+        public virtual extern object CodigoMarcaSelecionada
+        {
+            [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+            [DispId(1745027074)]
+            [return: MarshalAs(UnmanagedType.Struct)]
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+        }
+        [DispId(1745027073)]
+        public virtual extern object DescricaoMarcaSelecionada
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027073)]
+            [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+            [return: MarshalAs(UnmanagedType.Struct)]
+            get;
+        }
+        [DispId(1745027072)]
+        public virtual extern prTipoCapturaMarca TipoCapturaMarca
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027072)]
+            get;
+            [DispId(1745027072)]
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+        [DispId(1745027076)]
+        public virtual extern bool Enabled
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027076)]
+            get;
+            [DispId(1745027076)]
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+        [DispId(1745027079)]
+        public virtual extern bool ReadOnly
+        {
+            [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027079)]
+            get;
+            [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+            [DispId(1745027079)]
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+        public virtual extern event __prVeiMarca_EntradaOKEventHandler EntradaOK;
     }
 }

@@ -11,7 +11,7 @@ namespace EvraRia
     [ComImport]
     [TypeLibType(TypeLibTypeFlags.FHidden)]
     [Guid("4FD213B7-3472-11D7-ADFC-0040A70482AC")]
-    public interface prVeiMarca___v0
+    public interface _prVeiMarca
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(-552)]

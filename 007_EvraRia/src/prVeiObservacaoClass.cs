@@ -33,5 +33,8 @@ namespace EvraRia
         [SpecialName]
         [DispId(1745027072)]
         public virtual extern bool get_ReadOnly();
+        public virtual extern event __prVeiObservacao_ChangeEventHandler Change;
+        public virtual extern event __prVeiObservacao_ClickEventHandler Click;
+        public virtual extern event __prVeiObservacao_KeyPressEventHandler KeyPress;
     }
 }

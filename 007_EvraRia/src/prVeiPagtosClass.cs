@@ -47,5 +47,13 @@ namespace EvraRia
         [DispId(1610809351)]
         [return: MarshalAs(UnmanagedType.IDispatch)]
         public virtual extern object ObterControles();
+        [DispId(1745027080)]
+        public virtual extern CPagtos Pagtos
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1745027080)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
 }

@@ -14,7 +14,7 @@ namespace EvraRia
     [TypeLibType(((short)(16)))]
     [Guid("66EC0A12-BF94-4C69-B7ED-D533E289C36C")]
     [ComImport()]
-    public interface prVeiPagtos___v0
+    public interface _prVeiPagtos
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610809344)]

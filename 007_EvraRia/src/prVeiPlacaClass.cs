@@ -92,5 +92,7 @@ namespace EvraRia
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(-552)]
         public virtual extern void About();
+        public virtual extern event __prVeiPlaca_ChangeEventHandler Change;
+        public virtual extern event __prVeiPlaca_KeyDownEventHandler KeyDown;
     }
 }

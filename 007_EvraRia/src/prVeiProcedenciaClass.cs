@@ -103,5 +103,6 @@ namespace EvraRia
         [SpecialName]
         [DispId(1745027075)]
         public virtual extern void set_ReadOnly([In(), Out()] ref bool p0);
+        public virtual extern event __prVeiProcedencia_ChangeEventHandler Change;
     }
 }

@@ -75,5 +75,6 @@ namespace EvraRia {
 		[System.Runtime.CompilerServices.SpecialName()]
 		[System.Runtime.InteropServices.DispIdAttribute(1745027075)]
 		public virtual extern void set_ReadOnly([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref bool p0);
+		public virtual extern event __prVeiTipo_ChangeEventHandler Change;
 	}
 }

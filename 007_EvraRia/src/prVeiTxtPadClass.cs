@@ -128,5 +128,7 @@ namespace EvraRia {
 		[System.Runtime.CompilerServices.SpecialName()]
 		[System.Runtime.InteropServices.DispIdAttribute(1745027073)]
 		public virtual extern void set_tipo([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref TipoDoCampo p0);
+		public virtual extern event __prVeiTxtPad_ChangeEventHandler Change;
+		public virtual extern event __prVeiTxtPad_KeyPressEventHandler KeyPress;
 	}
 }

@@ -13,7 +13,7 @@ namespace EvraRia
     [global::System.Runtime.InteropServices.GuidAttribute("4FD21423-3472-11D7-ADFC-0040A70482AC")]
     [global::System.Runtime.InteropServices.ComImportAttribute()]
     [global::System.Runtime.InteropServices.ComConversionLossAttribute()]
-    public interface prGrid___v0
+    public interface _prGrid
     {
         /// <summary>
         /// Each property's getter and setter repeat the property's own DispId. A getter and setter

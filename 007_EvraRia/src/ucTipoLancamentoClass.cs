@@ -38,5 +38,6 @@ namespace EvraRia {
 		[System.Runtime.CompilerServices.SpecialName()]
 		[System.Runtime.InteropServices.DispIdAttribute(1745027074)]
 		public virtual extern void set_ReadOnly([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.OutAttribute()] ref bool p0);
+		public virtual extern event __ucTipoLancamento_ClickEventHandler Click;
 	}
 }
