@@ -6,7 +6,7 @@ Imports JsonExSerializer
 ''' clears the previous parameters, so calls on one instance must not overlap.
 ''' </summary>
 Public Class LogradouroRemoteService
-    Private host As String = "http://enderecos.example/dne/controller.jsp"
+    Private host As String = My.Settings.DneURL
     Private ed As LogradouroED
     Private chaveAcesso As String
     Private remoto As Remote = New Remote()

@@ -23,7 +23,7 @@ Public MustInherit Class BaseObjED
             moObjEDEventHandler = Nothing
         End RemoveHandler
 
-        RaiseEvent(ByVal sender As BaseObjED, ByVal e As ObjEDEventArgs)
+        RaiseEvent(ByVal sender As Object, ByVal e As ObjEDEventArgs)
             ' With no subscriber, raising the event does nothing.
             If moObjEDEventHandler IsNot Nothing Then
                 moObjEDEventHandler.Invoke(sender, e)

@@ -8,7 +8,7 @@ Public Class CAppVB6
     ''' </summary>
     Public Function FileFullName() As String
         Dim sFileName As String
-        sFileName = My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName
+        sFileName = System.IO.Path.Combine(My.Application.Info.DirectoryPath, My.Application.Info.AssemblyName)
         If System.IO.File.Exists(sFileName & ".exe") Then
             FileFullName = sFileName & ".exe"
         Else

@@ -1184,7 +1184,7 @@ Public Class CFunGen
             Public Tipo As String
         End Structure
         Public Sub New()
-            moPath = New ObveTra.CPaths
+            moPath = CreateObject("ObveTra.CPaths")
         End Sub
         Public Function CaminhoModulo(ByVal sProductName As String) As String
             Return moPath.RetornaCaminho(ObveTra.GIDpaths.gidModulo, sProductName)
@@ -1382,11 +1382,11 @@ Public Class CFunGen
         End Try
     End Sub
     Public Shared Sub MainframeStringToCampo(ByRef oTrans As Object, ByVal sEntrada As String)
-        Dim CMF As New ObveTra.CMfTransacao
+        Dim CMF As ObveTra.CMfTransacao = CreateObject("ObveTra.CMfTransacao")
         CMF.StringToCampo(New CTransacaoCOM(oTrans), sEntrada)
     End Sub
     Public Shared Function MainframeCampoToString(ByRef sClasse As Object) As String
-        Dim CMF As New ObveTra.CMfTransacao
+        Dim CMF As ObveTra.CMfTransacao = CreateObject("ObveTra.CMfTransacao")
         Return CMF.CampoToString(New CTransacaoCOM(sClasse))
     End Function
     Public Shared Sub ImprimirFrames(ByVal sTitulo As String, ByVal oForm As Form, ByVal bPreview As Boolean, ByVal ParamArray oFrames() As Object)

@@ -78,7 +78,7 @@ Public MustInherit Class CGeralPRP
             VerificaCaminho = False
             Dim oPaths As ObveTra.CPaths
             Dim sCaminho As String
-            oPaths = New ObveTra.CPathsClass
+            oPaths = CreateObject("ObveTra.CPaths")
             sCaminho = oPaths.RetornaCaminho(ObveTra.GIDpaths.hcmAppDesigner, CodeName)
             ' A trailing backslash is added so Dir checks the folder itself. The whole tree is
             ' created when it is missing.

@@ -1,6 +1,3 @@
-#If Not CDK_Client Then
-Imports ObveTra.CMfTransacao
-#End If
 Public MustInherit Class CTransMainframe
 
     Public sTransacao As String
@@ -18,7 +15,7 @@ Public MustInherit Class CTransMainframe
     ''' Field initializers run before the constructor body, so moTr already exists when New creates
     ''' the collections and calls InicializaCampos.
     ''' </summary>
-    Private moTr As Object = New ObveTra.CMfTransacao
+    Private moTr As Object = CreateObject("ObveTra.CMfTransacao")
 
     Public Sub New()
 
@@ -44,7 +41,7 @@ Public MustInherit Class CTransMainframe
     Public Shared Sub StringToCampo(ByRef oTrans As Object, ByVal sEntrada As String)
 
         Dim oCom As CTransacaoCOM
-        Dim moTr As ObveTra.CMfTransacao = New ObveTra.CMfTransacao
+        Dim moTr As ObveTra.CMfTransacao = CreateObject("ObveTra.CMfTransacao")
 
         oCom = New CTransacaoCOM(oTrans)
         moTr.StringToCampo(oCom, sEntrada)
@@ -54,7 +51,7 @@ Public MustInherit Class CTransMainframe
     Public Shared Function CampoToString(ByRef sClasse As Object) As String
 
         Dim oCom As CTransacaoCOM
-        Dim moTr As ObveTra.CMfTransacao = New ObveTra.CMfTransacao
+        Dim moTr As ObveTra.CMfTransacao = CreateObject("ObveTra.CMfTransacao")
 
         oCom = New CTransacaoCOM(sClasse)
         CampoToString = moTr.CampoToString(oCom)

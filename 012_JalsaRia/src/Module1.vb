@@ -40,6 +40,7 @@ Module Module1
     Public gTipoEdicaoPrList As enTipoEdicaoPrList = enTipoEdicaoPrList.Colunas
     Public Enum enTipoEdicaoPrList
         Colunas = 0
+        Menus = 1
         Menus_Padrao = 1
         Menus_Personalizado = 2
     End Enum

@@ -152,7 +152,7 @@ Public Class cComboHistorico
 #Region "Metodos privados"
     Private ReadOnly Property NomeINI(ByVal sChaveHist As String) As String
         Get
-            Dim obj As New ObveTra.CPaths
+            Dim obj As ObveTra.CPaths = CreateObject("ObveTra.CPaths")
             Try
 
                 NomeINI = obj.PegaDiretorioComum(NomeArqAmbiente(sChaveHist))

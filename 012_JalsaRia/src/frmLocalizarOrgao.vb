@@ -109,7 +109,7 @@ Public Class frmLocalizarOrgao
     '    Desc: Chamar a Rotina da removendo os itens da lista, para que o usurio inicie uma nova
     'Pesquisa;
     '''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private Sub sstDados_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sstDados.SelectedIndexChanged
+    Private Sub sstDados_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sstDados.SelectedIndexChanged, sstDados.TabIndexChanged
         Try
             Call LimpaPesquisa()
         Catch ex As Exception

@@ -64,7 +64,7 @@ Partial Public Class frmMDIpadrao
 
 #Region " Objetos internos "
 
-    Private WithEvents moPref As JalsaRia.Preferencias.ManutPref
+    Protected WithEvents moPref As JalsaRia.Preferencias.ManutPref
 
 #End Region
 

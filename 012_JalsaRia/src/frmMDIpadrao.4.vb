@@ -202,7 +202,7 @@ Partial Public Class frmMDIpadrao
     End Sub
 
     'Callback the event moSysCOM_Enviando.
-    Private Sub moSysCOM_Enviando()
+    Private Sub moSysCOM_Enviando() Handles moSysCOM.Enviando
 
         ' Log message.
         MsgEnviaRecebe("Enviando transação...")
@@ -210,7 +210,7 @@ Partial Public Class frmMDIpadrao
     End Sub
 
     'Callback the event moSysCOM_Logoff.
-    Private Sub moSysCOM_Logoff()
+    Private Sub moSysCOM_Logoff() Handles moSysCOM.Logoff
         Try
 
             'Chama funcao que limpa objetos do Aplicativo
@@ -222,7 +222,7 @@ Partial Public Class frmMDIpadrao
     End Sub
 
     'Callback the event moSysCOM_LogonFim.
-    Private Sub moSysCOM_LogonFim()
+    Private Sub moSysCOM_LogonFim() Handles moSysCOM.LogonFim
 
         Try
 
@@ -242,7 +242,7 @@ Partial Public Class frmMDIpadrao
     End Sub
 
     'Callback the event moSysCOM_Recebendo.
-    Private Sub moSysCOM_Recebendo()
+    Private Sub moSysCOM_Recebendo() Handles moSysCOM.Recebendo
 
         ' Log message.
         MsgEnviaRecebe("Recebendo transação...")
@@ -250,14 +250,14 @@ Partial Public Class frmMDIpadrao
     End Sub
 
     'Callback the event moSysCOM_Recebido.
-    Private Sub moSysCOM_Recebido()
+    Private Sub moSysCOM_Recebido() Handles moSysCOM.Recebido
 
         Me.FecharEnviaRecebe(False)
 
     End Sub
 
     'Callback the event moSysCOM_Terminar.
-    Private Sub moSysCOM_Terminar()
+    Private Sub moSysCOM_Terminar() Handles moSysCOM.Terminar
         Try
 
             bPergunta = False

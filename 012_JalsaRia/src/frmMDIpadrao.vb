@@ -26,7 +26,7 @@ Partial Public Class frmMDIpadrao
     ''' <summary>
     ''' Hidden from the property browser, but still created and laid out with the other controls.
     ''' </summary>
-    <System.ComponentModel.Browsable(False)> Friend WithEvents PictureSplash As System.Windows.Forms.PictureBox
+    <System.ComponentModel.Browsable(False)> Protected Friend WithEvents PictureSplash As System.Windows.Forms.PictureBox
 
     Private msMenus As Collection
     Private msEventosMenus As Collection

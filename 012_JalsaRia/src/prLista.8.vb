@@ -678,7 +678,7 @@ Partial Public Class prLista
 #Region "Detalhe Tabela"
 
     Private Sub moColunasED_ObjetoModificado(ByVal sender As ColunaED,
-                                             ByVal e As ObjEDEventArgs)
+                                             ByVal e As ObjEDEventArgs) Handles moColunasED.ObjetoModificado
         Try
             Select Case e.Propriedade
                 ' Name and Type changes leave the grid column as it is. The grid is still

@@ -274,4 +274,15 @@ Public Class Enums
         ALFANUMERICO = 3
     End Enum
 
+    ''' <summary>
+    ''' How a notice reached the driver (the codes the case details show: 1 Postal, 2 Pessoal,
+    ''' 3 Edital, 4 Tácita). ImpDiario is the personal notice printed at the counter.
+    ''' </summary>
+    Public Enum enFormaEntregaNotificacao
+        Postal = 1
+        ImpDiario = 2
+        Edital = 3
+        Tacita = 4
+    End Enum
+
 End Class

@@ -78,7 +78,7 @@ Partial Class frmAutoridadeOrgao
         Me.txtNome.TabelaNaoAceitos = ""
         Me.txtNome.TabIndex = 0
         Me.txtNome.TextValor = CType(0, Double)
-        Me.txtNome.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.txtNome.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNome.UsarAceitosNaoAceitos = False
         Me.txtNome.UseWaitCursor = Nothing
         Me.txtNome.VlrMaxDecimais = CType(0, Short)
@@ -122,7 +122,7 @@ Partial Class frmAutoridadeOrgao
         Me.txtCargo.TabelaNaoAceitos = ""
         Me.txtCargo.TabIndex = 1
         Me.txtCargo.TextValor = CType(0, Double)
-        Me.txtCargo.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.txtCargo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCargo.UsarAceitosNaoAceitos = False
         Me.txtCargo.UseWaitCursor = Nothing
         Me.txtCargo.VlrMaxDecimais = CType(0, Short)

@@ -68,7 +68,7 @@ Partial Class frmTipoOrgaoOficial
         Me.prSigla.TabelaNaoAceitos = ""
         Me.prSigla.TabIndex = 58
         Me.prSigla.TextValor = 0
-        Me.prSigla.Tipo = JalsaRia.prTextBase.enTipo.GERAL
+        Me.prSigla.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSigla.UsarAceitosNaoAceitos = False
         Me.prSigla.UseWaitCursor = Nothing
         Me.prSigla.VlrMaxDecimais = CType(0, Short)
@@ -112,7 +112,7 @@ Partial Class frmTipoOrgaoOficial
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 59
         Me.prDescricao.TextValor = 0
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.GERAL
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         Me.prDescricao.VlrMaxDecimais = CType(0, Short)
@@ -170,7 +170,7 @@ Partial Class frmTipoOrgaoOficial
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 62
         Me.prUltimaAlteracao.TextValor = 0
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.GERAL
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         Me.prUltimaAlteracao.VlrMaxDecimais = CType(0, Short)
@@ -215,7 +215,7 @@ Partial Class frmTipoOrgaoOficial
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 63
         Me.prOperador.TextValor = 0
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.GERAL
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         Me.prOperador.VlrMaxDecimais = CType(0, Short)
@@ -248,7 +248,7 @@ Partial Class frmTipoOrgaoOficial
         Me.prSituacao.SomenteMaiusculas = False
         Me.prSituacao.Sorted = False
         Me.prSituacao.TabIndex = 64
-        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.GERAL
+        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prSituacao.UsarHistorico = False
         Me.prSituacao.Value = Nothing
         Me.prSituacao.ValueCol = 0

@@ -71,7 +71,7 @@ Partial Class prTextoOBS
         Me.txtOBS.TabelaNaoAceitos = "'"""
         Me.txtOBS.TabIndex = 0
         Me.txtOBS.TextValor = 0
-        Me.txtOBS.Tipo = JalsaRia.prTextBase.enTipo.Como_Maiusculo
+        Me.txtOBS.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtOBS.UsarAceitosNaoAceitos = True
         Me.txtOBS.UseWaitCursor = Nothing
         Me.txtOBS.VlrMaxDecimais = CType(0, Short)

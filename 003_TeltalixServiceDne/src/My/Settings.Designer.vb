@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18480/dne/controller.jsp")>  _
+        Public ReadOnly Property DneURL() As String
+            Get
+                Return CType(Me("DneURL"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -14,6 +14,10 @@ Namespace Preferencias
         ''' replace the object held here, and that later assignment is not passed back through
         ''' ByRef.
         ''' </summary>
+        Public Sub New(ByVal sNomeSistema As String)
+            Me.New(sNomeSistema, New ConfigED)
+        End Sub
+
         Public Sub New(ByVal sNomeSistema As String, ByRef oConfigEDPersonalizada As ConfigED)
 
             msSistema = sNomeSistema
@@ -36,10 +40,10 @@ Namespace Preferencias
                 ' With system "Vendas" this gives
                 ' ProgramFiles\teltalix\d1\comum\PRSysGerNET.Vendas.Prefs.xml. An empty system name
                 ' gives PRSysGerNET..Prefs.xml, shared by every caller that passes none.
-                Dim sNome As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & _
-                                    "\teltalix\d1\comum"
-                Dim sArq As String = "\PRSysGerNET." & msSistema & ".Prefs.xml"
-                Return sNome & sArq
+                Dim sNome As String = System.IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+                                    "teltalix", "d1", "comum")
+                Dim sArq As String = "PRSysGerNET." & msSistema & ".Prefs.xml"
+                Return System.IO.Path.Combine(sNome, sArq)
             End Get
         End Property
 
@@ -65,8 +69,8 @@ Namespace Preferencias
 
         ''' <summary>
         ''' Serializes by the runtime type, so a derived ConfigED also saves its extra public
-        ''' properties. The file is overwritten whole, and the folder must already exist. Failure
-        ''' throws rather than returning False.
+        ''' properties. The file is overwritten whole, and its folder is created when missing.
+        ''' Failure throws rather than returning False.
         ''' </summary>
         Public Function SalvaPreferencias() As Boolean
             Try
@@ -76,6 +80,7 @@ Namespace Preferencias
                 ' objeto de Stream
                 Dim submStr As IO.StreamWriter
                 ' Cria caminho do Xml, para gravação
+                IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(NomeArquivo))
                 submStr = New IO.StreamWriter(NomeArquivo)
                 ' Grava
                 submState.Serialize(submStr, moConfigED)

@@ -37,6 +37,8 @@ Namespace GpnBloqueioWS
         Sub init()
     End Interface
 
+' A second copy of the client: the complete one (raw and convenience methods) is in GpnBloqueioWS.vb, so this one stays out of the build.
+#If False Then
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0")>  _
     Partial Public Class GpnBloqueioRNImplClient
         Inherits System.ServiceModel.ClientBase(Of ZALVORO.GpnBloqueioWS.GpnBloqueioRNImpl)
@@ -76,4 +78,5 @@ Namespace GpnBloqueioWS
             MyBase.Channel.init
         End Sub
     End Class
+#End If
 End Namespace

@@ -39,6 +39,8 @@ Namespace GpnCgdResponsavelWS
         Function buscaAssinaturaResponsavel(ByVal request As buscaAssinaturaResponsavel1) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> buscaAssinaturaResponsavelResponse1
     End Interface
 
+' A second copy of the client: the complete one (raw and convenience methods) is in Reference.2.vb, so this one stays out of the build.
+#If False Then
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "3.0.0.0")>  _
     Partial Public Class GpnCgdResponsavelRNImplClient
         Inherits System.ServiceModel.ClientBase(Of ZALVORO.GpnCgdResponsavelWS.GpnCgdResponsavelRNImpl)
@@ -86,4 +88,5 @@ Namespace GpnCgdResponsavelWS
             Return MyBase.Channel.buscaAssinaturaResponsavel(request)
         End Function
     End Class
+#End If
 End Namespace

@@ -278,8 +278,8 @@ Namespace GpnEmailWS
     
     ''' <summary>
     ''' Letter and e-mail text kinds, sent on the wire by name. The EMAIL_ members are not grouped
-    ''' by number: they are 31, 32, 55 to 58, 66 and 67, mixed in with OFICIO_ ones. A numeric range
-    ''' therefore does not select one family; test the name prefix instead.
+    ''' by number: they are 31, 32, 55 to 58, 66, 67 and 72, mixed in with OFICIO_ ones. A numeric
+    ''' range therefore does not select one family; test the name prefix instead.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.9149"),  _
      System.SerializableAttribute(),  _
@@ -431,10 +431,13 @@ Namespace GpnEmailWS
         OFICIO_DETJUD_DENATRAN_OL = 69
         
         ''' <summary>
-        ''' The last member is 70, giving 71 members in all. A new kind from the service cannot be
-        ''' read until it is added here under the same name.
+        ''' A new kind from the service cannot be read until it is added here under the same name.
         ''' </summary>
         OFICIO_DETJUD_OBITO = 70
+        
+        CARTA_EMAIL_CREDENCIADO = 71
+        
+        EMAIL_ORGAO_ORIGEM = 72
     End Enum
     
 End Namespace

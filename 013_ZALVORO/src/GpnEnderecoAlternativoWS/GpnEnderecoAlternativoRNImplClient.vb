@@ -69,7 +69,7 @@ Namespace GpnEnderecoAlternativoWS
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.consultaEnderecoCodIndivResponse1 = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).consultaEnderecoCodIndiv(inValue)
             ' @return escapes the reserved word. The service result is returned as received and
             ' may be Nothing.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -81,7 +81,7 @@ Namespace GpnEnderecoAlternativoWS
             Dim inValue As ZALVORO.GpnEnderecoAlternativoWS.consulta1 = New ZALVORO.GpnEnderecoAlternativoWS.consulta1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.consultaResponse1 = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).consulta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -93,7 +93,7 @@ Namespace GpnEnderecoAlternativoWS
             Dim inValue As ZALVORO.GpnEnderecoAlternativoWS.inclui1 = New ZALVORO.GpnEnderecoAlternativoWS.inclui1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.incluiResponse1 = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).inclui(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -105,7 +105,7 @@ Namespace GpnEnderecoAlternativoWS
             Dim inValue As ZALVORO.GpnEnderecoAlternativoWS.desativa1 = New ZALVORO.GpnEnderecoAlternativoWS.desativa1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.desativaResponse1 = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).desativa(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -117,7 +117,7 @@ Namespace GpnEnderecoAlternativoWS
             Dim inValue As ZALVORO.GpnEnderecoAlternativoWS.altera1 = New ZALVORO.GpnEnderecoAlternativoWS.altera1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.alteraResponse1 = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).altera(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -138,7 +138,7 @@ Namespace GpnEnderecoAlternativoWS
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.listaEnderecosResponse = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).listaEnderecos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -151,7 +151,7 @@ Namespace GpnEnderecoAlternativoWS
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As ZALVORO.GpnEnderecoAlternativoWS.listaResponse = CType(Me,ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImpl).lista(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

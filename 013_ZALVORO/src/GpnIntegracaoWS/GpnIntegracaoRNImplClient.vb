@@ -119,7 +119,7 @@ Namespace GpnIntegracaoWS
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnIntegracaoWS.consultaEtapasRenachResponse = CType(Me,ZALVORO.GpnIntegracaoWS.GpnIntegracaoRNImpl).consultaEtapasRenach(inValue)
             ' The @ escapes the keyword so that the property named return can be read.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -211,7 +211,7 @@ Namespace GpnIntegracaoWS
             Dim inValue As ZALVORO.GpnIntegracaoWS.listaProcessoIntegracao1 = New ZALVORO.GpnIntegracaoWS.listaProcessoIntegracao1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnIntegracaoWS.listaProcessoIntegracaoResponse = CType(Me,ZALVORO.GpnIntegracaoWS.GpnIntegracaoRNImpl).listaProcessoIntegracao(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -284,7 +284,7 @@ Namespace GpnIntegracaoWS
             Dim inValue As ZALVORO.GpnIntegracaoWS.consultaCumprimentoCondutor1 = New ZALVORO.GpnIntegracaoWS.consultaCumprimentoCondutor1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnIntegracaoWS.consultaCumprimentoCondutorResponse1 = CType(Me,ZALVORO.GpnIntegracaoWS.GpnIntegracaoRNImpl).consultaCumprimentoCondutor(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -300,7 +300,7 @@ Namespace GpnIntegracaoWS
             Dim inValue As ZALVORO.GpnIntegracaoWS.consultaProcessoIntegracao1 = New ZALVORO.GpnIntegracaoWS.consultaProcessoIntegracao1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnIntegracaoWS.consultaProcessoIntegracaoResponse1 = CType(Me,ZALVORO.GpnIntegracaoWS.GpnIntegracaoRNImpl).consultaProcessoIntegracao(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -315,7 +315,7 @@ Namespace GpnIntegracaoWS
             Dim inValue As ZALVORO.GpnIntegracaoWS.listaProcessosRecolhimentoCondutor1 = New ZALVORO.GpnIntegracaoWS.listaProcessosRecolhimentoCondutor1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnIntegracaoWS.listaProcessosRecolhimentoCondutorResponse = CType(Me,ZALVORO.GpnIntegracaoWS.GpnIntegracaoRNImpl).listaProcessosRecolhimentoCondutor(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _

@@ -53,7 +53,7 @@ Namespace GpnPropriedadesWS
             ' wrapper reaches the channel call. The next line unwraps the result from the
             ' response.
             Dim retVal As ZALVORO.GpnPropriedadesWS.consultaResponse1 = CType(Me,ZALVORO.GpnPropriedadesWS.GpnPropriedadesRNImpl).consulta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -66,7 +66,7 @@ Namespace GpnPropriedadesWS
             inValue.arg0 = arg0
             ' Same wrapping as consulta.
             Dim retVal As ZALVORO.GpnPropriedadesWS.listaPropriedadesResponse1 = CType(Me,ZALVORO.GpnPropriedadesWS.GpnPropriedadesRNImpl).listaPropriedades(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

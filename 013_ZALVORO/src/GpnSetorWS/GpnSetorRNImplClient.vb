@@ -50,7 +50,7 @@ Namespace GpnSetorWS
             ' Calling through the interface reaches GpnSetorWS_GpnSetorRNImpl_altera, which
             ' forwards to the channel.
             Dim retVal As ZALVORO.GpnSetorWS.alteraResponse1 = CType(Me,ZALVORO.GpnSetorWS.GpnSetorRNImpl).altera(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -62,7 +62,7 @@ Namespace GpnSetorWS
             Dim inValue As ZALVORO.GpnSetorWS.consultaSimples1 = New ZALVORO.GpnSetorWS.consultaSimples1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnSetorWS.consultaSimplesResponse1 = CType(Me,ZALVORO.GpnSetorWS.GpnSetorRNImpl).consultaSimples(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -94,7 +94,7 @@ Namespace GpnSetorWS
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As ZALVORO.GpnSetorWS.listaResponse = CType(Me,ZALVORO.GpnSetorWS.GpnSetorRNImpl).lista(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -121,7 +121,7 @@ Namespace GpnSetorWS
             Dim inValue As ZALVORO.GpnSetorWS.consulta1 = New ZALVORO.GpnSetorWS.consulta1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnSetorWS.consultaResponse1 = CType(Me,ZALVORO.GpnSetorWS.GpnSetorRNImpl).consulta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -137,7 +137,7 @@ Namespace GpnSetorWS
             Dim inValue As ZALVORO.GpnSetorWS.conta1 = New ZALVORO.GpnSetorWS.conta1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnSetorWS.contaResponse1 = CType(Me,ZALVORO.GpnSetorWS.GpnSetorRNImpl).conta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -149,7 +149,7 @@ Namespace GpnSetorWS
             Dim inValue As ZALVORO.GpnSetorWS.inclui1 = New ZALVORO.GpnSetorWS.inclui1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnSetorWS.incluiResponse1 = CType(Me,ZALVORO.GpnSetorWS.GpnSetorRNImpl).inclui(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

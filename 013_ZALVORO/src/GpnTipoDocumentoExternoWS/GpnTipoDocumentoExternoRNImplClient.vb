@@ -63,7 +63,7 @@ Namespace GpnTipoDocumentoExternoWS
             ' to the channel.
             Dim retVal As ZALVORO.GpnTipoDocumentoExternoWS.alteraResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImpl).altera(inValue)
             ' Nothing when the response carries no return element.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -75,7 +75,7 @@ Namespace GpnTipoDocumentoExternoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoExternoWS.desativa1 = New ZALVORO.GpnTipoDocumentoExternoWS.desativa1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoExternoWS.desativaResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImpl).desativa(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -87,7 +87,7 @@ Namespace GpnTipoDocumentoExternoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoExternoWS.inclui1 = New ZALVORO.GpnTipoDocumentoExternoWS.inclui1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoExternoWS.incluiResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImpl).inclui(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -106,7 +106,7 @@ Namespace GpnTipoDocumentoExternoWS
             Dim retVal As ZALVORO.GpnTipoDocumentoExternoWS.listaResponse = CType(Me,ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImpl).lista(inValue)
             ' Check for Nothing before iterating, since a response without a return element leaves
             ' this unset.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

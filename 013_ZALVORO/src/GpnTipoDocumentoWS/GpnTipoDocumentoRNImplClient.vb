@@ -62,7 +62,7 @@ Namespace GpnTipoDocumentoWS
             ' through this cast, which sends the request over the channel.
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.listaTipoDocumentoEditalResponse = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).listaTipoDocumentoEdital(inValue)
             ' Only the result is handed back. The response wrapper is discarded.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -74,7 +74,7 @@ Namespace GpnTipoDocumentoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoWS.listaTodosTipoDocumentoEdital1 = New ZALVORO.GpnTipoDocumentoWS.listaTodosTipoDocumentoEdital1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.listaTodosTipoDocumentoEditalResponse = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).listaTodosTipoDocumentoEdital(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -99,7 +99,7 @@ Namespace GpnTipoDocumentoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoWS.listaTipoDocumentoEditalDetJud1 = New ZALVORO.GpnTipoDocumentoWS.listaTipoDocumentoEditalDetJud1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.listaTipoDocumentoEditalDetJudResponse = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).listaTipoDocumentoEditalDetJud(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -111,7 +111,7 @@ Namespace GpnTipoDocumentoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoWS.inclui1 = New ZALVORO.GpnTipoDocumentoWS.inclui1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.incluiResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).inclui(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -123,7 +123,7 @@ Namespace GpnTipoDocumentoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoWS.altera1 = New ZALVORO.GpnTipoDocumentoWS.altera1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.alteraResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).altera(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -135,7 +135,7 @@ Namespace GpnTipoDocumentoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoWS.consultaSimples1 = New ZALVORO.GpnTipoDocumentoWS.consultaSimples1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.consultaSimplesResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).consultaSimples(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -147,7 +147,7 @@ Namespace GpnTipoDocumentoWS
             Dim inValue As ZALVORO.GpnTipoDocumentoWS.associarTexto1 = New ZALVORO.GpnTipoDocumentoWS.associarTexto1()
             inValue.arg0 = arg0
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.associarTextoResponse1 = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).associarTexto(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -167,7 +167,7 @@ Namespace GpnTipoDocumentoWS
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As ZALVORO.GpnTipoDocumentoWS.listaResponse = CType(Me,ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImpl).lista(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

@@ -71,7 +71,7 @@ Namespace GpnVaraWS
             ' The cast is needed because the member that implements the contract operation is
             ' exposed under a different name. A direct call on Me would not reach it.
             Dim retVal As ZALVORO.GpnVaraWS.incluiResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).inclui(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -83,7 +83,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.consultaAutoridadeOrgao1 = New ZALVORO.GpnVaraWS.consultaAutoridadeOrgao1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.consultaAutoridadeOrgaoResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).consultaAutoridadeOrgao(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -121,7 +121,7 @@ Namespace GpnVaraWS
             ' Dispatching through the contract interface reaches the wrapper overload
             ' unambiguously, even though both overloads share this name.
             Dim retVal As ZALVORO.GpnVaraWS.listaOrgaosAtivosResponse = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).listaOrgaosAtivos(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -133,7 +133,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.incluiAutoridadeOrgao1 = New ZALVORO.GpnVaraWS.incluiAutoridadeOrgao1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.incluiAutoridadeOrgaoResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).incluiAutoridadeOrgao(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -145,7 +145,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.listaAutoridadesOrgao1 = New ZALVORO.GpnVaraWS.listaAutoridadesOrgao1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.listaAutoridadesOrgaoResponse = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).listaAutoridadesOrgao(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -161,7 +161,7 @@ Namespace GpnVaraWS
             inputParam.arg0 = arg0
             inputParam.arg1 = arg1
             Dim retVal As ZALVORO.GpnVaraWS.listaResponse = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).lista(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -173,7 +173,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.altera1 = New ZALVORO.GpnVaraWS.altera1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.alteraResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).altera(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -185,7 +185,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.incluiSetorRespOrgao1 = New ZALVORO.GpnVaraWS.incluiSetorRespOrgao1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.incluiSetorRespOrgaoResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).incluiSetorRespOrgao(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -197,7 +197,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.desativa1 = New ZALVORO.GpnVaraWS.desativa1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.desativaResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).desativa(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -213,7 +213,7 @@ Namespace GpnVaraWS
             inputParam.arg0 = arg0
             inputParam.arg1 = arg1
             Dim retVal As ZALVORO.GpnVaraWS.listaPorTipoOrgaoOficialDescSetorResponse = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).listaPorTipoOrgaoOficialDescSetor(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -225,7 +225,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.alteraAutoridadeOrgao1 = New ZALVORO.GpnVaraWS.alteraAutoridadeOrgao1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.alteraAutoridadeOrgaoResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).alteraAutoridadeOrgao(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -255,7 +255,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.listaSetorResp1 = New ZALVORO.GpnVaraWS.listaSetorResp1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.listaSetorRespResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).listaSetorResp(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -267,7 +267,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.alteraSetorRespOrgao1 = New ZALVORO.GpnVaraWS.alteraSetorRespOrgao1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.alteraSetorRespOrgaoResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).alteraSetorRespOrgao(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -279,7 +279,7 @@ Namespace GpnVaraWS
             Dim inputParam As ZALVORO.GpnVaraWS.consultaSimples1 = New ZALVORO.GpnVaraWS.consultaSimples1()
             inputParam.arg0 = arg0
             Dim retVal As ZALVORO.GpnVaraWS.consultaSimplesResponse1 = CType(Me,ZALVORO.GpnVaraWS.GpnVaraRNImpl).consultaSimples(inputParam)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

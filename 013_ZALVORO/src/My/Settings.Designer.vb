@@ -17,6 +17,45 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        ''' <summary>
+        ''' Base address of the GPN services in production (environment 0); CGpnGen appends
+        ''' "XRNImpl/XRNImplService" for service X.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/")>  _
+        Public ReadOnly Property EnderecoServicosProducao() As String
+            Get
+                Return CType(Me("EnderecoServicosProducao"),String)
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Base address of the GPN services in development (environment 1); CGpnGen appends
+        ''' "XRNImpl/XRNImplService" for service X.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/")>  _
+        Public ReadOnly Property EnderecoServicosDesenvolvimento() As String
+            Get
+                Return CType(Me("EnderecoServicosDesenvolvimento"),String)
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Base address of the GPN services in acceptance (environment 2); CGpnGen appends
+        ''' "XRNImpl/XRNImplService" for service X.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/")>  _
+        Public ReadOnly Property EnderecoServicosHomologacao() As String
+            Get
+                Return CType(Me("EnderecoServicosHomologacao"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -46,7 +46,7 @@ Public Class ListaConfig
     ''' Defaults are a simple list, 200 rows per page, and page 1.
     ''' </summary>
     Public Sub New()
-        Me.New(TipoLista.Simples, 200, 1)
+        Me.New(TipoLista.ListaSimples, 200, 1)
     End Sub
     ''' <summary>
     ''' Row count and page number are stored unchecked, so zero or negative values pass through as

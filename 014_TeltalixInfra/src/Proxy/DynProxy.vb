@@ -6,7 +6,7 @@ Public Class DynProxy
     ''' </summary>
     Private Shared gen As New ProxyGenerator()
     Public Shared Function GetProxy(ByVal interf As Type, ByVal obj As Object) As Object
-        Dim p As Object = gen.CreateProxy(interf, New DynProxyInterceptor(interf), obj)
+        Dim p As Object = gen.CreateInterfaceProxyWithTarget(interf, obj, New DynProxyInterceptor(interf))
         Return p
     End Function
 End Class

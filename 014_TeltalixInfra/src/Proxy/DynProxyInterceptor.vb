@@ -11,7 +11,8 @@ Public Class DynProxyInterceptor
     Public Sub New(ByVal interf As Type)
         intApp = interf
     End Sub
-    Public Function Intercept(ByVal invocation As IInvocation, ByVal ParamArray args() As Object) As Object Implements Castle.DynamicProxy.IInterceptor.Intercept
+    Public Sub Intercept(ByVal invocation As IInvocation) Implements Castle.DynamicProxy.IInterceptor.Intercept
+        Dim args() As Object = invocation.Arguments
         Dim usuario As IUsuario = Nothing
         Dim cred As IUsuario
         Dim ed As BaseED = Nothing, i As Short
@@ -45,10 +46,9 @@ Public Class DynProxyInterceptor
             End If
         End If
 
-        Dim ret As Object
         Try
             ' Proceeds with args, including any credential set above.
-            ret = invocation.Proceed(args)
+            invocation.Proceed()
         Catch rne As RNException
             Dim trc As System.Diagnostics.TraceSource = Util.Trace.CreateTraceSource(invocation.Method.Module.Name)
             trc.TraceData(Diagnostics.TraceEventType.Information, 1, rne)
@@ -58,8 +58,6 @@ Public Class DynProxyInterceptor
             trc.TraceData(Diagnostics.TraceEventType.Error, 1, ex)
             Throw
         End Try
-
-        Return ret
-    End Function
+    End Sub
 End Class
 End Namespace

@@ -35,7 +35,7 @@ Public Class MensagemVeltadex(Of TMsgEnvioED As New, TMsgRetornoED As New)
       Dim bytContErro As Byte
       Dim ed As VeltadexED
 
-      veltadex = New GCIDIV()
+      veltadex = CreateObject("ZenreNix.GCIDIV")
 
       If IsNothing(m_veltadexED) Then
          ed = tempEnvED

@@ -11,7 +11,7 @@ Public Class TransacaoVeltadex
       Dim strCab As Integer
       Dim strMsg As String
 
-      veltadex = New GCIDIV()
+      veltadex = CreateObject("ZenreNix.GCIDIV")
 
       Try
          strMsg = veltadex.EnvRecDadosCli( _

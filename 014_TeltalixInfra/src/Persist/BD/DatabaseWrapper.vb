@@ -324,7 +324,7 @@ Namespace Persist.BD
         ''' value.GetType. Type codes not listed, such as DBNull, reach End Function and return the
         ''' default DbType value, 0, which is DbType.AnsiString.
         ''' </summary>
-        Public Function GetDbType(ByVal value As Object) As DbType
+        Public Function GetDbType(ByVal value As Object) As DbType Implements IDatabase.GetDbType
 
             Select Case Type.GetTypeCode(value.GetType)
                 Case TypeCode.Boolean
