@@ -57,7 +57,7 @@ Partial Class frmDestinatarioVocativo
         Me.prSituacao.SomenteMaiusculas = False
         Me.prSituacao.Sorted = False
         Me.prSituacao.TabIndex = 69
-        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.enAceitaTodos
+        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prSituacao.UsarHistorico = False
         Me.prSituacao.Value = Nothing
         Me.prSituacao.ValueCol = 0
@@ -102,7 +102,7 @@ Partial Class frmDestinatarioVocativo
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 68
         Me.prOperador.TextValor = 0.0R
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.enAceitaTodos
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         Me.prOperador.VlrMaxDecimais = CType(0, Short)
@@ -147,7 +147,7 @@ Partial Class frmDestinatarioVocativo
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 67
         Me.prUltimaAlteracao.TextValor = 0.0R
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.enAceitaTodos
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         Me.prUltimaAlteracao.VlrMaxDecimais = CType(0, Short)
@@ -191,7 +191,7 @@ Partial Class frmDestinatarioVocativo
         Me.prDestinatario.TabelaNaoAceitos = ""
         Me.prDestinatario.TabIndex = 66
         Me.prDestinatario.TextValor = 0.0R
-        Me.prDestinatario.Tipo = JalsaRia.prTextBase.enTipo.enAceitaTodos
+        Me.prDestinatario.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDestinatario.UsarAceitosNaoAceitos = False
         Me.prDestinatario.UseWaitCursor = Nothing
         Me.prDestinatario.VlrMaxDecimais = CType(0, Short)
@@ -235,7 +235,7 @@ Partial Class frmDestinatarioVocativo
         Me.prVocativo.TabelaNaoAceitos = ""
         Me.prVocativo.TabIndex = 65
         Me.prVocativo.TextValor = 0.0R
-        Me.prVocativo.Tipo = JalsaRia.prTextBase.enTipo.enAceitaTodos
+        Me.prVocativo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prVocativo.UsarAceitosNaoAceitos = False
         Me.prVocativo.UseWaitCursor = Nothing
         Me.prVocativo.VlrMaxDecimais = CType(0, Short)

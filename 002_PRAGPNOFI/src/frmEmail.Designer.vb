@@ -82,7 +82,7 @@ Partial Class frmEmail
         Me.prCC.TabelaNaoAceitos = ""
         Me.prCC.TabIndex = 0
         Me.prCC.TextValor = 0.0R
-        Me.prCC.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prCC.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCC.UsarAceitosNaoAceitos = False
         Me.prCC.UseWaitCursor = Nothing
         Me.prCC.VlrMaxDecimais = CType(0, Short)
@@ -142,7 +142,7 @@ Partial Class frmEmail
         Me.prPara.TabelaNaoAceitos = ""
         Me.prPara.TabIndex = 2
         Me.prPara.TextValor = 0.0R
-        Me.prPara.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prPara.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPara.UsarAceitosNaoAceitos = False
         Me.prPara.UseWaitCursor = Nothing
         Me.prPara.VlrMaxDecimais = CType(0, Short)
@@ -175,7 +175,7 @@ Partial Class frmEmail
         Me.prRemetente.SomenteMaiusculas = False
         Me.prRemetente.Sorted = False
         Me.prRemetente.TabIndex = 3
-        Me.prRemetente.Tipo = JalsaRia.CFunGen.enTipo.String
+        Me.prRemetente.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prRemetente.UsarHistorico = False
         Me.prRemetente.Value = Nothing
         Me.prRemetente.ValueCol = 0
@@ -221,7 +221,7 @@ Partial Class frmEmail
         Me.prAssunto.TabelaNaoAceitos = ""
         Me.prAssunto.TabIndex = 4
         Me.prAssunto.TextValor = 0.0R
-        Me.prAssunto.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prAssunto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prAssunto.UsarAceitosNaoAceitos = False
         Me.prAssunto.UseWaitCursor = Nothing
         Me.prAssunto.VlrMaxDecimais = CType(0, Short)

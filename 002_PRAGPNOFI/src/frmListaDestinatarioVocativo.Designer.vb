@@ -85,7 +85,7 @@ Partial Class frmListaDestinatarioVocativo
         Me.prListaDestVocativo.BotoesAlinharAoTopoDoGrid = True
         Me.prListaDestVocativo.BotoesFecharAjuda = True
         Me.prListaDestVocativo.BotoesLaterais = True
-        Me.prListaDestVocativo.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.None
+        Me.prListaDestVocativo.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaDestVocativo.CabecalhoColunasVisivel = True
         Me.prListaDestVocativo.CabecalhoMultiLinha = False
         Me.prListaDestVocativo.CabecalhoTituloImpressao = Nothing
@@ -107,8 +107,8 @@ Partial Class frmListaDestinatarioVocativo
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.eTexto
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -127,8 +127,8 @@ Partial Class frmListaDestinatarioVocativo
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.eTexto
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -147,8 +147,8 @@ Partial Class frmListaDestinatarioVocativo
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = "S=Sim|N=Não"
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.eTexto
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         Me.prListaDestVocativo.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3})
@@ -161,13 +161,13 @@ Partial Class frmListaDestinatarioVocativo
         Me.prListaDestVocativo.GridLines = False
         Me.prListaDestVocativo.InfoStatus = ""
         Me.prListaDestVocativo.ItemEDSelecionado = Nothing
-        Me.prListaDestVocativo.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w100
+        Me.prListaDestVocativo.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.prListaDestVocativo.LinhaColunaBaseZERO = True
         Me.prListaDestVocativo.ListaDragImage = Nothing
         Me.prListaDestVocativo.Location = New System.Drawing.Point(0, 0)
         Me.prListaDestVocativo.MultiSelect = True
         Me.prListaDestVocativo.Name = "prListaDestVocativo"
-        Me.prListaDestVocativo.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Portrait
+        Me.prListaDestVocativo.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.prListaDestVocativo.PermitirExclusaoLinhasPeloUsuario = False
         Me.prListaDestVocativo.PermitirInclusaoLinhasPeloUsuario = False
         Me.prListaDestVocativo.SelecaoDesabilitada = False

@@ -85,7 +85,7 @@ Partial Class frmListaTipoOrgaoOficial
         Me.prListaTipoOrgao.BotoesAlinharAoTopoDoGrid = True
         Me.prListaTipoOrgao.BotoesFecharAjuda = True
         Me.prListaTipoOrgao.BotoesLaterais = True
-        Me.prListaTipoOrgao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaTipoOrgao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaTipoOrgao.CabecalhoColunasVisivel = True
         Me.prListaTipoOrgao.CabecalhoMultiLinha = False
         Me.prListaTipoOrgao.CabecalhoTituloImpressao = Nothing
@@ -107,8 +107,8 @@ Partial Class frmListaTipoOrgaoOficial
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoDefinido
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -127,8 +127,8 @@ Partial Class frmListaTipoOrgaoOficial
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoDefinido
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -147,8 +147,8 @@ Partial Class frmListaTipoOrgaoOficial
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = "S=Sim|N=Não"
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoDefinido
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         Me.prListaTipoOrgao.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3})
@@ -161,7 +161,7 @@ Partial Class frmListaTipoOrgaoOficial
         Me.prListaTipoOrgao.GridLines = False
         Me.prListaTipoOrgao.InfoStatus = ""
         Me.prListaTipoOrgao.ItemEDSelecionado = Nothing
-        Me.prListaTipoOrgao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.xLargura100
+        Me.prListaTipoOrgao.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.prListaTipoOrgao.LinhaColunaBaseZERO = True
         Me.prListaTipoOrgao.ListaDragImage = Nothing
         Me.prListaTipoOrgao.Location = New System.Drawing.Point(0, 0)

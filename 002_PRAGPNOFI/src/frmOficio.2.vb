@@ -11,7 +11,7 @@ Partial Public Class frmOficio
             Call CGpnGen.goMontaCombo.MontaComboTipoOrgao(Me.prTipoOrgao, 0, True)
             Call MontaComboDestinatarioVocativo()
 
-            Call MontaComboTipoDocumento(PrTipoOficio, True, False)
+            Call Geral.MontaComboTipoDocumento(PrTipoOficio, True, False)
 
             Me.prEditorRTF.FonteTexto = New Font("Arial", 10)
 

@@ -205,6 +205,45 @@ Partial Public Class frmOficio
     End Sub
 
 #Region "Layout Automático - Itens TabGeral"
+    ''' <summary>
+    ''' Shows the general tab's fields that opcoesGeral asks for, row by row from the top, and
+    ''' hides the others. The address is shown too when the organ is typed as free text (Outros).
+    ''' </summary>
+    Private Sub AjustaControlesAbaGeral()
+        Dim bEndereco As Boolean
+
+        Try
+            bEndereco = mbTipoOrgaoOutros
+            ControleGeralPos = New Point(XPrimeiraColuna, YPrimeiraLinha)
+
+            AtivaControleAbaGeral(txtCondutor, OpcaoGeral(enumTabGeral.Condutor) _
+                                  OrElse (moOperacao = enumOperacao.Editar AndAlso Trim(moOficioED.nomeCondutor) <> String.Empty), False)
+            AtivaControleAbaGeral(btnPesqCondutor, OpcaoGeral(enumTabGeral.BotaoCondutor) AndAlso moOperacao <> enumOperacao.Editar, True)
+            AtivaControleAbaGeral(prTipoOrgao, OpcaoGeral(enumTabGeral.OficioPara), False)
+            AtivaControleAbaGeral(prOrgaoOficial, OpcaoGeral(enumTabGeral.OrgaoOficial), True)
+            AtivaControleAbaGeral(prEndereco, bEndereco OrElse OpcaoGeral(enumTabGeral.Endereco), False)
+            AtivaControleAbaGeral(prMunicipio, bEndereco OrElse OpcaoGeral(enumTabGeral.Municipio), True)
+            AtivaControleAbaGeral(prUf, bEndereco OrElse OpcaoGeral(enumTabGeral.UF), False)
+            AtivaControleAbaGeral(prCep, bEndereco OrElse OpcaoGeral(enumTabGeral.CEP), True)
+            AtivaControleAbaGeral(PrUFDestino, OpcaoGeral(enumTabGeral.UFDestino), False)
+            AtivaControleAbaGeral(PrUFCondutor, OpcaoGeral(enumTabGeral.UFCondutor), False)
+            AtivaControleAbaGeral(PrRG, OpcaoGeral(enumTabGeral.RGCondutor), False)
+            AtivaControleAbaGeral(prUFIdentidade, OpcaoGeral(enumTabGeral.UFIdentidade), False)
+            AtivaControleAbaGeral(prCPFCondutor, OpcaoGeral(enumTabGeral.CPFCondutor), True)
+            AtivaControleAbaGeral(prAssunto, OpcaoGeral(enumTabGeral.Assunto), True)
+            AtivaControleAbaGeral(prAssinatura, OpcaoGeral(enumTabGeral.Assinatura), True)
+            AtivaControleAbaGeral(prInicialDR, OpcaoGeral(enumTabGeral.Iniciais), True)
+            AtivaControleAbaGeral(prDestVocativo, OpcaoGeral(enumTabGeral.DestinatarioVocativo), True)
+            AtivaControleAbaGeral(prDestinatario, OpcaoGeral(enumTabGeral.DestinatarioOficio), True)
+        Catch ex As System.Exception
+            CFunGen.TrataErro(ex)
+        End Try
+    End Sub
+
+    Private Function OpcaoGeral(ByVal opcao As enumTabGeral) As Boolean
+        Return (opcoesGeral And opcao) = opcao
+    End Function
+
     ' objControle: Controle (Label/TextBox/PictureBox/etc.) que será ajustado.
     ' bVisible: Indica se o controle deve ficar visível no formulário.
     ' bQuebraLinha: Indica se, após tratar o controle, deve ocorrer quebra de linha.
@@ -226,6 +265,31 @@ Partial Public Class frmOficio
 #End Region
 
 #Region "Layout Automático - Itens TabParametro"
+    ''' <summary>
+    ''' Shows the parameter tab's fields that opcoesParametros asks for, down the first column and
+    ''' then the second, and hides the others.
+    ''' </summary>
+    Private Sub AjustaControlesAbaParametros()
+        Try
+            ControleParamPos = New Point(XPrimeiraColuna, YPrimeiraLinha)
+
+            AtivaControleAbaParametro(prOficioReq, OpcaoParametro(enumTabParametros.OficioRequerente))
+            AtivaControleAbaParametro(prDataSolicitada, OpcaoParametro(enumTabParametros.DataSolicitada))
+            AtivaControleAbaParametro(prSpd, OpcaoParametro(enumTabParametros.SPD))
+            AtivaControleAbaParametro(prAutosProc, OpcaoParametro(enumTabParametros.AutosProcesso))
+            AtivaControleAbaParametro(prNroTC, OpcaoParametro(enumTabParametros.NrTermoCircunstanciado))
+            AtivaControleAbaParametro(prNroDI, OpcaoParametro(enumTabParametros.DI))
+            AtivaControleAbaParametro(prSedex, OpcaoParametro(enumTabParametros.Sedex))
+            AtivaControleAbaParametro(prPEC, OpcaoParametro(enumTabParametros.PEC))
+        Catch ex As System.Exception
+            CFunGen.TrataErro(ex)
+        End Try
+    End Sub
+
+    Private Function OpcaoParametro(ByVal opcao As enumTabParametros) As Boolean
+        Return (opcoesParametros And opcao) = opcao
+    End Function
+
 
     ' objControle: Controle (Label/TextBox/PictureBox/etc.) que será ajustado.
     ' bVisible: Indica se o controle deve ficar visível no formulário.
@@ -245,6 +309,21 @@ Partial Public Class frmOficio
 #End Region
 
 #Region "Layout Automático - Itens TabProcesso"
+    ''' <summary>
+    ''' Shows the process tab's fields that opcoesProcesso asks for and hides the others.
+    ''' </summary>
+    Private Sub AjustaControlesAbaProcessos()
+        Try
+            ControleProcePos = New Point(XPrimeiraColuna, YPrimeiraLinha)
+
+            AtivaControleAbaProcesso(prNroProcesso, (opcoesProcesso And enumTabProcesso.CodigoProcesso) = enumTabProcesso.CodigoProcesso)
+            AtivaControleAbaProcesso(prNroBO, (opcoesProcesso And enumTabProcesso.BO) = enumTabProcesso.BO)
+            AtivaControleAbaProcesso(prSolicitacao, (opcoesProcesso And enumTabProcesso.Solicitacao) = enumTabProcesso.Solicitacao)
+        Catch ex As System.Exception
+            CFunGen.TrataErro(ex)
+        End Try
+    End Sub
+
     ' objControle: Controle (Label/TextBox/PictureBox/etc.) que será ajustado.
     ' bVisible: Indica se o controle deve ficar visível no formulário.
     Private Sub AtivaControleAbaProcesso(ByRef objControle As Object, ByVal bVisible As Boolean)

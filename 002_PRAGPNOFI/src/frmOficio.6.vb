@@ -31,6 +31,18 @@ Partial Public Class frmOficio
         DestinatarioVocativo = 32768
         DestinatarioOficio = 65536
         CPFCondutor = 131072
+
+        ' Fields of each group of letter types (LigaControlesTabGeral).
+        OficioCondJudEOdjsGeral = Condutor Or BotaoCondutor Or OficioPara Or OrgaoOficial Or Assunto Or _
+                                  Assinatura Or Iniciais Or DestinatarioVocativo Or DestinatarioOficio
+        OficioPadraoVariasOpcoes = OficioCondJudEOdjsGeral
+        OficioTransUf = OficioCondJudEOdjsGeral Or UFDestino
+        OficioDadosComp = OficioCondJudEOdjsGeral Or RGCondutor Or UFCondutor Or CPFCondutor
+        OficioImpRedUF = OficioCondJudEOdjsGeral Or RGCondutor Or UFCondutor Or UFIdentidade
+        OficioSolComCNL = OficioCondJudEOdjsGeral
+        OficioMedidaAdmBPrev = OficioCondJudEOdjsGeral
+        OficioMedidaAdmDJud = OficioCondJudEOdjsGeral
+        OficioMedidaAdmDen = OficioCondJudEOdjsGeral
     End Enum
 
     ''' <summary>
@@ -47,6 +59,14 @@ Partial Public Class frmOficio
         DI = 32
         Sedex = 64
         PEC = 128
+
+        ' Fields of each group of letter types (LigaControlesTabParametros).
+        OApplNaoHab_ODJCasPad_OdevCNH_OdjCauRecic_Decisao_OificoReq_Ass = OficioRequerente Or DataSolicitada
+        NroProcPenalidades_Ass = PEC
+        Sedex_Ass = Sedex
+        NroProTermoCircunAutosDI_DthSolicitada_Ass = OficioRequerente Or PEC Or NrTermoCircunstanciado Or AutosProcesso Or DI Or DataSolicitada
+        NroProTermoCircunAutosDi_PrazoRecurso_Ass = NroProTermoCircunAutosDI_DthSolicitada_Ass
+        AssinaturaDados = OApplNaoHab_ODJCasPad_OdevCNH_OdjCauRecic_Decisao_OificoReq_Ass
     End Enum
 
     ''' <summary>
@@ -57,6 +77,8 @@ Partial Public Class frmOficio
         CodigoProcesso = 1
         BO = 2
         Solicitacao = 4
+
+        JUCEMG = Solicitacao
     End Enum
 
     ''' <summary>

@@ -259,7 +259,7 @@ Partial Class frmOficio
         Me.PrTipoOficio.SomenteMaiusculas = False
         Me.PrTipoOficio.Sorted = False
         Me.PrTipoOficio.TabIndex = 0
-        Me.PrTipoOficio.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.PrTipoOficio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.PrTipoOficio.UsarHistorico = False
         Me.PrTipoOficio.Value = Nothing
         Me.PrTipoOficio.ValueCol = 0
@@ -343,7 +343,7 @@ Partial Class frmOficio
         Me.prAssunto.TabelaNaoAceitos = ""
         Me.prAssunto.TabIndex = 13
         Me.prAssunto.TextValor = CType(0.0R, Double)
-        Me.prAssunto.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prAssunto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prAssunto.UsarAceitosNaoAceitos = False
         Me.prAssunto.UseWaitCursor = Nothing
         Me.prAssunto.VlrMaxDecimais = CType(0, Short)
@@ -387,7 +387,7 @@ Partial Class frmOficio
         Me.prInicialDR.TabelaNaoAceitos = ""
         Me.prInicialDR.TabIndex = 15
         Me.prInicialDR.TextValor = CType(0.0R, Double)
-        Me.prInicialDR.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prInicialDR.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prInicialDR.UsarAceitosNaoAceitos = False
         Me.prInicialDR.UseWaitCursor = Nothing
         Me.prInicialDR.Visible = False
@@ -437,7 +437,7 @@ Partial Class frmOficio
         Me.prAssinatura.SomenteMaiusculas = False
         Me.prAssinatura.Sorted = True
         Me.prAssinatura.TabIndex = 14
-        Me.prAssinatura.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prAssinatura.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prAssinatura.UsarHistorico = False
         Me.prAssinatura.Value = Nothing
         Me.prAssinatura.ValueCol = 0
@@ -499,7 +499,7 @@ Partial Class frmOficio
         Me.PrRG.TabelaNaoAceitos = ""
         Me.PrRG.TabIndex = Me.YPrimeiraLinha
         Me.PrRG.TextValor = CType(0.0R, Double)
-        Me.PrRG.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.PrRG.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.PrRG.UsarAceitosNaoAceitos = False
         Me.PrRG.UseWaitCursor = Nothing
         Me.PrRG.Visible = False
@@ -549,7 +549,7 @@ Partial Class frmOficio
         Me.prMunicipio.SomenteMaiusculas = False
         Me.prMunicipio.Sorted = False
         Me.prMunicipio.TabIndex = 5
-        Me.prMunicipio.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prMunicipio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prMunicipio.UsarHistorico = False
         Me.prMunicipio.Value = Nothing
         Me.prMunicipio.ValueCol = 0
@@ -581,7 +581,7 @@ Partial Class frmOficio
         Me.prTipoOrgao.SomenteMaiusculas = False
         Me.prTipoOrgao.Sorted = False
         Me.prTipoOrgao.TabIndex = 2
-        Me.prTipoOrgao.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prTipoOrgao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTipoOrgao.UsarHistorico = False
         Me.prTipoOrgao.Value = Nothing
         Me.prTipoOrgao.ValueCol = 0
@@ -625,7 +625,7 @@ Partial Class frmOficio
         Me.txtCondutor.TabelaNaoAceitos = ""
         Me.txtCondutor.TabIndex = 0
         Me.txtCondutor.TextValor = CType(0.0R, Double)
-        Me.txtCondutor.Tipo = JalsaRia.prTextBase.enTipo.CPFCNPJ_D
+        Me.txtCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCondutor.UsarAceitosNaoAceitos = False
         Me.txtCondutor.UseWaitCursor = Nothing
         Me.txtCondutor.VlrMaxDecimais = CType(0, Short)
@@ -657,7 +657,7 @@ Partial Class frmOficio
         Me.prOrgaoOficial.SomenteMaiusculas = False
         Me.prOrgaoOficial.Sorted = False
         Me.prOrgaoOficial.TabIndex = 3
-        Me.prOrgaoOficial.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prOrgaoOficial.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prOrgaoOficial.UsarHistorico = False
         Me.prOrgaoOficial.Value = Nothing
         Me.prOrgaoOficial.ValueCol = 0
@@ -728,7 +728,7 @@ Partial Class frmOficio
         Me.prEndereco.TabelaNaoAceitos = ""
         Me.prEndereco.TabIndex = 4
         Me.prEndereco.TextValor = CType(0.0R, Double)
-        Me.prEndereco.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prEndereco.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEndereco.UsarAceitosNaoAceitos = False
         Me.prEndereco.UseWaitCursor = Nothing
         Me.prEndereco.Visible = False
@@ -760,7 +760,7 @@ Partial Class frmOficio
         Me.prDestVocativo.SomenteMaiusculas = False
         Me.prDestVocativo.Sorted = False
         Me.prDestVocativo.TabIndex = 16
-        Me.prDestVocativo.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prDestVocativo.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prDestVocativo.UsarHistorico = False
         Me.prDestVocativo.Value = Nothing
         Me.prDestVocativo.ValueCol = 0
@@ -791,7 +791,7 @@ Partial Class frmOficio
         Me.prDestinatario.SomenteMaiusculas = False
         Me.prDestinatario.Sorted = False
         Me.prDestinatario.TabIndex = 17
-        Me.prDestinatario.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prDestinatario.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prDestinatario.UsarHistorico = False
         Me.prDestinatario.Value = Nothing
         Me.prDestinatario.ValueCol = 0
@@ -835,7 +835,7 @@ Partial Class frmOficio
         Me.prCep.TabelaNaoAceitos = ""
         Me.prCep.TabIndex = 7
         Me.prCep.TextValor = CType(0.0R, Double)
-        Me.prCep.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prCep.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCep.UsarAceitosNaoAceitos = False
         Me.prCep.UseWaitCursor = Nothing
         Me.prCep.Visible = False
@@ -898,7 +898,7 @@ Partial Class frmOficio
         Me.prPEC.TabelaNaoAceitos = "$"
         Me.prPEC.TabIndex = 9
         Me.prPEC.TextValor = CType(0.0R, Double)
-        Me.prPEC.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prPEC.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPEC.UsarAceitosNaoAceitos = True
         Me.prPEC.UseWaitCursor = Nothing
         Me.prPEC.VlrMaxDecimais = CType(0, Short)
@@ -942,7 +942,7 @@ Partial Class frmOficio
         Me.prSedex.TabelaNaoAceitos = "$"
         Me.prSedex.TabIndex = 6
         Me.prSedex.TextValor = CType(0.0R, Double)
-        Me.prSedex.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prSedex.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSedex.UsarAceitosNaoAceitos = True
         Me.prSedex.UseWaitCursor = Nothing
         Me.prSedex.VlrMaxDecimais = CType(0, Short)
@@ -963,7 +963,7 @@ Partial Class frmOficio
         Me.prDataSolicitada.ComMascara = True
         Me.prDataSolicitada.DataMaxima = ""
         Me.prDataSolicitada.DataMinima = ""
-        Me.prDataSolicitada.Estilo = JalsaRia.prDataHora.TipoEstilo.Origem
+        Me.prDataSolicitada.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataSolicitada.ExibeCalendario = False
         Me.prDataSolicitada.HM = "0000"
         Me.prDataSolicitada.HMS = "000000"
@@ -989,7 +989,7 @@ Partial Class frmOficio
         Me.prDataSolicitada.TabelaAceitos = ""
         Me.prDataSolicitada.TabelaNaoAceitos = ""
         Me.prDataSolicitada.TabIndex = 1
-        Me.prDataSolicitada.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDataSolicitada.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataSolicitada.UsarAceitosNaoAceitos = False
         Me.prDataSolicitada.UseWaitCursor = Nothing
         Me.prDataSolicitada.ValorObrigatorio = False
@@ -1032,7 +1032,7 @@ Partial Class frmOficio
         Me.prSpd.TabelaNaoAceitos = ""
         Me.prSpd.TabIndex = 2
         Me.prSpd.TextValor = CType(0.0R, Double)
-        Me.prSpd.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prSpd.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prSpd.UsarAceitosNaoAceitos = False
         Me.prSpd.UseWaitCursor = Nothing
         Me.prSpd.VlrMaxDecimais = CType(0, Short)
@@ -1076,7 +1076,7 @@ Partial Class frmOficio
         Me.prNroDI.TabelaNaoAceitos = "$"
         Me.prNroDI.TabIndex = 5
         Me.prNroDI.TextValor = CType(0.0R, Double)
-        Me.prNroDI.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prNroDI.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNroDI.UsarAceitosNaoAceitos = True
         Me.prNroDI.UseWaitCursor = Nothing
         Me.prNroDI.VlrMaxDecimais = CType(0, Short)
@@ -1120,7 +1120,7 @@ Partial Class frmOficio
         Me.prOficioReq.TabelaNaoAceitos = "$"
         Me.prOficioReq.TabIndex = 0
         Me.prOficioReq.TextValor = CType(0.0R, Double)
-        Me.prOficioReq.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prOficioReq.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOficioReq.UsarAceitosNaoAceitos = True
         Me.prOficioReq.UseWaitCursor = Nothing
         Me.prOficioReq.VlrMaxDecimais = CType(0, Short)
@@ -1164,7 +1164,7 @@ Partial Class frmOficio
         Me.prNroTC.TabelaNaoAceitos = "$"
         Me.prNroTC.TabIndex = 4
         Me.prNroTC.TextValor = CType(0.0R, Double)
-        Me.prNroTC.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prNroTC.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNroTC.UsarAceitosNaoAceitos = True
         Me.prNroTC.UseWaitCursor = Nothing
         Me.prNroTC.VlrMaxDecimais = CType(0, Short)
@@ -1208,7 +1208,7 @@ Partial Class frmOficio
         Me.prAutosProc.TabelaNaoAceitos = "$"
         Me.prAutosProc.TabIndex = 3
         Me.prAutosProc.TextValor = CType(0.0R, Double)
-        Me.prAutosProc.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prAutosProc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prAutosProc.UsarAceitosNaoAceitos = True
         Me.prAutosProc.UseWaitCursor = Nothing
         Me.prAutosProc.VlrMaxDecimais = CType(0, Short)
@@ -1265,7 +1265,7 @@ Partial Class frmOficio
         Me.prNroProcesso.TabelaNaoAceitos = ""
         Me.prNroProcesso.TabIndex = 0
         Me.prNroProcesso.TextValor = CType(0.0R, Double)
-        Me.prNroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prNroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prNroProcesso.UsarAceitosNaoAceitos = False
         Me.prNroProcesso.UseWaitCursor = Nothing
         Me.prNroProcesso.VlrMaxDecimais = CType(0, Short)
@@ -1309,7 +1309,7 @@ Partial Class frmOficio
         Me.prNroBO.TabelaNaoAceitos = ""
         Me.prNroBO.TabIndex = 1
         Me.prNroBO.TextValor = CType(0.0R, Double)
-        Me.prNroBO.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prNroBO.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prNroBO.UsarAceitosNaoAceitos = False
         Me.prNroBO.UseWaitCursor = Nothing
         Me.prNroBO.VlrMaxDecimais = CType(0, Short)
@@ -1343,7 +1343,7 @@ Partial Class frmOficio
         Me.prSolicitacao.SomenteMaiusculas = False
         Me.prSolicitacao.Sorted = False
         Me.prSolicitacao.TabIndex = 2
-        Me.prSolicitacao.Tipo = JalsaRia.CFunGen.enTipo.Combo
+        Me.prSolicitacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prSolicitacao.UsarHistorico = False
         Me.prSolicitacao.Value = Nothing
         Me.prSolicitacao.ValueCol = 0
@@ -1529,8 +1529,8 @@ Partial Class frmOficio
         Me.prCPFCondutor.TabelaAceitos = ""
         Me.prCPFCondutor.TabelaNaoAceitos = ""
         Me.prCPFCondutor.TabIndex = 18
-        Me.prCPFCondutor.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
-        Me.prCPFCondutor.TipoDocumento = JalsaRia.enumTipoDocumento.CPF
+        Me.prCPFCondutor.Tipo = JalsaRia.prTextBase.enTipo.Numerico
+        Me.prCPFCondutor.TipoDocumento = JalsaRia.enumTipoDocumento.TextCPF
         Me.prCPFCondutor.UsarAceitosNaoAceitos = False
         Me.prCPFCondutor.UseWaitCursor = Nothing
         '

@@ -103,7 +103,7 @@ Partial Class frmPesquisaOficio
         Me.prPesqOficio.BotoesAlinharAoTopoDoGrid = True
         Me.prPesqOficio.BotoesFecharAjuda = True
         Me.prPesqOficio.BotoesLaterais = True
-        Me.prPesqOficio.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prPesqOficio.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prPesqOficio.CabecalhoColunasVisivel = True
         Me.prPesqOficio.CabecalhoMultiLinha = False
         Me.prPesqOficio.CabecalhoTituloImpressao = Nothing
@@ -174,8 +174,8 @@ Partial Class frmPesquisaOficio
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 97
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -194,8 +194,8 @@ Partial Class frmPesquisaOficio
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 75
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -214,8 +214,8 @@ Partial Class frmPesquisaOficio
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 67
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -234,8 +234,8 @@ Partial Class frmPesquisaOficio
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 99
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -254,8 +254,8 @@ Partial Class frmPesquisaOficio
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = "GPNSITUACAOOFICIO"
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 74
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -274,8 +274,8 @@ Partial Class frmPesquisaOficio
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 93
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -294,8 +294,8 @@ Partial Class frmPesquisaOficio
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 102
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -314,8 +314,8 @@ Partial Class frmPesquisaOficio
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 109
         Me.prPesqOficio.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8})
@@ -337,7 +337,7 @@ Partial Class frmPesquisaOficio
         Me.prPesqOficio.GridLines = False
         Me.prPesqOficio.InfoStatus = ""
         Me.prPesqOficio.ItemEDSelecionado = Nothing
-        Me.prPesqOficio.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Padrao
+        Me.prPesqOficio.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.prPesqOficio.LinhaColunaBaseZERO = True
         Me.prPesqOficio.ListaDragImage = Nothing
         Me.prPesqOficio.Location = New System.Drawing.Point(0, 0)
@@ -443,7 +443,7 @@ Partial Class frmPesquisaOficio
         Me.prDataOficio.ComMascara = True
         Me.prDataOficio.DataMaxima = ""
         Me.prDataOficio.DataMinima = ""
-        Me.prDataOficio.Estilo = JalsaRia.prDataHora.TipoEstilo.Simples
+        Me.prDataOficio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataOficio.ExibeCalendario = False
         Me.prDataOficio.HM = "0000"
         Me.prDataOficio.HMS = "000000"
@@ -489,7 +489,7 @@ Partial Class frmPesquisaOficio
         Me.prDataGeracaoFim.ComMascara = True
         Me.prDataGeracaoFim.DataMaxima = ""
         Me.prDataGeracaoFim.DataMinima = ""
-        Me.prDataGeracaoFim.Estilo = JalsaRia.prDataHora.TipoEstilo.Simples
+        Me.prDataGeracaoFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataGeracaoFim.ExibeCalendario = False
         Me.prDataGeracaoFim.HM = "0000"
         Me.prDataGeracaoFim.HMS = "000000"
@@ -535,7 +535,7 @@ Partial Class frmPesquisaOficio
         Me.prDataGeracaoIni.ComMascara = True
         Me.prDataGeracaoIni.DataMaxima = ""
         Me.prDataGeracaoIni.DataMinima = ""
-        Me.prDataGeracaoIni.Estilo = JalsaRia.prDataHora.TipoEstilo.Simples
+        Me.prDataGeracaoIni.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataGeracaoIni.ExibeCalendario = False
         Me.prDataGeracaoIni.HM = "0000"
         Me.prDataGeracaoIni.HMS = "000000"

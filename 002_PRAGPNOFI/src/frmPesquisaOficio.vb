@@ -325,7 +325,7 @@ Public Class frmPesquisaOficio
 #Region "COMBO"
 #Region "EVENTOS DOS CONTROLES"
     Private Sub btnPesqCondutor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPesqCondutor.Click
-        Dim edCond As condutorGpnED, oModulo As Object
+        Dim edCond As GpnCondutorWS.condutorGpnED, oModulo As Object
 
         Try
             oModulo = Nothing
@@ -391,14 +391,14 @@ Public Class frmPesquisaOficio
 
     Private Sub VisualizarOficio()
         Dim ws As GpnDocumentoArmazenadoRNImplClient
-        Dim edDocArmazenado As documentoArmazenadoED
-        Dim edPDF As pdfED
+        Dim edDocArmazenado As GpnDocumentoArmazenadoWS.documentoArmazenadoED
+        Dim edPDF As GpnDocumentoArmazenadoWS.pdfED
 
         Try
             ws = New GpnDocumentoArmazenadoRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnDocumentoArmazenado"))
             CGpnGen.gSubSetaDadosSessao(ws)
-            edDocArmazenado = New documentoArmazenadoED
-            edPDF = New pdfED
+            edDocArmazenado = New GpnDocumentoArmazenadoWS.documentoArmazenadoED
+            edPDF = New GpnDocumentoArmazenadoWS.pdfED
 
             If prPesqOficio.ItemEDSelecionado IsNot Nothing Then
                 edDocArmazenado.nroIntDocArmazenado = prPesqOficio.ItemEDSelecionado.nroIntDocArmazenado

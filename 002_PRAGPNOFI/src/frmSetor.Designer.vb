@@ -59,7 +59,7 @@ Partial Class frmSetor
         Me.prSituacao.SomenteMaiusculas = False
         Me.prSituacao.Sorted = False
         Me.prSituacao.TabIndex = 75
-        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.Ctod
+        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prSituacao.UsarHistorico = False
         Me.prSituacao.Value = Nothing
         Me.prSituacao.ValueCol = 0
@@ -104,7 +104,7 @@ Partial Class frmSetor
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 74
         Me.prOperador.TextValor = 0R
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Ctod
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         Me.prOperador.VlrMaxDecimais = CType(0, Short)
@@ -149,7 +149,7 @@ Partial Class frmSetor
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 73
         Me.prUltimaAlteracao.TextValor = 0R
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Ctod
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         Me.prUltimaAlteracao.VlrMaxDecimais = CType(0, Short)
@@ -193,7 +193,7 @@ Partial Class frmSetor
         Me.prEmail.TabelaNaoAceitos = ""
         Me.prEmail.TabIndex = 72
         Me.prEmail.TextValor = 0R
-        Me.prEmail.Tipo = JalsaRia.prTextBase.enTipo.Ctod
+        Me.prEmail.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEmail.UsarAceitosNaoAceitos = False
         Me.prEmail.UseWaitCursor = Nothing
         Me.prEmail.VlrMaxDecimais = CType(0, Short)
@@ -237,7 +237,7 @@ Partial Class frmSetor
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 71
         Me.prDescricao.TextValor = 0R
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Ctod
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         Me.prDescricao.VlrMaxDecimais = CType(0, Short)

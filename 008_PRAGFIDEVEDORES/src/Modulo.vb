@@ -35,34 +35,31 @@ Module Modulo
     End Property
 
     ''' <summary>
-    ''' Transport security means the endpoint must use HTTPS. It also allows replies up to
-    ''' 650,000,000 bytes and waits up to 5 minutes for a send.
+    ''' Transport security is used when the environment's address is HTTPS; a plain HTTP address
+    ''' goes without it. It also allows replies up to 650,000,000 bytes and waits up to 5 minutes
+    ''' for a send.
     ''' </summary>
     Function GetBind() As BasicHttpBinding
         Dim oBind As New BasicHttpBinding
         oBind.MaxReceivedMessageSize = 650000000
-        oBind.Security.Mode = BasicHttpSecurityMode.Transport
+        If EnderecoBase().StartsWith(Uri.UriSchemeHttps & ":", StringComparison.OrdinalIgnoreCase) Then
+            oBind.Security.Mode = BasicHttpSecurityMode.Transport
+        Else
+            oBind.Security.Mode = BasicHttpSecurityMode.None
+        End If
         oBind.ReaderQuotas.MaxStringContentLength = 2140000000
         oBind.SendTimeout = New TimeSpan(0, 5, 0)
         Return oBind
     End Function
 
     ''' <summary>
-    ''' Environment 0, 1 or 2 picks the base URL. For tipoWS "X" it appends
+    ''' Environment 0, 1 or 2 picks the base URL from the settings. For tipoWS "X" it appends
     ''' "XRNImpl/XRNImplService". Any other environment leaves the base empty, so the URI is not
     ''' absolute and the constructor's error is rethrown wrapped.
     ''' </summary>
     Function GetEndpointAddress(ByVal tipoWS As String) As EndpointAddress
         Try
-            Dim siteBase As String = ""
-            Select Case PegaAmbiente()
-                Case 0 'PRODUÇÃO
-                    siteBase = "https://servicos-producao.example:443/"
-                Case 1 'DESENVOLVIMENTO
-                    siteBase = "https://servicos-desenvolvimento.example:443/"
-                Case 2 ' HOMOLOGAÇÃO
-                    siteBase = "https://servicos-homologacao.example:443/"
-            End Select
+            Dim siteBase As String = EnderecoBase()
             Dim partEnd As String = "[nome_ws]RNImpl/[nome_ws]RNImplService"
             siteBase = siteBase & Replace(partEnd, "[nome_ws]", tipoWS)
             Dim addressEndPoint As New EndpointAddress(siteBase)
@@ -70,6 +67,21 @@ Module Modulo
         Catch ex As Exception
             Throw New Exception("Erro na tentativa de setar a localização do servidor!", ex)
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Base address of the services of the current environment, as the settings give it.
+    ''' </summary>
+    Private Function EnderecoBase() As String
+        Select Case PegaAmbiente()
+            Case 0 'PRODUÇÃO
+                Return My.Settings.EnderecoServicosProducao
+            Case 1 'DESENVOLVIMENTO
+                Return My.Settings.EnderecoServicosDesenvolvimento
+            Case 2 ' HOMOLOGAÇÃO
+                Return My.Settings.EnderecoServicosHomologacao
+        End Select
+        Return ""
     End Function
 
     Public Function PegaAmbiente() As Integer

@@ -105,7 +105,7 @@ Partial Class frmListaDividaDeposito
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoColunasVisivel = True
         Me.PrLista1.CabecalhoMultiLinha = True
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
@@ -127,8 +127,8 @@ Partial Class frmListaDividaDeposito
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TPPai
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -148,7 +148,7 @@ Partial Class frmListaDividaDeposito
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
         ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -167,8 +167,8 @@ Partial Class frmListaDividaDeposito
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TPPai
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -187,8 +187,8 @@ Partial Class frmListaDividaDeposito
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -207,8 +207,8 @@ Partial Class frmListaDividaDeposito
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TPPai
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -227,8 +227,8 @@ Partial Class frmListaDividaDeposito
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -247,8 +247,8 @@ Partial Class frmListaDividaDeposito
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.TopRight
@@ -267,8 +267,8 @@ Partial Class frmListaDividaDeposito
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = True
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -287,8 +287,8 @@ Partial Class frmListaDividaDeposito
         ColunaED9.ReadOnly_ = True
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
-        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 100
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -307,8 +307,8 @@ Partial Class frmListaDividaDeposito
         ColunaED10.ReadOnly_ = True
         ColunaED10.Somatorio = True
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 100
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -327,8 +327,8 @@ Partial Class frmListaDividaDeposito
         ColunaED11.ReadOnly_ = True
         ColunaED11.Somatorio = True
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 100
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -347,8 +347,8 @@ Partial Class frmListaDividaDeposito
         ColunaED12.ReadOnly_ = True
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
-        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TPPai
+        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED12.Visible = True
         ColunaED12.Width = 100
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -367,8 +367,8 @@ Partial Class frmListaDividaDeposito
         ColunaED13.ReadOnly_ = True
         ColunaED13.Somatorio = True
         ColunaED13.Tabela_Dominio = ""
-        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = True
         ColunaED13.Width = 100
         ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -387,8 +387,8 @@ Partial Class frmListaDividaDeposito
         ColunaED14.ReadOnly_ = True
         ColunaED14.Somatorio = False
         ColunaED14.Tabela_Dominio = ""
-        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED14.Visible = True
         ColunaED14.Width = 100
         ColunaED15.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -407,8 +407,8 @@ Partial Class frmListaDividaDeposito
         ColunaED15.ReadOnly_ = True
         ColunaED15.Somatorio = True
         ColunaED15.Tabela_Dominio = ""
-        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED15.Visible = True
         ColunaED15.Width = 100
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -427,8 +427,8 @@ Partial Class frmListaDividaDeposito
         ColunaED16.ReadOnly_ = True
         ColunaED16.Somatorio = True
         ColunaED16.Tabela_Dominio = ""
-        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 100
         ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -447,8 +447,8 @@ Partial Class frmListaDividaDeposito
         ColunaED17.ReadOnly_ = True
         ColunaED17.Somatorio = False
         ColunaED17.Tabela_Dominio = ""
-        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED17.Visible = True
         ColunaED17.Width = 100
         ColunaED18.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -467,8 +467,8 @@ Partial Class frmListaDividaDeposito
         ColunaED18.ReadOnly_ = True
         ColunaED18.Somatorio = True
         ColunaED18.Tabela_Dominio = ""
-        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED18.Visible = True
         ColunaED18.Width = 100
         ColunaED19.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -487,8 +487,8 @@ Partial Class frmListaDividaDeposito
         ColunaED19.ReadOnly_ = True
         ColunaED19.Somatorio = True
         ColunaED19.Tabela_Dominio = ""
-        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED19.Visible = True
         ColunaED19.Width = 100
         ColunaED20.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -507,8 +507,8 @@ Partial Class frmListaDividaDeposito
         ColunaED20.ReadOnly_ = True
         ColunaED20.Somatorio = False
         ColunaED20.Tabela_Dominio = ""
-        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaodefinida
-        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.TPPai
+        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED20.Visible = True
         ColunaED20.Width = 100
         ColunaED21.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -527,8 +527,8 @@ Partial Class frmListaDividaDeposito
         ColunaED21.ReadOnly_ = True
         ColunaED21.Somatorio = True
         ColunaED21.Tabela_Dominio = ""
-        ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.TagNaoDefinida
-        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.TPLetra
+        ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED21.Visible = True
         ColunaED21.Width = 100
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11, ColunaED12, ColunaED13, ColunaED14, ColunaED15, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED20, ColunaED21})
@@ -540,7 +540,7 @@ Partial Class frmListaDividaDeposito
         Me.PrLista1.GridLines = False
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.L75
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.ListaDragImage = Nothing
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
@@ -594,7 +594,7 @@ Partial Class frmListaDividaDeposito
         Me.prNomeDeposito.TabelaNaoAceitos = ""
         Me.prNomeDeposito.TabIndex = 2
         Me.prNomeDeposito.TextValor = CType(0, Double)
-        Me.prNomeDeposito.Tipo = JalsaRia.prTextBase.enTipo.TipoTexto
+        Me.prNomeDeposito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNomeDeposito.UsarAceitosNaoAceitos = False
         Me.prNomeDeposito.UseWaitCursor = Nothing
         Me.prNomeDeposito.VlrMaxDecimais = CType(0, Short)
@@ -638,7 +638,7 @@ Partial Class frmListaDividaDeposito
         Me.prDataApuracao.TabelaNaoAceitos = ""
         Me.prDataApuracao.TabIndex = 4
         Me.prDataApuracao.TextValor = CType(0, Double)
-        Me.prDataApuracao.Tipo = JalsaRia.prTextBase.enTipo.TipoTexto
+        Me.prDataApuracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataApuracao.UsarAceitosNaoAceitos = False
         Me.prDataApuracao.UseWaitCursor = Nothing
         Me.prDataApuracao.VlrMaxDecimais = CType(0, Short)
@@ -682,7 +682,7 @@ Partial Class frmListaDividaDeposito
         Me.prTipoDebito.TabelaNaoAceitos = ""
         Me.prTipoDebito.TabIndex = 5
         Me.prTipoDebito.TextValor = CType(0, Double)
-        Me.prTipoDebito.Tipo = JalsaRia.prTextBase.enTipo.TipoTexto
+        Me.prTipoDebito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoDebito.UsarAceitosNaoAceitos = False
         Me.prTipoDebito.UseWaitCursor = Nothing
         Me.prTipoDebito.VlrMaxDecimais = CType(0, Short)
@@ -723,8 +723,8 @@ Partial Class frmListaDividaDeposito
         Me.prCpfCnpj.TabelaAceitos = ""
         Me.prCpfCnpj.TabelaNaoAceitos = ""
         Me.prCpfCnpj.TabIndex = 11
-        Me.prCpfCnpj.Tipo = JalsaRia.prTextBase.enTipo.TipoCPFCGC
-        Me.prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.eCPF
+        Me.prCpfCnpj.Tipo = JalsaRia.prTextBase.enTipo.Numerico
+        Me.prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.TextCPF
         Me.prCpfCnpj.UsarAceitosNaoAceitos = False
         Me.prCpfCnpj.UseWaitCursor = Nothing
         '

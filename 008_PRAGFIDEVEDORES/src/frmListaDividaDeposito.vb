@@ -18,9 +18,9 @@ Public Class frmListaDividaDeposito
 
             ' A value of 2 selects the CNPJ format, and any other value falls back to CPF.
             If (tpDocumento = 2) Then
-                prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.eCNPJ
+                prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.TextCGC
             Else
-                prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.eCPF
+                prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.TextCPF
             End If
             Me.prCpfCnpj.Text = CType(Modulo.goGeral.ObjFisJur, ObveTra.CFisJur).FormataCPFCGC(CShort(tpDocumento), CStr(nroCpfCnpj))
             Me.prTipoDebito.Text = goTrataBD.DescrDominio("TIPO_DEBITO", tpDebito)

@@ -98,7 +98,7 @@ Partial Class frmListaDividaLeilao
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoColunasVisivel = True
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
@@ -120,7 +120,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle1.ReadOnly_ = True
         DataGridViewCellStyle1.Somatorio = False
         DataGridViewCellStyle1.Tabela_Dominio = ""
-        DataGridViewCellStyle1.Tag = JalsaRia.BaseColunaED.enTypeTag.Data_Hora
+        DataGridViewCellStyle1.Tag = JalsaRia.BaseColunaED.enTypeTag.data_hms
         DataGridViewCellStyle1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle1.Visible = True
         DataGridViewCellStyle1.Width = 60
@@ -180,7 +180,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle8.ReadOnly_ = True
         DataGridViewCellStyle8.Somatorio = True
         DataGridViewCellStyle8.Tabela_Dominio = ""
-        DataGridViewCellStyle8.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle8.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle8.Visible = True
         DataGridViewCellStyle8.Width = 70
@@ -200,7 +200,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle9.ReadOnly_ = True
         DataGridViewCellStyle9.Somatorio = True
         DataGridViewCellStyle9.Tabela_Dominio = ""
-        DataGridViewCellStyle9.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle9.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle9.Visible = True
         DataGridViewCellStyle9.Width = 70
@@ -220,7 +220,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle10.ReadOnly_ = True
         DataGridViewCellStyle10.Somatorio = True
         DataGridViewCellStyle10.Tabela_Dominio = ""
-        DataGridViewCellStyle10.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle10.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle10.Visible = True
         DataGridViewCellStyle10.Width = 70
@@ -240,7 +240,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle11.ReadOnly_ = True
         DataGridViewCellStyle11.Somatorio = True
         DataGridViewCellStyle11.Tabela_Dominio = ""
-        DataGridViewCellStyle11.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle11.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle11.Visible = True
         DataGridViewCellStyle11.Width = 70
@@ -260,7 +260,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle12.ReadOnly_ = True
         DataGridViewCellStyle12.Somatorio = True
         DataGridViewCellStyle12.Tabela_Dominio = ""
-        DataGridViewCellStyle12.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle12.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle12.Visible = True
         DataGridViewCellStyle12.Width = 70
@@ -280,7 +280,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle13.ReadOnly_ = True
         DataGridViewCellStyle13.Somatorio = True
         DataGridViewCellStyle13.Tabela_Dominio = ""
-        DataGridViewCellStyle13.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle13.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle13.Visible = True
         DataGridViewCellStyle13.Width = 70
@@ -300,7 +300,7 @@ Partial Class frmListaDividaLeilao
         DataGridViewCellStyle2.ReadOnly_ = True
         DataGridViewCellStyle2.Somatorio = True
         DataGridViewCellStyle2.Tabela_Dominio = ""
-        DataGridViewCellStyle2.Tag = JalsaRia.BaseColunaED.enTypeTag.Valor_Bytes
+        DataGridViewCellStyle2.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
         DataGridViewCellStyle2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataGridViewCellStyle2.Visible = True
         DataGridViewCellStyle2.Width = 70
@@ -377,7 +377,7 @@ Partial Class frmListaDividaLeilao
         Me.PrLista1.GridLines = False
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.pequena
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.ListaDragImage = Nothing
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
@@ -428,8 +428,8 @@ Partial Class frmListaDividaLeilao
         Me.prCpfCnpj.TabelaAceitos = ""
         Me.prCpfCnpj.TabelaNaoAceitos = ""
         Me.prCpfCnpj.TabIndex = 40
-        Me.prCpfCnpj.Tipo = JalsaRia.prTextBase.enTipo.Cpf_Cgc
-        Me.prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.Fis
+        Me.prCpfCnpj.Tipo = JalsaRia.prTextBase.enTipo.Numerico
+        Me.prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.TextCPF
         Me.prCpfCnpj.UsarAceitosNaoAceitos = False
         Me.prCpfCnpj.UseWaitCursor = Nothing
         '
@@ -471,7 +471,7 @@ Partial Class frmListaDividaLeilao
         Me.prTipoDebito.TabelaNaoAceitos = ""
         Me.prTipoDebito.TabIndex = 39
         Me.prTipoDebito.TextValor = 0.0R
-        Me.prTipoDebito.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prTipoDebito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoDebito.UsarAceitosNaoAceitos = False
         Me.prTipoDebito.UseWaitCursor = Nothing
         Me.prTipoDebito.VlrMaxDecimais = CType(0, Short)
@@ -515,7 +515,7 @@ Partial Class frmListaDividaLeilao
         Me.prDataApuracao.TabelaNaoAceitos = ""
         Me.prDataApuracao.TabIndex = 38
         Me.prDataApuracao.TextValor = 0.0R
-        Me.prDataApuracao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDataApuracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataApuracao.UsarAceitosNaoAceitos = False
         Me.prDataApuracao.UseWaitCursor = Nothing
         Me.prDataApuracao.VlrMaxDecimais = CType(0, Short)
@@ -559,7 +559,7 @@ Partial Class frmListaDividaLeilao
         Me.prNomeDeposito.TabelaNaoAceitos = ""
         Me.prNomeDeposito.TabIndex = 37
         Me.prNomeDeposito.TextValor = 0.0R
-        Me.prNomeDeposito.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prNomeDeposito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNomeDeposito.UsarAceitosNaoAceitos = False
         Me.prNomeDeposito.UseWaitCursor = Nothing
         Me.prNomeDeposito.VlrMaxDecimais = CType(0, Short)

@@ -46,9 +46,9 @@ Public Class frmListaDividaLeilao
             ' Only 2 selects the company format; any other value is formatted as an individual's
             ' number.
             If tpDocumento = 2 Then
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.Jur
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.Fis
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
             End If
             prCpfCnpj.Text = goGeral.ObjFisJur.FormataCPFCGC(CShort(tpDocumento), CStr(nroCpfCnpj), , False)
             prTipoDebito.Text = goTrataBD.DescrDominio("TIPO_DEBITO", tpDebito)

@@ -127,7 +127,7 @@ Partial Class frmListaDividaMulta
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.PRLISTA_NENHUM
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoColunasVisivel = True
         Me.PrLista1.CabecalhoMultiLinha = True
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
@@ -149,8 +149,8 @@ Partial Class frmListaDividaMulta
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED24.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -169,8 +169,8 @@ Partial Class frmListaDividaMulta
         ColunaED24.ReadOnly_ = True
         ColunaED24.Somatorio = False
         ColunaED24.Tabela_Dominio = ""
-        ColunaED24.Tag = JalsaRia.BaseColunaED.enTypeTag.PRData
-        ColunaED24.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED24.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED24.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED24.Visible = True
         ColunaED24.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -189,8 +189,8 @@ Partial Class frmListaDividaMulta
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -209,8 +209,8 @@ Partial Class frmListaDividaMulta
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = True
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.PREdNumber
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -229,8 +229,8 @@ Partial Class frmListaDividaMulta
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -249,8 +249,8 @@ Partial Class frmListaDividaMulta
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -269,8 +269,8 @@ Partial Class frmListaDividaMulta
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -289,8 +289,8 @@ Partial Class frmListaDividaMulta
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -309,8 +309,8 @@ Partial Class frmListaDividaMulta
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -329,8 +329,8 @@ Partial Class frmListaDividaMulta
         ColunaED9.ReadOnly_ = True
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
-        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 100
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -349,8 +349,8 @@ Partial Class frmListaDividaMulta
         ColunaED10.ReadOnly_ = True
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 100
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -369,8 +369,8 @@ Partial Class frmListaDividaMulta
         ColunaED11.ReadOnly_ = True
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 100
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -389,8 +389,8 @@ Partial Class frmListaDividaMulta
         ColunaED12.ReadOnly_ = True
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
-        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = True
         ColunaED12.Width = 100
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -409,8 +409,8 @@ Partial Class frmListaDividaMulta
         ColunaED13.ReadOnly_ = True
         ColunaED13.Somatorio = False
         ColunaED13.Tabela_Dominio = ""
-        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.PRData
-        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = True
         ColunaED13.Width = 100
         ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -429,8 +429,8 @@ Partial Class frmListaDividaMulta
         ColunaED14.ReadOnly_ = True
         ColunaED14.Somatorio = False
         ColunaED14.Tabela_Dominio = ""
-        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED14.Visible = True
         ColunaED14.Width = 100
         ColunaED15.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -449,8 +449,8 @@ Partial Class frmListaDividaMulta
         ColunaED15.ReadOnly_ = True
         ColunaED15.Somatorio = False
         ColunaED15.Tabela_Dominio = ""
-        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.PRData
-        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED15.Visible = True
         ColunaED15.Width = 100
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -469,8 +469,8 @@ Partial Class frmListaDividaMulta
         ColunaED16.ReadOnly_ = True
         ColunaED16.Somatorio = False
         ColunaED16.Tabela_Dominio = ""
-        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.PRTexto
+        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 100
         ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -489,8 +489,8 @@ Partial Class frmListaDividaMulta
         ColunaED17.ReadOnly_ = True
         ColunaED17.Somatorio = False
         ColunaED17.Tabela_Dominio = ""
-        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED17.Visible = True
         ColunaED17.Width = 100
         ColunaED18.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -509,8 +509,8 @@ Partial Class frmListaDividaMulta
         ColunaED18.ReadOnly_ = True
         ColunaED18.Somatorio = False
         ColunaED18.Tabela_Dominio = ""
-        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED18.Visible = True
         ColunaED18.Width = 100
         ColunaED19.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -529,8 +529,8 @@ Partial Class frmListaDividaMulta
         ColunaED19.ReadOnly_ = True
         ColunaED19.Somatorio = False
         ColunaED19.Tabela_Dominio = ""
-        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED19.Visible = True
         ColunaED19.Width = 100
         ColunaED20.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -549,8 +549,8 @@ Partial Class frmListaDividaMulta
         ColunaED20.ReadOnly_ = True
         ColunaED20.Somatorio = False
         ColunaED20.Tabela_Dominio = ""
-        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.PRData
-        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED20.Visible = True
         ColunaED20.Width = 100
         ColunaED21.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -569,8 +569,8 @@ Partial Class frmListaDividaMulta
         ColunaED21.ReadOnly_ = True
         ColunaED21.Somatorio = False
         ColunaED21.Tabela_Dominio = ""
-        ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.PRData
-        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED21.Visible = True
         ColunaED21.Width = 100
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED24, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11, ColunaED12, ColunaED13, ColunaED14, ColunaED15, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED20, ColunaED21})
@@ -588,13 +588,13 @@ Partial Class frmListaDividaMulta
         Me.PrLista1.GridLines = False
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.PRPequeno
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.ListaDragImage = Nothing
         Me.PrLista1.Location = New System.Drawing.Point(0, 6)
         Me.PrLista1.MultiSelect = True
         Me.PrLista1.Name = "PrLista1"
-        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.PUSNormal
+        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.PrLista1.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista1.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista1.SelecaoDesabilitada = False
@@ -629,7 +629,7 @@ Partial Class frmListaDividaMulta
         Me.cboSuspensao.SomenteMaiusculas = False
         Me.cboSuspensao.Sorted = False
         Me.cboSuspensao.TabIndex = 44
-        Me.cboSuspensao.Tipo = JalsaRia.CFunGen.enTipo.PRString
+        Me.cboSuspensao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboSuspensao.UsarHistorico = False
         Me.cboSuspensao.Value = Nothing
         Me.cboSuspensao.ValueCol = 1
@@ -660,7 +660,7 @@ Partial Class frmListaDividaMulta
         Me.cboPrescricao.SomenteMaiusculas = False
         Me.cboPrescricao.Sorted = False
         Me.cboPrescricao.TabIndex = 43
-        Me.cboPrescricao.Tipo = JalsaRia.CFunGen.enTipo.PRString
+        Me.cboPrescricao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboPrescricao.UsarHistorico = False
         Me.cboPrescricao.Value = Nothing
         Me.cboPrescricao.ValueCol = 1
@@ -691,7 +691,7 @@ Partial Class frmListaDividaMulta
         Me.cboOrgao.SomenteMaiusculas = False
         Me.cboOrgao.Sorted = False
         Me.cboOrgao.TabIndex = 42
-        Me.cboOrgao.Tipo = JalsaRia.CFunGen.enTipo.PRString
+        Me.cboOrgao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboOrgao.UsarHistorico = False
         Me.cboOrgao.Value = Nothing
         Me.cboOrgao.ValueCol = 1
@@ -735,7 +735,7 @@ Partial Class frmListaDividaMulta
         Me.prTipoDebito.TabelaNaoAceitos = ""
         Me.prTipoDebito.TabIndex = 9
         Me.prTipoDebito.TextValor = 0
-        Me.prTipoDebito.Tipo = JalsaRia.prTextBase.enTipo.PRString
+        Me.prTipoDebito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoDebito.UsarAceitosNaoAceitos = False
         Me.prTipoDebito.UseWaitCursor = Nothing
         Me.prTipoDebito.VlrMaxDecimais = CType(0, Short)
@@ -776,8 +776,8 @@ Partial Class frmListaDividaMulta
         Me.prCpfCnpj.TabelaAceitos = ""
         Me.prCpfCnpj.TabelaNaoAceitos = ""
         Me.prCpfCnpj.TabIndex = 10
-        Me.prCpfCnpj.Tipo = JalsaRia.prTextBase.enTipo.PRCNPJ
-        Me.prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.CPF
+        Me.prCpfCnpj.Tipo = JalsaRia.prTextBase.enTipo.Numerico
+        Me.prCpfCnpj.TipoDocumento = JalsaRia.enumTipoDocumento.TextCPF
         Me.prCpfCnpj.UsarAceitosNaoAceitos = False
         Me.prCpfCnpj.UseWaitCursor = Nothing
         '
@@ -819,7 +819,7 @@ Partial Class frmListaDividaMulta
         Me.prNomeDeposito.TabelaNaoAceitos = ""
         Me.prNomeDeposito.TabIndex = 6
         Me.prNomeDeposito.TextValor = 0
-        Me.prNomeDeposito.Tipo = JalsaRia.prTextBase.enTipo.PRString
+        Me.prNomeDeposito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNomeDeposito.UsarAceitosNaoAceitos = False
         Me.prNomeDeposito.UseWaitCursor = Nothing
         Me.prNomeDeposito.VlrMaxDecimais = CType(0, Short)
@@ -863,7 +863,7 @@ Partial Class frmListaDividaMulta
         Me.prDataApuracao.TabelaNaoAceitos = ""
         Me.prDataApuracao.TabIndex = 8
         Me.prDataApuracao.TextValor = 0
-        Me.prDataApuracao.Tipo = JalsaRia.prTextBase.enTipo.PRString
+        Me.prDataApuracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataApuracao.UsarAceitosNaoAceitos = False
         Me.prDataApuracao.UseWaitCursor = Nothing
         Me.prDataApuracao.VlrMaxDecimais = CType(0, Short)
@@ -971,7 +971,7 @@ Partial Class frmListaDividaMulta
         Me.prlMultasTotal.BotoesAlinharAoTopoDoGrid = True
         Me.prlMultasTotal.BotoesFecharAjuda = True
         Me.prlMultasTotal.BotoesLaterais = False
-        Me.prlMultasTotal.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.PRLISTA_NENHUM
+        Me.prlMultasTotal.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlMultasTotal.CabecalhoColunasVisivel = True
         Me.prlMultasTotal.CabecalhoMultiLinha = False
         Me.prlMultasTotal.CabecalhoTituloImpressao = Nothing
@@ -993,8 +993,8 @@ Partial Class frmListaDividaMulta
         ColunaED25.ReadOnly_ = True
         ColunaED25.Somatorio = False
         ColunaED25.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED25.Visible = True
         ColunaED25.Width = 100
         ColunaED26.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1013,8 +1013,8 @@ Partial Class frmListaDividaMulta
         ColunaED26.ReadOnly_ = True
         ColunaED26.Somatorio = False
         ColunaED26.Tabela_Dominio = ""
-        ColunaED26.Tag = JalsaRia.BaseColunaED.enTypeTag.PRNenhum
-        ColunaED26.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED26.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED26.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED26.Visible = True
         ColunaED26.Width = 100
         ColunaED27.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1033,8 +1033,8 @@ Partial Class frmListaDividaMulta
         ColunaED27.ReadOnly_ = True
         ColunaED27.Somatorio = True
         ColunaED27.Tabela_Dominio = ""
-        ColunaED27.Tag = JalsaRia.BaseColunaED.enTypeTag.PRTAM_PRECO
-        ColunaED27.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED27.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED27.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED27.Visible = True
         ColunaED27.Width = 100
         ColunaED28.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1053,8 +1053,8 @@ Partial Class frmListaDividaMulta
         ColunaED28.ReadOnly_ = True
         ColunaED28.Somatorio = True
         ColunaED28.Tabela_Dominio = ""
-        ColunaED28.Tag = JalsaRia.BaseColunaED.enTypeTag.PREdNumber
-        ColunaED28.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED28.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED28.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED28.Visible = True
         ColunaED28.Width = 100
         ColunaED29.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1073,8 +1073,8 @@ Partial Class frmListaDividaMulta
         ColunaED29.ReadOnly_ = True
         ColunaED29.Somatorio = True
         ColunaED29.Tabela_Dominio = ""
-        ColunaED29.Tag = JalsaRia.BaseColunaED.enTypeTag.PRTAM_PRECO
-        ColunaED29.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED29.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED29.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED29.Visible = True
         ColunaED29.Width = 100
         ColunaED30.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1093,8 +1093,8 @@ Partial Class frmListaDividaMulta
         ColunaED30.ReadOnly_ = True
         ColunaED30.Somatorio = True
         ColunaED30.Tabela_Dominio = ""
-        ColunaED30.Tag = JalsaRia.BaseColunaED.enTypeTag.PREdNumber
-        ColunaED30.Type = JalsaRia.BaseColunaED.enTypeColunm.PRCaracter
+        ColunaED30.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED30.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED30.Visible = True
         ColunaED30.Width = 100
         Me.prlMultasTotal.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED25, ColunaED26, ColunaED27, ColunaED28, ColunaED29, ColunaED30})
@@ -1106,13 +1106,13 @@ Partial Class frmListaDividaMulta
         Me.prlMultasTotal.GridLines = False
         Me.prlMultasTotal.InfoStatus = ""
         Me.prlMultasTotal.ItemEDSelecionado = Nothing
-        Me.prlMultasTotal.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.PRPequeno
+        Me.prlMultasTotal.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlMultasTotal.LinhaColunaBaseZERO = True
         Me.prlMultasTotal.ListaDragImage = Nothing
         Me.prlMultasTotal.Location = New System.Drawing.Point(3, 3)
         Me.prlMultasTotal.MultiSelect = True
         Me.prlMultasTotal.Name = "prlMultasTotal"
-        Me.prlMultasTotal.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.PUSNormal
+        Me.prlMultasTotal.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.prlMultasTotal.PermitirExclusaoLinhasPeloUsuario = False
         Me.prlMultasTotal.PermitirInclusaoLinhasPeloUsuario = False
         Me.prlMultasTotal.SelecaoDesabilitada = False

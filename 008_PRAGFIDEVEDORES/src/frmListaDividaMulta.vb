@@ -55,12 +55,12 @@ Public Class frmListaDividaMulta
 
             prNomeDeposito.Text = nome
 
-            ' The CNPJ mask is used only when tpDocumento equals enumTipoDocumento.CNPJ; any other
+            ' The CNPJ mask is used only when tpDocumento equals enumTipoDocumento.TextCGC; any other
             ' value is shown as CPF.
-            If tpDocumento = enumTipoDocumento.CNPJ Then
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.CNPJ
+            If tpDocumento = enumTipoDocumento.TextCGC Then
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.CPF
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
             End If
             prCpfCnpj.Text = CType(goGeral.ObjFisJur, ObveTra.CFisJur).FormataCPFCGC(tpDocumento, nroCpfCnpj)
 
@@ -148,7 +148,7 @@ Public Class frmListaDividaMulta
 
             End Select
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
     Private Sub PrLista1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrLista1.SelectionChanged
@@ -162,7 +162,7 @@ Public Class frmListaDividaMulta
             End If
 
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -170,7 +170,7 @@ Public Class frmListaDividaMulta
         Try
             If Valida() Then Call Localizar()
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -200,10 +200,10 @@ Public Class frmListaDividaMulta
 
             prNomeDeposito.Text = nome
 
-            If tpDocumento = enumTipoDocumento.CNPJ Then
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.CNPJ
+            If tpDocumento = enumTipoDocumento.TextCGC Then
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.CPF
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
             End If
             prCpfCnpj.Text = CType(goGeral.ObjFisJur, ObveTra.CFisJur).FormataCPFCGC(tpDocumento, nroCpfCnpj)
 
@@ -331,7 +331,7 @@ Public Class frmListaDividaMulta
         Catch ex As Exception
             ' Errors are shown here and not rethrown, so the function returns False. Callers such
             ' as CarregaForm see no exception.
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
 
     End Function
@@ -462,7 +462,7 @@ Public Class frmListaDividaMulta
             Return True
 
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Function
 
@@ -527,7 +527,7 @@ Public Class frmListaDividaMulta
 
             End If
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
     Private Sub CopiarParaExcel(ByVal oLista As prLista, ByRef oExcel As Object, ByRef iLinha As Integer)
@@ -663,10 +663,10 @@ Public Class frmListaDividaMulta
 
             prNomeDeposito.Text = nome
 
-            If tpDocumento = enumTipoDocumento.CNPJ Then
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.CNPJ
+            If tpDocumento = enumTipoDocumento.TextCGC Then
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
-                prCpfCnpj.TipoDocumento = enumTipoDocumento.CPF
+                prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
             End If
             prCpfCnpj.Text = CType(goGeral.ObjFisJur, ObveTra.CFisJur).FormataCPFCGC(tpDocumento, nroCpfCnpj)
 

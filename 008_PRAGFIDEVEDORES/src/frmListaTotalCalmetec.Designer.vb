@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmListaTotalCalmetec
     Inherits System.Windows.Forms.Form
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: o procedimento a seguir é exigido pelo Windows Form Designer
     'Pode ser modificado usando o Windows Form Designer.  
@@ -176,7 +192,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlDeposito.BotoesAlinharAoTopoDoGrid = True
         Me.prlDeposito.BotoesFecharAjuda = True
         Me.prlDeposito.BotoesLaterais = False
-        Me.prlDeposito.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.BotoesSobGrid
+        Me.prlDeposito.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlDeposito.CabecalhoColunasVisivel = True
         Me.prlDeposito.CabecalhoMultiLinha = True
         Me.prlDeposito.CabecalhoTituloImpressao = Nothing
@@ -198,8 +214,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -218,8 +234,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -238,8 +254,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -258,8 +274,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = True
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 120
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -278,8 +294,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = True
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -298,8 +314,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -318,8 +334,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = True
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 120
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -338,8 +354,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = True
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 120
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -358,8 +374,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED9.ReadOnly_ = True
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
-        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED9.Visible = True
         ColunaED9.Width = 100
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -378,8 +394,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED10.ReadOnly_ = True
         ColunaED10.Somatorio = True
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 120
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -398,8 +414,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED11.ReadOnly_ = True
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 100
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -418,8 +434,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED12.ReadOnly_ = True
         ColunaED12.Somatorio = True
         ColunaED12.Tabela_Dominio = ""
-        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = True
         ColunaED12.Width = 120
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -438,8 +454,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED13.ReadOnly_ = True
         ColunaED13.Somatorio = True
         ColunaED13.Tabela_Dominio = ""
-        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = True
         ColunaED13.Width = 120
         ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -458,8 +474,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED14.ReadOnly_ = True
         ColunaED14.Somatorio = False
         ColunaED14.Tabela_Dominio = ""
-        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED14.Visible = True
         ColunaED14.Width = 100
         ColunaED15.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -478,8 +494,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED15.ReadOnly_ = True
         ColunaED15.Somatorio = True
         ColunaED15.Tabela_Dominio = ""
-        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED15.Visible = True
         ColunaED15.Width = 120
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -498,8 +514,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED16.ReadOnly_ = True
         ColunaED16.Somatorio = True
         ColunaED16.Tabela_Dominio = ""
-        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 120
         ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -518,8 +534,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED17.ReadOnly_ = True
         ColunaED17.Somatorio = False
         ColunaED17.Tabela_Dominio = ""
-        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED17.Visible = True
         ColunaED17.Width = 100
         ColunaED18.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -538,8 +554,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED18.ReadOnly_ = True
         ColunaED18.Somatorio = True
         ColunaED18.Tabela_Dominio = ""
-        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED18.Visible = True
         ColunaED18.Width = 120
         Me.prlDeposito.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, _
@@ -568,7 +584,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlDeposito.GridLines = False
         Me.prlDeposito.InfoStatus = ""
         Me.prlDeposito.ItemEDSelecionado = Nothing
-        Me.prlDeposito.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w75
+        Me.prlDeposito.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlDeposito.LinhaColunaBaseZERO = True
         Me.prlDeposito.ListaDragImage = Nothing
         Me.prlDeposito.Location = New System.Drawing.Point(3, 3)
@@ -667,7 +683,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlMultasDesvinc.BotoesAlinharAoTopoDoGrid = True
         Me.prlMultasDesvinc.BotoesFecharAjuda = True
         Me.prlMultasDesvinc.BotoesLaterais = False
-        Me.prlMultasDesvinc.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.BotoesSobGrid
+        Me.prlMultasDesvinc.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlMultasDesvinc.CabecalhoColunasVisivel = True
         Me.prlMultasDesvinc.CabecalhoMultiLinha = True
         Me.prlMultasDesvinc.CabecalhoTituloImpressao = Nothing
@@ -689,8 +705,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED19.ReadOnly_ = True
         ColunaED19.Somatorio = False
         ColunaED19.Tabela_Dominio = ""
-        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED19.Visible = True
         ColunaED19.Width = 100
         ColunaED20.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -709,8 +725,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED20.ReadOnly_ = True
         ColunaED20.Somatorio = False
         ColunaED20.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED20.Visible = True
         ColunaED20.Width = 200
         ColunaED21.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -729,8 +745,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED21.ReadOnly_ = True
         ColunaED21.Somatorio = False
         ColunaED21.Tabela_Dominio = ""
-        ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED21.Visible = True
         ColunaED21.Width = 100
         ColunaED22.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -749,8 +765,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED22.ReadOnly_ = True
         ColunaED22.Somatorio = False
         ColunaED22.Tabela_Dominio = ""
-        ColunaED22.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED22.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED22.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED22.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED22.Visible = True
         ColunaED22.Width = 100
         ColunaED23.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -769,8 +785,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED23.ReadOnly_ = True
         ColunaED23.Somatorio = False
         ColunaED23.Tabela_Dominio = ""
-        ColunaED23.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED23.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED23.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED23.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED23.Visible = True
         ColunaED23.Width = 100
         ColunaED24.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -789,8 +805,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED24.ReadOnly_ = True
         ColunaED24.Somatorio = True
         ColunaED24.Tabela_Dominio = ""
-        ColunaED24.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED24.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED24.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED24.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED24.Visible = True
         ColunaED24.Width = 100
         ColunaED25.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -809,8 +825,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED25.ReadOnly_ = True
         ColunaED25.Somatorio = True
         ColunaED25.Tabela_Dominio = ""
-        ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED25.Visible = True
         ColunaED25.Width = 100
         ColunaED26.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -829,8 +845,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED26.ReadOnly_ = True
         ColunaED26.Somatorio = False
         ColunaED26.Tabela_Dominio = ""
-        ColunaED26.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED26.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED26.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED26.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED26.Visible = True
         ColunaED26.Width = 100
         ColunaED27.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -849,8 +865,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED27.ReadOnly_ = True
         ColunaED27.Somatorio = True
         ColunaED27.Tabela_Dominio = ""
-        ColunaED27.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED27.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED27.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED27.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED27.Visible = True
         ColunaED27.Width = 100
         ColunaED28.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -869,8 +885,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED28.ReadOnly_ = True
         ColunaED28.Somatorio = True
         ColunaED28.Tabela_Dominio = ""
-        ColunaED28.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED28.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED28.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED28.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED28.Visible = True
         ColunaED28.Width = 100
         Me.prlMultasDesvinc.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED19, _
@@ -891,7 +907,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlMultasDesvinc.GridLines = False
         Me.prlMultasDesvinc.InfoStatus = ""
         Me.prlMultasDesvinc.ItemEDSelecionado = Nothing
-        Me.prlMultasDesvinc.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w75
+        Me.prlMultasDesvinc.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlMultasDesvinc.LinhaColunaBaseZERO = True
         Me.prlMultasDesvinc.ListaDragImage = Nothing
         Me.prlMultasDesvinc.Location = New System.Drawing.Point(3, 3)
@@ -962,7 +978,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlMultasRpv.BotoesAlinharAoTopoDoGrid = True
         Me.prlMultasRpv.BotoesFecharAjuda = True
         Me.prlMultasRpv.BotoesLaterais = False
-        Me.prlMultasRpv.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.BotoesSobGrid
+        Me.prlMultasRpv.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlMultasRpv.CabecalhoColunasVisivel = True
         Me.prlMultasRpv.CabecalhoMultiLinha = True
         Me.prlMultasRpv.CabecalhoTituloImpressao = Nothing
@@ -984,8 +1000,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED29.ReadOnly_ = True
         ColunaED29.Somatorio = False
         ColunaED29.Tabela_Dominio = ""
-        ColunaED29.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED29.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED29.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED29.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED29.Visible = True
         ColunaED29.Width = 100
         ColunaED30.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1004,8 +1020,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED30.ReadOnly_ = True
         ColunaED30.Somatorio = False
         ColunaED30.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED30.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED30.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED30.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED30.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED30.Visible = True
         ColunaED30.Width = 200
         ColunaED31.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1024,8 +1040,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED31.ReadOnly_ = True
         ColunaED31.Somatorio = False
         ColunaED31.Tabela_Dominio = ""
-        ColunaED31.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED31.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED31.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED31.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED31.Visible = True
         ColunaED31.Width = 100
         ColunaED32.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1044,8 +1060,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED32.ReadOnly_ = True
         ColunaED32.Somatorio = False
         ColunaED32.Tabela_Dominio = ""
-        ColunaED32.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED32.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED32.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED32.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED32.Visible = True
         ColunaED32.Width = 100
         ColunaED33.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1064,8 +1080,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED33.ReadOnly_ = True
         ColunaED33.Somatorio = False
         ColunaED33.Tabela_Dominio = ""
-        ColunaED33.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED33.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED33.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED33.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED33.Visible = True
         ColunaED33.Width = 100
         ColunaED34.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1084,8 +1100,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED34.ReadOnly_ = True
         ColunaED34.Somatorio = True
         ColunaED34.Tabela_Dominio = ""
-        ColunaED34.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED34.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED34.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED34.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED34.Visible = True
         ColunaED34.Width = 100
         ColunaED35.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1104,8 +1120,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED35.ReadOnly_ = True
         ColunaED35.Somatorio = True
         ColunaED35.Tabela_Dominio = ""
-        ColunaED35.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED35.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED35.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED35.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED35.Visible = True
         ColunaED35.Width = 100
         ColunaED36.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1124,8 +1140,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED36.ReadOnly_ = True
         ColunaED36.Somatorio = False
         ColunaED36.Tabela_Dominio = ""
-        ColunaED36.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED36.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED36.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED36.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED36.Visible = True
         ColunaED36.Width = 100
         ColunaED37.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1144,8 +1160,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED37.ReadOnly_ = True
         ColunaED37.Somatorio = True
         ColunaED37.Tabela_Dominio = ""
-        ColunaED37.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED37.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED37.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED37.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED37.Visible = True
         ColunaED37.Width = 100
         ColunaED38.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1164,8 +1180,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED38.ReadOnly_ = True
         ColunaED38.Somatorio = True
         ColunaED38.Tabela_Dominio = ""
-        ColunaED38.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED38.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED38.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED38.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED38.Visible = True
         ColunaED38.Width = 100
         Me.prlMultasRpv.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED29, _
@@ -1186,7 +1202,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlMultasRpv.GridLines = False
         Me.prlMultasRpv.InfoStatus = ""
         Me.prlMultasRpv.ItemEDSelecionado = Nothing
-        Me.prlMultasRpv.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w75
+        Me.prlMultasRpv.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlMultasRpv.LinhaColunaBaseZERO = True
         Me.prlMultasRpv.ListaDragImage = Nothing
         Me.prlMultasRpv.Location = New System.Drawing.Point(3, 154)
@@ -1257,7 +1273,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlMultasTotal.BotoesAlinharAoTopoDoGrid = True
         Me.prlMultasTotal.BotoesFecharAjuda = True
         Me.prlMultasTotal.BotoesLaterais = False
-        Me.prlMultasTotal.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.BotoesSobGrid
+        Me.prlMultasTotal.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlMultasTotal.CabecalhoColunasVisivel = True
         Me.prlMultasTotal.CabecalhoMultiLinha = True
         Me.prlMultasTotal.CabecalhoTituloImpressao = Nothing
@@ -1279,8 +1295,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED39.ReadOnly_ = True
         ColunaED39.Somatorio = False
         ColunaED39.Tabela_Dominio = ""
-        ColunaED39.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED39.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED39.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED39.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED39.Visible = True
         ColunaED39.Width = 100
         ColunaED40.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1299,8 +1315,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED40.ReadOnly_ = True
         ColunaED40.Somatorio = False
         ColunaED40.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED40.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED40.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED40.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED40.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED40.Visible = True
         ColunaED40.Width = 200
         ColunaED41.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1319,8 +1335,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED41.ReadOnly_ = True
         ColunaED41.Somatorio = False
         ColunaED41.Tabela_Dominio = ""
-        ColunaED41.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED41.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED41.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED41.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED41.Visible = True
         ColunaED41.Width = 100
         ColunaED42.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1339,8 +1355,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED42.ReadOnly_ = True
         ColunaED42.Somatorio = False
         ColunaED42.Tabela_Dominio = ""
-        ColunaED42.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED42.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED42.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED42.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED42.Visible = True
         ColunaED42.Width = 100
         ColunaED43.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1359,8 +1375,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED43.ReadOnly_ = True
         ColunaED43.Somatorio = False
         ColunaED43.Tabela_Dominio = ""
-        ColunaED43.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED43.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED43.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED43.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED43.Visible = True
         ColunaED43.Width = 100
         ColunaED44.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1379,8 +1395,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED44.ReadOnly_ = True
         ColunaED44.Somatorio = True
         ColunaED44.Tabela_Dominio = ""
-        ColunaED44.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED44.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED44.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED44.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED44.Visible = True
         ColunaED44.Width = 100
         ColunaED45.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1399,8 +1415,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED45.ReadOnly_ = True
         ColunaED45.Somatorio = True
         ColunaED45.Tabela_Dominio = ""
-        ColunaED45.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED45.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED45.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED45.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED45.Visible = True
         ColunaED45.Width = 100
         ColunaED46.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1419,8 +1435,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED46.ReadOnly_ = True
         ColunaED46.Somatorio = False
         ColunaED46.Tabela_Dominio = ""
-        ColunaED46.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED46.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED46.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED46.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED46.Visible = True
         ColunaED46.Width = 100
         ColunaED47.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1439,8 +1455,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED47.ReadOnly_ = True
         ColunaED47.Somatorio = True
         ColunaED47.Tabela_Dominio = ""
-        ColunaED47.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED47.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED47.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED47.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED47.Visible = True
         ColunaED47.Width = 100
         ColunaED48.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1459,8 +1475,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED48.ReadOnly_ = True
         ColunaED48.Somatorio = True
         ColunaED48.Tabela_Dominio = ""
-        ColunaED48.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED48.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED48.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED48.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED48.Visible = True
         ColunaED48.Width = 100
         Me.prlMultasTotal.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED39, _
@@ -1481,7 +1497,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlMultasTotal.GridLines = False
         Me.prlMultasTotal.InfoStatus = ""
         Me.prlMultasTotal.ItemEDSelecionado = Nothing
-        Me.prlMultasTotal.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w75
+        Me.prlMultasTotal.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlMultasTotal.LinhaColunaBaseZERO = True
         Me.prlMultasTotal.ListaDragImage = Nothing
         Me.prlMultasTotal.Location = New System.Drawing.Point(3, 304)
@@ -1562,7 +1578,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlLeilao.BotoesAlinharAoTopoDoGrid = True
         Me.prlLeilao.BotoesFecharAjuda = True
         Me.prlLeilao.BotoesLaterais = False
-        Me.prlLeilao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.BotoesSobGrid
+        Me.prlLeilao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlLeilao.CabecalhoColunasVisivel = True
         Me.prlLeilao.CabecalhoMultiLinha = True
         Me.prlLeilao.CabecalhoTituloImpressao = Nothing
@@ -1584,8 +1600,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED49.ReadOnly_ = True
         ColunaED49.Somatorio = False
         ColunaED49.Tabela_Dominio = ""
-        ColunaED49.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED49.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED49.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED49.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED49.Visible = True
         ColunaED49.Width = 100
         ColunaED50.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1604,8 +1620,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED50.ReadOnly_ = True
         ColunaED50.Somatorio = False
         ColunaED50.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED50.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED50.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED50.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED50.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED50.Visible = True
         ColunaED50.Width = 100
         ColunaED51.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1624,8 +1640,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED51.ReadOnly_ = True
         ColunaED51.Somatorio = False
         ColunaED51.Tabela_Dominio = ""
-        ColunaED51.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED51.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED51.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED51.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED51.Visible = True
         ColunaED51.Width = 100
         ColunaED52.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1644,8 +1660,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED52.ReadOnly_ = True
         ColunaED52.Somatorio = True
         ColunaED52.Tabela_Dominio = ""
-        ColunaED52.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED52.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED52.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED52.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED52.Visible = True
         ColunaED52.Width = 110
         ColunaED53.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1664,8 +1680,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED53.ReadOnly_ = True
         ColunaED53.Somatorio = False
         ColunaED53.Tabela_Dominio = ""
-        ColunaED53.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED53.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED53.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED53.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED53.Visible = True
         ColunaED53.Width = 100
         ColunaED54.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1684,8 +1700,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED54.ReadOnly_ = True
         ColunaED54.Somatorio = True
         ColunaED54.Tabela_Dominio = ""
-        ColunaED54.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED54.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED54.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED54.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED54.Visible = True
         ColunaED54.Width = 120
         ColunaED55.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1704,8 +1720,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED55.ReadOnly_ = True
         ColunaED55.Somatorio = False
         ColunaED55.Tabela_Dominio = ""
-        ColunaED55.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED55.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED55.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED55.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED55.Visible = True
         ColunaED55.Width = 100
         ColunaED56.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1724,8 +1740,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED56.ReadOnly_ = True
         ColunaED56.Somatorio = True
         ColunaED56.Tabela_Dominio = ""
-        ColunaED56.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED56.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED56.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED56.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED56.Visible = True
         ColunaED56.Width = 100
         ColunaED57.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1744,8 +1760,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED57.ReadOnly_ = True
         ColunaED57.Somatorio = True
         ColunaED57.Tabela_Dominio = ""
-        ColunaED57.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED57.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED57.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED57.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED57.Visible = True
         ColunaED57.Width = 120
         ColunaED58.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1764,8 +1780,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED58.ReadOnly_ = True
         ColunaED58.Somatorio = True
         ColunaED58.Tabela_Dominio = ""
-        ColunaED58.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED58.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED58.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED58.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED58.Visible = True
         ColunaED58.Width = 120
         ColunaED59.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1784,8 +1800,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED59.ReadOnly_ = True
         ColunaED59.Somatorio = False
         ColunaED59.Tabela_Dominio = ""
-        ColunaED59.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED59.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED59.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED59.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED59.Visible = True
         ColunaED59.Width = 100
         ColunaED60.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1804,8 +1820,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED60.ReadOnly_ = True
         ColunaED60.Somatorio = True
         ColunaED60.Tabela_Dominio = ""
-        ColunaED60.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED60.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED60.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED60.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED60.Visible = True
         ColunaED60.Width = 100
         ColunaED61.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1824,8 +1840,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED61.ReadOnly_ = True
         ColunaED61.Somatorio = True
         ColunaED61.Tabela_Dominio = ""
-        ColunaED61.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED61.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED61.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED61.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED61.Visible = True
         ColunaED61.Width = 110
         ColunaED62.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -1844,8 +1860,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED62.ReadOnly_ = True
         ColunaED62.Somatorio = False
         ColunaED62.Tabela_Dominio = ""
-        ColunaED62.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED62.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED62.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED62.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED62.Visible = True
         ColunaED62.Width = 100
         ColunaED63.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -1864,8 +1880,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED63.ReadOnly_ = True
         ColunaED63.Somatorio = True
         ColunaED63.Tabela_Dominio = ""
-        ColunaED63.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED63.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED63.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED63.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED63.Visible = True
         ColunaED63.Width = 120
         Me.prlLeilao.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED49, _
@@ -1891,7 +1907,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlLeilao.GridLines = False
         Me.prlLeilao.InfoStatus = ""
         Me.prlLeilao.ItemEDSelecionado = Nothing
-        Me.prlLeilao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w75
+        Me.prlLeilao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlLeilao.LinhaColunaBaseZERO = True
         Me.prlLeilao.ListaDragImage = Nothing
         Me.prlLeilao.Location = New System.Drawing.Point(0, 0)
@@ -1973,7 +1989,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlTotal.BotoesAlinharAoTopoDoGrid = True
         Me.prlTotal.BotoesFecharAjuda = True
         Me.prlTotal.BotoesLaterais = False
-        Me.prlTotal.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.BotoesSobGrid
+        Me.prlTotal.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlTotal.CabecalhoColunasVisivel = True
         Me.prlTotal.CabecalhoMultiLinha = True
         Me.prlTotal.CabecalhoTituloImpressao = Nothing
@@ -1995,8 +2011,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED64.ReadOnly_ = True
         ColunaED64.Somatorio = False
         ColunaED64.Tabela_Dominio = ""
-        ColunaED64.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED64.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPai
+        ColunaED64.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED64.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaPaiAuxiliar
         ColunaED64.Visible = True
         ColunaED64.Width = 100
         ColunaED65.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -2015,8 +2031,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED65.ReadOnly_ = True
         ColunaED65.Somatorio = False
         ColunaED65.Tabela_Dominio = "TIPO_DEBITO"
-        ColunaED65.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED65.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED65.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED65.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED65.Visible = True
         ColunaED65.Width = 100
         ColunaED66.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -2035,8 +2051,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED66.ReadOnly_ = True
         ColunaED66.Somatorio = False
         ColunaED66.Tabela_Dominio = ""
-        ColunaED66.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED66.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED66.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED66.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED66.Visible = True
         ColunaED66.Width = 100
         ColunaED67.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -2055,8 +2071,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED67.ReadOnly_ = True
         ColunaED67.Somatorio = True
         ColunaED67.Tabela_Dominio = ""
-        ColunaED67.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED67.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED67.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED67.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED67.Visible = True
         ColunaED67.Width = 100
         ColunaED68.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -2075,8 +2091,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED68.ReadOnly_ = True
         ColunaED68.Somatorio = True
         ColunaED68.Tabela_Dominio = ""
-        ColunaED68.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED68.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED68.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED68.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED68.Visible = True
         ColunaED68.Width = 100
         ColunaED69.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -2095,8 +2111,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED69.ReadOnly_ = True
         ColunaED69.Somatorio = False
         ColunaED69.Tabela_Dominio = ""
-        ColunaED69.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED69.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED69.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED69.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED69.Visible = True
         ColunaED69.Width = 100
         ColunaED70.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -2115,8 +2131,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED70.ReadOnly_ = True
         ColunaED70.Somatorio = True
         ColunaED70.Tabela_Dominio = ""
-        ColunaED70.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED70.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED70.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED70.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED70.Visible = True
         ColunaED70.Width = 100
         ColunaED71.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -2135,8 +2151,8 @@ Partial Class frmListaTotalCalmetec
         ColunaED71.ReadOnly_ = True
         ColunaED71.Somatorio = True
         ColunaED71.Tabela_Dominio = ""
-        ColunaED71.Tag = JalsaRia.BaseColunaED.enTypeTag.valor
-        ColunaED71.Type = JalsaRia.BaseColunaED.enTypeColunm.string_
+        ColunaED71.Tag = JalsaRia.BaseColunaED.enTypeTag.Moeda
+        ColunaED71.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED71.Visible = True
         ColunaED71.Width = 100
         Me.prlTotal.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED64, _
@@ -2155,7 +2171,7 @@ Partial Class frmListaTotalCalmetec
         Me.prlTotal.GridLines = False
         Me.prlTotal.InfoStatus = ""
         Me.prlTotal.ItemEDSelecionado = Nothing
-        Me.prlTotal.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.w75
+        Me.prlTotal.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlTotal.LinhaColunaBaseZERO = True
         Me.prlTotal.ListaDragImage = Nothing
         Me.prlTotal.Location = New System.Drawing.Point(3, 3)
@@ -2190,4 +2206,17 @@ Partial Class frmListaTotalCalmetec
         Me.ResumeLayout(False)
 
     End Sub
+
+    Friend WithEvents tabPrincipal As System.Windows.Forms.TabControl
+    Friend WithEvents tabDeposito As System.Windows.Forms.TabPage
+    Friend WithEvents tabMultas As System.Windows.Forms.TabPage
+    Friend WithEvents tabLeilao As System.Windows.Forms.TabPage
+    Friend WithEvents tabTotal As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents prlDeposito As JalsaRia.prLista
+    Friend WithEvents prlMultasDesvinc As JalsaRia.prLista
+    Friend WithEvents prlMultasRpv As JalsaRia.prLista
+    Friend WithEvents prlMultasTotal As JalsaRia.prLista
+    Friend WithEvents prlLeilao As JalsaRia.prLista
+    Friend WithEvents prlTotal As JalsaRia.prLista
 End Class

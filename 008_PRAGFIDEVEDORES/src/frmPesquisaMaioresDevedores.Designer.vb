@@ -100,7 +100,7 @@ Partial Class frmPesquisaMaioresDevedores
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoColunasVisivel = True
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
@@ -125,7 +125,7 @@ Partial Class frmPesquisaMaioresDevedores
         ColunaEDWS1.ReadOnly_ = True
         ColunaEDWS1.Somatorio = False
         ColunaEDWS1.Tabela_Dominio = ""
-        ColunaEDWS1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaEDWS1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaEDWS1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaEDWS1.Visible = True
         ColunaEDWS1.Width = 100
@@ -148,7 +148,7 @@ Partial Class frmPesquisaMaioresDevedores
         ColunaEDWS2.ReadOnly_ = True
         ColunaEDWS2.Somatorio = False
         ColunaEDWS2.Tabela_Dominio = ""
-        ColunaEDWS2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaEDWS2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaEDWS2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaEDWS2.Visible = True
         ColunaEDWS2.Width = 100
@@ -171,7 +171,7 @@ Partial Class frmPesquisaMaioresDevedores
         ColunaEDWS3.ReadOnly_ = True
         ColunaEDWS3.Somatorio = False
         ColunaEDWS3.Tabela_Dominio = ""
-        ColunaEDWS3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaEDWS3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaEDWS3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaEDWS3.Visible = True
         ColunaEDWS3.Width = 100
@@ -397,7 +397,7 @@ Partial Class frmPesquisaMaioresDevedores
         Me.prLista.GridLines = False
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Padrao
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.ListaDragImage = Nothing
         Me.prLista.Location = New System.Drawing.Point(0, 0)
@@ -499,7 +499,7 @@ Partial Class frmPesquisaMaioresDevedores
         Me.txtQuantDevedores.TabelaNaoAceitos = ""
         Me.txtQuantDevedores.TabIndex = 44
         Me.txtQuantDevedores.TextValor = 0
-        Me.txtQuantDevedores.Tipo = JalsaRia.prTextBase.enTipo.Integer
+        Me.txtQuantDevedores.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtQuantDevedores.UsarAceitosNaoAceitos = False
         Me.txtQuantDevedores.UseWaitCursor = Nothing
         Me.txtQuantDevedores.VlrMaxDecimais = 0

@@ -63,7 +63,7 @@ Partial Class frmSelParamDivMulta
         Me.cboSuspensao.Size = New System.Drawing.Size(225, 21)
         Me.cboSuspensao.Sorted = False
         Me.cboSuspensao.TabIndex = 2
-        Me.cboSuspensao.Tipo = JalsaRia.CFunGen.enTipo.Normal
+        Me.cboSuspensao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboSuspensao.UsarHistorico = False
         Me.cboSuspensao.Value = Nothing
         Me.cboSuspensao.ValueCol = 1
@@ -91,7 +91,7 @@ Partial Class frmSelParamDivMulta
         Me.cboPrescricao.Size = New System.Drawing.Size(225, 21)
         Me.cboPrescricao.Sorted = False
         Me.cboPrescricao.TabIndex = 1
-        Me.cboPrescricao.Tipo = JalsaRia.CFunGen.enTipo.Normal
+        Me.cboPrescricao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboPrescricao.UsarHistorico = False
         Me.cboPrescricao.Value = Nothing
         Me.cboPrescricao.ValueCol = 1
@@ -119,7 +119,7 @@ Partial Class frmSelParamDivMulta
         Me.cboOrgao.Size = New System.Drawing.Size(225, 21)
         Me.cboOrgao.Sorted = False
         Me.cboOrgao.TabIndex = 0
-        Me.cboOrgao.Tipo = JalsaRia.CFunGen.enTipo.Normal
+        Me.cboOrgao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboOrgao.UsarHistorico = False
         Me.cboOrgao.Value = Nothing
         Me.cboOrgao.ValueCol = 1

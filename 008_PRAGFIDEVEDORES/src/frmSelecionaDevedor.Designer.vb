@@ -92,8 +92,8 @@ Partial Class frmSelecionaDevedor
         ColunaED3.ReadOnly = True
         ColunaED3.ReadOnly_ = True
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Ent_Nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.COLTypeTextBox
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -111,8 +111,8 @@ Partial Class frmSelecionaDevedor
         ColunaED4.ReadOnly = True
         ColunaED4.ReadOnly_ = True
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Ent_Nenhum
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.COLTypeTextBox
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED3, ColunaED4})

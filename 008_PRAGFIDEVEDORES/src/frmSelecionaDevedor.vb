@@ -17,7 +17,7 @@ Public Class frmSelecionaDevedor
             Return moDevedorEDWS
 
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Function
 
@@ -102,7 +102,7 @@ Public Class frmSelecionaDevedor
             Close()
 
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -113,7 +113,7 @@ Public Class frmSelecionaDevedor
                 AtualizaLista(True)
             End If
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 End Class

@@ -1304,20 +1304,56 @@ Public Class CFunGen
     End Class
 
     Public Class ArquivoIni
-        Private Declare Auto Function GetPrivateProfileString Lib "Kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-        Private Declare Auto Function WritePrivateProfileString Lib "Kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
         ''' <summary>
-        ''' This call uses the ANSI entry point, unlike the Auto declarations above.
+        ''' The INI file is read and written here as the Windows profile functions do: sections
+        ''' "[name]" and lines "key=value", names without regard to case. A missing file reads as
+        ''' empty and is created on the first write; its folder must exist.
         ''' </summary>
-        Private Declare Function WritePrivateProfileSection Lib "kernel32" Alias "WritePrivateProfileSectionA" (ByVal lpAppName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+        Private Shared Function LeLinhas(ByVal sArquivoINI As String) As List(Of String)
+            If File.Exists(sArquivoINI) Then Return New List(Of String)(File.ReadAllLines(sArquivoINI, System.Text.Encoding.Default))
+            Return New List(Of String)
+        End Function
+
+        ''' <summary>
+        ''' The index of the section's header line and the index just past its last line; -1 and
+        ''' the end of the file when the section is missing.
+        ''' </summary>
+        Private Shared Sub LocalizaSecao(ByVal lstLinhas As List(Of String), ByVal sSecao As String, ByRef iInicio As Integer, ByRef iFim As Integer)
+            iInicio = -1
+            iFim = lstLinhas.Count
+            For i As Integer = 0 To lstLinhas.Count - 1
+                Dim sLinha As String = lstLinhas(i).Trim
+                If sLinha.StartsWith("[") And sLinha.EndsWith("]") Then
+                    If iInicio >= 0 Then
+                        iFim = i
+                        Exit For
+                    End If
+                    If String.Equals(sLinha.Substring(1, sLinha.Length - 2).Trim, sSecao, StringComparison.OrdinalIgnoreCase) Then iInicio = i
+                End If
+            Next
+        End Sub
+
+        Private Shared Function EhChave(ByVal sLinha As String, ByVal sChave As String) As Boolean
+            Dim iIgual As Integer = sLinha.IndexOf("="c)
+            Return iIgual > 0 AndAlso String.Equals(sLinha.Substring(0, iIgual).Trim, sChave, StringComparison.OrdinalIgnoreCase)
+        End Function
 
         Public Shared Function Le(ByVal sSecao As String, ByVal sChave As String, ByVal sArquivoINI As String, Optional ByVal sValorDefault As String = "") As String
             Try
                 ' Values longer than 499 characters come back cut. The result is trimmed, and a
                 ' missing key gives sValorDefault.
-                Dim sbValor As New System.Text.StringBuilder(500)
-                GetPrivateProfileString(sSecao, sChave, sValorDefault, sbValor, 500, sArquivoINI)
-                Return sbValor.ToString().Trim()
+                Dim lstLinhas As List(Of String) = LeLinhas(sArquivoINI)
+                Dim iInicio, iFim As Integer
+                Dim sValor As String = sValorDefault
+                LocalizaSecao(lstLinhas, sSecao, iInicio, iFim)
+                For i As Integer = iInicio + 1 To iFim - 1
+                    If iInicio >= 0 AndAlso EhChave(lstLinhas(i), sChave) Then
+                        sValor = lstLinhas(i).Substring(lstLinhas(i).IndexOf("="c) + 1)
+                        Exit For
+                    End If
+                Next
+                If sValor.Length > 499 Then sValor = sValor.Substring(0, 499)
+                Return sValor.Trim()
             Catch exp As Exception
                 Throw New Exception(exp.Message, exp)
             End Try
@@ -1325,8 +1361,33 @@ Public Class CFunGen
 
         Public Shared Sub Grava(ByVal sSecao As String, ByVal sChave As String, ByVal sValor As String, ByVal sArquivoINI As String)
             Try
-                ' The Win32 return value is ignored, so a failed write raises nothing here.
-                WritePrivateProfileString(sSecao, sChave, sValor, sArquivoINI)
+                ' The key is replaced where it stands, or added at the end of its section; a
+                ' missing section is added at the end of the file.
+                Dim lstLinhas As List(Of String) = LeLinhas(sArquivoINI)
+                Dim iInicio, iFim As Integer
+                LocalizaSecao(lstLinhas, sSecao, iInicio, iFim)
+                If iInicio < 0 Then
+                    lstLinhas.Add("[" & sSecao & "]")
+                    iInicio = lstLinhas.Count - 1
+                    iFim = lstLinhas.Count
+                End If
+                Dim iLinha As Integer = -1
+                For i As Integer = iInicio + 1 To iFim - 1
+                    If EhChave(lstLinhas(i), sChave) Then
+                        iLinha = i
+                        Exit For
+                    End If
+                Next
+                If iLinha >= 0 Then
+                    lstLinhas(iLinha) = sChave & "=" & sValor
+                Else
+                    ' Blank lines closing the section stay after the new key.
+                    Do While iFim - 1 > iInicio AndAlso lstLinhas(iFim - 1).Trim = ""
+                        iFim -= 1
+                    Loop
+                    lstLinhas.Insert(iFim, sChave & "=" & sValor)
+                End If
+                File.WriteAllLines(sArquivoINI, lstLinhas, System.Text.Encoding.Default)
             Catch exp As Exception
                 Throw New Exception(exp.Message, exp)
             End Try
@@ -1335,7 +1396,15 @@ Public Class CFunGen
         Public Shared Sub LimpaSecao(ByVal sSecao As String, ByVal sArquivoINI As String)
             Try
                 ' Writing an empty section body removes the keys it held.
-                WritePrivateProfileSection(sSecao, "", sArquivoINI)
+                Dim lstLinhas As List(Of String) = LeLinhas(sArquivoINI)
+                Dim iInicio, iFim As Integer
+                LocalizaSecao(lstLinhas, sSecao, iInicio, iFim)
+                If iInicio < 0 Then
+                    lstLinhas.Add("[" & sSecao & "]")
+                Else
+                    lstLinhas.RemoveRange(iInicio + 1, iFim - iInicio - 1)
+                End If
+                File.WriteAllLines(sArquivoINI, lstLinhas, System.Text.Encoding.Default)
             Catch exp As Exception
                 Throw New Exception(exp.Message, exp)
             End Try

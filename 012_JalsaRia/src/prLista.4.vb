@@ -37,9 +37,10 @@ Partial Public Class prLista : Inherits UserControl
 
 
             If Not Me.DesignMode Then
-                ' The menus are built only once, on the first runtime paint. They are never built
-                ' in the designer.
-                If Not mbFezPaint Then
+                ' The menus are built only once, on the first runtime paint on a form. They are
+                ' never built in the designer. A paint before the list sits on its form (Mono paints
+                ' while the form's InitializeComponent still sets the list up) waits for the next.
+                If Not mbFezPaint And Me.ParentForm IsNot Nothing Then
                     mbFezPaint = True
                     moTrataMenu.InicializarMenus()
                 End If

@@ -39,5 +39,60 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        ''' <summary>
+        ''' Base address of the GFI services in production (environment 0); Modulo.GetEndpointAddress
+        ''' appends "XRNImpl/XRNImplService" for service X.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/")>  _
+        Public ReadOnly Property EnderecoServicosProducao() As String
+            Get
+                Return CType(Me("EnderecoServicosProducao"),String)
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Base address of the GFI services in development (environment 1); Modulo.GetEndpointAddress
+        ''' appends "XRNImpl/XRNImplService" for service X.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/")>  _
+        Public ReadOnly Property EnderecoServicosDesenvolvimento() As String
+            Get
+                Return CType(Me("EnderecoServicosDesenvolvimento"),String)
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Base address of the GFI services in acceptance (environment 2); Modulo.GetEndpointAddress
+        ''' appends "XRNImpl/XRNImplService" for service X.
+        ''' </summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/")>  _
+        Public ReadOnly Property EnderecoServicosHomologacao() As String
+            Get
+                Return CType(Me("EnderecoServicosHomologacao"),String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.PRAGFIDEVEDORES.My.MySettings
+            Get
+                Return Global.PRAGFIDEVEDORES.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
