@@ -40,6 +40,9 @@ namespace ComServers
         public bool EfetuaLogon()
         {
             mbLogado = Cfg.Operador != "";
+            // The sign-in host hands the session a ticket, which the web-service clients send
+            // (013 CGpnGen.gSubSetaDadosSessao, 008 Modulo.gSubSetaDadosSessao).
+            if (mbLogado) moSessao["LG30JV3gT30"] = Guid.NewGuid().ToString("N");
             ZeraTimeoutBloqueio();
             return mbLogado;
         }
@@ -86,6 +89,14 @@ namespace ComServers
         public enumAmbiente Ambiente
         {
             get { return mbLogado ? (enumAmbiente)Enum.Parse(typeof(enumAmbiente), Cfg.Ambiente, true) : miAmbienteOffLine; }
+        }
+
+        /// <summary>
+        /// The environment as 012 cComboHistorico reads it: 1 development, 2 training, 0 production.
+        /// </summary>
+        public int AmbientePmp
+        {
+            get { return Ambiente == enumAmbiente.Desenvolvimento ? 1 : Ambiente == enumAmbiente.Treinamento ? 2 : 0; }
         }
 
         public void SetaAmbienteOffLine(enumAmbiente iAmbiente)
