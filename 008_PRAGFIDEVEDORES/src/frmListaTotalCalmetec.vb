@@ -51,7 +51,7 @@ Partial Public Class frmListaTotalCalmetec
         goGeral.MTM.ZeraTimeoutBloqueio()
         aDados = oWsGfiDebito.pesquisaTotalDebito(New GfiTotalDebitoWS.totalDebitoED, New GfiTotalDebitoWS.propriedadesLista)
 
-        If aDados Is Nothing OrElse aDados.Length = 0 Then
+        If aDados Is Nothing Then
             goGeral.FunGen.Aviso("Nenhum registro encontrado")
             Exit Sub
         End If

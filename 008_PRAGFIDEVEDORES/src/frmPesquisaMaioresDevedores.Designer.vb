@@ -182,7 +182,7 @@ Partial Class frmPesquisaMaioresDevedores
         ColunaEDWS4.ColunaFinal = -1
         ColunaEDWS4.ColunaInicial = -1
         ColunaEDWS4.ColunaPai = ""
-        ColunaEDWS4.DataPropertyName = "multasdetran"
+        ColunaEDWS4.DataPropertyName = "multasCalmetec"
         ColunaEDWS4.HeaderText = "Multas CALMETEC"
         ColunaEDWS4.Historico_PRCombos = ""
         ColunaEDWS4.Mascara = ""

@@ -1,12 +1,12 @@
 Public Class Geral
-    Inherits PRInfraStr.MDI.Automodulos.GeralPRA
+    Inherits JalsaRia.CGeralPRA
 
     Friend Shared goGeral As PRAGPNREL.Geral
     ''' <summary>
     ''' Maps a menu item name to the window the host opens for it. Names with no case here return
     ''' Nothing. Names handled here should also be handled in PermissaoItemMenu.
     ''' </summary>
-    Protected Overrides Function MenuClicado(ByVal sNomeMenu As String) As Object
+    Public Overrides Function MenuClicado(ByVal sNomeMenu As String) As Object
         Try
             Select Case sNomeMenu
 
@@ -41,33 +41,33 @@ Public Class Geral
     ''' <summary>
     ''' Unknown menu names return Nothing rather than a permission.
     ''' </summary>
-    Public Overrides Function PermissaoItemMenu(ByVal sNomeMenu As String) As PRInfraStr.Servidor.Permissoes.Permissao
+    Public Function PermissaoItemMenu(ByVal sNomeMenu As String) As JalsaRia.CPermissao
         Try
             Select Case sNomeMenu
                 Case "mnuObjAguardaRetorno"
                     Return New PRInfraStr.Servidor.Permissoes.Livre
                 Case "mnuRelatoriosGPT"
-                    Return New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "RENAINFREL", "")
+                    Return New JalsaRia.CPermTrans("GPN", "RENAINFREL", "")
                 Case "mnuCondutoresSuspensos"
-                    Return New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "LCS")
+                    Return New JalsaRia.CPermTrans("GPN", "CONDUTOR", "LCS")
                 Case "mnuProcEncamLoc"
                     Return New PRInfraStr.Servidor.Permissoes.Livre
                 Case "mnuRecListaCnhsCofre"
-                    Return New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "LCS")
+                    Return New JalsaRia.CPermTrans("GPN", "CONDUTOR", "LCS")
                 Case "mnuRelMedidaAdm"
                     ' Either transaction is enough to grant access to this report.
-                    Return New PRInfraStr.Servidor.Permissoes.Conjunto(PRInfraStr.Servidor.Permissoes.TipoOperacaoLogica.OP_OR, _
-                    New PRInfraStr.Servidor.Permissoes.Transacao("GID", "INF-MED", "REL"), _
-                    New PRInfraStr.Servidor.Permissoes.Transacao("GID", "INF-PSI", "REL"))
+                    Return New JalsaRia.CConjPerm(JalsaRia.CPermissao.tpOperLogica.operOR, _
+                    New JalsaRia.CPermTrans("GID", "INF-MED", "REL"), _
+                    New JalsaRia.CPermTrans(JalsaRia.CPermissao.tpOperLogica.operOR, "GID", "INF-PSI", "REL"))
                 Case "mnuQuantCondSuspCass"
-                    Return New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "LCS")
+                    Return New JalsaRia.CPermTrans("GPN", "CONDUTOR", "LCS")
                 Case "mnuConsultaProcessosArquivamento"
                     ' Access is free when TeltalixLogado is true. Otherwise the PROCESSO/CPA
                     ' transaction is required.
                     If PRInfraStr.Servidor.FunServ.getMTM.TeltalixLogado Then
                         Return New PRInfraStr.Servidor.Permissoes.Livre
                     Else
-                        Return New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "PROCESSO", "CPA")
+                        Return New JalsaRia.CPermTrans("GPN", "PROCESSO", "CPA")
                     End If
                 Case Else
 
@@ -79,8 +79,18 @@ Public Class Geral
         End Try
     End Function
 
+    ''' <summary>
+    ''' The host enables a menu when its permission is authorized; a name with no permission here
+    ''' stays disabled.
+    ''' </summary>
+    Public Overrides Function HabilitarItemMenu(ByVal sNomeMenu As String) As Boolean
+        Dim oPermissao As JalsaRia.CPermissao = PermissaoItemMenu(sNomeMenu)
+        Return oPermissao IsNot Nothing AndAlso oPermissao.Autorizado()
+    End Function
+
     Public Sub New()
         MyBase.New()
+        App = New JalsaRia.CAppVB6(System.Reflection.Assembly.GetExecutingAssembly)
         ' Keeps a shared reference so Modulo can reach this instance. A later instance replaces
         ' it.
         goGeral = Me
@@ -92,19 +102,19 @@ Public Class Geral
         End Get
     End Property
 
-    Public Overrides ReadOnly Property GDDVersaoModulo() As System.Int16
+    Public Overrides ReadOnly Property GDDVersaoModulo() As Integer
         Get
             Return 1
         End Get
     End Property
 
-    Public ReadOnly Property UsandoModuloGDDauxiliar() As Boolean
+    Public Overrides ReadOnly Property UsandoModuloGDDauxiliar() As Boolean
         Get
             Return False
         End Get
     End Property
 
-    Public Sub FecharJanelasAtivas()
+    Public Overrides Sub FecharJanelasAtivas()
 
     End Sub
 

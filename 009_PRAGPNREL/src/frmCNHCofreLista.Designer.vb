@@ -22,25 +22,25 @@ Partial Class frmCNHCofreLista
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim itemMenu1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim itemMenu2 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim colunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim colunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim colunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim colunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim colunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Me.dgCNHsCofre = New PRInfraStr.Controls.Listas.prDataGrid
+        Dim itemMenu1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim itemMenu2 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim colunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim colunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim colunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim colunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim colunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Me.dgCNHsCofre = New JalsaRia.prLista
         Me.tbcPesquisa = New System.Windows.Forms.TabControl
         Me.tabGeral = New System.Windows.Forms.TabPage
-        Me.txtSetor = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtCliente = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtSetor = New JalsaRia.prTextBox
+        Me.txtCliente = New JalsaRia.prTextBox
         Me.grpSituacao = New System.Windows.Forms.GroupBox
         Me.chkDanificada = New System.Windows.Forms.CheckBox
         Me.chk2Via = New System.Windows.Forms.CheckBox
         Me.chkVencida = New System.Windows.Forms.CheckBox
         Me.tabCNH = New System.Windows.Forms.TabPage
-        Me.prNroCNH = New PRInfraStr.Controls.Gerais.prMask
-        Me.prNroForm = New PRInfraStr.Controls.Gerais.prMask
+        Me.prNroCNH = New JalsaRia.prTextBox
+        Me.prNroForm = New JalsaRia.prTextBox
         Me.dgCNHsCofre.SuspendLayout()
         Me.tbcPesquisa.SuspendLayout()
         Me.tabGeral.SuspendLayout()
@@ -54,9 +54,8 @@ Partial Class frmCNHCofreLista
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.dgCNHsCofre.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgCNHsCofre.BarraCriteriosAltura = 150
-        Me.dgCNHsCofre.BarraCriteriosAtiva = True
-        Me.dgCNHsCofre.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgCNHsCofre.AlturaCriterio = 150
+        Me.dgCNHsCofre.TemCriterios = True
         Me.dgCNHsCofre.BarraCriteriosInfoMsg = ""
         Me.dgCNHsCofre.BarraCriteriosSSTab = Nothing
         Me.dgCNHsCofre.BotaoDetalhesAlturaBotao = 23
@@ -71,19 +70,18 @@ Partial Class frmCNHCofreLista
         Me.dgCNHsCofre.BotaoEditarTituloBotao = "Editar..."
         Me.dgCNHsCofre.BotaoEditarToolTip = "Editar"
         Me.dgCNHsCofre.BotaoEditarVisible = False
-        Me.dgCNHsCofre.BotaoEliminar = False
         Me.dgCNHsCofre.BotaoExcluirAlturaBotao = 23
         Me.dgCNHsCofre.BotaoExcluirGerarBotao = True
         Me.dgCNHsCofre.BotaoExcluirTitulo = "Excluir"
         Me.dgCNHsCofre.BotaoExcluirTituloBotao = "Excluir"
         Me.dgCNHsCofre.BotaoExcluirToolTip = "Excluir"
         Me.dgCNHsCofre.BotaoExcluirVisible = False
-        Me.dgCNHsCofre.BotaoImprimirEnabled = False
+        Me.dgCNHsCofre.BotaoImprimirEnable = False
         Me.dgCNHsCofre.BotaoImprimirText = "Imprimir"
         Me.dgCNHsCofre.BotaoImprimirVisible = True
         Me.dgCNHsCofre.BotaoLimparVisible = True
         Me.dgCNHsCofre.BotaoLocalizarDefault = True
-        Me.dgCNHsCofre.BotaoLocalizarEnabled = True
+        Me.dgCNHsCofre.BotaoLocalizarEnable = True
         Me.dgCNHsCofre.BotaoLocalizarText = "Localizar"
         Me.dgCNHsCofre.BotaoLocalizarVisible = True
         Me.dgCNHsCofre.BotaoMovBaixo = True
@@ -96,29 +94,26 @@ Partial Class frmCNHCofreLista
         Me.dgCNHsCofre.BotaoNovoVisible = False
         Me.dgCNHsCofre.BotaoOkEnabled = True
         Me.dgCNHsCofre.BotaoOkTitulo = "OK"
-        Me.dgCNHsCofre.BotaoRecolherVisible = True
-        Me.dgCNHsCofre.BotaoRodapeEnabled = True
+        Me.dgCNHsCofre.BotaoRodapeEnable = True
         Me.dgCNHsCofre.BotaoRodapeText = "Mais"
         Me.dgCNHsCofre.BotaoRodapeVisible = True
         Me.dgCNHsCofre.BotoesAlinharAoTopoDoGrid = True
         Me.dgCNHsCofre.BotoesFecharAjuda = True
         Me.dgCNHsCofre.BotoesLaterais = True
-        Me.dgCNHsCofre.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dgCNHsCofre.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgCNHsCofre.CabecalhoMultiLinha = False
-        Me.dgCNHsCofre.CancelaImpressao = False
         Me.dgCNHsCofre.CheckBoxes = False
         itemMenu1.AlturaBotao = 23
         itemMenu1.BeginGroup = False
         itemMenu1.Checked = False
         itemMenu1.DefaultDblClick = False
-        itemMenu1.DisponivelEmReadOnly = True
         itemMenu1.Enabled = True
         itemMenu1.GerarBotao = True
         itemMenu1.Icone = Nothing
         itemMenu1.ItemMenuPai = ""
         itemMenu1.Name = "btnRequerimento"
         itemMenu1.Nome = "btnRequerimento"
-        itemMenu1.PossuiPermissao = True
+        itemMenu1.TemPermissao = True
         itemMenu1.Titulo = "Requerimento"
         itemMenu1.TituloBotao = "Requerimento"
         itemMenu1.ToolTip = ""
@@ -128,21 +123,20 @@ Partial Class frmCNHCofreLista
         itemMenu2.BeginGroup = False
         itemMenu2.Checked = False
         itemMenu2.DefaultDblClick = False
-        itemMenu2.DisponivelEmReadOnly = True
         itemMenu2.Enabled = True
         itemMenu2.GerarBotao = True
         itemMenu2.Icone = Nothing
         itemMenu2.ItemMenuPai = ""
         itemMenu2.Name = "btnEncaminhar"
         itemMenu2.Nome = "btnEncaminhar"
-        itemMenu2.PossuiPermissao = True
+        itemMenu2.TemPermissao = True
         itemMenu2.Titulo = "Encaminhar"
         itemMenu2.TituloBotao = "Encaminhar"
         itemMenu2.ToolTip = ""
         itemMenu2.TransacoesAssociadas = ""
         itemMenu2.Visible = True
-        Me.dgCNHsCofre.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {itemMenu1, itemMenu2})
-        Me.dgCNHsCofre.ColumnHeadersVisible = True
+        Me.dgCNHsCofre.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {itemMenu1, itemMenu2})
+        Me.dgCNHsCofre.CabecalhoColunasVisivel = True
         colunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         colunaED1.ColunaFinal = -1
         colunaED1.ColunaInicial = -1
@@ -151,7 +145,6 @@ Partial Class frmCNHCofreLista
         colunaED1.HeaderText = "Nro Formulário"
         colunaED1.Historico_PRCombos = ""
         colunaED1.Mascara = ""
-        colunaED1.MontaCelulaPorEvento = False
         colunaED1.Mostrar_Codigo_Dominio = False
         colunaED1.Name = "cnhNroForm"
         colunaED1.Nivel = 0
@@ -159,8 +152,8 @@ Partial Class frmCNHCofreLista
         colunaED1.ReadOnly = True
         colunaED1.Somatorio = False
         colunaED1.Tabela_Dominio = ""
-        colunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        colunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextColuna
+        colunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        colunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         colunaED1.Visible = True
         colunaED1.Width = 100
         colunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -171,7 +164,6 @@ Partial Class frmCNHCofreLista
         colunaED2.HeaderText = "Nome"
         colunaED2.Historico_PRCombos = ""
         colunaED2.Mascara = ""
-        colunaED2.MontaCelulaPorEvento = False
         colunaED2.Mostrar_Codigo_Dominio = False
         colunaED2.Name = "nome"
         colunaED2.Nivel = 0
@@ -179,8 +171,8 @@ Partial Class frmCNHCofreLista
         colunaED2.ReadOnly = True
         colunaED2.Somatorio = False
         colunaED2.Tabela_Dominio = ""
-        colunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        colunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextColuna
+        colunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        colunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         colunaED2.Visible = True
         colunaED2.Width = 100
         colunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -191,7 +183,6 @@ Partial Class frmCNHCofreLista
         colunaED3.HeaderText = "Situação"
         colunaED3.Historico_PRCombos = ""
         colunaED3.Mascara = ""
-        colunaED3.MontaCelulaPorEvento = False
         colunaED3.Mostrar_Codigo_Dominio = False
         colunaED3.Name = "situacao"
         colunaED3.Nivel = 0
@@ -199,8 +190,8 @@ Partial Class frmCNHCofreLista
         colunaED3.ReadOnly = True
         colunaED3.Somatorio = False
         colunaED3.Tabela_Dominio = ""
-        colunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        colunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextColuna
+        colunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        colunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         colunaED3.Visible = True
         colunaED3.Width = 100
         colunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -211,7 +202,6 @@ Partial Class frmCNHCofreLista
         colunaED4.HeaderText = "Data Validade"
         colunaED4.Historico_PRCombos = ""
         colunaED4.Mascara = ""
-        colunaED4.MontaCelulaPorEvento = False
         colunaED4.Mostrar_Codigo_Dominio = False
         colunaED4.Name = "cnhSamdValidade"
         colunaED4.Nivel = 0
@@ -219,8 +209,8 @@ Partial Class frmCNHCofreLista
         colunaED4.ReadOnly = True
         colunaED4.Somatorio = False
         colunaED4.Tabela_Dominio = ""
-        colunaED4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        colunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextColuna
+        colunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        colunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         colunaED4.Visible = True
         colunaED4.Width = 100
         colunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -231,7 +221,6 @@ Partial Class frmCNHCofreLista
         colunaED5.HeaderText = "Requerimento"
         colunaED5.Historico_PRCombos = ""
         colunaED5.Mascara = ""
-        colunaED5.MontaCelulaPorEvento = False
         colunaED5.Mostrar_Codigo_Dominio = False
         colunaED5.Name = "nroRequerimento"
         colunaED5.Nivel = 0
@@ -239,42 +228,31 @@ Partial Class frmCNHCofreLista
         colunaED5.ReadOnly = True
         colunaED5.Somatorio = False
         colunaED5.Tabela_Dominio = ""
-        colunaED5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        colunaED5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextColuna
+        colunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        colunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         colunaED5.Visible = True
         colunaED5.Width = 100
-        Me.dgCNHsCofre.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {colunaED1, colunaED2, colunaED3, colunaED4, colunaED5})
+        Me.dgCNHsCofre.Colunas.AddRange(New JalsaRia.ColunaED() {colunaED1, colunaED2, colunaED3, colunaED4, colunaED5})
         Me.dgCNHsCofre.ContadorPlural = "itens listados"
         Me.dgCNHsCofre.ContadorSingular = "item listado"
         Me.dgCNHsCofre.Controls.Add(Me.tbcPesquisa)
         Me.dgCNHsCofre.Dialogo = False
         Me.dgCNHsCofre.GridLines = False
         Me.dgCNHsCofre.InfoStatus = ""
-        Me.dgCNHsCofre.LaguraBotoesLaterais = CType(100, PRInfraStr.Controls.Listas.enLarguraBotoesLaterais)
+        Me.dgCNHsCofre.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.dgCNHsCofre.LinhaColunaBaseZERO = True
         Me.dgCNHsCofre.ListaDragImage = Nothing
         Me.dgCNHsCofre.Location = New System.Drawing.Point(0, 0)
-        Me.dgCNHsCofre.MargemLateralExterna = 7
-        Me.dgCNHsCofre.MargemVerticalExterna = 3
         Me.dgCNHsCofre.MultiSelect = True
         Me.dgCNHsCofre.Name = "dgCNHsCofre"
-        Me.dgCNHsCofre.NaoSelecionar = False
-        Me.dgCNHsCofre.NiveisTreeView = ""
-        Me.dgCNHsCofre.OrientacaoImpressao = CType(0, PRInfraStr.Util.Relatorios.OrientacaoImpressao)
+        Me.dgCNHsCofre.SelecaoDesabilitada = False
+        Me.dgCNHsCofre.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.dgCNHsCofre.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgCNHsCofre.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgCNHsCofre.PermitirOrdenacaoPorColuna = True
-        Me.dgCNHsCofre.PodeCopiar = True
-        Me.dgCNHsCofre.ReadOnly = False
         Me.dgCNHsCofre.Size = New System.Drawing.Size(747, 536)
-        Me.dgCNHsCofre.SmallIcons = Nothing
-        Me.dgCNHsCofre.StatusBarVisible = True
+        Me.dgCNHsCofre.BarraStatus = True
         Me.dgCNHsCofre.TabIndex = 0
-        Me.dgCNHsCofre.TipoDeVisualizacaoSelecionado = CType(1, PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao)
-        Me.dgCNHsCofre.TituloItemTreeView = ""
-        Me.dgCNHsCofre.ToolTipText = ""
         Me.dgCNHsCofre.TotalizacaoAtiva = False
-        Me.dgCNHsCofre.VisualizacaoListaArvore = False
         '
         'tbcPesquisa
         '
@@ -301,12 +279,9 @@ Partial Class frmCNHCofreLista
         '
         'txtSetor
         '
-        Me.txtSetor.AcceptsReturn = False
-        Me.txtSetor.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtSetor.CaracteresAceitos = ""
-        Me.txtSetor.CaracteresNaoAceitos = ""
-        Me.txtSetor.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.txtSetor.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtSetor.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtSetor.TabelaAceitos = ""
+        Me.txtSetor.TabelaNaoAceitos = ""
         Me.txtSetor.LabelText = "Setor:"
         Me.txtSetor.LeftControl = 60
         Me.txtSetor.Location = New System.Drawing.Point(6, 44)
@@ -316,27 +291,19 @@ Partial Class frmCNHCofreLista
         Me.txtSetor.Multiline = False
         Me.txtSetor.Name = "txtSetor"
         Me.txtSetor.NoBorderReadOnly = False
-        Me.txtSetor.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtSetor.ReadOnly = False
         Me.txtSetor.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtSetor.SelTextNoFoco = False
         Me.txtSetor.Size = New System.Drawing.Size(197, 20)
         Me.txtSetor.SomenteMaiusculas = True
-        Me.txtSetor.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Padrao
+        Me.txtSetor.UsarAceitosNaoAceitos = False
         Me.txtSetor.TabIndex = 52
-        Me.txtSetor.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtSetor.TextMask = ""
-        Me.txtSetor.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtSetor.ToolTipText = ""
+        Me.txtSetor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtCliente
         '
-        Me.txtCliente.AcceptsReturn = False
-        Me.txtCliente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtCliente.CaracteresAceitos = ""
-        Me.txtCliente.CaracteresNaoAceitos = ""
-        Me.txtCliente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.txtCliente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtCliente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtCliente.TabelaAceitos = ""
+        Me.txtCliente.TabelaNaoAceitos = ""
         Me.txtCliente.LabelText = "Cliente:"
         Me.txtCliente.LeftControl = 60
         Me.txtCliente.Location = New System.Drawing.Point(6, 18)
@@ -346,18 +313,13 @@ Partial Class frmCNHCofreLista
         Me.txtCliente.Multiline = False
         Me.txtCliente.Name = "txtCliente"
         Me.txtCliente.NoBorderReadOnly = False
-        Me.txtCliente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtCliente.ReadOnly = False
         Me.txtCliente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtCliente.SelTextNoFoco = False
         Me.txtCliente.Size = New System.Drawing.Size(197, 20)
         Me.txtCliente.SomenteMaiusculas = True
-        Me.txtCliente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Padrao
+        Me.txtCliente.UsarAceitosNaoAceitos = False
         Me.txtCliente.TabIndex = 51
-        Me.txtCliente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtCliente.TextMask = ""
-        Me.txtCliente.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtCliente.ToolTipText = ""
+        Me.txtCliente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'grpSituacao
         '
@@ -415,12 +377,9 @@ Partial Class frmCNHCofreLista
         '
         'prNroCNH
         '
-        Me.prNroCNH.AcceptsReturn = False
-        Me.prNroCNH.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prNroCNH.CaracteresAceitos = ""
-        Me.prNroCNH.CaracteresNaoAceitos = ""
-        Me.prNroCNH.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prNroCNH.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prNroCNH.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prNroCNH.TabelaAceitos = ""
+        Me.prNroCNH.TabelaNaoAceitos = ""
         Me.prNroCNH.LabelText = "Nro CNH:"
         Me.prNroCNH.LeftControl = 90
         Me.prNroCNH.Location = New System.Drawing.Point(6, 44)
@@ -430,27 +389,19 @@ Partial Class frmCNHCofreLista
         Me.prNroCNH.Multiline = False
         Me.prNroCNH.Name = "prNroCNH"
         Me.prNroCNH.NoBorderReadOnly = False
-        Me.prNroCNH.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prNroCNH.ReadOnly = False
         Me.prNroCNH.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prNroCNH.SelTextNoFoco = False
         Me.prNroCNH.Size = New System.Drawing.Size(213, 20)
         Me.prNroCNH.SomenteMaiusculas = True
-        Me.prNroCNH.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Padrao
+        Me.prNroCNH.UsarAceitosNaoAceitos = False
         Me.prNroCNH.TabIndex = 1
-        Me.prNroCNH.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prNroCNH.TextMask = ""
-        Me.prNroCNH.Tipo = PRInfraStr.Controls.TipoDigitacao.Numerico
-        Me.prNroCNH.ToolTipText = ""
+        Me.prNroCNH.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prNroForm
         '
-        Me.prNroForm.AcceptsReturn = False
-        Me.prNroForm.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prNroForm.CaracteresAceitos = ""
-        Me.prNroForm.CaracteresNaoAceitos = ""
-        Me.prNroForm.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prNroForm.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prNroForm.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prNroForm.TabelaAceitos = ""
+        Me.prNroForm.TabelaNaoAceitos = ""
         Me.prNroForm.LabelText = "Nro Formulário:"
         Me.prNroForm.LeftControl = 90
         Me.prNroForm.Location = New System.Drawing.Point(6, 18)
@@ -460,18 +411,13 @@ Partial Class frmCNHCofreLista
         Me.prNroForm.Multiline = False
         Me.prNroForm.Name = "prNroForm"
         Me.prNroForm.NoBorderReadOnly = False
-        Me.prNroForm.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prNroForm.ReadOnly = False
         Me.prNroForm.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prNroForm.SelTextNoFoco = False
         Me.prNroForm.Size = New System.Drawing.Size(213, 20)
         Me.prNroForm.SomenteMaiusculas = True
-        Me.prNroForm.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Padrao
+        Me.prNroForm.UsarAceitosNaoAceitos = False
         Me.prNroForm.TabIndex = 0
-        Me.prNroForm.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prNroForm.TextMask = ""
-        Me.prNroForm.Tipo = PRInfraStr.Controls.TipoDigitacao.Numerico
-        Me.prNroForm.ToolTipText = ""
+        Me.prNroForm.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'frmCNHCofreLista
         '
@@ -492,16 +438,16 @@ Partial Class frmCNHCofreLista
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgCNHsCofre As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dgCNHsCofre As JalsaRia.prLista
     Friend WithEvents tbcPesquisa As System.Windows.Forms.TabControl
     Friend WithEvents tabGeral As System.Windows.Forms.TabPage
     Friend WithEvents tabCNH As System.Windows.Forms.TabPage
-    Friend WithEvents txtSetor As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtCliente As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtSetor As JalsaRia.prTextBox
+    Friend WithEvents txtCliente As JalsaRia.prTextBox
     Friend WithEvents grpSituacao As System.Windows.Forms.GroupBox
     Friend WithEvents chkDanificada As System.Windows.Forms.CheckBox
     Friend WithEvents chk2Via As System.Windows.Forms.CheckBox
     Friend WithEvents chkVencida As System.Windows.Forms.CheckBox
-    Friend WithEvents prNroForm As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents prNroCNH As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents prNroForm As JalsaRia.prTextBox
+    Friend WithEvents prNroCNH As JalsaRia.prTextBox
 End Class

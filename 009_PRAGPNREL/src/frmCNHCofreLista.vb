@@ -1,5 +1,5 @@
 Imports ZALVORO
-Imports PRInfraStr.Util.FunGen
+Imports JalsaRia.CFunGen
 
 Public Class frmCNHCofreLista
     ''' <summary>
@@ -14,7 +14,7 @@ Public Class frmCNHCofreLista
         'esta chamada é solicitada pelo Windows Form Designer.
         InitializeComponent()
 
-        moGpdReq = Automodulo.goGpdReq
+        moGpdReq = Modulo.goGpdReq
         Me.txtCliente.Text = PRInfraStr.Servidor.FunServ.getMTM.Cliente
         Me.txtSetor.Text = PRInfraStr.Servidor.FunServ.getMTM.Setor
         ' Without that login, client and sector stay fixed to the session values.
@@ -23,8 +23,8 @@ Public Class frmCNHCofreLista
             Me.txtSetor.ReadOnly = True
         End If
         'inicializa outros items iniciados
-        Me.dgCNHsCofre.getItemMenu("btnRequerimento").Enabled = False
-        Me.dgCNHsCofre.getItemMenu("btnEncaminhar").Enabled = False
+        Me.dgCNHsCofre.ItemMenu("btnRequerimento").Enabled = False
+        Me.dgCNHsCofre.ItemMenu("btnEncaminhar").Enabled = False
     End Sub
 
 #Region "CRUD"
@@ -79,24 +79,24 @@ Public Class frmCNHCofreLista
 
             If oCol Is Nothing = False Then
                 If oCol.Length > 0 Then
-                    Me.dgCNHsCofre.AddElemento(oCol)
-                    Me.dgCNHsCofre.AjustaTamanhoColunas()
+                    Me.dgCNHsCofre.AddElemento(oCol, True)
+                    Me.dgCNHsCofre.AjustaColunas()
                     ' A full page of 50 means more rows may exist, so "Mais" stays on and the next
                     ' start moves past this page (start 0 returns 50, next request starts at 50).
                     ' A shorter page ends paging.
                     If iQtdReg = oCol.Length Then
-                        Me.dgCNHsCofre.BotaoRodapeEnabled = True
+                        Me.dgCNHsCofre.BotaoRodapeEnable = True
                         iPrimeiroReg = iPrimeiroReg + iQtdReg
                     Else
-                        Me.dgCNHsCofre.BotaoRodapeEnabled = False
+                        Me.dgCNHsCofre.BotaoRodapeEnable = False
                     End If
                 Else
-                    Call Aviso("Nenhuma CNH se encontra no cofre.")
-                    Me.dgCNHsCofre.BotaoRodapeEnabled = False
+                    Call FunGen.Aviso("Nenhuma CNH se encontra no cofre.")
+                    Me.dgCNHsCofre.BotaoRodapeEnable = False
                 End If
             Else
-                Call Aviso("Nenhuma CNH se encontra no cofre.")
-                Me.dgCNHsCofre.BotaoRodapeEnabled = False
+                Call FunGen.Aviso("Nenhuma CNH se encontra no cofre.")
+                Me.dgCNHsCofre.BotaoRodapeEnable = False
             End If
         End Using
     End Sub
@@ -128,7 +128,7 @@ Public Class frmCNHCofreLista
                     End If
                 End If
             Else
-                Call Aviso("Nenhuma CNH selecionada.")
+                Call FunGen.Aviso("Nenhuma CNH selecionada.")
             End If
         Catch ex As Exception
             ' Rethrown with the same message so the menu handler reports it through TrataErro.
@@ -142,7 +142,7 @@ Public Class frmCNHCofreLista
                 Dim oED As ZALVORO.HabRecRecolhimentoCnhWS.recCnhCofreED = CType(Me.dgCNHsCofre.ItemEDSelecionado, ZALVORO.HabRecRecolhimentoCnhWS.recCnhCofreED)
                 Me.moGpdReq.Detalhes(oED.nroRequerimento)
             Else
-                Call Aviso("Nenhuma CNH selecionada.")
+                Call FunGen.Aviso("Nenhuma CNH selecionada.")
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -154,7 +154,7 @@ Public Class frmCNHCofreLista
     Private Sub LimpaLista()
         Try
             If Me.dgCNHsCofre.ContaItens > 0 Then
-                Me.dgCNHsCofre.ListClear()
+                Me.dgCNHsCofre.LimpaLista()
             End If
         Catch ex As Exception
             TrataErro(ex)
@@ -172,9 +172,9 @@ Public Class frmCNHCofreLista
         End Try
     End Sub
 
-    Private Sub dgCNHsCofre_ItemMenuClicado(ByVal sender As System.Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgCNHsCofre.ItemMenuClicado
+    Private Sub dgCNHsCofre_ItemMenuClicado(ByRef sToolName As String) Handles dgCNHsCofre.MenuClick
         Try
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "btnRequerimento"
                     Call Requerimento()
                 Case "btnEncaminhar"
@@ -185,12 +185,12 @@ Public Class frmCNHCofreLista
         End Try
     End Sub
 
-    Private Sub dgCNHsCofre_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgCNHsCofre.HabilitaItensMenuLista
+    Private Sub dgCNHsCofre_HabilitaItensMenuLista() Handles dgCNHsCofre.HabilitaItensMenuLista
         Try
             Dim bHabilita As Boolean
             bHabilita = Me.dgCNHsCofre.ItemEDSelecionado Is Nothing = False
-            Me.dgCNHsCofre.getItemMenu("btnRequerimento").Enabled = bHabilita
-            Me.dgCNHsCofre.getItemMenu("btnEncaminhar").Enabled = bHabilita
+            Me.dgCNHsCofre.ItemMenu("btnRequerimento").Enabled = bHabilita
+            Me.dgCNHsCofre.ItemMenu("btnEncaminhar").Enabled = bHabilita
         Catch ex As Exception
             TrataErro(ex)
         End Try

@@ -23,18 +23,18 @@ Partial Class frmCondutoresSuspensosLista
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim BotaoColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim cnh As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtValidadeCnh As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim uf As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim nome As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtImpedimento As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim processos As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Me.dgCondutoresSuspensos = New PRInfraStr.Controls.Listas.prDataGrid()
+        Dim BotaoColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim cnh As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtValidadeCnh As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim uf As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim nome As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtImpedimento As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim processos As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Me.dgCondutoresSuspensos = New JalsaRia.prLista()
         Me.chkCassacao = New System.Windows.Forms.CheckBox()
         Me.lblMotivo = New System.Windows.Forms.Label()
         Me.chkSuspensao = New System.Windows.Forms.CheckBox()
-        Me.prMunicipio = New PRInfraStr.Controls.Gerais.prCombo()
+        Me.prMunicipio = New JalsaRia.prCombo()
         Me.prValidacao = New PRInfraStr.Controls.Wizards.PRErrorProvider(Me.components)
         Me.dgCondutoresSuspensos.SuspendLayout()
         Me.SuspendLayout()
@@ -45,9 +45,8 @@ Partial Class frmCondutoresSuspensosLista
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgCondutoresSuspensos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgCondutoresSuspensos.BarraCriteriosAltura = 88
-        Me.dgCondutoresSuspensos.BarraCriteriosAtiva = True
-        Me.dgCondutoresSuspensos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgCondutoresSuspensos.AlturaCriterio = 88
+        Me.dgCondutoresSuspensos.TemCriterios = True
         Me.dgCondutoresSuspensos.BarraCriteriosInfoMsg = ""
         Me.dgCondutoresSuspensos.BarraCriteriosSSTab = Nothing
         Me.dgCondutoresSuspensos.BotaoDetalhesAlturaBotao = 23
@@ -62,19 +61,18 @@ Partial Class frmCondutoresSuspensosLista
         Me.dgCondutoresSuspensos.BotaoEditarTituloBotao = "Editar..."
         Me.dgCondutoresSuspensos.BotaoEditarToolTip = "Editar"
         Me.dgCondutoresSuspensos.BotaoEditarVisible = False
-        Me.dgCondutoresSuspensos.BotaoEliminar = False
         Me.dgCondutoresSuspensos.BotaoExcluirAlturaBotao = 23
         Me.dgCondutoresSuspensos.BotaoExcluirGerarBotao = True
         Me.dgCondutoresSuspensos.BotaoExcluirTitulo = "Excluir"
         Me.dgCondutoresSuspensos.BotaoExcluirTituloBotao = "Excluir"
         Me.dgCondutoresSuspensos.BotaoExcluirToolTip = "Excluir"
         Me.dgCondutoresSuspensos.BotaoExcluirVisible = False
-        Me.dgCondutoresSuspensos.BotaoImprimirEnabled = False
+        Me.dgCondutoresSuspensos.BotaoImprimirEnable = False
         Me.dgCondutoresSuspensos.BotaoImprimirText = "Imprimir"
         Me.dgCondutoresSuspensos.BotaoImprimirVisible = True
         Me.dgCondutoresSuspensos.BotaoLimparVisible = True
         Me.dgCondutoresSuspensos.BotaoLocalizarDefault = True
-        Me.dgCondutoresSuspensos.BotaoLocalizarEnabled = True
+        Me.dgCondutoresSuspensos.BotaoLocalizarEnable = True
         Me.dgCondutoresSuspensos.BotaoLocalizarText = "Localizar"
         Me.dgCondutoresSuspensos.BotaoLocalizarVisible = True
         Me.dgCondutoresSuspensos.BotaoMovBaixo = True
@@ -87,31 +85,28 @@ Partial Class frmCondutoresSuspensosLista
         Me.dgCondutoresSuspensos.BotaoNovoVisible = False
         Me.dgCondutoresSuspensos.BotaoOkEnabled = True
         Me.dgCondutoresSuspensos.BotaoOkTitulo = "OK"
-        Me.dgCondutoresSuspensos.BotaoRecolherVisible = True
-        Me.dgCondutoresSuspensos.BotaoRodapeEnabled = True
+        Me.dgCondutoresSuspensos.BotaoRodapeEnable = True
         Me.dgCondutoresSuspensos.BotaoRodapeText = "Mais"
         Me.dgCondutoresSuspensos.BotaoRodapeVisible = False
         Me.dgCondutoresSuspensos.BotoesAlinharAoTopoDoGrid = True
         Me.dgCondutoresSuspensos.BotoesFecharAjuda = True
         Me.dgCondutoresSuspensos.BotoesLaterais = True
-        Me.dgCondutoresSuspensos.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
+        Me.dgCondutoresSuspensos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgCondutoresSuspensos.CabecalhoMultiLinha = False
-        Me.dgCondutoresSuspensos.CancelaImpressao = False
         Me.dgCondutoresSuspensos.CheckBoxes = False
-        Dim ItemMenu1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim ItemMenu2 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
+        Dim ItemMenu1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim ItemMenu2 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
         ItemMenu1.AlturaBotao = 46
         ItemMenu1.BeginGroup = False
         ItemMenu1.Checked = False
         ItemMenu1.DefaultDblClick = False
-        ItemMenu1.DisponivelEmReadOnly = True
         ItemMenu1.Enabled = True
         ItemMenu1.GerarBotao = True
         ItemMenu1.Icone = Nothing
         ItemMenu1.ItemMenuPai = ""
         ItemMenu1.Name = "btnCopiarExcell"
         ItemMenu1.Nome = "btnCopiarExcell"
-        ItemMenu1.PossuiPermissao = True
+        ItemMenu1.TemPermissao = True
         ItemMenu1.Titulo = "Copiar para Excell"
         ItemMenu1.TituloBotao = "Copiar<br>para Excell"
         ItemMenu1.ToolTip = ""
@@ -121,21 +116,20 @@ Partial Class frmCondutoresSuspensosLista
         ItemMenu2.BeginGroup = False
         ItemMenu2.Checked = False
         ItemMenu2.DefaultDblClick = False
-        ItemMenu2.DisponivelEmReadOnly = True
         ItemMenu2.Enabled = True
         ItemMenu2.GerarBotao = True
         ItemMenu2.Icone = Nothing
         ItemMenu2.ItemMenuPai = ""
         ItemMenu2.Name = "btnCondutor"
         ItemMenu2.Nome = "btnCondutor"
-        ItemMenu2.PossuiPermissao = True
+        ItemMenu2.TemPermissao = True
         ItemMenu2.Titulo = "Condutor"
         ItemMenu2.TituloBotao = "Condutor"
         ItemMenu2.ToolTip = ""
         ItemMenu2.TransacoesAssociadas = ""
         ItemMenu2.Visible = True
-        Me.dgCondutoresSuspensos.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {ItemMenu1, ItemMenu2})
-        Me.dgCondutoresSuspensos.ColumnHeadersVisible = True
+        Me.dgCondutoresSuspensos.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {ItemMenu1, ItemMenu2})
+        Me.dgCondutoresSuspensos.CabecalhoColunasVisivel = True
         BotaoColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         BotaoColunaED1.ColunaFinal = -1
         BotaoColunaED1.ColunaInicial = -1
@@ -144,7 +138,6 @@ Partial Class frmCondutoresSuspensosLista
         BotaoColunaED1.HeaderText = "Município"
         BotaoColunaED1.Historico_PRCombos = ""
         BotaoColunaED1.Mascara = ""
-        BotaoColunaED1.MontaCelulaPorEvento = False
         BotaoColunaED1.Mostrar_Codigo_Dominio = False
         BotaoColunaED1.Name = "municipio"
         BotaoColunaED1.Nivel = 0
@@ -152,8 +145,8 @@ Partial Class frmCondutoresSuspensosLista
         BotaoColunaED1.ReadOnly = True
         BotaoColunaED1.Somatorio = False
         BotaoColunaED1.Tabela_Dominio = ""
-        BotaoColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.texto
-        BotaoColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        BotaoColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        BotaoColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         BotaoColunaED1.Visible = True
         BotaoColunaED1.Width = 100
         cnh.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -164,7 +157,6 @@ Partial Class frmCondutoresSuspensosLista
         cnh.HeaderText = "CNH"
         cnh.Historico_PRCombos = ""
         cnh.Mascara = ""
-        cnh.MontaCelulaPorEvento = False
         cnh.Mostrar_Codigo_Dominio = False
         cnh.Name = "cnh"
         cnh.Nivel = 0
@@ -172,8 +164,8 @@ Partial Class frmCondutoresSuspensosLista
         cnh.ReadOnly = True
         cnh.Somatorio = False
         cnh.Tabela_Dominio = ""
-        cnh.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.texto
-        cnh.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        cnh.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cnh.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cnh.Visible = True
         cnh.Width = 100
         dtValidadeCnh.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -184,7 +176,6 @@ Partial Class frmCondutoresSuspensosLista
         dtValidadeCnh.HeaderText = "Data Validade CNH"
         dtValidadeCnh.Historico_PRCombos = ""
         dtValidadeCnh.Mascara = ""
-        dtValidadeCnh.MontaCelulaPorEvento = False
         dtValidadeCnh.Mostrar_Codigo_Dominio = False
         dtValidadeCnh.Name = "dtValidadeCnh"
         dtValidadeCnh.Nivel = 0
@@ -192,8 +183,8 @@ Partial Class frmCondutoresSuspensosLista
         dtValidadeCnh.ReadOnly = True
         dtValidadeCnh.Somatorio = False
         dtValidadeCnh.Tabela_Dominio = ""
-        dtValidadeCnh.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.calendario
-        dtValidadeCnh.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        dtValidadeCnh.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        dtValidadeCnh.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtValidadeCnh.Visible = True
         dtValidadeCnh.Width = 100
         uf.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -204,7 +195,6 @@ Partial Class frmCondutoresSuspensosLista
         uf.HeaderText = "UF CNH"
         uf.Historico_PRCombos = ""
         uf.Mascara = ""
-        uf.MontaCelulaPorEvento = False
         uf.Mostrar_Codigo_Dominio = False
         uf.Name = "uf"
         uf.Nivel = 0
@@ -212,8 +202,8 @@ Partial Class frmCondutoresSuspensosLista
         uf.ReadOnly = True
         uf.Somatorio = False
         uf.Tabela_Dominio = ""
-        uf.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.texto
-        uf.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        uf.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        uf.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         uf.Visible = True
         uf.Width = 100
         nome.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -224,7 +214,6 @@ Partial Class frmCondutoresSuspensosLista
         nome.HeaderText = "Nome Condutor"
         nome.Historico_PRCombos = ""
         nome.Mascara = ""
-        nome.MontaCelulaPorEvento = False
         nome.Mostrar_Codigo_Dominio = False
         nome.Name = "nome"
         nome.Nivel = 0
@@ -232,8 +221,8 @@ Partial Class frmCondutoresSuspensosLista
         nome.ReadOnly = True
         nome.Somatorio = False
         nome.Tabela_Dominio = ""
-        nome.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.texto
-        nome.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        nome.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        nome.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         nome.Visible = True
         nome.Width = 100
         dtImpedimento.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -244,7 +233,6 @@ Partial Class frmCondutoresSuspensosLista
         dtImpedimento.HeaderText = "Data Impedimento"
         dtImpedimento.Historico_PRCombos = ""
         dtImpedimento.Mascara = ""
-        dtImpedimento.MontaCelulaPorEvento = False
         dtImpedimento.Mostrar_Codigo_Dominio = False
         dtImpedimento.Name = "dtImpedimento"
         dtImpedimento.Nivel = 0
@@ -252,8 +240,8 @@ Partial Class frmCondutoresSuspensosLista
         dtImpedimento.ReadOnly = True
         dtImpedimento.Somatorio = False
         dtImpedimento.Tabela_Dominio = ""
-        dtImpedimento.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.calendario
-        dtImpedimento.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        dtImpedimento.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        dtImpedimento.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtImpedimento.Visible = True
         dtImpedimento.Width = 100
         processos.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -264,7 +252,6 @@ Partial Class frmCondutoresSuspensosLista
         processos.HeaderText = "Processos"
         processos.Historico_PRCombos = ""
         processos.Mascara = ""
-        processos.MontaCelulaPorEvento = False
         processos.Mostrar_Codigo_Dominio = False
         processos.Name = "processos"
         processos.Nivel = 0
@@ -272,11 +259,11 @@ Partial Class frmCondutoresSuspensosLista
         processos.ReadOnly = True
         processos.Somatorio = False
         processos.Tabela_Dominio = ""
-        processos.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.texto
-        processos.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.tpTexto
+        processos.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        processos.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         processos.Visible = True
         processos.Width = 100
-        Me.dgCondutoresSuspensos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {BotaoColunaED1, cnh, dtValidadeCnh, uf, nome, dtImpedimento, processos})
+        Me.dgCondutoresSuspensos.Colunas.AddRange(New JalsaRia.ColunaED() {BotaoColunaED1, cnh, dtValidadeCnh, uf, nome, dtImpedimento, processos})
         Me.dgCondutoresSuspensos.ContadorPlural = "itens listados"
         Me.dgCondutoresSuspensos.ContadorSingular = "item listado"
         Me.dgCondutoresSuspensos.Controls.Add(Me.chkCassacao)
@@ -286,31 +273,20 @@ Partial Class frmCondutoresSuspensosLista
         Me.dgCondutoresSuspensos.Dialogo = False
         Me.dgCondutoresSuspensos.GridLines = False
         Me.dgCondutoresSuspensos.InfoStatus = ""
-        Me.dgCondutoresSuspensos.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais._75
+        Me.dgCondutoresSuspensos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dgCondutoresSuspensos.LinhaColunaBaseZERO = True
         Me.dgCondutoresSuspensos.ListaDragImage = Nothing
         Me.dgCondutoresSuspensos.Location = New System.Drawing.Point(0, 0)
-        Me.dgCondutoresSuspensos.MargemLateralExterna = 7
-        Me.dgCondutoresSuspensos.MargemVerticalExterna = 3
         Me.dgCondutoresSuspensos.MultiSelect = True
         Me.dgCondutoresSuspensos.Name = "dgCondutoresSuspensos"
-        Me.dgCondutoresSuspensos.NaoSelecionar = False
-        Me.dgCondutoresSuspensos.NiveisTreeView = ""
-        Me.dgCondutoresSuspensos.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dgCondutoresSuspensos.SelecaoDesabilitada = False
+        Me.dgCondutoresSuspensos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dgCondutoresSuspensos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgCondutoresSuspensos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgCondutoresSuspensos.PermitirOrdenacaoPorColuna = True
-        Me.dgCondutoresSuspensos.PodeCopiar = True
-        Me.dgCondutoresSuspensos.ReadOnly = False
         Me.dgCondutoresSuspensos.Size = New System.Drawing.Size(791, 460)
-        Me.dgCondutoresSuspensos.SmallIcons = Nothing
-        Me.dgCondutoresSuspensos.StatusBarVisible = True
+        Me.dgCondutoresSuspensos.BarraStatus = True
         Me.dgCondutoresSuspensos.TabIndex = 0
-        Me.dgCondutoresSuspensos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Detalhada
-        Me.dgCondutoresSuspensos.TituloItemTreeView = ""
-        Me.dgCondutoresSuspensos.ToolTipText = ""
         Me.dgCondutoresSuspensos.TotalizacaoAtiva = False
-        Me.dgCondutoresSuspensos.VisualizacaoListaArvore = False
         '
         'chkCassacao
         '
@@ -348,20 +324,18 @@ Partial Class frmCondutoresSuspensosLista
         Me.prMunicipio.ColDelim = ";"
         Me.prMunicipio.DisplayMember = ""
         Me.prMunicipio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
-        Me.prMunicipio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prMunicipio.LabelText = "Município:"
         Me.prMunicipio.LeftControl = 80
         Me.prMunicipio.Location = New System.Drawing.Point(12, 12)
         Me.prMunicipio.MaxLength = 0
         Me.prMunicipio.Name = "prMunicipio"
-        Me.prMunicipio.NomeChaveHistorico = ""
+        Me.prMunicipio.ChaveHistorico = ""
         Me.prMunicipio.ReadOnly = False
         Me.prMunicipio.Size = New System.Drawing.Size(435, 21)
         Me.prMunicipio.SomenteMaiusculas = False
         Me.prMunicipio.Sorted = False
         Me.prMunicipio.TabIndex = 1106
-        Me.prMunicipio.Tipo = PRInfraStr.Controls.TipoDigitacao.Letras
-        Me.prMunicipio.ToolTipText = ""
+        Me.prMunicipio.Tipo = JalsaRia.CFunGen.enTipo.Alfabetico
         Me.prMunicipio.UsarHistorico = False
         Me.prMunicipio.ValueCol = 0
         Me.prMunicipio.ValueMember = ""
@@ -386,8 +360,8 @@ Partial Class frmCondutoresSuspensosLista
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgCondutoresSuspensos As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prMunicipio As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents dgCondutoresSuspensos As JalsaRia.prLista
+    Friend WithEvents prMunicipio As JalsaRia.prCombo
     Friend WithEvents chkCassacao As System.Windows.Forms.CheckBox
     Friend WithEvents lblMotivo As System.Windows.Forms.Label
     Friend WithEvents chkSuspensao As System.Windows.Forms.CheckBox

@@ -36,7 +36,7 @@ Public Class frmCondutoresSuspensosLista
         InitializeComponent()
         Try
             AjustaControles()
-            FunGen.getMDI.objPref.getConfig.NaoAutoOcultarPainelCriterios = True
+            Geral.goGeral.ObjInterface.NaoAutoOcultarPainelCriterios = True
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
@@ -49,17 +49,17 @@ Public Class frmCondutoresSuspensosLista
     Private Sub AjustaControles()
         Try
             '/pegando o retorno da package de aplicacao
-            AppExcell = System.Type.GetTypeFromProgID("Excel.Application")
+            AppExcell = TipoExcel()
 
             ' Both items start disabled and are enabled only once the list has rows.
-            dgCondutoresSuspensos.getItemMenu("btnCopiarExcell").Enabled = False
-            dgCondutoresSuspensos.getItemMenu("btnCopiarExcell").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "CE"))
+            dgCondutoresSuspensos.ItemMenu("btnCopiarExcell").Enabled = False
+            dgCondutoresSuspensos.ItemMenu("btnCopiarExcell").SetaPermissao(New JalsaRia.CPermTrans("GPN", "CONDUTOR", "CE"))
 
-            dgCondutoresSuspensos.getItemMenu("btnCondutor").Enabled = False
-            dgCondutoresSuspensos.getItemMenu("btnCondutor").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "C"))
+            dgCondutoresSuspensos.ItemMenu("btnCondutor").Enabled = False
+            dgCondutoresSuspensos.ItemMenu("btnCondutor").SetaPermissao(New JalsaRia.CPermTrans("GPN", "CONDUTOR", "C"))
 
-            Dim bSuspensao As Boolean = New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "CS").Autorizado
-            Dim bCassacao As Boolean = New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "CONDUTOR", "CC").Autorizado
+            Dim bSuspensao As Boolean = New JalsaRia.CPermTrans("GPN", "CONDUTOR", "CS").Autorizado
+            Dim bCassacao As Boolean = New JalsaRia.CPermTrans("GPN", "CONDUTOR", "CC").Autorizado
 
             chkSuspensao.Visible = bSuspensao
             chkCassacao.Visible = bCassacao
@@ -69,7 +69,7 @@ Public Class frmCondutoresSuspensosLista
                 chkCassacao.Left = chkSuspensao.Left
             End If
 
-            FunEnd.MontaComboMunicCep(prMunicipio, "RS", True, True, False)
+            Call New JalsaRia.CEndereco().MontaComboMunicCEP(prMunicipio, "RS", True, True, False)
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -135,7 +135,7 @@ Public Class frmCondutoresSuspensosLista
 
                 If EdA IsNot Nothing Then
 
-                    dgCondutoresSuspensos.AddElemento(EdA)
+                    dgCondutoresSuspensos.AddElemento(EdA, True)
 
                     inicio = inicio + miQtdReg
 
@@ -150,7 +150,7 @@ Public Class frmCondutoresSuspensosLista
             If dgCondutoresSuspensos.ContaItens = 0 Then
                 FunGen.Aviso("Nenhum registro encontrado.", Nothing)
             Else
-                dgCondutoresSuspensos.AjustaTamanhoColunas()
+                dgCondutoresSuspensos.AjustaColunas()
             End If
 
 
@@ -163,7 +163,7 @@ Public Class frmCondutoresSuspensosLista
         End Try
     End Sub
 
-    Private Sub dgCondutoresSuspensos_BotaoLocalizarValida(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dgCondutoresSuspensos.BotaoLocalizarValida
+    Private Sub dgCondutoresSuspensos_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dgCondutoresSuspensos.Valida
         Try
             prValidacao.Clear()
 
@@ -172,7 +172,7 @@ Public Class frmCondutoresSuspensosLista
                 prValidacao.SetError(chkCassacao, "Selecione pelo menos um Motivo de Impedimento.")
             End If
 
-            e.bCancelaEnvio = prValidacao.Count > 0
+            bValida = Not prValidacao.Count > 0
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -186,9 +186,9 @@ Public Class frmCondutoresSuspensosLista
     Private Sub dgCondutoresSuspensos_HabilitaItensMenuLista() Handles dgCondutoresSuspensos.HabilitaItensMenuLista
         Try
 
-            dgCondutoresSuspensos.getItemMenu("btnCondutor").Enabled = dgCondutoresSuspensos.ContaItens > 0
-            ' Export also needs Excel to be available.
-            dgCondutoresSuspensos.getItemMenu("btnCopiarExcell").Enabled = dgCondutoresSuspensos.ContaItens > 0 AndAlso AppExcell IsNot Nothing
+            dgCondutoresSuspensos.ItemMenu("btnCondutor").Enabled = dgCondutoresSuspensos.ContaItens > 0
+            ' Export writes a CSV file; Excel, when there is one, opens it.
+            dgCondutoresSuspensos.ItemMenu("btnCopiarExcell").Enabled = dgCondutoresSuspensos.ContaItens > 0
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -202,7 +202,7 @@ Public Class frmCondutoresSuspensosLista
             If dgCondutoresSuspensos.ItemEDSelecionado IsNot Nothing Then
                 Dim objPRILAREN As Object
 
-                objPRILAREN = FunGen.getManutAM.PegaAutoModulo("PRILAREN")
+                objPRILAREN = Geral.goGeral.PegaAutoModulo("PRILAREN")
 
                 If objPRILAREN Is Nothing Then
                     FunGen.Aviso("Automódulo PRILAREN não foi carregado", Nothing)
@@ -225,8 +225,6 @@ Public Class frmCondutoresSuspensosLista
 
     Private Sub CopiarExcell()
         Try
-            If AppExcell Is Nothing = False Then
-
                 Dim objExcell As Object '/instancia da aplicacao  Excell
 
                 Dim sCab1 As String
@@ -269,6 +267,7 @@ Public Class frmCondutoresSuspensosLista
                 arquivo.Close()
 
                 ' Excel starts only after the file is closed, so it opens a fully written file.
+            If AppExcell Is Nothing = False Then
                 objExcell = Activator.CreateInstance(AppExcell)
 
                 objExcell.Workbooks.Open(PastaTemp() & sNomeArquivo)
@@ -281,7 +280,7 @@ Public Class frmCondutoresSuspensosLista
                 objExcell.Cells.EntireColumn.AutoFit()
                 objExcell.visible = True
             Else
-                FunGen.Aviso("Aplicação Excell não encontrada.", Nothing)
+                FunGen.Aviso("Aplicação Excell não encontrada. Arquivo gerado: " & PastaTemp() & sNomeArquivo, Nothing)
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -290,9 +289,9 @@ Public Class frmCondutoresSuspensosLista
 
 #End Region
 
-    Private Sub dgCondutoresSuspensos_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgCondutoresSuspensos.ItemMenuClicado
+    Private Sub dgCondutoresSuspensos_ItemMenuClicado(ByRef sToolName As String) Handles dgCondutoresSuspensos.MenuClick
         Try
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "btnCondutor"
                     Condutor()
                 Case "btnCopiarExcell"
@@ -325,7 +324,7 @@ Public Class frmCondutoresSuspensosLista
     Private Sub LimpaLista()
         Try
             If Me.dgCondutoresSuspensos.ContaItens > 0 Then
-                Me.dgCondutoresSuspensos.ListClear()
+                Me.dgCondutoresSuspensos.LimpaLista()
             End If
 
             If prValidacao.Count > 0 Then

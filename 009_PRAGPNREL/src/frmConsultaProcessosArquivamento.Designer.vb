@@ -23,34 +23,34 @@ Partial Class frmConsultaProcessosArquivamento
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED7 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED8 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED9 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED10 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED11 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED12 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED13 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ItemMenu1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim ItemMenu2 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Me.dgProcessosArquivamento = New PRInfraStr.Controls.Listas.prDataGrid
-        Me.prOrigem = New PRInfraStr.Controls.Gerais.prCombo
-        Me.prLocal = New PRInfraStr.Controls.Gerais.prCombo
-        Me.prAgrupador = New PRInfraStr.Controls.Gerais.prCombo
-        Me.prDtFinal = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prDtInicial = New PRInfraStr.Controls.Gerais.prDataHora
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED7 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED8 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED9 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED10 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED11 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED12 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED13 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ItemMenu1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim ItemMenu2 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Me.dgProcessosArquivamento = New JalsaRia.prLista
+        Me.prOrigem = New JalsaRia.prCombo
+        Me.prLocal = New JalsaRia.prCombo
+        Me.prAgrupador = New JalsaRia.prCombo
+        Me.prDtFinal = New JalsaRia.prDataHora
+        Me.prDtInicial = New JalsaRia.prDataHora
         Me.chkEvento799 = New System.Windows.Forms.CheckBox
         Me.chkEvento706 = New System.Windows.Forms.CheckBox
         Me.chkEvento705 = New System.Windows.Forms.CheckBox
         Me.lblSituacao = New System.Windows.Forms.Label
         Me.lblTpProcPenl = New System.Windows.Forms.Label
         Me.chkLBTiposProcesso = New System.Windows.Forms.CheckedListBox
-        Me.prTpInstauracao = New PRInfraStr.Controls.Gerais.prCombo
+        Me.prTpInstauracao = New JalsaRia.prCombo
         Me.prValidacao = New PRInfraStr.Controls.Wizards.PRErrorProvider(Me.components)
         Me.dgProcessosArquivamento.SuspendLayout()
         Me.SuspendLayout()
@@ -61,9 +61,8 @@ Partial Class frmConsultaProcessosArquivamento
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.dgProcessosArquivamento.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgProcessosArquivamento.BarraCriteriosAltura = 220
-        Me.dgProcessosArquivamento.BarraCriteriosAtiva = True
-        Me.dgProcessosArquivamento.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgProcessosArquivamento.AlturaCriterio = 220
+        Me.dgProcessosArquivamento.TemCriterios = True
         Me.dgProcessosArquivamento.BarraCriteriosInfoMsg = ""
         Me.dgProcessosArquivamento.BarraCriteriosSSTab = Nothing
         Me.dgProcessosArquivamento.BotaoDetalhesAlturaBotao = 23
@@ -78,19 +77,18 @@ Partial Class frmConsultaProcessosArquivamento
         Me.dgProcessosArquivamento.BotaoEditarTituloBotao = "Editar..."
         Me.dgProcessosArquivamento.BotaoEditarToolTip = "Editar"
         Me.dgProcessosArquivamento.BotaoEditarVisible = False
-        Me.dgProcessosArquivamento.BotaoEliminar = False
         Me.dgProcessosArquivamento.BotaoExcluirAlturaBotao = 23
         Me.dgProcessosArquivamento.BotaoExcluirGerarBotao = True
         Me.dgProcessosArquivamento.BotaoExcluirTitulo = "Excluir"
         Me.dgProcessosArquivamento.BotaoExcluirTituloBotao = "Excluir"
         Me.dgProcessosArquivamento.BotaoExcluirToolTip = "Excluir"
         Me.dgProcessosArquivamento.BotaoExcluirVisible = False
-        Me.dgProcessosArquivamento.BotaoImprimirEnabled = False
+        Me.dgProcessosArquivamento.BotaoImprimirEnable = False
         Me.dgProcessosArquivamento.BotaoImprimirText = "Imprimir"
         Me.dgProcessosArquivamento.BotaoImprimirVisible = True
         Me.dgProcessosArquivamento.BotaoLimparVisible = True
         Me.dgProcessosArquivamento.BotaoLocalizarDefault = True
-        Me.dgProcessosArquivamento.BotaoLocalizarEnabled = True
+        Me.dgProcessosArquivamento.BotaoLocalizarEnable = True
         Me.dgProcessosArquivamento.BotaoLocalizarText = "Localizar"
         Me.dgProcessosArquivamento.BotaoLocalizarVisible = True
         Me.dgProcessosArquivamento.BotaoMovBaixo = True
@@ -103,29 +101,26 @@ Partial Class frmConsultaProcessosArquivamento
         Me.dgProcessosArquivamento.BotaoNovoVisible = False
         Me.dgProcessosArquivamento.BotaoOkEnabled = True
         Me.dgProcessosArquivamento.BotaoOkTitulo = "OK"
-        Me.dgProcessosArquivamento.BotaoRecolherVisible = True
-        Me.dgProcessosArquivamento.BotaoRodapeEnabled = True
+        Me.dgProcessosArquivamento.BotaoRodapeEnable = True
         Me.dgProcessosArquivamento.BotaoRodapeText = "Mais"
         Me.dgProcessosArquivamento.BotaoRodapeVisible = False
         Me.dgProcessosArquivamento.BotoesAlinharAoTopoDoGrid = True
         Me.dgProcessosArquivamento.BotoesFecharAjuda = True
         Me.dgProcessosArquivamento.BotoesLaterais = True
-        Me.dgProcessosArquivamento.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
+        Me.dgProcessosArquivamento.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgProcessosArquivamento.CabecalhoMultiLinha = False
-        Me.dgProcessosArquivamento.CancelaImpressao = False
         Me.dgProcessosArquivamento.CheckBoxes = False
         ItemMenu1.AlturaBotao = 23
         ItemMenu1.BeginGroup = False
         ItemMenu1.Checked = False
         ItemMenu1.DefaultDblClick = False
-        ItemMenu1.DisponivelEmReadOnly = True
         ItemMenu1.Enabled = True
         ItemMenu1.GerarBotao = True
         ItemMenu1.Icone = Nothing
         ItemMenu1.ItemMenuPai = ""
         ItemMenu1.Name = "mnuArquivamento"
         ItemMenu1.Nome = "mnuArquivamento"
-        ItemMenu1.PossuiPermissao = True
+        ItemMenu1.TemPermissao = True
         ItemMenu1.Titulo = "Arquivamento"
         ItemMenu1.TituloBotao = "Arquivamento"
         ItemMenu1.ToolTip = ""
@@ -135,21 +130,20 @@ Partial Class frmConsultaProcessosArquivamento
         ItemMenu2.BeginGroup = False
         ItemMenu2.Checked = False
         ItemMenu2.DefaultDblClick = False
-        ItemMenu2.DisponivelEmReadOnly = True
         ItemMenu2.Enabled = True
         ItemMenu2.GerarBotao = True
         ItemMenu2.Icone = Nothing
         ItemMenu2.ItemMenuPai = ""
         ItemMenu2.Name = "mnuExcell"
         ItemMenu2.Nome = "mnuExcell"
-        ItemMenu2.PossuiPermissao = True
+        ItemMenu2.TemPermissao = True
         ItemMenu2.Titulo = "Gerar Excell"
         ItemMenu2.TituloBotao = "Gerar Excell"
         ItemMenu2.ToolTip = ""
         ItemMenu2.TransacoesAssociadas = ""
         ItemMenu2.Visible = True
-        Me.dgProcessosArquivamento.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {ItemMenu1, ItemMenu2})
-        Me.dgProcessosArquivamento.ColumnHeadersVisible = True
+        Me.dgProcessosArquivamento.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {ItemMenu1, ItemMenu2})
+        Me.dgProcessosArquivamento.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -158,7 +152,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED1.HeaderText = "Tipo Processo Penalidade"
         ColunaED1.Historico_PRCombos = ""
         ColunaED1.Mascara = ""
-        ColunaED1.MontaCelulaPorEvento = False
         ColunaED1.Mostrar_Codigo_Dominio = False
         ColunaED1.Name = "tipoProcessoPenalidade"
         ColunaED1.Nivel = 0
@@ -166,8 +159,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED1.ReadOnly = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED1.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -178,7 +171,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED2.HeaderText = "Processo Penalidade"
         ColunaED2.Historico_PRCombos = ""
         ColunaED2.Mascara = ""
-        ColunaED2.MontaCelulaPorEvento = False
         ColunaED2.Mostrar_Codigo_Dominio = False
         ColunaED2.Name = "codigoProcessoFormatado"
         ColunaED2.Nivel = 0
@@ -186,8 +178,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED2.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -198,7 +190,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED3.HeaderText = "Status"
         ColunaED3.Historico_PRCombos = ""
         ColunaED3.Mascara = ""
-        ColunaED3.MontaCelulaPorEvento = False
         ColunaED3.Mostrar_Codigo_Dominio = False
         ColunaED3.Name = "status"
         ColunaED3.Nivel = 0
@@ -206,8 +197,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED3.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -218,7 +209,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED4.HeaderText = "Situação"
         ColunaED4.Historico_PRCombos = ""
         ColunaED4.Mascara = ""
-        ColunaED4.MontaCelulaPorEvento = False
         ColunaED4.Mostrar_Codigo_Dominio = False
         ColunaED4.Name = "situacao"
         ColunaED4.Nivel = 0
@@ -226,8 +216,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED4.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -238,7 +228,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED5.HeaderText = "Requerimento"
         ColunaED5.Historico_PRCombos = ""
         ColunaED5.Mascara = ""
-        ColunaED5.MontaCelulaPorEvento = False
         ColunaED5.Mostrar_Codigo_Dominio = False
         ColunaED5.Name = "requerimentoSDDFormatado"
         ColunaED5.Nivel = 0
@@ -246,8 +235,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED5.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -258,7 +247,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED6.HeaderText = "Requerimento de Defesa"
         ColunaED6.Historico_PRCombos = ""
         ColunaED6.Mascara = ""
-        ColunaED6.MontaCelulaPorEvento = False
         ColunaED6.Mostrar_Codigo_Dominio = False
         ColunaED6.Name = "requerimentoDefesaFormatado"
         ColunaED6.Nivel = 0
@@ -266,8 +254,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED6.ReadOnly = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED6.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -278,7 +266,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED7.HeaderText = "Requerimento JARI"
         ColunaED7.Historico_PRCombos = ""
         ColunaED7.Mascara = ""
-        ColunaED7.MontaCelulaPorEvento = False
         ColunaED7.Mostrar_Codigo_Dominio = False
         ColunaED7.Name = "requerimentoJariFormatado"
         ColunaED7.Nivel = 0
@@ -286,8 +273,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED7.ReadOnly = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED7.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -298,7 +285,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED8.HeaderText = "Requerimento CETRAN"
         ColunaED8.Historico_PRCombos = ""
         ColunaED8.Mascara = ""
-        ColunaED8.MontaCelulaPorEvento = False
         ColunaED8.Mostrar_Codigo_Dominio = False
         ColunaED8.Name = "requerimentoCetranFormatado"
         ColunaED8.Nivel = 0
@@ -306,8 +292,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED8.ReadOnly = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED8.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -318,7 +304,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED9.HeaderText = "Data Situação"
         ColunaED9.Historico_PRCombos = ""
         ColunaED9.Mascara = ""
-        ColunaED9.MontaCelulaPorEvento = False
         ColunaED9.Mostrar_Codigo_Dominio = False
         ColunaED9.Name = "dataSituacao"
         ColunaED9.Nivel = 0
@@ -326,8 +311,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED9.ReadOnly = True
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
-        ColunaED9.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Data
-        ColunaED9.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 100
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -338,7 +323,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED10.HeaderText = "Condutor"
         ColunaED10.Historico_PRCombos = ""
         ColunaED10.Mascara = ""
-        ColunaED10.MontaCelulaPorEvento = False
         ColunaED10.Mostrar_Codigo_Dominio = False
         ColunaED10.Name = "nomeCondutor"
         ColunaED10.Nivel = 0
@@ -346,8 +330,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED10.ReadOnly = True
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED10.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 100
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -358,7 +342,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED11.HeaderText = "CNH"
         ColunaED11.Historico_PRCombos = ""
         ColunaED11.Mascara = ""
-        ColunaED11.MontaCelulaPorEvento = False
         ColunaED11.Mostrar_Codigo_Dominio = False
         ColunaED11.Name = "cnh"
         ColunaED11.Nivel = 0
@@ -366,8 +349,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED11.ReadOnly = True
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED11.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 100
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -378,7 +361,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED12.HeaderText = "Posse Último Requerimento"
         ColunaED12.Historico_PRCombos = ""
         ColunaED12.Mascara = ""
-        ColunaED12.MontaCelulaPorEvento = False
         ColunaED12.Mostrar_Codigo_Dominio = False
         ColunaED12.Name = "posseUltimoRequerimento"
         ColunaED12.Nivel = 0
@@ -386,8 +368,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED12.ReadOnly = True
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
-        ColunaED12.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED12.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = True
         ColunaED12.Width = 100
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -398,7 +380,6 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED13.HeaderText = "Origem Med. Adm."
         ColunaED13.Historico_PRCombos = ""
         ColunaED13.Mascara = ""
-        ColunaED13.MontaCelulaPorEvento = False
         ColunaED13.Mostrar_Codigo_Dominio = False
         ColunaED13.Name = "origemMedAdm"
         ColunaED13.Nivel = 0
@@ -406,11 +387,11 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED13.ReadOnly = True
         ColunaED13.Somatorio = False
         ColunaED13.Tabela_Dominio = ""
-        ColunaED13.Tag = PRInfraStr.Controls.Listas.ColunaED.enTypeTag.Normal
-        ColunaED13.Type = PRInfraStr.Controls.Listas.ColunaED.enTypeColunm.Text
+        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = False
         ColunaED13.Width = 100
-        Me.dgProcessosArquivamento.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11, ColunaED12, ColunaED13})
+        Me.dgProcessosArquivamento.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11, ColunaED12, ColunaED13})
         Me.dgProcessosArquivamento.ContadorPlural = "itens listados"
         Me.dgProcessosArquivamento.ContadorSingular = "item listado"
         Me.dgProcessosArquivamento.Controls.Add(Me.prOrigem)
@@ -428,31 +409,20 @@ Partial Class frmConsultaProcessosArquivamento
         Me.dgProcessosArquivamento.Dialogo = False
         Me.dgProcessosArquivamento.GridLines = False
         Me.dgProcessosArquivamento.InfoStatus = ""
-        Me.dgProcessosArquivamento.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.w100
+        Me.dgProcessosArquivamento.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.dgProcessosArquivamento.LinhaColunaBaseZERO = True
         Me.dgProcessosArquivamento.ListaDragImage = Nothing
         Me.dgProcessosArquivamento.Location = New System.Drawing.Point(0, 0)
-        Me.dgProcessosArquivamento.MargemLateralExterna = 7
-        Me.dgProcessosArquivamento.MargemVerticalExterna = 3
         Me.dgProcessosArquivamento.MultiSelect = True
         Me.dgProcessosArquivamento.Name = "dgProcessosArquivamento"
-        Me.dgProcessosArquivamento.NaoSelecionar = False
-        Me.dgProcessosArquivamento.NiveisTreeView = ""
-        Me.dgProcessosArquivamento.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dgProcessosArquivamento.SelecaoDesabilitada = False
+        Me.dgProcessosArquivamento.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dgProcessosArquivamento.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgProcessosArquivamento.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgProcessosArquivamento.PermitirOrdenacaoPorColuna = True
-        Me.dgProcessosArquivamento.PodeCopiar = True
-        Me.dgProcessosArquivamento.ReadOnly = False
         Me.dgProcessosArquivamento.Size = New System.Drawing.Size(802, 568)
-        Me.dgProcessosArquivamento.SmallIcons = Nothing
-        Me.dgProcessosArquivamento.StatusBarVisible = True
+        Me.dgProcessosArquivamento.BarraStatus = True
         Me.dgProcessosArquivamento.TabIndex = 0
-        Me.dgProcessosArquivamento.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Detalhes
-        Me.dgProcessosArquivamento.TituloItemTreeView = ""
-        Me.dgProcessosArquivamento.ToolTipText = ""
         Me.dgProcessosArquivamento.TotalizacaoAtiva = False
-        Me.dgProcessosArquivamento.VisualizacaoListaArvore = False
         '
         'prOrigem
         '
@@ -461,20 +431,18 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prOrigem.ColDelim = ";"
         Me.prOrigem.DisplayMember = ""
         Me.prOrigem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prOrigem.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prOrigem.LabelText = "Origem:"
         Me.prOrigem.LeftControl = 50
         Me.prOrigem.Location = New System.Drawing.Point(325, 193)
         Me.prOrigem.MaxLength = 0
         Me.prOrigem.Name = "prOrigem"
-        Me.prOrigem.NomeChaveHistorico = ""
+        Me.prOrigem.ChaveHistorico = ""
         Me.prOrigem.ReadOnly = False
         Me.prOrigem.Size = New System.Drawing.Size(322, 21)
         Me.prOrigem.SomenteMaiusculas = False
         Me.prOrigem.Sorted = False
         Me.prOrigem.TabIndex = 1135
-        Me.prOrigem.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfanumerico
-        Me.prOrigem.ToolTipText = ""
+        Me.prOrigem.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prOrigem.UsarHistorico = False
         Me.prOrigem.ValueCol = 0
         Me.prOrigem.ValueMember = ""
@@ -486,20 +454,18 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prLocal.ColDelim = ";"
         Me.prLocal.DisplayMember = ""
         Me.prLocal.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prLocal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prLocal.LabelText = "Local:"
         Me.prLocal.LeftControl = 75
         Me.prLocal.Location = New System.Drawing.Point(325, 157)
         Me.prLocal.MaxLength = 0
         Me.prLocal.Name = "prLocal"
-        Me.prLocal.NomeChaveHistorico = ""
+        Me.prLocal.ChaveHistorico = ""
         Me.prLocal.ReadOnly = False
         Me.prLocal.Size = New System.Drawing.Size(322, 21)
         Me.prLocal.SomenteMaiusculas = False
         Me.prLocal.Sorted = False
         Me.prLocal.TabIndex = 1134
-        Me.prLocal.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfanumerico
-        Me.prLocal.ToolTipText = ""
+        Me.prLocal.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prLocal.UsarHistorico = False
         Me.prLocal.ValueCol = 0
         Me.prLocal.ValueMember = ""
@@ -511,71 +477,57 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prAgrupador.ColDelim = ";"
         Me.prAgrupador.DisplayMember = ""
         Me.prAgrupador.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prAgrupador.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prAgrupador.LabelText = "Agrupador:"
         Me.prAgrupador.LeftControl = 75
         Me.prAgrupador.Location = New System.Drawing.Point(325, 130)
         Me.prAgrupador.MaxLength = 0
         Me.prAgrupador.Name = "prAgrupador"
-        Me.prAgrupador.NomeChaveHistorico = ""
+        Me.prAgrupador.ChaveHistorico = ""
         Me.prAgrupador.ReadOnly = False
         Me.prAgrupador.Size = New System.Drawing.Size(322, 21)
         Me.prAgrupador.SomenteMaiusculas = False
         Me.prAgrupador.Sorted = False
         Me.prAgrupador.TabIndex = 1133
-        Me.prAgrupador.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfanumerico
-        Me.prAgrupador.ToolTipText = ""
+        Me.prAgrupador.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prAgrupador.UsarHistorico = False
         Me.prAgrupador.ValueCol = 0
         Me.prAgrupador.ValueMember = ""
         '
         'prDtFinal
         '
-        Me.prDtFinal.AutoTab = False
         Me.prDtFinal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDtFinal.DataMaxima = ""
         Me.prDtFinal.DataMinima = ""
         Me.prDtFinal.ExibeCalendario = False
-        Me.prDtFinal.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDtFinal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDtFinal.LabelText = "a"
         Me.prDtFinal.LeftControl = 20
         Me.prDtFinal.Location = New System.Drawing.Point(168, 193)
         Me.prDtFinal.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDtFinal.Name = "prDtFinal"
         Me.prDtFinal.NoBorderReadOnly = False
-        Me.prDtFinal.Obrigatorio = False
+        Me.prDtFinal.ValorObrigatorio = False
         Me.prDtFinal.ReadOnly = False
-        Me.prDtFinal.SelTextNoFoco = False
         Me.prDtFinal.Size = New System.Drawing.Size(90, 20)
         Me.prDtFinal.TabIndex = 1132
-        Me.prDtFinal.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDtFinal.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDtFinal.ToolTipText = ""
+        Me.prDtFinal.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDtInicial
         '
-        Me.prDtInicial.AutoTab = False
         Me.prDtInicial.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDtInicial.DataMaxima = ""
         Me.prDtInicial.DataMinima = ""
         Me.prDtInicial.ExibeCalendario = False
-        Me.prDtInicial.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDtInicial.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDtInicial.LabelText = "Período:"
         Me.prDtInicial.LeftControl = 75
         Me.prDtInicial.Location = New System.Drawing.Point(12, 193)
         Me.prDtInicial.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDtInicial.Name = "prDtInicial"
         Me.prDtInicial.NoBorderReadOnly = False
-        Me.prDtInicial.Obrigatorio = False
+        Me.prDtInicial.ValorObrigatorio = False
         Me.prDtInicial.ReadOnly = False
-        Me.prDtInicial.SelTextNoFoco = False
         Me.prDtInicial.Size = New System.Drawing.Size(150, 20)
         Me.prDtInicial.TabIndex = 1131
-        Me.prDtInicial.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDtInicial.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDtInicial.ToolTipText = ""
+        Me.prDtInicial.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'chkEvento799
         '
@@ -642,20 +594,18 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prTpInstauracao.ColDelim = ";"
         Me.prTpInstauracao.DisplayMember = ""
         Me.prTpInstauracao.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prTpInstauracao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prTpInstauracao.LabelText = "Tipo de Instauração:"
         Me.prTpInstauracao.LeftControl = 140
         Me.prTpInstauracao.Location = New System.Drawing.Point(12, 14)
         Me.prTpInstauracao.MaxLength = 0
         Me.prTpInstauracao.Name = "prTpInstauracao"
-        Me.prTpInstauracao.NomeChaveHistorico = ""
+        Me.prTpInstauracao.ChaveHistorico = ""
         Me.prTpInstauracao.ReadOnly = False
         Me.prTpInstauracao.Size = New System.Drawing.Size(291, 21)
         Me.prTpInstauracao.SomenteMaiusculas = False
         Me.prTpInstauracao.Sorted = False
         Me.prTpInstauracao.TabIndex = 1124
-        Me.prTpInstauracao.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfanumerico
-        Me.prTpInstauracao.ToolTipText = ""
+        Me.prTpInstauracao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTpInstauracao.UsarHistorico = False
         Me.prTpInstauracao.ValueCol = 1
         Me.prTpInstauracao.ValueMember = ""
@@ -680,18 +630,18 @@ Partial Class frmConsultaProcessosArquivamento
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgProcessosArquivamento As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prTpInstauracao As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents dgProcessosArquivamento As JalsaRia.prLista
+    Friend WithEvents prTpInstauracao As JalsaRia.prCombo
     Friend WithEvents lblTpProcPenl As System.Windows.Forms.Label
     Friend WithEvents chkLBTiposProcesso As System.Windows.Forms.CheckedListBox
     Friend WithEvents chkEvento799 As System.Windows.Forms.CheckBox
     Friend WithEvents chkEvento706 As System.Windows.Forms.CheckBox
     Friend WithEvents chkEvento705 As System.Windows.Forms.CheckBox
     Friend WithEvents lblSituacao As System.Windows.Forms.Label
-    Friend WithEvents prDtFinal As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDtInicial As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prLocal As PRInfraStr.Controls.Gerais.prCombo
-    Friend WithEvents prAgrupador As PRInfraStr.Controls.Gerais.prCombo
-    Friend WithEvents prOrigem As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents prDtFinal As JalsaRia.prDataHora
+    Friend WithEvents prDtInicial As JalsaRia.prDataHora
+    Friend WithEvents prLocal As JalsaRia.prCombo
+    Friend WithEvents prAgrupador As JalsaRia.prCombo
+    Friend WithEvents prOrigem As JalsaRia.prCombo
     Friend WithEvents prValidacao As PRInfraStr.Controls.Wizards.PRErrorProvider
 End Class

@@ -10,15 +10,15 @@ Public Class frmConsultaProcessosArquivamento
         InitializeComponent()
 
         Try
-            FunGen.getMDI.objPref.getConfig.NaoAutoOcultarPainelCriterios = True
+            Geral.goGeral.ObjInterface.NaoAutoOcultarPainelCriterios = True
             ' Entries are "text;value" split on ColDelim ";" and read from ValueCol 1, so the
             ' blank entry has value 0. PreencheCriterios and MontaChkBoxTiposProcesso treat 0 as
             ' "no instauration filter".
             prTpInstauracao.AddItem(";0")
             prTpInstauracao.AddItem("Automático;1")
             prTpInstauracao.AddItem("Manual;2")
-            dgProcessosArquivamento.getItemMenu("mnuExcell").Enabled = False
-            dgProcessosArquivamento.getItemMenu("mnuArquivamento").SetaPermissao(New Servidor.Permissoes.Transacao("GPD", "REQ-ARQ-CS", "I"))
+            dgProcessosArquivamento.ItemMenu("mnuExcell").Enabled = False
+            dgProcessosArquivamento.ItemMenu("mnuArquivamento").SetaPermissao(New JalsaRia.CPermTrans("GPD", "REQ-ARQ-CS", "I"))
             MontaChkBoxTiposProcesso()
 
             ' The CPM sector works only with manually opened cases and filters by origin.
@@ -43,9 +43,9 @@ Public Class frmConsultaProcessosArquivamento
                 Call CGpnGen.goMontaCombo.MontaComboAgrupadorLocalEncam(prAgrupador, True)
             End If
 
-            ' Returns Nothing when Excel is not registered on the machine. The export menu then
-            ' stays disabled, and CopiarExcell does nothing.
-            AppExcell = Type.GetTypeFromProgID("Excel.Application")
+            ' Nothing when Excel can't be had: CopiarExcell then writes the CSV file and says where
+            ' it is.
+            AppExcell = TipoExcel()
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -86,7 +86,7 @@ Public Class frmConsultaProcessosArquivamento
         Dim GpnRelatoriosRN As GpnRelatoriosWS.GpnRelatoriosRNImplClient
 
         Try
-            If dgProcessosArquivamento.ContaItens > 0 Then dgProcessosArquivamento.ListClear()
+            If dgProcessosArquivamento.ContaItens > 0 Then dgProcessosArquivamento.LimpaLista()
             Cursor = Cursors.WaitCursor
             dgProcessosArquivamento.InfoStatus = "Aguarde!"
             cProcessoED = PreencheCriterios()
@@ -126,8 +126,8 @@ Public Class frmConsultaProcessosArquivamento
                     ' driver name.
                     Array.Sort(cListaProcessosED, New ComparaED())
 
-                    dgProcessosArquivamento.AddElemento(cListaProcessosED)
-                    dgProcessosArquivamento.AjustaTamanhoColunas()
+                    dgProcessosArquivamento.AddElemento(cListaProcessosED, True)
+                    dgProcessosArquivamento.AjustaColunas()
                 Else
                     FunGen.Aviso("Nenhum processo encontrado.")
                 End If
@@ -212,8 +212,6 @@ Public Class frmConsultaProcessosArquivamento
 
     Private Sub CopiarExcell()
         Try
-            If Not AppExcell Is Nothing Then
-
                 Me.Cursor = Cursors.WaitCursor
                 Dim nomeArquivo, arquivoUsar As String, tentativas As Integer
                 ' Millisecond gives only 0–999, so names repeat. The loop appends a counter until
@@ -262,6 +260,7 @@ Public Class frmConsultaProcessosArquivamento
 
                 ' The object is late-bound, so Workbooks, Rows and Cells are resolved at run time
                 ' through COM, not at compile time.
+            If Not AppExcell Is Nothing Then
                 Dim objTipoOO As Object = Activator.CreateInstance(AppExcell)
 
                 objTipoOO.Workbooks.Open(CGpnGen.PastaTemp() & arquivoUsar)
@@ -271,6 +270,8 @@ Public Class frmConsultaProcessosArquivamento
                 objTipoOO.Rows("2:1").Font.FontStyle = "Bold"
                 objTipoOO.Cells.EntireColumn.AutoFit()
                 objTipoOO.visible = True
+            Else
+                FunGen.Aviso("Aplicação Excell não encontrada. Arquivo gerado: " & CGpnGen.PastaTemp() & arquivoUsar)
             End If
             Cursor = Cursors.Default
         Catch ex As Exception
@@ -380,8 +381,7 @@ Public Class frmConsultaProcessosArquivamento
         End Try
     End Sub
 
-    Private Sub dgProcessosArquivamento_BotaoLocalizarValida(ByVal sender As Object, _
-    ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dgProcessosArquivamento.BotaoLocalizarValida
+    Private Sub dgProcessosArquivamento_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dgProcessosArquivamento.Valida
         Try
             prValidacao.Clear()
 
@@ -394,7 +394,7 @@ Public Class frmConsultaProcessosArquivamento
             End If
 
             ' Any error set above cancels the search.
-            e.bCancelaEnvio = (prValidacao.Count() > 0)
+            bValida = Not (prValidacao.Count() > 0)
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -402,20 +402,20 @@ Public Class frmConsultaProcessosArquivamento
 
     End Sub
 
-    Private Sub dgProcessosArquivamento_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgProcessosArquivamento.HabilitaItensMenuLista
+    Private Sub dgProcessosArquivamento_HabilitaItensMenuLista() Handles dgProcessosArquivamento.HabilitaItensMenuLista
         Try
-            ' Export needs both listed rows and an Excel type found at start-up.
-            dgProcessosArquivamento.getItemMenu("mnuExcell").Enabled = dgProcessosArquivamento.ContaItens() > 0 AndAlso Not AppExcell Is Nothing
+            ' Export needs listed rows.
+            dgProcessosArquivamento.ItemMenu("mnuExcell").Enabled = dgProcessosArquivamento.ContaItens() > 0
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dgProcessosArquivamento_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgProcessosArquivamento.ItemMenuClicado
+    Private Sub dgProcessosArquivamento_ItemMenuClicado(ByRef sToolName As String) Handles dgProcessosArquivamento.MenuClick
         Try
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "mnuArquivamento"
-                    Call Automodulo.goGpdReq.ArquivarEmLote()
+                    Call Modulo.goGpdReq.ArquivarEmLote()
                 Case "mnuExcell"
                     CopiarExcell()
             End Select

@@ -23,23 +23,21 @@ Partial Class frmObjAguardaRetornoCorreiosLista
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim ItemMenu1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim ItemMenu2 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED12 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED13 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED14 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED15 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED16 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED17 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED18 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED19 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Me.PrValorArray1 = New PRInfraStr.VBant.CtrlArray.prValorArray(Me.components)
-        Me.dgObjetos = New PRInfraStr.Controls.Listas.prDataGrid
-        CType(Me.PrValorArray1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Dim ItemMenu1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim ItemMenu2 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED12 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED13 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED14 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED15 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED16 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED17 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED18 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED19 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Me.dgObjetos = New JalsaRia.prLista
         Me.SuspendLayout()
         '
         'dgObjetos
@@ -48,9 +46,8 @@ Partial Class frmObjAguardaRetornoCorreiosLista
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgObjetos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgObjetos.BarraCriteriosAltura = 88
-        Me.dgObjetos.BarraCriteriosAtiva = False
-        Me.dgObjetos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgObjetos.AlturaCriterio = 88
+        Me.dgObjetos.TemCriterios = False
         Me.dgObjetos.BarraCriteriosInfoMsg = ""
         Me.dgObjetos.BarraCriteriosSSTab = Nothing
         Me.dgObjetos.BotaoDetalhesAlturaBotao = 23
@@ -65,19 +62,18 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         Me.dgObjetos.BotaoEditarTituloBotao = "Editar..."
         Me.dgObjetos.BotaoEditarToolTip = "Editar"
         Me.dgObjetos.BotaoEditarVisible = False
-        Me.dgObjetos.BotaoEliminar = False
         Me.dgObjetos.BotaoExcluirAlturaBotao = 23
         Me.dgObjetos.BotaoExcluirGerarBotao = True
         Me.dgObjetos.BotaoExcluirTitulo = "Excluir"
         Me.dgObjetos.BotaoExcluirTituloBotao = "Excluir"
         Me.dgObjetos.BotaoExcluirToolTip = "Excluir"
         Me.dgObjetos.BotaoExcluirVisible = False
-        Me.dgObjetos.BotaoImprimirEnabled = False
+        Me.dgObjetos.BotaoImprimirEnable = False
         Me.dgObjetos.BotaoImprimirText = "Imprimir"
         Me.dgObjetos.BotaoImprimirVisible = False
         Me.dgObjetos.BotaoLimparVisible = True
         Me.dgObjetos.BotaoLocalizarDefault = True
-        Me.dgObjetos.BotaoLocalizarEnabled = True
+        Me.dgObjetos.BotaoLocalizarEnable = True
         Me.dgObjetos.BotaoLocalizarText = "Localizar"
         Me.dgObjetos.BotaoLocalizarVisible = True
         Me.dgObjetos.BotaoMovBaixo = True
@@ -90,29 +86,26 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         Me.dgObjetos.BotaoNovoVisible = False
         Me.dgObjetos.BotaoOkEnabled = True
         Me.dgObjetos.BotaoOkTitulo = "OK"
-        Me.dgObjetos.BotaoRecolherVisible = True
-        Me.dgObjetos.BotaoRodapeEnabled = True
+        Me.dgObjetos.BotaoRodapeEnable = True
         Me.dgObjetos.BotaoRodapeText = "Mais"
         Me.dgObjetos.BotaoRodapeVisible = False
         Me.dgObjetos.BotoesAlinharAoTopoDoGrid = True
         Me.dgObjetos.BotoesFecharAjuda = True
         Me.dgObjetos.BotoesLaterais = True
-        Me.dgObjetos.BotoesMovimentoItens = Nothing
+        Me.dgObjetos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgObjetos.CabecalhoMultiLinha = False
-        Me.dgObjetos.CancelaImpressao = False
         Me.dgObjetos.CheckBoxes = False
         ItemMenu1.AlturaBotao = 23
         ItemMenu1.BeginGroup = True
         ItemMenu1.Checked = False
         ItemMenu1.DefaultDblClick = False
-        ItemMenu1.DisponivelEmReadOnly = True
         ItemMenu1.Enabled = True
         ItemMenu1.GerarBotao = True
         ItemMenu1.Icone = Nothing
         ItemMenu1.ItemMenuPai = ""
         ItemMenu1.Name = "mnuLocalizar"
         ItemMenu1.Nome = "mnuLocalizar"
-        ItemMenu1.PossuiPermissao = True
+        ItemMenu1.TemPermissao = True
         ItemMenu1.Titulo = "Localizar"
         ItemMenu1.TituloBotao = "Localizar"
         ItemMenu1.ToolTip = ""
@@ -122,21 +115,20 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ItemMenu2.BeginGroup = False
         ItemMenu2.Checked = False
         ItemMenu2.DefaultDblClick = False
-        ItemMenu2.DisponivelEmReadOnly = True
         ItemMenu2.Enabled = True
         ItemMenu2.GerarBotao = True
         ItemMenu2.Icone = Nothing
         ItemMenu2.ItemMenuPai = ""
         ItemMenu2.Name = "mnuExcell"
         ItemMenu2.Nome = "mnuExcell"
-        ItemMenu2.PossuiPermissao = True
+        ItemMenu2.TemPermissao = True
         ItemMenu2.Titulo = "Copiar para Excell"
         ItemMenu2.TituloBotao = "Copiar<br>para Excell"
         ItemMenu2.ToolTip = ""
         ItemMenu2.TransacoesAssociadas = ""
         ItemMenu2.Visible = True
-        Me.dgObjetos.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {ItemMenu1, ItemMenu2})
-        Me.dgObjetos.ColumnHeadersVisible = True
+        Me.dgObjetos.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {ItemMenu1, ItemMenu2})
+        Me.dgObjetos.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -145,7 +137,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED1.HeaderText = "Objeto"
         ColunaED1.Historico_PRCombos = ""
         ColunaED1.Mascara = ""
-        ColunaED1.MontaCelulaPorEvento = False
         ColunaED1.Mostrar_Codigo_Dominio = False
         ColunaED1.Name = "objeto"
         ColunaED1.Nivel = 0
@@ -154,7 +145,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
         ColunaED1.Tag = Nothing
-        ColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -165,7 +156,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED12.HeaderText = "NSA"
         ColunaED12.Historico_PRCombos = ""
         ColunaED12.Mascara = ""
-        ColunaED12.MontaCelulaPorEvento = False
         ColunaED12.Mostrar_Codigo_Dominio = False
         ColunaED12.Name = "nsa"
         ColunaED12.Nivel = 0
@@ -174,7 +164,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
         ColunaED12.Tag = Nothing
-        ColunaED12.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = True
         ColunaED12.Width = 100
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -185,7 +175,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED13.HeaderText = "Data Sedex"
         ColunaED13.Historico_PRCombos = ""
         ColunaED13.Mascara = ""
-        ColunaED13.MontaCelulaPorEvento = False
         ColunaED13.Mostrar_Codigo_Dominio = False
         ColunaED13.Name = "dthSedex"
         ColunaED13.Nivel = 0
@@ -193,8 +182,8 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED13.ReadOnly = True
         ColunaED13.Somatorio = False
         ColunaED13.Tabela_Dominio = ""
-        ColunaED13.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Data
-        ColunaED13.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = True
         ColunaED13.Width = 100
         ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -205,7 +194,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED14.HeaderText = "Dias Aguardando Retorno"
         ColunaED14.Historico_PRCombos = ""
         ColunaED14.Mascara = ""
-        ColunaED14.MontaCelulaPorEvento = False
         ColunaED14.Mostrar_Codigo_Dominio = False
         ColunaED14.Name = "diasAtraso"
         ColunaED14.Nivel = 0
@@ -214,7 +202,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED14.Somatorio = False
         ColunaED14.Tabela_Dominio = ""
         ColunaED14.Tag = Nothing
-        ColunaED14.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED14.Visible = True
         ColunaED14.Width = 100
         ColunaED15.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -225,7 +213,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED15.HeaderText = "Qtd. Tentativas"
         ColunaED15.Historico_PRCombos = ""
         ColunaED15.Mascara = ""
-        ColunaED15.MontaCelulaPorEvento = False
         ColunaED15.Mostrar_Codigo_Dominio = False
         ColunaED15.Name = "qtdTentativas"
         ColunaED15.Nivel = 0
@@ -234,7 +221,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED15.Somatorio = False
         ColunaED15.Tabela_Dominio = ""
         ColunaED15.Tag = Nothing
-        ColunaED15.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED15.Visible = True
         ColunaED15.Width = 100
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -245,7 +232,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED16.HeaderText = "Destinatário"
         ColunaED16.Historico_PRCombos = ""
         ColunaED16.Mascara = ""
-        ColunaED16.MontaCelulaPorEvento = False
         ColunaED16.Mostrar_Codigo_Dominio = False
         ColunaED16.Name = "nomeDestinatario"
         ColunaED16.Nivel = 0
@@ -254,7 +240,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED16.Somatorio = False
         ColunaED16.Tabela_Dominio = ""
         ColunaED16.Tag = Nothing
-        ColunaED16.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 100
         ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -265,7 +251,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED17.HeaderText = "Endereço"
         ColunaED17.Historico_PRCombos = ""
         ColunaED17.Mascara = ""
-        ColunaED17.MontaCelulaPorEvento = False
         ColunaED17.Mostrar_Codigo_Dominio = False
         ColunaED17.Name = "enderecoDestinatario"
         ColunaED17.Nivel = 0
@@ -274,7 +259,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED17.Somatorio = False
         ColunaED17.Tabela_Dominio = ""
         ColunaED17.Tag = Nothing
-        ColunaED17.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED17.Visible = True
         ColunaED17.Width = 100
         ColunaED18.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -285,7 +270,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED18.HeaderText = "Município"
         ColunaED18.Historico_PRCombos = ""
         ColunaED18.Mascara = ""
-        ColunaED18.MontaCelulaPorEvento = False
         ColunaED18.Mostrar_Codigo_Dominio = False
         ColunaED18.Name = "municipioDestinatario"
         ColunaED18.Nivel = 0
@@ -294,7 +278,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED18.Somatorio = False
         ColunaED18.Tabela_Dominio = ""
         ColunaED18.Tag = Nothing
-        ColunaED18.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED18.Visible = True
         ColunaED18.Width = 100
         ColunaED19.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -305,7 +289,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED19.HeaderText = "UF"
         ColunaED19.Historico_PRCombos = ""
         ColunaED19.Mascara = ""
-        ColunaED19.MontaCelulaPorEvento = False
         ColunaED19.Mostrar_Codigo_Dominio = False
         ColunaED19.Name = "ufDestinatario"
         ColunaED19.Nivel = 0
@@ -314,7 +297,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED19.Somatorio = False
         ColunaED19.Tabela_Dominio = ""
         ColunaED19.Tag = Nothing
-        ColunaED19.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED19.Visible = True
         ColunaED19.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -325,7 +308,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED2.HeaderText = "CEP"
         ColunaED2.Historico_PRCombos = ""
         ColunaED2.Mascara = ""
-        ColunaED2.MontaCelulaPorEvento = False
         ColunaED2.Mostrar_Codigo_Dominio = False
         ColunaED2.Name = "cepDestinatario"
         ColunaED2.Nivel = 0
@@ -334,7 +316,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
         ColunaED2.Tag = Nothing
-        ColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -345,7 +327,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED3.HeaderText = "Cod. Processo"
         ColunaED3.Historico_PRCombos = ""
         ColunaED3.Mascara = ""
-        ColunaED3.MontaCelulaPorEvento = False
         ColunaED3.Mostrar_Codigo_Dominio = False
         ColunaED3.Name = "codProcessoPenalidade"
         ColunaED3.Nivel = 0
@@ -354,7 +335,7 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
         ColunaED3.Tag = Nothing
-        ColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -365,7 +346,6 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED4.HeaderText = "Evento"
         ColunaED4.Historico_PRCombos = ""
         ColunaED4.Mascara = ""
-        ColunaED4.MontaCelulaPorEvento = False
         ColunaED4.Mostrar_Codigo_Dominio = False
         ColunaED4.Name = "eventoFormatado"
         ColunaED4.Nivel = 0
@@ -374,40 +354,29 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
         ColunaED4.Tag = Nothing
-        ColunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
-        Me.dgObjetos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED12, ColunaED13, ColunaED14, ColunaED15, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED2, ColunaED3, ColunaED4})
+        Me.dgObjetos.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED12, ColunaED13, ColunaED14, ColunaED15, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED2, ColunaED3, ColunaED4})
         Me.dgObjetos.ContadorPlural = "objetos listados"
         Me.dgObjetos.ContadorSingular = "objeto listado"
         Me.dgObjetos.Dialogo = False
         Me.dgObjetos.GridLines = False
         Me.dgObjetos.InfoStatus = ""
-        Me.dgObjetos.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.Padrao
+        Me.dgObjetos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dgObjetos.LinhaColunaBaseZERO = True
         Me.dgObjetos.ListaDragImage = Nothing
         Me.dgObjetos.Location = New System.Drawing.Point(1, 1)
-        Me.dgObjetos.MargemLateralExterna = 7
-        Me.dgObjetos.MargemVerticalExterna = 3
         Me.dgObjetos.MultiSelect = True
         Me.dgObjetos.Name = "dgObjetos"
-        Me.dgObjetos.NaoSelecionar = False
-        Me.dgObjetos.NiveisTreeView = ""
-        Me.dgObjetos.OrientacaoImpressao = Nothing
+        Me.dgObjetos.SelecaoDesabilitada = False
+        Me.dgObjetos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.dgObjetos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgObjetos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgObjetos.PermitirOrdenacaoPorColuna = True
-        Me.dgObjetos.PodeCopiar = True
-        Me.dgObjetos.ReadOnly = False
         Me.dgObjetos.Size = New System.Drawing.Size(724, 433)
-        Me.dgObjetos.SmallIcons = Nothing
-        Me.dgObjetos.StatusBarVisible = True
+        Me.dgObjetos.BarraStatus = True
         Me.dgObjetos.TabIndex = 2
-        Me.dgObjetos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Detalhes
-        Me.dgObjetos.TituloItemTreeView = ""
-        Me.dgObjetos.ToolTipText = ""
         Me.dgObjetos.TotalizacaoAtiva = False
-        Me.dgObjetos.VisualizacaoListaArvore = False
         '
         'frmObjAguardaRetornoCorreiosLista
         '
@@ -418,10 +387,8 @@ Partial Class frmObjAguardaRetornoCorreiosLista
         Me.MinimumSize = New System.Drawing.Size(635, 336)
         Me.Name = "frmObjAguardaRetornoCorreiosLista"
         Me.Text = "Objetos Aguardando Retorno dos Correios"
-        CType(Me.PrValorArray1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents PrValorArray1 As PRInfraStr.VBant.CtrlArray.prValorArray
-    Friend WithEvents dgObjetos As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dgObjetos As JalsaRia.prLista
 End Class

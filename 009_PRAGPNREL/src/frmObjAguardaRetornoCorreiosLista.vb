@@ -17,8 +17,8 @@ Public Class frmObjAguardaRetornoCorreiosLista
         dgObjetos.BotoesLaterais = True
 
         'Excell
-        AppExcell = Type.GetTypeFromProgID("Excel.Application")
-        dgObjetos.getItemMenu("mnuExcell").Enabled = False
+        AppExcell = TipoExcel()
+        dgObjetos.ItemMenu("mnuExcell").Enabled = False
 
     End Sub
 
@@ -31,7 +31,6 @@ Public Class frmObjAguardaRetornoCorreiosLista
             Dim lstListaLoc() As relObjAguardaCorreiosED = Localizar()
             If Not lstListaLoc Is Nothing Then
                 If lstListaLoc.Length > 0 Then
-                    If Not AppExcell Is Nothing Then
                         Dim AppExcell As Object
                         ' The suffix is only the current millisecond (0 to 999), so names can
                         ' repeat. The loop then appends _1, _2 and so on, for example
@@ -72,6 +71,7 @@ Public Class frmObjAguardaRetornoCorreiosLista
                         ' The local AppExcell hides the field here. Me.AppExcell is the Excel type
                         ' found by ProgID, and the local holds the late-bound Excel instance
                         ' created from it.
+                    If Not Me.AppExcell Is Nothing Then
                         AppExcell = Activator.CreateInstance(Me.AppExcell)
                         AppExcell.Workbooks.Open(ZALVORO.CGpnGen.PastaTemp() & Novo_NomeArquivo)
                         AppExcell.Rows("1:1").Font.FontStyle = "Bold" 'Linha do Titulo
@@ -79,7 +79,7 @@ Public Class frmObjAguardaRetornoCorreiosLista
                         AppExcell.Cells.EntireColumn.AutoFit()
                         AppExcell.visible = True
                     Else
-                        FunGen.Aviso("Aplicação Excell não encontrada.")
+                        FunGen.Aviso("Aplicação Excell não encontrada. Arquivo gerado: " & ZALVORO.CGpnGen.PastaTemp() & Novo_NomeArquivo)
                     End If
                 Else
                     FunGen.Aviso("Nenhum registro encontrado.")
@@ -96,16 +96,16 @@ Public Class frmObjAguardaRetornoCorreiosLista
     Private Sub PreencheLista()
         Try
             ' Disabling the export first keeps it off after a failed or empty search.
-            dgObjetos.getItemMenu("mnuExcell").Enabled = False
-            If dgObjetos.ContaItens > 0 Then dgObjetos.ListClear()
+            dgObjetos.ItemMenu("mnuExcell").Enabled = False
+            If dgObjetos.ContaItens > 0 Then dgObjetos.LimpaLista()
             Cursor.Current = Cursors.WaitCursor
             Dim lstListaLoc() As relObjAguardaCorreiosED = Localizar()
             If Not lstListaLoc Is Nothing Then
                 If lstListaLoc.Length > 0 Then
-                    dgObjetos.AddElemento(lstListaLoc)
-                    dgObjetos.AjustaTamanhoColunas()
+                    dgObjetos.AddElemento(lstListaLoc, True)
+                    dgObjetos.AjustaColunas()
                     'Excell
-                    dgObjetos.getItemMenu("mnuExcell").Enabled = True
+                    dgObjetos.ItemMenu("mnuExcell").Enabled = True
                 End If
             End If
             Cursor.Current = Cursors.Default
@@ -131,10 +131,10 @@ Public Class frmObjAguardaRetornoCorreiosLista
         End Try
     End Function
 
-    Private Sub dgObjetos_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgObjetos.ItemMenuClicado
+    Private Sub dgObjetos_ItemMenuClicado(ByRef sToolName As String) Handles dgObjetos.MenuClick
         Try
             ' These names must match the ItemMenu names set in the designer.
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "mnuLocalizar"
                     PreencheLista()
                 Case "mnuExcell"

@@ -23,14 +23,14 @@ Partial Class frmProcessosEncaminhadosLocalLista
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Me.dgProcessos = New PRInfraStr.Controls.Listas.prDataGrid()
-        Me.prCmbAgrupadores = New PRInfraStr.Controls.Gerais.prCombo()
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Me.dgProcessos = New JalsaRia.prLista()
+        Me.prCmbAgrupadores = New JalsaRia.prCombo()
         Me.prValidacao = New PRInfraStr.Controls.Wizards.PRErrorProvider(Me.components)
         Me.dgProcessos.SuspendLayout()
         Me.SuspendLayout()
@@ -41,9 +41,8 @@ Partial Class frmProcessosEncaminhadosLocalLista
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgProcessos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgProcessos.BarraCriteriosAltura = 88
-        Me.dgProcessos.BarraCriteriosAtiva = True
-        Me.dgProcessos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgProcessos.AlturaCriterio = 88
+        Me.dgProcessos.TemCriterios = True
         Me.dgProcessos.BarraCriteriosInfoMsg = ""
         Me.dgProcessos.BarraCriteriosSSTab = Nothing
         Me.dgProcessos.BotaoDetalhesAlturaBotao = 23
@@ -58,19 +57,18 @@ Partial Class frmProcessosEncaminhadosLocalLista
         Me.dgProcessos.BotaoEditarTituloBotao = "Editar..."
         Me.dgProcessos.BotaoEditarToolTip = "Editar"
         Me.dgProcessos.BotaoEditarVisible = False
-        Me.dgProcessos.BotaoEliminar = False
         Me.dgProcessos.BotaoExcluirAlturaBotao = 23
         Me.dgProcessos.BotaoExcluirGerarBotao = True
         Me.dgProcessos.BotaoExcluirTitulo = "Excluir"
         Me.dgProcessos.BotaoExcluirTituloBotao = "Excluir"
         Me.dgProcessos.BotaoExcluirToolTip = "Excluir"
         Me.dgProcessos.BotaoExcluirVisible = False
-        Me.dgProcessos.BotaoImprimirEnabled = False
+        Me.dgProcessos.BotaoImprimirEnable = False
         Me.dgProcessos.BotaoImprimirText = "Imprimir"
         Me.dgProcessos.BotaoImprimirVisible = True
         Me.dgProcessos.BotaoLimparVisible = True
         Me.dgProcessos.BotaoLocalizarDefault = True
-        Me.dgProcessos.BotaoLocalizarEnabled = True
+        Me.dgProcessos.BotaoLocalizarEnable = True
         Me.dgProcessos.BotaoLocalizarText = "Localizar"
         Me.dgProcessos.BotaoLocalizarVisible = True
         Me.dgProcessos.BotaoMovBaixo = True
@@ -83,18 +81,16 @@ Partial Class frmProcessosEncaminhadosLocalLista
         Me.dgProcessos.BotaoNovoVisible = False
         Me.dgProcessos.BotaoOkEnabled = True
         Me.dgProcessos.BotaoOkTitulo = "OK"
-        Me.dgProcessos.BotaoRecolherVisible = True
-        Me.dgProcessos.BotaoRodapeEnabled = True
+        Me.dgProcessos.BotaoRodapeEnable = True
         Me.dgProcessos.BotaoRodapeText = "Mais"
         Me.dgProcessos.BotaoRodapeVisible = False
         Me.dgProcessos.BotoesAlinharAoTopoDoGrid = True
         Me.dgProcessos.BotoesFecharAjuda = True
         Me.dgProcessos.BotoesLaterais = True
-        Me.dgProcessos.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.CimaBaixo
+        Me.dgProcessos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.MostrarNaDireita
         Me.dgProcessos.CabecalhoMultiLinha = False
-        Me.dgProcessos.CancelaImpressao = False
         Me.dgProcessos.CheckBoxes = False
-        Me.dgProcessos.ColumnHeadersVisible = True
+        Me.dgProcessos.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -103,7 +99,6 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED1.HeaderText = "Local"
         ColunaED1.Historico_PRCombos = ""
         ColunaED1.Mascara = ""
-        ColunaED1.MontaCelulaPorEvento = False
         ColunaED1.Mostrar_Codigo_Dominio = False
         ColunaED1.Name = "descLocal"
         ColunaED1.Nivel = 0
@@ -111,8 +106,8 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED1.ReadOnly = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Normal
-        ColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -123,7 +118,6 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED2.HeaderText = "Nome Condutor"
         ColunaED2.Historico_PRCombos = ""
         ColunaED2.Mascara = ""
-        ColunaED2.MontaCelulaPorEvento = False
         ColunaED2.Mostrar_Codigo_Dominio = False
         ColunaED2.Name = "nomeCondutor"
         ColunaED2.Nivel = 0
@@ -131,8 +125,8 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Normal
-        ColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -143,7 +137,6 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED3.HeaderText = "Cod. Processo"
         ColunaED3.Historico_PRCombos = ""
         ColunaED3.Mascara = ""
-        ColunaED3.MontaCelulaPorEvento = False
         ColunaED3.Mostrar_Codigo_Dominio = False
         ColunaED3.Name = "codProcessoPenalidade"
         ColunaED3.Nivel = 0
@@ -151,8 +144,8 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Normal
-        ColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -163,7 +156,6 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED4.HeaderText = "Requerimento"
         ColunaED4.Historico_PRCombos = ""
         ColunaED4.Mascara = ""
-        ColunaED4.MontaCelulaPorEvento = False
         ColunaED4.Mostrar_Codigo_Dominio = False
         ColunaED4.Name = "nroRequerimento"
         ColunaED4.Nivel = 0
@@ -171,8 +163,8 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Normal
-        ColunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -183,7 +175,6 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED5.HeaderText = "Status"
         ColunaED5.Historico_PRCombos = ""
         ColunaED5.Mascara = ""
-        ColunaED5.MontaCelulaPorEvento = False
         ColunaED5.Mostrar_Codigo_Dominio = False
         ColunaED5.Name = "descStatus"
         ColunaED5.Nivel = 0
@@ -191,8 +182,8 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Normal
-        ColunaED5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -203,7 +194,6 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED6.HeaderText = "Situação"
         ColunaED6.Historico_PRCombos = ""
         ColunaED6.Mascara = ""
-        ColunaED6.MontaCelulaPorEvento = False
         ColunaED6.Mostrar_Codigo_Dominio = False
         ColunaED6.Name = "descSituacao"
         ColunaED6.Nivel = 0
@@ -211,42 +201,31 @@ Partial Class frmProcessosEncaminhadosLocalLista
         ColunaED6.ReadOnly = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Normal
-        ColunaED6.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
-        Me.dgProcessos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6})
+        Me.dgProcessos.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6})
         Me.dgProcessos.ContadorPlural = "itens listados"
         Me.dgProcessos.ContadorSingular = "item listado"
         Me.dgProcessos.Controls.Add(Me.prCmbAgrupadores)
         Me.dgProcessos.Dialogo = False
         Me.dgProcessos.GridLines = False
         Me.dgProcessos.InfoStatus = ""
-        Me.dgProcessos.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.m
+        Me.dgProcessos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dgProcessos.LinhaColunaBaseZERO = True
         Me.dgProcessos.ListaDragImage = Nothing
         Me.dgProcessos.Location = New System.Drawing.Point(0, 0)
-        Me.dgProcessos.MargemLateralExterna = 7
-        Me.dgProcessos.MargemVerticalExterna = 3
         Me.dgProcessos.MultiSelect = True
         Me.dgProcessos.Name = "dgProcessos"
-        Me.dgProcessos.NaoSelecionar = False
-        Me.dgProcessos.NiveisTreeView = ""
-        Me.dgProcessos.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dgProcessos.SelecaoDesabilitada = False
+        Me.dgProcessos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dgProcessos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgProcessos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgProcessos.PermitirOrdenacaoPorColuna = True
-        Me.dgProcessos.PodeCopiar = True
-        Me.dgProcessos.ReadOnly = False
         Me.dgProcessos.Size = New System.Drawing.Size(854, 565)
-        Me.dgProcessos.SmallIcons = Nothing
-        Me.dgProcessos.StatusBarVisible = True
+        Me.dgProcessos.BarraStatus = True
         Me.dgProcessos.TabIndex = 0
-        Me.dgProcessos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.ListaArvore
-        Me.dgProcessos.TituloItemTreeView = ""
-        Me.dgProcessos.ToolTipText = ""
         Me.dgProcessos.TotalizacaoAtiva = False
-        Me.dgProcessos.VisualizacaoListaArvore = False
         '
         'prCmbAgrupadores
         '
@@ -255,20 +234,18 @@ Partial Class frmProcessosEncaminhadosLocalLista
         Me.prCmbAgrupadores.ColDelim = ";"
         Me.prCmbAgrupadores.DisplayMember = ""
         Me.prCmbAgrupadores.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
-        Me.prCmbAgrupadores.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prCmbAgrupadores.LabelText = "Agrupador:"
         Me.prCmbAgrupadores.LeftControl = 64
         Me.prCmbAgrupadores.Location = New System.Drawing.Point(12, 12)
         Me.prCmbAgrupadores.MaxLength = 0
         Me.prCmbAgrupadores.Name = "prCmbAgrupadores"
-        Me.prCmbAgrupadores.NomeChaveHistorico = ""
+        Me.prCmbAgrupadores.ChaveHistorico = ""
         Me.prCmbAgrupadores.ReadOnly = False
         Me.prCmbAgrupadores.Size = New System.Drawing.Size(433, 21)
         Me.prCmbAgrupadores.SomenteMaiusculas = False
         Me.prCmbAgrupadores.Sorted = False
         Me.prCmbAgrupadores.TabIndex = 1106
-        Me.prCmbAgrupadores.Tipo = PRInfraStr.Controls.TipoDigitacao.RwNumerico
-        Me.prCmbAgrupadores.ToolTipText = ""
+        Me.prCmbAgrupadores.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.prCmbAgrupadores.UsarHistorico = False
         Me.prCmbAgrupadores.ValueCol = 0
         Me.prCmbAgrupadores.ValueMember = ""
@@ -293,7 +270,7 @@ Partial Class frmProcessosEncaminhadosLocalLista
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgProcessos As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prCmbAgrupadores As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents dgProcessos As JalsaRia.prLista
+    Friend WithEvents prCmbAgrupadores As JalsaRia.prCombo
     Friend WithEvents prValidacao As PRInfraStr.Controls.Wizards.PRErrorProvider
 End Class

@@ -8,10 +8,10 @@ Public Class frmProcessosEncaminhadosLocalLista
         InitializeComponent()
         ZALVORO.CGpnGen.goMontaCombo.MontaComboAgrupadorLocalEncam(prCmbAgrupadores, False)
         '
-        AppExcell = Type.GetTypeFromProgID("Excel.Application")
+        AppExcell = TipoExcel()
     End Sub
     '
-    Private Sub dgProcessos_BotaoLocalizarEnvia(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgProcessos.BotaoLocalizarEnvia
+    Private Sub dgProcessos_BotaoLocalizarEnvia() Handles dgProcessos.BotaoLocalizarEnvia
         Try
             ' AddElemento appends, so rows from the previous search are cleared first.
             LimpaLista()
@@ -28,7 +28,7 @@ Public Class frmProcessosEncaminhadosLocalLista
                 ' The offset grows by miQtdReg per page: 0, 4000, 8000 and so on.
                 Dim vaMovimentacao() As ZALVORO.GpnRelatoriosWS.relProcessoEncamLocalED = proxy.listaProcessosEncaminhadosParaLocal(vlocalEncamED, New ZALVORO.GpnRelatoriosWS.propriedadesLista With {.primeiro = viPrimeiro, .quantidade = miQtdReg})
                 If Not vaMovimentacao Is Nothing Then
-                    dgProcessos.AddElemento(vaMovimentacao)
+                    dgProcessos.AddElemento(vaMovimentacao, True)
                     viPrimeiro = viPrimeiro + miQtdReg
                     ' A page shorter than miQtdReg is the last one. When the total is an exact
                     ' multiple, one more call is made, and it must return Nothing or an empty
@@ -39,28 +39,28 @@ Public Class frmProcessosEncaminhadosLocalLista
                 End If
             Loop
             If dgProcessos.ContaItens = 0 Then
-                PRInfraStr.Util.FunGen.Aviso("Nenhum registro encontrado.", Nothing)
+                FunGen.Aviso("Nenhum registro encontrado.", Nothing)
             Else
-                dgProcessos.AjustaTamanhoColunas()
+                dgProcessos.AjustaColunas()
             End If
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         Catch ex As Exception
             ' The call can fail partway through paging, so the cursor is reset here as well.
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
     '
     Private Sub LimpaLista()
         Try
-            If Me.dgProcessos.ContaItens > 0 Then Me.dgProcessos.ListClear()
+            If Me.dgProcessos.ContaItens > 0 Then Me.dgProcessos.LimpaLista()
             If Me.prValidacao.Count > 0 Then Me.prValidacao.Clear()
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
     '
-    Private Sub dgProcessos_BotaoLocalizarValida(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dgProcessos.BotaoLocalizarValida
+    Private Sub dgProcessos_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dgProcessos.Valida
         Try
             prValidacao.Clear()
             '
@@ -68,9 +68,9 @@ Public Class frmProcessosEncaminhadosLocalLista
                 prValidacao.SetError(prCmbAgrupadores, "Agrupador deve ser informado")
             End If
             '
-            e.bCancelaEnvio = prValidacao.Count > 0
+            bValida = Not prValidacao.Count > 0
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
     '
@@ -79,7 +79,7 @@ Public Class frmProcessosEncaminhadosLocalLista
             ' Changing the group clears the grid so it never shows another group's rows.
             LimpaLista()
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
     '

@@ -22,20 +22,17 @@ Partial Class frmQuantCondSuspCass
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.prCondSuspensos = New PRInfraStr.Controls.Gerais.prValor
-        Me.prCondSuspensosCumprindo = New PRInfraStr.Controls.Gerais.prValor
-        Me.prCondCassados = New PRInfraStr.Controls.Gerais.prValor
-        Me.prCondCassadosCumprindo = New PRInfraStr.Controls.Gerais.prValor
-        Me.prAtualizar = New PRInfraStr.Controls.Gerais.prButton
+        Me.prCondSuspensos = New JalsaRia.prTextBox
+        Me.prCondSuspensosCumprindo = New JalsaRia.prTextBox
+        Me.prCondCassados = New JalsaRia.prTextBox
+        Me.prCondCassadosCumprindo = New JalsaRia.prTextBox
+        Me.prAtualizar = New JalsaRia.prButton
         Me.SuspendLayout()
         '
         'prCondSuspensos
         '
-        Me.prCondSuspensos.AutoTab = True
-        Me.prCondSuspensos.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prCondSuspensos.Decimais = CType(0, Byte)
-        Me.prCondSuspensos.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prCondSuspensos.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prCondSuspensos.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prCondSuspensos.VlrMaxDecimais = CType(0, Byte)
         Me.prCondSuspensos.LabelText = "Quantidade de Condutores Suspensos:"
         Me.prCondSuspensos.LeftControl = 306
         Me.prCondSuspensos.LimpaQuandoZero = True
@@ -44,22 +41,16 @@ Partial Class frmQuantCondSuspCass
         Me.prCondSuspensos.Name = "prCondSuspensos"
         Me.prCondSuspensos.NoBorderReadOnly = True
         Me.prCondSuspensos.ReadOnly = True
-        Me.prCondSuspensos.SelTextNoFoco = False
         Me.prCondSuspensos.Size = New System.Drawing.Size(430, 20)
         Me.prCondSuspensos.TabIndex = 6
         Me.prCondSuspensos.TabStop = False
-        Me.prCondSuspensos.Tamanho = CType(12, Byte)
-        Me.prCondSuspensos.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.prCondSuspensos.TextMask = "0"
-        Me.prCondSuspensos.ToolTipText = ""
+        Me.prCondSuspensos.VlrMaxTamanho = CType(12, Byte)
+        Me.prCondSuspensos.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prCondSuspensosCumprindo
         '
-        Me.prCondSuspensosCumprindo.AutoTab = True
-        Me.prCondSuspensosCumprindo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prCondSuspensosCumprindo.Decimais = CType(0, Byte)
-        Me.prCondSuspensosCumprindo.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prCondSuspensosCumprindo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prCondSuspensosCumprindo.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prCondSuspensosCumprindo.VlrMaxDecimais = CType(0, Byte)
         Me.prCondSuspensosCumprindo.LabelText = "Quantidade de Condutores Suspensos Cumprindo Penalidade:"
         Me.prCondSuspensosCumprindo.LeftControl = 306
         Me.prCondSuspensosCumprindo.LimpaQuandoZero = True
@@ -68,22 +59,16 @@ Partial Class frmQuantCondSuspCass
         Me.prCondSuspensosCumprindo.Name = "prCondSuspensosCumprindo"
         Me.prCondSuspensosCumprindo.NoBorderReadOnly = True
         Me.prCondSuspensosCumprindo.ReadOnly = True
-        Me.prCondSuspensosCumprindo.SelTextNoFoco = False
         Me.prCondSuspensosCumprindo.Size = New System.Drawing.Size(430, 20)
         Me.prCondSuspensosCumprindo.TabIndex = 7
         Me.prCondSuspensosCumprindo.TabStop = False
-        Me.prCondSuspensosCumprindo.Tamanho = CType(12, Byte)
-        Me.prCondSuspensosCumprindo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.prCondSuspensosCumprindo.TextMask = "0"
-        Me.prCondSuspensosCumprindo.ToolTipText = ""
+        Me.prCondSuspensosCumprindo.VlrMaxTamanho = CType(12, Byte)
+        Me.prCondSuspensosCumprindo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prCondCassados
         '
-        Me.prCondCassados.AutoTab = True
-        Me.prCondCassados.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prCondCassados.Decimais = CType(0, Byte)
-        Me.prCondCassados.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prCondCassados.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prCondCassados.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prCondCassados.VlrMaxDecimais = CType(0, Byte)
         Me.prCondCassados.LabelText = "Quantidade de Condutores Cassados:"
         Me.prCondCassados.LeftControl = 306
         Me.prCondCassados.LimpaQuandoZero = True
@@ -92,22 +77,16 @@ Partial Class frmQuantCondSuspCass
         Me.prCondCassados.Name = "prCondCassados"
         Me.prCondCassados.NoBorderReadOnly = True
         Me.prCondCassados.ReadOnly = True
-        Me.prCondCassados.SelTextNoFoco = False
         Me.prCondCassados.Size = New System.Drawing.Size(430, 20)
         Me.prCondCassados.TabIndex = 8
         Me.prCondCassados.TabStop = False
-        Me.prCondCassados.Tamanho = CType(12, Byte)
-        Me.prCondCassados.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.prCondCassados.TextMask = "0"
-        Me.prCondCassados.ToolTipText = ""
+        Me.prCondCassados.VlrMaxTamanho = CType(12, Byte)
+        Me.prCondCassados.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prCondCassadosCumprindo
         '
-        Me.prCondCassadosCumprindo.AutoTab = True
-        Me.prCondCassadosCumprindo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prCondCassadosCumprindo.Decimais = CType(0, Byte)
-        Me.prCondCassadosCumprindo.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prCondCassadosCumprindo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prCondCassadosCumprindo.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prCondCassadosCumprindo.VlrMaxDecimais = CType(0, Byte)
         Me.prCondCassadosCumprindo.LabelText = "Quantidade de Condutores Cassados Cumprindo Penalidade:"
         Me.prCondCassadosCumprindo.LeftControl = 306
         Me.prCondCassadosCumprindo.LimpaQuandoZero = True
@@ -116,14 +95,11 @@ Partial Class frmQuantCondSuspCass
         Me.prCondCassadosCumprindo.Name = "prCondCassadosCumprindo"
         Me.prCondCassadosCumprindo.NoBorderReadOnly = True
         Me.prCondCassadosCumprindo.ReadOnly = True
-        Me.prCondCassadosCumprindo.SelTextNoFoco = False
         Me.prCondCassadosCumprindo.Size = New System.Drawing.Size(430, 20)
         Me.prCondCassadosCumprindo.TabIndex = 9
         Me.prCondCassadosCumprindo.TabStop = False
-        Me.prCondCassadosCumprindo.Tamanho = CType(12, Byte)
-        Me.prCondCassadosCumprindo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.prCondCassadosCumprindo.TextMask = "0"
-        Me.prCondCassadosCumprindo.ToolTipText = ""
+        Me.prCondCassadosCumprindo.VlrMaxTamanho = CType(12, Byte)
+        Me.prCondCassadosCumprindo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prAtualizar
         '
@@ -132,13 +108,11 @@ Partial Class frmQuantCondSuspCass
         Me.prAtualizar.Image = Nothing
         Me.prAtualizar.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.prAtualizar.Location = New System.Drawing.Point(12, 116)
-        Me.prAtualizar.LockFormOnClick = False
         Me.prAtualizar.Name = "prAtualizar"
         Me.prAtualizar.Size = New System.Drawing.Size(75, 23)
         Me.prAtualizar.TabIndex = 10
         Me.prAtualizar.Text = "Atualizar"
         Me.prAtualizar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.prAtualizar.ToolTipText = ""
         '
         'frmQuantCondSuspCass
         '
@@ -158,9 +132,9 @@ Partial Class frmQuantCondSuspCass
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents prCondSuspensos As PRInfraStr.Controls.Gerais.prValor
-    Friend WithEvents prCondSuspensosCumprindo As PRInfraStr.Controls.Gerais.prValor
-    Friend WithEvents prCondCassados As PRInfraStr.Controls.Gerais.prValor
-    Friend WithEvents prCondCassadosCumprindo As PRInfraStr.Controls.Gerais.prValor
-    Friend WithEvents prAtualizar As PRInfraStr.Controls.Gerais.prButton
+    Friend WithEvents prCondSuspensos As JalsaRia.prTextBox
+    Friend WithEvents prCondSuspensosCumprindo As JalsaRia.prTextBox
+    Friend WithEvents prCondCassados As JalsaRia.prTextBox
+    Friend WithEvents prCondCassadosCumprindo As JalsaRia.prTextBox
+    Friend WithEvents prAtualizar As JalsaRia.prButton
 End Class

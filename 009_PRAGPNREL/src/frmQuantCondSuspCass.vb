@@ -19,10 +19,10 @@ Public Class frmQuantCondSuspCass
             ' When the service returns Nothing, all four fields keep the counts they already
             ' showed.
             If Not lRelQuant Is Nothing Then
-                prCondSuspensos.Valor = lRelQuant.qtdCondSuspensos
-                prCondSuspensosCumprindo.Valor = lRelQuant.qtdCondSuspensosCumprindo
-                prCondCassados.Valor = lRelQuant.qtdCondCassados
-                prCondCassadosCumprindo.Valor = lRelQuant.qtdCondCassadosCumprindo
+                prCondSuspensos.TextValor = lRelQuant.qtdCondSuspensos
+                prCondSuspensosCumprindo.TextValor = lRelQuant.qtdCondSuspensosCumprindo
+                prCondCassados.TextValor = lRelQuant.qtdCondCassados
+                prCondCassadosCumprindo.TextValor = lRelQuant.qtdCondCassadosCumprindo
             End If
 
         Catch ex As Exception

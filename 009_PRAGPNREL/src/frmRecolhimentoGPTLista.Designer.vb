@@ -22,24 +22,23 @@ Partial Class frmRecolhimentoGPTLista
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim mnuCopiarExcel As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim nroReq As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim CondNome As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim nroCnh As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim samdRecebimento As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim samdHomologacao As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim codTipoDocRecolhe As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim condCassado As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Me.dgListaRequerimentos = New PRInfraStr.Controls.Listas.prDataGrid
+        Dim mnuCopiarExcel As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim nroReq As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim CondNome As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim nroCnh As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim samdRecebimento As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim samdHomologacao As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim codTipoDocRecolhe As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim condCassado As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Me.dgListaRequerimentos = New JalsaRia.prLista
         Me.SuspendLayout()
         'dgListaRequerimentos
         Me.dgListaRequerimentos.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.dgListaRequerimentos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgListaRequerimentos.BarraCriteriosAltura = 88
-        Me.dgListaRequerimentos.BarraCriteriosAtiva = False
-        Me.dgListaRequerimentos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgListaRequerimentos.AlturaCriterio = 88
+        Me.dgListaRequerimentos.TemCriterios = False
         Me.dgListaRequerimentos.BarraCriteriosInfoMsg = ""
         Me.dgListaRequerimentos.BarraCriteriosSSTab = Nothing
         Me.dgListaRequerimentos.BotaoDetalhesAlturaBotao = 23
@@ -54,19 +53,18 @@ Partial Class frmRecolhimentoGPTLista
         Me.dgListaRequerimentos.BotaoEditarTituloBotao = "Editar..."
         Me.dgListaRequerimentos.BotaoEditarToolTip = "Editar"
         Me.dgListaRequerimentos.BotaoEditarVisible = False
-        Me.dgListaRequerimentos.BotaoEliminar = False
         Me.dgListaRequerimentos.BotaoExcluirAlturaBotao = 23
         Me.dgListaRequerimentos.BotaoExcluirGerarBotao = True
         Me.dgListaRequerimentos.BotaoExcluirTitulo = "Excluir"
         Me.dgListaRequerimentos.BotaoExcluirTituloBotao = "Excluir"
         Me.dgListaRequerimentos.BotaoExcluirToolTip = "Excluir"
         Me.dgListaRequerimentos.BotaoExcluirVisible = False
-        Me.dgListaRequerimentos.BotaoImprimirEnabled = False
+        Me.dgListaRequerimentos.BotaoImprimirEnable = False
         Me.dgListaRequerimentos.BotaoImprimirText = "Imprimir"
         Me.dgListaRequerimentos.BotaoImprimirVisible = False
         Me.dgListaRequerimentos.BotaoLimparVisible = True
         Me.dgListaRequerimentos.BotaoLocalizarDefault = True
-        Me.dgListaRequerimentos.BotaoLocalizarEnabled = True
+        Me.dgListaRequerimentos.BotaoLocalizarEnable = True
         Me.dgListaRequerimentos.BotaoLocalizarText = "Localizar"
         Me.dgListaRequerimentos.BotaoLocalizarVisible = True
         Me.dgListaRequerimentos.BotaoMovBaixo = True
@@ -79,36 +77,33 @@ Partial Class frmRecolhimentoGPTLista
         Me.dgListaRequerimentos.BotaoNovoVisible = False
         Me.dgListaRequerimentos.BotaoOkEnabled = True
         Me.dgListaRequerimentos.BotaoOkTitulo = "OK"
-        Me.dgListaRequerimentos.BotaoRecolherVisible = True
-        Me.dgListaRequerimentos.BotaoRodapeEnabled = True
+        Me.dgListaRequerimentos.BotaoRodapeEnable = True
         Me.dgListaRequerimentos.BotaoRodapeText = "Mais"
         Me.dgListaRequerimentos.BotaoRodapeVisible = False
         Me.dgListaRequerimentos.BotoesAlinharAoTopoDoGrid = True
         Me.dgListaRequerimentos.BotoesFecharAjuda = True
         Me.dgListaRequerimentos.BotoesLaterais = True
-        Me.dgListaRequerimentos.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
+        Me.dgListaRequerimentos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgListaRequerimentos.CabecalhoMultiLinha = False
-        Me.dgListaRequerimentos.CancelaImpressao = False
         Me.dgListaRequerimentos.CheckBoxes = False
         mnuCopiarExcel.AlturaBotao = 46
         mnuCopiarExcel.BeginGroup = False
         mnuCopiarExcel.Checked = False
         mnuCopiarExcel.DefaultDblClick = False
-        mnuCopiarExcel.DisponivelEmReadOnly = True
         mnuCopiarExcel.Enabled = True
         mnuCopiarExcel.GerarBotao = True
         mnuCopiarExcel.Icone = Nothing
         mnuCopiarExcel.ItemMenuPai = ""
         mnuCopiarExcel.Name = "mnuCopiarExcel"
         mnuCopiarExcel.Nome = "mnuCopiarExcel"
-        mnuCopiarExcel.PossuiPermissao = True
+        mnuCopiarExcel.TemPermissao = True
         mnuCopiarExcel.Titulo = "Copiar para Excel"
         mnuCopiarExcel.TituloBotao = "Copiar<br>para Excell"
         mnuCopiarExcel.ToolTip = ""
         mnuCopiarExcel.TransacoesAssociadas = ""
         mnuCopiarExcel.Visible = True
-        Me.dgListaRequerimentos.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {mnuCopiarExcel})
-        Me.dgListaRequerimentos.ColumnHeadersVisible = True
+        Me.dgListaRequerimentos.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {mnuCopiarExcel})
+        Me.dgListaRequerimentos.CabecalhoColunasVisivel = True
         'nroReq
         nroReq.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         nroReq.ColunaFinal = -1
@@ -118,7 +113,6 @@ Partial Class frmRecolhimentoGPTLista
         nroReq.HeaderText = "Requerimento"
         nroReq.Historico_PRCombos = ""
         nroReq.Mascara = ""
-        nroReq.MontaCelulaPorEvento = False
         nroReq.Mostrar_Codigo_Dominio = False
         nroReq.Name = "nroReq"
         nroReq.Nivel = 0
@@ -126,8 +120,8 @@ Partial Class frmRecolhimentoGPTLista
         nroReq.ReadOnly = True
         nroReq.Somatorio = False
         nroReq.Tabela_Dominio = ""
-        nroReq.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        nroReq.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        nroReq.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        nroReq.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         nroReq.Visible = True
         nroReq.Width = 100
         'CondNome
@@ -139,7 +133,6 @@ Partial Class frmRecolhimentoGPTLista
         CondNome.HeaderText = "Condutor"
         CondNome.Historico_PRCombos = ""
         CondNome.Mascara = ""
-        CondNome.MontaCelulaPorEvento = False
         CondNome.Mostrar_Codigo_Dominio = False
         CondNome.Name = "nome"
         CondNome.Nivel = 0
@@ -147,8 +140,8 @@ Partial Class frmRecolhimentoGPTLista
         CondNome.ReadOnly = True
         CondNome.Somatorio = False
         CondNome.Tabela_Dominio = ""
-        CondNome.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        CondNome.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        CondNome.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        CondNome.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         CondNome.Visible = True
         CondNome.Width = 100
         'nroCnh
@@ -160,7 +153,6 @@ Partial Class frmRecolhimentoGPTLista
         nroCnh.HeaderText = "CNH"
         nroCnh.Historico_PRCombos = ""
         nroCnh.Mascara = ""
-        nroCnh.MontaCelulaPorEvento = False
         nroCnh.Mostrar_Codigo_Dominio = False
         nroCnh.Name = "nroCnh"
         nroCnh.Nivel = 0
@@ -168,8 +160,8 @@ Partial Class frmRecolhimentoGPTLista
         nroCnh.ReadOnly = True
         nroCnh.Somatorio = False
         nroCnh.Tabela_Dominio = ""
-        nroCnh.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        nroCnh.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        nroCnh.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        nroCnh.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         nroCnh.Visible = True
         nroCnh.Width = 100
         'samdRecebimento
@@ -181,7 +173,6 @@ Partial Class frmRecolhimentoGPTLista
         samdRecebimento.HeaderText = "Data Recebimento"
         samdRecebimento.Historico_PRCombos = ""
         samdRecebimento.Mascara = ""
-        samdRecebimento.MontaCelulaPorEvento = False
         samdRecebimento.Mostrar_Codigo_Dominio = False
         samdRecebimento.Name = "samdRecebimento"
         samdRecebimento.Nivel = 0
@@ -189,8 +180,8 @@ Partial Class frmRecolhimentoGPTLista
         samdRecebimento.ReadOnly = True
         samdRecebimento.Somatorio = False
         samdRecebimento.Tabela_Dominio = ""
-        samdRecebimento.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.msAAAAMMDD_Z
-        samdRecebimento.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        samdRecebimento.Tag = JalsaRia.BaseColunaED.enTypeTag.ForData_SAMD
+        samdRecebimento.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         samdRecebimento.Visible = True
         samdRecebimento.Width = 100
         'samdHomologacao
@@ -202,7 +193,6 @@ Partial Class frmRecolhimentoGPTLista
         samdHomologacao.HeaderText = "Data Homologação"
         samdHomologacao.Historico_PRCombos = ""
         samdHomologacao.Mascara = ""
-        samdHomologacao.MontaCelulaPorEvento = False
         samdHomologacao.Mostrar_Codigo_Dominio = False
         samdHomologacao.Name = "samdHomologacao"
         samdHomologacao.Nivel = 0
@@ -210,8 +200,8 @@ Partial Class frmRecolhimentoGPTLista
         samdHomologacao.ReadOnly = True
         samdHomologacao.Somatorio = False
         samdHomologacao.Tabela_Dominio = ""
-        samdHomologacao.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.msAAAAMMDD_Z
-        samdHomologacao.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        samdHomologacao.Tag = JalsaRia.BaseColunaED.enTypeTag.ForData_SAMD
+        samdHomologacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         samdHomologacao.Visible = True
         samdHomologacao.Width = 100
         'codTipoDocRecolhe
@@ -223,7 +213,6 @@ Partial Class frmRecolhimentoGPTLista
         codTipoDocRecolhe.HeaderText = "BO/Recibo"
         codTipoDocRecolhe.Historico_PRCombos = ""
         codTipoDocRecolhe.Mascara = ""
-        codTipoDocRecolhe.MontaCelulaPorEvento = False
         codTipoDocRecolhe.Mostrar_Codigo_Dominio = False
         codTipoDocRecolhe.Name = "codTipoDocRecolhe"
         codTipoDocRecolhe.Nivel = 0
@@ -231,8 +220,8 @@ Partial Class frmRecolhimentoGPTLista
         codTipoDocRecolhe.ReadOnly = True
         codTipoDocRecolhe.Somatorio = False
         codTipoDocRecolhe.Tabela_Dominio = "GPDTPDOCTORECOLHE"
-        codTipoDocRecolhe.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        codTipoDocRecolhe.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        codTipoDocRecolhe.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        codTipoDocRecolhe.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         codTipoDocRecolhe.Visible = True
         codTipoDocRecolhe.Width = 100
         'condCassado
@@ -244,7 +233,6 @@ Partial Class frmRecolhimentoGPTLista
         condCassado.HeaderText = "Cassação"
         condCassado.Historico_PRCombos = ""
         condCassado.Mascara = ""
-        condCassado.MontaCelulaPorEvento = False
         condCassado.Mostrar_Codigo_Dominio = False
         condCassado.Name = "condCassado"
         condCassado.Nivel = 0
@@ -252,41 +240,30 @@ Partial Class frmRecolhimentoGPTLista
         condCassado.ReadOnly = True
         condCassado.Somatorio = False
         condCassado.Tabela_Dominio = ""
-        condCassado.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        condCassado.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ED
+        condCassado.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        condCassado.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         condCassado.Visible = True
         condCassado.Width = 100
-        Me.dgListaRequerimentos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {nroReq, CondNome, nroCnh, samdRecebimento, samdHomologacao, codTipoDocRecolhe, condCassado})
+        Me.dgListaRequerimentos.Colunas.AddRange(New JalsaRia.ColunaED() {nroReq, CondNome, nroCnh, samdRecebimento, samdHomologacao, codTipoDocRecolhe, condCassado})
         Me.dgListaRequerimentos.ContadorPlural = "itens listados"
         Me.dgListaRequerimentos.ContadorSingular = "item listado"
         Me.dgListaRequerimentos.Dialogo = False
         Me.dgListaRequerimentos.GridLines = False
         Me.dgListaRequerimentos.InfoStatus = ""
-        Me.dgListaRequerimentos.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.LB75
+        Me.dgListaRequerimentos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dgListaRequerimentos.LinhaColunaBaseZERO = True
         Me.dgListaRequerimentos.ListaDragImage = Nothing
         Me.dgListaRequerimentos.Location = New System.Drawing.Point(0, 0)
-        Me.dgListaRequerimentos.MargemLateralExterna = 7
-        Me.dgListaRequerimentos.MargemVerticalExterna = 3
         Me.dgListaRequerimentos.MultiSelect = True
         Me.dgListaRequerimentos.Name = "dgListaRequerimentos"
-        Me.dgListaRequerimentos.NaoSelecionar = False
-        Me.dgListaRequerimentos.NiveisTreeView = ""
-        Me.dgListaRequerimentos.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dgListaRequerimentos.SelecaoDesabilitada = False
+        Me.dgListaRequerimentos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dgListaRequerimentos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgListaRequerimentos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgListaRequerimentos.PermitirOrdenacaoPorColuna = True
-        Me.dgListaRequerimentos.PodeCopiar = True
-        Me.dgListaRequerimentos.ReadOnly = False
         Me.dgListaRequerimentos.Size = New System.Drawing.Size(1026, 612)
-        Me.dgListaRequerimentos.SmallIcons = Nothing
-        Me.dgListaRequerimentos.StatusBarVisible = True
+        Me.dgListaRequerimentos.BarraStatus = True
         Me.dgListaRequerimentos.TabIndex = 0
-        Me.dgListaRequerimentos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Campos
-        Me.dgListaRequerimentos.TituloItemTreeView = ""
-        Me.dgListaRequerimentos.ToolTipText = ""
         Me.dgListaRequerimentos.TotalizacaoAtiva = False
-        Me.dgListaRequerimentos.VisualizacaoListaArvore = False
         'frmRecolhimentoGPTLista
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -298,5 +275,5 @@ Partial Class frmRecolhimentoGPTLista
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgListaRequerimentos As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dgListaRequerimentos As JalsaRia.prLista
 End Class

@@ -1,6 +1,6 @@
 Imports ZALVORO
 Imports ZALVORO.CGpnGen
-Imports PRInfraStr.Util.FunGen
+Imports JalsaRia.CFunGen
 
 Public Class frmRecolhimentoGPTLista
     Private AppExcell As System.Type
@@ -10,9 +10,9 @@ Public Class frmRecolhimentoGPTLista
         Try
             ' A null search is caught below, which closes the form and rethrows to the caller.
             If quantitativoPesqED Is Nothing Then Throw New Exception("Parâmetro não pode ser nulo")
-            ' Type.GetTypeFromProgID returns Nothing when Excel is not registered. The copy menu
-            ' and CopiarExcel both check for this.
-            AppExcell = Type.GetTypeFromProgID("Excel.Application")
+            ' Nothing when Excel can't be had: CopiarExcel then writes the CSV file and says where
+            ' it is.
+            AppExcell = TipoExcel()
             dgListaRequerimentos.SetTrataBD(goTrataBD)
             ShowForm(Me, False)
             Me.Cursor = Cursors.WaitCursor
@@ -20,9 +20,9 @@ Public Class frmRecolhimentoGPTLista
                 gSubSetaDadosSessao(GNP)
                 quantitativoRec = GNP.listaRequerimentosRecGPT(quantitativoPesqED)
                 If Not quantitativoRec Is Nothing Then
-                    dgListaRequerimentos.AddElemento(quantitativoRec)
-                    Call dgListaRequerimentos.AjustaTamanhoColunas()
-                    dgListaRequerimentos.getItemMenu("mnuCopiarExcel").Enabled = Not (Me.AppExcell Is Nothing)
+                    dgListaRequerimentos.AddElemento(quantitativoRec, True)
+                    Call dgListaRequerimentos.AjustaColunas()
+                    dgListaRequerimentos.ItemMenu("mnuCopiarExcel").Enabled = True
                 End If
             End Using
             Me.Cursor = Cursors.Default
@@ -35,7 +35,6 @@ Public Class frmRecolhimentoGPTLista
 
     Private Sub CopiarExcel()
         Try
-            If Not Me.AppExcell Is Nothing Then
                 Dim NomeArquivo As String
                 Dim NroAlternativo As Integer = 0
                 Dim Arquivo As System.IO.StreamWriter
@@ -62,11 +61,12 @@ Public Class frmRecolhimentoGPTLista
                     stringBuilder = String.Empty
                     ' A zero or negative number, or an empty name, gives an empty field. Request
                     ' 123 is written as "REC123 ".
-                    stringBuilder = IIf(item.nroReq > 0, "REC" + item.nroReq.ToString + " ", "") & ";" & IIf(item.nome <> String.Empty, item.nome, "") & ";" & IIf(item.nroCnh > 0, item.nroCnh, "") & ";" & IIf(item.samdRecebimento > 0, ForData(item.samdRecebimento, False), "") & ";" & IIf(item.samdHomologacao > 0, ForData(item.samdHomologacao, False), "")
+                    stringBuilder = IIf(item.nroReq > 0, "REC" + item.nroReq.ToString + " ", "") & ";" & IIf(item.nome <> String.Empty, item.nome, "") & ";" & IIf(item.nroCnh > 0, item.nroCnh, "") & ";" & IIf(item.samdRecebimento > 0, ForData(item.samdRecebimento), "") & ";" & IIf(item.samdHomologacao > 0, ForData(item.samdHomologacao), "")
                     Arquivo.WriteLine(stringBuilder)
                 Next
                 ' The file is closed before Excel opens it.
                 Arquivo.Close()
+            If Not Me.AppExcell Is Nothing Then
                 objExcel = System.Activator.CreateInstance(Me.AppExcell)
                 objExcel.Workbooks.Open(CGpnGen.PastaTemp + NomeArquivo)
                 objExcel.Rows("1:1").Font.FontStyle = "Bold"
@@ -74,17 +74,17 @@ Public Class frmRecolhimentoGPTLista
                 objExcel.Cells.EntireColumn.AutoFit()
                 objExcel.visible = True
             Else
-                Aviso("Aplicação Excel não encontrada.", Nothing)
+                FunGen.Aviso("Aplicação Excel não encontrada. Arquivo gerado: " & CGpnGen.PastaTemp + NomeArquivo, Nothing)
             End If
         Catch ex As Exception
             TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dgListaRequerimentos_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgListaRequerimentos.ItemMenuClicado
+    Private Sub dgListaRequerimentos_ItemMenuClicado(ByRef sToolName As String) Handles dgListaRequerimentos.MenuClick
         Try
             ' Other menu names are ignored.
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "mnuCopiarExcel"
                     Call CopiarExcel()
             End Select

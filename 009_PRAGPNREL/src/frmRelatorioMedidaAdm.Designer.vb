@@ -23,18 +23,18 @@ Partial Class frmRelatorioMedidaAdm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim item1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim col1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim col2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim col3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim col4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim col5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim col6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim col7 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Me.dgMedidasAdm = New PRInfraStr.Controls.Listas.prDataGrid()
-        Me.prDtInicial = New PRInfraStr.Controls.Gerais.prDataHora()
+        Dim item1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim col1 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim col2 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim col3 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim col4 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim col5 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim col6 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim col7 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Me.dgMedidasAdm = New JalsaRia.prLista()
+        Me.prDtInicial = New JalsaRia.prDataHora()
         Me.chkSomenteUltima = New System.Windows.Forms.CheckBox()
-        Me.prDtFinal = New PRInfraStr.Controls.Gerais.prDataHora()
+        Me.prDtFinal = New JalsaRia.prDataHora()
         Me.prValidacao = New PRInfraStr.Controls.Wizards.PRErrorProvider(Me.components)
         Me.dgMedidasAdm.SuspendLayout()
         Me.SuspendLayout()
@@ -42,9 +42,8 @@ Partial Class frmRelatorioMedidaAdm
         'dgMedidasAdm
         '
         Me.dgMedidasAdm.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgMedidasAdm.BarraCriteriosAltura = 80
-        Me.dgMedidasAdm.BarraCriteriosAtiva = True
-        Me.dgMedidasAdm.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgMedidasAdm.AlturaCriterio = 80
+        Me.dgMedidasAdm.TemCriterios = True
         Me.dgMedidasAdm.BarraCriteriosInfoMsg = ""
         Me.dgMedidasAdm.BarraCriteriosSSTab = Nothing
         Me.dgMedidasAdm.BotaoDetalhesAlturaBotao = 23
@@ -59,19 +58,18 @@ Partial Class frmRelatorioMedidaAdm
         Me.dgMedidasAdm.BotaoEditarTituloBotao = "Editar..."
         Me.dgMedidasAdm.BotaoEditarToolTip = "Editar"
         Me.dgMedidasAdm.BotaoEditarVisible = False
-        Me.dgMedidasAdm.BotaoEliminar = False
         Me.dgMedidasAdm.BotaoExcluirAlturaBotao = 23
         Me.dgMedidasAdm.BotaoExcluirGerarBotao = True
         Me.dgMedidasAdm.BotaoExcluirTitulo = "Excluir"
         Me.dgMedidasAdm.BotaoExcluirTituloBotao = "Excluir"
         Me.dgMedidasAdm.BotaoExcluirToolTip = "Excluir"
         Me.dgMedidasAdm.BotaoExcluirVisible = False
-        Me.dgMedidasAdm.BotaoImprimirEnabled = False
+        Me.dgMedidasAdm.BotaoImprimirEnable = False
         Me.dgMedidasAdm.BotaoImprimirText = "Imprimir"
         Me.dgMedidasAdm.BotaoImprimirVisible = False
         Me.dgMedidasAdm.BotaoLimparVisible = True
         Me.dgMedidasAdm.BotaoLocalizarDefault = True
-        Me.dgMedidasAdm.BotaoLocalizarEnabled = True
+        Me.dgMedidasAdm.BotaoLocalizarEnable = True
         Me.dgMedidasAdm.BotaoLocalizarText = "Localizar"
         Me.dgMedidasAdm.BotaoLocalizarVisible = True
         Me.dgMedidasAdm.BotaoMovBaixo = True
@@ -84,36 +82,33 @@ Partial Class frmRelatorioMedidaAdm
         Me.dgMedidasAdm.BotaoNovoVisible = False
         Me.dgMedidasAdm.BotaoOkEnabled = True
         Me.dgMedidasAdm.BotaoOkTitulo = "OK"
-        Me.dgMedidasAdm.BotaoRecolherVisible = True
-        Me.dgMedidasAdm.BotaoRodapeEnabled = True
+        Me.dgMedidasAdm.BotaoRodapeEnable = True
         Me.dgMedidasAdm.BotaoRodapeText = "Mais"
         Me.dgMedidasAdm.BotaoRodapeVisible = False
         Me.dgMedidasAdm.BotoesAlinharAoTopoDoGrid = True
         Me.dgMedidasAdm.BotoesFecharAjuda = True
         Me.dgMedidasAdm.BotoesLaterais = True
-        Me.dgMedidasAdm.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.MoverNenhum
+        Me.dgMedidasAdm.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgMedidasAdm.CabecalhoMultiLinha = False
-        Me.dgMedidasAdm.CancelaImpressao = False
         Me.dgMedidasAdm.CheckBoxes = False
         item1.AlturaBotao = 46
         item1.BeginGroup = False
         item1.Checked = False
         item1.DefaultDblClick = False
-        item1.DisponivelEmReadOnly = True
         item1.Enabled = True
         item1.GerarBotao = True
         item1.Icone = Nothing
         item1.ItemMenuPai = ""
         item1.Name = "btnCopiarExcell"
         item1.Nome = "btnCopiarExcell"
-        item1.PossuiPermissao = True
+        item1.TemPermissao = True
         item1.Titulo = "Gerar Excell"
         item1.TituloBotao = "Gerar Excell"
         item1.ToolTip = ""
         item1.TransacoesAssociadas = ""
         item1.Visible = True
-        Me.dgMedidasAdm.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {item1})
-        Me.dgMedidasAdm.ColumnHeadersVisible = True
+        Me.dgMedidasAdm.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {item1})
+        Me.dgMedidasAdm.CabecalhoColunasVisivel = True
         col1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         col1.ColunaFinal = -1
         col1.ColunaInicial = -1
@@ -122,7 +117,6 @@ Partial Class frmRelatorioMedidaAdm
         col1.HeaderText = "Tipo da informação"
         col1.Historico_PRCombos = ""
         col1.Mascara = ""
-        col1.MontaCelulaPorEvento = False
         col1.Mostrar_Codigo_Dominio = False
         col1.Name = "tipoInformacao"
         col1.Nivel = 0
@@ -130,8 +124,8 @@ Partial Class frmRelatorioMedidaAdm
         col1.ReadOnly = True
         col1.Somatorio = False
         col1.Tabela_Dominio = ""
-        col1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tString
-        col1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        col1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col1.Visible = True
         col1.Width = 100
         col2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -142,7 +136,6 @@ Partial Class frmRelatorioMedidaAdm
         col2.HeaderText = "Origem"
         col2.Historico_PRCombos = ""
         col2.Mascara = ""
-        col2.MontaCelulaPorEvento = False
         col2.Mostrar_Codigo_Dominio = False
         col2.Name = "origem"
         col2.Nivel = 0
@@ -150,8 +143,8 @@ Partial Class frmRelatorioMedidaAdm
         col2.ReadOnly = True
         col2.Somatorio = False
         col2.Tabela_Dominio = ""
-        col2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tString
-        col2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        col2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col2.Visible = True
         col2.Width = 100
         col3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -162,7 +155,6 @@ Partial Class frmRelatorioMedidaAdm
         col3.HeaderText = "Código do Processo"
         col3.Historico_PRCombos = ""
         col3.Mascara = ""
-        col3.MontaCelulaPorEvento = False
         col3.Mostrar_Codigo_Dominio = False
         col3.Name = "codProcesso"
         col3.Nivel = 0
@@ -170,8 +162,8 @@ Partial Class frmRelatorioMedidaAdm
         col3.ReadOnly = True
         col3.Somatorio = False
         col3.Tabela_Dominio = ""
-        col3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tString
-        col3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        col3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col3.Visible = True
         col3.Width = 100
         col4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -182,7 +174,6 @@ Partial Class frmRelatorioMedidaAdm
         col4.HeaderText = "Data inclusão"
         col4.Historico_PRCombos = ""
         col4.Mascara = ""
-        col4.MontaCelulaPorEvento = False
         col4.Mostrar_Codigo_Dominio = False
         col4.Name = "dataInclusao"
         col4.Nivel = 0
@@ -190,8 +181,8 @@ Partial Class frmRelatorioMedidaAdm
         col4.ReadOnly = True
         col4.Somatorio = False
         col4.Tabela_Dominio = ""
-        col4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tData
-        col4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col4.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        col4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col4.Visible = True
         col4.Width = 100
         col5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -202,7 +193,6 @@ Partial Class frmRelatorioMedidaAdm
         col5.HeaderText = "CID"
         col5.Historico_PRCombos = ""
         col5.Mascara = ""
-        col5.MontaCelulaPorEvento = False
         col5.Mostrar_Codigo_Dominio = False
         col5.Name = "cid"
         col5.Nivel = 0
@@ -210,8 +200,8 @@ Partial Class frmRelatorioMedidaAdm
         col5.ReadOnly = True
         col5.Somatorio = False
         col5.Tabela_Dominio = ""
-        col5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tString
-        col5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        col5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col5.Visible = True
         col5.Width = 100
         col6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -222,7 +212,6 @@ Partial Class frmRelatorioMedidaAdm
         col6.HeaderText = "Descrição CID"
         col6.Historico_PRCombos = ""
         col6.Mascara = ""
-        col6.MontaCelulaPorEvento = False
         col6.Mostrar_Codigo_Dominio = False
         col6.Name = "descricaoCID"
         col6.Nivel = 0
@@ -230,8 +219,8 @@ Partial Class frmRelatorioMedidaAdm
         col6.ReadOnly = True
         col6.Somatorio = False
         col6.Tabela_Dominio = ""
-        col6.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tString
-        col6.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        col6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col6.Visible = True
         col6.Width = 100
         col7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -242,7 +231,6 @@ Partial Class frmRelatorioMedidaAdm
         col7.HeaderText = "Cidadão"
         col7.Historico_PRCombos = ""
         col7.Mascara = ""
-        col7.MontaCelulaPorEvento = False
         col7.Mostrar_Codigo_Dominio = False
         col7.Name = "cidadao"
         col7.Nivel = 0
@@ -250,11 +238,11 @@ Partial Class frmRelatorioMedidaAdm
         col7.ReadOnly = True
         col7.Somatorio = False
         col7.Tabela_Dominio = ""
-        col7.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.tString
-        col7.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.co_TEXTO
+        col7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        col7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         col7.Visible = True
         col7.Width = 100
-        Me.dgMedidasAdm.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {col1, col2, col3, col4, col5, col6, col7})
+        Me.dgMedidasAdm.Colunas.AddRange(New JalsaRia.ColunaED() {col1, col2, col3, col4, col5, col6, col7})
         Me.dgMedidasAdm.ContadorPlural = "itens listados"
         Me.dgMedidasAdm.ContadorSingular = "item listado"
         Me.dgMedidasAdm.Controls.Add(Me.prDtInicial)
@@ -264,55 +252,38 @@ Partial Class frmRelatorioMedidaAdm
         Me.dgMedidasAdm.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgMedidasAdm.GridLines = False
         Me.dgMedidasAdm.InfoStatus = ""
-        Me.dgMedidasAdm.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.Estreita
+        Me.dgMedidasAdm.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dgMedidasAdm.LinhaColunaBaseZERO = False
         Me.dgMedidasAdm.ListaDragImage = Nothing
         Me.dgMedidasAdm.Location = New System.Drawing.Point(0, 0)
-        Me.dgMedidasAdm.MargemLateralExterna = 7
-        Me.dgMedidasAdm.MargemVerticalExterna = 3
         Me.dgMedidasAdm.MultiSelect = True
         Me.dgMedidasAdm.Name = "dgMedidasAdm"
-        Me.dgMedidasAdm.NaoSelecionar = False
-        Me.dgMedidasAdm.NiveisTreeView = ""
-        Me.dgMedidasAdm.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dgMedidasAdm.SelecaoDesabilitada = False
+        Me.dgMedidasAdm.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dgMedidasAdm.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgMedidasAdm.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgMedidasAdm.PermitirOrdenacaoPorColuna = True
-        Me.dgMedidasAdm.PodeCopiar = True
-        Me.dgMedidasAdm.ReadOnly = False
         Me.dgMedidasAdm.Size = New System.Drawing.Size(1177, 681)
-        Me.dgMedidasAdm.SmallIcons = Nothing
-        Me.dgMedidasAdm.StatusBarVisible = True
+        Me.dgMedidasAdm.BarraStatus = True
         Me.dgMedidasAdm.TabIndex = 1
-        Me.dgMedidasAdm.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Ambos
-        Me.dgMedidasAdm.TituloItemTreeView = ""
-        Me.dgMedidasAdm.ToolTipText = ""
         Me.dgMedidasAdm.TotalizacaoAtiva = False
-        Me.dgMedidasAdm.VisualizacaoListaArvore = False
         '
         'prDtInicial
         '
-        Me.prDtInicial.AutoTab = False
         Me.prDtInicial.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDtInicial.DataMaxima = ""
         Me.prDtInicial.DataMinima = ""
         Me.prDtInicial.ExibeCalendario = False
-        Me.prDtInicial.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDtInicial.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDtInicial.LabelText = "Período:"
         Me.prDtInicial.LeftControl = 75
         Me.prDtInicial.Location = New System.Drawing.Point(14, 8)
         Me.prDtInicial.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDtInicial.Name = "prDtInicial"
         Me.prDtInicial.NoBorderReadOnly = False
-        Me.prDtInicial.Obrigatorio = False
+        Me.prDtInicial.ValorObrigatorio = False
         Me.prDtInicial.ReadOnly = False
-        Me.prDtInicial.SelTextNoFoco = False
         Me.prDtInicial.Size = New System.Drawing.Size(150, 20)
         Me.prDtInicial.TabIndex = 1131
-        Me.prDtInicial.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDtInicial.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.gMesAno
-        Me.prDtInicial.ToolTipText = ""
+        Me.prDtInicial.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloMesAno
         '
         'chkSomenteUltima
         '
@@ -326,27 +297,21 @@ Partial Class frmRelatorioMedidaAdm
         '
         'prDtFinal
         '
-        Me.prDtFinal.AutoTab = False
         Me.prDtFinal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDtFinal.DataMaxima = ""
         Me.prDtFinal.DataMinima = ""
         Me.prDtFinal.ExibeCalendario = False
-        Me.prDtFinal.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDtFinal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDtFinal.LabelText = "a"
         Me.prDtFinal.LeftControl = 20
         Me.prDtFinal.Location = New System.Drawing.Point(179, 8)
         Me.prDtFinal.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDtFinal.Name = "prDtFinal"
         Me.prDtFinal.NoBorderReadOnly = False
-        Me.prDtFinal.Obrigatorio = False
+        Me.prDtFinal.ValorObrigatorio = False
         Me.prDtFinal.ReadOnly = False
-        Me.prDtFinal.SelTextNoFoco = False
         Me.prDtFinal.Size = New System.Drawing.Size(90, 20)
         Me.prDtFinal.TabIndex = 1132
-        Me.prDtFinal.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDtFinal.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.gMesAno
-        Me.prDtFinal.ToolTipText = ""
+        Me.prDtFinal.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloMesAno
         '
         'prValidacao
         '
@@ -368,9 +333,9 @@ Partial Class frmRelatorioMedidaAdm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgMedidasAdm As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prDtFinal As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDtInicial As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents dgMedidasAdm As JalsaRia.prLista
+    Friend WithEvents prDtFinal As JalsaRia.prDataHora
+    Friend WithEvents prDtInicial As JalsaRia.prDataHora
     Friend WithEvents chkSomenteUltima As System.Windows.Forms.CheckBox
     Friend WithEvents prValidacao As PRInfraStr.Controls.Wizards.PRErrorProvider
 End Class

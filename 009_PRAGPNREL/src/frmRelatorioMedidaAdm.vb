@@ -23,12 +23,12 @@ Public Class frmRelatorioMedidaAdm
         InitializeComponent()
 
         Try
-            FunGen.getMDI.objPref.getConfig.NaoAutoOcultarPainelCriterios = True
+            Geral.goGeral.ObjInterface.NaoAutoOcultarPainelCriterios = True
             ' Export stays off until the grid has rows (see dgMedidasAdm_HabilitaItensMenuLista).
-            dgMedidasAdm.getItemMenu("btnCopiarExcell").Enabled = False
+            dgMedidasAdm.ItemMenu("btnCopiarExcell").Enabled = False
 
             Me.BuscaListaOrigem()
-            Me.AppExcell = Type.GetTypeFromProgID("Excel.Application")
+            Me.AppExcell = TipoExcel()
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
@@ -41,7 +41,7 @@ Public Class frmRelatorioMedidaAdm
         prDtFinal.Visible = Not chkSomenteUltima.Checked
     End Sub
 
-    Private Sub dgMedidasAdm_BotaoLocalizarEnvia(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgMedidasAdm.BotaoLocalizarEnvia
+    Private Sub dgMedidasAdm_BotaoLocalizarEnvia() Handles dgMedidasAdm.BotaoLocalizarEnvia
         Try
             Me.LimpaLista()
             Me.Localizar()
@@ -51,9 +51,9 @@ Public Class frmRelatorioMedidaAdm
         End Try
     End Sub
 
-    Private Sub dgMedidasAdm_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgMedidasAdm.ItemMenuClicado
+    Private Sub dgMedidasAdm_ItemMenuClicado(ByRef sToolName As String) Handles dgMedidasAdm.MenuClick
         Try
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "btnCopiarExcell"
                     Me.CopiarExcell()
             End Select
@@ -63,7 +63,7 @@ Public Class frmRelatorioMedidaAdm
         End Try
     End Sub
 
-    Private Sub dgMedidasAdm_BotaoLocalizarValida(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dgMedidasAdm.BotaoLocalizarValida
+    Private Sub dgMedidasAdm_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dgMedidasAdm.Valida
         Try
             Me.prValidacao.Clear()
 
@@ -79,7 +79,7 @@ Public Class frmRelatorioMedidaAdm
             End If
 
             ' Any error set above cancels the search.
-            e.bCancelaEnvio = Me.prValidacao.Count > 0
+            bValida = Not Me.prValidacao.Count > 0
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -119,8 +119,8 @@ Public Class frmRelatorioMedidaAdm
             End If
 
             'Tipo de Informação
-            Dim bMedica As Boolean = New PRInfraStr.Servidor.Permissoes.Transacao("GID", "INF-MED", "REL").Autorizado
-            Dim bPsicologica As Boolean = New PRInfraStr.Servidor.Permissoes.Transacao("GID", "INF-PSI", "REL").Autorizado
+            Dim bMedica As Boolean = New JalsaRia.CPermTrans("GID", "INF-MED", "REL").Autorizado
+            Dim bPsicologica As Boolean = New JalsaRia.CPermTrans("GID", "INF-PSI", "REL").Autorizado
             If bMedica And bPsicologica Then
                 oInfMed.tpDestInfRelatorio = 0
             ElseIf bMedica Then
@@ -167,7 +167,10 @@ Public Class frmRelatorioMedidaAdm
                             mvet(6) = rel.mapCIDsIndividuo(j).value(1)
                             mvet(7) = rel.nome
 
-                            Me.dgMedidasAdm.AdicionaItens(mvet)
+                            Dim iNovaLinha As Integer = Me.dgMedidasAdm.ContaItens + 1
+                            For iColuna As Integer = 1 To mvet.Length - 1
+                                Me.dgMedidasAdm.AdicionaRegistro(iColuna, iNovaLinha, mvet(iColuna))
+                            Next
                         Next
                         ' The position of the last record read tells the next call where to
                         ' resume.
@@ -186,7 +189,7 @@ Public Class frmRelatorioMedidaAdm
             If Me.dgMedidasAdm.ContaItens = 0 Then
                 FunGen.Aviso("Nenhum registro encontrado.")
             Else
-                Me.dgMedidasAdm.AjustaTamanhoColunas()
+                Me.dgMedidasAdm.AjustaColunas()
             End If
             Cursor.Current = Cursors.Default
         Catch wex As System.Exception
@@ -262,8 +265,8 @@ Public Class frmRelatorioMedidaAdm
     ''' <remarks></remarks>
     Private Sub dgMedidasAdm_HabilitaItensMenuLista() Handles dgMedidasAdm.HabilitaItensMenuLista
         Try
-            ' Export needs both listed rows and an installed Excel.
-            dgMedidasAdm.getItemMenu("btnCopiarExcell").Enabled = dgMedidasAdm.ContaItens > 0 AndAlso Not Me.AppExcell Is Nothing
+            ' Export needs listed rows.
+            dgMedidasAdm.ItemMenu("btnCopiarExcell").Enabled = dgMedidasAdm.ContaItens > 0
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -272,7 +275,6 @@ Public Class frmRelatorioMedidaAdm
 
     Private Sub CopiarExcell()
         Try
-            If Not Me.AppExcell Is Nothing Then
                 ' Millisecond is only 0 to 999, so names repeat across runs. The loop appends _1,
                 ' _2 and so on until a free name is found, for example
                 ' RelatorioMedidaAdm_417_2.csv.
@@ -290,15 +292,15 @@ Public Class frmRelatorioMedidaAdm
                 wsrArq.WriteLine("Data de Geracao: " + DateTime.Now.ToShortDateString)
                 wsrArq.WriteLine("Tipo de Informação; Origem; Código do Processo; Data Inclusão; CID; Descrição CID; Cidadão;")
 
-                For iLinha As Integer = 1 To dgMedidasAdm.ContaItens - 1
+                For iLinha As Integer = 1 To dgMedidasAdm.ContaItens
                     Dim strLinha As String = String.Empty
-                    strLinha = dgMedidasAdm.get_ItemValue(iLinha, 1) & ";" _
-                            & dgMedidasAdm.get_ItemValue(iLinha, 2) & ";" _
-                            & dgMedidasAdm.get_ItemValue(iLinha, 3) & ";" _
-                            & dgMedidasAdm.get_ItemValue(iLinha, 4) & ";" _
-                            & dgMedidasAdm.get_ItemValue(iLinha, 5) & ";" _
-                            & dgMedidasAdm.get_ItemValue(iLinha, 6) & ";" _
-                            & dgMedidasAdm.get_ItemValue(iLinha, 7)
+                    strLinha = dgMedidasAdm.Item(1, iLinha) & ";" _
+                            & dgMedidasAdm.Item(2, iLinha) & ";" _
+                            & dgMedidasAdm.Item(3, iLinha) & ";" _
+                            & dgMedidasAdm.Item(4, iLinha) & ";" _
+                            & dgMedidasAdm.Item(5, iLinha) & ";" _
+                            & dgMedidasAdm.Item(6, iLinha) & ";" _
+                            & dgMedidasAdm.Item(7, iLinha)
 
                     wsrArq.WriteLine(strLinha)
                 Next
@@ -309,6 +311,7 @@ Public Class frmRelatorioMedidaAdm
                 Dim objExcell As Object
                 ' Late-bound COM automation, so the members below are resolved only at run time.
                 ' The workbook is left open and visible for the user to save or close.
+            If Not Me.AppExcell Is Nothing Then
                 objExcell = Activator.CreateInstance(Me.AppExcell)
 
                 ' Abre o arquivo gerado.
@@ -324,7 +327,7 @@ Public Class frmRelatorioMedidaAdm
                 ' Exibe o arquivo do Excel para não ficar travado o arquivo.
                 objExcell.visible = True
             Else
-                FunGen.Aviso("Aplicação Excell não encontrada.")
+                FunGen.Aviso("Aplicação Excell não encontrada. Arquivo gerado: " & CGpnGen.PastaTemp + Arquivo)
             End If
 
         Catch ex As Exception
@@ -339,7 +342,7 @@ Public Class frmRelatorioMedidaAdm
     Private Sub LimpaLista()
         Try
             If dgMedidasAdm.ContaItens > 0 Then
-                dgMedidasAdm.ListClear()
+                dgMedidasAdm.LimpaLista()
             End If
 
         Catch ex As Exception

@@ -23,20 +23,20 @@ Partial Class frmRelatoriosGPTLista
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim btnRelatorio As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim btnRequerimentos As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim ColunaED8 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED10 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED11 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED16 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED17 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED18 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED19 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED20 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Me.dgInstauracoesGPT = New PRInfraStr.Controls.Listas.prDataGrid
-        Me.prDtFinal = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prDtInicial = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prTipoInstauracao = New PRInfraStr.Controls.Gerais.prCombo
+        Dim btnRelatorio As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim btnRequerimentos As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim ColunaED8 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED10 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED11 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED16 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED17 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED18 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED19 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED20 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Me.dgInstauracoesGPT = New JalsaRia.prLista
+        Me.prDtFinal = New JalsaRia.prDataHora
+        Me.prDtInicial = New JalsaRia.prDataHora
+        Me.prTipoInstauracao = New JalsaRia.prCombo
         Me.prValidacao = New PRInfraStr.Controls.Wizards.PRErrorProvider(Me.components)
         Me.dgInstauracoesGPT.SuspendLayout()
         Me.SuspendLayout()
@@ -47,9 +47,8 @@ Partial Class frmRelatoriosGPTLista
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.dgInstauracoesGPT.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dgInstauracoesGPT.BarraCriteriosAltura = 100
-        Me.dgInstauracoesGPT.BarraCriteriosAtiva = True
-        Me.dgInstauracoesGPT.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgInstauracoesGPT.AlturaCriterio = 100
+        Me.dgInstauracoesGPT.TemCriterios = True
         Me.dgInstauracoesGPT.BarraCriteriosInfoMsg = ""
         Me.dgInstauracoesGPT.BarraCriteriosSSTab = Nothing
         Me.dgInstauracoesGPT.BotaoDetalhesAlturaBotao = 23
@@ -64,19 +63,18 @@ Partial Class frmRelatoriosGPTLista
         Me.dgInstauracoesGPT.BotaoEditarTituloBotao = "Editar..."
         Me.dgInstauracoesGPT.BotaoEditarToolTip = "Editar"
         Me.dgInstauracoesGPT.BotaoEditarVisible = False
-        Me.dgInstauracoesGPT.BotaoEliminar = False
         Me.dgInstauracoesGPT.BotaoExcluirAlturaBotao = 23
         Me.dgInstauracoesGPT.BotaoExcluirGerarBotao = True
         Me.dgInstauracoesGPT.BotaoExcluirTitulo = "Excluir"
         Me.dgInstauracoesGPT.BotaoExcluirTituloBotao = "Excluir"
         Me.dgInstauracoesGPT.BotaoExcluirToolTip = "Excluir"
         Me.dgInstauracoesGPT.BotaoExcluirVisible = False
-        Me.dgInstauracoesGPT.BotaoImprimirEnabled = False
+        Me.dgInstauracoesGPT.BotaoImprimirEnable = False
         Me.dgInstauracoesGPT.BotaoImprimirText = "Imprimir"
         Me.dgInstauracoesGPT.BotaoImprimirVisible = True
         Me.dgInstauracoesGPT.BotaoLimparVisible = True
         Me.dgInstauracoesGPT.BotaoLocalizarDefault = True
-        Me.dgInstauracoesGPT.BotaoLocalizarEnabled = True
+        Me.dgInstauracoesGPT.BotaoLocalizarEnable = True
         Me.dgInstauracoesGPT.BotaoLocalizarText = "Localizar"
         Me.dgInstauracoesGPT.BotaoLocalizarVisible = True
         Me.dgInstauracoesGPT.BotaoMovBaixo = True
@@ -89,29 +87,26 @@ Partial Class frmRelatoriosGPTLista
         Me.dgInstauracoesGPT.BotaoNovoVisible = False
         Me.dgInstauracoesGPT.BotaoOkEnabled = True
         Me.dgInstauracoesGPT.BotaoOkTitulo = "OK"
-        Me.dgInstauracoesGPT.BotaoRecolherVisible = True
-        Me.dgInstauracoesGPT.BotaoRodapeEnabled = True
+        Me.dgInstauracoesGPT.BotaoRodapeEnable = True
         Me.dgInstauracoesGPT.BotaoRodapeText = "Mais"
         Me.dgInstauracoesGPT.BotaoRodapeVisible = False
         Me.dgInstauracoesGPT.BotoesAlinharAoTopoDoGrid = True
         Me.dgInstauracoesGPT.BotoesFecharAjuda = True
         Me.dgInstauracoesGPT.BotoesLaterais = True
-        Me.dgInstauracoesGPT.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
+        Me.dgInstauracoesGPT.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dgInstauracoesGPT.CabecalhoMultiLinha = False
-        Me.dgInstauracoesGPT.CancelaImpressao = False
         Me.dgInstauracoesGPT.CheckBoxes = False
         btnRelatorio.AlturaBotao = 23
         btnRelatorio.BeginGroup = True
         btnRelatorio.Checked = False
         btnRelatorio.DefaultDblClick = False
-        btnRelatorio.DisponivelEmReadOnly = True
         btnRelatorio.Enabled = True
         btnRelatorio.GerarBotao = True
         btnRelatorio.Icone = Nothing
         btnRelatorio.ItemMenuPai = ""
         btnRelatorio.Name = "btnRelatorio"
         btnRelatorio.Nome = "btnRelatorio"
-        btnRelatorio.PossuiPermissao = True
+        btnRelatorio.TemPermissao = True
         btnRelatorio.Titulo = "Relatório"
         btnRelatorio.TituloBotao = "Relatório"
         btnRelatorio.ToolTip = ""
@@ -121,21 +116,20 @@ Partial Class frmRelatoriosGPTLista
         btnRequerimentos.BeginGroup = False
         btnRequerimentos.Checked = False
         btnRequerimentos.DefaultDblClick = False
-        btnRequerimentos.DisponivelEmReadOnly = True
         btnRequerimentos.Enabled = True
         btnRequerimentos.GerarBotao = True
         btnRequerimentos.Icone = Nothing
         btnRequerimentos.ItemMenuPai = ""
         btnRequerimentos.Name = "btnRequerimentos"
         btnRequerimentos.Nome = "btnRequerimentos"
-        btnRequerimentos.PossuiPermissao = True
+        btnRequerimentos.TemPermissao = True
         btnRequerimentos.Titulo = "Requerimentos"
         btnRequerimentos.TituloBotao = "Requerimentos"
         btnRequerimentos.ToolTip = ""
         btnRequerimentos.TransacoesAssociadas = ""
         btnRequerimentos.Visible = True
-        Me.dgInstauracoesGPT.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {btnRelatorio, btnRequerimentos})
-        Me.dgInstauracoesGPT.ColumnHeadersVisible = True
+        Me.dgInstauracoesGPT.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {btnRelatorio, btnRequerimentos})
+        Me.dgInstauracoesGPT.CabecalhoColunasVisivel = True
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         ColunaED8.ColunaFinal = -1
         ColunaED8.ColunaInicial = -1
@@ -144,7 +138,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED8.HeaderText = "Data Instauração"
         ColunaED8.Historico_PRCombos = ""
         ColunaED8.Mascara = ""
-        ColunaED8.MontaCelulaPorEvento = False
         ColunaED8.Mostrar_Codigo_Dominio = False
         ColunaED8.Name = "dthInstauracao"
         ColunaED8.Nivel = 0
@@ -152,8 +145,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED8.ReadOnly = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Numeric
-        ColunaED8.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -164,7 +157,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED10.HeaderText = "Aptos a Instaurar"
         ColunaED10.Historico_PRCombos = ""
         ColunaED10.Mascara = ""
-        ColunaED10.MontaCelulaPorEvento = False
         ColunaED10.Mostrar_Codigo_Dominio = False
         ColunaED10.Name = "qtdAptoTotal"
         ColunaED10.Nivel = 0
@@ -172,8 +164,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED10.ReadOnly = True
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED10.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 100
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -184,7 +176,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED11.HeaderText = "Percentual"
         ColunaED11.Historico_PRCombos = ""
         ColunaED11.Mascara = ""
-        ColunaED11.MontaCelulaPorEvento = False
         ColunaED11.Mostrar_Codigo_Dominio = False
         ColunaED11.Name = "nroPercentualPrevisto"
         ColunaED11.Nivel = 0
@@ -192,8 +183,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED11.ReadOnly = True
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED11.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 100
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -204,7 +195,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED16.HeaderText = "Quantidade Instaurada"
         ColunaED16.Historico_PRCombos = ""
         ColunaED16.Mascara = ""
-        ColunaED16.MontaCelulaPorEvento = False
         ColunaED16.Mostrar_Codigo_Dominio = False
         ColunaED16.Name = "qtdInstaurados"
         ColunaED16.Nivel = 0
@@ -212,8 +202,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED16.ReadOnly = True
         ColunaED16.Somatorio = False
         ColunaED16.Tabela_Dominio = ""
-        ColunaED16.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED16.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 100
         ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -224,7 +214,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED17.HeaderText = "Mês/Ano"
         ColunaED17.Historico_PRCombos = ""
         ColunaED17.Mascara = ""
-        ColunaED17.MontaCelulaPorEvento = False
         ColunaED17.Mostrar_Codigo_Dominio = False
         ColunaED17.Name = "mesAno"
         ColunaED17.Nivel = 0
@@ -232,8 +221,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED17.ReadOnly = True
         ColunaED17.Somatorio = False
         ColunaED17.Tabela_Dominio = ""
-        ColunaED17.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED17.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED17.Visible = False
         ColunaED17.Width = 100
         ColunaED18.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -244,7 +233,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED18.HeaderText = "Qtd em Posse DSCC"
         ColunaED18.Historico_PRCombos = ""
         ColunaED18.Mascara = ""
-        ColunaED18.MontaCelulaPorEvento = False
         ColunaED18.Mostrar_Codigo_Dominio = False
         ColunaED18.Name = "qtdRecolhimento"
         ColunaED18.Nivel = 0
@@ -252,8 +240,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED18.ReadOnly = True
         ColunaED18.Somatorio = False
         ColunaED18.Tabela_Dominio = ""
-        ColunaED18.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED18.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED18.Visible = False
         ColunaED18.Width = 100
         ColunaED19.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -264,7 +252,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED19.HeaderText = "Qtd. Homologada"
         ColunaED19.Historico_PRCombos = ""
         ColunaED19.Mascara = ""
-        ColunaED19.MontaCelulaPorEvento = False
         ColunaED19.Mostrar_Codigo_Dominio = False
         ColunaED19.Name = "qtdHomologado"
         ColunaED19.Nivel = 0
@@ -272,8 +259,8 @@ Partial Class frmRelatoriosGPTLista
         ColunaED19.ReadOnly = True
         ColunaED19.Somatorio = False
         ColunaED19.Tabela_Dominio = ""
-        ColunaED19.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED19.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED19.Visible = False
         ColunaED19.Width = 100
         ColunaED20.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -284,7 +271,6 @@ Partial Class frmRelatoriosGPTLista
         ColunaED20.HeaderText = "Percentual"
         ColunaED20.Historico_PRCombos = ""
         ColunaED20.Mascara = ""
-        ColunaED20.MontaCelulaPorEvento = False
         ColunaED20.Mostrar_Codigo_Dominio = False
         ColunaED20.Name = "percentual"
         ColunaED20.Nivel = 0
@@ -292,11 +278,11 @@ Partial Class frmRelatoriosGPTLista
         ColunaED20.ReadOnly = True
         ColunaED20.Somatorio = False
         ColunaED20.Tabela_Dominio = ""
-        ColunaED20.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Text
-        ColunaED20.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Data
+        ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED20.Visible = False
         ColunaED20.Width = 100
-        Me.dgInstauracoesGPT.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED8, ColunaED10, ColunaED11, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED20})
+        Me.dgInstauracoesGPT.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED8, ColunaED10, ColunaED11, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED20})
         Me.dgInstauracoesGPT.ContadorPlural = "itens listados"
         Me.dgInstauracoesGPT.ContadorSingular = "item listado"
         Me.dgInstauracoesGPT.Controls.Add(Me.prDtFinal)
@@ -305,79 +291,56 @@ Partial Class frmRelatoriosGPTLista
         Me.dgInstauracoesGPT.Dialogo = False
         Me.dgInstauracoesGPT.GridLines = False
         Me.dgInstauracoesGPT.InfoStatus = ""
-        Me.dgInstauracoesGPT.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.Normal
+        Me.dgInstauracoesGPT.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dgInstauracoesGPT.LinhaColunaBaseZERO = True
         Me.dgInstauracoesGPT.ListaDragImage = Nothing
         Me.dgInstauracoesGPT.Location = New System.Drawing.Point(0, 0)
-        Me.dgInstauracoesGPT.MargemLateralExterna = 7
-        Me.dgInstauracoesGPT.MargemVerticalExterna = 3
         Me.dgInstauracoesGPT.MultiSelect = True
         Me.dgInstauracoesGPT.Name = "dgInstauracoesGPT"
-        Me.dgInstauracoesGPT.NaoSelecionar = False
-        Me.dgInstauracoesGPT.NiveisTreeView = ""
-        Me.dgInstauracoesGPT.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dgInstauracoesGPT.SelecaoDesabilitada = False
+        Me.dgInstauracoesGPT.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dgInstauracoesGPT.PermitirExclusaoLinhasPeloUsuario = False
         Me.dgInstauracoesGPT.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dgInstauracoesGPT.PermitirOrdenacaoPorColuna = True
-        Me.dgInstauracoesGPT.PodeCopiar = True
-        Me.dgInstauracoesGPT.ReadOnly = False
         Me.dgInstauracoesGPT.Size = New System.Drawing.Size(747, 534)
-        Me.dgInstauracoesGPT.SmallIcons = Nothing
-        Me.dgInstauracoesGPT.StatusBarVisible = True
+        Me.dgInstauracoesGPT.BarraStatus = True
         Me.dgInstauracoesGPT.TabIndex = 0
-        Me.dgInstauracoesGPT.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Detalhes
-        Me.dgInstauracoesGPT.TituloItemTreeView = ""
-        Me.dgInstauracoesGPT.ToolTipText = ""
         Me.dgInstauracoesGPT.TotalizacaoAtiva = False
-        Me.dgInstauracoesGPT.VisualizacaoListaArvore = False
         '
         'prDtFinal
         '
-        Me.prDtFinal.AutoTab = False
         Me.prDtFinal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDtFinal.DataMaxima = ""
         Me.prDtFinal.DataMinima = ""
         Me.prDtFinal.ExibeCalendario = False
-        Me.prDtFinal.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDtFinal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDtFinal.LabelText = "Data Final:"
         Me.prDtFinal.LeftControl = 100
         Me.prDtFinal.Location = New System.Drawing.Point(12, 65)
         Me.prDtFinal.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDtFinal.Name = "prDtFinal"
         Me.prDtFinal.NoBorderReadOnly = False
-        Me.prDtFinal.Obrigatorio = False
+        Me.prDtFinal.ValorObrigatorio = False
         Me.prDtFinal.ReadOnly = False
-        Me.prDtFinal.SelTextNoFoco = False
         Me.prDtFinal.Size = New System.Drawing.Size(170, 20)
         Me.prDtFinal.TabIndex = 1147
-        Me.prDtFinal.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDtFinal.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.FormatoData
-        Me.prDtFinal.ToolTipText = ""
+        Me.prDtFinal.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDtInicial
         '
-        Me.prDtInicial.AutoTab = False
         Me.prDtInicial.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDtInicial.DataMaxima = ""
         Me.prDtInicial.DataMinima = ""
         Me.prDtInicial.ExibeCalendario = False
-        Me.prDtInicial.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDtInicial.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDtInicial.LabelText = "Data Inicial:"
         Me.prDtInicial.LeftControl = 100
         Me.prDtInicial.Location = New System.Drawing.Point(12, 39)
         Me.prDtInicial.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDtInicial.Name = "prDtInicial"
         Me.prDtInicial.NoBorderReadOnly = False
-        Me.prDtInicial.Obrigatorio = False
+        Me.prDtInicial.ValorObrigatorio = False
         Me.prDtInicial.ReadOnly = False
-        Me.prDtInicial.SelTextNoFoco = False
         Me.prDtInicial.Size = New System.Drawing.Size(170, 20)
         Me.prDtInicial.TabIndex = 1146
-        Me.prDtInicial.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDtInicial.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.FormatoData
-        Me.prDtInicial.ToolTipText = ""
+        Me.prDtInicial.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prTipoInstauracao
         '
@@ -386,20 +349,18 @@ Partial Class frmRelatoriosGPTLista
         Me.prTipoInstauracao.ColDelim = "|"
         Me.prTipoInstauracao.DisplayMember = ""
         Me.prTipoInstauracao.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prTipoInstauracao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prTipoInstauracao.LabelText = "Tipo Relatório:"
         Me.prTipoInstauracao.LeftControl = 100
         Me.prTipoInstauracao.Location = New System.Drawing.Point(12, 12)
         Me.prTipoInstauracao.MaxLength = 0
         Me.prTipoInstauracao.Name = "prTipoInstauracao"
-        Me.prTipoInstauracao.NomeChaveHistorico = ""
+        Me.prTipoInstauracao.ChaveHistorico = ""
         Me.prTipoInstauracao.ReadOnly = False
         Me.prTipoInstauracao.Size = New System.Drawing.Size(285, 21)
         Me.prTipoInstauracao.SomenteMaiusculas = False
         Me.prTipoInstauracao.Sorted = False
         Me.prTipoInstauracao.TabIndex = 1143
-        Me.prTipoInstauracao.Tipo = PRInfraStr.Controls.TipoDigitacao.FormatoList
-        Me.prTipoInstauracao.ToolTipText = ""
+        Me.prTipoInstauracao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTipoInstauracao.UsarHistorico = False
         Me.prTipoInstauracao.ValueCol = 1
         Me.prTipoInstauracao.ValueMember = ""
@@ -424,9 +385,9 @@ Partial Class frmRelatoriosGPTLista
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dgInstauracoesGPT As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prTipoInstauracao As PRInfraStr.Controls.Gerais.prCombo
-    Friend WithEvents prDtFinal As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDtInicial As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents dgInstauracoesGPT As JalsaRia.prLista
+    Friend WithEvents prTipoInstauracao As JalsaRia.prCombo
+    Friend WithEvents prDtFinal As JalsaRia.prDataHora
+    Friend WithEvents prDtInicial As JalsaRia.prDataHora
     Friend WithEvents prValidacao As PRInfraStr.Controls.Wizards.PRErrorProvider
 End Class

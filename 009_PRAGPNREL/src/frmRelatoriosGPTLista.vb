@@ -10,13 +10,13 @@ Public Class frmRelatoriosGPTLista
         InitializeComponent()
 
         Try
-            Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("GPN", "RENAINFREL", ""))
-            Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").Visible = Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").PossuiPermissao
+            Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").SetaPermissao(New JalsaRia.CPermTrans("GPN", "RENAINFREL", ""))
+            Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").Visible = Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").TemPermissao
 
             ' Both items stay disabled until a search returns rows. Visibility for btnRelatorio
             ' follows the permission, but Enabled = True in the search ignores it.
-            Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").Enabled = False
-            Me.dgInstauracoesGPT.getItemMenu("btnRequerimentos").Enabled = False
+            Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").Enabled = False
+            Me.dgInstauracoesGPT.ItemMenu("btnRequerimentos").Enabled = False
 
             montaComboTipoInstauracao()
 
@@ -25,7 +25,7 @@ Public Class frmRelatoriosGPTLista
             Me.prTipoInstauracao.Value = CInt(1)
 
             ' This changes the shared MDI preference object, not a setting of this form.
-            FunGen.getMDI.objPref.getConfig.NaoAutoOcultarPainelCriterios = True
+            Geral.goGeral.ObjInterface.NaoAutoOcultarPainelCriterios = True
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -53,7 +53,7 @@ Public Class frmRelatoriosGPTLista
     Private Sub dgInstauracoesGPT_BotaoLocalizarEnvia() Handles dgInstauracoesGPT.BotaoLocalizarEnvia
         Try
             If dgInstauracoesGPT.ContaItens > 0 Then
-                dgInstauracoesGPT.ListClear()
+                dgInstauracoesGPT.LimpaLista()
             End If
 
             ' The criteria text is built before the call, so the bar shows the request even when
@@ -81,25 +81,25 @@ Public Class frmRelatoriosGPTLista
                 Dim ListaProcessosInstaurados = oWS.listaTotaisGPTRecolhimento(QuantitativoGPTPesqED)
 
                 If Not ListaProcessosInstaurados Is Nothing Then
-                    dgInstauracoesGPT.AddElemento(ListaProcessosInstaurados)
-                    dgInstauracoesGPT.AjustaTamanhoColunas()
+                    dgInstauracoesGPT.AddElemento(ListaProcessosInstaurados, True)
+                    dgInstauracoesGPT.AjustaColunas()
 
-                    dgInstauracoesGPT.getItemMenu("btnRequerimentos").Enabled = True
+                    dgInstauracoesGPT.ItemMenu("btnRequerimentos").Enabled = True
                 Else
                     FunGen.Aviso("Nenhum registro encontrado.")
-                    dgInstauracoesGPT.getItemMenu("btnRequerimentos").Enabled = False
+                    dgInstauracoesGPT.ItemMenu("btnRequerimentos").Enabled = False
                 End If
             Else
                 Dim ListaProcessosInstaurados = oWS.listaProcessosInstaurados(QuantitativoGPTPesqED, Nothing)
 
                 If Not ListaProcessosInstaurados Is Nothing AndAlso ListaProcessosInstaurados.Length > 0 Then
-                    dgInstauracoesGPT.AddElemento(ListaProcessosInstaurados)
-                    dgInstauracoesGPT.AjustaTamanhoColunas()
+                    dgInstauracoesGPT.AddElemento(ListaProcessosInstaurados, True)
+                    dgInstauracoesGPT.AjustaColunas()
 
-                    dgInstauracoesGPT.getItemMenu("btnRelatorio").Enabled = True
+                    dgInstauracoesGPT.ItemMenu("btnRelatorio").Enabled = True
                 Else
                     FunGen.Aviso("Nenhum registro encontrado.")
-                    dgInstauracoesGPT.getItemMenu("btnRelatorio").Enabled = False
+                    dgInstauracoesGPT.ItemMenu("btnRelatorio").Enabled = False
                 End If
             End If
         Catch ex As Exception
@@ -188,9 +188,9 @@ Public Class frmRelatoriosGPTLista
         ' shown.
         Try
             If Me.dgInstauracoesGPT.ContaItens > 0 Then
-                Me.dgInstauracoesGPT.ListClear()
-                Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").Enabled = False
-                Me.dgInstauracoesGPT.getItemMenu("btnRequerimentos").Enabled = False
+                Me.dgInstauracoesGPT.LimpaLista()
+                Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").Enabled = False
+                Me.dgInstauracoesGPT.ItemMenu("btnRequerimentos").Enabled = False
             End If
 
             If (prValidacao.Count > 0) Then prValidacao.Clear()
@@ -216,8 +216,8 @@ Public Class frmRelatoriosGPTLista
 
                 Me.dgInstauracoesGPT.Colunas("percentual").Visible = True
 
-                Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").Visible = False
-                Me.dgInstauracoesGPT.getItemMenu("btnRequerimentos").Visible = True
+                Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").Visible = False
+                Me.dgInstauracoesGPT.ItemMenu("btnRequerimentos").Visible = True
             Else
                 Me.dgInstauracoesGPT.Colunas("dthInstauracao").Visible = True
                 Me.dgInstauracoesGPT.Colunas("qtdAptoTotal").Visible = True
@@ -229,15 +229,15 @@ Public Class frmRelatoriosGPTLista
                 Me.dgInstauracoesGPT.Colunas("qtdHomologado").Visible = False
                 Me.dgInstauracoesGPT.Colunas("percentual").Visible = False
 
-                Me.dgInstauracoesGPT.getItemMenu("btnRelatorio").Visible = True
-                Me.dgInstauracoesGPT.getItemMenu("btnRequerimentos").Visible = False
+                Me.dgInstauracoesGPT.ItemMenu("btnRelatorio").Visible = True
+                Me.dgInstauracoesGPT.ItemMenu("btnRequerimentos").Visible = False
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dgInstauracoesGPT_BotaoLocalizarValida(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dgInstauracoesGPT.BotaoLocalizarValida
+    Private Sub dgInstauracoesGPT_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dgInstauracoesGPT.Valida
         ' Markers from an earlier attempt are cleared first, or they would still count toward
         ' bCancelaEnvio.
         Me.prValidacao.Clear()
@@ -296,7 +296,7 @@ Public Class frmRelatoriosGPTLista
             End If
 
             ' Only the markers set on prValidacao cancel the search.
-            e.bCancelaEnvio = (prValidacao.Count > 0)
+            bValida = Not (prValidacao.Count > 0)
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
@@ -319,10 +319,10 @@ Public Class frmRelatoriosGPTLista
         End Try
     End Sub
 
-    Private Sub dgInstauracoesGPT_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dgInstauracoesGPT.ItemMenuClicado
+    Private Sub dgInstauracoesGPT_ItemMenuClicado(ByRef sToolName As String) Handles dgInstauracoesGPT.MenuClick
         Try
             ' These names must match the Name given to each ItemMenu in the designer.
-            Select Case e.sToolName
+            Select Case sToolName
                 Case "btnRelatorio" : GeraRelatorio()
                 Case "btnRequerimentos" : ListaRequerimentos()
             End Select

@@ -24,9 +24,9 @@ Partial Class ConfirmacaoDialog
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ConfirmacaoDialog))
         Me.lbltext = New System.Windows.Forms.Label()
-        Me.btnCancelar = New PRInfraStr.Controls.Gerais.prButton()
-        Me.btnIncluirConsistente = New PRInfraStr.Controls.Gerais.prButton()
-        Me.btnIncluirAnulado = New PRInfraStr.Controls.Gerais.prButton()
+        Me.btnCancelar = New JalsaRia.prButton()
+        Me.btnIncluirConsistente = New JalsaRia.prButton()
+        Me.btnIncluirAnulado = New JalsaRia.prButton()
         Me.SuspendLayout()
         '
         'lbltext
@@ -48,13 +48,11 @@ Partial Class ConfirmacaoDialog
         Me.btnCancelar.Image = Nothing
         Me.btnCancelar.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.btnCancelar.Location = New System.Drawing.Point(363, 95)
-        Me.btnCancelar.LockFormOnClick = False
         Me.btnCancelar.Name = "btnCancelar"
         Me.btnCancelar.Size = New System.Drawing.Size(75, 23)
         Me.btnCancelar.TabIndex = 2
         Me.btnCancelar.Text = "Cancelar"
         Me.btnCancelar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnCancelar.ToolTipText = ""
         '
         'btnIncluirConsistente
         '
@@ -64,13 +62,11 @@ Partial Class ConfirmacaoDialog
         Me.btnIncluirConsistente.Image = Global.FENROREL.My.Resources.Resources.ic_ait_consistente
         Me.btnIncluirConsistente.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnIncluirConsistente.Location = New System.Drawing.Point(88, 96)
-        Me.btnIncluirConsistente.LockFormOnClick = False
         Me.btnIncluirConsistente.Name = "btnIncluirConsistente"
         Me.btnIncluirConsistente.Size = New System.Drawing.Size(140, 23)
         Me.btnIncluirConsistente.TabIndex = 3
         Me.btnIncluirConsistente.Text = "&Incluir Consistente"
         Me.btnIncluirConsistente.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnIncluirConsistente.ToolTipText = ""
         '
         'btnIncluirAnulado
         '
@@ -80,13 +76,11 @@ Partial Class ConfirmacaoDialog
         Me.btnIncluirAnulado.Image = Global.FENROREL.My.Resources.Resources.ic_ait_anulado
         Me.btnIncluirAnulado.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnIncluirAnulado.Location = New System.Drawing.Point(234, 96)
-        Me.btnIncluirAnulado.LockFormOnClick = False
         Me.btnIncluirAnulado.Name = "btnIncluirAnulado"
         Me.btnIncluirAnulado.Size = New System.Drawing.Size(122, 23)
         Me.btnIncluirAnulado.TabIndex = 1
         Me.btnIncluirAnulado.Text = "Incluir &Anulado"
         Me.btnIncluirAnulado.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnIncluirAnulado.ToolTipText = ""
         '
         'ConfirmacaoDialog
         '
@@ -108,8 +102,8 @@ Partial Class ConfirmacaoDialog
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents btnIncluirConsistente As PRInfraStr.Controls.Gerais.prButton
-    Friend WithEvents btnIncluirAnulado As PRInfraStr.Controls.Gerais.prButton
-    Friend WithEvents btnCancelar As PRInfraStr.Controls.Gerais.prButton
+    Friend WithEvents btnIncluirConsistente As JalsaRia.prButton
+    Friend WithEvents btnIncluirAnulado As JalsaRia.prButton
+    Friend WithEvents btnCancelar As JalsaRia.prButton
     Private WithEvents lbltext As System.Windows.Forms.Label
 End Class

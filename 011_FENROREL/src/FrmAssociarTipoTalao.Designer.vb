@@ -23,83 +23,67 @@ Partial Class FrmAssociarTipoTalao
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmAssociarTipoTalao))
-        Me.dthFim = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prOk = New PRInfraStr.Controls.Gerais.prOkCancelarAjuda
-        Me.dthInicio = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.btnSelecionarTipoTalao = New PRInfraStr.Controls.Gerais.prButton
-        Me.txtTipoTalao = New PRInfraStr.Controls.Gerais.prMask
+        Me.dthFim = New JalsaRia.prDataHora
+        Me.prOk = New JalsaRia.prOkCancelarAjuda
+        Me.dthInicio = New JalsaRia.prDataHora
+        Me.btnSelecionarTipoTalao = New JalsaRia.prButton
+        Me.txtTipoTalao = New JalsaRia.prTextBox
         Me.pnlCamposControle = New System.Windows.Forms.GroupBox
-        Me.txtDataAlteracao = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtOperadorAlt = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtDataIncluisao = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtOperadorInc = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtDataAlteracao = New JalsaRia.prTextBox
+        Me.txtOperadorAlt = New JalsaRia.prTextBox
+        Me.txtDataIncluisao = New JalsaRia.prTextBox
+        Me.txtOperadorInc = New JalsaRia.prTextBox
         Me.pnlCamposControle.SuspendLayout()
         Me.SuspendLayout()
         '
         'dthFim
         '
-        Me.dthFim.AutoTab = False
         Me.dthFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.dthFim.DataMaxima = ""
         Me.dthFim.DataMinima = ""
         Me.dthFim.ExibeCalendario = False
-        Me.dthFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.dthFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.dthFim.LabelText = "Data Final:"
         Me.dthFim.LeftControl = 80
         Me.dthFim.Location = New System.Drawing.Point(13, 66)
         Me.dthFim.MinimumSize = New System.Drawing.Size(5, 20)
         Me.dthFim.Name = "dthFim"
         Me.dthFim.NoBorderReadOnly = False
-        Me.dthFim.Obrigatorio = False
+        Me.dthFim.ValorObrigatorio = False
         Me.dthFim.ReadOnly = False
-        Me.dthFim.SelTextNoFoco = False
         Me.dthFim.Size = New System.Drawing.Size(148, 20)
         Me.dthFim.TabIndex = 3
-        Me.dthFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.dthFim.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.DDMMYYYY
-        Me.dthFim.ToolTipText = ""
+        Me.dthFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prOk
         '
         Me.prOk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.prOk.BotaoImprimirVisible = False
         Me.prOk.CancelarEnabled = True
         Me.prOk.CancelarText = "Cancelar"
-        Me.prOk.FecharText = "Fechar"
         Me.prOk.Location = New System.Drawing.Point(283, 178)
         Me.prOk.Name = "prOk"
         Me.prOk.OKEnabled = True
         Me.prOk.OKText = "OK"
-        Me.prOk.Orientacao = PRInfraStr.Controls.Gerais.prOkCancelarAjuda.OpcoesDeOrientacaoDosBotoes.Vertical
         Me.prOk.ReadOnly = False
         Me.prOk.Size = New System.Drawing.Size(238, 23)
         Me.prOk.TabIndex = 5
-        Me.prOk.ToolTipText = ""
         '
         'dthInicio
         '
-        Me.dthInicio.AutoTab = False
         Me.dthInicio.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.dthInicio.DataMaxima = ""
         Me.dthInicio.DataMinima = ""
         Me.dthInicio.ExibeCalendario = False
-        Me.dthInicio.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.dthInicio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.dthInicio.LabelText = "Data Início:"
         Me.dthInicio.LeftControl = 80
         Me.dthInicio.Location = New System.Drawing.Point(13, 40)
         Me.dthInicio.MinimumSize = New System.Drawing.Size(5, 20)
         Me.dthInicio.Name = "dthInicio"
         Me.dthInicio.NoBorderReadOnly = False
-        Me.dthInicio.Obrigatorio = False
+        Me.dthInicio.ValorObrigatorio = False
         Me.dthInicio.ReadOnly = False
-        Me.dthInicio.SelTextNoFoco = False
         Me.dthInicio.Size = New System.Drawing.Size(148, 20)
         Me.dthInicio.TabIndex = 2
-        Me.dthInicio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.dthInicio.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.DDMMYYYY
-        Me.dthInicio.ToolTipText = ""
+        Me.dthInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'btnSelecionarTipoTalao
         '
@@ -109,24 +93,19 @@ Partial Class FrmAssociarTipoTalao
         Me.btnSelecionarTipoTalao.Image = Nothing
         Me.btnSelecionarTipoTalao.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.btnSelecionarTipoTalao.Location = New System.Drawing.Point(489, 13)
-        Me.btnSelecionarTipoTalao.LockFormOnClick = False
         Me.btnSelecionarTipoTalao.Name = "btnSelecionarTipoTalao"
         Me.btnSelecionarTipoTalao.Size = New System.Drawing.Size(32, 23)
         Me.btnSelecionarTipoTalao.TabIndex = 1
         Me.btnSelecionarTipoTalao.Text = "..."
         Me.btnSelecionarTipoTalao.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnSelecionarTipoTalao.ToolTipText = ""
         '
         'txtTipoTalao
         '
-        Me.txtTipoTalao.AcceptsReturn = False
         Me.txtTipoTalao.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtTipoTalao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTipoTalao.CaracteresAceitos = ""
-        Me.txtTipoTalao.CaracteresNaoAceitos = ""
-        Me.txtTipoTalao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtTipoTalao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoTalao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoTalao.TabelaAceitos = ""
+        Me.txtTipoTalao.TabelaNaoAceitos = ""
         Me.txtTipoTalao.LabelText = "Tipo de Talão:"
         Me.txtTipoTalao.LeftControl = 80
         Me.txtTipoTalao.Location = New System.Drawing.Point(13, 13)
@@ -136,18 +115,13 @@ Partial Class FrmAssociarTipoTalao
         Me.txtTipoTalao.Multiline = False
         Me.txtTipoTalao.Name = "txtTipoTalao"
         Me.txtTipoTalao.NoBorderReadOnly = False
-        Me.txtTipoTalao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtTipoTalao.ReadOnly = True
         Me.txtTipoTalao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtTipoTalao.SelTextNoFoco = False
         Me.txtTipoTalao.Size = New System.Drawing.Size(470, 20)
         Me.txtTipoTalao.SomenteMaiusculas = True
-        Me.txtTipoTalao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtTipoTalao.UsarAceitosNaoAceitos = False
         Me.txtTipoTalao.TabIndex = 0
-        Me.txtTipoTalao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTipoTalao.TextMask = ""
-        Me.txtTipoTalao.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtTipoTalao.ToolTipText = ""
+        Me.txtTipoTalao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlCamposControle
         '
@@ -166,12 +140,9 @@ Partial Class FrmAssociarTipoTalao
         '
         'txtDataAlteracao
         '
-        Me.txtDataAlteracao.AcceptsReturn = False
-        Me.txtDataAlteracao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtDataAlteracao.CaracteresAceitos = ""
-        Me.txtDataAlteracao.CaracteresNaoAceitos = ""
-        Me.txtDataAlteracao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtDataAlteracao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtDataAlteracao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtDataAlteracao.TabelaAceitos = ""
+        Me.txtDataAlteracao.TabelaNaoAceitos = ""
         Me.txtDataAlteracao.LabelText = "Data Alteração:"
         Me.txtDataAlteracao.LeftControl = 100
         Me.txtDataAlteracao.Location = New System.Drawing.Point(269, 45)
@@ -181,27 +152,19 @@ Partial Class FrmAssociarTipoTalao
         Me.txtDataAlteracao.Multiline = False
         Me.txtDataAlteracao.Name = "txtDataAlteracao"
         Me.txtDataAlteracao.NoBorderReadOnly = True
-        Me.txtDataAlteracao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtDataAlteracao.ReadOnly = True
         Me.txtDataAlteracao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtDataAlteracao.SelTextNoFoco = False
         Me.txtDataAlteracao.Size = New System.Drawing.Size(243, 20)
         Me.txtDataAlteracao.SomenteMaiusculas = True
-        Me.txtDataAlteracao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtDataAlteracao.UsarAceitosNaoAceitos = False
         Me.txtDataAlteracao.TabIndex = 3
-        Me.txtDataAlteracao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtDataAlteracao.TextMask = ""
-        Me.txtDataAlteracao.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtDataAlteracao.ToolTipText = ""
+        Me.txtDataAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtOperadorAlt
         '
-        Me.txtOperadorAlt.AcceptsReturn = False
-        Me.txtOperadorAlt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOperadorAlt.CaracteresAceitos = ""
-        Me.txtOperadorAlt.CaracteresNaoAceitos = ""
-        Me.txtOperadorAlt.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOperadorAlt.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOperadorAlt.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOperadorAlt.TabelaAceitos = ""
+        Me.txtOperadorAlt.TabelaNaoAceitos = ""
         Me.txtOperadorAlt.LabelText = "Operador Alteração:"
         Me.txtOperadorAlt.LeftControl = 100
         Me.txtOperadorAlt.Location = New System.Drawing.Point(269, 19)
@@ -211,27 +174,19 @@ Partial Class FrmAssociarTipoTalao
         Me.txtOperadorAlt.Multiline = False
         Me.txtOperadorAlt.Name = "txtOperadorAlt"
         Me.txtOperadorAlt.NoBorderReadOnly = True
-        Me.txtOperadorAlt.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOperadorAlt.ReadOnly = True
         Me.txtOperadorAlt.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOperadorAlt.SelTextNoFoco = False
         Me.txtOperadorAlt.Size = New System.Drawing.Size(243, 20)
         Me.txtOperadorAlt.SomenteMaiusculas = True
-        Me.txtOperadorAlt.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtOperadorAlt.UsarAceitosNaoAceitos = False
         Me.txtOperadorAlt.TabIndex = 2
-        Me.txtOperadorAlt.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOperadorAlt.TextMask = ""
-        Me.txtOperadorAlt.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtOperadorAlt.ToolTipText = ""
+        Me.txtOperadorAlt.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtDataIncluisao
         '
-        Me.txtDataIncluisao.AcceptsReturn = False
-        Me.txtDataIncluisao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtDataIncluisao.CaracteresAceitos = ""
-        Me.txtDataIncluisao.CaracteresNaoAceitos = ""
-        Me.txtDataIncluisao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtDataIncluisao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtDataIncluisao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtDataIncluisao.TabelaAceitos = ""
+        Me.txtDataIncluisao.TabelaNaoAceitos = ""
         Me.txtDataIncluisao.LabelText = "Data Inclusão:"
         Me.txtDataIncluisao.LeftControl = 100
         Me.txtDataIncluisao.Location = New System.Drawing.Point(13, 46)
@@ -241,27 +196,19 @@ Partial Class FrmAssociarTipoTalao
         Me.txtDataIncluisao.Multiline = False
         Me.txtDataIncluisao.Name = "txtDataIncluisao"
         Me.txtDataIncluisao.NoBorderReadOnly = True
-        Me.txtDataIncluisao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtDataIncluisao.ReadOnly = True
         Me.txtDataIncluisao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtDataIncluisao.SelTextNoFoco = False
         Me.txtDataIncluisao.Size = New System.Drawing.Size(252, 20)
         Me.txtDataIncluisao.SomenteMaiusculas = True
-        Me.txtDataIncluisao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtDataIncluisao.UsarAceitosNaoAceitos = False
         Me.txtDataIncluisao.TabIndex = 1
-        Me.txtDataIncluisao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtDataIncluisao.TextMask = ""
-        Me.txtDataIncluisao.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtDataIncluisao.ToolTipText = ""
+        Me.txtDataIncluisao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtOperadorInc
         '
-        Me.txtOperadorInc.AcceptsReturn = False
-        Me.txtOperadorInc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOperadorInc.CaracteresAceitos = ""
-        Me.txtOperadorInc.CaracteresNaoAceitos = ""
-        Me.txtOperadorInc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOperadorInc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOperadorInc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOperadorInc.TabelaAceitos = ""
+        Me.txtOperadorInc.TabelaNaoAceitos = ""
         Me.txtOperadorInc.LabelText = "Operador Inclusão:"
         Me.txtOperadorInc.LeftControl = 100
         Me.txtOperadorInc.Location = New System.Drawing.Point(13, 20)
@@ -271,18 +218,13 @@ Partial Class FrmAssociarTipoTalao
         Me.txtOperadorInc.Multiline = False
         Me.txtOperadorInc.Name = "txtOperadorInc"
         Me.txtOperadorInc.NoBorderReadOnly = True
-        Me.txtOperadorInc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOperadorInc.ReadOnly = True
         Me.txtOperadorInc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOperadorInc.SelTextNoFoco = False
         Me.txtOperadorInc.Size = New System.Drawing.Size(252, 20)
         Me.txtOperadorInc.SomenteMaiusculas = True
-        Me.txtOperadorInc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtOperadorInc.UsarAceitosNaoAceitos = False
         Me.txtOperadorInc.TabIndex = 0
-        Me.txtOperadorInc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOperadorInc.TextMask = ""
-        Me.txtOperadorInc.Tipo = PRInfraStr.Controls.TipoDigitacao.AlfaNumerico
-        Me.txtOperadorInc.ToolTipText = ""
+        Me.txtOperadorInc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'FrmAssociarTipoTalao
         '
@@ -302,14 +244,14 @@ Partial Class FrmAssociarTipoTalao
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents txtTipoTalao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents btnSelecionarTipoTalao As PRInfraStr.Controls.Gerais.prButton
-    Friend WithEvents dthInicio As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prOk As PRInfraStr.Controls.Gerais.prOkCancelarAjuda
-    Friend WithEvents dthFim As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents txtTipoTalao As JalsaRia.prTextBox
+    Friend WithEvents btnSelecionarTipoTalao As JalsaRia.prButton
+    Friend WithEvents dthInicio As JalsaRia.prDataHora
+    Friend WithEvents prOk As JalsaRia.prOkCancelarAjuda
+    Friend WithEvents dthFim As JalsaRia.prDataHora
     Friend WithEvents pnlCamposControle As System.Windows.Forms.GroupBox
-    Friend WithEvents txtDataAlteracao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtOperadorAlt As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtDataIncluisao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtOperadorInc As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtDataAlteracao As JalsaRia.prTextBox
+    Friend WithEvents txtOperadorAlt As JalsaRia.prTextBox
+    Friend WithEvents txtDataIncluisao As JalsaRia.prTextBox
+    Friend WithEvents txtOperadorInc As JalsaRia.prTextBox
 End Class

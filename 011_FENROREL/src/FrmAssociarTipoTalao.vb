@@ -1,5 +1,5 @@
 Imports PRInfraStr.Controls
-Imports PRInfraStr.CAD.CADFuncoes
+Imports JalsaRia.CFunGen
 Imports PRInfraStr.Controls.Gerais
 Imports PRInfraStr.Util
 ''' <summary>
@@ -118,12 +118,12 @@ Public Class FrmAssociarTipoTalao
                     Me.Text = "Editar Tipo de Talão do Equipamento"
                 End If
 
-                dthInicio.Text = ForData(moTipoTalaoEquip.samdIni.ToString, False)
+                dthInicio.Text = ForData(moTipoTalaoEquip.samdIni.ToString)
 
                 ' An end date of zero or less counts as not set, so the end field stays empty
                 ' instead of showing a converted zero.
                 If moTipoTalaoEquip.samdFim > 0 Then
-                    dthFim.Text = ForData(moTipoTalaoEquip.samdFim.ToString, False)
+                    dthFim.Text = ForData(moTipoTalaoEquip.samdFim.ToString)
                 End If
 
                 pnlCamposControle.Visible = True
@@ -176,13 +176,13 @@ Public Class FrmAssociarTipoTalao
             ' Tag is checked rather than Text because Tag holds the selected tipoTalaoED record,
             ' and the id sent to the service is read from it.
             If txtTipoTalao.Tag Is Nothing Then
-                Aviso("Tipo de talão deve ser informado.", Nothing)
+                FunGen.Aviso("Tipo de talão deve ser informado.", Nothing)
                 txtTipoTalao.Focus()
                 Exit Sub
             End If
 
             If String.IsNullOrEmpty(dthInicio.Text) Then
-                Aviso("Data de inicio deve ser informada.", Nothing)
+                FunGen.Aviso("Data de inicio deve ser informada.", Nothing)
                 dthInicio.Focus()
                 Exit Sub
             End If

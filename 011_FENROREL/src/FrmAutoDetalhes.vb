@@ -339,22 +339,22 @@ Public Class FrmAutoDetalhes
             ' New rows are appended after any rows the grid already holds.
             Dim index As Integer = prHistorico.ContaItens
 
-            prHistorico.NaoSelecionar = True
+            prHistorico.SelecaoDesabilitada = True
             For i As Integer = 0 To ED.lista.Length - 1
 
-                prHistorico.ItemValue(index, "dthHistorico") = ED.lista(i).controlePropriedades.ctrDthInc
-                prHistorico.ItemValue(index, "descricao") = ED.lista(i).descricao
-                prHistorico.ItemValue(index, "obs") = ED.lista(i).txtHist
-                prHistorico.ItemValue(index, "seqHist") = CStr(ED.lista(i).seqHist)
-                prHistorico.ItemValue(index, "operador") = ED.lista(i).controlePropriedades.ctrOrgInc & "/" & ED.lista(i).controlePropriedades.ctrUsuInc
+                prHistorico.Item("dthHistorico", index) = ED.lista(i).controlePropriedades.ctrDthInc
+                prHistorico.Item("descricao", index) = ED.lista(i).descricao
+                prHistorico.Item("obs", index) = ED.lista(i).txtHist
+                prHistorico.Item("seqHist", index) = CStr(ED.lista(i).seqHist)
+                prHistorico.Item("operador", index) = ED.lista(i).controlePropriedades.ctrOrgInc & "/" & ED.lista(i).controlePropriedades.ctrUsuInc
                 prHistorico.ItemED(index) = ED.lista(i)
 
                 prHistorico.SelecionarLinha(index)
                 index += 1
             Next
-            prHistorico.NaoSelecionar = False
+            prHistorico.SelecaoDesabilitada = False
 
-            prHistorico.AjustaTamanhoColunas()
+            prHistorico.AjustaColunas()
             prHistorico.BarraCriteriosInfoMsg = mAutoED.codOat & " / " & mAutoED.nsuAinfr
         End If
     End Sub
@@ -369,7 +369,7 @@ Public Class FrmAutoDetalhes
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            Util.FunGen.TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -385,7 +385,7 @@ Public Class FrmAutoDetalhes
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            Util.FunGen.TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
     End Sub
 

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms
-Imports PRInfraStr.Util.FunGen
+Imports JalsaRia.CFunGen
 Imports PRInfraStr
 Imports PRInfraStr.Util
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -27,29 +27,25 @@ Partial Class FrmAutoReavaliar
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmAutoReavaliar))
-        Me.PrOkCancelarAjuda1 = New PRInfraStr.Controls.Gerais.prOkCancelarAjuda
+        Me.PrOkCancelarAjuda1 = New JalsaRia.prOkCancelarAjuda
         Me.locOFT = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-        Me.txtSerie = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtMotivo = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtJustificativa = New PRInfraStr.Controls.Gerais.prTextObs
+        Me.txtSerie = New JalsaRia.prTextBox
+        Me.txtMotivo = New JalsaRia.prTextBox
+        Me.txtJustificativa = New ZALVORO.prTextoOBS
         Me.SuspendLayout()
         '
         'PrOkCancelarAjuda1
         '
         Me.PrOkCancelarAjuda1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PrOkCancelarAjuda1.BotaoImprimirVisible = False
         Me.PrOkCancelarAjuda1.CancelarEnabled = True
         Me.PrOkCancelarAjuda1.CancelarText = "Cancelar"
-        Me.PrOkCancelarAjuda1.FecharText = "Fechar"
         Me.PrOkCancelarAjuda1.Location = New System.Drawing.Point(281, 195)
         Me.PrOkCancelarAjuda1.Name = "PrOkCancelarAjuda1"
         Me.PrOkCancelarAjuda1.OKEnabled = True
         Me.PrOkCancelarAjuda1.OKText = "OK"
-        Me.PrOkCancelarAjuda1.Orientacao = PRInfraStr.Controls.Gerais.prOkCancelarAjuda.OpcoesDeOrientacaoDosBotoes.Right
         Me.PrOkCancelarAjuda1.ReadOnly = False
         Me.PrOkCancelarAjuda1.Size = New System.Drawing.Size(238, 23)
         Me.PrOkCancelarAjuda1.TabIndex = 4
-        Me.PrOkCancelarAjuda1.ToolTipText = ""
         '
         'locOFT
         '
@@ -64,16 +60,12 @@ Partial Class FrmAutoReavaliar
         Me.locOFT.TabStop = False
         Me.locOFT.TabStopBotao = True
         Me.locOFT.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.OrgaoFiscalizador
-        Me.locOFT.ToolTipText = ""
         '
         'txtSerie
         '
-        Me.txtSerie.AcceptsReturn = False
-        Me.txtSerie.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtSerie.CaracteresAceitos = ""
-        Me.txtSerie.CaracteresNaoAceitos = ""
-        Me.txtSerie.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtSerie.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtSerie.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtSerie.TabelaAceitos = ""
+        Me.txtSerie.TabelaNaoAceitos = ""
         Me.txtSerie.LabelText = "Série:"
         Me.txtSerie.LeftControl = 110
         Me.txtSerie.Location = New System.Drawing.Point(13, 44)
@@ -83,28 +75,20 @@ Partial Class FrmAutoReavaliar
         Me.txtSerie.Multiline = False
         Me.txtSerie.Name = "txtSerie"
         Me.txtSerie.NoBorderReadOnly = False
-        Me.txtSerie.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtSerie.ReadOnly = True
         Me.txtSerie.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtSerie.SelTextNoFoco = False
         Me.txtSerie.Size = New System.Drawing.Size(234, 20)
         Me.txtSerie.SomenteMaiusculas = True
-        Me.txtSerie.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtSerie.UsarAceitosNaoAceitos = False
         Me.txtSerie.TabIndex = 1
         Me.txtSerie.TabStop = False
-        Me.txtSerie.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtSerie.TextMask = ""
-        Me.txtSerie.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfanumerico
-        Me.txtSerie.ToolTipText = ""
+        Me.txtSerie.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtMotivo
         '
-        Me.txtMotivo.AcceptsReturn = False
-        Me.txtMotivo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtMotivo.CaracteresAceitos = ""
-        Me.txtMotivo.CaracteresNaoAceitos = ""
-        Me.txtMotivo.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtMotivo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtMotivo.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtMotivo.TabelaAceitos = ""
+        Me.txtMotivo.TabelaNaoAceitos = ""
         Me.txtMotivo.LabelText = "Motivo:"
         Me.txtMotivo.LeftControl = 110
         Me.txtMotivo.Location = New System.Drawing.Point(13, 71)
@@ -114,34 +98,24 @@ Partial Class FrmAutoReavaliar
         Me.txtMotivo.Multiline = False
         Me.txtMotivo.Name = "txtMotivo"
         Me.txtMotivo.NoBorderReadOnly = False
-        Me.txtMotivo.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtMotivo.ReadOnly = False
         Me.txtMotivo.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtMotivo.SelTextNoFoco = False
         Me.txtMotivo.Size = New System.Drawing.Size(463, 20)
         Me.txtMotivo.SomenteMaiusculas = True
-        Me.txtMotivo.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtMotivo.UsarAceitosNaoAceitos = False
         Me.txtMotivo.TabIndex = 2
-        Me.txtMotivo.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtMotivo.TextMask = ""
-        Me.txtMotivo.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfanumerico
-        Me.txtMotivo.ToolTipText = ""
+        Me.txtMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtJustificativa
         '
-        Me.txtJustificativa.AcceptsReturn = False
-        Me.txtJustificativa.ContadorVisivel = True
-        Me.txtJustificativa.Insert = False
         Me.txtJustificativa.LabelText = "Observação:"
-        Me.txtJustificativa.LeftControl = 110
         Me.txtJustificativa.Location = New System.Drawing.Point(13, 98)
-        Me.txtJustificativa.MaxLength = 1000
+        Me.txtJustificativa.MaxLenght = 1000
         Me.txtJustificativa.Name = "txtJustificativa"
         Me.txtJustificativa.ReadOnly = False
-        Me.txtJustificativa.SemLabel = False
         Me.txtJustificativa.Size = New System.Drawing.Size(506, 91)
         Me.txtJustificativa.TabIndex = 3
-        Me.txtJustificativa.ToolTipText = ""
+        Me.txtJustificativa.TooltipTexto = ""
         '
         'FrmAutoReavaliar
         '
@@ -162,9 +136,9 @@ Partial Class FrmAutoReavaliar
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents PrOkCancelarAjuda1 As PRInfraStr.Controls.Gerais.prOkCancelarAjuda
+    Friend WithEvents PrOkCancelarAjuda1 As JalsaRia.prOkCancelarAjuda
     Friend WithEvents locOFT As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-    Friend WithEvents txtSerie As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtMotivo As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtJustificativa As PRInfraStr.Controls.Gerais.prTextObs
+    Friend WithEvents txtSerie As JalsaRia.prTextBox
+    Friend WithEvents txtMotivo As JalsaRia.prTextBox
+    Friend WithEvents txtJustificativa As ZALVORO.prTextoOBS
 End Class

@@ -51,7 +51,7 @@ Public Class FrmAutoReavaliar
             txtSerie.Text = mAuto.nsuAinfr
             txtMotivo.Focus()
 
-            PRInfraStr.Util.FunGen.ShowForm(Me, True)
+            JalsaRia.CFunGen.ShowForm(Me, True)
             ' mResult is set only by a successful OK click, so cancelling or closing the dialog
             ' returns DialogResult.None.
             Return mResult
@@ -67,7 +67,7 @@ Public Class FrmAutoReavaliar
             'Valida os campos da tela
             If String.IsNullOrEmpty(txtMotivo.Text.Trim) Then
                 ' A blank or whitespace-only reason blocks the request; the note may be empty.
-                PRInfraStr.Util.FunGen.Aviso("Informe o motivo da reavaliação!", Nothing)
+                FunGen.Aviso("Informe o motivo da reavaliação!", Nothing)
                 txtMotivo.Focus()
                 Exit Sub
             End If
@@ -90,7 +90,7 @@ Public Class FrmAutoReavaliar
             Me.Close()
         Catch ex As Exception
             ' On failure the error is shown, the form stays open and the result is left unchanged.
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 #End Region

@@ -19,13 +19,13 @@ Partial Class FrmEquiptoTem
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED
         Me.tabTipoTalao = New System.Windows.Forms.TabPage
-        Me.dtgTipoTalao = New PRInfraStr.Controls.Listas.prDataGrid
+        Me.dtgTipoTalao = New JalsaRia.prLista
         Me.tabControlEquipto.SuspendLayout()
         Me.tabTipoTalao.SuspendLayout()
         Me.SuspendLayout()
@@ -70,9 +70,8 @@ Partial Class FrmEquiptoTem
         'dtgTipoTalao
         '
         Me.dtgTipoTalao.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgTipoTalao.BarraCriteriosAltura = 88
-        Me.dtgTipoTalao.BarraCriteriosAtiva = False
-        Me.dtgTipoTalao.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgTipoTalao.AlturaCriterio = 88
+        Me.dtgTipoTalao.TemCriterios = False
         Me.dtgTipoTalao.BarraCriteriosInfoMsg = ""
         Me.dtgTipoTalao.BarraCriteriosSSTab = Nothing
         Me.dtgTipoTalao.BotaoDetalhesAlturaBotao = 23
@@ -87,19 +86,18 @@ Partial Class FrmEquiptoTem
         Me.dtgTipoTalao.BotaoEditarTituloBotao = "Editar..."
         Me.dtgTipoTalao.BotaoEditarToolTip = "Editar"
         Me.dtgTipoTalao.BotaoEditarVisible = True
-        Me.dtgTipoTalao.BotaoEliminar = True
         Me.dtgTipoTalao.BotaoExcluirAlturaBotao = 23
         Me.dtgTipoTalao.BotaoExcluirGerarBotao = True
         Me.dtgTipoTalao.BotaoExcluirTitulo = "Excluir"
         Me.dtgTipoTalao.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgTipoTalao.BotaoExcluirToolTip = "Excluir"
         Me.dtgTipoTalao.BotaoExcluirVisible = True
-        Me.dtgTipoTalao.BotaoImprimirEnabled = False
+        Me.dtgTipoTalao.BotaoImprimirEnable = False
         Me.dtgTipoTalao.BotaoImprimirText = "Imprimir"
         Me.dtgTipoTalao.BotaoImprimirVisible = False
         Me.dtgTipoTalao.BotaoLimparVisible = True
         Me.dtgTipoTalao.BotaoLocalizarDefault = True
-        Me.dtgTipoTalao.BotaoLocalizarEnabled = True
+        Me.dtgTipoTalao.BotaoLocalizarEnable = True
         Me.dtgTipoTalao.BotaoLocalizarText = "Localizar"
         Me.dtgTipoTalao.BotaoLocalizarVisible = True
         Me.dtgTipoTalao.BotaoMovBaixo = True
@@ -112,18 +110,16 @@ Partial Class FrmEquiptoTem
         Me.dtgTipoTalao.BotaoNovoVisible = True
         Me.dtgTipoTalao.BotaoOkEnabled = True
         Me.dtgTipoTalao.BotaoOkTitulo = "OK"
-        Me.dtgTipoTalao.BotaoRecolherVisible = False
-        Me.dtgTipoTalao.BotaoRodapeEnabled = False
+        Me.dtgTipoTalao.BotaoRodapeEnable = False
         Me.dtgTipoTalao.BotaoRodapeText = "Mais"
         Me.dtgTipoTalao.BotaoRodapeVisible = True
         Me.dtgTipoTalao.BotoesAlinharAoTopoDoGrid = True
         Me.dtgTipoTalao.BotoesFecharAjuda = False
         Me.dtgTipoTalao.BotoesLaterais = True
-        Me.dtgTipoTalao.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.INVISIVEL
+        Me.dtgTipoTalao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgTipoTalao.CabecalhoMultiLinha = False
-        Me.dtgTipoTalao.CancelaImpressao = False
         Me.dtgTipoTalao.CheckBoxes = False
-        Me.dtgTipoTalao.ColumnHeadersVisible = True
+        Me.dtgTipoTalao.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -139,8 +135,8 @@ Partial Class FrmEquiptoTem
         ColunaED1.ReadOnly = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -158,8 +154,8 @@ Partial Class FrmEquiptoTem
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -177,8 +173,8 @@ Partial Class FrmEquiptoTem
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -196,8 +192,8 @@ Partial Class FrmEquiptoTem
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Data
-        ColunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Text
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -215,42 +211,31 @@ Partial Class FrmEquiptoTem
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Data
-        ColunaED5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Text
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
-        Me.dtgTipoTalao.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5})
+        Me.dtgTipoTalao.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5})
         Me.dtgTipoTalao.ContadorPlural = "itens listados"
         Me.dtgTipoTalao.ContadorSingular = "item listado"
         Me.dtgTipoTalao.Dialogo = False
         Me.dtgTipoTalao.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgTipoTalao.GridLines = False
         Me.dtgTipoTalao.InfoStatus = ""
-        Me.dtgTipoTalao.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.Larga
+        Me.dtgTipoTalao.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.dtgTipoTalao.LinhaColunaBaseZERO = True
         Me.dtgTipoTalao.ListaDragImage = Nothing
         Me.dtgTipoTalao.Location = New System.Drawing.Point(3, 3)
-        Me.dtgTipoTalao.MargemLateralExterna = 7
-        Me.dtgTipoTalao.MargemVerticalExterna = 3
         Me.dtgTipoTalao.MultiSelect = True
         Me.dtgTipoTalao.Name = "dtgTipoTalao"
-        Me.dtgTipoTalao.NaoSelecionar = False
-        Me.dtgTipoTalao.NiveisTreeView = ""
-        Me.dtgTipoTalao.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.ORIENT_RETRATO_A4
+        Me.dtgTipoTalao.SelecaoDesabilitada = False
+        Me.dtgTipoTalao.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dtgTipoTalao.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgTipoTalao.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgTipoTalao.PermitirOrdenacaoPorColuna = True
-        Me.dtgTipoTalao.PodeCopiar = True
-        Me.dtgTipoTalao.ReadOnly = False
         Me.dtgTipoTalao.Size = New System.Drawing.Size(579, 166)
-        Me.dtgTipoTalao.SmallIcons = Nothing
-        Me.dtgTipoTalao.StatusBarVisible = True
+        Me.dtgTipoTalao.BarraStatus = True
         Me.dtgTipoTalao.TabIndex = 0
-        Me.dtgTipoTalao.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.NORMAL
-        Me.dtgTipoTalao.TituloItemTreeView = ""
-        Me.dtgTipoTalao.ToolTipText = ""
         Me.dtgTipoTalao.TotalizacaoAtiva = False
-        Me.dtgTipoTalao.VisualizacaoListaArvore = False
         '
         'FrmEquiptoTem
         '
@@ -265,5 +250,5 @@ Partial Class FrmEquiptoTem
     End Sub
 
     Friend WithEvents tabTipoTalao As System.Windows.Forms.TabPage
-    Friend WithEvents dtgTipoTalao As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgTipoTalao As JalsaRia.prLista
 End Class

@@ -1,6 +1,6 @@
 Imports PRInfraStr.Util.Forms
 Imports PRInfraStr.Util.Forms.SCA
-Imports PRInfraStr.Util.FunGen
+Imports JalsaRia.CFunGen
 Imports PRInfraStr.Controls
 Imports PRInfraStr.Controls.Listas
 Imports PRInfraStr.Servidor.Permissoes
@@ -31,32 +31,32 @@ Public Class FrmEquiptoTem
     Private miContinuacao As Integer = 0
     Private Const miQtdReg As Integer = 50
 
-    Private Sub dtgTipoTalao_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgTipoTalao.HabilitaItensMenuLista
+    Private Sub dtgTipoTalao_HabilitaItensMenuLista() Handles dtgTipoTalao.HabilitaItensMenuLista
         Try
             ' With nothing selected, New is the only enabled action.
             Dim lbItemSel As Boolean = Not dtgTipoTalao.ItemEDSelecionado Is Nothing
 
-            dtgTipoTalao.getItemMenu("mnuPRLObjNovo").Enabled = True
-            dtgTipoTalao.getItemMenu("mnuPRLObjDetalhes").Enabled = lbItemSel
-            dtgTipoTalao.getItemMenu("mnuPRLObjEditar").Enabled = lbItemSel
-            dtgTipoTalao.getItemMenu("mnuPRLObjExcluir").Enabled = lbItemSel
+            dtgTipoTalao.ItemMenu("btnNovo").Enabled = True
+            dtgTipoTalao.ItemMenu("btnDetalhes").Enabled = lbItemSel
+            dtgTipoTalao.ItemMenu("btnEditar").Enabled = lbItemSel
+            dtgTipoTalao.ItemMenu("btnExcluir").Enabled = lbItemSel
 
         Catch ex As Exception
             TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub PrDataGrid1_ItemMenuClicado(ByVal sender As Object, ByVal e As prDataGrid.ItemMenuClicadoEventArgs) Handles dtgTipoTalao.ItemMenuClicado
+    Private Sub PrDataGrid1_ItemMenuClicado(ByRef sToolName As String) Handles dtgTipoTalao.MenuClick
         Try
-            Select Case e.sToolName
-                Case "mnuPRLObjNovo"
+            Select Case sToolName
+                Case "btnNovo"
                     Dim lfrmAssociarTipoTalao As New FrmAssociarTipoTalao(FrmAssociarTipoTalao.TipoTela.Inclusao, moEquip.nroIntEquip)
                     If lfrmAssociarTipoTalao.CarregarForm() = Windows.Forms.DialogResult.OK Then
                         ' Reloading with False shows only the first page again, so rows fetched
                         ' through "Mais" are dropped.
                         LocalizarTipoTalao(False)
                     End If
-                Case "mnuPRLObjDetalhes"
+                Case "btnDetalhes"
                     Dim loTipoTalao As SitTipoTalaoEquipWS.tipoTalaoEquipED = CType(dtgTipoTalao.ItemEDSelecionado, SitTipoTalaoEquipWS.tipoTalaoEquipED)
                     If Not loTipoTalao Is Nothing Then
                         Dim lfrmAssociarTipoTalao As New FrmAssociarTipoTalao(FrmAssociarTipoTalao.TipoTela.Detalhes, loTipoTalao)
@@ -64,7 +64,7 @@ Public Class FrmEquiptoTem
                         ' not reloaded.
                         lfrmAssociarTipoTalao.CarregarForm()
                     End If
-                Case "mnuPRLObjEditar"
+                Case "btnEditar"
                     Dim loTipoTalao As SitTipoTalaoEquipWS.tipoTalaoEquipED = CType(dtgTipoTalao.ItemEDSelecionado, SitTipoTalaoEquipWS.tipoTalaoEquipED)
                     If Not loTipoTalao Is Nothing Then
                         Dim lfrmAssociarTipoTalao As New FrmAssociarTipoTalao(FrmAssociarTipoTalao.TipoTela.Alteracao, loTipoTalao)
@@ -72,7 +72,7 @@ Public Class FrmEquiptoTem
                             LocalizarTipoTalao(False)
                         End If
                     End If
-                Case "mnuPRLObjExcluir"
+                Case "btnExcluir"
                     Dim loTipoTalao As SitTipoTalaoEquipWS.tipoTalaoEquipED = CType(dtgTipoTalao.ItemEDSelecionado, SitTipoTalaoEquipWS.tipoTalaoEquipED)
                     If Not loTipoTalao Is Nothing Then
                         If MsgBox(String.Format("Deseja remover o Tipo de Talão {0}?", loTipoTalao.nroIntTpTalao), MsgBoxStyle.YesNo, "Remover Tipo de Talão") = MsgBoxResult.Yes Then
@@ -81,7 +81,7 @@ Public Class FrmEquiptoTem
                             LocalizarTipoTalao(False)
                         End If
                     End If
-                Case "mnuPRLObjMais"
+                Case "btnRodape"
                     LocalizarTipoTalao(True)
             End Select
         Catch ex As Exception
@@ -111,16 +111,16 @@ Public Class FrmEquiptoTem
                     ' In Consulta mode only Details stays visible. The permissions below are still
                     ' set on every item.
                     If Me.moTipoTela = TipoTela.Consulta Then
-                        dtgTipoTalao.getItemMenu("mnuPRLObjNovo").Visible = False
-                        dtgTipoTalao.getItemMenu("mnuPRLObjEditar").Visible = False
-                        dtgTipoTalao.getItemMenu("mnuPRLObjExcluir").Visible = False
+                        dtgTipoTalao.ItemMenu("btnNovo").Visible = False
+                        dtgTipoTalao.ItemMenu("btnEditar").Visible = False
+                        dtgTipoTalao.ItemMenu("btnExcluir").Visible = False
                     End If
 
                     With Me.dtgTipoTalao
-                        .getItemMenu("mnuPRLObjNovo").SetaPermissao(New Transacao("SIT", "TEM-TPT-EQP-CS", "I"))
-                        .getItemMenu("mnuPRLObjDetalhes").SetaPermissao(New Transacao("SIT", "TEM-TPT-EQP-CS", "C"))
-                        .getItemMenu("mnuPRLObjEditar").SetaPermissao(New Transacao("SIT", "TEM-TPT-EQP-CS", "A"))
-                        .getItemMenu("mnuPRLObjExcluir").SetaPermissao(New Transacao("SIT", "TEM-TPT-EQP-CS", "E"))
+                        .ItemMenu("btnNovo").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TPT-EQP-CS", "I"))
+                        .ItemMenu("btnDetalhes").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TPT-EQP-CS", "C"))
+                        .ItemMenu("btnEditar").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TPT-EQP-CS", "A"))
+                        .ItemMenu("btnExcluir").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TPT-EQP-CS", "E"))
                     End With
                 End If
             End If
@@ -156,7 +156,7 @@ Public Class FrmEquiptoTem
                 loTipoTalaoPesq.ativoSpecified = True
 
                 If Not bMais Then
-                    dtgTipoTalao.ListClear()
+                    dtgTipoTalao.LimpaLista()
                     ' Any load that is not a "Mais" request clears the grid and restarts at record
                     ' 1.
                     miContinuacao = 1
@@ -178,20 +178,20 @@ Public Class FrmEquiptoTem
                         ' page disables it. When the total is an exact multiple of 50, one extra
                         ' click fetches an empty page and only then disables it.
                         If loTipoTalaoRetPesq.lista.Length > 0 Then
-                            dtgTipoTalao.AddElemento(loTipoTalaoRetPesq.lista)
-                            dtgTipoTalao.AjustaTamanhoColunas()
+                            dtgTipoTalao.AddElemento(loTipoTalaoRetPesq.lista, True)
+                            dtgTipoTalao.AjustaColunas()
                             'Ajustar a continuação
                             miContinuacao += miQtdReg
                             'Verificar de existe mais para aparecer o rodapé
-                            dtgTipoTalao.BotaoRodapeEnabled = miQtdReg = loTipoTalaoRetPesq.lista.Length
+                            dtgTipoTalao.BotaoRodapeEnable = miQtdReg = loTipoTalaoRetPesq.lista.Length
                         Else
-                            dtgTipoTalao.BotaoRodapeEnabled = False
+                            dtgTipoTalao.BotaoRodapeEnable = False
                         End If
                     Else
-                        dtgTipoTalao.BotaoRodapeEnabled = False
+                        dtgTipoTalao.BotaoRodapeEnable = False
                     End If
                 Else
-                    dtgTipoTalao.BotaoRodapeEnabled = False
+                    dtgTipoTalao.BotaoRodapeEnable = False
                 End If
             End If
         Catch ex As Exception

@@ -24,27 +24,24 @@ Partial Class FrmInclusaoAuto
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmInclusaoAuto))
-        Dim ItemMenu1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim ItemMenu2 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim ItemMenu3 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrColuna1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrColuna2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrColuna3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrColuna4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
+        Dim ItemMenu1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim ItemMenu2 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim ItemMenu3 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrColuna1 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrColuna2 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrColuna3 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrColuna4 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
         Me.imglstCertoErrado = New System.Windows.Forms.ImageList(Me.components)
         Me.bgwInclusao = New System.ComponentModel.BackgroundWorker()
         Me.prgInclusao = New System.Windows.Forms.ProgressBar()
-        Me.prValidandoLabel = New PRInfraStr.Controls.Gerais.prMask()
-        Me.dtgAutos = New PRInfraStr.Controls.Listas.prDataGrid()
+        Me.prValidandoLabel = New JalsaRia.prTextBox()
+        Me.dtgAutos = New JalsaRia.prLista()
         Me.SuspendLayout()
         '
         'imglstCertoErrado
         '
         Me.imglstCertoErrado.ImageStream = CType(resources.GetObject("imglstCertoErrado.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.imglstCertoErrado.TransparentColor = System.Drawing.Color.Transparent
-        Me.imglstCertoErrado.Images.SetKeyName(0, "certo")
-        Me.imglstCertoErrado.Images.SetKeyName(1, "errado")
-        Me.imglstCertoErrado.Images.SetKeyName(2, "alerta")
         '
         'prgInclusao
         '
@@ -57,13 +54,10 @@ Partial Class FrmInclusaoAuto
         '
         'prValidandoLabel
         '
-        Me.prValidandoLabel.AcceptsReturn = False
         Me.prValidandoLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.prValidandoLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prValidandoLabel.CaracteresAceitos = ""
-        Me.prValidandoLabel.CaracteresNaoAceitos = ""
-        Me.prValidandoLabel.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prValidandoLabel.LabelAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.prValidandoLabel.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prValidandoLabel.TabelaAceitos = ""
+        Me.prValidandoLabel.TabelaNaoAceitos = ""
         Me.prValidandoLabel.LabelText = ""
         Me.prValidandoLabel.LeftControl = 0
         Me.prValidandoLabel.Location = New System.Drawing.Point(472, 8)
@@ -73,18 +67,13 @@ Partial Class FrmInclusaoAuto
         Me.prValidandoLabel.Multiline = False
         Me.prValidandoLabel.Name = "prValidandoLabel"
         Me.prValidandoLabel.NoBorderReadOnly = True
-        Me.prValidandoLabel.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prValidandoLabel.ReadOnly = True
         Me.prValidandoLabel.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prValidandoLabel.SelTextNoFoco = False
         Me.prValidandoLabel.Size = New System.Drawing.Size(199, 20)
         Me.prValidandoLabel.SomenteMaiusculas = True
-        Me.prValidandoLabel.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.None
+        Me.prValidandoLabel.UsarAceitosNaoAceitos = False
         Me.prValidandoLabel.TabIndex = 13
-        Me.prValidandoLabel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.prValidandoLabel.TextMask = ""
-        Me.prValidandoLabel.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfabetico
-        Me.prValidandoLabel.ToolTipText = ""
+        Me.prValidandoLabel.Tipo = JalsaRia.prTextBase.enTipo.Alfabetico
         '
         'dtgAutos
         '
@@ -92,9 +81,8 @@ Partial Class FrmInclusaoAuto
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dtgAutos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgAutos.BarraCriteriosAltura = 88
-        Me.dtgAutos.BarraCriteriosAtiva = False
-        Me.dtgAutos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgAutos.AlturaCriterio = 88
+        Me.dtgAutos.TemCriterios = False
         Me.dtgAutos.BarraCriteriosInfoMsg = ""
         Me.dtgAutos.BarraCriteriosSSTab = Nothing
         Me.dtgAutos.BotaoDetalhesAlturaBotao = 23
@@ -109,19 +97,18 @@ Partial Class FrmInclusaoAuto
         Me.dtgAutos.BotaoEditarTituloBotao = "Editar..."
         Me.dtgAutos.BotaoEditarToolTip = "Editar"
         Me.dtgAutos.BotaoEditarVisible = False
-        Me.dtgAutos.BotaoEliminar = False
         Me.dtgAutos.BotaoExcluirAlturaBotao = 23
         Me.dtgAutos.BotaoExcluirGerarBotao = True
         Me.dtgAutos.BotaoExcluirTitulo = "Excluir"
         Me.dtgAutos.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgAutos.BotaoExcluirToolTip = "Excluir"
         Me.dtgAutos.BotaoExcluirVisible = False
-        Me.dtgAutos.BotaoImprimirEnabled = False
+        Me.dtgAutos.BotaoImprimirEnable = False
         Me.dtgAutos.BotaoImprimirText = "Imprimir"
         Me.dtgAutos.BotaoImprimirVisible = True
         Me.dtgAutos.BotaoLimparVisible = True
         Me.dtgAutos.BotaoLocalizarDefault = True
-        Me.dtgAutos.BotaoLocalizarEnabled = True
+        Me.dtgAutos.BotaoLocalizarEnable = True
         Me.dtgAutos.BotaoLocalizarText = "Localizar"
         Me.dtgAutos.BotaoLocalizarVisible = True
         Me.dtgAutos.BotaoMovBaixo = True
@@ -134,29 +121,26 @@ Partial Class FrmInclusaoAuto
         Me.dtgAutos.BotaoNovoVisible = False
         Me.dtgAutos.BotaoOkEnabled = True
         Me.dtgAutos.BotaoOkTitulo = "OK"
-        Me.dtgAutos.BotaoRecolherVisible = True
-        Me.dtgAutos.BotaoRodapeEnabled = True
+        Me.dtgAutos.BotaoRodapeEnable = True
         Me.dtgAutos.BotaoRodapeText = "Mais"
         Me.dtgAutos.BotaoRodapeVisible = False
         Me.dtgAutos.BotoesAlinharAoTopoDoGrid = True
         Me.dtgAutos.BotoesFecharAjuda = False
         Me.dtgAutos.BotoesLaterais = True
-        Me.dtgAutos.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgAutos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgAutos.CabecalhoMultiLinha = False
-        Me.dtgAutos.CancelaImpressao = False
         Me.dtgAutos.CheckBoxes = False
         ItemMenu1.AlturaBotao = 23
         ItemMenu1.BeginGroup = False
         ItemMenu1.Checked = False
         ItemMenu1.DefaultDblClick = False
-        ItemMenu1.DisponivelEmReadOnly = True
         ItemMenu1.Enabled = True
         ItemMenu1.GerarBotao = True
         ItemMenu1.Icone = Nothing
         ItemMenu1.ItemMenuPai = ""
         ItemMenu1.Name = "mnuPRLObjIniciar"
         ItemMenu1.Nome = "mnuPRLObjIniciar"
-        ItemMenu1.PossuiPermissao = True
+        ItemMenu1.TemPermissao = True
         ItemMenu1.Titulo = "Iniciar"
         ItemMenu1.TituloBotao = "Iniciar"
         ItemMenu1.ToolTip = ""
@@ -166,14 +150,13 @@ Partial Class FrmInclusaoAuto
         ItemMenu2.BeginGroup = False
         ItemMenu2.Checked = False
         ItemMenu2.DefaultDblClick = False
-        ItemMenu2.DisponivelEmReadOnly = True
         ItemMenu2.Enabled = True
         ItemMenu2.GerarBotao = True
         ItemMenu2.Icone = Nothing
         ItemMenu2.ItemMenuPai = ""
         ItemMenu2.Name = "mnuPRLObjAutorizarConsistente"
         ItemMenu2.Nome = "mnuPRLObjAutorizarConsistente"
-        ItemMenu2.PossuiPermissao = True
+        ItemMenu2.TemPermissao = True
         ItemMenu2.Titulo = "Incluir Consistente"
         ItemMenu2.TituloBotao = "Incluir<br>Consistente"
         ItemMenu2.ToolTip = ""
@@ -183,21 +166,20 @@ Partial Class FrmInclusaoAuto
         ItemMenu3.BeginGroup = False
         ItemMenu3.Checked = False
         ItemMenu3.DefaultDblClick = False
-        ItemMenu3.DisponivelEmReadOnly = True
         ItemMenu3.Enabled = True
         ItemMenu3.GerarBotao = True
         ItemMenu3.Icone = Nothing
         ItemMenu3.ItemMenuPai = ""
         ItemMenu3.Name = "mnuPRLObjAnular"
         ItemMenu3.Nome = "mnuPRLObjAnular"
-        ItemMenu3.PossuiPermissao = True
+        ItemMenu3.TemPermissao = True
         ItemMenu3.Titulo = "Incluir Anulado"
         ItemMenu3.TituloBotao = "Incluir<br>Anulado"
         ItemMenu3.ToolTip = ""
         ItemMenu3.TransacoesAssociadas = ""
         ItemMenu3.Visible = True
-        Me.dtgAutos.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {ItemMenu1, ItemMenu2, ItemMenu3})
-        Me.dtgAutos.ColumnHeadersVisible = True
+        Me.dtgAutos.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {ItemMenu1, ItemMenu2, ItemMenu3})
+        Me.dtgAutos.CabecalhoColunasVisivel = True
         PrColuna1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         PrColuna1.ColunaFinal = -1
         PrColuna1.ColunaInicial = -1
@@ -213,8 +195,8 @@ Partial Class FrmInclusaoAuto
         PrColuna1.ReadOnly = True
         PrColuna1.Somatorio = False
         PrColuna1.Tabela_Dominio = ""
-        PrColuna1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        PrColuna1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextoFixo
+        PrColuna1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrColuna1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrColuna1.Visible = True
         PrColuna1.Width = 150
         PrColuna2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -232,8 +214,8 @@ Partial Class FrmInclusaoAuto
         PrColuna2.ReadOnly = True
         PrColuna2.Somatorio = False
         PrColuna2.Tabela_Dominio = ""
-        PrColuna2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        PrColuna2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextoFixo
+        PrColuna2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrColuna2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrColuna2.Visible = True
         PrColuna2.Width = 300
         PrColuna3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -251,8 +233,8 @@ Partial Class FrmInclusaoAuto
         PrColuna3.ReadOnly = True
         PrColuna3.Somatorio = False
         PrColuna3.Tabela_Dominio = ""
-        PrColuna3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        PrColuna3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextoFixo
+        PrColuna3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrColuna3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrColuna3.Visible = False
         PrColuna3.Width = 100
         PrColuna4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -270,41 +252,30 @@ Partial Class FrmInclusaoAuto
         PrColuna4.ReadOnly = True
         PrColuna4.Somatorio = False
         PrColuna4.Tabela_Dominio = ""
-        PrColuna4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        PrColuna4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextoFixo
+        PrColuna4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrColuna4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrColuna4.Visible = False
         PrColuna4.Width = 100
-        Me.dtgAutos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {PrColuna1, PrColuna2, PrColuna3, PrColuna4})
+        Me.dtgAutos.Colunas.AddRange(New JalsaRia.ColunaED() {PrColuna1, PrColuna2, PrColuna3, PrColuna4})
         Me.dtgAutos.ContadorPlural = "itens listados"
         Me.dtgAutos.ContadorSingular = "item listado"
         Me.dtgAutos.Dialogo = False
         Me.dtgAutos.GridLines = False
         Me.dtgAutos.InfoStatus = ""
-        Me.dtgAutos.LaguraBotoesLaterais = CType(75, PRInfraStr.Controls.Listas.enLarguraBotoesLaterais)
+        Me.dtgAutos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgAutos.LinhaColunaBaseZERO = True
         Me.dtgAutos.ListaDragImage = Nothing
         Me.dtgAutos.Location = New System.Drawing.Point(0, 54)
-        Me.dtgAutos.MargemLateralExterna = 7
-        Me.dtgAutos.MargemVerticalExterna = 3
         Me.dtgAutos.MultiSelect = True
         Me.dtgAutos.Name = "dtgAutos"
-        Me.dtgAutos.NaoSelecionar = False
-        Me.dtgAutos.NiveisTreeView = ""
-        Me.dtgAutos.OrientacaoImpressao = CType(0, PRInfraStr.Util.Relatorios.OrientacaoImpressao)
+        Me.dtgAutos.SelecaoDesabilitada = False
+        Me.dtgAutos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.dtgAutos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgAutos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgAutos.PermitirOrdenacaoPorColuna = True
-        Me.dtgAutos.PodeCopiar = True
-        Me.dtgAutos.ReadOnly = False
         Me.dtgAutos.Size = New System.Drawing.Size(759, 305)
-        Me.dtgAutos.SmallIcons = Nothing
-        Me.dtgAutos.StatusBarVisible = True
+        Me.dtgAutos.BarraStatus = True
         Me.dtgAutos.TabIndex = 0
-        Me.dtgAutos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Lista
-        Me.dtgAutos.TituloItemTreeView = ""
-        Me.dtgAutos.ToolTipText = ""
         Me.dtgAutos.TotalizacaoAtiva = False
-        Me.dtgAutos.VisualizacaoListaArvore = False
         '
         'FrmInclusaoAuto
         '
@@ -321,9 +292,9 @@ Partial Class FrmInclusaoAuto
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtgAutos As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgAutos As JalsaRia.prLista
     Friend WithEvents imglstCertoErrado As System.Windows.Forms.ImageList
     Friend WithEvents bgwInclusao As System.ComponentModel.BackgroundWorker
     Friend WithEvents prgInclusao As System.Windows.Forms.ProgressBar
-    Friend WithEvents prValidandoLabel As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents prValidandoLabel As JalsaRia.prTextBox
 End Class

@@ -43,12 +43,10 @@ Public Class FrmInclusaoAuto
 
             ' Selection is blocked while the grid is refilled and re-enabled after the progress
             ' bar is reset.
-            dtgAutos.NaoSelecionar = True
+            dtgAutos.SelecaoDesabilitada = True
 
-            dtgAutos.SmallIcons = imglstCertoErrado
-
-            dtgAutos.ListClear()
-            dtgAutos.AddElemento(mListaAuto.ToArray)
+            dtgAutos.LimpaLista()
+            dtgAutos.AddElemento(mListaAuto.ToArray, True)
 
             prgInclusao.Style = ProgressBarStyle.Blocks
             prgInclusao.Minimum = 0
@@ -59,7 +57,7 @@ Public Class FrmInclusaoAuto
             prgInclusao.Step = 1
             prValidandoLabel.Text = String.Empty
 
-            dtgAutos.NaoSelecionar = False
+            dtgAutos.SelecaoDesabilitada = False
 
             If mTipoTela = TipoTela.AutoConsistente Then
                 Me.Text = "Inclusão de AIT Consistente"
@@ -68,54 +66,54 @@ Public Class FrmInclusaoAuto
             End If
 
 
-            PRInfraStr.Util.FunGen.ShowForm(Me, True)
+            JalsaRia.CFunGen.ShowForm(Me, True)
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
 
-    Private Sub dtgAutos_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgAutos.HabilitaItensMenuLista
+    Private Sub dtgAutos_HabilitaItensMenuLista() Handles dtgAutos.HabilitaItensMenuLista
         Try
             Dim temLinhaSelecionada As Boolean = dtgAutos.ItemEDSelecionado IsNot Nothing
 
-            dtgAutos.getItemMenu("mnuPRLObjDetalhes").Enabled = temLinhaSelecionada
+            dtgAutos.ItemMenu("btnDetalhes").Enabled = temLinhaSelecionada
 
             ' Both resend items start disabled. Only the consistent screen with a row flagged "1"
             ' or "2" enables them, so the cancelled screen never allows a resend.
-            dtgAutos.getItemMenu("mnuPRLObjAutorizarConsistente").Enabled = False
-            dtgAutos.getItemMenu("mnuPRLObjAnular").Enabled = False
+            dtgAutos.ItemMenu("mnuPRLObjAutorizarConsistente").Enabled = False
+            dtgAutos.ItemMenu("mnuPRLObjAnular").Enabled = False
 
             If mTipoTela = TipoTela.AutoConsistente Then
                 If temLinhaSelecionada Then
                     ' indAviso codes: "99" means included, "1" means error (only cancelling is
                     ' offered), and "2" means warning (both resends are offered).
-                    Dim indAviso As String = dtgAutos.ItemValue(dtgAutos.LinhaSelecionada(), "indAviso")
+                    Dim indAviso As String = dtgAutos.Item("indAviso", dtgAutos.LinhaSelecionada())
                     If indAviso = "1" Then
-                        dtgAutos.getItemMenu("mnuPRLObjAutorizarConsistente").Enabled = False
-                        dtgAutos.getItemMenu("mnuPRLObjAnular").Enabled = True
+                        dtgAutos.ItemMenu("mnuPRLObjAutorizarConsistente").Enabled = False
+                        dtgAutos.ItemMenu("mnuPRLObjAnular").Enabled = True
                     ElseIf indAviso = "2" Then
-                        dtgAutos.getItemMenu("mnuPRLObjAutorizarConsistente").Enabled = True
-                        dtgAutos.getItemMenu("mnuPRLObjAnular").Enabled = True
+                        dtgAutos.ItemMenu("mnuPRLObjAutorizarConsistente").Enabled = True
+                        dtgAutos.ItemMenu("mnuPRLObjAnular").Enabled = True
                     End If
                 End If
             End If
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgAutos_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgAutos.ItemMenuClicado
+    Private Sub dtgAutos_ItemMenuClicado(ByRef sToolName As String) Handles dtgAutos.MenuClick
         Try
 
-            Select Case e.sToolName
-                Case "mnuPRLObjDetalhes"
+            Select Case sToolName
+                Case "btnDetalhes"
                     Dim Auto As SitTalonarioWS.autoED = CType(dtgAutos.ItemEDSelecionado, SitTalonarioWS.autoED)
                     ' Rows already included ("99") open their details through goSitInf by codOat
                     ' and nsuAinfr. Others open FrmAutoDetalhes by nroIntAuto.
-                    If dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "indAviso") <> "99" Then
+                    If dtgAutos.Item("indAviso", dtgAutos.LinhaSelecionada) <> "99" Then
                         Dim altSituacao As FrmAutoDetalhes = New FrmAutoDetalhes(CInt(Auto.nroIntAuto))
-                        PRInfraStr.Util.FunGen.ShowForm(altSituacao, False)
+                        JalsaRia.CFunGen.ShowForm(altSituacao, False)
                     Else
                         goSitInf.CarregaAutoDetalhes(Auto.codOat.ToString, Auto.nsuAinfr.ToString, True)
                     End If
@@ -124,7 +122,7 @@ Public Class FrmInclusaoAuto
 
                     ' Row selection stays blocked for the whole batch and is released in
                     ' RunWorkerCompleted.
-                    dtgAutos.NaoSelecionar = True
+                    dtgAutos.SelecaoDesabilitada = True
                     prValidandoLabel.Visible = True
                     bgwInclusao.RunWorkerAsync(mListaAuto)
 
@@ -145,19 +143,19 @@ Public Class FrmInclusaoAuto
                             ' Otherwise the warning code and cancellation reason go into the
                             ' hidden columns that the menu and mnuPRLObjAnular read.
                             If Not autoPesq.indAvisoSpecified Then
-                                dtgAutos.ItemIcone(dtgAutos.LinhaSelecionada, 0) = "certo"
-                                dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "resultado") = "Auto incluído com sucesso."
-                                dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "indAviso") = "99"
+                                dtgAutos.set_ListItemTag(dtgAutos.LinhaSelecionada, 0, "certo")
+                                dtgAutos.Item("resultado", dtgAutos.LinhaSelecionada) = "Auto incluído com sucesso."
+                                dtgAutos.Item("indAviso", dtgAutos.LinhaSelecionada) = "99"
                             Else
-                                dtgAutos.ItemIcone(dtgAutos.LinhaSelecionada, 0) = "alerta"
-                                dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "resultado") = autoPesq.msgAviso.Trim
-                                dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "indAviso") = CStr(autoPesq.indAviso)
-                                dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "motivoAnu") = CStr(autoPesq.codMotivoAnu)
+                                dtgAutos.set_ListItemTag(dtgAutos.LinhaSelecionada, 0, "alerta")
+                                dtgAutos.Item("resultado", dtgAutos.LinhaSelecionada) = autoPesq.msgAviso.Trim
+                                dtgAutos.Item("indAviso", dtgAutos.LinhaSelecionada) = CStr(autoPesq.indAviso)
+                                dtgAutos.Item("motivoAnu", dtgAutos.LinhaSelecionada) = CStr(autoPesq.codMotivoAnu)
                             End If
                         Else
-                            dtgAutos.ItemIcone(dtgAutos.LinhaSelecionada, 0) = "errado"
-                            dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "indAviso") = "1"
-                            dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "resultado") = "Erro ao incluir o Auto."
+                            dtgAutos.set_ListItemTag(dtgAutos.LinhaSelecionada, 0, "errado")
+                            dtgAutos.Item("indAviso", dtgAutos.LinhaSelecionada) = "1"
+                            dtgAutos.Item("resultado", dtgAutos.LinhaSelecionada) = "Erro ao incluir o Auto."
                         End If
 
                         ' Reselecting the current row raises the menu update again, so the items
@@ -172,15 +170,15 @@ Public Class FrmInclusaoAuto
                     Dim codMotivoAnu As Int16 = 0
                     ' An empty motivoAnu becomes 0. A non-numeric value makes Int16.Parse throw,
                     ' which ends in TrataErro.
-                    If dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "motivoAnu") <> "" Then
-                        codMotivoAnu = Int16.Parse(dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "motivoAnu"))
+                    If dtgAutos.Item("motivoAnu", dtgAutos.LinhaSelecionada) <> "" Then
+                        codMotivoAnu = Int16.Parse(dtgAutos.Item("motivoAnu", dtgAutos.LinhaSelecionada))
                     End If
 
                     Dim frmAnulado As New FrmInclusaoAutoAnulado(FrmInclusaoAutoAnulado.TipoTela.Individual, Auto, codMotivoAnu)
                     If frmAnulado.CarregaForm() = Windows.Forms.DialogResult.OK Then
-                        dtgAutos.ItemIcone(dtgAutos.LinhaSelecionada, 0) = "certo"
-                        dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "resultado") = "Auto incluído como anulado."
-                        dtgAutos.ItemValue(dtgAutos.LinhaSelecionada, "indAviso") = "99"
+                        dtgAutos.set_ListItemTag(dtgAutos.LinhaSelecionada, 0, "certo")
+                        dtgAutos.Item("resultado", dtgAutos.LinhaSelecionada) = "Auto incluído como anulado."
+                        dtgAutos.Item("indAviso", dtgAutos.LinhaSelecionada) = "99"
 
                         dtgAutos.SelecionarLinha(dtgAutos.LinhaSelecionada)
                         dtgAutos.Refresh()
@@ -188,7 +186,7 @@ Public Class FrmInclusaoAuto
             End Select
 
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -231,27 +229,27 @@ Public Class FrmInclusaoAuto
 
                 If autoPesq IsNot Nothing Then
                     If Not autoPesq.indAvisoSpecified Then
-                        dtgAutos.ItemIcone(i, 0) = "certo"
-                        dtgAutos.ItemValue(i, "resultado") = "Auto incluído com sucesso."
-                        dtgAutos.ItemValue(i, "indAviso") = "99"
-                        dtgAutos.ItemValue(i, "motivoAnu") = ""
+                        dtgAutos.set_ListItemTag(i, 0, "certo")
+                        dtgAutos.Item("resultado", i) = "Auto incluído com sucesso."
+                        dtgAutos.Item("indAviso", i) = "99"
+                        dtgAutos.Item("motivoAnu", i) = ""
                     Else
-                        dtgAutos.ItemIcone(i, 0) = "alerta"
-                        dtgAutos.ItemValue(i, "resultado") = autoPesq.msgAviso.Trim
-                        dtgAutos.ItemValue(i, "indAviso") = CStr(autoPesq.indAviso)
-                        dtgAutos.ItemValue(i, "motivoAnu") = CStr(autoPesq.codMotivoAnu)
+                        dtgAutos.set_ListItemTag(i, 0, "alerta")
+                        dtgAutos.Item("resultado", i) = autoPesq.msgAviso.Trim
+                        dtgAutos.Item("indAviso", i) = CStr(autoPesq.indAviso)
+                        dtgAutos.Item("motivoAnu", i) = CStr(autoPesq.codMotivoAnu)
                     End If
                 Else
-                    dtgAutos.ItemIcone(i, 0) = "errado"
-                    dtgAutos.ItemValue(i, "indAviso") = "1"
-                    dtgAutos.ItemValue(i, "resultado") = "Erro ao incluir o Auto."
+                    dtgAutos.set_ListItemTag(i, 0, "errado")
+                    dtgAutos.Item("indAviso", i) = "1"
+                    dtgAutos.Item("resultado", i) = "Erro ao incluir o Auto."
                 End If
 
             Catch ex As Exception
 
-                dtgAutos.ItemIcone(i, 0) = "errado"
-                dtgAutos.ItemValue(i, "indAviso") = "1"
-                dtgAutos.ItemValue(i, "resultado") = ex.Message.Trim
+                dtgAutos.set_ListItemTag(i, 0, "errado")
+                dtgAutos.Item("indAviso", i) = "1"
+                dtgAutos.Item("resultado", i) = ex.Message.Trim
             End Try
 
             dtgAutos.SelecionarLinha(i)
@@ -277,7 +275,7 @@ Public Class FrmInclusaoAuto
     Private Sub bgwInclusao_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwInclusao.RunWorkerCompleted
         'Tratamento após a execução da BACKGROUND
         prgInclusao.Value = prgInclusao.Maximum
-        dtgAutos.NaoSelecionar = False
+        dtgAutos.SelecaoDesabilitada = False
 
         dtgAutos.SelecionarLinha(0)
 
@@ -286,9 +284,9 @@ Public Class FrmInclusaoAuto
 
         ' Iniciar is disabled once the batch ends, so the same list cannot be sent twice from this
         ' screen.
-        dtgAutos.getItemMenu("mnuPRLObjIniciar").Enabled = False
+        dtgAutos.ItemMenu("mnuPRLObjIniciar").Enabled = False
 
-        dtgAutos.AjustaTamanhoColunas()
+        dtgAutos.AjustaColunas()
     End Sub
 
 

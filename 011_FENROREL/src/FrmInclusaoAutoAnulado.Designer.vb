@@ -23,31 +23,26 @@ Partial Class FrmInclusaoAutoAnulado
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmInclusaoAutoAnulado))
-        Me.txtObs = New PRInfraStr.Controls.Gerais.prTextObs
+        Me.txtObs = New ZALVORO.prTextoOBS
         Me.prOAT = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-        Me.txtNSU = New PRInfraStr.Controls.Gerais.prMask
-        Me.prOk = New PRInfraStr.Controls.Gerais.prOkCancelarAjuda
-        Me.cboMotivo = New PRInfraStr.Controls.Gerais.prCombo
+        Me.txtNSU = New JalsaRia.prTextBox
+        Me.prOk = New JalsaRia.prOkCancelarAjuda
+        Me.cboMotivo = New JalsaRia.prCombo
         Me.SuspendLayout()
         '
         'txtObs
         '
-        Me.txtObs.AcceptsReturn = False
         Me.txtObs.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtObs.ContadorVisivel = True
-        Me.txtObs.Insert = False
         Me.txtObs.LabelText = "Observação:"
-        Me.txtObs.LeftControl = 100
         Me.txtObs.Location = New System.Drawing.Point(22, 100)
-        Me.txtObs.MaxLength = 70
+        Me.txtObs.MaxLenght = 70
         Me.txtObs.Name = "txtObs"
         Me.txtObs.ReadOnly = False
-        Me.txtObs.SemLabel = False
         Me.txtObs.Size = New System.Drawing.Size(500, 100)
         Me.txtObs.TabIndex = 3
-        Me.txtObs.ToolTipText = ""
+        Me.txtObs.TooltipTexto = ""
         '
         'prOAT
         '
@@ -62,16 +57,12 @@ Partial Class FrmInclusaoAutoAnulado
         Me.prOAT.TabStop = False
         Me.prOAT.TabStopBotao = True
         Me.prOAT.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.Nenhum
-        Me.prOAT.ToolTipText = ""
         '
         'txtNSU
         '
-        Me.txtNSU.AcceptsReturn = False
-        Me.txtNSU.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNSU.CaracteresAceitos = ""
-        Me.txtNSU.CaracteresNaoAceitos = ""
-        Me.txtNSU.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNSU.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNSU.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNSU.TabelaAceitos = ""
+        Me.txtNSU.TabelaNaoAceitos = ""
         Me.txtNSU.LabelText = "Nº de Série:"
         Me.txtNSU.LeftControl = 100
         Me.txtNSU.Location = New System.Drawing.Point(22, 46)
@@ -81,36 +72,27 @@ Partial Class FrmInclusaoAutoAnulado
         Me.txtNSU.Multiline = False
         Me.txtNSU.Name = "txtNSU"
         Me.txtNSU.NoBorderReadOnly = False
-        Me.txtNSU.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNSU.ReadOnly = True
         Me.txtNSU.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNSU.SelTextNoFoco = False
         Me.txtNSU.Size = New System.Drawing.Size(205, 20)
         Me.txtNSU.SomenteMaiusculas = True
-        Me.txtNSU.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtNSU.UsarAceitosNaoAceitos = False
         Me.txtNSU.TabIndex = 1
         Me.txtNSU.TabStop = False
-        Me.txtNSU.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNSU.TextMask = ""
-        Me.txtNSU.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNSU.ToolTipText = ""
+        Me.txtNSU.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prOk
         '
         Me.prOk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.prOk.BotaoImprimirVisible = False
         Me.prOk.CancelarEnabled = True
         Me.prOk.CancelarText = "Cancelar"
-        Me.prOk.FecharText = "Fechar"
         Me.prOk.Location = New System.Drawing.Point(294, 225)
         Me.prOk.Name = "prOk"
         Me.prOk.OKEnabled = True
         Me.prOk.OKText = "OK"
-        Me.prOk.Orientacao = PRInfraStr.Controls.Gerais.prOkCancelarAjuda.OpcoesDeOrientacaoDosBotoes.Direita_Esquerda
         Me.prOk.ReadOnly = False
         Me.prOk.Size = New System.Drawing.Size(238, 23)
         Me.prOk.TabIndex = 4
-        Me.prOk.ToolTipText = ""
         '
         'cboMotivo
         '
@@ -119,20 +101,18 @@ Partial Class FrmInclusaoAutoAnulado
         Me.cboMotivo.ColDelim = "|"
         Me.cboMotivo.DisplayMember = ""
         Me.cboMotivo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboMotivo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.cboMotivo.LabelText = "Motivo:"
         Me.cboMotivo.LeftControl = 100
         Me.cboMotivo.Location = New System.Drawing.Point(22, 72)
         Me.cboMotivo.MaxLength = 0
         Me.cboMotivo.Name = "cboMotivo"
-        Me.cboMotivo.NomeChaveHistorico = ""
+        Me.cboMotivo.ChaveHistorico = ""
         Me.cboMotivo.ReadOnly = False
         Me.cboMotivo.Size = New System.Drawing.Size(402, 21)
         Me.cboMotivo.SomenteMaiusculas = False
         Me.cboMotivo.Sorted = False
         Me.cboMotivo.TabIndex = 2
-        Me.cboMotivo.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.cboMotivo.ToolTipText = ""
+        Me.cboMotivo.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboMotivo.UsarHistorico = False
         Me.cboMotivo.ValueCol = 1
         Me.cboMotivo.ValueMember = ""
@@ -155,10 +135,10 @@ Partial Class FrmInclusaoAutoAnulado
 
     End Sub
 
-    Friend WithEvents cboMotivo As PRInfraStr.Controls.Gerais.prCombo
-    Friend WithEvents prOk As PRInfraStr.Controls.Gerais.prOkCancelarAjuda
-    Friend WithEvents txtNSU As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents cboMotivo As JalsaRia.prCombo
+    Friend WithEvents prOk As JalsaRia.prOkCancelarAjuda
+    Friend WithEvents txtNSU As JalsaRia.prTextBox
     Friend WithEvents prOAT As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-    Friend WithEvents txtObs As PRInfraStr.Controls.Gerais.prTextObs
+    Friend WithEvents txtObs As ZALVORO.prTextoOBS
 
 End Class

@@ -105,7 +105,7 @@ Public Class FrmInclusaoAutoAnulado
 
     Public Function CarregaForm() As DialogResult
         Try
-            PRInfraStr.Util.FunGen.ShowForm(Me, True)
+            JalsaRia.CFunGen.ShowForm(Me, True)
             ' Stays None unless OK completed, so closing or cancelling returns None rather than
             ' Cancel.
             Return mResultado
@@ -147,7 +147,7 @@ Public Class FrmInclusaoAutoAnulado
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -160,13 +160,13 @@ Public Class FrmInclusaoAutoAnulado
     Private Function Validar() As Boolean
         Try
             If cboMotivo.SelectedItem Is Nothing Then
-                PRInfraStr.Util.FunGen.Aviso("Motivo deve ser informado.", cboMotivo)
+                FunGen.Aviso("Motivo deve ser informado.", cboMotivo)
                 cboMotivo.Focus()
                 Return False
             End If
 
             If String.IsNullOrEmpty(txtObs.Text) Then
-                PRInfraStr.Util.FunGen.Aviso("Observação deve ser informada.", txtObs)
+                FunGen.Aviso("Observação deve ser informada.", txtObs)
                 txtObs.Focus()
                 Return False
             End If

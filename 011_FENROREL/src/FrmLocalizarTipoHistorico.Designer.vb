@@ -22,18 +22,17 @@ Partial Class FrmLocalizarTipoHistorico
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Me.dtgTipoHist = New PRInfraStr.Controls.Listas.prDataGrid
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Me.dtgTipoHist = New JalsaRia.prLista
         Me.SuspendLayout()
         '
         'dtgTipoHist
         '
         Me.dtgTipoHist.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgTipoHist.BarraCriteriosAltura = 88
-        Me.dtgTipoHist.BarraCriteriosAtiva = False
-        Me.dtgTipoHist.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgTipoHist.AlturaCriterio = 88
+        Me.dtgTipoHist.TemCriterios = False
         Me.dtgTipoHist.BarraCriteriosInfoMsg = ""
         Me.dtgTipoHist.BarraCriteriosSSTab = Nothing
         Me.dtgTipoHist.BotaoDetalhesAlturaBotao = 23
@@ -48,19 +47,18 @@ Partial Class FrmLocalizarTipoHistorico
         Me.dtgTipoHist.BotaoEditarTituloBotao = "Editar..."
         Me.dtgTipoHist.BotaoEditarToolTip = "Editar"
         Me.dtgTipoHist.BotaoEditarVisible = True
-        Me.dtgTipoHist.BotaoEliminar = True
         Me.dtgTipoHist.BotaoExcluirAlturaBotao = 23
         Me.dtgTipoHist.BotaoExcluirGerarBotao = True
         Me.dtgTipoHist.BotaoExcluirTitulo = "Excluir"
         Me.dtgTipoHist.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgTipoHist.BotaoExcluirToolTip = "Excluir"
         Me.dtgTipoHist.BotaoExcluirVisible = True
-        Me.dtgTipoHist.BotaoImprimirEnabled = False
+        Me.dtgTipoHist.BotaoImprimirEnable = False
         Me.dtgTipoHist.BotaoImprimirText = "Imprimir"
         Me.dtgTipoHist.BotaoImprimirVisible = False
         Me.dtgTipoHist.BotaoLimparVisible = False
         Me.dtgTipoHist.BotaoLocalizarDefault = True
-        Me.dtgTipoHist.BotaoLocalizarEnabled = True
+        Me.dtgTipoHist.BotaoLocalizarEnable = True
         Me.dtgTipoHist.BotaoLocalizarText = "Localizar"
         Me.dtgTipoHist.BotaoLocalizarVisible = True
         Me.dtgTipoHist.BotaoMovBaixo = True
@@ -73,18 +71,16 @@ Partial Class FrmLocalizarTipoHistorico
         Me.dtgTipoHist.BotaoNovoVisible = True
         Me.dtgTipoHist.BotaoOkEnabled = True
         Me.dtgTipoHist.BotaoOkTitulo = "OK"
-        Me.dtgTipoHist.BotaoRecolherVisible = False
-        Me.dtgTipoHist.BotaoRodapeEnabled = False
+        Me.dtgTipoHist.BotaoRodapeEnable = False
         Me.dtgTipoHist.BotaoRodapeText = "Mais"
         Me.dtgTipoHist.BotaoRodapeVisible = True
         Me.dtgTipoHist.BotoesAlinharAoTopoDoGrid = True
         Me.dtgTipoHist.BotoesFecharAjuda = True
         Me.dtgTipoHist.BotoesLaterais = True
-        Me.dtgTipoHist.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgTipoHist.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgTipoHist.CabecalhoMultiLinha = False
-        Me.dtgTipoHist.CancelaImpressao = False
         Me.dtgTipoHist.CheckBoxes = False
-        Me.dtgTipoHist.ColumnHeadersVisible = True
+        Me.dtgTipoHist.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -93,7 +89,6 @@ Partial Class FrmLocalizarTipoHistorico
         ColunaED1.HeaderText = "Descrição"
         ColunaED1.Historico_PRCombos = ""
         ColunaED1.Mascara = ""
-        ColunaED1.MontaCelulaPorEvento = False
         ColunaED1.Mostrar_Codigo_Dominio = False
         ColunaED1.Name = "descricao"
         ColunaED1.Nivel = 0
@@ -101,8 +96,8 @@ Partial Class FrmLocalizarTipoHistorico
         ColunaED1.ReadOnly = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        ColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Column
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -113,7 +108,6 @@ Partial Class FrmLocalizarTipoHistorico
         ColunaED2.HeaderText = "Ind Uso"
         ColunaED2.Historico_PRCombos = ""
         ColunaED2.Mascara = ""
-        ColunaED2.MontaCelulaPorEvento = False
         ColunaED2.Mostrar_Codigo_Dominio = False
         ColunaED2.Name = "indUso"
         ColunaED2.Nivel = 0
@@ -121,8 +115,8 @@ Partial Class FrmLocalizarTipoHistorico
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        ColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Column
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -133,7 +127,6 @@ Partial Class FrmLocalizarTipoHistorico
         ColunaED3.HeaderText = "Chave Interna"
         ColunaED3.Historico_PRCombos = ""
         ColunaED3.Mascara = ""
-        ColunaED3.MontaCelulaPorEvento = False
         ColunaED3.Mostrar_Codigo_Dominio = False
         ColunaED3.Name = "chInterna"
         ColunaED3.Nivel = 0
@@ -141,42 +134,31 @@ Partial Class FrmLocalizarTipoHistorico
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        ColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Column
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
-        Me.dtgTipoHist.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3})
+        Me.dtgTipoHist.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3})
         Me.dtgTipoHist.ContadorPlural = "itens listados"
         Me.dtgTipoHist.ContadorSingular = "item listado"
         Me.dtgTipoHist.Dialogo = False
         Me.dtgTipoHist.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgTipoHist.GridLines = False
         Me.dtgTipoHist.InfoStatus = ""
-        Me.dtgTipoHist.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.g
+        Me.dtgTipoHist.LaguraBotoesLaterais = CType(100, JalsaRia.enLarguraBotoesLaterais)
         Me.dtgTipoHist.LinhaColunaBaseZERO = True
         Me.dtgTipoHist.ListaDragImage = Nothing
         Me.dtgTipoHist.Location = New System.Drawing.Point(0, 0)
-        Me.dtgTipoHist.MargemLateralExterna = 7
-        Me.dtgTipoHist.MargemVerticalExterna = 3
         Me.dtgTipoHist.MultiSelect = True
         Me.dtgTipoHist.Name = "dtgTipoHist"
-        Me.dtgTipoHist.NaoSelecionar = False
-        Me.dtgTipoHist.NiveisTreeView = ""
-        Me.dtgTipoHist.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dtgTipoHist.SelecaoDesabilitada = False
+        Me.dtgTipoHist.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dtgTipoHist.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgTipoHist.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgTipoHist.PermitirOrdenacaoPorColuna = True
-        Me.dtgTipoHist.PodeCopiar = True
-        Me.dtgTipoHist.ReadOnly = False
         Me.dtgTipoHist.Size = New System.Drawing.Size(718, 312)
-        Me.dtgTipoHist.SmallIcons = Nothing
-        Me.dtgTipoHist.StatusBarVisible = True
+        Me.dtgTipoHist.BarraStatus = True
         Me.dtgTipoHist.TabIndex = 1
-        Me.dtgTipoHist.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Lista
-        Me.dtgTipoHist.TituloItemTreeView = ""
-        Me.dtgTipoHist.ToolTipText = ""
         Me.dtgTipoHist.TotalizacaoAtiva = False
-        Me.dtgTipoHist.VisualizacaoListaArvore = False
         '
         'FrmLocalizarTipoHistorico
         '
@@ -190,5 +172,5 @@ Partial Class FrmLocalizarTipoHistorico
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtgTipoHist As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgTipoHist As JalsaRia.prLista
 End Class

@@ -49,14 +49,14 @@ Public Class FrmLocalizarTipoHistorico
             Me.dtgTipoHist.Dialogo = False
 
             '--> Barra de critérios desativada
-            Me.dtgTipoHist.BarraCriteriosAtiva = False
+            Me.dtgTipoHist.TemCriterios = False
 
             With Me.dtgTipoHist
                 '----- Permissoes
 
-                .getItemMenu("mnuPRLObjNovo").SetaPermissao(New Servidor.Permissoes.Livre)
-                .getItemMenu("mnuPRLObjDetalhes").SetaPermissao(New Servidor.Permissoes.Livre)
-                .getItemMenu("mnuPRLObjEditar").SetaPermissao(New Servidor.Permissoes.Livre)
+                .ItemMenu("btnNovo").SetaPermissao(New Servidor.Permissoes.Livre)
+                .ItemMenu("btnDetalhes").SetaPermissao(New Servidor.Permissoes.Livre)
+                .ItemMenu("btnEditar").SetaPermissao(New Servidor.Permissoes.Livre)
             End With
 
             ' Loads the first page while the form is being built.
@@ -81,7 +81,7 @@ Public Class FrmLocalizarTipoHistorico
             ' search start at record 0. With bMais the rows stay and loading continues from
             ' miContinuacao.
             If Not bMais Then
-                Me.dtgTipoHist.ListClear()
+                Me.dtgTipoHist.LimpaLista()
                 miContinuacao = 0
             End If
 
@@ -99,8 +99,8 @@ Public Class FrmLocalizarTipoHistorico
             If oED.lista IsNot Nothing Then
                 If oED.lista.Length > 0 Then
                     'adicionar os objetos na lista
-                    Me.dtgTipoHist.AddElemento(oED.lista)
-                    Me.dtgTipoHist.AjustaTamanhoColunas()
+                    Me.dtgTipoHist.AddElemento(oED.lista, True)
+                    Me.dtgTipoHist.AjustaColunas()
 
                     ' The offset advances by the page size, not by the rows received. A full page
                     ' of 50 keeps Mais enabled; 37 rows disable it. If the total is an exact
@@ -108,12 +108,12 @@ Public Class FrmLocalizarTipoHistorico
                     miContinuacao += miQtdReg
 
                     'Verifica se ainda existe mais registros
-                    Me.dtgTipoHist.BotaoRodapeEnabled = (miQtdReg = oED.lista.Length)
+                    Me.dtgTipoHist.BotaoRodapeEnable = (miQtdReg = oED.lista.Length)
                 Else
-                    Me.dtgTipoHist.BotaoRodapeEnabled = False
+                    Me.dtgTipoHist.BotaoRodapeEnable = False
                 End If
             Else
-                Me.dtgTipoHist.BotaoRodapeEnabled = False
+                Me.dtgTipoHist.BotaoRodapeEnable = False
             End If
 
         Catch ex As Exception
@@ -124,8 +124,7 @@ Public Class FrmLocalizarTipoHistorico
     ''' <summary>
     ''' Habilita itens de menu de acordo com alguma condição
     ''' </summary>
-    Private Sub dtgTipoTalao_HabilitaItensMenuLista(ByVal sender As System.Object, _
-                                               ByVal e As System.EventArgs) _
+    Private Sub dtgTipoTalao_HabilitaItensMenuLista() _
                                                Handles dtgTipoHist.HabilitaItensMenuLista
         Try
             Dim hasItemSelecionado As Boolean
@@ -134,12 +133,12 @@ Public Class FrmLocalizarTipoHistorico
             hasItemSelecionado = (Me.dtgTipoHist.ItemEDSelecionado IsNot Nothing)
 
             'Novo sempre habilitado
-            Me.dtgTipoHist.getItemMenu("mnuPRLObjNovo").Enabled = True
+            Me.dtgTipoHist.ItemMenu("btnNovo").Enabled = True
 
             'habilita itens do menu se há linha selecionada
-            Me.dtgTipoHist.getItemMenu("mnuPRLObjDetalhes").Enabled = hasItemSelecionado
-            Me.dtgTipoHist.getItemMenu("mnuPRLObjEditar").Enabled = hasItemSelecionado
-            Me.dtgTipoHist.getItemMenu("mnuPRLObjExcluir").Enabled = hasItemSelecionado
+            Me.dtgTipoHist.ItemMenu("btnDetalhes").Enabled = hasItemSelecionado
+            Me.dtgTipoHist.ItemMenu("btnEditar").Enabled = hasItemSelecionado
+            Me.dtgTipoHist.ItemMenu("btnExcluir").Enabled = hasItemSelecionado
 
         Catch ex As Exception
             ' Errors are reported through TrataErro here instead of being rethrown as in the
@@ -151,12 +150,11 @@ Public Class FrmLocalizarTipoHistorico
     ''' <summary>
     ''' evento de ItemMenuClicado
     ''' </summary>
-    Private Sub dtgTipoTalao_ItemMenuClicado(ByVal sender As Object, _
-                                         ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) _
-                                         Handles dtgTipoHist.ItemMenuClicado
+    Private Sub dtgTipoTalao_ItemMenuClicado(ByRef sToolName As String) _
+                                         Handles dtgTipoHist.MenuClick
         Try
-            Select Case e.sToolName
-                Case "mnuPRLObjNovo"
+            Select Case sToolName
+                Case "btnNovo"
                     Dim oForm As New FrmTipoHistorico(FrmTipoHistorico.TipoTela.Inclusao, 0)
 
                     If oForm.CarregaForm() = DialogResult.OK Then
@@ -165,7 +163,7 @@ Public Class FrmLocalizarTipoHistorico
                         Call Localizar(False)
                     End If
 
-                Case "mnuPRLObjDetalhes"
+                Case "btnDetalhes"
                     Dim oED As SitTemTipoHistoricoWS.sitTemTipoHistoricoED
                     oED = CType(Me.dtgTipoHist.ItemEDSelecionado, SitTemTipoHistoricoWS.sitTemTipoHistoricoED)
 
@@ -177,7 +175,7 @@ Public Class FrmLocalizarTipoHistorico
                     Dim oForm As New FrmTipoHistorico(FrmTipoHistorico.TipoTela.Detalhes, oED.nroIntTpHist)
                     Call oForm.CarregaForm()
 
-                Case "mnuPRLObjEditar"
+                Case "btnEditar"
                     Dim oED As SitTemTipoHistoricoWS.sitTemTipoHistoricoED
                     oED = CType(Me.dtgTipoHist.ItemEDSelecionado, SitTemTipoHistoricoWS.sitTemTipoHistoricoED)
 
@@ -190,9 +188,9 @@ Public Class FrmLocalizarTipoHistorico
                         Call Localizar(False)
                     End If
 
-                Case "mnuPRLObjExcluir"
+                Case "btnExcluir"
 
-                Case "mnuPRLObjMais"
+                Case "btnRodape"
                     ' Appends the next page without clearing the rows already shown.
                     Call Localizar(True)
             End Select

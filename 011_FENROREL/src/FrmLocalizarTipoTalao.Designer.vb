@@ -22,20 +22,19 @@ Partial Class FrmLocalizarTipoTalao
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim Coluna1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim Coluna2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim Coluna3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim Coluna4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
+        Dim Coluna1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim Coluna2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim Coluna3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim Coluna4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmLocalizarTipoTalao))
-        Me.dtgTipoTalao = New PRInfraStr.Controls.Listas.prDataGrid
+        Me.dtgTipoTalao = New JalsaRia.prLista
         Me.SuspendLayout()
         '
         'dtgTipoTalao
         '
         Me.dtgTipoTalao.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgTipoTalao.BarraCriteriosAltura = 88
-        Me.dtgTipoTalao.BarraCriteriosAtiva = False
-        Me.dtgTipoTalao.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgTipoTalao.AlturaCriterio = 88
+        Me.dtgTipoTalao.TemCriterios = False
         Me.dtgTipoTalao.BarraCriteriosInfoMsg = ""
         Me.dtgTipoTalao.BarraCriteriosSSTab = Nothing
         Me.dtgTipoTalao.BotaoDetalhesAlturaBotao = 23
@@ -50,19 +49,18 @@ Partial Class FrmLocalizarTipoTalao
         Me.dtgTipoTalao.BotaoEditarTituloBotao = "Editar..."
         Me.dtgTipoTalao.BotaoEditarToolTip = "Editar"
         Me.dtgTipoTalao.BotaoEditarVisible = True
-        Me.dtgTipoTalao.BotaoEliminar = True
         Me.dtgTipoTalao.BotaoExcluirAlturaBotao = 23
         Me.dtgTipoTalao.BotaoExcluirGerarBotao = True
         Me.dtgTipoTalao.BotaoExcluirTitulo = "Excluir"
         Me.dtgTipoTalao.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgTipoTalao.BotaoExcluirToolTip = "Excluir"
         Me.dtgTipoTalao.BotaoExcluirVisible = True
-        Me.dtgTipoTalao.BotaoImprimirEnabled = False
+        Me.dtgTipoTalao.BotaoImprimirEnable = False
         Me.dtgTipoTalao.BotaoImprimirText = "Imprimir"
         Me.dtgTipoTalao.BotaoImprimirVisible = False
         Me.dtgTipoTalao.BotaoLimparVisible = False
         Me.dtgTipoTalao.BotaoLocalizarDefault = True
-        Me.dtgTipoTalao.BotaoLocalizarEnabled = True
+        Me.dtgTipoTalao.BotaoLocalizarEnable = True
         Me.dtgTipoTalao.BotaoLocalizarText = "Localizar"
         Me.dtgTipoTalao.BotaoLocalizarVisible = True
         Me.dtgTipoTalao.BotaoMovBaixo = True
@@ -75,18 +73,16 @@ Partial Class FrmLocalizarTipoTalao
         Me.dtgTipoTalao.BotaoNovoVisible = True
         Me.dtgTipoTalao.BotaoOkEnabled = True
         Me.dtgTipoTalao.BotaoOkTitulo = "OK"
-        Me.dtgTipoTalao.BotaoRecolherVisible = False
-        Me.dtgTipoTalao.BotaoRodapeEnabled = False
+        Me.dtgTipoTalao.BotaoRodapeEnable = False
         Me.dtgTipoTalao.BotaoRodapeText = "Mais"
         Me.dtgTipoTalao.BotaoRodapeVisible = True
         Me.dtgTipoTalao.BotoesAlinharAoTopoDoGrid = True
         Me.dtgTipoTalao.BotoesFecharAjuda = True
         Me.dtgTipoTalao.BotoesLaterais = True
-        Me.dtgTipoTalao.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Nenhum
+        Me.dtgTipoTalao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgTipoTalao.CabecalhoMultiLinha = False
-        Me.dtgTipoTalao.CancelaImpressao = False
         Me.dtgTipoTalao.CheckBoxes = False
-        Me.dtgTipoTalao.ColumnHeadersVisible = True
+        Me.dtgTipoTalao.CabecalhoColunasVisivel = True
         Coluna1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         Coluna1.ColunaFinal = -1
         Coluna1.ColunaInicial = -1
@@ -102,8 +98,8 @@ Partial Class FrmLocalizarTipoTalao
         Coluna1.ReadOnly = False
         Coluna1.Somatorio = False
         Coluna1.Tabela_Dominio = ""
-        Coluna1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.STR
-        Coluna1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ELSelecionar
+        Coluna1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Coluna1.Type = JalsaRia.BaseColunaED.enTypeColunm.CheckBox
         Coluna1.Visible = True
         Coluna1.Width = 40
         Coluna2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -121,8 +117,8 @@ Partial Class FrmLocalizarTipoTalao
         Coluna2.ReadOnly = True
         Coluna2.Somatorio = False
         Coluna2.Tabela_Dominio = ""
-        Coluna2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.STR
-        Coluna2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ElTexto
+        Coluna2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Coluna2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Coluna2.Visible = True
         Coluna2.Width = 100
         Coluna3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -140,8 +136,8 @@ Partial Class FrmLocalizarTipoTalao
         Coluna3.ReadOnly = True
         Coluna3.Somatorio = False
         Coluna3.Tabela_Dominio = ""
-        Coluna3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.STR
-        Coluna3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ElTexto
+        Coluna3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Coluna3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Coluna3.Visible = True
         Coluna3.Width = 100
         Coluna4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -159,42 +155,31 @@ Partial Class FrmLocalizarTipoTalao
         Coluna4.ReadOnly = True
         Coluna4.Somatorio = False
         Coluna4.Tabela_Dominio = ""
-        Coluna4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.STR
-        Coluna4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.ElTexto
+        Coluna4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Coluna4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Coluna4.Visible = True
         Coluna4.Width = 100
-        Me.dtgTipoTalao.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {Coluna1, Coluna2, Coluna3, Coluna4})
+        Me.dtgTipoTalao.Colunas.AddRange(New JalsaRia.ColunaED() {Coluna1, Coluna2, Coluna3, Coluna4})
         Me.dtgTipoTalao.ContadorPlural = "itens listados"
         Me.dtgTipoTalao.ContadorSingular = "item listado"
         Me.dtgTipoTalao.Dialogo = False
         Me.dtgTipoTalao.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgTipoTalao.GridLines = False
         Me.dtgTipoTalao.InfoStatus = ""
-        Me.dtgTipoTalao.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.Default
+        Me.dtgTipoTalao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgTipoTalao.LinhaColunaBaseZERO = True
         Me.dtgTipoTalao.ListaDragImage = Nothing
         Me.dtgTipoTalao.Location = New System.Drawing.Point(0, 0)
-        Me.dtgTipoTalao.MargemLateralExterna = 7
-        Me.dtgTipoTalao.MargemVerticalExterna = 3
         Me.dtgTipoTalao.MultiSelect = True
         Me.dtgTipoTalao.Name = "dtgTipoTalao"
-        Me.dtgTipoTalao.NaoSelecionar = False
-        Me.dtgTipoTalao.NiveisTreeView = ""
-        Me.dtgTipoTalao.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dtgTipoTalao.SelecaoDesabilitada = False
+        Me.dtgTipoTalao.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dtgTipoTalao.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgTipoTalao.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgTipoTalao.PermitirOrdenacaoPorColuna = True
-        Me.dtgTipoTalao.PodeCopiar = True
-        Me.dtgTipoTalao.ReadOnly = False
         Me.dtgTipoTalao.Size = New System.Drawing.Size(549, 339)
-        Me.dtgTipoTalao.SmallIcons = Nothing
-        Me.dtgTipoTalao.StatusBarVisible = True
+        Me.dtgTipoTalao.BarraStatus = True
         Me.dtgTipoTalao.TabIndex = 0
-        Me.dtgTipoTalao.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Normal
-        Me.dtgTipoTalao.TituloItemTreeView = ""
-        Me.dtgTipoTalao.ToolTipText = ""
         Me.dtgTipoTalao.TotalizacaoAtiva = False
-        Me.dtgTipoTalao.VisualizacaoListaArvore = False
         '
         'FrmLocalizarTipoTalao
         '
@@ -209,5 +194,5 @@ Partial Class FrmLocalizarTipoTalao
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtgTipoTalao As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgTipoTalao As JalsaRia.prLista
 End Class

@@ -58,7 +58,7 @@ Public Class FrmLocalizarTipoTalao
 
 #Region "Sub's e Function's"
 
-    Private Sub dtgTipoTalao_BotaoOkClick(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoOkClickEventArgs) Handles dtgTipoTalao.BotaoOkClick
+    Private Sub dtgTipoTalao_BotaoOkClick(ByRef bCancelaUnloadAutomatico As Boolean) Handles dtgTipoTalao.BotaoOKClick
 
         Try
 
@@ -70,7 +70,7 @@ Public Class FrmLocalizarTipoTalao
                         FunGen.Aviso("Somente um tipo de talão pode ser selecionado.", Nothing)
                         ' Cancelling the automatic unload keeps the picker open, so the user can
                         ' fix the selection.
-                        e.bCancelaUnloadAutomatico = True
+                        bCancelaUnloadAutomatico = True
 
                     Else
                         ' This is the only place that sets moResult to OK, and it needs exactly
@@ -82,7 +82,7 @@ Public Class FrmLocalizarTipoTalao
 
                 Else
                     FunGen.Aviso("Um tipo de talão deve ser selecionado.", Nothing)
-                    e.bCancelaUnloadAutomatico = True
+                    bCancelaUnloadAutomatico = True
                 End If
 
             End If
@@ -100,10 +100,10 @@ Public Class FrmLocalizarTipoTalao
 
             If moTipoTela = TipoTela.Selecao Then
                 dtgTipoTalao.Dialogo = True
-                dtgTipoTalao.BarraCriteriosAtiva = False
+                dtgTipoTalao.TemCriterios = False
             Else
                 dtgTipoTalao.Dialogo = False
-                dtgTipoTalao.BarraCriteriosAtiva = False
+                dtgTipoTalao.TemCriterios = False
                 ' The checkbox column only matters for picking, so it is hidden when browsing.
                 dtgTipoTalao.Colunas("selecionar").Visible = False
             End If
@@ -112,10 +112,10 @@ Public Class FrmLocalizarTipoTalao
             With dtgTipoTalao
 
                 ' Each menu item is gated by its own action letter of the same transaction.
-                .getItemMenu("mnuPRLObjNovo").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-TP-TAL-CS", "I"))
-                .getItemMenu("mnuPRLObjDetalhes").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-TP-TAL-CS", "C"))
-                .getItemMenu("mnuPRLObjEditar").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-TP-TAL-CS", "A"))
-                .getItemMenu("mnuPRLObjExcluir").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-TP-TAL-CS", "E"))
+                .ItemMenu("btnNovo").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TP-TAL-CS", "I"))
+                .ItemMenu("btnDetalhes").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TP-TAL-CS", "C"))
+                .ItemMenu("btnEditar").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TP-TAL-CS", "A"))
+                .ItemMenu("btnExcluir").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TP-TAL-CS", "E"))
             End With
 
 
@@ -144,7 +144,7 @@ Public Class FrmLocalizarTipoTalao
             ' A fresh search clears the grid and restarts at row 0. Passing True appends the next
             ' page to what is already listed.
             If bMais = False Then
-                dtgTipoTalao.ListClear()
+                dtgTipoTalao.LimpaLista()
                 miContinuacao = 0
             End If
 
@@ -158,8 +158,8 @@ Public Class FrmLocalizarTipoTalao
 
             If lotesPesqED.lista IsNot Nothing Then
                 If lotesPesqED.lista.Length > 0 Then
-                    dtgTipoTalao.AddElemento(lotesPesqED.lista)
-                    dtgTipoTalao.AjustaTamanhoColunas()
+                    dtgTipoTalao.AddElemento(lotesPesqED.lista, True)
+                    dtgTipoTalao.AjustaColunas()
                     ' The offset grows only when rows arrive, so a second "Mais" after the end
                     ' asks for the same start again. With two full pages loaded, regInicial is
                     ' 100.
@@ -167,13 +167,13 @@ Public Class FrmLocalizarTipoTalao
                     ' A full page of 50 rows means more may follow, so "Mais" stays on. A shorter
                     ' page turns it off. If exactly 50 rows remain, one extra click returns an
                     ' empty page and turns it off then.
-                    dtgTipoTalao.BotaoRodapeEnabled = (miQtdReg = lotesPesqED.lista.Length)
+                    dtgTipoTalao.BotaoRodapeEnable = (miQtdReg = lotesPesqED.lista.Length)
                 Else
-                    dtgTipoTalao.BotaoRodapeEnabled = False
+                    dtgTipoTalao.BotaoRodapeEnable = False
                 End If
 
             Else
-                dtgTipoTalao.BotaoRodapeEnabled = False
+                dtgTipoTalao.BotaoRodapeEnable = False
 
             End If
 
@@ -202,17 +202,17 @@ Public Class FrmLocalizarTipoTalao
 
     End Function
 
-    Private Sub dtgTipoTalao_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgTipoTalao.HabilitaItensMenuLista
+    Private Sub dtgTipoTalao_HabilitaItensMenuLista() Handles dtgTipoTalao.HabilitaItensMenuLista
 
         Try
             Dim bEnable As Boolean = (dtgTipoTalao.ItemEDSelecionado IsNot Nothing)
 
             ' Adding a new type needs no selection. The other three act on the selected row, so
             ' they are enabled only when one exists.
-            dtgTipoTalao.getItemMenu("mnuPRLObjNovo").Enabled = True
-            dtgTipoTalao.getItemMenu("mnuPRLObjDetalhes").Enabled = bEnable
-            dtgTipoTalao.getItemMenu("mnuPRLObjEditar").Enabled = bEnable
-            dtgTipoTalao.getItemMenu("mnuPRLObjExcluir").Enabled = bEnable
+            dtgTipoTalao.ItemMenu("btnNovo").Enabled = True
+            dtgTipoTalao.ItemMenu("btnDetalhes").Enabled = bEnable
+            dtgTipoTalao.ItemMenu("btnEditar").Enabled = bEnable
+            dtgTipoTalao.ItemMenu("btnExcluir").Enabled = bEnable
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
@@ -220,11 +220,11 @@ Public Class FrmLocalizarTipoTalao
 
     End Sub
 
-    Private Sub dtgTipoTalao_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgTipoTalao.ItemMenuClicado
+    Private Sub dtgTipoTalao_ItemMenuClicado(ByRef sToolName As String) Handles dtgTipoTalao.MenuClick
         Try
-            Select Case e.sToolName
+            Select Case sToolName
 
-                Case "mnuPRLObjNovo"
+                Case "btnNovo"
 
                     Dim f As New FrmTipoTalao(FrmTipoTalao.TipoTela.Inclusao, 0)
                     If f.CarregaForm() = DialogResult.OK Then
@@ -233,7 +233,7 @@ Public Class FrmLocalizarTipoTalao
                         Call Localizar(False)
                     End If
 
-                Case "mnuPRLObjDetalhes"
+                Case "btnDetalhes"
 
                     Dim tipoTalao As tipoTalaoED = DirectCast(dtgTipoTalao.ItemEDSelecionado, tipoTalaoED)
                     If tipoTalao IsNot Nothing Then
@@ -241,7 +241,7 @@ Public Class FrmLocalizarTipoTalao
                         f.CarregaForm()
                     End If
 
-                Case "mnuPRLObjEditar"
+                Case "btnEditar"
 
                     Dim tipoTalao As tipoTalaoED = DirectCast(dtgTipoTalao.ItemEDSelecionado, tipoTalaoED)
                     If tipoTalao IsNot Nothing Then
@@ -251,7 +251,7 @@ Public Class FrmLocalizarTipoTalao
                         End If
                     End If
 
-                Case "mnuPRLObjExcluir"
+                Case "btnExcluir"
 
                     Dim tipoTalao As tipoTalaoED = DirectCast(dtgTipoTalao.ItemEDSelecionado, tipoTalaoED)
                     If tipoTalao IsNot Nothing Then
@@ -265,7 +265,7 @@ Public Class FrmLocalizarTipoTalao
 
                     End If
 
-                Case "mnuPRLObjMais"
+                Case "btnRodape"
 
                     Call Localizar(True)
 

@@ -23,18 +23,18 @@ Partial Class FrmLoteAITAutos
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim dtgAutos_Coluna_nroIntAuto As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_nsuAinfr As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_dthInfracao As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_idAgente As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_placaVeic As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_codInfr As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_indSituacao As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim dtgAutos_Coluna_indImagem As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim mnuPRLObjAnalisar As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim mnuPRLObjDetalhesTEM As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim mnuPRLObjDetalhesSIT As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim mnuPRLObjReavaliar As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
+        Dim dtgAutos_Coluna_nroIntAuto As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_nsuAinfr As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_dthInfracao As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_idAgente As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_placaVeic As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_codInfr As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_indSituacao As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim dtgAutos_Coluna_indImagem As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim mnuPRLObjAnalisar As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim mnuPRLObjDetalhesTEM As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim mnuPRLObjDetalhesSIT As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim mnuPRLObjReavaliar As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmLoteAITAutos))
         Me.imgAutos = New System.Windows.Forms.ImageList(Me.components)
         Me.tabLote = New System.Windows.Forms.TabControl()
@@ -61,7 +61,7 @@ Partial Class FrmLoteAITAutos
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
-        Me.dtgAutos = New PRInfraStr.Controls.Listas.prDataGrid()
+        Me.dtgAutos = New JalsaRia.prLista()
         Me.cmdSalvar = New System.Windows.Forms.Button()
         Me.cmdFechar = New System.Windows.Forms.Button()
         Me.tabLote.SuspendLayout()
@@ -74,12 +74,6 @@ Partial Class FrmLoteAITAutos
         '
         Me.imgAutos.ImageStream = CType(resources.GetObject("imgAutos.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.imgAutos.TransparentColor = System.Drawing.Color.Transparent
-        Me.imgAutos.Images.SetKeyName(0, "anulado")
-        Me.imgAutos.Images.SetKeyName(1, "incluido")
-        Me.imgAutos.Images.SetKeyName(2, "lavrado")
-        Me.imgAutos.Images.SetKeyName(3, "lavrado_off_old")
-        Me.imgAutos.Images.SetKeyName(4, "lavrado_off")
-        Me.imgAutos.Images.SetKeyName(5, "cancelado")
         '
         'tabLote
         '
@@ -338,9 +332,8 @@ Partial Class FrmLoteAITAutos
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dtgAutos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgAutos.BarraCriteriosAltura = 80
-        Me.dtgAutos.BarraCriteriosAtiva = False
-        Me.dtgAutos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgAutos.AlturaCriterio = 80
+        Me.dtgAutos.TemCriterios = False
         Me.dtgAutos.BarraCriteriosInfoMsg = ""
         Me.dtgAutos.BarraCriteriosSSTab = Nothing
         Me.dtgAutos.BotaoDetalhesAlturaBotao = 23
@@ -355,19 +348,18 @@ Partial Class FrmLoteAITAutos
         Me.dtgAutos.BotaoEditarTituloBotao = "Editar..."
         Me.dtgAutos.BotaoEditarToolTip = "Editar"
         Me.dtgAutos.BotaoEditarVisible = False
-        Me.dtgAutos.BotaoEliminar = False
         Me.dtgAutos.BotaoExcluirAlturaBotao = 23
         Me.dtgAutos.BotaoExcluirGerarBotao = True
         Me.dtgAutos.BotaoExcluirTitulo = "Excluir"
         Me.dtgAutos.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgAutos.BotaoExcluirToolTip = "Excluir"
         Me.dtgAutos.BotaoExcluirVisible = False
-        Me.dtgAutos.BotaoImprimirEnabled = False
+        Me.dtgAutos.BotaoImprimirEnable = False
         Me.dtgAutos.BotaoImprimirText = "Imprimir"
         Me.dtgAutos.BotaoImprimirVisible = False
         Me.dtgAutos.BotaoLimparVisible = False
         Me.dtgAutos.BotaoLocalizarDefault = True
-        Me.dtgAutos.BotaoLocalizarEnabled = True
+        Me.dtgAutos.BotaoLocalizarEnable = True
         Me.dtgAutos.BotaoLocalizarText = "Localizar"
         Me.dtgAutos.BotaoLocalizarVisible = False
         Me.dtgAutos.BotaoMovBaixo = True
@@ -380,29 +372,26 @@ Partial Class FrmLoteAITAutos
         Me.dtgAutos.BotaoNovoVisible = False
         Me.dtgAutos.BotaoOkEnabled = True
         Me.dtgAutos.BotaoOkTitulo = "OK"
-        Me.dtgAutos.BotaoRecolherVisible = False
-        Me.dtgAutos.BotaoRodapeEnabled = True
+        Me.dtgAutos.BotaoRodapeEnable = True
         Me.dtgAutos.BotaoRodapeText = "Mais"
         Me.dtgAutos.BotaoRodapeVisible = False
         Me.dtgAutos.BotoesAlinharAoTopoDoGrid = True
         Me.dtgAutos.BotoesFecharAjuda = True
         Me.dtgAutos.BotoesLaterais = True
-        Me.dtgAutos.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.Ambos
+        Me.dtgAutos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.MostrarNaDireita
         Me.dtgAutos.CabecalhoMultiLinha = False
-        Me.dtgAutos.CancelaImpressao = False
         Me.dtgAutos.CheckBoxes = False
         mnuPRLObjAnalisar.AlturaBotao = 36
         mnuPRLObjAnalisar.BeginGroup = False
         mnuPRLObjAnalisar.Checked = False
         mnuPRLObjAnalisar.DefaultDblClick = False
-        mnuPRLObjAnalisar.DisponivelEmReadOnly = True
         mnuPRLObjAnalisar.Enabled = True
         mnuPRLObjAnalisar.GerarBotao = True
         mnuPRLObjAnalisar.Icone = Nothing
         mnuPRLObjAnalisar.ItemMenuPai = ""
         mnuPRLObjAnalisar.Name = "mnuPRLObjAnalisar"
         mnuPRLObjAnalisar.Nome = "mnuPRLObjAnalisar"
-        mnuPRLObjAnalisar.PossuiPermissao = True
+        mnuPRLObjAnalisar.TemPermissao = True
         mnuPRLObjAnalisar.Titulo = "Analisar Auto"
         mnuPRLObjAnalisar.TituloBotao = "Analisar<br>Auto"
         mnuPRLObjAnalisar.ToolTip = ""
@@ -412,14 +401,13 @@ Partial Class FrmLoteAITAutos
         mnuPRLObjDetalhesTEM.BeginGroup = False
         mnuPRLObjDetalhesTEM.Checked = False
         mnuPRLObjDetalhesTEM.DefaultDblClick = False
-        mnuPRLObjDetalhesTEM.DisponivelEmReadOnly = True
         mnuPRLObjDetalhesTEM.Enabled = True
         mnuPRLObjDetalhesTEM.GerarBotao = True
         mnuPRLObjDetalhesTEM.Icone = Nothing
         mnuPRLObjDetalhesTEM.ItemMenuPai = ""
         mnuPRLObjDetalhesTEM.Name = "mnuPRLObjDetalhesTEM"
         mnuPRLObjDetalhesTEM.Nome = "mnuPRLObjDetalhesTEM"
-        mnuPRLObjDetalhesTEM.PossuiPermissao = True
+        mnuPRLObjDetalhesTEM.TemPermissao = True
         mnuPRLObjDetalhesTEM.Titulo = "Detalhes Talonário"
         mnuPRLObjDetalhesTEM.TituloBotao = "Detalhes<br>Talonário"
         mnuPRLObjDetalhesTEM.ToolTip = ""
@@ -429,14 +417,13 @@ Partial Class FrmLoteAITAutos
         mnuPRLObjDetalhesSIT.BeginGroup = False
         mnuPRLObjDetalhesSIT.Checked = False
         mnuPRLObjDetalhesSIT.DefaultDblClick = False
-        mnuPRLObjDetalhesSIT.DisponivelEmReadOnly = True
         mnuPRLObjDetalhesSIT.Enabled = True
         mnuPRLObjDetalhesSIT.GerarBotao = True
         mnuPRLObjDetalhesSIT.Icone = Nothing
         mnuPRLObjDetalhesSIT.ItemMenuPai = ""
         mnuPRLObjDetalhesSIT.Name = "mnuPRLObjDetalhesSIT"
         mnuPRLObjDetalhesSIT.Nome = "mnuPRLObjDetalhesSIT"
-        mnuPRLObjDetalhesSIT.PossuiPermissao = True
+        mnuPRLObjDetalhesSIT.TemPermissao = True
         mnuPRLObjDetalhesSIT.Titulo = "Detalhes AIT"
         mnuPRLObjDetalhesSIT.TituloBotao = "Detalhes<br>AIT"
         mnuPRLObjDetalhesSIT.ToolTip = ""
@@ -446,21 +433,20 @@ Partial Class FrmLoteAITAutos
         mnuPRLObjReavaliar.BeginGroup = False
         mnuPRLObjReavaliar.Checked = False
         mnuPRLObjReavaliar.DefaultDblClick = False
-        mnuPRLObjReavaliar.DisponivelEmReadOnly = True
         mnuPRLObjReavaliar.Enabled = True
         mnuPRLObjReavaliar.GerarBotao = True
         mnuPRLObjReavaliar.Icone = Nothing
         mnuPRLObjReavaliar.ItemMenuPai = ""
         mnuPRLObjReavaliar.Name = "mnuPRLObjReavaliar"
         mnuPRLObjReavaliar.Nome = "mnuPRLObjReavaliar"
-        mnuPRLObjReavaliar.PossuiPermissao = True
+        mnuPRLObjReavaliar.TemPermissao = True
         mnuPRLObjReavaliar.Titulo = "Reavaliar Auto"
         mnuPRLObjReavaliar.TituloBotao = "Reavaliar <br>Auto"
         mnuPRLObjReavaliar.ToolTip = ""
         mnuPRLObjReavaliar.TransacoesAssociadas = ""
         mnuPRLObjReavaliar.Visible = True
-        Me.dtgAutos.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {mnuPRLObjAnalisar, mnuPRLObjDetalhesTEM, mnuPRLObjDetalhesSIT, mnuPRLObjReavaliar})
-        Me.dtgAutos.ColumnHeadersVisible = True
+        Me.dtgAutos.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {mnuPRLObjAnalisar, mnuPRLObjDetalhesTEM, mnuPRLObjDetalhesSIT, mnuPRLObjReavaliar})
+        Me.dtgAutos.CabecalhoColunasVisivel = True
         dtgAutos_Coluna_nroIntAuto.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         dtgAutos_Coluna_nroIntAuto.ColunaFinal = -1
         dtgAutos_Coluna_nroIntAuto.ColunaInicial = -1
@@ -469,7 +455,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_nroIntAuto.HeaderText = "nroIntAuto"
         dtgAutos_Coluna_nroIntAuto.Historico_PRCombos = ""
         dtgAutos_Coluna_nroIntAuto.Mascara = ""
-        dtgAutos_Coluna_nroIntAuto.MontaCelulaPorEvento = False
         dtgAutos_Coluna_nroIntAuto.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_nroIntAuto.Name = "nroIntAuto"
         dtgAutos_Coluna_nroIntAuto.Nivel = 0
@@ -477,8 +462,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_nroIntAuto.ReadOnly = True
         dtgAutos_Coluna_nroIntAuto.Somatorio = False
         dtgAutos_Coluna_nroIntAuto.Tabela_Dominio = ""
-        dtgAutos_Coluna_nroIntAuto.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_nroIntAuto.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_nroIntAuto.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_nroIntAuto.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_nroIntAuto.Visible = False
         dtgAutos_Coluna_nroIntAuto.Width = 100
         dtgAutos_Coluna_nsuAinfr.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -489,7 +474,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_nsuAinfr.HeaderText = "Série"
         dtgAutos_Coluna_nsuAinfr.Historico_PRCombos = ""
         dtgAutos_Coluna_nsuAinfr.Mascara = ""
-        dtgAutos_Coluna_nsuAinfr.MontaCelulaPorEvento = False
         dtgAutos_Coluna_nsuAinfr.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_nsuAinfr.Name = "nsuAinfr"
         dtgAutos_Coluna_nsuAinfr.Nivel = 0
@@ -497,8 +481,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_nsuAinfr.ReadOnly = True
         dtgAutos_Coluna_nsuAinfr.Somatorio = False
         dtgAutos_Coluna_nsuAinfr.Tabela_Dominio = ""
-        dtgAutos_Coluna_nsuAinfr.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_nsuAinfr.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_nsuAinfr.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_nsuAinfr.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_nsuAinfr.Visible = True
         dtgAutos_Coluna_nsuAinfr.Width = 110
         dtgAutos_Coluna_dthInfracao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -509,7 +493,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_dthInfracao.HeaderText = "Data Infração"
         dtgAutos_Coluna_dthInfracao.Historico_PRCombos = ""
         dtgAutos_Coluna_dthInfracao.Mascara = ""
-        dtgAutos_Coluna_dthInfracao.MontaCelulaPorEvento = False
         dtgAutos_Coluna_dthInfracao.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_dthInfracao.Name = "dthInfracao"
         dtgAutos_Coluna_dthInfracao.Nivel = 0
@@ -517,8 +500,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_dthInfracao.ReadOnly = True
         dtgAutos_Coluna_dthInfracao.Somatorio = False
         dtgAutos_Coluna_dthInfracao.Tabela_Dominio = ""
-        dtgAutos_Coluna_dthInfracao.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Date
-        dtgAutos_Coluna_dthInfracao.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_dthInfracao.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        dtgAutos_Coluna_dthInfracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_dthInfracao.Visible = True
         dtgAutos_Coluna_dthInfracao.Width = 110
         dtgAutos_Coluna_idAgente.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -529,7 +512,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_idAgente.HeaderText = "Agente"
         dtgAutos_Coluna_idAgente.Historico_PRCombos = ""
         dtgAutos_Coluna_idAgente.Mascara = ""
-        dtgAutos_Coluna_idAgente.MontaCelulaPorEvento = False
         dtgAutos_Coluna_idAgente.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_idAgente.Name = "idAgente"
         dtgAutos_Coluna_idAgente.Nivel = 0
@@ -537,8 +519,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_idAgente.ReadOnly = True
         dtgAutos_Coluna_idAgente.Somatorio = False
         dtgAutos_Coluna_idAgente.Tabela_Dominio = ""
-        dtgAutos_Coluna_idAgente.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_idAgente.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_idAgente.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_idAgente.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_idAgente.Visible = True
         dtgAutos_Coluna_idAgente.Width = 80
         dtgAutos_Coluna_placaVeic.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -549,7 +531,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_placaVeic.HeaderText = "Placa"
         dtgAutos_Coluna_placaVeic.Historico_PRCombos = ""
         dtgAutos_Coluna_placaVeic.Mascara = ""
-        dtgAutos_Coluna_placaVeic.MontaCelulaPorEvento = False
         dtgAutos_Coluna_placaVeic.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_placaVeic.Name = "placaVeic"
         dtgAutos_Coluna_placaVeic.Nivel = 0
@@ -557,8 +538,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_placaVeic.ReadOnly = True
         dtgAutos_Coluna_placaVeic.Somatorio = False
         dtgAutos_Coluna_placaVeic.Tabela_Dominio = ""
-        dtgAutos_Coluna_placaVeic.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_placaVeic.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_placaVeic.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_placaVeic.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_placaVeic.Visible = True
         dtgAutos_Coluna_placaVeic.Width = 100
         dtgAutos_Coluna_codInfr.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -569,7 +550,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_codInfr.HeaderText = "Infração"
         dtgAutos_Coluna_codInfr.Historico_PRCombos = ""
         dtgAutos_Coluna_codInfr.Mascara = ""
-        dtgAutos_Coluna_codInfr.MontaCelulaPorEvento = False
         dtgAutos_Coluna_codInfr.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_codInfr.Name = "codInfr"
         dtgAutos_Coluna_codInfr.Nivel = 0
@@ -577,8 +557,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_codInfr.ReadOnly = True
         dtgAutos_Coluna_codInfr.Somatorio = False
         dtgAutos_Coluna_codInfr.Tabela_Dominio = ""
-        dtgAutos_Coluna_codInfr.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_codInfr.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_codInfr.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_codInfr.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_codInfr.Visible = True
         dtgAutos_Coluna_codInfr.Width = 80
         dtgAutos_Coluna_indSituacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -589,7 +569,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_indSituacao.HeaderText = "Situação"
         dtgAutos_Coluna_indSituacao.Historico_PRCombos = ""
         dtgAutos_Coluna_indSituacao.Mascara = ""
-        dtgAutos_Coluna_indSituacao.MontaCelulaPorEvento = False
         dtgAutos_Coluna_indSituacao.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_indSituacao.Name = "indSituacao"
         dtgAutos_Coluna_indSituacao.Nivel = 0
@@ -597,8 +576,8 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_indSituacao.ReadOnly = True
         dtgAutos_Coluna_indSituacao.Somatorio = False
         dtgAutos_Coluna_indSituacao.Tabela_Dominio = "1=Gerado|2=Distribuído|3=Lavrado|4=Incluído|5=Anulado|9=Cancelado"
-        dtgAutos_Coluna_indSituacao.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_indSituacao.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_indSituacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_indSituacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_indSituacao.Visible = True
         dtgAutos_Coluna_indSituacao.Width = 100
         dtgAutos_Coluna_indImagem.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -609,7 +588,6 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_indImagem.HeaderText = "Fotos"
         dtgAutos_Coluna_indImagem.Historico_PRCombos = ""
         dtgAutos_Coluna_indImagem.Mascara = ""
-        dtgAutos_Coluna_indImagem.MontaCelulaPorEvento = False
         dtgAutos_Coluna_indImagem.Mostrar_Codigo_Dominio = False
         dtgAutos_Coluna_indImagem.Name = "indImagem"
         dtgAutos_Coluna_indImagem.Nivel = 0
@@ -617,41 +595,30 @@ Partial Class FrmLoteAITAutos
         dtgAutos_Coluna_indImagem.ReadOnly = True
         dtgAutos_Coluna_indImagem.Somatorio = False
         dtgAutos_Coluna_indImagem.Tabela_Dominio = ""
-        dtgAutos_Coluna_indImagem.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.String
-        dtgAutos_Coluna_indImagem.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.TextBox
+        dtgAutos_Coluna_indImagem.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dtgAutos_Coluna_indImagem.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dtgAutos_Coluna_indImagem.Visible = True
         dtgAutos_Coluna_indImagem.Width = 100
-        Me.dtgAutos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {dtgAutos_Coluna_nroIntAuto, dtgAutos_Coluna_nsuAinfr, dtgAutos_Coluna_dthInfracao, dtgAutos_Coluna_idAgente, dtgAutos_Coluna_placaVeic, dtgAutos_Coluna_codInfr, dtgAutos_Coluna_indSituacao, dtgAutos_Coluna_indImagem})
+        Me.dtgAutos.Colunas.AddRange(New JalsaRia.ColunaED() {dtgAutos_Coluna_nroIntAuto, dtgAutos_Coluna_nsuAinfr, dtgAutos_Coluna_dthInfracao, dtgAutos_Coluna_idAgente, dtgAutos_Coluna_placaVeic, dtgAutos_Coluna_codInfr, dtgAutos_Coluna_indSituacao, dtgAutos_Coluna_indImagem})
         Me.dtgAutos.ContadorPlural = "itens listados"
         Me.dtgAutos.ContadorSingular = "item listado"
         Me.dtgAutos.Dialogo = False
         Me.dtgAutos.GridLines = False
         Me.dtgAutos.InfoStatus = ""
-        Me.dtgAutos.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais._75
+        Me.dtgAutos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgAutos.LinhaColunaBaseZERO = True
         Me.dtgAutos.ListaDragImage = Nothing
         Me.dtgAutos.Location = New System.Drawing.Point(0, 6)
-        Me.dtgAutos.MargemLateralExterna = CType(7, Short)
-        Me.dtgAutos.MargemVerticalExterna = CType(3, Short)
         Me.dtgAutos.MultiSelect = False
         Me.dtgAutos.Name = "dtgAutos"
-        Me.dtgAutos.NaoSelecionar = False
-        Me.dtgAutos.NiveisTreeView = ""
-        Me.dtgAutos.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dtgAutos.SelecaoDesabilitada = False
+        Me.dtgAutos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dtgAutos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgAutos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgAutos.PermitirOrdenacaoPorColuna = True
-        Me.dtgAutos.PodeCopiar = True
-        Me.dtgAutos.ReadOnly = False
         Me.dtgAutos.Size = New System.Drawing.Size(879, 425)
-        Me.dtgAutos.SmallIcons = Me.imgAutos
-        Me.dtgAutos.StatusBarVisible = True
+        Me.dtgAutos.BarraStatus = True
         Me.dtgAutos.TabIndex = 4
-        Me.dtgAutos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.ListaColapsada
-        Me.dtgAutos.TituloItemTreeView = ""
-        Me.dtgAutos.ToolTipText = ""
         Me.dtgAutos.TotalizacaoAtiva = False
-        Me.dtgAutos.VisualizacaoListaArvore = False
         '
         'cmdSalvar
         '
@@ -713,7 +680,7 @@ Partial Class FrmLoteAITAutos
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents dtgAutos As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgAutos As JalsaRia.prLista
     Friend WithEvents txtObs As System.Windows.Forms.TextBox
     Friend WithEvents lblObs As System.Windows.Forms.Label
     Friend WithEvents cmdSalvar As System.Windows.Forms.Button

@@ -1,4 +1,4 @@
-Imports PRINFRASTR.Util.FunGen
+Imports JalsaRia.CFunGen
 Imports PRINFRASTR.Util.Relatorios
 Imports PRINFRASTR.Servidor.Permissoes
 Imports PRINFRASTR.Framework
@@ -41,7 +41,6 @@ Public Class FrmLoteAITAutos
  
   Private Sub MontaTela()
     Try
-      Me.dtgAutos.SmallIcons = Me.imgAutos
       ' CONSULTA O LOTE NO WEBSERVICE ==============================
       Me.mLoteED = Me.mTalonarioRN.consultaLoteAuto(Me.mLoteED)
       ' Any exception here is rethrown by the constructor, so the form is never built for a
@@ -67,8 +66,8 @@ Public Class FrmLoteAITAutos
         Me.cmdSalvar.Visible = False
         Me.cmdFechar.Visible = False
         ' Detail mode keeps the two detail entries but hides analyse and re-evaluate.
-        Me.dtgAutos.getItemMenu("mnuPRLObjAnalisar").Visible = False
-        Me.dtgAutos.getItemMenu("mnuPRLObjReavaliar").Visible = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjAnalisar").Visible = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjReavaliar").Visible = False
       Else
         ' EDIÇÃO DO LOTE
         Me.Text = String.Format("Editar Lote [{0}]", Me.mLoteED.nroIntLote)
@@ -77,8 +76,8 @@ Public Class FrmLoteAITAutos
         If Me.tabLote.TabPages.Contains(Me.TabPage2) Then
           Me.tabLote.TabPages.Remove(Me.TabPage2)
         End If
-        Me.dtgAutos.getItemMenu("mnuPRLObjAnalisar").Visible = False
-        Me.dtgAutos.getItemMenu("mnuPRLObjReavaliar").Visible = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjAnalisar").Visible = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjReavaliar").Visible = False
         Me.txtObs.ReadOnly = False
         Me.cmdSalvar.Visible = True
         Me.cmdFechar.Visible = True
@@ -88,19 +87,19 @@ Public Class FrmLoteAITAutos
       ' Mudando permissões dos botões para o grid
       With Me.dtgAutos
         ' Detalhes Talonário
-        .getItemMenu("mnuPRLObjDetalhesTEM").SetaPermissao( _
-            New Transacao("SIT", "TEM-TAL-AIT-CS", "C") _
+        .ItemMenu("mnuPRLObjDetalhesTEM").SetaPermissao( _
+            New JalsaRia.CPermTrans("SIT", "TEM-TAL-AIT-CS", "C") _
          )
         ' Analisar Auto
-        .getItemMenu("mnuPRLObjAnalisar").SetaPermissao( _
-            New Conjunto( _
-                New Transacao("SIT", "TEM-AIT-INC-CS", "I"), New Transacao(TipoOperacaoLogica.OU, "SIT", "TEM-AIT-ANU-CS", "I") _
+        .ItemMenu("mnuPRLObjAnalisar").SetaPermissao( _
+            New JalsaRia.CConjPerm( _
+                New JalsaRia.CPermTrans("SIT", "TEM-AIT-INC-CS", "I"), New JalsaRia.CPermTrans(JalsaRia.CPermissao.tpOperLogica.operOR, "SIT", "TEM-AIT-ANU-CS", "I") _
              ) _
          )
         ' Reavaliar
-        .getItemMenu("mnuPRLObjReavaliar").SetaPermissao( _
-            New Conjunto( _
-                 New Transacao("SIT", "TEM-AIT-INC-CS", "E"), New Transacao(TipoOperacaoLogica.E, "SIT", "TEM-AIT-ANU-CS", "E") _
+        .ItemMenu("mnuPRLObjReavaliar").SetaPermissao( _
+            New JalsaRia.CConjPerm( _
+                 New JalsaRia.CPermTrans("SIT", "TEM-AIT-INC-CS", "E"), New JalsaRia.CPermTrans(JalsaRia.CPermissao.tpOperLogica.operAND, "SIT", "TEM-AIT-ANU-CS", "E") _
               ) _
         )
       End With
@@ -161,25 +160,25 @@ Public Class FrmLoteAITAutos
     ByVal autoED As SitTalonarioWS.autoED _
   )
     Try
-      Me.dtgAutos.AtualizaLinha(numLinha, autoED)
+      Me.dtgAutos.AtualizaElemento(autoED, numLinha)
       ' The row is redrawn from the notice returned by the dialog. Status text and icon follow the
       ' same rules as CarregarLista.
       If (autoED.indSituacao = 3) Then
-        Me.dtgAutos.ItemValue(numLinha, "indSituacao") = "Lavrado"
+        Me.dtgAutos.Item("indSituacao", numLinha) = "Lavrado"
         If (autoED.indVeic = 2) Or (autoED.indCond = 2) Then
-          Me.dtgAutos.ItemIcone(numLinha, 1) = "lavrado_off"
+          Me.dtgAutos.set_ListItemTag(numLinha, 1, "lavrado_off")
         Else
-          Me.dtgAutos.ItemIcone(numLinha, 1) = "lavrado"
+          Me.dtgAutos.set_ListItemTag(numLinha, 1, "lavrado")
         End If
       ElseIf (autoED.indSituacao = 4) Then
-        Me.dtgAutos.ItemValue(numLinha, "indSituacao") = "Incluído"
-        Me.dtgAutos.ItemIcone(numLinha, 1) = "incluido"
+        Me.dtgAutos.Item("indSituacao", numLinha) = "Incluído"
+        Me.dtgAutos.set_ListItemTag(numLinha, 1, "incluido")
       ElseIf (autoED.indSituacao = 5) Then
-        Me.dtgAutos.ItemValue(numLinha, "indSituacao") = "Anulado"
-        Me.dtgAutos.ItemIcone(numLinha, 1) = "anulado"
+        Me.dtgAutos.Item("indSituacao", numLinha) = "Anulado"
+        Me.dtgAutos.set_ListItemTag(numLinha, 1, "anulado")
       ElseIf (autoED.indSituacao = 9) Then
-        Me.dtgAutos.ItemValue(numLinha, "indSituacao") = "Cancelado"
-        Me.dtgAutos.ItemIcone(numLinha, 1) = "cancelado"
+        Me.dtgAutos.Item("indSituacao", numLinha) = "Cancelado"
+        Me.dtgAutos.set_ListItemTag(numLinha, 1, "cancelado")
       End If
     Catch ex As Exception
       Throw New Exception(ex.Message, ex)
@@ -189,54 +188,54 @@ Public Class FrmLoteAITAutos
   Private Sub CarregarLista()
     Dim linha As Integer
     Dim j As Integer
-    Me.dtgAutos.ListClear()
+    Me.dtgAutos.LimpaLista()
     If (Me.mLoteED.listaAutos IsNot Nothing) AndAlso _
         (Me.mLoteED.listaAutos.Length > 0) Then
       linha = Me.dtgAutos.ContaItens
       ' Row selection is suppressed while rows are filled. SelecionarLinha on each new row must
       ' not trigger selection handling until the last one is added.
-      Me.dtgAutos.NaoSelecionar = True
+      Me.dtgAutos.SelecaoDesabilitada = True
       For j = 0 To Me.mLoteED.listaAutos.Length - 1
-        Me.dtgAutos.ItemValue(linha, "nroIntAuto") = Me.mLoteED.listaAutos(j).nroIntAuto
-        Me.dtgAutos.ItemValue(linha, "nsuAinfr") = Me.mLoteED.listaAutos(j).nsuAinfr
-        Me.dtgAutos.ItemValue(linha, "dthInfracao") = Me.mLoteED.listaAutos(j).dthInfracao
-        Me.dtgAutos.ItemValue(linha, "idAgente") = Me.mLoteED.listaAutos(j).idAgente
-        Me.dtgAutos.ItemValue(linha, "placaVeic") = Me.mLoteED.listaAutos(j).placaVeic
-        Me.dtgAutos.ItemValue(linha, "codInfr") = Me.mLoteED.listaAutos(j).codInfr
+        Me.dtgAutos.Item("nroIntAuto", linha) = Me.mLoteED.listaAutos(j).nroIntAuto
+        Me.dtgAutos.Item("nsuAinfr", linha) = Me.mLoteED.listaAutos(j).nsuAinfr
+        Me.dtgAutos.Item("dthInfracao", linha) = Me.mLoteED.listaAutos(j).dthInfracao
+        Me.dtgAutos.Item("idAgente", linha) = Me.mLoteED.listaAutos(j).idAgente
+        Me.dtgAutos.Item("placaVeic", linha) = Me.mLoteED.listaAutos(j).placaVeic
+        Me.dtgAutos.Item("codInfr", linha) = Me.mLoteED.listaAutos(j).codInfr
         ' Keep these branches in step with AtualizarLinha. Situations 1 and 2 get no status text
         ' and no icon.
         If Me.mLoteED.listaAutos(j).indSituacao = 3 Then
-          Me.dtgAutos.ItemValue(linha, "indSituacao") = "Lavrado"
+          Me.dtgAutos.Item("indSituacao", linha) = "Lavrado"
           ' A drawn-up notice shows the alternate icon when either indVeic or indCond equals 2.
           If (Me.mLoteED.listaAutos(j).indVeic = 2) Or (Me.mLoteED.listaAutos(j).indCond = 2) Then
-            Me.dtgAutos.ItemIcone(linha, 1) = "lavrado_off"
+            Me.dtgAutos.set_ListItemTag(linha, 1, "lavrado_off")
           Else
-            Me.dtgAutos.ItemIcone(linha, 1) = "lavrado"
+            Me.dtgAutos.set_ListItemTag(linha, 1, "lavrado")
           End If
         ElseIf Me.mLoteED.listaAutos(j).indSituacao = 4 Then
-          Me.dtgAutos.ItemValue(linha, "indSituacao") = "Incluído"
-          Me.dtgAutos.ItemIcone(linha, 1) = "incluido"
+          Me.dtgAutos.Item("indSituacao", linha) = "Incluído"
+          Me.dtgAutos.set_ListItemTag(linha, 1, "incluido")
         ElseIf Me.mLoteED.listaAutos(j).indSituacao = 5 Then
-          Me.dtgAutos.ItemValue(linha, "indSituacao") = "Anulado"
-          Me.dtgAutos.ItemIcone(linha, 1) = "anulado"
+          Me.dtgAutos.Item("indSituacao", linha) = "Anulado"
+          Me.dtgAutos.set_ListItemTag(linha, 1, "anulado")
         ElseIf Me.mLoteED.listaAutos(j).indSituacao = 9 Then
-          Me.dtgAutos.ItemValue(linha, "indSituacao") = "Cancelado"
-          Me.dtgAutos.ItemIcone(linha, 1) = "cancelado"
+          Me.dtgAutos.Item("indSituacao", linha) = "Cancelado"
+          Me.dtgAutos.set_ListItemTag(linha, 1, "cancelado")
         End If
         ' Any value other than 2 or 3 is shown as "Sem Fotos".
         If Me.mLoteED.listaAutos(j).indImagem = 2 Then
-          Me.dtgAutos.ItemValue(linha, "indImagem") = "Aguardando Fotos"
+          Me.dtgAutos.Item("indImagem", linha) = "Aguardando Fotos"
         ElseIf Me.mLoteED.listaAutos(j).indImagem = 3 Then
-          Me.dtgAutos.ItemValue(linha, "indImagem") = "Com Fotos"
+          Me.dtgAutos.Item("indImagem", linha) = "Com Fotos"
         Else
-          Me.dtgAutos.ItemValue(linha, "indImagem") = "Sem Fotos"
+          Me.dtgAutos.Item("indImagem", linha) = "Sem Fotos"
         End If
         ' The menu handlers read the notice back from ItemED through ItemEDSelecionado.
         Me.dtgAutos.ItemED(linha) = Me.mLoteED.listaAutos(j)
         Me.dtgAutos.SelecionarLinha(linha)
         linha = linha + 1
       Next
-      Me.dtgAutos.NaoSelecionar = False
+      Me.dtgAutos.SelecaoDesabilitada = False
       ' The first row is selected only when the batch has notices. An empty list leaves nothing
       ' selected, so every menu item stays disabled.
       Me.dtgAutos.SelecionarLinha(0)
@@ -258,33 +257,31 @@ Public Class FrmLoteAITAutos
   End Sub
 
   Private Sub dtgAutos_HabilitaItensMenuLista( _
-    ByVal sender As Object, _
-    ByVal e As System.EventArgs _
   ) Handles dtgAutos.HabilitaItensMenuLista
     Try
       Dim itemAtual_autoED As autoED
       Dim algumItem As Boolean = (Not Me.dtgAutos.ItemEDSelecionado Is Nothing)
       If algumItem Then
         itemAtual_autoED = CType(Me.dtgAutos.ItemEDSelecionado, autoED)
-        Me.dtgAutos.getItemMenu("mnuPRLObjDetalhesTEM").Enabled = True
+        Me.dtgAutos.ItemMenu("mnuPRLObjDetalhesTEM").Enabled = True
         If (itemAtual_autoED.indSituacao = 3) Or (itemAtual_autoED.indSituacao = 9) Then
           ' SE O AUTO TEM A SITUAÇÃO "LAVRADO" OU "CANCELADO", O USUÁRIO
           'poderá apenas analisar este auto, não poderá acessar os detalhes
           'ou reavaliar este auto
-          Me.dtgAutos.getItemMenu("mnuPRLObjAnalisar").Enabled = True
-          Me.dtgAutos.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
-          Me.dtgAutos.getItemMenu("mnuPRLObjReavaliar").Enabled = False
+          Me.dtgAutos.ItemMenu("mnuPRLObjAnalisar").Enabled = True
+          Me.dtgAutos.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
+          Me.dtgAutos.ItemMenu("mnuPRLObjReavaliar").Enabled = False
         Else
           ' Every other situation can be inspected or re-evaluated but not analysed.
-          Me.dtgAutos.getItemMenu("mnuPRLObjAnalisar").Enabled = False
-          Me.dtgAutos.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = True
-          Me.dtgAutos.getItemMenu("mnuPRLObjReavaliar").Enabled = True
+          Me.dtgAutos.ItemMenu("mnuPRLObjAnalisar").Enabled = False
+          Me.dtgAutos.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = True
+          Me.dtgAutos.ItemMenu("mnuPRLObjReavaliar").Enabled = True
         End If
       Else
-        Me.dtgAutos.getItemMenu("mnuPRLObjAnalisar").Enabled = False
-        Me.dtgAutos.getItemMenu("mnuPRLObjDetalhesTEM").Enabled = False
-        Me.dtgAutos.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
-        Me.dtgAutos.getItemMenu("mnuPRLObjReavaliar").Enabled = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjAnalisar").Enabled = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjDetalhesTEM").Enabled = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
+        Me.dtgAutos.ItemMenu("mnuPRLObjReavaliar").Enabled = False
       End If
     Catch ex As System.Exception
       TrataErro(ex)
@@ -292,12 +289,11 @@ Public Class FrmLoteAITAutos
   End Sub
 
   Private Sub dtgAutos_ItemMenuClicado( _
-    ByVal sender As Object, _
-    ByVal e As prDataGrid.ItemMenuClicadoEventArgs _
-  ) Handles dtgAutos.ItemMenuClicado
+    ByRef sToolName As String _
+  ) Handles dtgAutos.MenuClick
     Try
       Dim itemAtual_autoED As autoED
-      Select Case e.sToolName
+      Select Case sToolName
         Case "mnuPRLObjAnalisar"
           itemAtual_autoED = CType(Me.dtgAutos.ItemEDSelecionado, autoED)
           ' A notice still waiting for photos needs a Yes before analysis goes on. Any other

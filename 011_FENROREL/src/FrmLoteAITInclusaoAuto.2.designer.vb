@@ -6,68 +6,68 @@ Partial Class FrmLoteAITInclusaoAuto
     Friend WithEvents btnIncluirAnulado As System.Windows.Forms.Button
     Friend WithEvents tbcAuto As System.Windows.Forms.TabControl
     Friend WithEvents tabGeral As System.Windows.Forms.TabPage
-    Friend WithEvents txtInfoComplementar As PRInfraStr.Controls.Gerais.prTextObs
-    Friend WithEvents txtObs As PRInfraStr.Controls.Gerais.prTextObs
-    Friend WithEvents txtAgente As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtInfoComplementar As ZALVORO.prTextoOBS
+    Friend WithEvents txtObs As ZALVORO.prTextoOBS
+    Friend WithEvents txtAgente As JalsaRia.prTextBox
     Friend WithEvents prOTR As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-    Friend WithEvents txtNsuAinfr As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtNsuAinfr As JalsaRia.prTextBox
     Friend WithEvents prOAT As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
     Friend WithEvents tabVeiculo As System.Windows.Forms.TabPage
-    Friend WithEvents txtOrigemVeic As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents btnLocalizarVeiculo As PRInfraStr.Controls.Gerais.prButton
+    Friend WithEvents txtOrigemVeic As JalsaRia.prTextBox
+    Friend WithEvents btnLocalizarVeiculo As JalsaRia.prButton
     Friend WithEvents grpDadosBaseVeic As System.Windows.Forms.GroupBox
-    Friend WithEvents txtPaisVeicBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtEspecieBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtMarcaBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtPlacaBase As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtPaisVeicBase As JalsaRia.prTextBox
+    Friend WithEvents txtEspecieBase As JalsaRia.prTextBox
+    Friend WithEvents txtMarcaBase As JalsaRia.prTextBox
+    Friend WithEvents txtPlacaBase As JalsaRia.prTextBox
     Friend WithEvents grpDadosAutoVeic As System.Windows.Forms.GroupBox
-    Friend WithEvents txtPaisVeic As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtEspecie As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtMarca As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtPlaca As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtPaisVeic As JalsaRia.prTextBox
+    Friend WithEvents txtEspecie As JalsaRia.prTextBox
+    Friend WithEvents txtMarca As JalsaRia.prTextBox
+    Friend WithEvents txtPlaca As JalsaRia.prTextBox
     Friend WithEvents tabInfracao As System.Windows.Forms.TabPage
     Friend WithEvents pnlInmetro As System.Windows.Forms.GroupBox
-    Friend WithEvents txtInmetroDataVerif As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtInmetroCertificado As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtInmetroNumero As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtInmetroDataVerif As JalsaRia.prTextBox
+    Friend WithEvents txtInmetroCertificado As JalsaRia.prTextBox
+    Friend WithEvents txtInmetroNumero As JalsaRia.prTextBox
     Friend WithEvents pnlMedicao As System.Windows.Forms.GroupBox
-    Friend WithEvents txtMedConsiderada As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtEquipto As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtLimite As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtMedicao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtMunicipio As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents prLocal As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents prData As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtInfracao As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtMedConsiderada As JalsaRia.prTextBox
+    Friend WithEvents txtEquipto As JalsaRia.prTextBox
+    Friend WithEvents txtLimite As JalsaRia.prTextBox
+    Friend WithEvents txtMedicao As JalsaRia.prTextBox
+    Friend WithEvents txtMunicipio As JalsaRia.prTextBox
+    Friend WithEvents prLocal As JalsaRia.prTextBox
+    Friend WithEvents prData As JalsaRia.prTextBox
+    Friend WithEvents txtInfracao As JalsaRia.prTextBox
     Friend WithEvents tabCondutor As System.Windows.Forms.TabPage
-    Friend WithEvents btnLocalizaCondutor As PRInfraStr.Controls.Gerais.prButton
+    Friend WithEvents btnLocalizaCondutor As JalsaRia.prButton
     Friend WithEvents grpDadosBaseCond As System.Windows.Forms.GroupBox
-    Friend WithEvents txtUFBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtNumeroDocBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtTipoDocBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtNomeBase As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtPaisCondBase As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtUFBase As JalsaRia.prTextBox
+    Friend WithEvents txtNumeroDocBase As JalsaRia.prTextBox
+    Friend WithEvents txtTipoDocBase As JalsaRia.prTextBox
+    Friend WithEvents txtNomeBase As JalsaRia.prTextBox
+    Friend WithEvents txtPaisCondBase As JalsaRia.prTextBox
     Friend WithEvents grpDadosAutoCond As System.Windows.Forms.GroupBox
-    Friend WithEvents txtUF As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtAssinouAit As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtNumeroDoc As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtTipoDoc As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtNome As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtPaisCond As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtOrigemCond As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents btnFechar As PRInfraStr.Controls.Gerais.prButton
+    Friend WithEvents txtUF As JalsaRia.prTextBox
+    Friend WithEvents txtAssinouAit As JalsaRia.prTextBox
+    Friend WithEvents txtNumeroDoc As JalsaRia.prTextBox
+    Friend WithEvents txtTipoDoc As JalsaRia.prTextBox
+    Friend WithEvents txtNome As JalsaRia.prTextBox
+    Friend WithEvents txtPaisCond As JalsaRia.prTextBox
+    Friend WithEvents txtOrigemCond As JalsaRia.prTextBox
+    Friend WithEvents btnFechar As JalsaRia.prButton
     Friend WithEvents tabMedidasAdm As System.Windows.Forms.TabPage
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lstMedidas As System.Windows.Forms.ListBox
-    Friend WithEvents txtObsMedAdm As PRInfraStr.Controls.Gerais.prTextObs
+    Friend WithEvents txtObsMedAdm As ZALVORO.prTextoOBS
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents tabImagem As System.Windows.Forms.TabPage
     Friend WithEvents prFotoAuto As PrImagem
     Friend WithEvents pnlEmbarcador As System.Windows.Forms.GroupBox
-    Friend WithEvents txtNroDocEmbarc As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtTipoDocEmbarc As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtNomeEmbarc As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtNroDocEmbarc As JalsaRia.prTextBox
+    Friend WithEvents txtTipoDocEmbarc As JalsaRia.prTextBox
+    Friend WithEvents txtNomeEmbarc As JalsaRia.prTextBox
     Friend WithEvents pnlTransportador As System.Windows.Forms.GroupBox
-    Friend WithEvents txtNroDocTransp As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtTipoDocTransp As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtNroDocTransp As JalsaRia.prTextBox
+    Friend WithEvents txtTipoDocTransp As JalsaRia.prTextBox
 End Class

@@ -382,7 +382,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
                 oAutoPesqED = Me.mTalonarioRN.incluiAuto(oAutoPesqED)
                 Me.Cursor = Cursors.Default
                 If Not oAutoPesqED.indAvisoSpecified Then
-                    Aviso("Auto incluido com sucesso.", Nothing)
+                    FunGen.Aviso("Auto incluido com sucesso.", Nothing)
                     Me.mResult = Result.Incluir
                     Me.mAutoED.indSituacao = 4
                     Me.Close()
@@ -458,16 +458,16 @@ Partial Public Class FrmLoteAITInclusaoAuto
                     ' A mismatch turns both fields red. Matching fields keep their colour, and red
                     ' is never reset by a later lookup.
                     If Not Me.txtPlaca.Text = Me.txtPlacaBase.Text Then
-                        Me.txtPlaca.ForeColor = System.Drawing.Color.Red
-                        Me.txtPlacaBase.ForeColor = System.Drawing.Color.Red
+                        CType(Me.txtPlaca, Control).ForeColor = System.Drawing.Color.Red
+                        CType(Me.txtPlacaBase, Control).ForeColor = System.Drawing.Color.Red
                     End If
                     If Not Me.txtMarca.Text = Me.txtMarcaBase.Text Then
-                        Me.txtMarca.ForeColor = System.Drawing.Color.Red
-                        Me.txtMarcaBase.ForeColor = System.Drawing.Color.Red
+                        CType(Me.txtMarca, Control).ForeColor = System.Drawing.Color.Red
+                        CType(Me.txtMarcaBase, Control).ForeColor = System.Drawing.Color.Red
                     End If
                     If Not Me.txtEspecie.Text = Me.txtEspecieBase.Text Then
-                        Me.txtEspecie.ForeColor = System.Drawing.Color.Red
-                        Me.txtEspecieBase.ForeColor = System.Drawing.Color.Red
+                        CType(Me.txtEspecie, Control).ForeColor = System.Drawing.Color.Red
+                        CType(Me.txtEspecieBase, Control).ForeColor = System.Drawing.Color.Red
                     End If
 
                 End If
@@ -477,7 +477,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
 
     End Sub
@@ -552,19 +552,19 @@ Partial Public Class FrmLoteAITInclusaoAuto
                         Me.txtUFBase.Text = Me.mAutoED.ufDocCond
 
                         If Not Me.txtNome.Text = Me.txtNomeBase.Text Then
-                            Me.txtNome.ForeColor = System.Drawing.Color.Red
-                            Me.txtNomeBase.ForeColor = System.Drawing.Color.Red
+                            CType(Me.txtNome, Control).ForeColor = System.Drawing.Color.Red
+                            CType(Me.txtNomeBase, Control).ForeColor = System.Drawing.Color.Red
                         End If
                     End If
                 Else
-                    Aviso("Condutor não localizado", Nothing)
+                    FunGen.Aviso("Condutor não localizado", Nothing)
                 End If
                 Me.Cursor = Cursors.Default
             End If
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
 
     End Sub
@@ -573,7 +573,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
         Try
             IncluirAutoConsistente()
         Catch ex As Exception
-            TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -581,7 +581,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
         Try
             IncluirAutoAnulado()
         Catch ex As Exception
-            TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -603,7 +603,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            TrataErro(ex)
+            FunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -638,7 +638,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
             'Monta a tela de inclusão
             MontaTela()
 
-            ShowForm(Me, True)
+            JalsaRia.CFunGen.ShowForm(Me, True)
 
             ' This holds the value set by the inclusion or annulment path, else Cancelar from the
             ' constructor.

@@ -9,76 +9,76 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmLoteAITInclusaoAuto))
         Me.pnlBotoes = New System.Windows.Forms.Panel
-        Me.btnFechar = New PRInfraStr.Controls.Gerais.prButton
+        Me.btnFechar = New JalsaRia.prButton
         Me.btnIncluirAnulado = New System.Windows.Forms.Button
         Me.btnIncluirConsistente = New System.Windows.Forms.Button
         Me.tbcAuto = New System.Windows.Forms.TabControl
         Me.tabGeral = New System.Windows.Forms.TabPage
-        Me.txtInfoComplementar = New PRInfraStr.Controls.Gerais.prTextObs
-        Me.txtObs = New PRInfraStr.Controls.Gerais.prTextObs
-        Me.txtAgente = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtInfoComplementar = New ZALVORO.prTextoOBS
+        Me.txtObs = New ZALVORO.prTextoOBS
+        Me.txtAgente = New JalsaRia.prTextBox
         Me.prOTR = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-        Me.txtNsuAinfr = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtNsuAinfr = New JalsaRia.prTextBox
         Me.prOAT = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
         Me.tabVeiculo = New System.Windows.Forms.TabPage
-        Me.txtOrigemVeic = New PRInfraStr.Controls.Gerais.prMask
-        Me.btnLocalizarVeiculo = New PRInfraStr.Controls.Gerais.prButton
+        Me.txtOrigemVeic = New JalsaRia.prTextBox
+        Me.btnLocalizarVeiculo = New JalsaRia.prButton
         Me.grpDadosBaseVeic = New System.Windows.Forms.GroupBox
-        Me.txtPaisVeicBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtEspecieBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtMarcaBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtPlacaBase = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtPaisVeicBase = New JalsaRia.prTextBox
+        Me.txtEspecieBase = New JalsaRia.prTextBox
+        Me.txtMarcaBase = New JalsaRia.prTextBox
+        Me.txtPlacaBase = New JalsaRia.prTextBox
         Me.grpDadosAutoVeic = New System.Windows.Forms.GroupBox
-        Me.txtPaisVeic = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtEspecie = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtMarca = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtPlaca = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtPaisVeic = New JalsaRia.prTextBox
+        Me.txtEspecie = New JalsaRia.prTextBox
+        Me.txtMarca = New JalsaRia.prTextBox
+        Me.txtPlaca = New JalsaRia.prTextBox
         Me.tabInfracao = New System.Windows.Forms.TabPage
         Me.pnlInmetro = New System.Windows.Forms.GroupBox
-        Me.txtInmetroDataVerif = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtInmetroCertificado = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtInmetroNumero = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtInmetroDataVerif = New JalsaRia.prTextBox
+        Me.txtInmetroCertificado = New JalsaRia.prTextBox
+        Me.txtInmetroNumero = New JalsaRia.prTextBox
         Me.pnlMedicao = New System.Windows.Forms.GroupBox
-        Me.txtMedConsiderada = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtEquipto = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtLimite = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtMedicao = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtMunicipio = New PRInfraStr.Controls.Gerais.prMask
-        Me.prLocal = New PRInfraStr.Controls.Gerais.prMask
-        Me.prData = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtInfracao = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtMedConsiderada = New JalsaRia.prTextBox
+        Me.txtEquipto = New JalsaRia.prTextBox
+        Me.txtLimite = New JalsaRia.prTextBox
+        Me.txtMedicao = New JalsaRia.prTextBox
+        Me.txtMunicipio = New JalsaRia.prTextBox
+        Me.prLocal = New JalsaRia.prTextBox
+        Me.prData = New JalsaRia.prTextBox
+        Me.txtInfracao = New JalsaRia.prTextBox
         Me.tabCondutor = New System.Windows.Forms.TabPage
-        Me.btnLocalizaCondutor = New PRInfraStr.Controls.Gerais.prButton
+        Me.btnLocalizaCondutor = New JalsaRia.prButton
         Me.grpDadosBaseCond = New System.Windows.Forms.GroupBox
-        Me.txtUFBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtNumeroDocBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtTipoDocBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtNomeBase = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtPaisCondBase = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtUFBase = New JalsaRia.prTextBox
+        Me.txtNumeroDocBase = New JalsaRia.prTextBox
+        Me.txtTipoDocBase = New JalsaRia.prTextBox
+        Me.txtNomeBase = New JalsaRia.prTextBox
+        Me.txtPaisCondBase = New JalsaRia.prTextBox
         Me.grpDadosAutoCond = New System.Windows.Forms.GroupBox
-        Me.txtUF = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtAssinouAit = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtNumeroDoc = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtTipoDoc = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtNome = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtPaisCond = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtOrigemCond = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtUF = New JalsaRia.prTextBox
+        Me.txtAssinouAit = New JalsaRia.prTextBox
+        Me.txtNumeroDoc = New JalsaRia.prTextBox
+        Me.txtTipoDoc = New JalsaRia.prTextBox
+        Me.txtNome = New JalsaRia.prTextBox
+        Me.txtPaisCond = New JalsaRia.prTextBox
+        Me.txtOrigemCond = New JalsaRia.prTextBox
         Me.tabMedidasAdm = New System.Windows.Forms.TabPage
         Me.Label1 = New System.Windows.Forms.Label
         Me.lstMedidas = New System.Windows.Forms.ListBox
-        Me.txtObsMedAdm = New PRInfraStr.Controls.Gerais.prTextObs
+        Me.txtObsMedAdm = New ZALVORO.prTextoOBS
         Me.tabImagem = New System.Windows.Forms.TabPage
         Me.prFotoAuto = New PrImagem
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.pnlEmbarcador = New System.Windows.Forms.GroupBox
-        Me.txtNroDocEmbarc = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtTipoDocEmbarc = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtNomeEmbarc = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtNroDocEmbarc = New JalsaRia.prTextBox
+        Me.txtTipoDocEmbarc = New JalsaRia.prTextBox
+        Me.txtNomeEmbarc = New JalsaRia.prTextBox
         Me.pnlTransportador = New System.Windows.Forms.GroupBox
-        Me.txtNroDocTransp = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtTipoDocTransp = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtNomeTransp = New PRInfraStr.Controls.Gerais.prMask
-        Me.txtTipoMedicao = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtNroDocTransp = New JalsaRia.prTextBox
+        Me.txtTipoDocTransp = New JalsaRia.prTextBox
+        Me.txtNomeTransp = New JalsaRia.prTextBox
+        Me.txtTipoMedicao = New JalsaRia.prTextBox
         Me.pnlBotoes.SuspendLayout()
         Me.tbcAuto.SuspendLayout()
         Me.tabGeral.SuspendLayout()
@@ -116,13 +116,11 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.btnFechar.Image = Nothing
         Me.btnFechar.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.btnFechar.Location = New System.Drawing.Point(678, 6)
-        Me.btnFechar.LockFormOnClick = False
         Me.btnFechar.Name = "btnFechar"
         Me.btnFechar.Size = New System.Drawing.Size(101, 30)
         Me.btnFechar.TabIndex = 2
         Me.btnFechar.Text = "&Fechar"
         Me.btnFechar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnFechar.ToolTipText = ""
         '
         'btnIncluirAnulado
         '
@@ -181,44 +179,31 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtInfoComplementar
         '
-        Me.txtInfoComplementar.AcceptsReturn = False
-        Me.txtInfoComplementar.ContadorVisivel = False
-        Me.txtInfoComplementar.Insert = False
         Me.txtInfoComplementar.LabelText = "Info Complementar:"
-        Me.txtInfoComplementar.LeftControl = 110
         Me.txtInfoComplementar.Location = New System.Drawing.Point(9, 197)
-        Me.txtInfoComplementar.MaxLength = 10000
+        Me.txtInfoComplementar.MaxLenght = 10000
         Me.txtInfoComplementar.Name = "txtInfoComplementar"
         Me.txtInfoComplementar.ReadOnly = True
-        Me.txtInfoComplementar.SemLabel = False
         Me.txtInfoComplementar.Size = New System.Drawing.Size(523, 100)
         Me.txtInfoComplementar.TabIndex = 5
-        Me.txtInfoComplementar.ToolTipText = ""
+        Me.txtInfoComplementar.TooltipTexto = ""
         '
         'txtObs
         '
-        Me.txtObs.AcceptsReturn = False
-        Me.txtObs.ContadorVisivel = False
-        Me.txtObs.Insert = False
         Me.txtObs.LabelText = "Observação:"
-        Me.txtObs.LeftControl = 110
         Me.txtObs.Location = New System.Drawing.Point(9, 116)
-        Me.txtObs.MaxLength = 100
+        Me.txtObs.MaxLenght = 100
         Me.txtObs.Name = "txtObs"
         Me.txtObs.ReadOnly = True
-        Me.txtObs.SemLabel = False
         Me.txtObs.Size = New System.Drawing.Size(523, 64)
         Me.txtObs.TabIndex = 4
-        Me.txtObs.ToolTipText = ""
+        Me.txtObs.TooltipTexto = ""
         '
         'txtAgente
         '
-        Me.txtAgente.AcceptsReturn = False
-        Me.txtAgente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtAgente.CaracteresAceitos = ""
-        Me.txtAgente.CaracteresNaoAceitos = ""
-        Me.txtAgente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtAgente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtAgente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtAgente.TabelaAceitos = ""
+        Me.txtAgente.TabelaNaoAceitos = ""
         Me.txtAgente.LabelText = "Agente:"
         Me.txtAgente.LeftControl = 110
         Me.txtAgente.Location = New System.Drawing.Point(8, 89)
@@ -228,19 +213,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtAgente.Multiline = False
         Me.txtAgente.Name = "txtAgente"
         Me.txtAgente.NoBorderReadOnly = False
-        Me.txtAgente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtAgente.ReadOnly = True
         Me.txtAgente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtAgente.SelTextNoFoco = False
         Me.txtAgente.Size = New System.Drawing.Size(251, 20)
         Me.txtAgente.SomenteMaiusculas = True
-        Me.txtAgente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtAgente.UsarAceitosNaoAceitos = False
         Me.txtAgente.TabIndex = 3
         Me.txtAgente.TabStop = False
-        Me.txtAgente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtAgente.TextMask = ""
-        Me.txtAgente.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtAgente.ToolTipText = ""
+        Me.txtAgente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prOTR
         '
@@ -254,16 +234,12 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.prOTR.TabIndex = 2
         Me.prOTR.TabStopBotao = True
         Me.prOTR.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.OrgaoTransito
-        Me.prOTR.ToolTipText = ""
         '
         'txtNsuAinfr
         '
-        Me.txtNsuAinfr.AcceptsReturn = False
-        Me.txtNsuAinfr.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNsuAinfr.CaracteresAceitos = ""
-        Me.txtNsuAinfr.CaracteresNaoAceitos = ""
-        Me.txtNsuAinfr.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNsuAinfr.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNsuAinfr.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNsuAinfr.TabelaAceitos = ""
+        Me.txtNsuAinfr.TabelaNaoAceitos = ""
         Me.txtNsuAinfr.LabelText = "Número de Série:"
         Me.txtNsuAinfr.LeftControl = 110
         Me.txtNsuAinfr.Location = New System.Drawing.Point(8, 34)
@@ -273,19 +249,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNsuAinfr.Multiline = False
         Me.txtNsuAinfr.Name = "txtNsuAinfr"
         Me.txtNsuAinfr.NoBorderReadOnly = False
-        Me.txtNsuAinfr.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNsuAinfr.ReadOnly = True
         Me.txtNsuAinfr.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNsuAinfr.SelTextNoFoco = False
         Me.txtNsuAinfr.Size = New System.Drawing.Size(251, 20)
         Me.txtNsuAinfr.SomenteMaiusculas = True
-        Me.txtNsuAinfr.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNsuAinfr.UsarAceitosNaoAceitos = False
         Me.txtNsuAinfr.TabIndex = 1
         Me.txtNsuAinfr.TabStop = False
-        Me.txtNsuAinfr.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNsuAinfr.TextMask = ""
-        Me.txtNsuAinfr.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNsuAinfr.ToolTipText = ""
+        Me.txtNsuAinfr.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prOAT
         '
@@ -299,7 +270,6 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.prOAT.TabIndex = 0
         Me.prOAT.TabStopBotao = True
         Me.prOAT.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.OrgaoAutuador
-        Me.prOAT.ToolTipText = ""
         '
         'tabVeiculo
         '
@@ -317,12 +287,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtOrigemVeic
         '
-        Me.txtOrigemVeic.AcceptsReturn = False
-        Me.txtOrigemVeic.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOrigemVeic.CaracteresAceitos = ""
-        Me.txtOrigemVeic.CaracteresNaoAceitos = ""
-        Me.txtOrigemVeic.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOrigemVeic.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOrigemVeic.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOrigemVeic.TabelaAceitos = ""
+        Me.txtOrigemVeic.TabelaNaoAceitos = ""
         Me.txtOrigemVeic.LabelText = "Origem:"
         Me.txtOrigemVeic.LeftControl = 50
         Me.txtOrigemVeic.Location = New System.Drawing.Point(14, 10)
@@ -332,19 +299,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtOrigemVeic.Multiline = False
         Me.txtOrigemVeic.Name = "txtOrigemVeic"
         Me.txtOrigemVeic.NoBorderReadOnly = True
-        Me.txtOrigemVeic.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOrigemVeic.ReadOnly = True
         Me.txtOrigemVeic.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOrigemVeic.SelTextNoFoco = False
         Me.txtOrigemVeic.Size = New System.Drawing.Size(251, 20)
         Me.txtOrigemVeic.SomenteMaiusculas = True
-        Me.txtOrigemVeic.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtOrigemVeic.UsarAceitosNaoAceitos = False
         Me.txtOrigemVeic.TabIndex = 0
         Me.txtOrigemVeic.TabStop = False
-        Me.txtOrigemVeic.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOrigemVeic.TextMask = ""
-        Me.txtOrigemVeic.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtOrigemVeic.ToolTipText = ""
+        Me.txtOrigemVeic.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'btnLocalizarVeiculo
         '
@@ -353,13 +315,11 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.btnLocalizarVeiculo.Image = Nothing
         Me.btnLocalizarVeiculo.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.btnLocalizarVeiculo.Location = New System.Drawing.Point(398, 8)
-        Me.btnLocalizarVeiculo.LockFormOnClick = False
         Me.btnLocalizarVeiculo.Name = "btnLocalizarVeiculo"
         Me.btnLocalizarVeiculo.Size = New System.Drawing.Size(75, 23)
         Me.btnLocalizarVeiculo.TabIndex = 2
         Me.btnLocalizarVeiculo.Text = "Localizar"
         Me.btnLocalizarVeiculo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnLocalizarVeiculo.ToolTipText = ""
         '
         'grpDadosBaseVeic
         '
@@ -376,12 +336,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtPaisVeicBase
         '
-        Me.txtPaisVeicBase.AcceptsReturn = False
-        Me.txtPaisVeicBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPaisVeicBase.CaracteresAceitos = ""
-        Me.txtPaisVeicBase.CaracteresNaoAceitos = ""
-        Me.txtPaisVeicBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPaisVeicBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPaisVeicBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPaisVeicBase.TabelaAceitos = ""
+        Me.txtPaisVeicBase.TabelaNaoAceitos = ""
         Me.txtPaisVeicBase.LabelText = "País:"
         Me.txtPaisVeicBase.LeftControl = 110
         Me.txtPaisVeicBase.Location = New System.Drawing.Point(5, 16)
@@ -391,28 +348,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtPaisVeicBase.Multiline = False
         Me.txtPaisVeicBase.Name = "txtPaisVeicBase"
         Me.txtPaisVeicBase.NoBorderReadOnly = False
-        Me.txtPaisVeicBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPaisVeicBase.ReadOnly = True
         Me.txtPaisVeicBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPaisVeicBase.SelTextNoFoco = False
         Me.txtPaisVeicBase.Size = New System.Drawing.Size(250, 20)
         Me.txtPaisVeicBase.SomenteMaiusculas = True
-        Me.txtPaisVeicBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtPaisVeicBase.UsarAceitosNaoAceitos = False
         Me.txtPaisVeicBase.TabIndex = 0
         Me.txtPaisVeicBase.TabStop = False
-        Me.txtPaisVeicBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPaisVeicBase.TextMask = ""
-        Me.txtPaisVeicBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtPaisVeicBase.ToolTipText = ""
+        Me.txtPaisVeicBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtEspecieBase
         '
-        Me.txtEspecieBase.AcceptsReturn = False
-        Me.txtEspecieBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtEspecieBase.CaracteresAceitos = ""
-        Me.txtEspecieBase.CaracteresNaoAceitos = ""
-        Me.txtEspecieBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtEspecieBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtEspecieBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtEspecieBase.TabelaAceitos = ""
+        Me.txtEspecieBase.TabelaNaoAceitos = ""
         Me.txtEspecieBase.LabelText = "Espécie:"
         Me.txtEspecieBase.LeftControl = 110
         Me.txtEspecieBase.Location = New System.Drawing.Point(5, 94)
@@ -422,28 +371,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtEspecieBase.Multiline = False
         Me.txtEspecieBase.Name = "txtEspecieBase"
         Me.txtEspecieBase.NoBorderReadOnly = False
-        Me.txtEspecieBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtEspecieBase.ReadOnly = True
         Me.txtEspecieBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtEspecieBase.SelTextNoFoco = False
         Me.txtEspecieBase.Size = New System.Drawing.Size(251, 20)
         Me.txtEspecieBase.SomenteMaiusculas = True
-        Me.txtEspecieBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtEspecieBase.UsarAceitosNaoAceitos = False
         Me.txtEspecieBase.TabIndex = 3
         Me.txtEspecieBase.TabStop = False
-        Me.txtEspecieBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtEspecieBase.TextMask = ""
-        Me.txtEspecieBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtEspecieBase.ToolTipText = ""
+        Me.txtEspecieBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtMarcaBase
         '
-        Me.txtMarcaBase.AcceptsReturn = False
-        Me.txtMarcaBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtMarcaBase.CaracteresAceitos = ""
-        Me.txtMarcaBase.CaracteresNaoAceitos = ""
-        Me.txtMarcaBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtMarcaBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtMarcaBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtMarcaBase.TabelaAceitos = ""
+        Me.txtMarcaBase.TabelaNaoAceitos = ""
         Me.txtMarcaBase.LabelText = "Marca:"
         Me.txtMarcaBase.LeftControl = 110
         Me.txtMarcaBase.Location = New System.Drawing.Point(5, 68)
@@ -453,28 +394,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtMarcaBase.Multiline = False
         Me.txtMarcaBase.Name = "txtMarcaBase"
         Me.txtMarcaBase.NoBorderReadOnly = False
-        Me.txtMarcaBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtMarcaBase.ReadOnly = True
         Me.txtMarcaBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtMarcaBase.SelTextNoFoco = False
         Me.txtMarcaBase.Size = New System.Drawing.Size(364, 20)
         Me.txtMarcaBase.SomenteMaiusculas = True
-        Me.txtMarcaBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtMarcaBase.UsarAceitosNaoAceitos = False
         Me.txtMarcaBase.TabIndex = 2
         Me.txtMarcaBase.TabStop = False
-        Me.txtMarcaBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtMarcaBase.TextMask = ""
-        Me.txtMarcaBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtMarcaBase.ToolTipText = ""
+        Me.txtMarcaBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtPlacaBase
         '
-        Me.txtPlacaBase.AcceptsReturn = False
-        Me.txtPlacaBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPlacaBase.CaracteresAceitos = ""
-        Me.txtPlacaBase.CaracteresNaoAceitos = ""
-        Me.txtPlacaBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPlacaBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPlacaBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPlacaBase.TabelaAceitos = ""
+        Me.txtPlacaBase.TabelaNaoAceitos = ""
         Me.txtPlacaBase.LabelText = "Placa:"
         Me.txtPlacaBase.LeftControl = 110
         Me.txtPlacaBase.Location = New System.Drawing.Point(5, 42)
@@ -484,19 +417,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtPlacaBase.Multiline = False
         Me.txtPlacaBase.Name = "txtPlacaBase"
         Me.txtPlacaBase.NoBorderReadOnly = False
-        Me.txtPlacaBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPlacaBase.ReadOnly = True
         Me.txtPlacaBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPlacaBase.SelTextNoFoco = False
         Me.txtPlacaBase.Size = New System.Drawing.Size(251, 20)
         Me.txtPlacaBase.SomenteMaiusculas = True
-        Me.txtPlacaBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtPlacaBase.UsarAceitosNaoAceitos = False
         Me.txtPlacaBase.TabIndex = 1
         Me.txtPlacaBase.TabStop = False
-        Me.txtPlacaBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPlacaBase.TextMask = ""
-        Me.txtPlacaBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtPlacaBase.ToolTipText = ""
+        Me.txtPlacaBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'grpDadosAutoVeic
         '
@@ -513,12 +441,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtPaisVeic
         '
-        Me.txtPaisVeic.AcceptsReturn = False
-        Me.txtPaisVeic.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPaisVeic.CaracteresAceitos = ""
-        Me.txtPaisVeic.CaracteresNaoAceitos = ""
-        Me.txtPaisVeic.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPaisVeic.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPaisVeic.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPaisVeic.TabelaAceitos = ""
+        Me.txtPaisVeic.TabelaNaoAceitos = ""
         Me.txtPaisVeic.LabelText = "País:"
         Me.txtPaisVeic.LeftControl = 110
         Me.txtPaisVeic.Location = New System.Drawing.Point(7, 16)
@@ -528,28 +453,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtPaisVeic.Multiline = False
         Me.txtPaisVeic.Name = "txtPaisVeic"
         Me.txtPaisVeic.NoBorderReadOnly = False
-        Me.txtPaisVeic.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPaisVeic.ReadOnly = True
         Me.txtPaisVeic.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPaisVeic.SelTextNoFoco = False
         Me.txtPaisVeic.Size = New System.Drawing.Size(250, 20)
         Me.txtPaisVeic.SomenteMaiusculas = True
-        Me.txtPaisVeic.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtPaisVeic.UsarAceitosNaoAceitos = False
         Me.txtPaisVeic.TabIndex = 0
         Me.txtPaisVeic.TabStop = False
-        Me.txtPaisVeic.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPaisVeic.TextMask = ""
-        Me.txtPaisVeic.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtPaisVeic.ToolTipText = ""
+        Me.txtPaisVeic.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtEspecie
         '
-        Me.txtEspecie.AcceptsReturn = False
-        Me.txtEspecie.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtEspecie.CaracteresAceitos = ""
-        Me.txtEspecie.CaracteresNaoAceitos = ""
-        Me.txtEspecie.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtEspecie.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtEspecie.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtEspecie.TabelaAceitos = ""
+        Me.txtEspecie.TabelaNaoAceitos = ""
         Me.txtEspecie.LabelText = "Espécie:"
         Me.txtEspecie.LeftControl = 110
         Me.txtEspecie.Location = New System.Drawing.Point(6, 94)
@@ -559,28 +476,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtEspecie.Multiline = False
         Me.txtEspecie.Name = "txtEspecie"
         Me.txtEspecie.NoBorderReadOnly = False
-        Me.txtEspecie.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtEspecie.ReadOnly = True
         Me.txtEspecie.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtEspecie.SelTextNoFoco = False
         Me.txtEspecie.Size = New System.Drawing.Size(251, 20)
         Me.txtEspecie.SomenteMaiusculas = True
-        Me.txtEspecie.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtEspecie.UsarAceitosNaoAceitos = False
         Me.txtEspecie.TabIndex = 3
         Me.txtEspecie.TabStop = False
-        Me.txtEspecie.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtEspecie.TextMask = ""
-        Me.txtEspecie.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtEspecie.ToolTipText = ""
+        Me.txtEspecie.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtMarca
         '
-        Me.txtMarca.AcceptsReturn = False
-        Me.txtMarca.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtMarca.CaracteresAceitos = ""
-        Me.txtMarca.CaracteresNaoAceitos = ""
-        Me.txtMarca.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtMarca.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtMarca.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtMarca.TabelaAceitos = ""
+        Me.txtMarca.TabelaNaoAceitos = ""
         Me.txtMarca.LabelText = "Marca:"
         Me.txtMarca.LeftControl = 110
         Me.txtMarca.Location = New System.Drawing.Point(6, 68)
@@ -590,28 +499,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtMarca.Multiline = False
         Me.txtMarca.Name = "txtMarca"
         Me.txtMarca.NoBorderReadOnly = False
-        Me.txtMarca.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtMarca.ReadOnly = True
         Me.txtMarca.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtMarca.SelTextNoFoco = False
         Me.txtMarca.Size = New System.Drawing.Size(364, 20)
         Me.txtMarca.SomenteMaiusculas = True
-        Me.txtMarca.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtMarca.UsarAceitosNaoAceitos = False
         Me.txtMarca.TabIndex = 2
         Me.txtMarca.TabStop = False
-        Me.txtMarca.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtMarca.TextMask = ""
-        Me.txtMarca.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtMarca.ToolTipText = ""
+        Me.txtMarca.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtPlaca
         '
-        Me.txtPlaca.AcceptsReturn = False
-        Me.txtPlaca.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPlaca.CaracteresAceitos = ""
-        Me.txtPlaca.CaracteresNaoAceitos = ""
-        Me.txtPlaca.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPlaca.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPlaca.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPlaca.TabelaAceitos = ""
+        Me.txtPlaca.TabelaNaoAceitos = ""
         Me.txtPlaca.LabelText = "Placa:"
         Me.txtPlaca.LeftControl = 110
         Me.txtPlaca.Location = New System.Drawing.Point(6, 42)
@@ -621,19 +522,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtPlaca.Multiline = False
         Me.txtPlaca.Name = "txtPlaca"
         Me.txtPlaca.NoBorderReadOnly = False
-        Me.txtPlaca.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPlaca.ReadOnly = True
         Me.txtPlaca.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPlaca.SelTextNoFoco = False
         Me.txtPlaca.Size = New System.Drawing.Size(251, 20)
         Me.txtPlaca.SomenteMaiusculas = True
-        Me.txtPlaca.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtPlaca.UsarAceitosNaoAceitos = False
         Me.txtPlaca.TabIndex = 1
         Me.txtPlaca.TabStop = False
-        Me.txtPlaca.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPlaca.TextMask = ""
-        Me.txtPlaca.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtPlaca.ToolTipText = ""
+        Me.txtPlaca.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'tabInfracao
         '
@@ -668,12 +564,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtInmetroDataVerif
         '
-        Me.txtInmetroDataVerif.AcceptsReturn = False
-        Me.txtInmetroDataVerif.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtInmetroDataVerif.CaracteresAceitos = ""
-        Me.txtInmetroDataVerif.CaracteresNaoAceitos = ""
-        Me.txtInmetroDataVerif.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtInmetroDataVerif.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtInmetroDataVerif.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtInmetroDataVerif.TabelaAceitos = ""
+        Me.txtInmetroDataVerif.TabelaNaoAceitos = ""
         Me.txtInmetroDataVerif.LabelText = "Data de Verif.:"
         Me.txtInmetroDataVerif.LeftControl = 80
         Me.txtInmetroDataVerif.Location = New System.Drawing.Point(406, 20)
@@ -683,28 +576,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtInmetroDataVerif.Multiline = False
         Me.txtInmetroDataVerif.Name = "txtInmetroDataVerif"
         Me.txtInmetroDataVerif.NoBorderReadOnly = False
-        Me.txtInmetroDataVerif.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtInmetroDataVerif.ReadOnly = True
         Me.txtInmetroDataVerif.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtInmetroDataVerif.SelTextNoFoco = False
         Me.txtInmetroDataVerif.Size = New System.Drawing.Size(168, 20)
         Me.txtInmetroDataVerif.SomenteMaiusculas = True
-        Me.txtInmetroDataVerif.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtInmetroDataVerif.UsarAceitosNaoAceitos = False
         Me.txtInmetroDataVerif.TabIndex = 2
         Me.txtInmetroDataVerif.TabStop = False
-        Me.txtInmetroDataVerif.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtInmetroDataVerif.TextMask = ""
-        Me.txtInmetroDataVerif.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtInmetroDataVerif.ToolTipText = ""
+        Me.txtInmetroDataVerif.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtInmetroCertificado
         '
-        Me.txtInmetroCertificado.AcceptsReturn = False
-        Me.txtInmetroCertificado.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtInmetroCertificado.CaracteresAceitos = ""
-        Me.txtInmetroCertificado.CaracteresNaoAceitos = ""
-        Me.txtInmetroCertificado.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtInmetroCertificado.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtInmetroCertificado.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtInmetroCertificado.TabelaAceitos = ""
+        Me.txtInmetroCertificado.TabelaNaoAceitos = ""
         Me.txtInmetroCertificado.LabelText = "Certificado:"
         Me.txtInmetroCertificado.LeftControl = 70
         Me.txtInmetroCertificado.Location = New System.Drawing.Point(235, 19)
@@ -714,28 +599,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtInmetroCertificado.Multiline = False
         Me.txtInmetroCertificado.Name = "txtInmetroCertificado"
         Me.txtInmetroCertificado.NoBorderReadOnly = False
-        Me.txtInmetroCertificado.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtInmetroCertificado.ReadOnly = True
         Me.txtInmetroCertificado.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtInmetroCertificado.SelTextNoFoco = False
         Me.txtInmetroCertificado.Size = New System.Drawing.Size(165, 20)
         Me.txtInmetroCertificado.SomenteMaiusculas = True
-        Me.txtInmetroCertificado.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtInmetroCertificado.UsarAceitosNaoAceitos = False
         Me.txtInmetroCertificado.TabIndex = 1
         Me.txtInmetroCertificado.TabStop = False
-        Me.txtInmetroCertificado.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtInmetroCertificado.TextMask = ""
-        Me.txtInmetroCertificado.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtInmetroCertificado.ToolTipText = ""
+        Me.txtInmetroCertificado.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtInmetroNumero
         '
-        Me.txtInmetroNumero.AcceptsReturn = False
-        Me.txtInmetroNumero.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtInmetroNumero.CaracteresAceitos = ""
-        Me.txtInmetroNumero.CaracteresNaoAceitos = ""
-        Me.txtInmetroNumero.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtInmetroNumero.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtInmetroNumero.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtInmetroNumero.TabelaAceitos = ""
+        Me.txtInmetroNumero.TabelaNaoAceitos = ""
         Me.txtInmetroNumero.LabelText = "Número:"
         Me.txtInmetroNumero.LeftControl = 110
         Me.txtInmetroNumero.Location = New System.Drawing.Point(6, 20)
@@ -745,19 +622,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtInmetroNumero.Multiline = False
         Me.txtInmetroNumero.Name = "txtInmetroNumero"
         Me.txtInmetroNumero.NoBorderReadOnly = False
-        Me.txtInmetroNumero.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtInmetroNumero.ReadOnly = True
         Me.txtInmetroNumero.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtInmetroNumero.SelTextNoFoco = False
         Me.txtInmetroNumero.Size = New System.Drawing.Size(223, 20)
         Me.txtInmetroNumero.SomenteMaiusculas = True
-        Me.txtInmetroNumero.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtInmetroNumero.UsarAceitosNaoAceitos = False
         Me.txtInmetroNumero.TabIndex = 0
         Me.txtInmetroNumero.TabStop = False
-        Me.txtInmetroNumero.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtInmetroNumero.TextMask = ""
-        Me.txtInmetroNumero.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtInmetroNumero.ToolTipText = ""
+        Me.txtInmetroNumero.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlMedicao
         '
@@ -778,12 +650,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtMedConsiderada
         '
-        Me.txtMedConsiderada.AcceptsReturn = False
-        Me.txtMedConsiderada.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtMedConsiderada.CaracteresAceitos = ""
-        Me.txtMedConsiderada.CaracteresNaoAceitos = ""
-        Me.txtMedConsiderada.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtMedConsiderada.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtMedConsiderada.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtMedConsiderada.TabelaAceitos = ""
+        Me.txtMedConsiderada.TabelaNaoAceitos = ""
         Me.txtMedConsiderada.LabelText = "Med. Considerada:"
         Me.txtMedConsiderada.LeftControl = 110
         Me.txtMedConsiderada.Location = New System.Drawing.Point(3, 72)
@@ -793,29 +662,21 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtMedConsiderada.Multiline = False
         Me.txtMedConsiderada.Name = "txtMedConsiderada"
         Me.txtMedConsiderada.NoBorderReadOnly = False
-        Me.txtMedConsiderada.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtMedConsiderada.ReadOnly = True
         Me.txtMedConsiderada.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtMedConsiderada.SelTextNoFoco = False
         Me.txtMedConsiderada.Size = New System.Drawing.Size(290, 20)
         Me.txtMedConsiderada.SomenteMaiusculas = True
-        Me.txtMedConsiderada.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtMedConsiderada.UsarAceitosNaoAceitos = False
         Me.txtMedConsiderada.TabIndex = 3
         Me.txtMedConsiderada.TabStop = False
-        Me.txtMedConsiderada.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtMedConsiderada.TextMask = ""
-        Me.txtMedConsiderada.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtMedConsiderada.ToolTipText = ""
+        Me.txtMedConsiderada.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtMedConsiderada.Visible = False
         '
         'txtEquipto
         '
-        Me.txtEquipto.AcceptsReturn = False
-        Me.txtEquipto.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtEquipto.CaracteresAceitos = ""
-        Me.txtEquipto.CaracteresNaoAceitos = ""
-        Me.txtEquipto.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtEquipto.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtEquipto.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtEquipto.TabelaAceitos = ""
+        Me.txtEquipto.TabelaNaoAceitos = ""
         Me.txtEquipto.LabelText = "Equip/Exame:"
         Me.txtEquipto.LeftControl = 110
         Me.txtEquipto.Location = New System.Drawing.Point(3, 20)
@@ -825,29 +686,21 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtEquipto.Multiline = False
         Me.txtEquipto.Name = "txtEquipto"
         Me.txtEquipto.NoBorderReadOnly = False
-        Me.txtEquipto.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtEquipto.ReadOnly = True
         Me.txtEquipto.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtEquipto.SelTextNoFoco = False
         Me.txtEquipto.Size = New System.Drawing.Size(573, 20)
         Me.txtEquipto.SomenteMaiusculas = True
-        Me.txtEquipto.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtEquipto.UsarAceitosNaoAceitos = False
         Me.txtEquipto.TabIndex = 0
         Me.txtEquipto.TabStop = False
-        Me.txtEquipto.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtEquipto.TextMask = ""
-        Me.txtEquipto.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtEquipto.ToolTipText = ""
+        Me.txtEquipto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtEquipto.Visible = False
         '
         'txtLimite
         '
-        Me.txtLimite.AcceptsReturn = False
-        Me.txtLimite.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtLimite.CaracteresAceitos = ""
-        Me.txtLimite.CaracteresNaoAceitos = ""
-        Me.txtLimite.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtLimite.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtLimite.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtLimite.TabelaAceitos = ""
+        Me.txtLimite.TabelaNaoAceitos = ""
         Me.txtLimite.LabelText = "Limite:"
         Me.txtLimite.LeftControl = 80
         Me.txtLimite.Location = New System.Drawing.Point(338, 45)
@@ -857,29 +710,21 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtLimite.Multiline = False
         Me.txtLimite.Name = "txtLimite"
         Me.txtLimite.NoBorderReadOnly = False
-        Me.txtLimite.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtLimite.ReadOnly = True
         Me.txtLimite.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtLimite.SelTextNoFoco = False
         Me.txtLimite.Size = New System.Drawing.Size(238, 20)
         Me.txtLimite.SomenteMaiusculas = True
-        Me.txtLimite.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtLimite.UsarAceitosNaoAceitos = False
         Me.txtLimite.TabIndex = 2
         Me.txtLimite.TabStop = False
-        Me.txtLimite.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtLimite.TextMask = ""
-        Me.txtLimite.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtLimite.ToolTipText = ""
+        Me.txtLimite.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtLimite.Visible = False
         '
         'txtMedicao
         '
-        Me.txtMedicao.AcceptsReturn = False
-        Me.txtMedicao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtMedicao.CaracteresAceitos = ""
-        Me.txtMedicao.CaracteresNaoAceitos = ""
-        Me.txtMedicao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtMedicao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtMedicao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtMedicao.TabelaAceitos = ""
+        Me.txtMedicao.TabelaNaoAceitos = ""
         Me.txtMedicao.LabelText = "Medição:"
         Me.txtMedicao.LeftControl = 110
         Me.txtMedicao.Location = New System.Drawing.Point(3, 46)
@@ -889,29 +734,21 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtMedicao.Multiline = False
         Me.txtMedicao.Name = "txtMedicao"
         Me.txtMedicao.NoBorderReadOnly = False
-        Me.txtMedicao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtMedicao.ReadOnly = True
         Me.txtMedicao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtMedicao.SelTextNoFoco = False
         Me.txtMedicao.Size = New System.Drawing.Size(290, 20)
         Me.txtMedicao.SomenteMaiusculas = True
-        Me.txtMedicao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtMedicao.UsarAceitosNaoAceitos = False
         Me.txtMedicao.TabIndex = 1
         Me.txtMedicao.TabStop = False
-        Me.txtMedicao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtMedicao.TextMask = ""
-        Me.txtMedicao.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtMedicao.ToolTipText = ""
+        Me.txtMedicao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtMedicao.Visible = False
         '
         'txtMunicipio
         '
-        Me.txtMunicipio.AcceptsReturn = False
-        Me.txtMunicipio.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtMunicipio.CaracteresAceitos = ""
-        Me.txtMunicipio.CaracteresNaoAceitos = ""
-        Me.txtMunicipio.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtMunicipio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtMunicipio.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtMunicipio.TabelaAceitos = ""
+        Me.txtMunicipio.TabelaNaoAceitos = ""
         Me.txtMunicipio.LabelText = "Município"
         Me.txtMunicipio.LeftControl = 110
         Me.txtMunicipio.Location = New System.Drawing.Point(9, 82)
@@ -921,28 +758,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtMunicipio.Multiline = False
         Me.txtMunicipio.Name = "txtMunicipio"
         Me.txtMunicipio.NoBorderReadOnly = False
-        Me.txtMunicipio.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtMunicipio.ReadOnly = True
         Me.txtMunicipio.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtMunicipio.SelTextNoFoco = False
         Me.txtMunicipio.Size = New System.Drawing.Size(306, 20)
         Me.txtMunicipio.SomenteMaiusculas = True
-        Me.txtMunicipio.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtMunicipio.UsarAceitosNaoAceitos = False
         Me.txtMunicipio.TabIndex = 3
         Me.txtMunicipio.TabStop = False
-        Me.txtMunicipio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtMunicipio.TextMask = ""
-        Me.txtMunicipio.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtMunicipio.ToolTipText = ""
+        Me.txtMunicipio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prLocal
         '
-        Me.prLocal.AcceptsReturn = False
-        Me.prLocal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prLocal.CaracteresAceitos = ""
-        Me.prLocal.CaracteresNaoAceitos = ""
-        Me.prLocal.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prLocal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prLocal.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prLocal.TabelaAceitos = ""
+        Me.prLocal.TabelaNaoAceitos = ""
         Me.prLocal.LabelText = "Local:"
         Me.prLocal.LeftControl = 110
         Me.prLocal.Location = New System.Drawing.Point(9, 56)
@@ -952,28 +781,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.prLocal.Multiline = False
         Me.prLocal.Name = "prLocal"
         Me.prLocal.NoBorderReadOnly = False
-        Me.prLocal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prLocal.ReadOnly = True
         Me.prLocal.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prLocal.SelTextNoFoco = False
         Me.prLocal.Size = New System.Drawing.Size(574, 20)
         Me.prLocal.SomenteMaiusculas = True
-        Me.prLocal.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.prLocal.UsarAceitosNaoAceitos = False
         Me.prLocal.TabIndex = 2
         Me.prLocal.TabStop = False
-        Me.prLocal.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prLocal.TextMask = ""
-        Me.prLocal.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.prLocal.ToolTipText = ""
+        Me.prLocal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prData
         '
-        Me.prData.AcceptsReturn = False
-        Me.prData.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prData.CaracteresAceitos = ""
-        Me.prData.CaracteresNaoAceitos = ""
-        Me.prData.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prData.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prData.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prData.TabelaAceitos = ""
+        Me.prData.TabelaNaoAceitos = ""
         Me.prData.LabelText = "Data/Hora:"
         Me.prData.LeftControl = 110
         Me.prData.Location = New System.Drawing.Point(9, 30)
@@ -983,28 +804,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.prData.Multiline = False
         Me.prData.Name = "prData"
         Me.prData.NoBorderReadOnly = False
-        Me.prData.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prData.ReadOnly = True
         Me.prData.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prData.SelTextNoFoco = False
         Me.prData.Size = New System.Drawing.Size(251, 20)
         Me.prData.SomenteMaiusculas = True
-        Me.prData.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.prData.UsarAceitosNaoAceitos = False
         Me.prData.TabIndex = 1
         Me.prData.TabStop = False
-        Me.prData.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prData.TextMask = ""
-        Me.prData.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.prData.ToolTipText = ""
+        Me.prData.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtInfracao
         '
-        Me.txtInfracao.AcceptsReturn = False
-        Me.txtInfracao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtInfracao.CaracteresAceitos = ""
-        Me.txtInfracao.CaracteresNaoAceitos = ""
-        Me.txtInfracao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtInfracao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtInfracao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtInfracao.TabelaAceitos = ""
+        Me.txtInfracao.TabelaNaoAceitos = ""
         Me.txtInfracao.LabelText = "Infração:"
         Me.txtInfracao.LeftControl = 110
         Me.txtInfracao.Location = New System.Drawing.Point(9, 7)
@@ -1014,19 +827,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtInfracao.Multiline = False
         Me.txtInfracao.Name = "txtInfracao"
         Me.txtInfracao.NoBorderReadOnly = False
-        Me.txtInfracao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtInfracao.ReadOnly = True
         Me.txtInfracao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtInfracao.SelTextNoFoco = False
         Me.txtInfracao.Size = New System.Drawing.Size(573, 20)
         Me.txtInfracao.SomenteMaiusculas = True
-        Me.txtInfracao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtInfracao.UsarAceitosNaoAceitos = False
         Me.txtInfracao.TabIndex = 0
         Me.txtInfracao.TabStop = False
-        Me.txtInfracao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtInfracao.TextMask = ""
-        Me.txtInfracao.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtInfracao.ToolTipText = ""
+        Me.txtInfracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'tabCondutor
         '
@@ -1049,13 +857,11 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.btnLocalizaCondutor.Image = Nothing
         Me.btnLocalizaCondutor.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.btnLocalizaCondutor.Location = New System.Drawing.Point(398, 8)
-        Me.btnLocalizaCondutor.LockFormOnClick = False
         Me.btnLocalizaCondutor.Name = "btnLocalizaCondutor"
         Me.btnLocalizaCondutor.Size = New System.Drawing.Size(75, 23)
         Me.btnLocalizaCondutor.TabIndex = 2
         Me.btnLocalizaCondutor.Text = "Localizar"
         Me.btnLocalizaCondutor.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btnLocalizaCondutor.ToolTipText = ""
         '
         'grpDadosBaseCond
         '
@@ -1073,12 +879,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtUFBase
         '
-        Me.txtUFBase.AcceptsReturn = False
-        Me.txtUFBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtUFBase.CaracteresAceitos = ""
-        Me.txtUFBase.CaracteresNaoAceitos = ""
-        Me.txtUFBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtUFBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtUFBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtUFBase.TabelaAceitos = ""
+        Me.txtUFBase.TabelaNaoAceitos = ""
         Me.txtUFBase.LabelText = "UF:"
         Me.txtUFBase.LeftControl = 50
         Me.txtUFBase.Location = New System.Drawing.Point(273, 97)
@@ -1088,28 +891,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtUFBase.Multiline = False
         Me.txtUFBase.Name = "txtUFBase"
         Me.txtUFBase.NoBorderReadOnly = False
-        Me.txtUFBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtUFBase.ReadOnly = True
         Me.txtUFBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtUFBase.SelTextNoFoco = False
         Me.txtUFBase.Size = New System.Drawing.Size(91, 20)
         Me.txtUFBase.SomenteMaiusculas = True
-        Me.txtUFBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtUFBase.UsarAceitosNaoAceitos = False
         Me.txtUFBase.TabIndex = 4
         Me.txtUFBase.TabStop = False
-        Me.txtUFBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtUFBase.TextMask = ""
-        Me.txtUFBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtUFBase.ToolTipText = ""
+        Me.txtUFBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtNumeroDocBase
         '
-        Me.txtNumeroDocBase.AcceptsReturn = False
-        Me.txtNumeroDocBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNumeroDocBase.CaracteresAceitos = ""
-        Me.txtNumeroDocBase.CaracteresNaoAceitos = ""
-        Me.txtNumeroDocBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNumeroDocBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNumeroDocBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNumeroDocBase.TabelaAceitos = ""
+        Me.txtNumeroDocBase.TabelaNaoAceitos = ""
         Me.txtNumeroDocBase.LabelText = "Número do Doc.:"
         Me.txtNumeroDocBase.LeftControl = 110
         Me.txtNumeroDocBase.Location = New System.Drawing.Point(6, 97)
@@ -1119,28 +914,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNumeroDocBase.Multiline = False
         Me.txtNumeroDocBase.Name = "txtNumeroDocBase"
         Me.txtNumeroDocBase.NoBorderReadOnly = False
-        Me.txtNumeroDocBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNumeroDocBase.ReadOnly = True
         Me.txtNumeroDocBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNumeroDocBase.SelTextNoFoco = False
         Me.txtNumeroDocBase.Size = New System.Drawing.Size(251, 20)
         Me.txtNumeroDocBase.SomenteMaiusculas = True
-        Me.txtNumeroDocBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNumeroDocBase.UsarAceitosNaoAceitos = False
         Me.txtNumeroDocBase.TabIndex = 3
         Me.txtNumeroDocBase.TabStop = False
-        Me.txtNumeroDocBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNumeroDocBase.TextMask = ""
-        Me.txtNumeroDocBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNumeroDocBase.ToolTipText = ""
+        Me.txtNumeroDocBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtTipoDocBase
         '
-        Me.txtTipoDocBase.AcceptsReturn = False
-        Me.txtTipoDocBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTipoDocBase.CaracteresAceitos = ""
-        Me.txtTipoDocBase.CaracteresNaoAceitos = ""
-        Me.txtTipoDocBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtTipoDocBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoDocBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoDocBase.TabelaAceitos = ""
+        Me.txtTipoDocBase.TabelaNaoAceitos = ""
         Me.txtTipoDocBase.LabelText = "Tipo de Documento:"
         Me.txtTipoDocBase.LeftControl = 110
         Me.txtTipoDocBase.Location = New System.Drawing.Point(6, 71)
@@ -1150,28 +937,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtTipoDocBase.Multiline = False
         Me.txtTipoDocBase.Name = "txtTipoDocBase"
         Me.txtTipoDocBase.NoBorderReadOnly = False
-        Me.txtTipoDocBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtTipoDocBase.ReadOnly = True
         Me.txtTipoDocBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtTipoDocBase.SelTextNoFoco = False
         Me.txtTipoDocBase.Size = New System.Drawing.Size(251, 20)
         Me.txtTipoDocBase.SomenteMaiusculas = True
-        Me.txtTipoDocBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtTipoDocBase.UsarAceitosNaoAceitos = False
         Me.txtTipoDocBase.TabIndex = 2
         Me.txtTipoDocBase.TabStop = False
-        Me.txtTipoDocBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTipoDocBase.TextMask = ""
-        Me.txtTipoDocBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtTipoDocBase.ToolTipText = ""
+        Me.txtTipoDocBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtNomeBase
         '
-        Me.txtNomeBase.AcceptsReturn = False
-        Me.txtNomeBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNomeBase.CaracteresAceitos = ""
-        Me.txtNomeBase.CaracteresNaoAceitos = ""
-        Me.txtNomeBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNomeBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNomeBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNomeBase.TabelaAceitos = ""
+        Me.txtNomeBase.TabelaNaoAceitos = ""
         Me.txtNomeBase.LabelText = "Nome:"
         Me.txtNomeBase.LeftControl = 110
         Me.txtNomeBase.Location = New System.Drawing.Point(6, 45)
@@ -1181,28 +960,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNomeBase.Multiline = False
         Me.txtNomeBase.Name = "txtNomeBase"
         Me.txtNomeBase.NoBorderReadOnly = False
-        Me.txtNomeBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNomeBase.ReadOnly = True
         Me.txtNomeBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNomeBase.SelTextNoFoco = False
         Me.txtNomeBase.Size = New System.Drawing.Size(358, 20)
         Me.txtNomeBase.SomenteMaiusculas = True
-        Me.txtNomeBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNomeBase.UsarAceitosNaoAceitos = False
         Me.txtNomeBase.TabIndex = 1
         Me.txtNomeBase.TabStop = False
-        Me.txtNomeBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNomeBase.TextMask = ""
-        Me.txtNomeBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNomeBase.ToolTipText = ""
+        Me.txtNomeBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtPaisCondBase
         '
-        Me.txtPaisCondBase.AcceptsReturn = False
-        Me.txtPaisCondBase.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPaisCondBase.CaracteresAceitos = ""
-        Me.txtPaisCondBase.CaracteresNaoAceitos = ""
-        Me.txtPaisCondBase.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPaisCondBase.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPaisCondBase.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPaisCondBase.TabelaAceitos = ""
+        Me.txtPaisCondBase.TabelaNaoAceitos = ""
         Me.txtPaisCondBase.LabelText = "País:"
         Me.txtPaisCondBase.LeftControl = 110
         Me.txtPaisCondBase.Location = New System.Drawing.Point(6, 19)
@@ -1212,19 +983,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtPaisCondBase.Multiline = False
         Me.txtPaisCondBase.Name = "txtPaisCondBase"
         Me.txtPaisCondBase.NoBorderReadOnly = False
-        Me.txtPaisCondBase.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPaisCondBase.ReadOnly = True
         Me.txtPaisCondBase.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPaisCondBase.SelTextNoFoco = False
         Me.txtPaisCondBase.Size = New System.Drawing.Size(251, 20)
         Me.txtPaisCondBase.SomenteMaiusculas = True
-        Me.txtPaisCondBase.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtPaisCondBase.UsarAceitosNaoAceitos = False
         Me.txtPaisCondBase.TabIndex = 0
         Me.txtPaisCondBase.TabStop = False
-        Me.txtPaisCondBase.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPaisCondBase.TextMask = ""
-        Me.txtPaisCondBase.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtPaisCondBase.ToolTipText = ""
+        Me.txtPaisCondBase.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'grpDadosAutoCond
         '
@@ -1243,12 +1009,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtUF
         '
-        Me.txtUF.AcceptsReturn = False
-        Me.txtUF.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtUF.CaracteresAceitos = ""
-        Me.txtUF.CaracteresNaoAceitos = ""
-        Me.txtUF.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtUF.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtUF.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtUF.TabelaAceitos = ""
+        Me.txtUF.TabelaNaoAceitos = ""
         Me.txtUF.LabelText = "UF:"
         Me.txtUF.LeftControl = 50
         Me.txtUF.Location = New System.Drawing.Point(273, 97)
@@ -1258,28 +1021,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtUF.Multiline = False
         Me.txtUF.Name = "txtUF"
         Me.txtUF.NoBorderReadOnly = False
-        Me.txtUF.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtUF.ReadOnly = True
         Me.txtUF.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtUF.SelTextNoFoco = False
         Me.txtUF.Size = New System.Drawing.Size(91, 20)
         Me.txtUF.SomenteMaiusculas = True
-        Me.txtUF.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtUF.UsarAceitosNaoAceitos = False
         Me.txtUF.TabIndex = 4
         Me.txtUF.TabStop = False
-        Me.txtUF.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtUF.TextMask = ""
-        Me.txtUF.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtUF.ToolTipText = ""
+        Me.txtUF.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtAssinouAit
         '
-        Me.txtAssinouAit.AcceptsReturn = False
-        Me.txtAssinouAit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtAssinouAit.CaracteresAceitos = ""
-        Me.txtAssinouAit.CaracteresNaoAceitos = ""
-        Me.txtAssinouAit.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtAssinouAit.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtAssinouAit.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtAssinouAit.TabelaAceitos = ""
+        Me.txtAssinouAit.TabelaNaoAceitos = ""
         Me.txtAssinouAit.LabelText = "Assinou AIT:"
         Me.txtAssinouAit.LeftControl = 110
         Me.txtAssinouAit.Location = New System.Drawing.Point(6, 123)
@@ -1289,28 +1044,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtAssinouAit.Multiline = False
         Me.txtAssinouAit.Name = "txtAssinouAit"
         Me.txtAssinouAit.NoBorderReadOnly = False
-        Me.txtAssinouAit.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtAssinouAit.ReadOnly = True
         Me.txtAssinouAit.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtAssinouAit.SelTextNoFoco = False
         Me.txtAssinouAit.Size = New System.Drawing.Size(180, 20)
         Me.txtAssinouAit.SomenteMaiusculas = True
-        Me.txtAssinouAit.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtAssinouAit.UsarAceitosNaoAceitos = False
         Me.txtAssinouAit.TabIndex = 5
         Me.txtAssinouAit.TabStop = False
-        Me.txtAssinouAit.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtAssinouAit.TextMask = ""
-        Me.txtAssinouAit.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtAssinouAit.ToolTipText = ""
+        Me.txtAssinouAit.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtNumeroDoc
         '
-        Me.txtNumeroDoc.AcceptsReturn = False
-        Me.txtNumeroDoc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNumeroDoc.CaracteresAceitos = ""
-        Me.txtNumeroDoc.CaracteresNaoAceitos = ""
-        Me.txtNumeroDoc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNumeroDoc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNumeroDoc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNumeroDoc.TabelaAceitos = ""
+        Me.txtNumeroDoc.TabelaNaoAceitos = ""
         Me.txtNumeroDoc.LabelText = "Número do Doc.:"
         Me.txtNumeroDoc.LeftControl = 110
         Me.txtNumeroDoc.Location = New System.Drawing.Point(6, 97)
@@ -1320,28 +1067,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNumeroDoc.Multiline = False
         Me.txtNumeroDoc.Name = "txtNumeroDoc"
         Me.txtNumeroDoc.NoBorderReadOnly = False
-        Me.txtNumeroDoc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNumeroDoc.ReadOnly = True
         Me.txtNumeroDoc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNumeroDoc.SelTextNoFoco = False
         Me.txtNumeroDoc.Size = New System.Drawing.Size(251, 20)
         Me.txtNumeroDoc.SomenteMaiusculas = True
-        Me.txtNumeroDoc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNumeroDoc.UsarAceitosNaoAceitos = False
         Me.txtNumeroDoc.TabIndex = 3
         Me.txtNumeroDoc.TabStop = False
-        Me.txtNumeroDoc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNumeroDoc.TextMask = ""
-        Me.txtNumeroDoc.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNumeroDoc.ToolTipText = ""
+        Me.txtNumeroDoc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtTipoDoc
         '
-        Me.txtTipoDoc.AcceptsReturn = False
-        Me.txtTipoDoc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTipoDoc.CaracteresAceitos = ""
-        Me.txtTipoDoc.CaracteresNaoAceitos = ""
-        Me.txtTipoDoc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtTipoDoc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoDoc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoDoc.TabelaAceitos = ""
+        Me.txtTipoDoc.TabelaNaoAceitos = ""
         Me.txtTipoDoc.LabelText = "Tipo de Documento:"
         Me.txtTipoDoc.LeftControl = 110
         Me.txtTipoDoc.Location = New System.Drawing.Point(6, 71)
@@ -1351,28 +1090,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtTipoDoc.Multiline = False
         Me.txtTipoDoc.Name = "txtTipoDoc"
         Me.txtTipoDoc.NoBorderReadOnly = False
-        Me.txtTipoDoc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtTipoDoc.ReadOnly = True
         Me.txtTipoDoc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtTipoDoc.SelTextNoFoco = False
         Me.txtTipoDoc.Size = New System.Drawing.Size(251, 20)
         Me.txtTipoDoc.SomenteMaiusculas = True
-        Me.txtTipoDoc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtTipoDoc.UsarAceitosNaoAceitos = False
         Me.txtTipoDoc.TabIndex = 2
         Me.txtTipoDoc.TabStop = False
-        Me.txtTipoDoc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTipoDoc.TextMask = ""
-        Me.txtTipoDoc.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtTipoDoc.ToolTipText = ""
+        Me.txtTipoDoc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtNome
         '
-        Me.txtNome.AcceptsReturn = False
-        Me.txtNome.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNome.CaracteresAceitos = ""
-        Me.txtNome.CaracteresNaoAceitos = ""
-        Me.txtNome.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNome.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNome.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNome.TabelaAceitos = ""
+        Me.txtNome.TabelaNaoAceitos = ""
         Me.txtNome.LabelText = "Nome:"
         Me.txtNome.LeftControl = 110
         Me.txtNome.Location = New System.Drawing.Point(6, 45)
@@ -1382,28 +1113,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNome.Multiline = False
         Me.txtNome.Name = "txtNome"
         Me.txtNome.NoBorderReadOnly = False
-        Me.txtNome.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNome.ReadOnly = True
         Me.txtNome.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNome.SelTextNoFoco = False
         Me.txtNome.Size = New System.Drawing.Size(358, 20)
         Me.txtNome.SomenteMaiusculas = True
-        Me.txtNome.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNome.UsarAceitosNaoAceitos = False
         Me.txtNome.TabIndex = 1
         Me.txtNome.TabStop = False
-        Me.txtNome.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNome.TextMask = ""
-        Me.txtNome.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNome.ToolTipText = ""
+        Me.txtNome.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtPaisCond
         '
-        Me.txtPaisCond.AcceptsReturn = False
-        Me.txtPaisCond.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPaisCond.CaracteresAceitos = ""
-        Me.txtPaisCond.CaracteresNaoAceitos = ""
-        Me.txtPaisCond.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPaisCond.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPaisCond.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPaisCond.TabelaAceitos = ""
+        Me.txtPaisCond.TabelaNaoAceitos = ""
         Me.txtPaisCond.LabelText = "País:"
         Me.txtPaisCond.LeftControl = 110
         Me.txtPaisCond.Location = New System.Drawing.Point(6, 19)
@@ -1413,28 +1136,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtPaisCond.Multiline = False
         Me.txtPaisCond.Name = "txtPaisCond"
         Me.txtPaisCond.NoBorderReadOnly = False
-        Me.txtPaisCond.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPaisCond.ReadOnly = True
         Me.txtPaisCond.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPaisCond.SelTextNoFoco = False
         Me.txtPaisCond.Size = New System.Drawing.Size(251, 20)
         Me.txtPaisCond.SomenteMaiusculas = True
-        Me.txtPaisCond.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtPaisCond.UsarAceitosNaoAceitos = False
         Me.txtPaisCond.TabIndex = 0
         Me.txtPaisCond.TabStop = False
-        Me.txtPaisCond.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPaisCond.TextMask = ""
-        Me.txtPaisCond.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtPaisCond.ToolTipText = ""
+        Me.txtPaisCond.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtOrigemCond
         '
-        Me.txtOrigemCond.AcceptsReturn = False
-        Me.txtOrigemCond.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOrigemCond.CaracteresAceitos = ""
-        Me.txtOrigemCond.CaracteresNaoAceitos = ""
-        Me.txtOrigemCond.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOrigemCond.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOrigemCond.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOrigemCond.TabelaAceitos = ""
+        Me.txtOrigemCond.TabelaNaoAceitos = ""
         Me.txtOrigemCond.LabelText = "Origem:"
         Me.txtOrigemCond.LeftControl = 50
         Me.txtOrigemCond.Location = New System.Drawing.Point(14, 10)
@@ -1444,19 +1159,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtOrigemCond.Multiline = False
         Me.txtOrigemCond.Name = "txtOrigemCond"
         Me.txtOrigemCond.NoBorderReadOnly = True
-        Me.txtOrigemCond.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOrigemCond.ReadOnly = True
         Me.txtOrigemCond.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOrigemCond.SelTextNoFoco = False
         Me.txtOrigemCond.Size = New System.Drawing.Size(251, 20)
         Me.txtOrigemCond.SomenteMaiusculas = True
-        Me.txtOrigemCond.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtOrigemCond.UsarAceitosNaoAceitos = False
         Me.txtOrigemCond.TabIndex = 0
         Me.txtOrigemCond.TabStop = False
-        Me.txtOrigemCond.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOrigemCond.TextMask = ""
-        Me.txtOrigemCond.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtOrigemCond.ToolTipText = ""
+        Me.txtOrigemCond.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'tabMedidasAdm
         '
@@ -1493,19 +1203,14 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtObsMedAdm
         '
-        Me.txtObsMedAdm.AcceptsReturn = False
-        Me.txtObsMedAdm.ContadorVisivel = False
-        Me.txtObsMedAdm.Insert = False
         Me.txtObsMedAdm.LabelText = "Observação:"
-        Me.txtObsMedAdm.LeftControl = 110
         Me.txtObsMedAdm.Location = New System.Drawing.Point(9, 183)
-        Me.txtObsMedAdm.MaxLength = 100
+        Me.txtObsMedAdm.MaxLenght = 100
         Me.txtObsMedAdm.Name = "txtObsMedAdm"
         Me.txtObsMedAdm.ReadOnly = True
-        Me.txtObsMedAdm.SemLabel = False
         Me.txtObsMedAdm.Size = New System.Drawing.Size(556, 64)
         Me.txtObsMedAdm.TabIndex = 8
-        Me.txtObsMedAdm.ToolTipText = ""
+        Me.txtObsMedAdm.TooltipTexto = ""
         '
         'tabImagem
         '
@@ -1529,9 +1234,6 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "download.jpg")
-        Me.ImageList1.Images.SetKeyName(1, "challenger.jpg")
-        Me.ImageList1.Images.SetKeyName(2, "corvette.jpg")
         '
         'pnlEmbarcador
         '
@@ -1548,12 +1250,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtNroDocEmbarc
         '
-        Me.txtNroDocEmbarc.AcceptsReturn = False
-        Me.txtNroDocEmbarc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNroDocEmbarc.CaracteresAceitos = ""
-        Me.txtNroDocEmbarc.CaracteresNaoAceitos = ""
-        Me.txtNroDocEmbarc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNroDocEmbarc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNroDocEmbarc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNroDocEmbarc.TabelaAceitos = ""
+        Me.txtNroDocEmbarc.TabelaNaoAceitos = ""
         Me.txtNroDocEmbarc.LabelText = "Nro. Docto.:"
         Me.txtNroDocEmbarc.LeftControl = 80
         Me.txtNroDocEmbarc.Location = New System.Drawing.Point(318, 41)
@@ -1563,28 +1262,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNroDocEmbarc.Multiline = False
         Me.txtNroDocEmbarc.Name = "txtNroDocEmbarc"
         Me.txtNroDocEmbarc.NoBorderReadOnly = False
-        Me.txtNroDocEmbarc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNroDocEmbarc.ReadOnly = True
         Me.txtNroDocEmbarc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNroDocEmbarc.SelTextNoFoco = False
         Me.txtNroDocEmbarc.Size = New System.Drawing.Size(256, 20)
         Me.txtNroDocEmbarc.SomenteMaiusculas = True
-        Me.txtNroDocEmbarc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNroDocEmbarc.UsarAceitosNaoAceitos = False
         Me.txtNroDocEmbarc.TabIndex = 2
         Me.txtNroDocEmbarc.TabStop = False
-        Me.txtNroDocEmbarc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNroDocEmbarc.TextMask = ""
-        Me.txtNroDocEmbarc.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNroDocEmbarc.ToolTipText = ""
+        Me.txtNroDocEmbarc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtTipoDocEmbarc
         '
-        Me.txtTipoDocEmbarc.AcceptsReturn = False
-        Me.txtTipoDocEmbarc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTipoDocEmbarc.CaracteresAceitos = ""
-        Me.txtTipoDocEmbarc.CaracteresNaoAceitos = ""
-        Me.txtTipoDocEmbarc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtTipoDocEmbarc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoDocEmbarc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoDocEmbarc.TabelaAceitos = ""
+        Me.txtTipoDocEmbarc.TabelaNaoAceitos = ""
         Me.txtTipoDocEmbarc.LabelText = "Tipo Docto.:"
         Me.txtTipoDocEmbarc.LeftControl = 110
         Me.txtTipoDocEmbarc.Location = New System.Drawing.Point(6, 41)
@@ -1594,28 +1285,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtTipoDocEmbarc.Multiline = False
         Me.txtTipoDocEmbarc.Name = "txtTipoDocEmbarc"
         Me.txtTipoDocEmbarc.NoBorderReadOnly = False
-        Me.txtTipoDocEmbarc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtTipoDocEmbarc.ReadOnly = True
         Me.txtTipoDocEmbarc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtTipoDocEmbarc.SelTextNoFoco = False
         Me.txtTipoDocEmbarc.Size = New System.Drawing.Size(223, 20)
         Me.txtTipoDocEmbarc.SomenteMaiusculas = True
-        Me.txtTipoDocEmbarc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtTipoDocEmbarc.UsarAceitosNaoAceitos = False
         Me.txtTipoDocEmbarc.TabIndex = 1
         Me.txtTipoDocEmbarc.TabStop = False
-        Me.txtTipoDocEmbarc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTipoDocEmbarc.TextMask = ""
-        Me.txtTipoDocEmbarc.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtTipoDocEmbarc.ToolTipText = ""
+        Me.txtTipoDocEmbarc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtNomeEmbarc
         '
-        Me.txtNomeEmbarc.AcceptsReturn = False
-        Me.txtNomeEmbarc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNomeEmbarc.CaracteresAceitos = ""
-        Me.txtNomeEmbarc.CaracteresNaoAceitos = ""
-        Me.txtNomeEmbarc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNomeEmbarc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNomeEmbarc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNomeEmbarc.TabelaAceitos = ""
+        Me.txtNomeEmbarc.TabelaNaoAceitos = ""
         Me.txtNomeEmbarc.LabelText = "Nome:"
         Me.txtNomeEmbarc.LeftControl = 110
         Me.txtNomeEmbarc.Location = New System.Drawing.Point(6, 15)
@@ -1625,19 +1308,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNomeEmbarc.Multiline = False
         Me.txtNomeEmbarc.Name = "txtNomeEmbarc"
         Me.txtNomeEmbarc.NoBorderReadOnly = False
-        Me.txtNomeEmbarc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNomeEmbarc.ReadOnly = True
         Me.txtNomeEmbarc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNomeEmbarc.SelTextNoFoco = False
         Me.txtNomeEmbarc.Size = New System.Drawing.Size(568, 20)
         Me.txtNomeEmbarc.SomenteMaiusculas = True
-        Me.txtNomeEmbarc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNomeEmbarc.UsarAceitosNaoAceitos = False
         Me.txtNomeEmbarc.TabIndex = 0
         Me.txtNomeEmbarc.TabStop = False
-        Me.txtNomeEmbarc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNomeEmbarc.TextMask = ""
-        Me.txtNomeEmbarc.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNomeEmbarc.ToolTipText = ""
+        Me.txtNomeEmbarc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlTransportador
         '
@@ -1654,12 +1332,9 @@ Partial Class FrmLoteAITInclusaoAuto
         '
         'txtNroDocTransp
         '
-        Me.txtNroDocTransp.AcceptsReturn = False
-        Me.txtNroDocTransp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNroDocTransp.CaracteresAceitos = ""
-        Me.txtNroDocTransp.CaracteresNaoAceitos = ""
-        Me.txtNroDocTransp.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNroDocTransp.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNroDocTransp.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNroDocTransp.TabelaAceitos = ""
+        Me.txtNroDocTransp.TabelaNaoAceitos = ""
         Me.txtNroDocTransp.LabelText = "Nro. Docto.:"
         Me.txtNroDocTransp.LeftControl = 80
         Me.txtNroDocTransp.Location = New System.Drawing.Point(318, 41)
@@ -1669,28 +1344,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNroDocTransp.Multiline = False
         Me.txtNroDocTransp.Name = "txtNroDocTransp"
         Me.txtNroDocTransp.NoBorderReadOnly = False
-        Me.txtNroDocTransp.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNroDocTransp.ReadOnly = True
         Me.txtNroDocTransp.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNroDocTransp.SelTextNoFoco = False
         Me.txtNroDocTransp.Size = New System.Drawing.Size(256, 20)
         Me.txtNroDocTransp.SomenteMaiusculas = True
-        Me.txtNroDocTransp.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNroDocTransp.UsarAceitosNaoAceitos = False
         Me.txtNroDocTransp.TabIndex = 2
         Me.txtNroDocTransp.TabStop = False
-        Me.txtNroDocTransp.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNroDocTransp.TextMask = ""
-        Me.txtNroDocTransp.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNroDocTransp.ToolTipText = ""
+        Me.txtNroDocTransp.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtTipoDocTransp
         '
-        Me.txtTipoDocTransp.AcceptsReturn = False
-        Me.txtTipoDocTransp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTipoDocTransp.CaracteresAceitos = ""
-        Me.txtTipoDocTransp.CaracteresNaoAceitos = ""
-        Me.txtTipoDocTransp.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtTipoDocTransp.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoDocTransp.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoDocTransp.TabelaAceitos = ""
+        Me.txtTipoDocTransp.TabelaNaoAceitos = ""
         Me.txtTipoDocTransp.LabelText = "Tipo Docto.:"
         Me.txtTipoDocTransp.LeftControl = 110
         Me.txtTipoDocTransp.Location = New System.Drawing.Point(6, 41)
@@ -1700,28 +1367,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtTipoDocTransp.Multiline = False
         Me.txtTipoDocTransp.Name = "txtTipoDocTransp"
         Me.txtTipoDocTransp.NoBorderReadOnly = False
-        Me.txtTipoDocTransp.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtTipoDocTransp.ReadOnly = True
         Me.txtTipoDocTransp.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtTipoDocTransp.SelTextNoFoco = False
         Me.txtTipoDocTransp.Size = New System.Drawing.Size(223, 20)
         Me.txtTipoDocTransp.SomenteMaiusculas = True
-        Me.txtTipoDocTransp.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtTipoDocTransp.UsarAceitosNaoAceitos = False
         Me.txtTipoDocTransp.TabIndex = 1
         Me.txtTipoDocTransp.TabStop = False
-        Me.txtTipoDocTransp.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTipoDocTransp.TextMask = ""
-        Me.txtTipoDocTransp.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtTipoDocTransp.ToolTipText = ""
+        Me.txtTipoDocTransp.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtNomeTransp
         '
-        Me.txtNomeTransp.AcceptsReturn = False
-        Me.txtNomeTransp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNomeTransp.CaracteresAceitos = ""
-        Me.txtNomeTransp.CaracteresNaoAceitos = ""
-        Me.txtNomeTransp.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNomeTransp.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNomeTransp.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNomeTransp.TabelaAceitos = ""
+        Me.txtNomeTransp.TabelaNaoAceitos = ""
         Me.txtNomeTransp.LabelText = "Nome:"
         Me.txtNomeTransp.LeftControl = 110
         Me.txtNomeTransp.Location = New System.Drawing.Point(6, 15)
@@ -1731,28 +1390,20 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtNomeTransp.Multiline = False
         Me.txtNomeTransp.Name = "txtNomeTransp"
         Me.txtNomeTransp.NoBorderReadOnly = False
-        Me.txtNomeTransp.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNomeTransp.ReadOnly = True
         Me.txtNomeTransp.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNomeTransp.SelTextNoFoco = False
         Me.txtNomeTransp.Size = New System.Drawing.Size(568, 20)
         Me.txtNomeTransp.SomenteMaiusculas = True
-        Me.txtNomeTransp.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtNomeTransp.UsarAceitosNaoAceitos = False
         Me.txtNomeTransp.TabIndex = 0
         Me.txtNomeTransp.TabStop = False
-        Me.txtNomeTransp.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNomeTransp.TextMask = ""
-        Me.txtNomeTransp.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtNomeTransp.ToolTipText = ""
+        Me.txtNomeTransp.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtTipoMedicao
         '
-        Me.txtTipoMedicao.AcceptsReturn = False
-        Me.txtTipoMedicao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTipoMedicao.CaracteresAceitos = ""
-        Me.txtTipoMedicao.CaracteresNaoAceitos = ""
-        Me.txtTipoMedicao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtTipoMedicao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoMedicao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoMedicao.TabelaAceitos = ""
+        Me.txtTipoMedicao.TabelaNaoAceitos = ""
         Me.txtTipoMedicao.LabelText = "Tipo Medição:"
         Me.txtTipoMedicao.LeftControl = 80
         Me.txtTipoMedicao.Location = New System.Drawing.Point(338, 74)
@@ -1762,19 +1413,14 @@ Partial Class FrmLoteAITInclusaoAuto
         Me.txtTipoMedicao.Multiline = False
         Me.txtTipoMedicao.Name = "txtTipoMedicao"
         Me.txtTipoMedicao.NoBorderReadOnly = False
-        Me.txtTipoMedicao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtTipoMedicao.ReadOnly = True
         Me.txtTipoMedicao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtTipoMedicao.SelTextNoFoco = False
         Me.txtTipoMedicao.Size = New System.Drawing.Size(238, 20)
         Me.txtTipoMedicao.SomenteMaiusculas = True
-        Me.txtTipoMedicao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtTipoMedicao.UsarAceitosNaoAceitos = False
         Me.txtTipoMedicao.TabIndex = 5
         Me.txtTipoMedicao.TabStop = False
-        Me.txtTipoMedicao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTipoMedicao.TextMask = ""
-        Me.txtTipoMedicao.Tipo = PRInfraStr.Controls.TipoDigitacao.Normal
-        Me.txtTipoMedicao.ToolTipText = ""
+        Me.txtTipoMedicao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtTipoMedicao.Visible = False
         '
         'FrmLoteAITInclusaoAuto

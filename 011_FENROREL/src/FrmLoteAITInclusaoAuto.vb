@@ -11,8 +11,8 @@ Partial Public Class FrmLoteAITInclusaoAuto
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents txtNomeTransp As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtTipoMedicao As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtNomeTransp As JalsaRia.prTextBox
+    Friend WithEvents txtTipoMedicao As JalsaRia.prTextBox
 
     ''' <summary>
     ''' Plain Dim at class level makes these fields Private; they start as Nothing until assigned.

@@ -23,34 +23,34 @@ Partial Class FrmLoteAITSelecao
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim PrConfigColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrConfigColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrConfigColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrConfigColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrConfigColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrConfigColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim PrItemMenu1 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrItemMenu2 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrItemMenu3 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrItemMenu4 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrItemMenu5 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrItemMenu6 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
-        Dim PrItemMenu7 As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu()
+        Dim PrConfigColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrConfigColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrConfigColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrConfigColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrConfigColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrConfigColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim PrItemMenu1 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrItemMenu2 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrItemMenu3 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrItemMenu4 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrItemMenu5 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrItemMenu6 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
+        Dim PrItemMenu7 As JalsaRia.CItemMenu = New JalsaRia.CItemMenu()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmLoteAITSelecao))
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.dtgLista = New PRInfraStr.Controls.Listas.prDataGrid()
+        Me.dtgLista = New JalsaRia.prLista()
         Me.tabPesquisa = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
-        Me.cboLocal = New PRInfraStr.Controls.Gerais.prCombo()
+        Me.cboLocal = New JalsaRia.prCombo()
         Me.grpSituacao = New System.Windows.Forms.GroupBox()
         Me.chkFinalizado = New System.Windows.Forms.CheckBox()
         Me.chkEmAnalise = New System.Windows.Forms.CheckBox()
         Me.chkAnalisado = New System.Windows.Forms.CheckBox()
         Me.chkNaoAnalisado = New System.Windows.Forms.CheckBox()
-        Me.cboCriterio = New PRInfraStr.Controls.Gerais.prCombo()
-        Me.txtCliente = New PRInfraStr.Controls.Gerais.prMask()
+        Me.cboCriterio = New JalsaRia.prCombo()
+        Me.txtCliente = New JalsaRia.prTextBox()
         Me.pnlAutoInfr = New System.Windows.Forms.Panel()
-        Me.txtNsu = New PRInfraStr.Controls.Gerais.prMask()
+        Me.txtNsu = New JalsaRia.prTextBox()
         Me.prLocOrgao = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao()
         Me.pnlPlacaVeic = New System.Windows.Forms.Panel()
         Me.prPlacaVeic = New PRInfraStr.Controls.Veiculos.VeiPlaca()
@@ -61,18 +61,18 @@ Partial Class FrmLoteAITSelecao
         Me.chkConferencia = New System.Windows.Forms.CheckBox()
         Me.chkBloqueado = New System.Windows.Forms.CheckBox()
         Me.grpCriterioCompl = New System.Windows.Forms.GroupBox()
-        Me.txtOperador = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtAgente = New PRInfraStr.Controls.Gerais.prMask()
+        Me.txtOperador = New JalsaRia.prTextBox()
+        Me.txtAgente = New JalsaRia.prTextBox()
         Me.chkOperAnalise = New System.Windows.Forms.CheckBox()
         Me.chkAgente = New System.Windows.Forms.CheckBox()
         Me.grbPeriodo = New System.Windows.Forms.GroupBox()
         Me.chkDtLavr = New System.Windows.Forms.CheckBox()
         Me.chkDtInfr = New System.Windows.Forms.CheckBox()
-        Me.prDataFim = New PRInfraStr.Controls.Gerais.prDataHora()
-        Me.prDataInicio = New PRInfraStr.Controls.Gerais.prDataHora()
+        Me.prDataFim = New JalsaRia.prDataHora()
+        Me.prDataInicio = New JalsaRia.prDataHora()
         Me.PrCriteriosLote1 = New FENROREL.PrCriteriosLote()
         Me.pnlLote = New System.Windows.Forms.Panel()
-        Me.txtLote = New PRInfraStr.Controls.Gerais.prMask()
+        Me.txtLote = New JalsaRia.prTextBox()
         Me.dtgLista.SuspendLayout
         Me.tabPesquisa.SuspendLayout
         Me.TabPage1.SuspendLayout
@@ -91,19 +91,12 @@ Partial Class FrmLoteAITSelecao
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"),System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "analisado")
-        Me.ImageList1.Images.SetKeyName(1, "em_analise")
-        Me.ImageList1.Images.SetKeyName(2, "finalizado")
-        Me.ImageList1.Images.SetKeyName(3, "nao_analisado")
-        Me.ImageList1.Images.SetKeyName(4, "bloqueado")
-        Me.ImageList1.Images.SetKeyName(5, "em_conferencia")
         '
         'dtgLista
         '
         Me.dtgLista.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgLista.BarraCriteriosAltura = 160
-        Me.dtgLista.BarraCriteriosAtiva = true
-        Me.dtgLista.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgLista.AlturaCriterio = 160
+        Me.dtgLista.TemCriterios = true
         Me.dtgLista.BarraCriteriosInfoMsg = ""
         Me.dtgLista.BarraCriteriosSSTab = Nothing
         Me.dtgLista.BotaoDetalhesAlturaBotao = 23
@@ -118,19 +111,18 @@ Partial Class FrmLoteAITSelecao
         Me.dtgLista.BotaoEditarTituloBotao = "Editar..."
         Me.dtgLista.BotaoEditarToolTip = "Editar"
         Me.dtgLista.BotaoEditarVisible = true
-        Me.dtgLista.BotaoEliminar = false
         Me.dtgLista.BotaoExcluirAlturaBotao = 23
         Me.dtgLista.BotaoExcluirGerarBotao = true
         Me.dtgLista.BotaoExcluirTitulo = "Excluir"
         Me.dtgLista.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgLista.BotaoExcluirToolTip = "Excluir"
         Me.dtgLista.BotaoExcluirVisible = false
-        Me.dtgLista.BotaoImprimirEnabled = false
+        Me.dtgLista.BotaoImprimirEnable = false
         Me.dtgLista.BotaoImprimirText = "Imprimir"
         Me.dtgLista.BotaoImprimirVisible = true
         Me.dtgLista.BotaoLimparVisible = true
         Me.dtgLista.BotaoLocalizarDefault = true
-        Me.dtgLista.BotaoLocalizarEnabled = true
+        Me.dtgLista.BotaoLocalizarEnable = true
         Me.dtgLista.BotaoLocalizarText = "Localizar"
         Me.dtgLista.BotaoLocalizarVisible = true
         Me.dtgLista.BotaoMovBaixo = true
@@ -143,29 +135,26 @@ Partial Class FrmLoteAITSelecao
         Me.dtgLista.BotaoNovoVisible = false
         Me.dtgLista.BotaoOkEnabled = true
         Me.dtgLista.BotaoOkTitulo = "OK"
-        Me.dtgLista.BotaoRecolherVisible = true
-        Me.dtgLista.BotaoRodapeEnabled = true
+        Me.dtgLista.BotaoRodapeEnable = true
         Me.dtgLista.BotaoRodapeText = "Mais"
         Me.dtgLista.BotaoRodapeVisible = true
         Me.dtgLista.BotoesAlinharAoTopoDoGrid = true
         Me.dtgLista.BotoesFecharAjuda = true
         Me.dtgLista.BotoesLaterais = true
-        Me.dtgLista.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.MovNenhum
+        Me.dtgLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgLista.CabecalhoMultiLinha = false
-        Me.dtgLista.CancelaImpressao = false
         Me.dtgLista.CheckBoxes = false
         PrItemMenu1.AlturaBotao = 23
         PrItemMenu1.BeginGroup = false
         PrItemMenu1.Checked = false
         PrItemMenu1.DefaultDblClick = false
-        PrItemMenu1.DisponivelEmReadOnly = true
         PrItemMenu1.Enabled = true
         PrItemMenu1.GerarBotao = true
         PrItemMenu1.Icone = Nothing
         PrItemMenu1.ItemMenuPai = ""
         PrItemMenu1.Name = "mnuPRLObjAbrirLote"
         PrItemMenu1.Nome = "mnuPRLObjAbrirLote"
-        PrItemMenu1.PossuiPermissao = true
+        PrItemMenu1.TemPermissao = true
         PrItemMenu1.Titulo = "Abrir Lote"
         PrItemMenu1.TituloBotao = "Abrir Lote"
         PrItemMenu1.ToolTip = ""
@@ -175,14 +164,13 @@ Partial Class FrmLoteAITSelecao
         PrItemMenu2.BeginGroup = false
         PrItemMenu2.Checked = false
         PrItemMenu2.DefaultDblClick = false
-        PrItemMenu2.DisponivelEmReadOnly = true
         PrItemMenu2.Enabled = true
         PrItemMenu2.GerarBotao = true
         PrItemMenu2.Icone = Nothing
         PrItemMenu2.ItemMenuPai = ""
         PrItemMenu2.Name = "mnuPRLObjFecharLote"
         PrItemMenu2.Nome = "mnuPRLObjFecharLote"
-        PrItemMenu2.PossuiPermissao = true
+        PrItemMenu2.TemPermissao = true
         PrItemMenu2.Titulo = "Fechar Lote"
         PrItemMenu2.TituloBotao = "Fechar Lote"
         PrItemMenu2.ToolTip = ""
@@ -192,14 +180,13 @@ Partial Class FrmLoteAITSelecao
         PrItemMenu3.BeginGroup = false
         PrItemMenu3.Checked = false
         PrItemMenu3.DefaultDblClick = false
-        PrItemMenu3.DisponivelEmReadOnly = true
         PrItemMenu3.Enabled = true
         PrItemMenu3.GerarBotao = true
         PrItemMenu3.Icone = Nothing
         PrItemMenu3.ItemMenuPai = ""
         PrItemMenu3.Name = "mnuPRLObjFinalizarLote"
         PrItemMenu3.Nome = "mnuPRLObjFinalizarLote"
-        PrItemMenu3.PossuiPermissao = true
+        PrItemMenu3.TemPermissao = true
         PrItemMenu3.Titulo = "Finalizar Lote"
         PrItemMenu3.TituloBotao = "Finalizar Lote"
         PrItemMenu3.ToolTip = ""
@@ -209,14 +196,13 @@ Partial Class FrmLoteAITSelecao
         PrItemMenu4.BeginGroup = false
         PrItemMenu4.Checked = false
         PrItemMenu4.DefaultDblClick = false
-        PrItemMenu4.DisponivelEmReadOnly = true
         PrItemMenu4.Enabled = true
         PrItemMenu4.GerarBotao = true
         PrItemMenu4.Icone = Nothing
         PrItemMenu4.ItemMenuPai = ""
         PrItemMenu4.Name = "mnuPRLObjReavaliarLote"
         PrItemMenu4.Nome = "mnuPRLObjReavaliarLote"
-        PrItemMenu4.PossuiPermissao = true
+        PrItemMenu4.TemPermissao = true
         PrItemMenu4.Titulo = "Reavaliar Lote"
         PrItemMenu4.TituloBotao = "Reavaliar Lote"
         PrItemMenu4.ToolTip = ""
@@ -226,14 +212,13 @@ Partial Class FrmLoteAITSelecao
         PrItemMenu5.BeginGroup = false
         PrItemMenu5.Checked = false
         PrItemMenu5.DefaultDblClick = false
-        PrItemMenu5.DisponivelEmReadOnly = true
         PrItemMenu5.Enabled = true
         PrItemMenu5.GerarBotao = true
         PrItemMenu5.Icone = Nothing
         PrItemMenu5.ItemMenuPai = ""
         PrItemMenu5.Name = "mnuPRLObjBloquear"
         PrItemMenu5.Nome = "mnuPRLObjBloquear"
-        PrItemMenu5.PossuiPermissao = true
+        PrItemMenu5.TemPermissao = true
         PrItemMenu5.Titulo = "Bloquear"
         PrItemMenu5.TituloBotao = "Bloquear"
         PrItemMenu5.ToolTip = "Bloquear o Lote de Autos"
@@ -243,14 +228,13 @@ Partial Class FrmLoteAITSelecao
         PrItemMenu6.BeginGroup = false
         PrItemMenu6.Checked = false
         PrItemMenu6.DefaultDblClick = false
-        PrItemMenu6.DisponivelEmReadOnly = true
         PrItemMenu6.Enabled = true
         PrItemMenu6.GerarBotao = true
         PrItemMenu6.Icone = Nothing
         PrItemMenu6.ItemMenuPai = ""
         PrItemMenu6.Name = "mnuPRLObjDesbloquear"
         PrItemMenu6.Nome = "mnuPRLObjDesbloquear"
-        PrItemMenu6.PossuiPermissao = true
+        PrItemMenu6.TemPermissao = true
         PrItemMenu6.Titulo = "Desbloquear"
         PrItemMenu6.TituloBotao = "Desbloquear"
         PrItemMenu6.ToolTip = "Desbloquear o Lote de Autos"
@@ -260,21 +244,20 @@ Partial Class FrmLoteAITSelecao
         PrItemMenu7.BeginGroup = false
         PrItemMenu7.Checked = false
         PrItemMenu7.DefaultDblClick = false
-        PrItemMenu7.DisponivelEmReadOnly = true
         PrItemMenu7.Enabled = true
         PrItemMenu7.GerarBotao = true
         PrItemMenu7.Icone = Nothing
         PrItemMenu7.ItemMenuPai = ""
         PrItemMenu7.Name = "mnuPRLObjEmConferencia"
         PrItemMenu7.Nome = "mnuPRLObjEmConferencia"
-        PrItemMenu7.PossuiPermissao = true
+        PrItemMenu7.TemPermissao = true
         PrItemMenu7.Titulo = "Em Conferência"
         PrItemMenu7.TituloBotao = "Conferência"
         PrItemMenu7.ToolTip = "Colocar em Conferência o Lote de Autos"
         PrItemMenu7.TransacoesAssociadas = ""
         PrItemMenu7.Visible = true
-        Me.dtgLista.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {PrItemMenu1, PrItemMenu2, PrItemMenu3, PrItemMenu4, PrItemMenu5, PrItemMenu6, PrItemMenu7})
-        Me.dtgLista.ColumnHeadersVisible = true
+        Me.dtgLista.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {PrItemMenu1, PrItemMenu2, PrItemMenu3, PrItemMenu4, PrItemMenu5, PrItemMenu6, PrItemMenu7})
+        Me.dtgLista.CabecalhoColunasVisivel = true
         PrConfigColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         PrConfigColunaED1.ColunaFinal = -1
         PrConfigColunaED1.ColunaInicial = -1
@@ -283,7 +266,6 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED1.HeaderText = "Lote"
         PrConfigColunaED1.Historico_PRCombos = ""
         PrConfigColunaED1.Mascara = ""
-        PrConfigColunaED1.MontaCelulaPorEvento = false
         PrConfigColunaED1.Mostrar_Codigo_Dominio = false
         PrConfigColunaED1.Name = "nroIntLote"
         PrConfigColunaED1.Nivel = 0
@@ -291,8 +273,8 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED1.ReadOnly = true
         PrConfigColunaED1.Somatorio = false
         PrConfigColunaED1.Tabela_Dominio = ""
-        PrConfigColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.PrED
-        PrConfigColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRNumerica
+        PrConfigColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrConfigColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrConfigColunaED1.Visible = true
         PrConfigColunaED1.Width = 80
         PrConfigColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -303,7 +285,6 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED2.HeaderText = "Aberto"
         PrConfigColunaED2.Historico_PRCombos = ""
         PrConfigColunaED2.Mascara = ""
-        PrConfigColunaED2.MontaCelulaPorEvento = false
         PrConfigColunaED2.Mostrar_Codigo_Dominio = false
         PrConfigColunaED2.Name = "indEstado"
         PrConfigColunaED2.Nivel = 0
@@ -311,8 +292,8 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED2.ReadOnly = true
         PrConfigColunaED2.Somatorio = false
         PrConfigColunaED2.Tabela_Dominio = "1=Não|2=Sim"
-        PrConfigColunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.PrED
-        PrConfigColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRNumerica
+        PrConfigColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrConfigColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrConfigColunaED2.Visible = true
         PrConfigColunaED2.Width = 70
         PrConfigColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -323,7 +304,6 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED3.HeaderText = "Equipamento"
         PrConfigColunaED3.Historico_PRCombos = ""
         PrConfigColunaED3.Mascara = ""
-        PrConfigColunaED3.MontaCelulaPorEvento = false
         PrConfigColunaED3.Mostrar_Codigo_Dominio = false
         PrConfigColunaED3.Name = "nroIntEquip"
         PrConfigColunaED3.Nivel = 0
@@ -331,8 +311,8 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED3.ReadOnly = true
         PrConfigColunaED3.Somatorio = false
         PrConfigColunaED3.Tabela_Dominio = ""
-        PrConfigColunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.PrED
-        PrConfigColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRNumerica
+        PrConfigColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrConfigColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrConfigColunaED3.Visible = true
         PrConfigColunaED3.Width = 70
         PrConfigColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -343,7 +323,6 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED4.HeaderText = "Situação"
         PrConfigColunaED4.Historico_PRCombos = ""
         PrConfigColunaED4.Mascara = ""
-        PrConfigColunaED4.MontaCelulaPorEvento = false
         PrConfigColunaED4.Mostrar_Codigo_Dominio = false
         PrConfigColunaED4.Name = "indSituacao"
         PrConfigColunaED4.Nivel = 0
@@ -351,8 +330,8 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED4.ReadOnly = true
         PrConfigColunaED4.Somatorio = false
         PrConfigColunaED4.Tabela_Dominio = "1=Não Analisado|2=Em Análise|3=Analisado|4=Finalizado"
-        PrConfigColunaED4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.PrED
-        PrConfigColunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRNumerica
+        PrConfigColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrConfigColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrConfigColunaED4.Visible = true
         PrConfigColunaED4.Width = 90
         PrConfigColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -363,7 +342,6 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED5.HeaderText = "Qtd de Autos"
         PrConfigColunaED5.Historico_PRCombos = ""
         PrConfigColunaED5.Mascara = ""
-        PrConfigColunaED5.MontaCelulaPorEvento = false
         PrConfigColunaED5.Mostrar_Codigo_Dominio = false
         PrConfigColunaED5.Name = "qtdAit"
         PrConfigColunaED5.Nivel = 0
@@ -371,8 +349,8 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED5.ReadOnly = true
         PrConfigColunaED5.Somatorio = false
         PrConfigColunaED5.Tabela_Dominio = ""
-        PrConfigColunaED5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.PrED
-        PrConfigColunaED5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRNumerica
+        PrConfigColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrConfigColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrConfigColunaED5.Visible = true
         PrConfigColunaED5.Width = 100
         PrConfigColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -383,7 +361,6 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED6.HeaderText = "Aberto por"
         PrConfigColunaED6.Historico_PRCombos = ""
         PrConfigColunaED6.Mascara = ""
-        PrConfigColunaED6.MontaCelulaPorEvento = false
         PrConfigColunaED6.Mostrar_Codigo_Dominio = false
         PrConfigColunaED6.Name = "operAbert"
         PrConfigColunaED6.Nivel = 0
@@ -391,11 +368,11 @@ Partial Class FrmLoteAITSelecao
         PrConfigColunaED6.ReadOnly = true
         PrConfigColunaED6.Somatorio = false
         PrConfigColunaED6.Tabela_Dominio = ""
-        PrConfigColunaED6.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.PrED
-        PrConfigColunaED6.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRNumerica
+        PrConfigColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrConfigColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrConfigColunaED6.Visible = true
         PrConfigColunaED6.Width = 100
-        Me.dtgLista.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {PrConfigColunaED1, PrConfigColunaED2, PrConfigColunaED3, PrConfigColunaED4, PrConfigColunaED5, PrConfigColunaED6})
+        Me.dtgLista.Colunas.AddRange(New JalsaRia.ColunaED() {PrConfigColunaED1, PrConfigColunaED2, PrConfigColunaED3, PrConfigColunaED4, PrConfigColunaED5, PrConfigColunaED6})
         Me.dtgLista.ContadorPlural = "itens listados"
         Me.dtgLista.ContadorSingular = "item listado"
         Me.dtgLista.Controls.Add(Me.tabPesquisa)
@@ -403,31 +380,20 @@ Partial Class FrmLoteAITSelecao
         Me.dtgLista.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgLista.GridLines = false
         Me.dtgLista.InfoStatus = ""
-        Me.dtgLista.LaguraBotoesLaterais = 75
+        Me.dtgLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgLista.LinhaColunaBaseZERO = true
         Me.dtgLista.ListaDragImage = Nothing
         Me.dtgLista.Location = New System.Drawing.Point(0, 0)
-        Me.dtgLista.MargemLateralExterna = 7
-        Me.dtgLista.MargemVerticalExterna = 3
         Me.dtgLista.MultiSelect = false
         Me.dtgLista.Name = "dtgLista"
-        Me.dtgLista.NaoSelecionar = false
-        Me.dtgLista.NiveisTreeView = ""
-        Me.dtgLista.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dtgLista.SelecaoDesabilitada = false
+        Me.dtgLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dtgLista.PermitirExclusaoLinhasPeloUsuario = false
         Me.dtgLista.PermitirInclusaoLinhasPeloUsuario = false
-        Me.dtgLista.PermitirOrdenacaoPorColuna = true
-        Me.dtgLista.PodeCopiar = true
-        Me.dtgLista.ReadOnly = false
         Me.dtgLista.Size = New System.Drawing.Size(826, 518)
-        Me.dtgLista.SmallIcons = Me.ImageList1
-        Me.dtgLista.StatusBarVisible = true
+        Me.dtgLista.BarraStatus = true
         Me.dtgLista.TabIndex = 0
-        Me.dtgLista.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.LstDetalhes
-        Me.dtgLista.TituloItemTreeView = ""
-        Me.dtgLista.ToolTipText = ""
         Me.dtgLista.TotalizacaoAtiva = false
-        Me.dtgLista.VisualizacaoListaArvore = false
         '
         'tabPesquisa
         '
@@ -467,20 +433,18 @@ Partial Class FrmLoteAITSelecao
         Me.cboLocal.ColDelim = "|"
         Me.cboLocal.DisplayMember = ""
         Me.cboLocal.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboLocal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.cboLocal.LabelText = "Local:"
         Me.cboLocal.LeftControl = 40
         Me.cboLocal.Location = New System.Drawing.Point(219, 6)
         Me.cboLocal.MaxLength = 0
         Me.cboLocal.Name = "cboLocal"
-        Me.cboLocal.NomeChaveHistorico = ""
+        Me.cboLocal.ChaveHistorico = ""
         Me.cboLocal.ReadOnly = false
         Me.cboLocal.Size = New System.Drawing.Size(304, 21)
         Me.cboLocal.SomenteMaiusculas = false
         Me.cboLocal.Sorted = false
         Me.cboLocal.TabIndex = 1221
-        Me.cboLocal.Tipo = PRInfraStr.Controls.TipoDigitacao.ListaFixa
-        Me.cboLocal.ToolTipText = ""
+        Me.cboLocal.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboLocal.UsarHistorico = false
         Me.cboLocal.ValueCol = 1
         Me.cboLocal.ValueMember = ""
@@ -546,32 +510,27 @@ Partial Class FrmLoteAITSelecao
         Me.cboCriterio.ColDelim = "|"
         Me.cboCriterio.DisplayMember = ""
         Me.cboCriterio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboCriterio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.cboCriterio.LabelText = "Critério:"
         Me.cboCriterio.LeftControl = 80
         Me.cboCriterio.Location = New System.Drawing.Point(6, 32)
         Me.cboCriterio.MaxLength = 0
         Me.cboCriterio.Name = "cboCriterio"
-        Me.cboCriterio.NomeChaveHistorico = ""
+        Me.cboCriterio.ChaveHistorico = ""
         Me.cboCriterio.ReadOnly = false
         Me.cboCriterio.Size = New System.Drawing.Size(197, 21)
         Me.cboCriterio.SomenteMaiusculas = false
         Me.cboCriterio.Sorted = false
         Me.cboCriterio.TabIndex = 1217
-        Me.cboCriterio.Tipo = PRInfraStr.Controls.TipoDigitacao.ListaFixa
-        Me.cboCriterio.ToolTipText = ""
+        Me.cboCriterio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboCriterio.UsarHistorico = false
         Me.cboCriterio.ValueCol = 1
         Me.cboCriterio.ValueMember = ""
         '
         'txtCliente
         '
-        Me.txtCliente.AcceptsReturn = false
-        Me.txtCliente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtCliente.CaracteresAceitos = ""
-        Me.txtCliente.CaracteresNaoAceitos = ""
-        Me.txtCliente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtCliente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtCliente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtCliente.TabelaAceitos = ""
+        Me.txtCliente.TabelaNaoAceitos = ""
         Me.txtCliente.LabelText = "Cliente:"
         Me.txtCliente.LeftControl = 80
         Me.txtCliente.Location = New System.Drawing.Point(6, 6)
@@ -581,18 +540,13 @@ Partial Class FrmLoteAITSelecao
         Me.txtCliente.Multiline = false
         Me.txtCliente.Name = "txtCliente"
         Me.txtCliente.NoBorderReadOnly = false
-        Me.txtCliente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtCliente.ReadOnly = false
         Me.txtCliente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtCliente.SelTextNoFoco = false
         Me.txtCliente.Size = New System.Drawing.Size(197, 20)
         Me.txtCliente.SomenteMaiusculas = true
-        Me.txtCliente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.NaoVerifica
+        Me.txtCliente.UsarAceitosNaoAceitos = False
         Me.txtCliente.TabIndex = 1159
-        Me.txtCliente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtCliente.TextMask = ""
-        Me.txtCliente.Tipo = PRInfraStr.Controls.TipoDigitacao.ListaFixa
-        Me.txtCliente.ToolTipText = ""
+        Me.txtCliente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlAutoInfr
         '
@@ -606,12 +560,9 @@ Partial Class FrmLoteAITSelecao
         '
         'txtNsu
         '
-        Me.txtNsu.AcceptsReturn = false
-        Me.txtNsu.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNsu.CaracteresAceitos = ""
-        Me.txtNsu.CaracteresNaoAceitos = ""
-        Me.txtNsu.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNsu.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNsu.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNsu.TabelaAceitos = ""
+        Me.txtNsu.TabelaNaoAceitos = ""
         Me.txtNsu.LabelText = "Série:"
         Me.txtNsu.LeftControl = 110
         Me.txtNsu.Location = New System.Drawing.Point(0, 24)
@@ -621,18 +572,13 @@ Partial Class FrmLoteAITSelecao
         Me.txtNsu.Multiline = false
         Me.txtNsu.Name = "txtNsu"
         Me.txtNsu.NoBorderReadOnly = false
-        Me.txtNsu.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNsu.ReadOnly = false
         Me.txtNsu.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNsu.SelTextNoFoco = false
         Me.txtNsu.Size = New System.Drawing.Size(217, 20)
         Me.txtNsu.SomenteMaiusculas = true
-        Me.txtNsu.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.NaoVerifica
+        Me.txtNsu.UsarAceitosNaoAceitos = False
         Me.txtNsu.TabIndex = 4
-        Me.txtNsu.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNsu.TextMask = ""
-        Me.txtNsu.Tipo = PRInfraStr.Controls.TipoDigitacao.ListaFixa
-        Me.txtNsu.ToolTipText = ""
+        Me.txtNsu.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prLocOrgao
         '
@@ -647,8 +593,7 @@ Partial Class FrmLoteAITSelecao
         Me.prLocOrgao.Size = New System.Drawing.Size(517, 25)
         Me.prLocOrgao.TabIndex = 1
         Me.prLocOrgao.TabStopBotao = true
-        Me.prLocOrgao.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.g
-        Me.prLocOrgao.ToolTipText = ""
+        Me.prLocOrgao.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.Nenhum
         '
         'pnlPlacaVeic
         '
@@ -662,7 +607,6 @@ Partial Class FrmLoteAITSelecao
         'prPlacaVeic
         '
         Me.prPlacaVeic.Estrangeira = false
-        Me.prPlacaVeic.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prPlacaVeic.LabelText = "Placa:"
         Me.prPlacaVeic.LeftControl = 80
         Me.prPlacaVeic.Location = New System.Drawing.Point(0, 0)
@@ -670,8 +614,7 @@ Partial Class FrmLoteAITSelecao
         Me.prPlacaVeic.ReadOnly = false
         Me.prPlacaVeic.Size = New System.Drawing.Size(197, 21)
         Me.prPlacaVeic.TabIndex = 1
-        Me.prPlacaVeic.Tipo = PRInfraStr.Controls.TipoDigitacao.Combo
-        Me.prPlacaVeic.ToolTipText = ""
+        Me.prPlacaVeic.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlEquipto
         '
@@ -754,12 +697,9 @@ Partial Class FrmLoteAITSelecao
         '
         'txtOperador
         '
-        Me.txtOperador.AcceptsReturn = false
-        Me.txtOperador.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOperador.CaracteresAceitos = ""
-        Me.txtOperador.CaracteresNaoAceitos = ""
-        Me.txtOperador.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOperador.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOperador.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOperador.TabelaAceitos = ""
+        Me.txtOperador.TabelaNaoAceitos = ""
         Me.txtOperador.LabelText = "Operador de Análise:"
         Me.txtOperador.LeftControl = 120
         Me.txtOperador.Location = New System.Drawing.Point(8, 49)
@@ -769,28 +709,20 @@ Partial Class FrmLoteAITSelecao
         Me.txtOperador.Multiline = false
         Me.txtOperador.Name = "txtOperador"
         Me.txtOperador.NoBorderReadOnly = false
-        Me.txtOperador.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOperador.ReadOnly = false
         Me.txtOperador.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOperador.SelTextNoFoco = false
         Me.txtOperador.Size = New System.Drawing.Size(239, 20)
         Me.txtOperador.SomenteMaiusculas = true
-        Me.txtOperador.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.NaoVerifica
+        Me.txtOperador.UsarAceitosNaoAceitos = False
         Me.txtOperador.TabIndex = 1226
-        Me.txtOperador.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOperador.TextMask = ""
-        Me.txtOperador.Tipo = PRInfraStr.Controls.TipoDigitacao.Etiqueta
-        Me.txtOperador.ToolTipText = ""
+        Me.txtOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtOperador.Visible = false
         '
         'txtAgente
         '
-        Me.txtAgente.AcceptsReturn = false
-        Me.txtAgente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtAgente.CaracteresAceitos = ""
-        Me.txtAgente.CaracteresNaoAceitos = ""
-        Me.txtAgente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtAgente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtAgente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtAgente.TabelaAceitos = ""
+        Me.txtAgente.TabelaNaoAceitos = ""
         Me.txtAgente.LabelText = "Agente:"
         Me.txtAgente.LeftControl = 120
         Me.txtAgente.Location = New System.Drawing.Point(8, 48)
@@ -800,18 +732,13 @@ Partial Class FrmLoteAITSelecao
         Me.txtAgente.Multiline = false
         Me.txtAgente.Name = "txtAgente"
         Me.txtAgente.NoBorderReadOnly = false
-        Me.txtAgente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtAgente.ReadOnly = false
         Me.txtAgente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtAgente.SelTextNoFoco = false
         Me.txtAgente.Size = New System.Drawing.Size(239, 20)
         Me.txtAgente.SomenteMaiusculas = true
-        Me.txtAgente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.NaoVerifica
+        Me.txtAgente.UsarAceitosNaoAceitos = False
         Me.txtAgente.TabIndex = 1225
-        Me.txtAgente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtAgente.TextMask = ""
-        Me.txtAgente.Tipo = PRInfraStr.Controls.TipoDigitacao.Combo
-        Me.txtAgente.ToolTipText = ""
+        Me.txtAgente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtAgente.Visible = false
         '
         'chkOperAnalise
@@ -869,53 +796,41 @@ Partial Class FrmLoteAITSelecao
         '
         'prDataFim
         '
-        Me.prDataFim.AutoTab = false
         Me.prDataFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDataFim.DataMaxima = ""
         Me.prDataFim.DataMinima = ""
         Me.prDataFim.ExibeCalendario = false
-        Me.prDataFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDataFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDataFim.LabelText = "até"
         Me.prDataFim.LeftControl = 30
         Me.prDataFim.Location = New System.Drawing.Point(124, 42)
         Me.prDataFim.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDataFim.Name = "prDataFim"
         Me.prDataFim.NoBorderReadOnly = false
-        Me.prDataFim.Obrigatorio = false
+        Me.prDataFim.ValorObrigatorio = false
         Me.prDataFim.ReadOnly = true
-        Me.prDataFim.SelTextNoFoco = false
         Me.prDataFim.Size = New System.Drawing.Size(112, 20)
         Me.prDataFim.TabIndex = 3
         Me.prDataFim.TabStop = false
-        Me.prDataFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDataFim.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDataFim.ToolTipText = ""
+        Me.prDataFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDataInicio
         '
-        Me.prDataInicio.AutoTab = false
         Me.prDataInicio.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDataInicio.DataMaxima = ""
         Me.prDataInicio.DataMinima = ""
         Me.prDataInicio.ExibeCalendario = false
-        Me.prDataInicio.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDataInicio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDataInicio.LabelText = "De"
         Me.prDataInicio.LeftControl = 30
         Me.prDataInicio.Location = New System.Drawing.Point(13, 43)
         Me.prDataInicio.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDataInicio.Name = "prDataInicio"
         Me.prDataInicio.NoBorderReadOnly = false
-        Me.prDataInicio.Obrigatorio = false
+        Me.prDataInicio.ValorObrigatorio = false
         Me.prDataInicio.ReadOnly = true
-        Me.prDataInicio.SelTextNoFoco = false
         Me.prDataInicio.Size = New System.Drawing.Size(105, 20)
         Me.prDataInicio.TabIndex = 2
         Me.prDataInicio.TabStop = false
-        Me.prDataInicio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDataInicio.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDataInicio.ToolTipText = ""
+        Me.prDataInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'PrCriteriosLote1
         '
@@ -944,12 +859,9 @@ Partial Class FrmLoteAITSelecao
         '
         'txtLote
         '
-        Me.txtLote.AcceptsReturn = false
-        Me.txtLote.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtLote.CaracteresAceitos = ""
-        Me.txtLote.CaracteresNaoAceitos = ""
-        Me.txtLote.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtLote.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtLote.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtLote.TabelaAceitos = ""
+        Me.txtLote.TabelaNaoAceitos = ""
         Me.txtLote.LabelText = "Lote:"
         Me.txtLote.LeftControl = 80
         Me.txtLote.Location = New System.Drawing.Point(0, 3)
@@ -959,18 +871,13 @@ Partial Class FrmLoteAITSelecao
         Me.txtLote.Multiline = false
         Me.txtLote.Name = "txtLote"
         Me.txtLote.NoBorderReadOnly = false
-        Me.txtLote.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtLote.ReadOnly = false
         Me.txtLote.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtLote.SelTextNoFoco = false
         Me.txtLote.Size = New System.Drawing.Size(197, 20)
         Me.txtLote.SomenteMaiusculas = true
-        Me.txtLote.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.NaoVerifica
+        Me.txtLote.UsarAceitosNaoAceitos = False
         Me.txtLote.TabIndex = 1160
-        Me.txtLote.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtLote.TextMask = ""
-        Me.txtLote.Tipo = PRInfraStr.Controls.TipoDigitacao.Etiqueta
-        Me.txtLote.ToolTipText = ""
+        Me.txtLote.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'FrmLoteAITSelecao
         '
@@ -1002,7 +909,7 @@ Partial Class FrmLoteAITSelecao
         Me.ResumeLayout(false)
 
 End Sub
-    Friend WithEvents dtgLista As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgLista As JalsaRia.prLista
     Friend WithEvents prCriterio As FENROREL.PrCriteriosLote
     Friend WithEvents PrCriteriosLote1 As FENROREL.PrCriteriosLote
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
@@ -1016,28 +923,28 @@ End Sub
     Friend WithEvents chkAnalisado As System.Windows.Forms.CheckBox
     Friend WithEvents chkNaoAnalisado As System.Windows.Forms.CheckBox
     Friend WithEvents pnlAutoInfr As System.Windows.Forms.Panel
-    Friend WithEvents txtNsu As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtNsu As JalsaRia.prTextBox
     Friend WithEvents prLocOrgao As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-    Friend WithEvents cboCriterio As PRInfraStr.Controls.Gerais.prCombo
-    Protected Friend WithEvents txtCliente As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents cboCriterio As JalsaRia.prCombo
+    Protected Friend WithEvents txtCliente As JalsaRia.prTextBox
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents grbPeriodo As System.Windows.Forms.GroupBox
     Friend WithEvents chkDtLavr As System.Windows.Forms.CheckBox
     Friend WithEvents chkDtInfr As System.Windows.Forms.CheckBox
-    Friend WithEvents prDataFim As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDataInicio As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents prDataFim As JalsaRia.prDataHora
+    Friend WithEvents prDataInicio As JalsaRia.prDataHora
     Friend WithEvents grpCriterioCompl As System.Windows.Forms.GroupBox
-    Friend WithEvents txtAgente As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtAgente As JalsaRia.prTextBox
     Friend WithEvents chkOperAnalise As System.Windows.Forms.CheckBox
     Friend WithEvents chkAgente As System.Windows.Forms.CheckBox
-    Friend WithEvents txtOperador As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtOperador As JalsaRia.prTextBox
     Friend WithEvents grbSitLote As System.Windows.Forms.GroupBox
     Friend WithEvents chkConferencia As System.Windows.Forms.CheckBox
     Friend WithEvents chkBloqueado As System.Windows.Forms.CheckBox
-    Friend WithEvents cboLocal As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents cboLocal As JalsaRia.prCombo
     Friend WithEvents pnlEquipto As System.Windows.Forms.Panel
     Friend WithEvents prLocEquipto As FENROREL.PrLocalizaEquipto
     Friend WithEvents pnlLote As System.Windows.Forms.Panel
-    Protected Friend WithEvents txtLote As PRInfraStr.Controls.Gerais.prMask
+    Protected Friend WithEvents txtLote As JalsaRia.prTextBox
 
 End Class

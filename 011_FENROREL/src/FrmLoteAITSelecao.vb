@@ -1,6 +1,5 @@
 Imports PRInfraStr.Util
-Imports PRInfraStr.Util.FunGen
-
+Imports JalsaRia.CFunGen
 Partial Class FrmLoteAITSelecao
 
 #Region "Campos Privados"
@@ -61,19 +60,19 @@ Partial Class FrmLoteAITSelecao
 
             'CARREGA BOTOES PERSONALIZADOS
             With dtgLista
-                .getItemMenu("mnuPRLObjDetalhes").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-LOT-AIT-CS", "C"))
-                .getItemMenu("mnuPRLObjEditar").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-LOT-AIT-CS", "A"))
-                .getItemMenu("mnuPRLObjAbrirLote").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-LOT-AIT-CS", "A"))
-                .getItemMenu("mnuPRLObjFecharLote").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-LOT-AIT-CS", "A"))
+                .ItemMenu("btnDetalhes").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-LOT-AIT-CS", "C"))
+                .ItemMenu("btnEditar").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-LOT-AIT-CS", "A"))
+                .ItemMenu("mnuPRLObjAbrirLote").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-LOT-AIT-CS", "A"))
+                .ItemMenu("mnuPRLObjFecharLote").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-LOT-AIT-CS", "A"))
                 ' Finalizar and Reavaliar check a different transaction from Abrir and Fechar, so
                 ' a user can have one pair without the other.
-                .getItemMenu("mnuPRLObjFinalizarLote").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-LOT-FIM-CS", "I"))
-                .getItemMenu("mnuPRLObjReavaliarLote").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-LOT-FIM-CS", "D"))
+                .ItemMenu("mnuPRLObjFinalizarLote").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-LOT-FIM-CS", "I"))
+                .ItemMenu("mnuPRLObjReavaliarLote").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-LOT-FIM-CS", "D"))
                 ' Bloquear and Em Conferência check the same BLOQUEAR transaction, so a user who
                 ' may block may also send a lot to review.
-                .getItemMenu("mnuPRLObjBloquear").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEMLOTAITCS", "BLOQUEAR"))
-                .getItemMenu("mnuPRLObjDesbloquear").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEMLOTAITCS", "DESBLOQUEAR"))
-                .getItemMenu("mnuPRLObjEmConferencia").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEMLOTAITCS", "BLOQUEAR"))
+                .ItemMenu("mnuPRLObjBloquear").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEMLOTAITCS", "BLOQUEAR"))
+                .ItemMenu("mnuPRLObjDesbloquear").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEMLOTAITCS", "DESBLOQUEAR"))
+                .ItemMenu("mnuPRLObjEmConferencia").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEMLOTAITCS", "BLOQUEAR"))
             End With
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -176,9 +175,9 @@ Partial Class FrmLoteAITSelecao
             ' Dates are sent only when a period type is chosen. If both boxes were checked,
             ' tpPeriodo 2 (lavratura) would win, but the handlers uncheck each other.
             If chkDtInfr.Checked Or chkDtLavr.Checked Then
-                loteAutoED.dtInicio = FunGen.ForData(prDataInicio.SAMD, False)
+                loteAutoED.dtInicio = FunGen.ForData(prDataInicio.SAMD)
                 loteAutoED.dtInicioSpecified = True
-                loteAutoED.dtFim = FunGen.ForData(prDataFim.SAMD, False)
+                loteAutoED.dtFim = FunGen.ForData(prDataFim.SAMD)
                 loteAutoED.dtFimSpecified = True
                 If chkDtInfr.Checked Then loteAutoED.tpPeriodo = 1
                 If chkDtLavr.Checked Then loteAutoED.tpPeriodo = 2
@@ -204,7 +203,7 @@ Partial Class FrmLoteAITSelecao
             ' the rows already listed.
             If Not bMais Then
                 'Limpa Lista (grid)
-                dtgLista.ListClear()
+                dtgLista.LimpaLista()
                 'Zera Continução
                 miContinuacao = 0
             End If
@@ -241,16 +240,16 @@ Partial Class FrmLoteAITSelecao
                         Dim i As Integer
                         For i = 0 To loteAutoED.lista.Length - 1
                             'Adiciona objeto no grid
-                            dtgLista.AddElemento(loteAutoED.lista.GetValue(i))
+                            dtgLista.AddElemento(loteAutoED.lista.GetValue(i), True)
                             ' The "Aberto por" column has no DataPropertyName, so it is filled
                             ' here, and only for lots that are open (indEstado 2) with an operator
                             ' sent.
                             If (loteAutoED.lista(i).indEstado = 2) And (loteAutoED.lista(i).operAbertSpecified) Then
-                                dtgLista.ItemValue(lLinhaInicial, "operAbert") = loteAutoED.lista(i).operAbert
+                                dtgLista.Item("operAbert", lLinhaInicial) = loteAutoED.lista(i).operAbert
                             End If
 
                             'carrega Icone
-                            dtgLista.ItemIcone(lLinhaInicial, 0) = getIconeKey(loteAutoED.lista(i))
+                            dtgLista.set_ListItemTag(lLinhaInicial, 0, getIconeKey(loteAutoED.lista(i)))
 
                             lLinhaInicial += 1
                         Next
@@ -258,18 +257,18 @@ Partial Class FrmLoteAITSelecao
                         miContinuacao += miQtdReg
 
                         'Enable ou não o Botão rodapé ?
-                        dtgLista.BotaoRodapeEnabled = (miQtdReg = loteAutoED.lista.Length)
+                        dtgLista.BotaoRodapeEnable = (miQtdReg = loteAutoED.lista.Length)
                     Else
                         ' The "none found" message is shown only for a new search. An empty extra
                         ' page just disables Mais.
-                        If Not bMais Then Aviso("Nenhum lote encontrado.", Nothing)
+                        If Not bMais Then FunGen.Aviso("Nenhum lote encontrado.", Nothing)
                         'Desativa Botão Mais
-                        dtgLista.BotaoRodapeEnabled = False
+                        dtgLista.BotaoRodapeEnable = False
                     End If
                 Else
-                    If Not bMais Then Aviso("Nenhum lote encontrado.", Nothing)
+                    If Not bMais Then FunGen.Aviso("Nenhum lote encontrado.", Nothing)
                     'Desativa Botão Mais
-                    dtgLista.BotaoRodapeEnabled = False
+                    dtgLista.BotaoRodapeEnable = False
                 End If
             End If
         Catch ex As Exception
@@ -457,10 +456,10 @@ Partial Class FrmLoteAITSelecao
 
 #Region "Eventos"
 
-    Private Sub dtgLista_BotaoLimparClick(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgLista.BotaoLimparClick
+    Private Sub dtgLista_BotaoLimparClick()
         Try
             'Limpa Lista (grid)
-            dtgLista.ListClear()
+            dtgLista.LimpaLista()
 
             'Desmarca os Critérios.
             chkAnalisado.Checked = False
@@ -472,40 +471,36 @@ Partial Class FrmLoteAITSelecao
             chkAgente.Checked = False
             chkOperAnalise.Checked = False
 
-
-            ' This handler does its own clearing. The Bloqueado and Conferência boxes, the
-            ' criterion and the text fields keep their values.
-            e.bCancelaLimpezaAutomatica = True
         Catch ex As Exception
             TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgLista_BotaoLocalizarValida(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dtgLista.BotaoLocalizarValida
+    Private Sub dtgLista_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dtgLista.Valida
         Try
             ' Checks run in this order: client, then equipment for criterion 1, then lot number
             ' for criterion 4. Criteria 2 and 3 need no value to search.
             If String.IsNullOrEmpty(txtCliente.Text) Then
-                Aviso("Cliente deve ser informado.", txtCliente)
+                FunGen.Aviso("Cliente deve ser informado.", txtCliente)
                 txtCliente.Focus()
-                e.bCancelaEnvio = True
+                bValida = False
             ElseIf cboCriterio.Value = 1 AndAlso prLocEquipto.Codigo = 0 Then
-                Aviso("Equipamento não selecionado." & ControlChars.NewLine & "Para selecionar o equipamento clique no botão ao lado direito (ícone com mão apontando pra direita).", prLocEquipto)
+                FunGen.Aviso("Equipamento não selecionado." & ControlChars.NewLine & "Para selecionar o equipamento clique no botão ao lado direito (ícone com mão apontando pra direita).", prLocEquipto)
                 prLocEquipto.Focus()
-                e.bCancelaEnvio = True
+                bValida = False
             ElseIf cboCriterio.Value = 4 AndAlso txtLote.Text = "" Then
-                Aviso("Informe o Número do Lote", txtLote)
+                FunGen.Aviso("Informe o Número do Lote", txtLote)
                 txtLote.Focus()
-                e.bCancelaEnvio = True
+                bValida = False
             Else
-                e.bCancelaEnvio = False
+                bValida = True
             End If
         Catch ex As Exception
             TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgLista_BotaoLocalizarEnvia(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.BotaoLocalizarEnvia
+    Private Sub dtgLista_BotaoLocalizarEnvia() Handles dtgLista.BotaoLocalizarEnvia
         Try
             Localizar(False)
         Catch ex As Exception
@@ -513,20 +508,20 @@ Partial Class FrmLoteAITSelecao
         End Try
     End Sub
 
-    Private Sub dtgLista_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.HabilitaItensMenuLista
+    Private Sub dtgLista_HabilitaItensMenuLista() Handles dtgLista.HabilitaItensMenuLista
         Try
             'Desabilita / Habilita Menus
 
             Dim lselecionado As Boolean = (Not dtgLista.ItemEDSelecionado Is Nothing)
 
             If lselecionado Then 'Há linha corrente
-                dtgLista.getItemMenu("mnuPRLObjDetalhes").Enabled = True
+                dtgLista.ItemMenu("btnDetalhes").Enabled = True
 
                 'Recupera Lote Auto Selecionado ...
                 Dim loteAuto As SitTalonarioWS.loteAutoED = CType(dtgLista.ItemEDSelecionado, SitTalonarioWS.loteAutoED)
 
                 ' Editing is allowed only while the lot is blocked or in review.
-                dtgLista.getItemMenu("mnuPRLObjEditar").Enabled = (loteAuto.indBloqueado = 1) Or (loteAuto.indBloqueado = 3)
+                dtgLista.ItemMenu("btnEditar").Enabled = (loteAuto.indBloqueado = 1) Or (loteAuto.indBloqueado = 3)
 
                 '1 - Não Analisado | 2 - Em Análise | 3 - Analisado | 4 - Finalizado 
                 If loteAuto.indSituacao = 1 Then '1 - Não Analisado
@@ -534,70 +529,70 @@ Partial Class FrmLoteAITSelecao
                     ' to open ones, for situations 1 to 3. Finalizar is enabled only at 3 and
                     ' Reavaliar only at 4. Any other situation leaves these four items as they
                     ' were.
-                    dtgLista.getItemMenu("mnuPRLObjAbrirLote").Enabled = (loteAuto.indEstado = 1)
-                    dtgLista.getItemMenu("mnuPRLObjFecharLote").Enabled = (loteAuto.indEstado = 2)
-                    dtgLista.getItemMenu("mnuPRLObjFinalizarLote").Enabled = False
-                    dtgLista.getItemMenu("mnuPRLObjReavaliarLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjAbrirLote").Enabled = (loteAuto.indEstado = 1)
+                    dtgLista.ItemMenu("mnuPRLObjFecharLote").Enabled = (loteAuto.indEstado = 2)
+                    dtgLista.ItemMenu("mnuPRLObjFinalizarLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjReavaliarLote").Enabled = False
                 ElseIf loteAuto.indSituacao = 2 Then '2 - Em Análise
-                    dtgLista.getItemMenu("mnuPRLObjAbrirLote").Enabled = (loteAuto.indEstado = 1)
-                    dtgLista.getItemMenu("mnuPRLObjFecharLote").Enabled = (loteAuto.indEstado = 2)
-                    dtgLista.getItemMenu("mnuPRLObjFinalizarLote").Enabled = False
-                    dtgLista.getItemMenu("mnuPRLObjReavaliarLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjAbrirLote").Enabled = (loteAuto.indEstado = 1)
+                    dtgLista.ItemMenu("mnuPRLObjFecharLote").Enabled = (loteAuto.indEstado = 2)
+                    dtgLista.ItemMenu("mnuPRLObjFinalizarLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjReavaliarLote").Enabled = False
                 ElseIf loteAuto.indSituacao = 3 Then '3 - Analisado
-                    dtgLista.getItemMenu("mnuPRLObjAbrirLote").Enabled = (loteAuto.indEstado = 1)
-                    dtgLista.getItemMenu("mnuPRLObjFecharLote").Enabled = (loteAuto.indEstado = 2)
-                    dtgLista.getItemMenu("mnuPRLObjFinalizarLote").Enabled = True
-                    dtgLista.getItemMenu("mnuPRLObjReavaliarLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjAbrirLote").Enabled = (loteAuto.indEstado = 1)
+                    dtgLista.ItemMenu("mnuPRLObjFecharLote").Enabled = (loteAuto.indEstado = 2)
+                    dtgLista.ItemMenu("mnuPRLObjFinalizarLote").Enabled = True
+                    dtgLista.ItemMenu("mnuPRLObjReavaliarLote").Enabled = False
                 ElseIf loteAuto.indSituacao = 4 Then '4 - Finalizado
-                    dtgLista.getItemMenu("mnuPRLObjAbrirLote").Enabled = False
-                    dtgLista.getItemMenu("mnuPRLObjFecharLote").Enabled = False
-                    dtgLista.getItemMenu("mnuPRLObjFinalizarLote").Enabled = False
-                    dtgLista.getItemMenu("mnuPRLObjReavaliarLote").Enabled = True
+                    dtgLista.ItemMenu("mnuPRLObjAbrirLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjFecharLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjFinalizarLote").Enabled = False
+                    dtgLista.ItemMenu("mnuPRLObjReavaliarLote").Enabled = True
                 End If
 
                 ' Bloquear and Em Conferência are never shown together with Desbloquear. Both need
                 ' a closed lot that is not finalized.
                 If PodeBloquear(loteAuto) Then 'Pode Bloquear
-                    dtgLista.getItemMenu("mnuPRLObjDesbloquear").Visible = False
-                    dtgLista.getItemMenu("mnuPRLObjBloquear").Visible = True
-                    dtgLista.getItemMenu("mnuPRLObjBloquear").Enabled = True
-                    dtgLista.getItemMenu("mnuPRLObjEmConferencia").Visible = True
-                    dtgLista.getItemMenu("mnuPRLObjEmConferencia").Enabled = True
+                    dtgLista.ItemMenu("mnuPRLObjDesbloquear").Visible = False
+                    dtgLista.ItemMenu("mnuPRLObjBloquear").Visible = True
+                    dtgLista.ItemMenu("mnuPRLObjBloquear").Enabled = True
+                    dtgLista.ItemMenu("mnuPRLObjEmConferencia").Visible = True
+                    dtgLista.ItemMenu("mnuPRLObjEmConferencia").Enabled = True
 
                 ElseIf PodeDesbloquear(loteAuto) Then 'Pode Desbloquear
-                    dtgLista.getItemMenu("mnuPRLObjBloquear").Visible = False
-                    dtgLista.getItemMenu("mnuPRLObjEmConferencia").Visible = False
-                    dtgLista.getItemMenu("mnuPRLObjDesbloquear").Visible = True
-                    dtgLista.getItemMenu("mnuPRLObjDesbloquear").Enabled = True
+                    dtgLista.ItemMenu("mnuPRLObjBloquear").Visible = False
+                    dtgLista.ItemMenu("mnuPRLObjEmConferencia").Visible = False
+                    dtgLista.ItemMenu("mnuPRLObjDesbloquear").Visible = True
+                    dtgLista.ItemMenu("mnuPRLObjDesbloquear").Enabled = True
                 Else
-                    dtgLista.getItemMenu("mnuPRLObjDesbloquear").Visible = False
-                    dtgLista.getItemMenu("mnuPRLObjEmConferencia").Visible = False
-                    dtgLista.getItemMenu("mnuPRLObjBloquear").Visible = False
+                    dtgLista.ItemMenu("mnuPRLObjDesbloquear").Visible = False
+                    dtgLista.ItemMenu("mnuPRLObjEmConferencia").Visible = False
+                    dtgLista.ItemMenu("mnuPRLObjBloquear").Visible = False
                 End If
 
             Else 'Não há linha corrente
-                dtgLista.getItemMenu("mnuPRLObjDetalhes").Enabled = False
-                dtgLista.getItemMenu("mnuPRLObjEditar").Enabled = False
+                dtgLista.ItemMenu("btnDetalhes").Enabled = False
+                dtgLista.ItemMenu("btnEditar").Enabled = False
 
-                dtgLista.getItemMenu("mnuPRLObjAbrirLote").Enabled = False
-                dtgLista.getItemMenu("mnuPRLObjFecharLote").Enabled = False
-                dtgLista.getItemMenu("mnuPRLObjFinalizarLote").Enabled = False
-                dtgLista.getItemMenu("mnuPRLObjReavaliarLote").Enabled = False
-                dtgLista.getItemMenu("mnuPRLObjBloquear").Visible = False
-                dtgLista.getItemMenu("mnuPRLObjDesbloquear").Visible = False
-                dtgLista.getItemMenu("mnuPRLObjEmConferencia").Visible = False
+                dtgLista.ItemMenu("mnuPRLObjAbrirLote").Enabled = False
+                dtgLista.ItemMenu("mnuPRLObjFecharLote").Enabled = False
+                dtgLista.ItemMenu("mnuPRLObjFinalizarLote").Enabled = False
+                dtgLista.ItemMenu("mnuPRLObjReavaliarLote").Enabled = False
+                dtgLista.ItemMenu("mnuPRLObjBloquear").Visible = False
+                dtgLista.ItemMenu("mnuPRLObjDesbloquear").Visible = False
+                dtgLista.ItemMenu("mnuPRLObjEmConferencia").Visible = False
             End If
         Catch ex As Exception
             TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgLista_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgLista.ItemMenuClicado
+    Private Sub dtgLista_ItemMenuClicado(ByRef sToolName As String) Handles dtgLista.MenuClick
         Try
-            Select Case e.sToolName
-                Case "mnuPRLObjDetalhes" 'Detalhes
+            Select Case sToolName
+                Case "btnDetalhes" 'Detalhes
                     DetalhesLote()
-                Case "mnuPRLObjEditar"
+                Case "btnEditar"
                     EditarLote()
                 Case "mnuPRLObjAbrirLote"
                     AbrirLote()
@@ -620,7 +615,7 @@ Partial Class FrmLoteAITSelecao
         End Try
     End Sub
 
-    Private Sub dtgLista_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.BotaoMaisClick
+    Private Sub dtgLista_BotaoMaisClick() Handles dtgLista.BotaoMaisClick
         Try
             Localizar(True)
         Catch ex As Exception
@@ -667,7 +662,7 @@ Partial Class FrmLoteAITSelecao
     Private Sub chkNaoAnalisado_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             'Limpa Lista (grid)
-            dtgLista.ListClear()
+            dtgLista.LimpaLista()
         Catch ex As Exception
             TrataErro(ex)
         End Try
@@ -676,7 +671,7 @@ Partial Class FrmLoteAITSelecao
     Private Sub chkAnalisado_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             'Limpa Lista (grid)
-            dtgLista.ListClear()
+            dtgLista.LimpaLista()
         Catch ex As Exception
             TrataErro(ex)
         End Try
@@ -685,7 +680,7 @@ Partial Class FrmLoteAITSelecao
     Private Sub chkEmAnalise_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             'Limpa Lista (grid)
-            dtgLista.ListClear()
+            dtgLista.LimpaLista()
         Catch ex As Exception
             TrataErro(ex)
         End Try
@@ -694,7 +689,7 @@ Partial Class FrmLoteAITSelecao
     Private Sub chkFinalizado_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             'Limpa Lista (grid)
-            dtgLista.ListClear()
+            dtgLista.LimpaLista()
         Catch ex As Exception
             TrataErro(ex)
         End Try
@@ -703,7 +698,7 @@ Partial Class FrmLoteAITSelecao
     Private Sub prCriterio1_OnChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             'Limpa Lista (grid)
-            dtgLista.ListClear()
+            dtgLista.LimpaLista()
         Catch ex As Exception
             TrataErro(ex)
         End Try
@@ -842,7 +837,7 @@ Partial Class FrmLoteAITSelecao
 
     Public Sub Limpar()
         'Limpa Lista (grid)
-        dtgLista.ListClear()
+        dtgLista.LimpaLista()
     End Sub
 
     Private Sub chkBloqueado_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBloqueado.CheckedChanged

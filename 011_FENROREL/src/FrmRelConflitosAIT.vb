@@ -84,11 +84,11 @@ Public Class FrmRelConflitosAIT
             If Not Valida() Then Return
             Dim tf_ed As New FENROREL.SitTalonarioWS.rsit011PesqED
             tf_ed.siglaCliente = txtCliente.Text
-            tf_ed.periodoInicial = FunGen.ForData(prDtInicio.SAMD.ToString, False)
+            tf_ed.periodoInicial = FunGen.ForData(prDtInicio.SAMD.ToString)
             ' The proxy only sends a value-type field when its Specified flag is True, so each
             ' assigned date needs its flag set.
             tf_ed.periodoInicialSpecified = True
-            tf_ed.periodoFinal = FunGen.ForData(prDtFim.SAMD.ToString, False)
+            tf_ed.periodoFinal = FunGen.ForData(prDtFim.SAMD.ToString)
             tf_ed.periodoFinalSpecified = True
             If CInt(cboSituacao.Value) <> 0 Then
                 tf_ed.situacao = cboSituacao.Value
@@ -106,7 +106,7 @@ Public Class FrmRelConflitosAIT
             tf_ed = mTalonarioRN.consultaRelatorioRSIT011(tf_ed)
             ' A Nothing result opens no file and shows no message.
             If tf_ed IsNot Nothing Then
-                FunGen.AbrirArquivo(tf_ed.relatorioBase64, "RelatorioConflitsAuto.pdf", False)
+                ZALVORO.CGpnGen.AbrirArquivo(tf_ed.relatorioBase64, "RelatorioConflitsAuto.pdf", ZALVORO.CGpnGen.PastaTemp() & "RelatorioConflitsAuto.pdf", False)
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)

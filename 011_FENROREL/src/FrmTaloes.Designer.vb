@@ -22,22 +22,22 @@ Partial Class FrmTaloes
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmTaloes))
-        Me.dtgLista = New PRInfraStr.Controls.Listas.prDataGrid
-        Me.prSituacao = New PRInfraStr.Controls.Gerais.prCombo
-        Me.prCriterio = New PRInfraStr.Controls.Gerais.prCombo
-        Me.txtCliente = New PRInfraStr.Controls.Gerais.prMask
+        Me.dtgLista = New JalsaRia.prLista
+        Me.prSituacao = New JalsaRia.prCombo
+        Me.prCriterio = New JalsaRia.prCombo
+        Me.txtCliente = New JalsaRia.prTextBox
         Me.fraEquipto = New System.Windows.Forms.Panel
         Me.prEquipto = New PrLocalizaEquipto
         Me.fraSerie = New System.Windows.Forms.Panel
-        Me.prSerieFim = New PRInfraStr.Controls.Gerais.prMask
-        Me.prSerieIni = New PRInfraStr.Controls.Gerais.prMask
+        Me.prSerieFim = New JalsaRia.prTextBox
+        Me.prSerieIni = New JalsaRia.prTextBox
         Me.dtgLista.SuspendLayout()
         Me.fraEquipto.SuspendLayout()
         Me.fraSerie.SuspendLayout()
@@ -46,9 +46,8 @@ Partial Class FrmTaloes
         'dtgLista
         '
         Me.dtgLista.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgLista.BarraCriteriosAltura = 150
-        Me.dtgLista.BarraCriteriosAtiva = True
-        Me.dtgLista.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgLista.AlturaCriterio = 150
+        Me.dtgLista.TemCriterios = True
         Me.dtgLista.BarraCriteriosInfoMsg = ""
         Me.dtgLista.BarraCriteriosSSTab = Nothing
         Me.dtgLista.BotaoDetalhesAlturaBotao = 23
@@ -63,19 +62,18 @@ Partial Class FrmTaloes
         Me.dtgLista.BotaoEditarTituloBotao = "Editar..."
         Me.dtgLista.BotaoEditarToolTip = "Editar"
         Me.dtgLista.BotaoEditarVisible = False
-        Me.dtgLista.BotaoEliminar = False
         Me.dtgLista.BotaoExcluirAlturaBotao = 23
         Me.dtgLista.BotaoExcluirGerarBotao = True
         Me.dtgLista.BotaoExcluirTitulo = "Excluir"
         Me.dtgLista.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgLista.BotaoExcluirToolTip = "Excluir"
         Me.dtgLista.BotaoExcluirVisible = False
-        Me.dtgLista.BotaoImprimirEnabled = False
+        Me.dtgLista.BotaoImprimirEnable = False
         Me.dtgLista.BotaoImprimirText = "Imprimir"
         Me.dtgLista.BotaoImprimirVisible = True
         Me.dtgLista.BotaoLimparVisible = False
         Me.dtgLista.BotaoLocalizarDefault = True
-        Me.dtgLista.BotaoLocalizarEnabled = True
+        Me.dtgLista.BotaoLocalizarEnable = True
         Me.dtgLista.BotaoLocalizarText = "Localizar"
         Me.dtgLista.BotaoLocalizarVisible = True
         Me.dtgLista.BotaoMovBaixo = True
@@ -88,18 +86,16 @@ Partial Class FrmTaloes
         Me.dtgLista.BotaoNovoVisible = False
         Me.dtgLista.BotaoOkEnabled = True
         Me.dtgLista.BotaoOkTitulo = "OK"
-        Me.dtgLista.BotaoRecolherVisible = True
-        Me.dtgLista.BotaoRodapeEnabled = True
+        Me.dtgLista.BotaoRodapeEnable = True
         Me.dtgLista.BotaoRodapeText = "Mais"
         Me.dtgLista.BotaoRodapeVisible = True
         Me.dtgLista.BotoesAlinharAoTopoDoGrid = True
         Me.dtgLista.BotoesFecharAjuda = True
         Me.dtgLista.BotoesLaterais = True
-        Me.dtgLista.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgLista.CabecalhoMultiLinha = False
-        Me.dtgLista.CancelaImpressao = False
         Me.dtgLista.CheckBoxes = False
-        Me.dtgLista.ColumnHeadersVisible = True
+        Me.dtgLista.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -115,8 +111,8 @@ Partial Class FrmTaloes
         ColunaED1.ReadOnly = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED1.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 80
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -134,8 +130,8 @@ Partial Class FrmTaloes
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = CType(18, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED2.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
@@ -153,8 +149,8 @@ Partial Class FrmTaloes
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = CType(18, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED3.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -172,8 +168,8 @@ Partial Class FrmTaloes
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = "1=Não Utilizado|2=Em Uso|3=Utilizado"
-        ColunaED4.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED4.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 120
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -191,8 +187,8 @@ Partial Class FrmTaloes
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED5.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -210,11 +206,11 @@ Partial Class FrmTaloes
         ColunaED6.ReadOnly = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED6.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = False
         ColunaED6.Width = 100
-        Me.dtgLista.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6})
+        Me.dtgLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6})
         Me.dtgLista.ContadorPlural = "itens listados"
         Me.dtgLista.ContadorSingular = "item listado"
         Me.dtgLista.Controls.Add(Me.prSituacao)
@@ -226,31 +222,20 @@ Partial Class FrmTaloes
         Me.dtgLista.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgLista.GridLines = False
         Me.dtgLista.InfoStatus = ""
-        Me.dtgLista.LaguraBotoesLaterais = CType(75, PRInfraStr.Controls.Listas.enLarguraBotoesLaterais)
+        Me.dtgLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgLista.LinhaColunaBaseZERO = True
         Me.dtgLista.ListaDragImage = Nothing
         Me.dtgLista.Location = New System.Drawing.Point(0, 0)
-        Me.dtgLista.MargemLateralExterna = 7
-        Me.dtgLista.MargemVerticalExterna = 3
         Me.dtgLista.MultiSelect = True
         Me.dtgLista.Name = "dtgLista"
-        Me.dtgLista.NaoSelecionar = False
-        Me.dtgLista.NiveisTreeView = ""
-        Me.dtgLista.OrientacaoImpressao = CType(0, PRInfraStr.Util.Relatorios.OrientacaoImpressao)
+        Me.dtgLista.SelecaoDesabilitada = False
+        Me.dtgLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.dtgLista.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgLista.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgLista.PermitirOrdenacaoPorColuna = True
-        Me.dtgLista.PodeCopiar = True
-        Me.dtgLista.ReadOnly = False
         Me.dtgLista.Size = New System.Drawing.Size(657, 439)
-        Me.dtgLista.SmallIcons = Nothing
-        Me.dtgLista.StatusBarVisible = True
+        Me.dtgLista.BarraStatus = True
         Me.dtgLista.TabIndex = 0
-        Me.dtgLista.TipoDeVisualizacaoSelecionado = CType(1, PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao)
-        Me.dtgLista.TituloItemTreeView = ""
-        Me.dtgLista.ToolTipText = ""
         Me.dtgLista.TotalizacaoAtiva = False
-        Me.dtgLista.VisualizacaoListaArvore = False
         '
         'prSituacao
         '
@@ -259,20 +244,18 @@ Partial Class FrmTaloes
         Me.prSituacao.ColDelim = "|"
         Me.prSituacao.DisplayMember = ""
         Me.prSituacao.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prSituacao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prSituacao.LabelText = "Situação:"
         Me.prSituacao.LeftControl = 110
         Me.prSituacao.Location = New System.Drawing.Point(12, 65)
         Me.prSituacao.MaxLength = 0
         Me.prSituacao.Name = "prSituacao"
-        Me.prSituacao.NomeChaveHistorico = ""
+        Me.prSituacao.ChaveHistorico = ""
         Me.prSituacao.ReadOnly = False
         Me.prSituacao.Size = New System.Drawing.Size(332, 21)
         Me.prSituacao.SomenteMaiusculas = False
         Me.prSituacao.Sorted = False
         Me.prSituacao.TabIndex = 1170
-        Me.prSituacao.Tipo = PRInfraStr.Controls.TipoDigitacao.Comunicação
-        Me.prSituacao.ToolTipText = ""
+        Me.prSituacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prSituacao.UsarHistorico = False
         Me.prSituacao.ValueCol = 1
         Me.prSituacao.ValueMember = ""
@@ -284,32 +267,27 @@ Partial Class FrmTaloes
         Me.prCriterio.ColDelim = "|"
         Me.prCriterio.DisplayMember = ""
         Me.prCriterio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prCriterio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prCriterio.LabelText = "Critério:"
         Me.prCriterio.LeftControl = 110
         Me.prCriterio.Location = New System.Drawing.Point(12, 38)
         Me.prCriterio.MaxLength = 0
         Me.prCriterio.Name = "prCriterio"
-        Me.prCriterio.NomeChaveHistorico = ""
+        Me.prCriterio.ChaveHistorico = ""
         Me.prCriterio.ReadOnly = False
         Me.prCriterio.Size = New System.Drawing.Size(332, 21)
         Me.prCriterio.SomenteMaiusculas = False
         Me.prCriterio.Sorted = False
         Me.prCriterio.TabIndex = 1169
-        Me.prCriterio.Tipo = PRInfraStr.Controls.TipoDigitacao.Comunicação
-        Me.prCriterio.ToolTipText = ""
+        Me.prCriterio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCriterio.UsarHistorico = False
         Me.prCriterio.ValueCol = 1
         Me.prCriterio.ValueMember = ""
         '
         'txtCliente
         '
-        Me.txtCliente.AcceptsReturn = False
-        Me.txtCliente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtCliente.CaracteresAceitos = ""
-        Me.txtCliente.CaracteresNaoAceitos = ""
-        Me.txtCliente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtCliente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtCliente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtCliente.TabelaAceitos = ""
+        Me.txtCliente.TabelaNaoAceitos = ""
         Me.txtCliente.LabelText = "Cliente:"
         Me.txtCliente.LeftControl = 110
         Me.txtCliente.Location = New System.Drawing.Point(12, 12)
@@ -319,18 +297,13 @@ Partial Class FrmTaloes
         Me.txtCliente.Multiline = False
         Me.txtCliente.Name = "txtCliente"
         Me.txtCliente.NoBorderReadOnly = False
-        Me.txtCliente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtCliente.ReadOnly = False
         Me.txtCliente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtCliente.SelTextNoFoco = False
         Me.txtCliente.Size = New System.Drawing.Size(221, 20)
         Me.txtCliente.SomenteMaiusculas = True
-        Me.txtCliente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.txtCliente.UsarAceitosNaoAceitos = False
         Me.txtCliente.TabIndex = 1159
-        Me.txtCliente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtCliente.TextMask = ""
-        Me.txtCliente.Tipo = PRInfraStr.Controls.TipoDigitacao.Comunicação
-        Me.txtCliente.ToolTipText = ""
+        Me.txtCliente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'fraEquipto
         '
@@ -365,12 +338,9 @@ Partial Class FrmTaloes
         '
         'prSerieFim
         '
-        Me.prSerieFim.AcceptsReturn = False
-        Me.prSerieFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prSerieFim.CaracteresAceitos = ""
-        Me.prSerieFim.CaracteresNaoAceitos = ""
-        Me.prSerieFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prSerieFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prSerieFim.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prSerieFim.TabelaAceitos = ""
+        Me.prSerieFim.TabelaNaoAceitos = ""
         Me.prSerieFim.LabelText = "Série Final:"
         Me.prSerieFim.LeftControl = 109
         Me.prSerieFim.Location = New System.Drawing.Point(1, 29)
@@ -381,27 +351,19 @@ Partial Class FrmTaloes
         Me.prSerieFim.Multiline = False
         Me.prSerieFim.Name = "prSerieFim"
         Me.prSerieFim.NoBorderReadOnly = False
-        Me.prSerieFim.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prSerieFim.ReadOnly = False
         Me.prSerieFim.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prSerieFim.SelTextNoFoco = False
         Me.prSerieFim.Size = New System.Drawing.Size(221, 20)
         Me.prSerieFim.SomenteMaiusculas = True
-        Me.prSerieFim.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.prSerieFim.UsarAceitosNaoAceitos = False
         Me.prSerieFim.TabIndex = 1161
-        Me.prSerieFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prSerieFim.TextMask = ""
-        Me.prSerieFim.Tipo = PRInfraStr.Controls.TipoDigitacao.Inteiro
-        Me.prSerieFim.ToolTipText = ""
+        Me.prSerieFim.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prSerieIni
         '
-        Me.prSerieIni.AcceptsReturn = False
-        Me.prSerieIni.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prSerieIni.CaracteresAceitos = ""
-        Me.prSerieIni.CaracteresNaoAceitos = ""
-        Me.prSerieIni.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prSerieIni.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prSerieIni.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prSerieIni.TabelaAceitos = ""
+        Me.prSerieIni.TabelaNaoAceitos = ""
         Me.prSerieIni.LabelText = "Série Inicial:"
         Me.prSerieIni.LeftControl = 109
         Me.prSerieIni.Location = New System.Drawing.Point(1, 3)
@@ -412,18 +374,13 @@ Partial Class FrmTaloes
         Me.prSerieIni.Multiline = False
         Me.prSerieIni.Name = "prSerieIni"
         Me.prSerieIni.NoBorderReadOnly = False
-        Me.prSerieIni.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prSerieIni.ReadOnly = False
         Me.prSerieIni.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prSerieIni.SelTextNoFoco = False
         Me.prSerieIni.Size = New System.Drawing.Size(221, 20)
         Me.prSerieIni.SomenteMaiusculas = True
-        Me.prSerieIni.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhuma
+        Me.prSerieIni.UsarAceitosNaoAceitos = False
         Me.prSerieIni.TabIndex = 1160
-        Me.prSerieIni.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prSerieIni.TextMask = ""
-        Me.prSerieIni.Tipo = PRInfraStr.Controls.TipoDigitacao.Inteiro
-        Me.prSerieIni.ToolTipText = ""
+        Me.prSerieIni.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'FrmTaloes
         '
@@ -442,13 +399,13 @@ Partial Class FrmTaloes
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtgLista As PRInfraStr.Controls.Listas.prDataGrid
-    Protected Friend WithEvents txtCliente As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents prCriterio As PRInfraStr.Controls.Gerais.prCombo
-    Friend WithEvents prSituacao As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents dtgLista As JalsaRia.prLista
+    Protected Friend WithEvents txtCliente As JalsaRia.prTextBox
+    Friend WithEvents prCriterio As JalsaRia.prCombo
+    Friend WithEvents prSituacao As JalsaRia.prCombo
     Friend WithEvents fraSerie As System.Windows.Forms.Panel
-    Protected Friend WithEvents prSerieFim As PRInfraStr.Controls.Gerais.prMask
-    Protected Friend WithEvents prSerieIni As PRInfraStr.Controls.Gerais.prMask
+    Protected Friend WithEvents prSerieFim As JalsaRia.prTextBox
+    Protected Friend WithEvents prSerieIni As JalsaRia.prTextBox
     Friend WithEvents fraEquipto As System.Windows.Forms.Panel
     Friend WithEvents prEquipto As PrLocalizaEquipto
 End Class

@@ -34,7 +34,7 @@ Public Class FrmTaloes
             MontaComboSituacoes()
 
             With dtgLista
-                .getItemMenu("mnuPRLObjDetalhes").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-TAL-CS", "C"))
+                .ItemMenu("btnDetalhes").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TAL-CS", "C"))
             End With
 
         Catch ex As Exception
@@ -48,7 +48,7 @@ Public Class FrmTaloes
             ' A new search starts at record 0 with pages of 50. A More click keeps the current
             ' paging object, whose offset BotaoMaisClick has already moved.
             If Not bMais Then
-                dtgLista.ListClear()
+                dtgLista.LimpaLista()
                 dtgLista.BarraCriteriosInfoMsg = montaMsgCriterios()
 
                 mPropListaED = New SitTalonarioWS.propListaED()
@@ -99,14 +99,14 @@ Public Class FrmTaloes
             Me.mPropListaED = objED.propListaED
 
             If Not objED.lista Is Nothing Then
-                Me.dtgLista.AddElemento(objED.lista)
+                Me.dtgLista.AddElemento(objED.lista, True)
                 ' More stays enabled while rows remain past this page. With qtdeReg 50 and
                 ' totalReg 120: pages at regInicial 0 and 50 give 50 < 120 and 100 < 120, so it
                 ' stays on; at regInicial 100, 150 is not below 120, so it turns off.
-                Me.dtgLista.BotaoRodapeEnabled = (mPropListaED.regInicial + mPropListaED.qtdeReg) < mPropListaED.totalReg
+                Me.dtgLista.BotaoRodapeEnable = (mPropListaED.regInicial + mPropListaED.qtdeReg) < mPropListaED.totalReg
             Else
-                PRInfraStr.Util.FunGen.Aviso("Nenhum Talão encontrado.")
-                Me.dtgLista.BotaoRodapeEnabled = False
+                FunGen.Aviso("Nenhum Talão encontrado.")
+                Me.dtgLista.BotaoRodapeEnable = False
             End If
 
 
@@ -116,64 +116,62 @@ Public Class FrmTaloes
     End Sub
 
     Private Sub LimpaPesquisa()
-        Me.dtgLista.ListClear()
+        Me.dtgLista.LimpaLista()
     End Sub
 
-    Private Sub dtgLista_BotaoLimparClick(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgLista.BotaoLimparClick
+    Private Sub dtgLista_BotaoLimparClick()
         Try
             LimpaPesquisa()
-            ' The list was already cleared above, so the grid's own clearing is skipped.
-            e.bCancelaLimpezaAutomatica = True
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgLista_BotaoLocalizarValida(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoLocalizarValidaEventArgs) Handles dtgLista.BotaoLocalizarValida
+    Private Sub dtgLista_BotaoLocalizarValida(ByRef bValida As Boolean) Handles dtgLista.Valida
         Try
             If String.IsNullOrEmpty(txtCliente.Text) Then
-                PRInfraStr.Util.FunGen.Aviso("Cliente deve ser informado.", txtCliente)
+                FunGen.Aviso("Cliente deve ser informado.", txtCliente)
                 txtCliente.Focus()
-                e.bCancelaEnvio = True
+                bValida = False
                 Exit Sub
             End If
 
             Select Case prCriterio.Value
                 Case 1
                     If prEquipto.Codigo = 0 Then
-                        PRInfraStr.Util.FunGen.Aviso("Equipamento não informado.", prEquipto)
-                        e.bCancelaEnvio = True
+                        FunGen.Aviso("Equipamento não informado.", prEquipto)
+                        bValida = False
                         Exit Sub
                     End If
                 Case 2
-                    If prSerieIni.Valor = 0 Then
-                        PRInfraStr.Util.FunGen.Aviso("Série inicial não informada.", prSerieIni)
-                        e.bCancelaEnvio = True
+                    If prSerieIni.TextValor = 0 Then
+                        FunGen.Aviso("Série inicial não informada.", prSerieIni)
+                        bValida = False
                         Exit Sub
                     End If
-                    If prSerieFim.Valor = 0 Then
-                        PRInfraStr.Util.FunGen.Aviso("Série final não informada.", prSerieFim)
-                        e.bCancelaEnvio = True
+                    If prSerieFim.TextValor = 0 Then
+                        FunGen.Aviso("Série final não informada.", prSerieFim)
+                        bValida = False
                         Exit Sub
                     End If
                 Case Else
-                    PRInfraStr.Util.FunGen.Aviso("Critério inválido ou não informado.")
-                    e.bCancelaEnvio = True
+                    FunGen.Aviso("Critério inválido ou não informado.")
+                    bValida = False
                     Exit Sub
             End Select
             ' All checks passed, so the search may go ahead.
-            e.bCancelaEnvio = False
+            bValida = True
 
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgLista_BotaoLocalizarEnvia(ByVal sender As Object, ByVal e As EventArgs) Handles dtgLista.BotaoLocalizarEnvia
+    Private Sub dtgLista_BotaoLocalizarEnvia() Handles dtgLista.BotaoLocalizarEnvia
         Try
             Localizar(False)
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -229,19 +227,19 @@ Public Class FrmTaloes
         LimpaPesquisa()
     End Sub
 
-    Private Sub dtgLista_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgLista.ItemMenuClicado
+    Private Sub dtgLista_ItemMenuClicado(ByRef sToolName As String) Handles dtgLista.MenuClick
         ' Rows come from the lista returned by listaTalao and are read back as talaoED.
         Dim Obj As SitTalonarioWS.talaoED = CType(Me.dtgLista.ItemEDSelecionado, SitTalonarioWS.talaoED)
 
-        Select Case e.sToolName
-            Case "mnuPRLObjDetalhes"
+        Select Case sToolName
+            Case "btnDetalhes"
 
                 Dim frmDetalhes As New FrmTaloesDetalhes()
                 frmDetalhes.CarregaForm(Obj.nroIntTalao)
         End Select
     End Sub
 
-    Private Sub dtgLista_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.BotaoMaisClick
+    Private Sub dtgLista_BotaoMaisClick() Handles dtgLista.BotaoMaisClick
         If Not mPropListaED Is Nothing Then
             ' Move forward one page before fetching, e.g. regInicial 0 becomes 50.
             mPropListaED.regInicial += mPropListaED.qtdeReg
@@ -275,7 +273,7 @@ Public Class FrmTaloes
         Return msg.ToString()
     End Function
 
-    Private Sub dtgLista_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.HabilitaItensMenuLista
+    Private Sub dtgLista_HabilitaItensMenuLista() Handles dtgLista.HabilitaItensMenuLista
         Try
             Dim bValor As Boolean
 
@@ -283,10 +281,10 @@ Public Class FrmTaloes
 
             ' Details is enabled only when a row is selected, because ItemMenuClicado reads the
             ' selected item's nroIntTalao.
-            Me.dtgLista.getItemMenu("mnuPRLObjDetalhes").Enabled = bValor
+            Me.dtgLista.ItemMenu("btnDetalhes").Enabled = bValor
 
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 

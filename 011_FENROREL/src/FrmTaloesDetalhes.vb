@@ -40,7 +40,7 @@ Public Class FrmTaloesDetalhes
 
             MontaTela(lTalonarioED)
 
-            PRInfraStr.Util.FunGen.ShowForm(Me, False)
+            JalsaRia.CFunGen.ShowForm(Me, False)
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -58,14 +58,14 @@ Public Class FrmTaloesDetalhes
             ' prSituacao clears the grid.
             MontaComboSituacoes()
 
-            dtgLista.ListClear()
-            dtgLista.AddElemento(talaoED.listaAutos)
+            dtgLista.LimpaLista()
+            dtgLista.AddElemento(talaoED.listaAutos, True)
             With dtgLista
-                .getItemMenu("mnuPRLObjDetalhesTEM").SetaPermissao( _
-                    New PRInfraStr.Servidor.Permissoes.Transacao("SIT", _
+                .ItemMenu("mnuPRLObjDetalhesTEM").SetaPermissao( _
+                    New JalsaRia.CPermTrans("SIT", _
                                               "TEM-TAL-AIT-CS", "C"))
-                .getItemMenu("mnuPRLObjDetalhesSIT").SetaPermissao( _
-                    New PRInfraStr.Servidor.Permissoes.Transacao("SIT", _
+                .ItemMenu("mnuPRLObjDetalhesSIT").SetaPermissao( _
+                    New JalsaRia.CPermTrans("SIT", _
                                               "AIF-CON-CS", ""))
             End With
 
@@ -80,14 +80,14 @@ Public Class FrmTaloesDetalhes
 
 #Region "Metodos Privados"
 
-    Private Sub dtgLista_BotaoLocalizarEnvia(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub dtgLista_BotaoLocalizarEnvia() _
             Handles dtgLista.BotaoLocalizarEnvia
 
         LocalizaAutos()
 
     End Sub
 
-    Private Sub dtgLista_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgLista.HabilitaItensMenuLista
+    Private Sub dtgLista_HabilitaItensMenuLista() Handles dtgLista.HabilitaItensMenuLista
         Try
             If dtgLista.ItemEDSelecionado IsNot Nothing Then
                 Dim lAutoED As SitTalonarioWS.autoED = dtgLista.ItemEDSelecionado
@@ -95,32 +95,32 @@ Public Class FrmTaloesDetalhes
                 ' while Incluído (4) and Anulado (5) also open the infraction record.
                 Select Case lAutoED.indSituacao
                     Case 1, 2
-                        dtgLista.getItemMenu("mnuPRLObjDetalhesTEM").Enabled = False
-                        dtgLista.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
+                        dtgLista.ItemMenu("mnuPRLObjDetalhesTEM").Enabled = False
+                        dtgLista.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
                     Case 3
-                        dtgLista.getItemMenu("mnuPRLObjDetalhesTEM").Enabled = True
-                        dtgLista.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
+                        dtgLista.ItemMenu("mnuPRLObjDetalhesTEM").Enabled = True
+                        dtgLista.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
                     Case 4, 5
-                        dtgLista.getItemMenu("mnuPRLObjDetalhesTEM").Enabled = True
-                        dtgLista.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = True
+                        dtgLista.ItemMenu("mnuPRLObjDetalhesTEM").Enabled = True
+                        dtgLista.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = True
                 End Select
             Else
-                dtgLista.getItemMenu("mnuPRLObjDetalhesTEM").Enabled = False
-                dtgLista.getItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
+                dtgLista.ItemMenu("mnuPRLObjDetalhesTEM").Enabled = False
+                dtgLista.ItemMenu("mnuPRLObjDetalhesSIT").Enabled = False
             End If
         Catch ex As Exception
-            PRInfraStr.Util.FunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub dtgLista_ItemMenuClicado(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgLista.ItemMenuClicado
+    Private Sub dtgLista_ItemMenuClicado(ByRef sToolName As String) Handles dtgLista.MenuClick
         ' Both menu items are disabled when no row is selected, so a click arrives with a selected
         ' item.
         Dim lAutoED As SitTalonarioWS.autoED = dtgLista.ItemEDSelecionado
-        Select Case e.sToolName
+        Select Case sToolName
             Case "mnuPRLObjDetalhesTEM"
                 Dim lAutoDet As New FrmAutoDetalhes(CInt(lAutoED.nroIntAuto))
-                PRInfraStr.Util.FunGen.ShowForm(lAutoDet, False)
+                JalsaRia.CFunGen.ShowForm(lAutoDet, False)
             Case "mnuPRLObjDetalhesSIT"
                 goSitInf.CarregaAutoDetalhes(lAutoED.codOat.ToString, lAutoED.nsuAinfr.ToString, True)
         End Select
@@ -160,10 +160,10 @@ Public Class FrmTaloesDetalhes
 
             ' A null list leaves the grid as it is and only warns.
             If autoPesqEDRetorno.lista IsNot Nothing Then
-                dtgLista.ListClear()
-                dtgLista.AddElemento(autoPesqEDRetorno.lista)
+                dtgLista.LimpaLista()
+                dtgLista.AddElemento(autoPesqEDRetorno.lista, True)
             Else
-                PRInfraStr.Util.FunGen.Aviso("Nenhum auto encontrado.", Nothing)
+                FunGen.Aviso("Nenhum auto encontrado.", Nothing)
             End If
 
         Catch ex As Exception
@@ -175,7 +175,7 @@ Public Class FrmTaloesDetalhes
     Private Sub prSituacao_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prSituacao.TextChanged
         ' Changing the filter empties the list so shown rows never disagree with the chosen status
         ' until Localizar is pressed.
-        dtgLista.ListClear()
+        dtgLista.LimpaLista()
     End Sub
 
 #End Region

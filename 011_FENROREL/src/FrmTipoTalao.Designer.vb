@@ -23,45 +23,38 @@ Partial Class FrmTipoTalao
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmTipoTalao))
-        Me.prOk = New PRInfraStr.Controls.Gerais.prOkCancelarAjuda()
-        Me.txtQtdMaxDisp = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtQtdMinDisp = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtQtdAit = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtPrefixo = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtDescricao = New PRInfraStr.Controls.Gerais.prMask()
+        Me.prOk = New JalsaRia.prOkCancelarAjuda()
+        Me.txtQtdMaxDisp = New JalsaRia.prTextBox()
+        Me.txtQtdMinDisp = New JalsaRia.prTextBox()
+        Me.txtQtdAit = New JalsaRia.prTextBox()
+        Me.txtPrefixo = New JalsaRia.prTextBox()
+        Me.txtDescricao = New JalsaRia.prTextBox()
         Me.pnlCamposControle = New System.Windows.Forms.GroupBox()
-        Me.txtDataAlteracao = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtOperadorAlt = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtDataIncluisao = New PRInfraStr.Controls.Gerais.prMask()
-        Me.txtOperadorInc = New PRInfraStr.Controls.Gerais.prMask()
+        Me.txtDataAlteracao = New JalsaRia.prTextBox()
+        Me.txtOperadorAlt = New JalsaRia.prTextBox()
+        Me.txtDataIncluisao = New JalsaRia.prTextBox()
+        Me.txtOperadorInc = New JalsaRia.prTextBox()
         Me.pnlCamposControle.SuspendLayout()
         Me.SuspendLayout()
         '
         'prOk
         '
         Me.prOk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.prOk.BotaoImprimirVisible = False
         Me.prOk.CancelarEnabled = True
         Me.prOk.CancelarText = "Cancelar"
-        Me.prOk.FecharText = "Fechar"
         Me.prOk.Location = New System.Drawing.Point(277, 221)
         Me.prOk.Name = "prOk"
         Me.prOk.OKEnabled = True
         Me.prOk.OKText = "OK"
-        Me.prOk.Orientacao = PRInfraStr.Controls.Gerais.prOkCancelarAjuda.OpcoesDeOrientacaoDosBotoes.Horizontal
         Me.prOk.ReadOnly = False
         Me.prOk.Size = New System.Drawing.Size(238, 23)
         Me.prOk.TabIndex = 6
-        Me.prOk.ToolTipText = ""
         '
         'txtQtdMaxDisp
         '
-        Me.txtQtdMaxDisp.AcceptsReturn = False
-        Me.txtQtdMaxDisp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtQtdMaxDisp.CaracteresAceitos = ""
-        Me.txtQtdMaxDisp.CaracteresNaoAceitos = ""
-        Me.txtQtdMaxDisp.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtQtdMaxDisp.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtQtdMaxDisp.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtQtdMaxDisp.TabelaAceitos = ""
+        Me.txtQtdMaxDisp.TabelaNaoAceitos = ""
         Me.txtQtdMaxDisp.LabelText = "Qtd Máxima:"
         Me.txtQtdMaxDisp.LeftControl = 80
         Me.txtQtdMaxDisp.Location = New System.Drawing.Point(13, 117)
@@ -71,27 +64,19 @@ Partial Class FrmTipoTalao
         Me.txtQtdMaxDisp.Multiline = False
         Me.txtQtdMaxDisp.Name = "txtQtdMaxDisp"
         Me.txtQtdMaxDisp.NoBorderReadOnly = False
-        Me.txtQtdMaxDisp.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtQtdMaxDisp.ReadOnly = False
         Me.txtQtdMaxDisp.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtQtdMaxDisp.SelTextNoFoco = False
         Me.txtQtdMaxDisp.Size = New System.Drawing.Size(154, 20)
         Me.txtQtdMaxDisp.SomenteMaiusculas = True
-        Me.txtQtdMaxDisp.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtQtdMaxDisp.UsarAceitosNaoAceitos = False
         Me.txtQtdMaxDisp.TabIndex = 4
-        Me.txtQtdMaxDisp.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtQtdMaxDisp.TextMask = ""
-        Me.txtQtdMaxDisp.Tipo = PRInfraStr.Controls.TipoDigitacao.NUMERO_INTEIRO
-        Me.txtQtdMaxDisp.ToolTipText = ""
+        Me.txtQtdMaxDisp.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'txtQtdMinDisp
         '
-        Me.txtQtdMinDisp.AcceptsReturn = False
-        Me.txtQtdMinDisp.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtQtdMinDisp.CaracteresAceitos = ""
-        Me.txtQtdMinDisp.CaracteresNaoAceitos = ""
-        Me.txtQtdMinDisp.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtQtdMinDisp.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtQtdMinDisp.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtQtdMinDisp.TabelaAceitos = ""
+        Me.txtQtdMinDisp.TabelaNaoAceitos = ""
         Me.txtQtdMinDisp.LabelText = "Qtd Mínima:"
         Me.txtQtdMinDisp.LeftControl = 80
         Me.txtQtdMinDisp.Location = New System.Drawing.Point(12, 91)
@@ -101,27 +86,19 @@ Partial Class FrmTipoTalao
         Me.txtQtdMinDisp.Multiline = False
         Me.txtQtdMinDisp.Name = "txtQtdMinDisp"
         Me.txtQtdMinDisp.NoBorderReadOnly = False
-        Me.txtQtdMinDisp.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtQtdMinDisp.ReadOnly = False
         Me.txtQtdMinDisp.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtQtdMinDisp.SelTextNoFoco = False
         Me.txtQtdMinDisp.Size = New System.Drawing.Size(155, 20)
         Me.txtQtdMinDisp.SomenteMaiusculas = True
-        Me.txtQtdMinDisp.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtQtdMinDisp.UsarAceitosNaoAceitos = False
         Me.txtQtdMinDisp.TabIndex = 3
-        Me.txtQtdMinDisp.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtQtdMinDisp.TextMask = ""
-        Me.txtQtdMinDisp.Tipo = PRInfraStr.Controls.TipoDigitacao.NUMERO_INTEIRO
-        Me.txtQtdMinDisp.ToolTipText = ""
+        Me.txtQtdMinDisp.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'txtQtdAit
         '
-        Me.txtQtdAit.AcceptsReturn = False
-        Me.txtQtdAit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtQtdAit.CaracteresAceitos = ""
-        Me.txtQtdAit.CaracteresNaoAceitos = ""
-        Me.txtQtdAit.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtQtdAit.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtQtdAit.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtQtdAit.TabelaAceitos = ""
+        Me.txtQtdAit.TabelaNaoAceitos = ""
         Me.txtQtdAit.LabelText = "Qtd AIT:"
         Me.txtQtdAit.LeftControl = 80
         Me.txtQtdAit.Location = New System.Drawing.Point(13, 65)
@@ -131,27 +108,19 @@ Partial Class FrmTipoTalao
         Me.txtQtdAit.Multiline = False
         Me.txtQtdAit.Name = "txtQtdAit"
         Me.txtQtdAit.NoBorderReadOnly = False
-        Me.txtQtdAit.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtQtdAit.ReadOnly = False
         Me.txtQtdAit.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtQtdAit.SelTextNoFoco = False
         Me.txtQtdAit.Size = New System.Drawing.Size(154, 20)
         Me.txtQtdAit.SomenteMaiusculas = True
-        Me.txtQtdAit.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtQtdAit.UsarAceitosNaoAceitos = False
         Me.txtQtdAit.TabIndex = 2
-        Me.txtQtdAit.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtQtdAit.TextMask = ""
-        Me.txtQtdAit.Tipo = PRInfraStr.Controls.TipoDigitacao.NUMERO_INTEIRO
-        Me.txtQtdAit.ToolTipText = ""
+        Me.txtQtdAit.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'txtPrefixo
         '
-        Me.txtPrefixo.AcceptsReturn = False
-        Me.txtPrefixo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtPrefixo.CaracteresAceitos = ""
-        Me.txtPrefixo.CaracteresNaoAceitos = ""
-        Me.txtPrefixo.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtPrefixo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtPrefixo.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtPrefixo.TabelaAceitos = ""
+        Me.txtPrefixo.TabelaNaoAceitos = ""
         Me.txtPrefixo.LabelText = "Prefixo:"
         Me.txtPrefixo.LeftControl = 80
         Me.txtPrefixo.Location = New System.Drawing.Point(13, 39)
@@ -161,27 +130,19 @@ Partial Class FrmTipoTalao
         Me.txtPrefixo.Multiline = False
         Me.txtPrefixo.Name = "txtPrefixo"
         Me.txtPrefixo.NoBorderReadOnly = False
-        Me.txtPrefixo.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtPrefixo.ReadOnly = False
         Me.txtPrefixo.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtPrefixo.SelTextNoFoco = False
         Me.txtPrefixo.Size = New System.Drawing.Size(154, 20)
         Me.txtPrefixo.SomenteMaiusculas = True
-        Me.txtPrefixo.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtPrefixo.UsarAceitosNaoAceitos = False
         Me.txtPrefixo.TabIndex = 1
-        Me.txtPrefixo.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtPrefixo.TextMask = ""
-        Me.txtPrefixo.Tipo = PRInfraStr.Controls.TipoDigitacao.TEXTO_LIVRE
-        Me.txtPrefixo.ToolTipText = ""
+        Me.txtPrefixo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtDescricao
         '
-        Me.txtDescricao.AcceptsReturn = False
-        Me.txtDescricao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtDescricao.CaracteresAceitos = ""
-        Me.txtDescricao.CaracteresNaoAceitos = ""
-        Me.txtDescricao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtDescricao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtDescricao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtDescricao.TabelaAceitos = ""
+        Me.txtDescricao.TabelaNaoAceitos = ""
         Me.txtDescricao.LabelText = "Descrição:"
         Me.txtDescricao.LeftControl = 80
         Me.txtDescricao.Location = New System.Drawing.Point(13, 13)
@@ -191,18 +152,13 @@ Partial Class FrmTipoTalao
         Me.txtDescricao.Multiline = False
         Me.txtDescricao.Name = "txtDescricao"
         Me.txtDescricao.NoBorderReadOnly = False
-        Me.txtDescricao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtDescricao.ReadOnly = False
         Me.txtDescricao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtDescricao.SelTextNoFoco = False
         Me.txtDescricao.Size = New System.Drawing.Size(420, 20)
         Me.txtDescricao.SomenteMaiusculas = True
-        Me.txtDescricao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtDescricao.UsarAceitosNaoAceitos = False
         Me.txtDescricao.TabIndex = 0
-        Me.txtDescricao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtDescricao.TextMask = ""
-        Me.txtDescricao.Tipo = PRInfraStr.Controls.TipoDigitacao.TEXTO_LIVRE
-        Me.txtDescricao.ToolTipText = ""
+        Me.txtDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlCamposControle
         '
@@ -221,12 +177,9 @@ Partial Class FrmTipoTalao
         '
         'txtDataAlteracao
         '
-        Me.txtDataAlteracao.AcceptsReturn = False
-        Me.txtDataAlteracao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtDataAlteracao.CaracteresAceitos = ""
-        Me.txtDataAlteracao.CaracteresNaoAceitos = ""
-        Me.txtDataAlteracao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtDataAlteracao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtDataAlteracao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtDataAlteracao.TabelaAceitos = ""
+        Me.txtDataAlteracao.TabelaNaoAceitos = ""
         Me.txtDataAlteracao.LabelText = "Data Alteração:"
         Me.txtDataAlteracao.LeftControl = 100
         Me.txtDataAlteracao.Location = New System.Drawing.Point(269, 45)
@@ -236,27 +189,19 @@ Partial Class FrmTipoTalao
         Me.txtDataAlteracao.Multiline = False
         Me.txtDataAlteracao.Name = "txtDataAlteracao"
         Me.txtDataAlteracao.NoBorderReadOnly = True
-        Me.txtDataAlteracao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtDataAlteracao.ReadOnly = True
         Me.txtDataAlteracao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtDataAlteracao.SelTextNoFoco = False
         Me.txtDataAlteracao.Size = New System.Drawing.Size(243, 20)
         Me.txtDataAlteracao.SomenteMaiusculas = True
-        Me.txtDataAlteracao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtDataAlteracao.UsarAceitosNaoAceitos = False
         Me.txtDataAlteracao.TabIndex = 3
-        Me.txtDataAlteracao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtDataAlteracao.TextMask = ""
-        Me.txtDataAlteracao.Tipo = PRInfraStr.Controls.TipoDigitacao.TEXTO_LIVRE
-        Me.txtDataAlteracao.ToolTipText = ""
+        Me.txtDataAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtOperadorAlt
         '
-        Me.txtOperadorAlt.AcceptsReturn = False
-        Me.txtOperadorAlt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOperadorAlt.CaracteresAceitos = ""
-        Me.txtOperadorAlt.CaracteresNaoAceitos = ""
-        Me.txtOperadorAlt.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOperadorAlt.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOperadorAlt.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOperadorAlt.TabelaAceitos = ""
+        Me.txtOperadorAlt.TabelaNaoAceitos = ""
         Me.txtOperadorAlt.LabelText = "Operador Alteração:"
         Me.txtOperadorAlt.LeftControl = 100
         Me.txtOperadorAlt.Location = New System.Drawing.Point(269, 19)
@@ -266,27 +211,19 @@ Partial Class FrmTipoTalao
         Me.txtOperadorAlt.Multiline = False
         Me.txtOperadorAlt.Name = "txtOperadorAlt"
         Me.txtOperadorAlt.NoBorderReadOnly = True
-        Me.txtOperadorAlt.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOperadorAlt.ReadOnly = True
         Me.txtOperadorAlt.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOperadorAlt.SelTextNoFoco = False
         Me.txtOperadorAlt.Size = New System.Drawing.Size(243, 20)
         Me.txtOperadorAlt.SomenteMaiusculas = True
-        Me.txtOperadorAlt.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtOperadorAlt.UsarAceitosNaoAceitos = False
         Me.txtOperadorAlt.TabIndex = 2
-        Me.txtOperadorAlt.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOperadorAlt.TextMask = ""
-        Me.txtOperadorAlt.Tipo = PRInfraStr.Controls.TipoDigitacao.TEXTO_LIVRE
-        Me.txtOperadorAlt.ToolTipText = ""
+        Me.txtOperadorAlt.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtDataIncluisao
         '
-        Me.txtDataIncluisao.AcceptsReturn = False
-        Me.txtDataIncluisao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtDataIncluisao.CaracteresAceitos = ""
-        Me.txtDataIncluisao.CaracteresNaoAceitos = ""
-        Me.txtDataIncluisao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtDataIncluisao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtDataIncluisao.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtDataIncluisao.TabelaAceitos = ""
+        Me.txtDataIncluisao.TabelaNaoAceitos = ""
         Me.txtDataIncluisao.LabelText = "Data Inclusão:"
         Me.txtDataIncluisao.LeftControl = 100
         Me.txtDataIncluisao.Location = New System.Drawing.Point(13, 46)
@@ -296,27 +233,19 @@ Partial Class FrmTipoTalao
         Me.txtDataIncluisao.Multiline = False
         Me.txtDataIncluisao.Name = "txtDataIncluisao"
         Me.txtDataIncluisao.NoBorderReadOnly = True
-        Me.txtDataIncluisao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtDataIncluisao.ReadOnly = True
         Me.txtDataIncluisao.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtDataIncluisao.SelTextNoFoco = False
         Me.txtDataIncluisao.Size = New System.Drawing.Size(252, 20)
         Me.txtDataIncluisao.SomenteMaiusculas = True
-        Me.txtDataIncluisao.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtDataIncluisao.UsarAceitosNaoAceitos = False
         Me.txtDataIncluisao.TabIndex = 1
-        Me.txtDataIncluisao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtDataIncluisao.TextMask = ""
-        Me.txtDataIncluisao.Tipo = PRInfraStr.Controls.TipoDigitacao.TEXTO_LIVRE
-        Me.txtDataIncluisao.ToolTipText = ""
+        Me.txtDataIncluisao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'txtOperadorInc
         '
-        Me.txtOperadorInc.AcceptsReturn = False
-        Me.txtOperadorInc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOperadorInc.CaracteresAceitos = ""
-        Me.txtOperadorInc.CaracteresNaoAceitos = ""
-        Me.txtOperadorInc.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOperadorInc.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOperadorInc.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOperadorInc.TabelaAceitos = ""
+        Me.txtOperadorInc.TabelaNaoAceitos = ""
         Me.txtOperadorInc.LabelText = "Operador Inclusão:"
         Me.txtOperadorInc.LeftControl = 100
         Me.txtOperadorInc.Location = New System.Drawing.Point(13, 20)
@@ -326,18 +255,13 @@ Partial Class FrmTipoTalao
         Me.txtOperadorInc.Multiline = False
         Me.txtOperadorInc.Name = "txtOperadorInc"
         Me.txtOperadorInc.NoBorderReadOnly = True
-        Me.txtOperadorInc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOperadorInc.ReadOnly = True
         Me.txtOperadorInc.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOperadorInc.SelTextNoFoco = False
         Me.txtOperadorInc.Size = New System.Drawing.Size(252, 20)
         Me.txtOperadorInc.SomenteMaiusculas = True
-        Me.txtOperadorInc.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtOperadorInc.UsarAceitosNaoAceitos = False
         Me.txtOperadorInc.TabIndex = 0
-        Me.txtOperadorInc.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOperadorInc.TextMask = ""
-        Me.txtOperadorInc.Tipo = PRInfraStr.Controls.TipoDigitacao.TEXTO_LIVRE
-        Me.txtOperadorInc.ToolTipText = ""
+        Me.txtOperadorInc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'FrmTipoTalao
         '
@@ -359,15 +283,15 @@ Partial Class FrmTipoTalao
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents txtDescricao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtPrefixo As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtQtdAit As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtQtdMinDisp As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtQtdMaxDisp As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents prOk As PRInfraStr.Controls.Gerais.prOkCancelarAjuda
+    Friend WithEvents txtDescricao As JalsaRia.prTextBox
+    Friend WithEvents txtPrefixo As JalsaRia.prTextBox
+    Friend WithEvents txtQtdAit As JalsaRia.prTextBox
+    Friend WithEvents txtQtdMinDisp As JalsaRia.prTextBox
+    Friend WithEvents txtQtdMaxDisp As JalsaRia.prTextBox
+    Friend WithEvents prOk As JalsaRia.prOkCancelarAjuda
     Friend WithEvents pnlCamposControle As System.Windows.Forms.GroupBox
-    Friend WithEvents txtDataAlteracao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtOperadorAlt As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtDataIncluisao As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents txtOperadorInc As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtDataAlteracao As JalsaRia.prTextBox
+    Friend WithEvents txtOperadorAlt As JalsaRia.prTextBox
+    Friend WithEvents txtDataIncluisao As JalsaRia.prTextBox
+    Friend WithEvents txtOperadorInc As JalsaRia.prTextBox
 End Class

@@ -2,11 +2,12 @@ Imports PRInfraStr.MDI.Automodulos
 Imports PRInfraStr.Servidor.Permissoes
 
 Public Class Geral
-	Inherits GeralPRA
+	Inherits JalsaRia.CGeralPRA
 
 	Friend Shared goGeral As Geral
 
 	Public Sub New()
+		App = New JalsaRia.CAppVB6(System.Reflection.Assembly.GetExecutingAssembly)
 		' Each new Geral replaces the shared goGeral. Modulo.goTrataBD reads it, so a Geral
 		' must be built before the module's database helpers run.
 		goGeral = Me
@@ -18,7 +19,7 @@ Public Class Geral
 		End Get
 	End Property
 
-	Public Overrides ReadOnly Property GDDVersaoModulo() As Short
+	Public Overrides ReadOnly Property GDDVersaoModulo() As Integer
 		Get
 			Return 1
 		End Get
@@ -28,22 +29,40 @@ Public Class Geral
 	''' Menu names not listed here fall through and return Nothing. Keep this list in step with
 	''' MenuClicado so every screen that opens has a permission.
 	''' </summary>
-	Public Overrides Function PermissaoItemMenu(ByVal sNomeMenu As String) As PRInfraStr.Servidor.Permissoes.Permissao
+	Public Overrides ReadOnly Property UsandoModuloGDDauxiliar() As Boolean
+		Get
+			Return False
+		End Get
+	End Property
+
+	Public Overrides Sub FecharJanelasAtivas()
+	End Sub
+
+	''' <summary>
+	''' The host enables a menu when its permission is authorized; a name with no permission here
+	''' stays disabled.
+	''' </summary>
+	Public Overrides Function HabilitarItemMenu(ByVal sNomeMenu As String) As Boolean
+		Dim oPermissao As JalsaRia.CPermissao = PermissaoItemMenu(sNomeMenu)
+		Return oPermissao IsNot Nothing AndAlso oPermissao.Autorizado()
+	End Function
+
+	Public Function PermissaoItemMenu(ByVal sNomeMenu As String) As JalsaRia.CPermissao
 
 		Try
 			Select Case sNomeMenu
 				Case "mnuTEMAutoAnalise"
-					Return New Transacao("SIT", "TEM-LOT-AIT-CS", "S")
+					Return New JalsaRia.CPermTrans("SIT", "TEM-LOT-AIT-CS", "S")
 				Case "mnuTEMEquipamentos"
-					Return New Transacao("SCA", "EQP-MAN-CS", "L")
+					Return New JalsaRia.CPermTrans("SCA", "EQP-MAN-CS", "L")
 				Case "mnuTEMTaloes"
-					Return New Transacao("SIT", "TEM-TAL-CS", "S")
+					Return New JalsaRia.CPermTrans("SIT", "TEM-TAL-CS", "S")
 				Case "mnuTEMTiposTalao"
-					Return New Transacao("SIT", "TEM-TP-TAL-CS", "S")
+					Return New JalsaRia.CPermTrans("SIT", "TEM-TP-TAL-CS", "S")
 				Case "mnuTEMTiposHistorico"
 					Return New Livre
 				Case "mnuTEMRelConflitoSessao"
-					Return New Transacao("SIT", "RSIT011-CS", "")
+					Return New JalsaRia.CPermTrans("SIT", "RSIT011-CS", "")
 			End Select
 		Catch ex As Exception
 			' The message is kept and the original exception is attached as the inner
@@ -55,7 +74,7 @@ Public Class Geral
 
 	End Function
 
-	Protected Overrides Function MenuClicado(ByVal sNomeMenu As String) As Object
+	Public Overrides Function MenuClicado(ByVal sNomeMenu As String) As Object
 
 		Try
 			Select Case sNomeMenu
@@ -119,7 +138,7 @@ Public Class Geral
 			' form is built.
 			Dim oForm = New FrmAutoDetalhes(CInt(lCodOat), sSerie)
 
-			PRInfraStr.Util.FunGen.ShowForm(oForm, False)
+			JalsaRia.CFunGen.ShowForm(oForm, False)
 
 		Catch ex As Exception
 			Throw New Exception(ex.Message, ex)

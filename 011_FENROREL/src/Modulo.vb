@@ -34,16 +34,16 @@ Module Modulo
 		SEM_DOCUMENTO = 9
 	End Enum
 
-	Private moMDB As PRDataBase
+	Private moMDB As ObveTra.PRDataBase
 
 	''' <summary>
 	''' The database object is opened on first use and reused afterwards. If AbrePRBanco throws,
 	''' moMDB stays Nothing and the next call tries again.
 	''' </summary>
-	Public Function goMDB() As PRInfraStr.MDI.GDD.PRDataBase
+	Public Function goMDB() As ObveTra.PRDataBase
 		Try
 			If IsNothing(moMDB) Then
-				moMDB = goTrataBD.AbrePRBanco
+				moMDB = goTrataBD.AbrePRBanco(99)
 			End If
 			Return moMDB
 		Catch ex As Exception
@@ -54,8 +54,8 @@ Module Modulo
 	''' <summary>
 	''' Goes through Geral.goGeral, which is Nothing until a Geral has been constructed.
 	''' </summary>
-	Public Function goTrataBD() As PRInfraStr.MDI.GDD.ManutBD
-		Return Geral.goGeral.getManutBD()
+	Public Function goTrataBD() As ObveTra.GDDtrataBD
+		Return Geral.goGeral.TrataBD
 	End Function
 
 	Private moSitInf As Object = Nothing
@@ -69,7 +69,7 @@ Module Modulo
 			Try
 				If IsNothing(moSitInf) Then
 					Dim oAM As Object = Nothing
-					oAM = FunGen.getManutAM.PegaAutoModulo("PRASITINF")
+					oAM = Geral.goGeral.PegaAutoModulo("PRASITINF")
 					If Not oAM Is Nothing Then
 						moSitInf = oAM.CEspecifica.CreateCSitInf()
 						If moSitInf Is Nothing Then
@@ -167,14 +167,14 @@ Module Modulo
 	''' "Descricao|Codigo|Preenche|ExigePlaca", so readers of the combo depend on this field
 	''' order. Returns True or throws.
 	''' </summary>
-	Public Function gFunCarregaMotivos(ByRef cboMotivo As prCombo) As Boolean
+	Public Function gFunCarregaMotivos(ByRef cboMotivo As JalsaRia.prCombo) As Boolean
 
 		' The combo is cleared before the query, so a failed query leaves it empty rather than
 		' holding old items.
 		cboMotivo.Clear()
 
 		Try
-			Dim oRsMotivo As PRRecordSet
+			Dim oRsMotivo As ObveTra.PRRecordSet
 			oRsMotivo = goMDB.OpenRecordSet("SELECT * FROM Motivos where IndSituacao = 0", 2, 128, 3)
 			Do While Not oRsMotivo.EOF
 				cboMotivo.AddItem(String.Format("{0}|{1}|{2}|{3}", oRsMotivo.Fields("Descricao").Value, oRsMotivo.Fields("Codigo").Value, oRsMotivo.Fields("Preenche").Value, oRsMotivo.Fields("ExigePlaca").Value), -1)
@@ -220,6 +220,16 @@ Module Modulo
 	''' Every service client in this module is created through this call with the same "sit"
 	''' argument.
 	''' </summary>
+	''' <summary>
+	''' The module's JalsaRia functions (TrataErro, Aviso, ForData…), with the warning title of
+	''' this module.
+	''' </summary>
+	Public ReadOnly Property FunGen() As JalsaRia.CFunGen
+		Get
+			Return Geral.goGeral.FunGen
+		End Get
+	End Property
+
 	Public Function gFunCreateObjWebService(ByVal wsObjetType As Type) As Object
 		Return PRInfraStr.Servidor.FunServ.CreateObjWebService(wsObjetType, "sit", False)
 	End Function
@@ -228,18 +238,18 @@ Module Modulo
 	''' Items are "descricao|nroIntLocal". "SEM LOCAL|0" is placed first and selected, but only
 	''' when the service returns at least one location.
 	''' </summary>
-	Public Sub gSubCarregaLocais(ByRef cboLocal As prCombo)
+	Public Sub gSubCarregaLocais(ByRef cboLocal As JalsaRia.prCombo)
 
 		Try
 			Dim oLocais() As SitTalonarioWS.temLocalED
 			Dim oLocal As SitTalonarioWS.temLocalED
 			Dim oTalonario As SitTalonarioWS.TalonarioSoapClient
-			Dim oTrans As PRInfraStr.Servidor.Permissoes.Transacao
+			Dim oTrans As JalsaRia.CPermTrans
 			Dim iCont As Integer
 
 			cboLocal.Clear()
 
-			oTrans = New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEMLOCAL", "CONSULTAR")
+			oTrans = New JalsaRia.CPermTrans("SIT", "TEMLOCAL", "CONSULTAR")
 
 			If oTrans.Autorizado() Then
 				oTalonario = CType(gFunCreateObjWebService(GetType(SitTalonarioWS.TalonarioSoapClient)), SitTalonarioWS.TalonarioSoapClient)

@@ -25,21 +25,21 @@ Partial Class PrCriteriosLote
         Me.pnlEquipamento = New System.Windows.Forms.Panel
         Me.prLocEquipto = New FENROREL.PrLocalizaEquipto
         Me.pnlAutoInfracao = New System.Windows.Forms.Panel
-        Me.txtNsu = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtNsu = New JalsaRia.prTextBox
         Me.prLocOrgao = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
         Me.pnlDataInfracao = New System.Windows.Forms.Panel
-        Me.prDataFim = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prDataInicio = New PRInfraStr.Controls.Gerais.prDataHora
+        Me.prDataFim = New JalsaRia.prDataHora
+        Me.prDataInicio = New JalsaRia.prDataHora
         Me.pnlOperadorAnalise = New System.Windows.Forms.Panel
-        Me.txtOperador = New PRInfraStr.Controls.Gerais.prMask
-        Me.prCrterio = New PRInfraStr.Controls.Gerais.prCombo
+        Me.txtOperador = New JalsaRia.prTextBox
+        Me.prCrterio = New JalsaRia.prCombo
         Me.pnlPlacaVeic = New System.Windows.Forms.Panel
         Me.prPlacaVeic = New PRInfraStr.Controls.Veiculos.VeiPlaca
         Me.pnlAgente = New System.Windows.Forms.Panel
-        Me.txtAgente = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtAgente = New JalsaRia.prTextBox
         Me.pnlDataLavratura = New System.Windows.Forms.Panel
-        Me.PrDataLavrFinal = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.PrDataLavrInicial = New PRInfraStr.Controls.Gerais.prDataHora
+        Me.PrDataLavrFinal = New JalsaRia.prDataHora
+        Me.PrDataLavrInicial = New JalsaRia.prDataHora
         Me.pnlEquipamento.SuspendLayout()
         Me.pnlAutoInfracao.SuspendLayout()
         Me.pnlDataInfracao.SuspendLayout()
@@ -86,12 +86,9 @@ Partial Class PrCriteriosLote
         '
         'txtNsu
         '
-        Me.txtNsu.AcceptsReturn = False
-        Me.txtNsu.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtNsu.CaracteresAceitos = ""
-        Me.txtNsu.CaracteresNaoAceitos = ""
-        Me.txtNsu.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtNsu.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNsu.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNsu.TabelaAceitos = ""
+        Me.txtNsu.TabelaNaoAceitos = ""
         Me.txtNsu.LabelText = "Auto de Infração:"
         Me.txtNsu.LeftControl = 110
         Me.txtNsu.Location = New System.Drawing.Point(0, 27)
@@ -101,18 +98,13 @@ Partial Class PrCriteriosLote
         Me.txtNsu.Multiline = False
         Me.txtNsu.Name = "txtNsu"
         Me.txtNsu.NoBorderReadOnly = False
-        Me.txtNsu.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtNsu.ReadOnly = False
         Me.txtNsu.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtNsu.SelTextNoFoco = False
         Me.txtNsu.Size = New System.Drawing.Size(220, 20)
         Me.txtNsu.SomenteMaiusculas = True
-        Me.txtNsu.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtNsu.UsarAceitosNaoAceitos = False
         Me.txtNsu.TabIndex = 1
-        Me.txtNsu.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtNsu.TextMask = ""
-        Me.txtNsu.Tipo = PRInfraStr.Controls.TipoDigitacao.Obrigatorio
-        Me.txtNsu.ToolTipText = ""
+        Me.txtNsu.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prLocOrgao
         '
@@ -127,7 +119,6 @@ Partial Class PrCriteriosLote
         Me.prLocOrgao.TabIndex = 0
         Me.prLocOrgao.TabStopBotao = True
         Me.prLocOrgao.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.OrgaoFiscalizador
-        Me.prLocOrgao.ToolTipText = ""
         '
         'pnlDataInfracao
         '
@@ -142,51 +133,39 @@ Partial Class PrCriteriosLote
         '
         'prDataFim
         '
-        Me.prDataFim.AutoTab = False
         Me.prDataFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDataFim.DataMaxima = ""
         Me.prDataFim.DataMinima = ""
         Me.prDataFim.ExibeCalendario = False
-        Me.prDataFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDataFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDataFim.LabelText = "até"
         Me.prDataFim.LeftControl = 30
         Me.prDataFim.Location = New System.Drawing.Point(192, 2)
         Me.prDataFim.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDataFim.Name = "prDataFim"
         Me.prDataFim.NoBorderReadOnly = False
-        Me.prDataFim.Obrigatorio = False
+        Me.prDataFim.ValorObrigatorio = False
         Me.prDataFim.ReadOnly = False
-        Me.prDataFim.SelTextNoFoco = False
         Me.prDataFim.Size = New System.Drawing.Size(98, 20)
         Me.prDataFim.TabIndex = 1
-        Me.prDataFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDataFim.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.DataCalendario
-        Me.prDataFim.ToolTipText = ""
+        Me.prDataFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDataInicio
         '
-        Me.prDataInicio.AutoTab = False
         Me.prDataInicio.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDataInicio.DataMaxima = ""
         Me.prDataInicio.DataMinima = ""
         Me.prDataInicio.ExibeCalendario = False
-        Me.prDataInicio.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDataInicio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDataInicio.LabelText = "Data da Infração: de"
         Me.prDataInicio.LeftControl = 110
         Me.prDataInicio.Location = New System.Drawing.Point(0, 2)
         Me.prDataInicio.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDataInicio.Name = "prDataInicio"
         Me.prDataInicio.NoBorderReadOnly = False
-        Me.prDataInicio.Obrigatorio = False
+        Me.prDataInicio.ValorObrigatorio = False
         Me.prDataInicio.ReadOnly = False
-        Me.prDataInicio.SelTextNoFoco = False
         Me.prDataInicio.Size = New System.Drawing.Size(176, 20)
         Me.prDataInicio.TabIndex = 0
-        Me.prDataInicio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDataInicio.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.DataCalendario
-        Me.prDataInicio.ToolTipText = ""
+        Me.prDataInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'pnlOperadorAnalise
         '
@@ -200,12 +179,9 @@ Partial Class PrCriteriosLote
         '
         'txtOperador
         '
-        Me.txtOperador.AcceptsReturn = False
-        Me.txtOperador.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtOperador.CaracteresAceitos = ""
-        Me.txtOperador.CaracteresNaoAceitos = ""
-        Me.txtOperador.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtOperador.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtOperador.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtOperador.TabelaAceitos = ""
+        Me.txtOperador.TabelaNaoAceitos = ""
         Me.txtOperador.LabelText = "Operador de Análise:"
         Me.txtOperador.LeftControl = 110
         Me.txtOperador.Location = New System.Drawing.Point(0, 3)
@@ -215,18 +191,13 @@ Partial Class PrCriteriosLote
         Me.txtOperador.Multiline = False
         Me.txtOperador.Name = "txtOperador"
         Me.txtOperador.NoBorderReadOnly = False
-        Me.txtOperador.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtOperador.ReadOnly = False
         Me.txtOperador.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtOperador.SelTextNoFoco = False
         Me.txtOperador.Size = New System.Drawing.Size(239, 20)
         Me.txtOperador.SomenteMaiusculas = True
-        Me.txtOperador.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtOperador.UsarAceitosNaoAceitos = False
         Me.txtOperador.TabIndex = 0
-        Me.txtOperador.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtOperador.TextMask = ""
-        Me.txtOperador.Tipo = PRInfraStr.Controls.TipoDigitacao.AnoExercicio
-        Me.txtOperador.ToolTipText = ""
+        Me.txtOperador.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'prCrterio
         '
@@ -235,20 +206,18 @@ Partial Class PrCriteriosLote
         Me.prCrterio.ColDelim = "|"
         Me.prCrterio.DisplayMember = ""
         Me.prCrterio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.prCrterio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prCrterio.LabelText = "Critério:"
         Me.prCrterio.LeftControl = 110
         Me.prCrterio.Location = New System.Drawing.Point(0, 0)
         Me.prCrterio.MaxLength = 0
         Me.prCrterio.Name = "prCrterio"
-        Me.prCrterio.NomeChaveHistorico = ""
+        Me.prCrterio.ChaveHistorico = ""
         Me.prCrterio.ReadOnly = False
         Me.prCrterio.Size = New System.Drawing.Size(290, 21)
         Me.prCrterio.SomenteMaiusculas = False
         Me.prCrterio.Sorted = False
         Me.prCrterio.TabIndex = 1168
-        Me.prCrterio.Tipo = PRInfraStr.Controls.TipoDigitacao.Obrigatorio
-        Me.prCrterio.ToolTipText = ""
+        Me.prCrterio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCrterio.UsarHistorico = False
         Me.prCrterio.ValueCol = 1
         Me.prCrterio.ValueMember = ""
@@ -265,7 +234,6 @@ Partial Class PrCriteriosLote
         'prPlacaVeic
         '
         Me.prPlacaVeic.Estrangeira = False
-        Me.prPlacaVeic.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prPlacaVeic.LabelText = "Placa:"
         Me.prPlacaVeic.LeftControl = 110
         Me.prPlacaVeic.Location = New System.Drawing.Point(0, 3)
@@ -273,8 +241,7 @@ Partial Class PrCriteriosLote
         Me.prPlacaVeic.ReadOnly = False
         Me.prPlacaVeic.Size = New System.Drawing.Size(239, 21)
         Me.prPlacaVeic.TabIndex = 0
-        Me.prPlacaVeic.Tipo = PRInfraStr.Controls.TipoDigitacao.PlacaVeiculo
-        Me.prPlacaVeic.ToolTipText = ""
+        Me.prPlacaVeic.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'pnlAgente
         '
@@ -288,12 +255,9 @@ Partial Class PrCriteriosLote
         '
         'txtAgente
         '
-        Me.txtAgente.AcceptsReturn = False
-        Me.txtAgente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtAgente.CaracteresAceitos = ""
-        Me.txtAgente.CaracteresNaoAceitos = ""
-        Me.txtAgente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtAgente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtAgente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtAgente.TabelaAceitos = ""
+        Me.txtAgente.TabelaNaoAceitos = ""
         Me.txtAgente.LabelText = "Agente:"
         Me.txtAgente.LeftControl = 110
         Me.txtAgente.Location = New System.Drawing.Point(0, 3)
@@ -303,18 +267,13 @@ Partial Class PrCriteriosLote
         Me.txtAgente.Multiline = False
         Me.txtAgente.Name = "txtAgente"
         Me.txtAgente.NoBorderReadOnly = False
-        Me.txtAgente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtAgente.ReadOnly = False
         Me.txtAgente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtAgente.SelTextNoFoco = False
         Me.txtAgente.Size = New System.Drawing.Size(239, 20)
         Me.txtAgente.SomenteMaiusculas = True
-        Me.txtAgente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Todos
+        Me.txtAgente.UsarAceitosNaoAceitos = False
         Me.txtAgente.TabIndex = 0
-        Me.txtAgente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtAgente.TextMask = ""
-        Me.txtAgente.Tipo = PRInfraStr.Controls.TipoDigitacao.AnoExercicio
-        Me.txtAgente.ToolTipText = ""
+        Me.txtAgente.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         '
         'pnlDataLavratura
         '
@@ -329,51 +288,39 @@ Partial Class PrCriteriosLote
         '
         'PrDataLavrFinal
         '
-        Me.PrDataLavrFinal.AutoTab = False
         Me.PrDataLavrFinal.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrDataLavrFinal.DataMaxima = ""
         Me.PrDataLavrFinal.DataMinima = ""
         Me.PrDataLavrFinal.ExibeCalendario = False
-        Me.PrDataLavrFinal.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.PrDataLavrFinal.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.PrDataLavrFinal.LabelText = "até"
         Me.PrDataLavrFinal.LeftControl = 30
         Me.PrDataLavrFinal.Location = New System.Drawing.Point(192, 2)
         Me.PrDataLavrFinal.MinimumSize = New System.Drawing.Size(5, 20)
         Me.PrDataLavrFinal.Name = "PrDataLavrFinal"
         Me.PrDataLavrFinal.NoBorderReadOnly = False
-        Me.PrDataLavrFinal.Obrigatorio = False
+        Me.PrDataLavrFinal.ValorObrigatorio = False
         Me.PrDataLavrFinal.ReadOnly = False
-        Me.PrDataLavrFinal.SelTextNoFoco = False
         Me.PrDataLavrFinal.Size = New System.Drawing.Size(98, 20)
         Me.PrDataLavrFinal.TabIndex = 1
-        Me.PrDataLavrFinal.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.PrDataLavrFinal.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.DataCalendario
-        Me.PrDataLavrFinal.ToolTipText = ""
+        Me.PrDataLavrFinal.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'PrDataLavrInicial
         '
-        Me.PrDataLavrInicial.AutoTab = False
         Me.PrDataLavrInicial.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PrDataLavrInicial.DataMaxima = ""
         Me.PrDataLavrInicial.DataMinima = ""
         Me.PrDataLavrInicial.ExibeCalendario = False
-        Me.PrDataLavrInicial.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.PrDataLavrInicial.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.PrDataLavrInicial.LabelText = "Data da Lavratura: de"
         Me.PrDataLavrInicial.LeftControl = 110
         Me.PrDataLavrInicial.Location = New System.Drawing.Point(0, 2)
         Me.PrDataLavrInicial.MinimumSize = New System.Drawing.Size(5, 20)
         Me.PrDataLavrInicial.Name = "PrDataLavrInicial"
         Me.PrDataLavrInicial.NoBorderReadOnly = False
-        Me.PrDataLavrInicial.Obrigatorio = False
+        Me.PrDataLavrInicial.ValorObrigatorio = False
         Me.PrDataLavrInicial.ReadOnly = False
-        Me.PrDataLavrInicial.SelTextNoFoco = False
         Me.PrDataLavrInicial.Size = New System.Drawing.Size(176, 20)
         Me.PrDataLavrInicial.TabIndex = 0
-        Me.PrDataLavrInicial.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.PrDataLavrInicial.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.DataCalendario
-        Me.PrDataLavrInicial.ToolTipText = ""
+        Me.PrDataLavrInicial.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'PrCriteriosLote
         '
@@ -399,23 +346,23 @@ Partial Class PrCriteriosLote
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents prCrterio As PRInfraStr.Controls.Gerais.prCombo
+    Friend WithEvents prCrterio As JalsaRia.prCombo
     Friend WithEvents pnlEquipamento As System.Windows.Forms.Panel
     Friend WithEvents prLocEquipto As FENROREL.PrLocalizaEquipto
     Friend WithEvents pnlAutoInfracao As System.Windows.Forms.Panel
     Friend WithEvents prLocOrgao As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-    Friend WithEvents txtNsu As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtNsu As JalsaRia.prTextBox
     Friend WithEvents pnlDataInfracao As System.Windows.Forms.Panel
-    Friend WithEvents prDataFim As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDataInicio As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents prDataFim As JalsaRia.prDataHora
+    Friend WithEvents prDataInicio As JalsaRia.prDataHora
     Friend WithEvents pnlOperadorAnalise As System.Windows.Forms.Panel
-    Friend WithEvents txtOperador As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtOperador As JalsaRia.prTextBox
     Friend WithEvents pnlPlacaVeic As System.Windows.Forms.Panel
     Friend WithEvents prPlacaVeic As PRInfraStr.Controls.Veiculos.VeiPlaca
     Friend WithEvents pnlAgente As System.Windows.Forms.Panel
-    Friend WithEvents txtAgente As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents txtAgente As JalsaRia.prTextBox
     Friend WithEvents pnlDataLavratura As System.Windows.Forms.Panel
-    Friend WithEvents PrDataLavrFinal As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents PrDataLavrInicial As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents PrDataLavrFinal As JalsaRia.prDataHora
+    Friend WithEvents PrDataLavrInicial As JalsaRia.prDataHora
 
 End Class

@@ -159,7 +159,7 @@ Public Class PrCriteriosLote
             If String.IsNullOrEmpty(Me.prDataInicio.Text) Then
                 Return DateTime.Now
             Else
-                Return CDate(FunGen.ForData(Me.prDataInicio.SAMD, False))
+                Return CDate(FunGen.ForData(Me.prDataInicio.SAMD))
             End If
         End Get
         Set(ByVal Value As DateTime)
@@ -173,7 +173,7 @@ Public Class PrCriteriosLote
             If String.IsNullOrEmpty(Me.PrDataLavrInicial.Text) Then
                 Return DateTime.Now
             Else
-                Return CDate(FunGen.ForData(Me.PrDataLavrInicial.SAMD, False))
+                Return CDate(FunGen.ForData(Me.PrDataLavrInicial.SAMD))
             End If
         End Get
         Set(ByVal Value As DateTime)
@@ -186,7 +186,7 @@ Public Class PrCriteriosLote
             If String.IsNullOrEmpty(Me.prDataFim.Text) Then
                 Return DateTime.Now
             Else
-                Return CDate(FunGen.ForData(Me.prDataFim.SAMD, False))
+                Return CDate(FunGen.ForData(Me.prDataFim.SAMD))
             End If
         End Get
         Set(ByVal Value As DateTime)
@@ -199,7 +199,7 @@ Public Class PrCriteriosLote
             If String.IsNullOrEmpty(Me.PrDataLavrFinal.Text) Then
                 Return DateTime.Now
             Else
-                Return CDate(FunGen.ForData(Me.PrDataLavrFinal.SAMD, False))
+                Return CDate(FunGen.ForData(Me.PrDataLavrFinal.SAMD))
             End If
         End Get
         Set(ByVal Value As DateTime)

@@ -2,9 +2,9 @@
 Partial Class PrLocalizaEquipto
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents prCodigo As PRInfraStr.Controls.Gerais.prCombo
-    Friend WithEvents cmdLocalizar As PRInfraStr.Controls.Gerais.prButton
-    Friend WithEvents txtDescEquipto As PRInfraStr.Controls.Gerais.prMask
+    Friend WithEvents prCodigo As JalsaRia.prCombo
+    Friend WithEvents cmdLocalizar As JalsaRia.prButton
+    Friend WithEvents txtDescEquipto As JalsaRia.prTextBox
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -21,22 +21,19 @@ Partial Class PrLocalizaEquipto
     Private components As System.ComponentModel.IContainer
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PrLocalizaEquipto))
-        Me.txtDescEquipto = New PRInfraStr.Controls.Gerais.prMask
-        Me.cmdLocalizar = New PRInfraStr.Controls.Gerais.prButton
-        Me.prCodigo = New PRInfraStr.Controls.Gerais.prCombo
+        Me.txtDescEquipto = New JalsaRia.prTextBox
+        Me.cmdLocalizar = New JalsaRia.prButton
+        Me.prCodigo = New JalsaRia.prCombo
         Me.SuspendLayout()
         '
         'txtDescEquipto
         '
-        Me.txtDescEquipto.AcceptsReturn = False
         Me.txtDescEquipto.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.txtDescEquipto.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtDescEquipto.CaracteresAceitos = ""
-        Me.txtDescEquipto.CaracteresNaoAceitos = ""
-        Me.txtDescEquipto.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtDescEquipto.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtDescEquipto.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtDescEquipto.TabelaAceitos = ""
+        Me.txtDescEquipto.TabelaNaoAceitos = ""
         Me.txtDescEquipto.LabelText = ""
         Me.txtDescEquipto.LeftControl = 0
         Me.txtDescEquipto.Location = New System.Drawing.Point(206, 0)
@@ -46,18 +43,13 @@ Partial Class PrLocalizaEquipto
         Me.txtDescEquipto.Multiline = False
         Me.txtDescEquipto.Name = "txtDescEquipto"
         Me.txtDescEquipto.NoBorderReadOnly = True
-        Me.txtDescEquipto.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtDescEquipto.ReadOnly = True
         Me.txtDescEquipto.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtDescEquipto.SelTextNoFoco = False
         Me.txtDescEquipto.Size = New System.Drawing.Size(207, 20)
         Me.txtDescEquipto.SomenteMaiusculas = True
-        Me.txtDescEquipto.TabelaCaracteres = CType(0, PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres)
+        Me.txtDescEquipto.UsarAceitosNaoAceitos = False
         Me.txtDescEquipto.TabIndex = 4
-        Me.txtDescEquipto.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtDescEquipto.TextMask = ""
-        Me.txtDescEquipto.Tipo = CType(6, PRInfraStr.Controls.TipoDigitacao)
-        Me.txtDescEquipto.ToolTipText = ""
+        Me.txtDescEquipto.Tipo = JalsaRia.prTextBase.enTipo.SomenteTabelaAceitos
         '
         'cmdLocalizar
         '
@@ -66,12 +58,10 @@ Partial Class PrLocalizaEquipto
         Me.cmdLocalizar.Image = CType(resources.GetObject("cmdLocalizar.Image"), System.Drawing.Image)
         Me.cmdLocalizar.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.cmdLocalizar.Location = New System.Drawing.Point(170, -1)
-        Me.cmdLocalizar.LockFormOnClick = False
         Me.cmdLocalizar.Name = "cmdLocalizar"
         Me.cmdLocalizar.Size = New System.Drawing.Size(25, 21)
         Me.cmdLocalizar.TabIndex = 3
         Me.cmdLocalizar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.cmdLocalizar.ToolTipText = ""
         '
         'prCodigo
         '
@@ -80,20 +70,18 @@ Partial Class PrLocalizaEquipto
         Me.prCodigo.ColDelim = ";"
         Me.prCodigo.DisplayMember = ""
         Me.prCodigo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
-        Me.prCodigo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prCodigo.LabelText = "Cód. Equipto:"
         Me.prCodigo.LeftControl = 100
         Me.prCodigo.Location = New System.Drawing.Point(0, 0)
         Me.prCodigo.MaxLength = 6
         Me.prCodigo.Name = "prCodigo"
-        Me.prCodigo.NomeChaveHistorico = ""
+        Me.prCodigo.ChaveHistorico = ""
         Me.prCodigo.ReadOnly = False
         Me.prCodigo.Size = New System.Drawing.Size(164, 21)
         Me.prCodigo.SomenteMaiusculas = False
         Me.prCodigo.Sorted = False
         Me.prCodigo.TabIndex = 0
-        Me.prCodigo.Tipo = CType(1, PRInfraStr.Controls.TipoDigitacao)
-        Me.prCodigo.ToolTipText = ""
+        Me.prCodigo.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.prCodigo.UsarHistorico = False
         Me.prCodigo.ValueCol = 0
         Me.prCodigo.ValueMember = ""

@@ -26,21 +26,20 @@ Partial Class SelecionaCondutorDialog
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Me.dtgCondutores = New PRInfraStr.Controls.Listas.prDataGrid
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Me.dtgCondutores = New JalsaRia.prLista
         Me.SuspendLayout()
         '
         'dtgCondutores
         '
         Me.dtgCondutores.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgCondutores.BarraCriteriosAltura = 88
-        Me.dtgCondutores.BarraCriteriosAtiva = False
-        Me.dtgCondutores.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgCondutores.AlturaCriterio = 88
+        Me.dtgCondutores.TemCriterios = False
         Me.dtgCondutores.BarraCriteriosInfoMsg = ""
         Me.dtgCondutores.BarraCriteriosSSTab = Nothing
         Me.dtgCondutores.BotaoDetalhesAlturaBotao = 23
@@ -55,19 +54,18 @@ Partial Class SelecionaCondutorDialog
         Me.dtgCondutores.BotaoEditarTituloBotao = "Editar..."
         Me.dtgCondutores.BotaoEditarToolTip = "Editar"
         Me.dtgCondutores.BotaoEditarVisible = False
-        Me.dtgCondutores.BotaoEliminar = False
         Me.dtgCondutores.BotaoExcluirAlturaBotao = 23
         Me.dtgCondutores.BotaoExcluirGerarBotao = True
         Me.dtgCondutores.BotaoExcluirTitulo = "Excluir"
         Me.dtgCondutores.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgCondutores.BotaoExcluirToolTip = "Excluir"
         Me.dtgCondutores.BotaoExcluirVisible = False
-        Me.dtgCondutores.BotaoImprimirEnabled = False
+        Me.dtgCondutores.BotaoImprimirEnable = False
         Me.dtgCondutores.BotaoImprimirText = "Imprimir"
         Me.dtgCondutores.BotaoImprimirVisible = False
         Me.dtgCondutores.BotaoLimparVisible = True
         Me.dtgCondutores.BotaoLocalizarDefault = True
-        Me.dtgCondutores.BotaoLocalizarEnabled = True
+        Me.dtgCondutores.BotaoLocalizarEnable = True
         Me.dtgCondutores.BotaoLocalizarText = "Localizar"
         Me.dtgCondutores.BotaoLocalizarVisible = True
         Me.dtgCondutores.BotaoMovBaixo = True
@@ -80,18 +78,16 @@ Partial Class SelecionaCondutorDialog
         Me.dtgCondutores.BotaoNovoVisible = False
         Me.dtgCondutores.BotaoOkEnabled = True
         Me.dtgCondutores.BotaoOkTitulo = "OK"
-        Me.dtgCondutores.BotaoRecolherVisible = True
-        Me.dtgCondutores.BotaoRodapeEnabled = True
+        Me.dtgCondutores.BotaoRodapeEnable = True
         Me.dtgCondutores.BotaoRodapeText = "Mais"
         Me.dtgCondutores.BotaoRodapeVisible = False
         Me.dtgCondutores.BotoesAlinharAoTopoDoGrid = True
         Me.dtgCondutores.BotoesFecharAjuda = True
         Me.dtgCondutores.BotoesLaterais = False
-        Me.dtgCondutores.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.dtgCondutores.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgCondutores.CabecalhoMultiLinha = False
-        Me.dtgCondutores.CancelaImpressao = False
         Me.dtgCondutores.CheckBoxes = False
-        Me.dtgCondutores.ColumnHeadersVisible = True
+        Me.dtgCondutores.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -107,8 +103,8 @@ Partial Class SelecionaCondutorDialog
         ColunaED1.ReadOnly = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED1.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -126,8 +122,8 @@ Partial Class SelecionaCondutorDialog
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED2.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -145,8 +141,8 @@ Partial Class SelecionaCondutorDialog
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED3.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -164,8 +160,8 @@ Partial Class SelecionaCondutorDialog
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED4.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -183,8 +179,8 @@ Partial Class SelecionaCondutorDialog
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = CType(7, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED5.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -202,42 +198,31 @@ Partial Class SelecionaCondutorDialog
         ColunaED6.ReadOnly = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = "1=Masculino|2=Feminino"
-        ColunaED6.Tag = CType(0, PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag)
-        ColunaED6.Type = CType(1, PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm)
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
-        Me.dtgCondutores.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6})
+        Me.dtgCondutores.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6})
         Me.dtgCondutores.ContadorPlural = "itens listados"
         Me.dtgCondutores.ContadorSingular = "item listado"
         Me.dtgCondutores.Dialogo = True
         Me.dtgCondutores.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgCondutores.GridLines = False
         Me.dtgCondutores.InfoStatus = ""
-        Me.dtgCondutores.LaguraBotoesLaterais = CType(75, PRInfraStr.Controls.Listas.enLarguraBotoesLaterais)
+        Me.dtgCondutores.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgCondutores.LinhaColunaBaseZERO = True
         Me.dtgCondutores.ListaDragImage = Nothing
         Me.dtgCondutores.Location = New System.Drawing.Point(0, 0)
-        Me.dtgCondutores.MargemLateralExterna = 7
-        Me.dtgCondutores.MargemVerticalExterna = 3
         Me.dtgCondutores.MultiSelect = False
         Me.dtgCondutores.Name = "dtgCondutores"
-        Me.dtgCondutores.NaoSelecionar = False
-        Me.dtgCondutores.NiveisTreeView = ""
-        Me.dtgCondutores.OrientacaoImpressao = CType(0, PRInfraStr.Util.Relatorios.OrientacaoImpressao)
+        Me.dtgCondutores.SelecaoDesabilitada = False
+        Me.dtgCondutores.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.dtgCondutores.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgCondutores.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgCondutores.PermitirOrdenacaoPorColuna = True
-        Me.dtgCondutores.PodeCopiar = True
-        Me.dtgCondutores.ReadOnly = False
         Me.dtgCondutores.Size = New System.Drawing.Size(615, 332)
-        Me.dtgCondutores.SmallIcons = Nothing
-        Me.dtgCondutores.StatusBarVisible = True
+        Me.dtgCondutores.BarraStatus = True
         Me.dtgCondutores.TabIndex = 0
-        Me.dtgCondutores.TipoDeVisualizacaoSelecionado = CType(1, PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao)
-        Me.dtgCondutores.TituloItemTreeView = ""
-        Me.dtgCondutores.ToolTipText = ""
         Me.dtgCondutores.TotalizacaoAtiva = False
-        Me.dtgCondutores.VisualizacaoListaArvore = False
         '
         'SelecionaCondutorDialog
         '
@@ -256,5 +241,5 @@ Partial Class SelecionaCondutorDialog
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtgCondutores As PRInfraStr.Controls.Listas.prDataGrid
+    Friend WithEvents dtgCondutores As JalsaRia.prLista
 End Class

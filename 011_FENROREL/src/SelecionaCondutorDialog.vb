@@ -34,11 +34,11 @@ Public Class SelecionaCondutorDialog
 
     Private Function ShowForm() As DialogResult
         Try
-            dtgCondutores.ListClear()
+            dtgCondutores.LimpaLista()
             ' A null or empty list still opens the dialog, just with an empty grid.
             If mListaCondutor IsNot Nothing AndAlso mListaCondutor.Count > 0 Then
-                dtgCondutores.AddElemento(mListaCondutor.ToArray())
-                dtgCondutores.AjustaTamanhoColunas()
+                dtgCondutores.AddElemento(mListaCondutor.ToArray(), True)
+                dtgCondutores.AjustaColunas()
             End If
             MyBase.ShowDialog()
             ' ShowDialog's own result is ignored because Close() from the OK handler leaves it as
@@ -61,7 +61,7 @@ Public Class SelecionaCondutorDialog
         Return ShowForm()
     End Function
 
-    Private Sub dtgCondutores_BotaoOkClick(ByVal sender As Object, ByVal e As PRInfraStr.Controls.Listas.prDataGrid.BotaoOkClickEventArgs) Handles dtgCondutores.BotaoOkClick
+    Private Sub dtgCondutores_BotaoOkClick(ByRef bCancelaUnloadAutomatico As Boolean) Handles dtgCondutores.BotaoOKClick
         mResult = DialogResult.OK
         Me.Close()
     End Sub

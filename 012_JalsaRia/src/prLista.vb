@@ -358,7 +358,7 @@ Partial Public Class prLista
     'Trata menu
 
     ' lista de TODOS os controles DENTRO da prLista
-    Private listaControles As Dictionary(Of String, String)
+    Private listaControles As New Dictionary(Of String, String)
 
 #Region "Eventos Timer"
 

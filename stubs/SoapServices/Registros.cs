@@ -128,7 +128,7 @@ namespace SoapServices
             foreach (var v in new[] { "inclui", "grava", "salva" }) if (op.StartsWith(v)) return "inclui";
             if (op.StartsWith("altera")) return "altera";
             foreach (var v in new[] { "desativa", "exclui", "cancela" }) if (op.StartsWith(v)) return "desativa";
-            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem" }) if (op.StartsWith(v)) return "lista";
+            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel" }) if (op.StartsWith(v)) return "lista";
             return "";
         }
 

@@ -15,7 +15,7 @@ Namespace SitTemTipoHistoricoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.teltalix.com/")>  _
     Public Class sessionED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -541,13 +541,13 @@ Namespace SitTemTipoHistoricoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class lista1
         
         ''' <summary>
         ''' The Unqualified form writes the child element with no namespace.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public tipoHistoricoPesqED As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoPesqED
         
@@ -567,10 +567,10 @@ Namespace SitTemTipoHistoricoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoPesqED
         
@@ -586,10 +586,10 @@ Namespace SitTemTipoHistoricoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class altera1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public tipoHistoricoED As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoED
         
@@ -608,7 +608,7 @@ Namespace SitTemTipoHistoricoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class alteraResponse1
         
         Public Sub New()
@@ -618,10 +618,10 @@ Namespace SitTemTipoHistoricoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimples1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public tipoHistoricoED As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoED
         
@@ -637,10 +637,10 @@ Namespace SitTemTipoHistoricoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoED
         
@@ -656,10 +656,10 @@ Namespace SitTemTipoHistoricoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class inclui1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public tipoHistoricoED As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoED
         
@@ -675,10 +675,10 @@ Namespace SitTemTipoHistoricoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://remote.sit.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As FENROREL.SitTemTipoHistoricoWS.sitTemTipoHistoricoED
         

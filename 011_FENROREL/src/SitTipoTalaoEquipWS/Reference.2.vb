@@ -13,7 +13,7 @@ Namespace SitTipoTalaoEquipWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.service.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.teltalix.com/")>  _
     Public Class propListaED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -161,7 +161,7 @@ Namespace SitTipoTalaoEquipWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.service.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.teltalix.com/")>  _
     Public Class lista
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -200,7 +200,7 @@ Namespace SitTipoTalaoEquipWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.service.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.teltalix.com/")>  _
     Public Class sessionED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -736,13 +736,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class lista1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public tipoTalaoEquipPesqED As tipoTalaoEquipPesqED
         
         ''' <summary>
@@ -762,13 +762,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class listaResponse1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public [return] As tipoTalaoEquipPesqED
         
         ''' <summary>
@@ -789,13 +789,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class altera1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public tipoTalaoEquipED As tipoTalaoEquipED
         
         ''' <summary>
@@ -814,7 +814,7 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class alteraResponse1
         
@@ -829,13 +829,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class exclui1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public tipoTalaoEquipED As tipoTalaoEquipED
         
         ''' <summary>
@@ -854,7 +854,7 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class excluiResponse1
         
@@ -869,13 +869,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class consultaSimples1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public tipoTalaoEquipED As tipoTalaoEquipED
         
         Public Sub New()
@@ -890,13 +890,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class consultaSimplesResponse1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public [return] As tipoTalaoEquipED
         
         ''' <summary>
@@ -915,13 +915,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class inclui1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public tipoTalaoEquipED As tipoTalaoEquipED
         
         Public Sub New()
@@ -936,13 +936,13 @@ Namespace SitTipoTalaoEquipWS
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://remote.sit.service.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://remote.sit.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class incluiResponse1
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.service.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://remote.sit.teltalix.com/", Order:=0)>  _
         Public [return] As tipoTalaoEquipED
         
         ''' <summary>

@@ -64,7 +64,7 @@ Namespace SitTipoTalaoEquipWS
             Dim inValue As FENROREL.SitTipoTalaoEquipWS.lista1 = New FENROREL.SitTipoTalaoEquipWS.lista1()
             inValue.tipoTalaoEquipPesqED = tipoTalaoEquipPesqED
             Dim retVal As FENROREL.SitTipoTalaoEquipWS.listaResponse1 = CType(Me,FENROREL.SitTipoTalaoEquipWS.TipoTalaoEquipSoap).lista(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -110,7 +110,7 @@ Namespace SitTipoTalaoEquipWS
             Dim inValue As FENROREL.SitTipoTalaoEquipWS.consultaSimples1 = New FENROREL.SitTipoTalaoEquipWS.consultaSimples1()
             inValue.tipoTalaoEquipED = tipoTalaoEquipED
             Dim retVal As FENROREL.SitTipoTalaoEquipWS.consultaSimplesResponse1 = CType(Me,FENROREL.SitTipoTalaoEquipWS.TipoTalaoEquipSoap).consultaSimples(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -126,7 +126,7 @@ Namespace SitTipoTalaoEquipWS
             Dim inValue As FENROREL.SitTipoTalaoEquipWS.inclui1 = New FENROREL.SitTipoTalaoEquipWS.inclui1()
             inValue.tipoTalaoEquipED = tipoTalaoEquipED
             Dim retVal As FENROREL.SitTipoTalaoEquipWS.incluiResponse1 = CType(Me,FENROREL.SitTipoTalaoEquipWS.TipoTalaoEquipSoap).inclui(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

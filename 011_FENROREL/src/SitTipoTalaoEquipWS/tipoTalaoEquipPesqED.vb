@@ -14,7 +14,7 @@ Namespace SitTipoTalaoEquipWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.sit.teltalix.com/")>  _
     Public Class tipoTalaoEquipPesqED
         Inherits tipoTalaoEquipED
         
