@@ -293,9 +293,9 @@ Public Class frmEmail
             gSubSetaDadosSessao(GpnOficioRN)
 
             For Each fileItem In clbAnexos.Items
-                ' The name sent is the part after the last backslash, so "C:\temp\a.pdf" becomes
-                ' "a.pdf".
-                Dim nomeArqSplit() As String = fileItem.Split("\")
+                ' The name sent is the part after the last backslash or path separator, so
+                ' "C:\temp\a.pdf" becomes "a.pdf".
+                Dim nomeArqSplit() As String = fileItem.Split("\"c, IO.Path.DirectorySeparatorChar)
                 Dim nomeArq As String = nomeArqSplit(nomeArqSplit.Length() - 1)
                 ' Each file is read and encoded once, and the same Base64 text goes to both
                 ' messages.

@@ -63,7 +63,7 @@ Partial Public Class frmOficio
         ' Fields of each group of letter types (LigaControlesTabParametros).
         OApplNaoHab_ODJCasPad_OdevCNH_OdjCauRecic_Decisao_OificoReq_Ass = OficioRequerente Or DataSolicitada
         NroProcPenalidades_Ass = PEC
-        Sedex_Ass = Sedex
+        Sedex_Ass = Sedex Or DataSolicitada
         NroProTermoCircunAutosDI_DthSolicitada_Ass = OficioRequerente Or PEC Or NrTermoCircunstanciado Or AutosProcesso Or DI Or DataSolicitada
         NroProTermoCircunAutosDi_PrazoRecurso_Ass = NroProTermoCircunAutosDI_DthSolicitada_Ass
         AssinaturaDados = OApplNaoHab_ODJCasPad_OdevCNH_OdjCauRecic_Decisao_OificoReq_Ass

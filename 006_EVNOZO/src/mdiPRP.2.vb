@@ -40,7 +40,7 @@ Partial Public Class mdiPRP
     End Function
 
     Protected Overrides Function EfetuaLogon() As Boolean
-        Dim oPaths As CFunGen.CPaths
+        Dim oPaths As JalsaRia.CFunGen.CPaths
         Dim sPath As String
         Dim asArquivos() As String
         Dim sArquivo As String
@@ -53,7 +53,7 @@ Partial Public Class mdiPRP
             goAutoMod.RegistraAM("PRAGPNREL", "pragpnrel.geral", "EVNOZO")
             goAutoMod.RegistraAM("PRAGPNOFI", "pragpnofi.geral", "EVNOZO")
 
-            oPaths = New CFunGen.CPaths
+            oPaths = New JalsaRia.CFunGen.CPaths
             sPath = oPaths.CaminhoD1 & "Backups"
             ' The Backups folder is created on first logon. Later logons reuse it without error.
             If Not (Directory.Exists(sPath)) Then Directory.CreateDirectory(sPath)
@@ -212,8 +212,8 @@ Partial Public Class mdiPRP
     Private Sub HabilitaMenu_Consultas()
         Try
             ' These items belong to the PRAGPNREL module registered at logon, not to moAMGpnTab.
-            PRInfraStr.Util.FunGen.getManutAM.HabilitaItensMenu("PRAGPNREL", mnuRecListaCnhsCofre)
-            PRInfraStr.Util.FunGen.getManutAM.HabilitaItensMenu("PRAGPNREL", mnuConsultaProcessosArquivamento)
+            Me.HabilitaItemMenu(mnuRecListaCnhsCofre, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuRecListaCnhsCofre")
+            Me.HabilitaItemMenu(mnuConsultaProcessosArquivamento, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuConsultaProcessosArquivamento")
 
             Me.HabilitaItemMenu(mnuConsultaFluxoTpProcPen, moAMGpnTab, "mnuConsultaFluxoTpProcPen")
             Me.HabilitaItemMenu(mnuReqEncaminhamentoLote, moAMGpnTab, "mnuReqEncaminhamentoLote")
@@ -232,13 +232,12 @@ Partial Public Class mdiPRP
 
             ' All report items come from the PRAGPNREL module. An item added to this menu must
             ' also be added to this list, or its state is not set here.
-            PRInfraStr.Util.FunGen.getManutAM.HabilitaItensMenu("PRAGPNREL",
-                                                                mnuObjAguardaRetorno,
-                                                                mnuRelatoriosGPT,
-                                                                mnuProcEncamLoc,
-                                                                mnuCondutoresSuspensos,
-                                                                mnuQuantCondSuspCass,
-                                                                mnuRelMedidaAdm)
+            Me.HabilitaItemMenu(mnuObjAguardaRetorno, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuObjAguardaRetorno")
+            Me.HabilitaItemMenu(mnuRelatoriosGPT, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuRelatoriosGPT")
+            Me.HabilitaItemMenu(mnuProcEncamLoc, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuProcEncamLoc")
+            Me.HabilitaItemMenu(mnuCondutoresSuspensos, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuCondutoresSuspensos")
+            Me.HabilitaItemMenu(mnuQuantCondSuspCass, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuQuantCondSuspCass")
+            Me.HabilitaItemMenu(mnuRelMedidaAdm, goAutoMod.PegaAutoModulo("PRAGPNREL"), "mnuRelMedidaAdm")
 
 
             Me.HabilitaItemMenu(mnuGPNRelatorios, Me.HabilitaBand(mnuGPNRelatorios))

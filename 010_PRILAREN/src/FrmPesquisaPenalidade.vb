@@ -57,7 +57,7 @@ Partial Public Class frmPesquisaPenalidade
     Friend WithEvents txtSerieAIT As JalsaRia.prTextBox
     Friend WithEvents txtDtInstFinalAIT As JalsaRia.prTextBox
     Friend WithEvents txtDtInstInicialAIT As JalsaRia.prTextBox
-    Friend WithEvents prLocalizaOrgao As JalsaRia.prLocalizaOrgao
+    Friend WithEvents prLocalizaOrgao As prLocalizaOrgao
     Friend WithEvents tpgProtocolo As System.Windows.Forms.TabPage
     Friend WithEvents txtNroProtocolo As JalsaRia.prTextBox
     Friend WithEvents tgpCondutor As System.Windows.Forms.TabPage

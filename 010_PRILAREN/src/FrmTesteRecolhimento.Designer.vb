@@ -64,7 +64,7 @@ Partial Class FrmTesteRecolhimento
         Me.prReq.TabelaNaoAceitos = ""
         Me.prReq.TabIndex = 15
         Me.prReq.TextValor = CType(0, Long)
-        Me.prReq.Tipo = JalsaRia.prTextBase.enTipo.NUMBER
+        Me.prReq.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prReq.UsarAceitosNaoAceitos = False
         Me.prReq.UseWaitCursor = Nothing
         Me.prReq.VlrMaxDecimais = CType(0, Short)

@@ -74,7 +74,7 @@ Partial Class ucLiberacaoCumprimento
         Me.txtMotivo.TabelaNaoAceitos = ""
         Me.txtMotivo.TabIndex = 3
         Me.txtMotivo.TextValor = 0.0R
-        Me.txtMotivo.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtMotivo.UsarAceitosNaoAceitos = False
         Me.txtMotivo.UseWaitCursor = Nothing
         Me.txtMotivo.VlrMaxDecimais = CType(0, Short)
@@ -153,7 +153,7 @@ Partial Class ucLiberacaoCumprimento
         Me.txtCNH.TabelaNaoAceitos = ""
         Me.txtCNH.TabIndex = 4
         Me.txtCNH.TextValor = 0.0R
-        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCNH.UsarAceitosNaoAceitos = False
         Me.txtCNH.UseWaitCursor = Nothing
         Me.txtCNH.VlrMaxDecimais = CType(0, Short)
@@ -199,7 +199,7 @@ Partial Class ucLiberacaoCumprimento
         Me.txtNomeCondutor.TabelaNaoAceitos = ""
         Me.txtNomeCondutor.TabIndex = 3
         Me.txtNomeCondutor.TextValor = 0.0R
-        Me.txtNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNomeCondutor.UsarAceitosNaoAceitos = False
         Me.txtNomeCondutor.UseWaitCursor = Nothing
         Me.txtNomeCondutor.VlrMaxDecimais = CType(0, Short)
@@ -245,7 +245,7 @@ Partial Class ucLiberacaoCumprimento
         Me.txtSituacao.TabelaNaoAceitos = ""
         Me.txtSituacao.TabIndex = 2
         Me.txtSituacao.TextValor = 0.0R
-        Me.txtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtSituacao.UsarAceitosNaoAceitos = False
         Me.txtSituacao.UseWaitCursor = Nothing
         Me.txtSituacao.VlrMaxDecimais = CType(0, Short)
@@ -291,7 +291,7 @@ Partial Class ucLiberacaoCumprimento
         Me.txtTipo.TabelaNaoAceitos = ""
         Me.txtTipo.TabIndex = 1
         Me.txtTipo.TextValor = 0.0R
-        Me.txtTipo.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtTipo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtTipo.UsarAceitosNaoAceitos = False
         Me.txtTipo.UseWaitCursor = Nothing
         Me.txtTipo.VlrMaxDecimais = CType(0, Short)

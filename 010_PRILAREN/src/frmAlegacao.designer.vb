@@ -69,7 +69,7 @@ Partial Class frmAlegacao
         Me.prAlegacao.TabelaNaoAceitos = ""
         Me.prAlegacao.TabIndex = 0
         Me.prAlegacao.TextValor = 0.0R
-        Me.prAlegacao.Tipo = JalsaRia.prTextBase.enTipo.Caractere
+        Me.prAlegacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prAlegacao.UsarAceitosNaoAceitos = False
         Me.prAlegacao.UseWaitCursor = Nothing
         Me.prAlegacao.VlrMaxDecimais = CType(0, Short)
@@ -113,7 +113,7 @@ Partial Class frmAlegacao
         Me.prResumo.TabelaNaoAceitos = ""
         Me.prResumo.TabIndex = 1
         Me.prResumo.TextValor = 0.0R
-        Me.prResumo.Tipo = JalsaRia.prTextBase.enTipo.Caractere
+        Me.prResumo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prResumo.UsarAceitosNaoAceitos = False
         Me.prResumo.UseWaitCursor = Nothing
         Me.prResumo.VlrMaxDecimais = CType(0, Short)
@@ -157,7 +157,7 @@ Partial Class frmAlegacao
         Me.prParecer.TabelaNaoAceitos = ""
         Me.prParecer.TabIndex = 2
         Me.prParecer.TextValor = 0.0R
-        Me.prParecer.Tipo = JalsaRia.prTextBase.enTipo.Caractere
+        Me.prParecer.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParecer.UsarAceitosNaoAceitos = False
         Me.prParecer.UseWaitCursor = Nothing
         Me.prParecer.VlrMaxDecimais = CType(0, Short)
@@ -215,7 +215,7 @@ Partial Class frmAlegacao
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 4
         Me.prUltimaAlteracao.TextValor = 0.0R
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Caractere
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         Me.prUltimaAlteracao.VlrMaxDecimais = CType(0, Short)
@@ -260,7 +260,7 @@ Partial Class frmAlegacao
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 5
         Me.prOperador.TextValor = 0.0R
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Caractere
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         Me.prOperador.VlrMaxDecimais = CType(0, Short)

@@ -82,7 +82,7 @@ Partial Class frmAndamentosProcessoLista
         Me.prListaAndamentos.BotoesAlinharAoTopoDoGrid = True
         Me.prListaAndamentos.BotoesFecharAjuda = True
         Me.prListaAndamentos.BotoesLaterais = True
-        Me.prListaAndamentos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.botNenhum
+        Me.prListaAndamentos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaAndamentos.CabecalhoColunasVisivel = True
         Me.prListaAndamentos.CabecalhoMultiLinha = False
         Me.prListaAndamentos.CabecalhoTituloImpressao = Nothing
@@ -96,7 +96,7 @@ Partial Class frmAndamentosProcessoLista
         Me.prListaAndamentos.GridLines = False
         Me.prListaAndamentos.InfoStatus = ""
         Me.prListaAndamentos.ItemEDSelecionado = Nothing
-        Me.prListaAndamentos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Largura75
+        Me.prListaAndamentos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaAndamentos.LinhaColunaBaseZERO = True
         Me.prListaAndamentos.ListaDragImage = Nothing
         Me.prListaAndamentos.Location = New System.Drawing.Point(2, 2)
@@ -137,7 +137,7 @@ Partial Class frmAndamentosProcessoLista
         Me.cmbCodProcPen.SomenteMaiusculas = False
         Me.cmbCodProcPen.Sorted = False
         Me.cmbCodProcPen.TabIndex = 43
-        Me.cmbCodProcPen.Tipo = JalsaRia.CFunGen.enTipo.Texto
+        Me.cmbCodProcPen.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbCodProcPen.UsarHistorico = True
         Me.cmbCodProcPen.Value = Nothing
         Me.cmbCodProcPen.ValueCol = 1

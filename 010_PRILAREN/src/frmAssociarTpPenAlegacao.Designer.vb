@@ -26,7 +26,7 @@ Partial Class frmAssociarTpPenAlegacao
         Dim ColunaAssociacaoED7 As JalsaRia.ColunaAssociacaoED = New JalsaRia.ColunaAssociacaoED
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAssociarTpPenAlegacao))
         Me.prOk = New JalsaRia.prOkCancelarAjuda
-        Me.prAssoc = New JalsaRia.prAssociacao
+        Me.prAssoc = New prAssociacao
         Me.PrFrame1 = New JalsaRia.prFrame
         Me.prTipoProcPenalidade = New JalsaRia.prTextBox
         Me.optNao = New System.Windows.Forms.RadioButton
@@ -69,8 +69,8 @@ Partial Class frmAssociarTpPenAlegacao
         ColunaAssociacaoED6.ReadOnlyListaDireita = True
         ColunaAssociacaoED6.ReadOnlyListaEsquerda = True
         ColunaAssociacaoED6.Tabela_Dominio = ""
-        ColunaAssociacaoED6.Tag = JalsaRia.BaseColunaED.enTypeTag.NÃO
-        ColunaAssociacaoED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTO
+        ColunaAssociacaoED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaAssociacaoED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaAssociacaoED6.Visible = Nothing
         ColunaAssociacaoED6.VisibleListaDireita = True
         ColunaAssociacaoED6.VisibleListaEsquerda = True
@@ -90,8 +90,8 @@ Partial Class frmAssociarTpPenAlegacao
         ColunaAssociacaoED7.ReadOnlyListaDireita = True
         ColunaAssociacaoED7.ReadOnlyListaEsquerda = True
         ColunaAssociacaoED7.Tabela_Dominio = ""
-        ColunaAssociacaoED7.Tag = JalsaRia.BaseColunaED.enTypeTag.NÃO
-        ColunaAssociacaoED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTO
+        ColunaAssociacaoED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaAssociacaoED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaAssociacaoED7.Visible = Nothing
         ColunaAssociacaoED7.VisibleListaDireita = True
         ColunaAssociacaoED7.VisibleListaEsquerda = True
@@ -149,7 +149,7 @@ Partial Class frmAssociarTpPenAlegacao
         Me.prTipoProcPenalidade.TabelaAceitos = ""
         Me.prTipoProcPenalidade.TabelaNaoAceitos = ""
         Me.prTipoProcPenalidade.TabIndex = 24
-        Me.prTipoProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.TEXTO
+        Me.prTipoProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prTipoProcPenalidade.UseWaitCursor = Nothing
         '
@@ -209,7 +209,7 @@ Partial Class frmAssociarTpPenAlegacao
 
     End Sub
     Friend WithEvents prOk As JalsaRia.prOkCancelarAjuda
-    Friend WithEvents prAssoc As JalsaRia.prAssociacao
+    Friend WithEvents prAssoc As prAssociacao
     Friend WithEvents PrFrame1 As JalsaRia.prFrame
     Friend WithEvents prTipoProcPenalidade As JalsaRia.prTextBox
     Friend WithEvents optNao As System.Windows.Forms.RadioButton

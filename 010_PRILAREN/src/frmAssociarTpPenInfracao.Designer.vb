@@ -27,7 +27,7 @@ Partial Class frmAssociarTpPenInfracao
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAssociarTpPenInfracao))
         Me.prOk = New JalsaRia.prOkCancelarAjuda
         Me.btnLocalizar = New JalsaRia.prButton
-        Me.PrAssoc = New JalsaRia.prAssociacao
+        Me.PrAssoc = New prAssociacao
         Me.PrFrame1 = New JalsaRia.prFrame
         Me.prTipoProcPenalidade = New JalsaRia.prTextBox
         Me.prAmparoLegal = New JalsaRia.prCombo
@@ -79,8 +79,8 @@ Partial Class frmAssociarTpPenInfracao
         PRCOLUMASS.ReadOnlyListaDireita = True
         PRCOLUMASS.ReadOnlyListaEsquerda = True
         PRCOLUMASS.Tabela_Dominio = ""
-        PRCOLUMASS.Tag = JalsaRia.BaseColunaED.enTypeTag.ttTexto
-        PRCOLUMASS.Type = JalsaRia.BaseColunaED.enTypeColunm.ctTextBox
+        PRCOLUMASS.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PRCOLUMASS.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PRCOLUMASS.Visible = Nothing
         PRCOLUMASS.VisibleListaDireita = True
         PRCOLUMASS.VisibleListaEsquerda = True
@@ -100,8 +100,8 @@ Partial Class frmAssociarTpPenInfracao
         PRCOLUMASS1.ReadOnlyListaDireita = True
         PRCOLUMASS1.ReadOnlyListaEsquerda = True
         PRCOLUMASS1.Tabela_Dominio = ""
-        PRCOLUMASS1.Tag = JalsaRia.BaseColunaED.enTypeTag.ttTexto
-        PRCOLUMASS1.Type = JalsaRia.BaseColunaED.enTypeColunm.ctTextBox
+        PRCOLUMASS1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PRCOLUMASS1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PRCOLUMASS1.Visible = Nothing
         PRCOLUMASS1.VisibleListaDireita = True
         PRCOLUMASS1.VisibleListaEsquerda = True
@@ -160,7 +160,7 @@ Partial Class frmAssociarTpPenInfracao
         Me.prTipoProcPenalidade.TabelaAceitos = ""
         Me.prTipoProcPenalidade.TabelaNaoAceitos = ""
         Me.prTipoProcPenalidade.TabIndex = 132
-        Me.prTipoProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.tipoTexto
+        Me.prTipoProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prTipoProcPenalidade.UseWaitCursor = Nothing
         '
@@ -211,7 +211,7 @@ Partial Class frmAssociarTpPenInfracao
     End Sub
     Friend WithEvents prOk As JalsaRia.prOkCancelarAjuda
     Friend WithEvents btnLocalizar As JalsaRia.prButton
-    Friend WithEvents PrAssoc As JalsaRia.prAssociacao
+    Friend WithEvents PrAssoc As prAssociacao
     Friend WithEvents PrFrame1 As JalsaRia.prFrame
     Friend WithEvents prAmparoLegal As JalsaRia.prCombo
     Friend WithEvents prTipoProcPenalidade As JalsaRia.prTextBox

@@ -102,7 +102,7 @@ Partial Class frmAutorizacao
         Me.prPrazoValidade.ComMascara = True
         Me.prPrazoValidade.DataMaxima = ""
         Me.prPrazoValidade.DataMinima = ""
-        Me.prPrazoValidade.Estilo = JalsaRia.prDataHora.TipoEstilo.DATA
+        Me.prPrazoValidade.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prPrazoValidade.ExibeCalendario = False
         Me.prPrazoValidade.HM = "0000"
         Me.prPrazoValidade.HMS = "000000"
@@ -158,7 +158,7 @@ Partial Class frmAutorizacao
         Me.prTpAutorizacao.SomenteMaiusculas = False
         Me.prTpAutorizacao.Sorted = False
         Me.prTpAutorizacao.TabIndex = 3
-        Me.prTpAutorizacao.Tipo = JalsaRia.CFunGen.enTipo.STRING_
+        Me.prTpAutorizacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTpAutorizacao.UsarHistorico = False
         Me.prTpAutorizacao.Value = Nothing
         Me.prTpAutorizacao.ValueCol = 1
@@ -180,7 +180,7 @@ Partial Class frmAutorizacao
         Me.prDataUtilizacao.DataMaxima = ""
         Me.prDataUtilizacao.DataMinima = ""
         Me.prDataUtilizacao.Enabled = False
-        Me.prDataUtilizacao.Estilo = JalsaRia.prDataHora.TipoEstilo.DATA
+        Me.prDataUtilizacao.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataUtilizacao.ExibeCalendario = False
         Me.prDataUtilizacao.HM = "0000"
         Me.prDataUtilizacao.HMS = "000000"

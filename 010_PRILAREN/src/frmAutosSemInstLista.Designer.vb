@@ -84,7 +84,7 @@ Partial Class frmAutosSemInstLista
         Me.prLstAutoInfr.BotoesAlinharAoTopoDoGrid = True
         Me.prLstAutoInfr.BotoesFecharAjuda = True
         Me.prLstAutoInfr.BotoesLaterais = True
-        Me.prLstAutoInfr.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prLstAutoInfr.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLstAutoInfr.CabecalhoColunasVisivel = True
         Me.prLstAutoInfr.CabecalhoMultiLinha = False
         Me.prLstAutoInfr.CabecalhoTituloImpressao = Nothing
@@ -106,8 +106,8 @@ Partial Class frmAutosSemInstLista
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 98
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -126,8 +126,8 @@ Partial Class frmAutosSemInstLista
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 75
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -146,8 +146,8 @@ Partial Class frmAutosSemInstLista
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 118
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -166,8 +166,8 @@ Partial Class frmAutosSemInstLista
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 108
         Me.prLstAutoInfr.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})
@@ -178,7 +178,7 @@ Partial Class frmAutosSemInstLista
         Me.prLstAutoInfr.GridLines = False
         Me.prLstAutoInfr.InfoStatus = ""
         Me.prLstAutoInfr.ItemEDSelecionado = Nothing
-        Me.prLstAutoInfr.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Media
+        Me.prLstAutoInfr.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLstAutoInfr.LinhaColunaBaseZERO = True
         Me.prLstAutoInfr.ListaDragImage = Nothing
         Me.prLstAutoInfr.Location = New System.Drawing.Point(0, 0)

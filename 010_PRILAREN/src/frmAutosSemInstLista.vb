@@ -17,8 +17,8 @@ Public Class frmAutosSemInstLista
             ZALVORO.CGpnGen.gSubSetaDadosSessao(objRN)
 
             Dim objED As New ZALVORO.GpnAutoInfrSemInstWS.autoInfrSemInstED
-            Dim objPropriedadeLista As New ZALVORO.GpnAutoInfrSemInstWS.propriedadesLista
-            Dim itens() As ZALVORO.GpnAutoInfrSemInstWS.autoInfrSemInstED = objRN.lista(objED, objPropriedadeLista)
+            ' The service lists by the record alone (listaAutoInfrSemInst).
+            Dim itens() As ZALVORO.GpnAutoInfrSemInstWS.autoInfrSemInstED = objRN.listaAutoInfrSemInst(objED)
 
             ' lista can return Nothing; the list then stays empty and Details and Edit end up
             ' disabled below.

@@ -56,7 +56,7 @@ Partial Class frmCadastroTexto
         Me.ddlTipoTexto.SomenteMaiusculas = False
         Me.ddlTipoTexto.Sorted = True
         Me.ddlTipoTexto.TabIndex = 0
-        Me.ddlTipoTexto.Tipo = JalsaRia.CFunGen.enTipo.tpChar
+        Me.ddlTipoTexto.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.ddlTipoTexto.UsarHistorico = False
         Me.ddlTipoTexto.Value = Nothing
         Me.ddlTipoTexto.ValueCol = 0
@@ -102,7 +102,7 @@ Partial Class frmCadastroTexto
         Me.txtDescricao.TabelaNaoAceitos = ""
         Me.txtDescricao.TabIndex = 1
         Me.txtDescricao.TextValor = 0
-        Me.txtDescricao.Tipo = JalsaRia.prTextBase.enTipo.tpChar
+        Me.txtDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDescricao.UsarAceitosNaoAceitos = True
         Me.txtDescricao.UseWaitCursor = Nothing
         Me.txtDescricao.VlrMaxDecimais = CType(0, Short)
@@ -163,7 +163,7 @@ Partial Class frmCadastroTexto
         Me.prTexto.TabelaNaoAceitos = ""
         Me.prTexto.TabIndex = 2
         Me.prTexto.TextValor = 0
-        Me.prTexto.Tipo = JalsaRia.prTextBase.enTipo.tpChar
+        Me.prTexto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTexto.UsarAceitosNaoAceitos = False
         Me.prTexto.UseWaitCursor = Nothing
         Me.prTexto.VlrMaxDecimais = CType(0, Short)

@@ -103,7 +103,7 @@ Partial Class frmCancelaRecohimentoCnh
         Me.prMotivo.TabelaNaoAceitos = ""
         Me.prMotivo.TabIndex = 11
         Me.prMotivo.TextValor = 0
-        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMotivo.UsarAceitosNaoAceitos = False
         Me.prMotivo.UseWaitCursor = Nothing
         Me.prMotivo.VlrMaxDecimais = CType(0, Short)
@@ -147,7 +147,7 @@ Partial Class frmCancelaRecohimentoCnh
         Me.prSeqRecolhe.TabelaNaoAceitos = ""
         Me.prSeqRecolhe.TabIndex = 10
         Me.prSeqRecolhe.TextValor = 0
-        Me.prSeqRecolhe.Tipo = JalsaRia.prTextBase.enTipo.numerico
+        Me.prSeqRecolhe.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSeqRecolhe.UsarAceitosNaoAceitos = False
         Me.prSeqRecolhe.UseWaitCursor = Nothing
         Me.prSeqRecolhe.VlrMaxDecimais = CType(0, Short)

@@ -64,7 +64,7 @@ Partial Class frmCancelarJulgamento
         Me.txtProcPenal.TabelaAceitos = ""
         Me.txtProcPenal.TabelaNaoAceitos = ""
         Me.txtProcPenal.TabIndex = 2
-        Me.txtProcPenal.Tipo = JalsaRia.prTextBase.enTipo.prTipoCaracter
+        Me.txtProcPenal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtProcPenal.UsarAceitosNaoAceitos = False
         Me.txtProcPenal.UseWaitCursor = Nothing
         '
@@ -101,7 +101,7 @@ Partial Class frmCancelarJulgamento
         Me.prMotivoCanc.Size = New System.Drawing.Size(591, 21)
         Me.prMotivoCanc.Sorted = False
         Me.prMotivoCanc.TabIndex = 3
-        Me.prMotivoCanc.Tipo = JalsaRia.CFunGen.enTipo.prCombo
+        Me.prMotivoCanc.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prMotivoCanc.UsarHistorico = False
         Me.prMotivoCanc.Value = Nothing
         Me.prMotivoCanc.ValueCol = 0

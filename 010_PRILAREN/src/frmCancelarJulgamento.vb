@@ -3,7 +3,6 @@ Imports ZALVORO.GpnMotivoCancelamentoJulgamentoWS
 Imports JalsaRia.CFunGen
 Imports ZALVORO.GpnProcessoPenalidadeWS
 Imports ZALVORO.GpnDefesaRecursoWS
-Imports ObveTra.CMfTransacao
 Imports JalsaRia
 Imports ZALVORO.GpnJulgamentoWS
 Imports ZALVORO.CGpnGen
@@ -22,7 +21,7 @@ Public Class frmCancelarJulgamento
         enTelaCancelaRec2Instancia = 4
     End Enum
     Private moPpED As New pesquisaProcessoED
-    Private moDefRec As defesaRecursoED = Nothing
+    Private moDefRec As GpnDefesaRecursoWS.defesaRecursoED = Nothing
     Private mbOK As Boolean = False
     Public Function CarregaForm(ByVal iTela As enumTela, ByVal oPpED As pesquisaProcessoED) As Boolean
 
@@ -258,7 +257,7 @@ Public Class frmCancelarJulgamento
             Dim vCampo As Object = Nothing
             Dim vCampos As Object = Nothing
             vCampos = CreateObject("PRGPDLIB.DADOSSERVICOED")
-            Dim oTrn As Object = New ObveTra.CMfTransacao
+            Dim oTrn As Object = CreateObject("ObveTra.CMfTransacao")
 
             vCampos.campos = oTrn.NewCollection
 

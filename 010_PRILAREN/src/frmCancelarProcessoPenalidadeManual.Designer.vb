@@ -81,7 +81,7 @@ Partial Class frmCancelarProcessoPenalidadeManual
         Me.prProcessoPenalidade.TabelaAceitos = ""
         Me.prProcessoPenalidade.TabelaNaoAceitos = ""
         Me.prProcessoPenalidade.TabIndex = 1
-        Me.prProcessoPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prProcessoPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prProcessoPenalidade.UsarAceitosNaoAceitos = False
         Me.prProcessoPenalidade.UseWaitCursor = Nothing
         '
@@ -119,7 +119,7 @@ Partial Class frmCancelarProcessoPenalidadeManual
         Me.prCondutor.TabelaAceitos = ""
         Me.prCondutor.TabelaNaoAceitos = ""
         Me.prCondutor.TabIndex = 2
-        Me.prCondutor.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCondutor.UsarAceitosNaoAceitos = False
         Me.prCondutor.UseWaitCursor = Nothing
         '
@@ -157,7 +157,7 @@ Partial Class frmCancelarProcessoPenalidadeManual
         Me.prCNH.TabelaAceitos = ""
         Me.prCNH.TabelaNaoAceitos = ""
         Me.prCNH.TabIndex = 3
-        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCNH.UsarAceitosNaoAceitos = False
         Me.prCNH.UseWaitCursor = Nothing
         '
@@ -193,7 +193,7 @@ Partial Class frmCancelarProcessoPenalidadeManual
         Me.prCategoria.TabelaAceitos = ""
         Me.prCategoria.TabelaNaoAceitos = ""
         Me.prCategoria.TabIndex = 4
-        Me.prCategoria.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prCategoria.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCategoria.UsarAceitosNaoAceitos = False
         Me.prCategoria.UseWaitCursor = Nothing
         '
@@ -231,7 +231,7 @@ Partial Class frmCancelarProcessoPenalidadeManual
         Me.prTipoProcessoPenalidade.TabelaAceitos = ""
         Me.prTipoProcessoPenalidade.TabelaNaoAceitos = ""
         Me.prTipoProcessoPenalidade.TabIndex = 5
-        Me.prTipoProcessoPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prTipoProcessoPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoProcessoPenalidade.UsarAceitosNaoAceitos = False
         Me.prTipoProcessoPenalidade.UseWaitCursor = Nothing
         '

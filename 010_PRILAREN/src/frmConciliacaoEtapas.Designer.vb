@@ -93,7 +93,7 @@ Partial Class frmConciliacaoEtapas
         Me.prCodBcaUF.TabelaNaoAceitos = ""
         Me.prCodBcaUF.TabIndex = 2
         Me.prCodBcaUF.TextValor = 0R
-        Me.prCodBcaUF.Tipo = JalsaRia.prTextBase.enTipo.Numero
+        Me.prCodBcaUF.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodBcaUF.UsarAceitosNaoAceitos = False
         Me.prCodBcaUF.UseWaitCursor = Nothing
         Me.prCodBcaUF.VlrMaxDecimais = CType(0, Short)
@@ -137,7 +137,7 @@ Partial Class frmConciliacaoEtapas
         Me.prCodBcaRS.TabelaNaoAceitos = ""
         Me.prCodBcaRS.TabIndex = 1
         Me.prCodBcaRS.TextValor = 0R
-        Me.prCodBcaRS.Tipo = JalsaRia.prTextBase.enTipo.Numero
+        Me.prCodBcaRS.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodBcaRS.UsarAceitosNaoAceitos = False
         Me.prCodBcaRS.UseWaitCursor = Nothing
         Me.prCodBcaRS.VlrMaxDecimais = CType(0, Short)

@@ -80,7 +80,7 @@ Partial Class frmConfirmaImpDoc
         Me.prlDoc.BotaoRodapeVisible = False
         Me.prlDoc.BotoesFecharAjuda = True
         Me.prlDoc.BotoesLaterais = True
-        Me.prlDoc.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.nenhum
+        Me.prlDoc.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlDoc.CabecalhoMultiLinha = False
         Me.prlDoc.CabecalhoTituloImpressao = Nothing
         Me.prlDoc.CausesValidation = Nothing
@@ -100,8 +100,8 @@ Partial Class frmConfirmaImpDoc
         ColunaED1.ReadOnly_ = False
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.check
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.CheckBox
         ColunaED1.Visible = True
         ColunaED1.Width = 30
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -120,8 +120,8 @@ Partial Class frmConfirmaImpDoc
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.prCaixaTexto
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -140,8 +140,8 @@ Partial Class frmConfirmaImpDoc
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.prCaixaTexto
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = False
         ColunaED3.Width = 100
         Me.prlDoc.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3})
@@ -151,12 +151,12 @@ Partial Class frmConfirmaImpDoc
         Me.prlDoc.ExecutaEventoMenuClick = True
         Me.prlDoc.InfoStatus = ""
         Me.prlDoc.ItemEDSelecionado = Nothing
-        Me.prlDoc.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.normal
+        Me.prlDoc.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlDoc.LinhaColunaBaseZERO = True
         Me.prlDoc.Location = New System.Drawing.Point(0, 25)
         Me.prlDoc.MultiSelect = True
         Me.prlDoc.Name = "prlDoc"
-        Me.prlDoc.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.[Default]
+        Me.prlDoc.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.prlDoc.PermitirExclusaoLinhasPeloUsuario = False
         Me.prlDoc.PermitirInclusaoLinhasPeloUsuario = False
         Me.prlDoc.Size = New System.Drawing.Size(470, 240)

@@ -59,7 +59,7 @@ Partial Class frmConsultaFluxoTpProcPen
         Me.cmbTpProcPenalidade.SomenteMaiusculas = False
         Me.cmbTpProcPenalidade.Sorted = True
         Me.cmbTpProcPenalidade.TabIndex = 0
-        Me.cmbTpProcPenalidade.Tipo = JalsaRia.CFunGen.enTipo.Int
+        Me.cmbTpProcPenalidade.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.cmbTpProcPenalidade.UsarHistorico = False
         Me.cmbTpProcPenalidade.Value = Nothing
         Me.cmbTpProcPenalidade.ValueCol = 0

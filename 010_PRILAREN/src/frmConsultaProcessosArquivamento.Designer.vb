@@ -113,7 +113,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prListaArquivamento.BotoesAlinharAoTopoDoGrid = True
         Me.prListaArquivamento.BotoesFecharAjuda = True
         Me.prListaArquivamento.BotoesLaterais = True
-        Me.prListaArquivamento.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Todos
+        Me.prListaArquivamento.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.MostrarNaDireita
         Me.prListaArquivamento.CabecalhoColunasVisivel = True
         Me.prListaArquivamento.CabecalhoMultiLinha = False
         Me.prListaArquivamento.CabecalhoTituloImpressao = Nothing
@@ -168,8 +168,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 142
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -188,8 +188,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED16.ReadOnly_ = True
         ColunaED16.Somatorio = False
         ColunaED16.Tabela_Dominio = ""
-        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 121
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -208,8 +208,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 62
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -228,8 +228,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 74
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -248,8 +248,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 101
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -268,8 +268,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 106
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -288,8 +288,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 114
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -308,8 +308,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 133
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -328,8 +328,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.dTag
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 92
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -348,8 +348,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED9.ReadOnly_ = True
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
-        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 75
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -368,8 +368,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED10.ReadOnly_ = True
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 55
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -388,8 +388,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED11.ReadOnly_ = True
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 148
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -408,8 +408,8 @@ Partial Class frmConsultaProcessosArquivamento
         ColunaED12.ReadOnly_ = True
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
-        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.sTag
-        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox_MaskedTextBox
+        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = False
         ColunaED12.Width = 88
         Me.prListaArquivamento.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED16, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11, ColunaED12})
@@ -433,7 +433,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prListaArquivamento.GridLines = True
         Me.prListaArquivamento.InfoStatus = ""
         Me.prListaArquivamento.ItemEDSelecionado = Nothing
-        Me.prListaArquivamento.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.padrao
+        Me.prListaArquivamento.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaArquivamento.LinhaColunaBaseZERO = True
         Me.prListaArquivamento.ListaDragImage = Nothing
         Me.prListaArquivamento.Location = New System.Drawing.Point(0, 0)
@@ -486,7 +486,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.cmbTipoInstauracao.SomenteMaiusculas = False
         Me.cmbTipoInstauracao.Sorted = False
         Me.cmbTipoInstauracao.TabIndex = 46
-        Me.cmbTipoInstauracao.Tipo = JalsaRia.CFunGen.enTipo.Critério
+        Me.cmbTipoInstauracao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbTipoInstauracao.UsarHistorico = False
         Me.cmbTipoInstauracao.Value = Nothing
         Me.cmbTipoInstauracao.ValueCol = 1
@@ -517,7 +517,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prDthInicio.ComMascara = True
         Me.prDthInicio.DataMaxima = ""
         Me.prDthInicio.DataMinima = ""
-        Me.prDthInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.DataEHora
+        Me.prDthInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDthInicio.ExibeCalendario = False
         Me.prDthInicio.HM = "0000"
         Me.prDthInicio.HMS = "000000"
@@ -543,7 +543,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prDthInicio.TabelaAceitos = ""
         Me.prDthInicio.TabelaNaoAceitos = ""
         Me.prDthInicio.TabIndex = 42
-        Me.prDthInicio.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDthInicio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthInicio.UsarAceitosNaoAceitos = False
         Me.prDthInicio.UseWaitCursor = Nothing
         Me.prDthInicio.ValorObrigatorio = False
@@ -593,7 +593,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prDthFim.ComMascara = True
         Me.prDthFim.DataMaxima = ""
         Me.prDthFim.DataMinima = ""
-        Me.prDthFim.Estilo = JalsaRia.prDataHora.TipoEstilo.DataEHora
+        Me.prDthFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDthFim.ExibeCalendario = False
         Me.prDthFim.HM = "0000"
         Me.prDthFim.HMS = "000000"
@@ -619,7 +619,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prDthFim.TabelaAceitos = ""
         Me.prDthFim.TabelaNaoAceitos = ""
         Me.prDthFim.TabIndex = 43
-        Me.prDthFim.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDthFim.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthFim.UsarAceitosNaoAceitos = False
         Me.prDthFim.UseWaitCursor = Nothing
         Me.prDthFim.ValorObrigatorio = False
@@ -658,7 +658,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.cboOrigem.SomenteMaiusculas = False
         Me.cboOrigem.Sorted = False
         Me.cboOrigem.TabIndex = 47
-        Me.cboOrigem.Tipo = JalsaRia.CFunGen.enTipo.Critério
+        Me.cboOrigem.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboOrigem.UsarHistorico = False
         Me.cboOrigem.Value = Nothing
         Me.cboOrigem.ValueCol = 0
@@ -689,7 +689,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prCmbAgrupador.SomenteMaiusculas = False
         Me.prCmbAgrupador.Sorted = False
         Me.prCmbAgrupador.TabIndex = 50
-        Me.prCmbAgrupador.Tipo = JalsaRia.CFunGen.enTipo.Critério
+        Me.prCmbAgrupador.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCmbAgrupador.UsarHistorico = False
         Me.prCmbAgrupador.Value = Nothing
         Me.prCmbAgrupador.ValueCol = 0
@@ -721,7 +721,7 @@ Partial Class frmConsultaProcessosArquivamento
         Me.prCmbLocal.SomenteMaiusculas = False
         Me.prCmbLocal.Sorted = False
         Me.prCmbLocal.TabIndex = 51
-        Me.prCmbLocal.Tipo = JalsaRia.CFunGen.enTipo.Critério
+        Me.prCmbLocal.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCmbLocal.UsarHistorico = False
         Me.prCmbLocal.Value = Nothing
         Me.prCmbLocal.ValueCol = 0

@@ -101,7 +101,7 @@ Public Class frmConsultaProcessosArquivamento
             If chkLBTiposProcesso.CheckedItems.Count > 0 Then
                 Dim aTpProc(chkLBTiposProcesso.CheckedItems.Count - 1) As Integer?
                 Dim i As Integer = 0
-                For Each tpProc As tipoProcessoPenalidadeED In chkLBTiposProcesso.CheckedItems
+                For Each tpProc As GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED In chkLBTiposProcesso.CheckedItems
                     aTpProc(i) = tpProc.codTpProcPenl
                     i += 1
                 Next
@@ -117,17 +117,17 @@ Public Class frmConsultaProcessosArquivamento
 
             If chkEvento705.Checked Then
                 ReDim Preserve eventos(UBound(eventos) + 1)
-                eventos(UBound(eventos)) = codigoEventoEnum.AguardaArquivamento
+                eventos(UBound(eventos)) = codigoEventoEnum.ARQUIVAMENTO_PROCESSO
             End If
 
             If chkEvento706.Checked Then
                 ReDim Preserve eventos(UBound(eventos) + 1)
-                eventos(UBound(eventos)) = codigoEventoEnum.AguardaDevolucaoCNH
+                eventos(UBound(eventos)) = codigoEventoEnum.DEVOLUCAO_CNH
             End If
 
             If chkEvento799.Checked Then
                 ReDim Preserve eventos(UBound(eventos) + 1)
-                eventos(UBound(eventos)) = codigoEventoEnum.FluxoFinalizado
+                eventos(UBound(eventos)) = codigoEventoEnum.FIM_FLUXO_PROCESSO
             End If
 
             tmpProcesso.codEventos = eventos
@@ -378,7 +378,7 @@ Public Class frmConsultaProcessosArquivamento
 
     Private Sub MontaChkBoxTiposProcesso()
         Try
-            Dim tiposProcesso As tipoProcessoPenalidadeED() = Nothing
+            Dim tiposProcesso As GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED() = Nothing
 
             Dim cpm As Boolean = goGeral.MTM.setor.ToString.Equals("CPM")
 
@@ -401,7 +401,7 @@ Public Class frmConsultaProcessosArquivamento
             gSubSetaDadosSessao(proxyWS)
 
             ' cria o critério
-            Dim tmp As New tipoProcessoPenalidadeED
+            Dim tmp As New GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED
             tmp.indAtivo = "S"
             If cmbTipoInstauracao.Value > 0 Then
                 tmp.tpInstauracao = cmbTipoInstauracao.Value
@@ -412,7 +412,7 @@ Public Class frmConsultaProcessosArquivamento
 
             If Not tiposProcesso Is Nothing Then
                 If tiposProcesso.Length > 0 Then
-                    For Each tipoProcesso As tipoProcessoPenalidadeED In tiposProcesso
+                    For Each tipoProcesso As GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED In tiposProcesso
                         ' For the CPM setor, only type 13 is listed and checked, and the list is
                         ' disabled below so it cannot be unchecked. Index 0 is that item because
                         ' nothing else is added in this branch. Other setores never see type 13.

@@ -392,7 +392,7 @@ Public Class frmDetalhesProcesso
                                             End If
                                         ElseIf loAndProcEd.processoPenalidadeED.codTpProcPenl = 16 Then
                                             If Not loAndProcEd.detalhesResultadoED Is Nothing Then
-                                                Dim lucPenResMig As New ucProcessoMigrado16(loAndProcEd.processoPenalidadeED)
+                                                Dim lucPenResMig As New ucProcessoMigrado(loAndProcEd)
                                                 lucPenResMig.Dock = DockStyle.Fill
                                                 pnlBase.Controls.Add(lucPenResMig)
                                             End If

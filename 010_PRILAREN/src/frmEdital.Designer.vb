@@ -116,7 +116,7 @@ Partial Class frmEdital
         Me.prDtEnvio.TabelaNaoAceitos = ""
         Me.prDtEnvio.TabIndex = 6
         Me.prDtEnvio.TextValor = 0
-        Me.prDtEnvio.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDtEnvio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDtEnvio.UsarAceitosNaoAceitos = False
         Me.prDtEnvio.UseWaitCursor = Nothing
         Me.prDtEnvio.VlrMaxDecimais = CType(0, Short)
@@ -160,7 +160,7 @@ Partial Class frmEdital
         Me.prLocalPublicacao.TabelaNaoAceitos = ""
         Me.prLocalPublicacao.TabIndex = 5
         Me.prLocalPublicacao.TextValor = 0
-        Me.prLocalPublicacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prLocalPublicacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prLocalPublicacao.UsarAceitosNaoAceitos = False
         Me.prLocalPublicacao.UseWaitCursor = Nothing
         Me.prLocalPublicacao.VlrMaxDecimais = CType(0, Short)
@@ -204,7 +204,7 @@ Partial Class frmEdital
         Me.prQtdProcNotif.TabelaNaoAceitos = ""
         Me.prQtdProcNotif.TabIndex = 4
         Me.prQtdProcNotif.TextValor = 0
-        Me.prQtdProcNotif.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prQtdProcNotif.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prQtdProcNotif.UsarAceitosNaoAceitos = False
         Me.prQtdProcNotif.UseWaitCursor = Nothing
         Me.prQtdProcNotif.VlrMaxDecimais = CType(0, Short)
@@ -248,7 +248,7 @@ Partial Class frmEdital
         Me.prDtCancelamento.TabelaNaoAceitos = ""
         Me.prDtCancelamento.TabIndex = 3
         Me.prDtCancelamento.TextValor = 0
-        Me.prDtCancelamento.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDtCancelamento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDtCancelamento.UsarAceitosNaoAceitos = False
         Me.prDtCancelamento.UseWaitCursor = Nothing
         Me.prDtCancelamento.VlrMaxDecimais = CType(0, Short)
@@ -292,7 +292,7 @@ Partial Class frmEdital
         Me.prDtPublicacao.TabelaNaoAceitos = ""
         Me.prDtPublicacao.TabIndex = 2
         Me.prDtPublicacao.TextValor = 0
-        Me.prDtPublicacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDtPublicacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDtPublicacao.UsarAceitosNaoAceitos = False
         Me.prDtPublicacao.UseWaitCursor = Nothing
         Me.prDtPublicacao.VlrMaxDecimais = CType(0, Short)
@@ -336,7 +336,7 @@ Partial Class frmEdital
         Me.prDtConfirmacao.TabelaNaoAceitos = ""
         Me.prDtConfirmacao.TabIndex = 1
         Me.prDtConfirmacao.TextValor = 0
-        Me.prDtConfirmacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDtConfirmacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDtConfirmacao.UsarAceitosNaoAceitos = False
         Me.prDtConfirmacao.UseWaitCursor = Nothing
         Me.prDtConfirmacao.VlrMaxDecimais = CType(0, Short)
@@ -380,7 +380,7 @@ Partial Class frmEdital
         Me.prDtGeracao.TabelaNaoAceitos = ""
         Me.prDtGeracao.TabIndex = 0
         Me.prDtGeracao.TextValor = 0
-        Me.prDtGeracao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDtGeracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDtGeracao.UsarAceitosNaoAceitos = False
         Me.prDtGeracao.UseWaitCursor = Nothing
         Me.prDtGeracao.VlrMaxDecimais = CType(0, Short)
@@ -452,7 +452,7 @@ Partial Class frmEdital
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = False
         Me.PrLista1.BotoesLaterais = False
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoColunasVisivel = True
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
@@ -474,8 +474,8 @@ Partial Class frmEdital
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.nulo
-        ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.prTexto
+        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 97
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -494,8 +494,8 @@ Partial Class frmEdital
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.nulo
-        ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.prTexto
+        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 65
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -514,8 +514,8 @@ Partial Class frmEdital
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.nulo
-        ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.prTexto
+        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 84
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -534,8 +534,8 @@ Partial Class frmEdital
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.nulo
-        ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.prTexto
+        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 80
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})
@@ -547,7 +547,7 @@ Partial Class frmEdital
         Me.PrLista1.GridLines = False
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais._75
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.ListaDragImage = Nothing
         Me.PrLista1.Location = New System.Drawing.Point(3, 3)
@@ -613,7 +613,7 @@ Partial Class frmEdital
         Me.prTipoDocumento.TabelaNaoAceitos = ""
         Me.prTipoDocumento.TabIndex = 1
         Me.prTipoDocumento.TextValor = 0
-        Me.prTipoDocumento.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prTipoDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoDocumento.UsarAceitosNaoAceitos = False
         Me.prTipoDocumento.UseWaitCursor = Nothing
         Me.prTipoDocumento.VlrMaxDecimais = CType(0, Short)
@@ -657,7 +657,7 @@ Partial Class frmEdital
         Me.prSituacao.TabelaNaoAceitos = ""
         Me.prSituacao.TabIndex = 0
         Me.prSituacao.TextValor = 0
-        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacao.UsarAceitosNaoAceitos = False
         Me.prSituacao.UseWaitCursor = Nothing
         Me.prSituacao.VlrMaxDecimais = CType(0, Short)
@@ -701,7 +701,7 @@ Partial Class frmEdital
         Me.prTxtObservacao.TabelaNaoAceitos = ""
         Me.prTxtObservacao.TabIndex = 7
         Me.prTxtObservacao.TextValor = 0
-        Me.prTxtObservacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prTxtObservacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtObservacao.UsarAceitosNaoAceitos = False
         Me.prTxtObservacao.UseWaitCursor = Nothing
         Me.prTxtObservacao.VlrMaxDecimais = CType(0, Short)

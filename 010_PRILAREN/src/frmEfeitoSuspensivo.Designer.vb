@@ -117,7 +117,7 @@ Partial Class frmEfeitoSuspensivo
         Me.txtDataInicio.TabelaNaoAceitos = ""
         Me.txtDataInicio.TabIndex = 1
         Me.txtDataInicio.TextValor = 0
-        Me.txtDataInicio.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtDataInicio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataInicio.UsarAceitosNaoAceitos = False
         Me.txtDataInicio.UseWaitCursor = Nothing
         Me.txtDataInicio.VlrMaxDecimais = CType(0, Short)
@@ -148,7 +148,7 @@ Partial Class frmEfeitoSuspensivo
         Me.cboMotivo.SomenteMaiusculas = False
         Me.cboMotivo.Sorted = False
         Me.cboMotivo.TabIndex = 0
-        Me.cboMotivo.Tipo = JalsaRia.CFunGen.enTipo.TipoInt
+        Me.cboMotivo.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.cboMotivo.UsarHistorico = False
         Me.cboMotivo.Value = Nothing
         Me.cboMotivo.ValueCol = 1
@@ -206,7 +206,7 @@ Partial Class frmEfeitoSuspensivo
         Me.txtNroProtocolo.TabelaNaoAceitos = ""
         Me.txtNroProtocolo.TabIndex = 8
         Me.txtNroProtocolo.TextValor = 0
-        Me.txtNroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.NumeroInteiro
+        Me.txtNroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtNroProtocolo.UsarAceitosNaoAceitos = False
         Me.txtNroProtocolo.UseWaitCursor = Nothing
         Me.txtNroProtocolo.VlrMaxDecimais = CType(0, Short)
@@ -250,7 +250,7 @@ Partial Class frmEfeitoSuspensivo
         Me.txtNroProcesso.TabelaNaoAceitos = ""
         Me.txtNroProcesso.TabIndex = 7
         Me.txtNroProcesso.TextValor = 0
-        Me.txtNroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtNroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroProcesso.UsarAceitosNaoAceitos = False
         Me.txtNroProcesso.UseWaitCursor = Nothing
         Me.txtNroProcesso.VlrMaxDecimais = CType(0, Short)
@@ -281,7 +281,7 @@ Partial Class frmEfeitoSuspensivo
         Me.cboVara.SomenteMaiusculas = False
         Me.cboVara.Sorted = False
         Me.cboVara.TabIndex = 6
-        Me.cboVara.Tipo = JalsaRia.CFunGen.enTipo.TipoInt
+        Me.cboVara.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.cboVara.UsarHistorico = False
         Me.cboVara.Value = Nothing
         Me.cboVara.ValueCol = 0

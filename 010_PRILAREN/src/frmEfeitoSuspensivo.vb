@@ -13,7 +13,7 @@ Public Class frmEfeitoSuspensivo
         Try
             ' Works on a copy so the caller's object is untouched until OK succeeds.
             moEfSuspED = New ZALVORO.GpnEfeitoSuspensivoWS.efeitoSuspensivoED
-            CFunGen.ClonarObjeto(moEfSuspED, oEfSuspED)
+            JalsaRia.CFunGen.ClonarObjeto(moEfSuspED, oEfSuspED)
 
             msFuncao = sFuncao
 
@@ -235,16 +235,16 @@ Public Class frmEfeitoSuspensivo
                     With oEventoOperacaoED
                         ' The event service has its own efeitoSuspensivoED type, so the fields are
                         ' copied across rather than the object being assigned.
-                        CFunGen.ClonarObjeto(oEventoOperacaoED.efeitoSuspensivoED, moEfSuspED)
+                        JalsaRia.CFunGen.ClonarObjeto(oEventoOperacaoED.efeitoSuspensivoED, moEfSuspED)
 
-                        .codigoEventoEnum = ZALVORO.GpnEventoWS.codigoEventoEnum.EVT_INCLUI_EFEITO_SUSPENSIVO
+                        .codigoEventoEnum = ZALVORO.GpnEventoWS.codigoEventoEnum.INCLUSAO_EFEITO_SUSPENSIVO_MANUAL
                         .codigoEventoEnumSpecified = True
                     End With
 
                     oEventoOperacaoED = oEventoWS.executaOperacao(oEventoOperacaoED)
                     ' Copies the server result back so the caller receives the state returned by
                     ' the event.
-                    CFunGen.ClonarObjeto(moEfSuspED, oEventoOperacaoED.efeitoSuspensivoED)
+                    JalsaRia.CFunGen.ClonarObjeto(moEfSuspED, oEventoOperacaoED.efeitoSuspensivoED)
 
                     goGeral.FunGen.Aviso("Efeito Suspensivo incluído com sucesso.", Nothing)
                 ElseIf msFuncao = "L" Then
@@ -256,14 +256,14 @@ Public Class frmEfeitoSuspensivo
                     oEventoOperacaoED.efeitoSuspensivoED = New ZALVORO.GpnEventoWS.efeitoSuspensivoED
 
                     With oEventoOperacaoED
-                        CFunGen.ClonarObjeto(oEventoOperacaoED.efeitoSuspensivoED, moEfSuspED)
+                        JalsaRia.CFunGen.ClonarObjeto(oEventoOperacaoED.efeitoSuspensivoED, moEfSuspED)
 
-                        .codigoEventoEnum = ZALVORO.GpnEventoWS.codigoEventoEnum.EVT_LIBERA_EFEITO_SUSPENSIVO
+                        .codigoEventoEnum = ZALVORO.GpnEventoWS.codigoEventoEnum.LIBERACAO_EFEITO_SUSPENSIVO
                         .codigoEventoEnumSpecified = True
                     End With
 
                     oEventoOperacaoED = oEventoWS.executaOperacao(oEventoOperacaoED)
-                    CFunGen.ClonarObjeto(moEfSuspED, oEventoOperacaoED.efeitoSuspensivoED)
+                    JalsaRia.CFunGen.ClonarObjeto(moEfSuspED, oEventoOperacaoED.efeitoSuspensivoED)
 
                     goGeral.FunGen.Aviso("Efeito Suspensivo liberado com sucesso.", Nothing)
                 End If
@@ -274,7 +274,7 @@ Public Class frmEfeitoSuspensivo
                 Me.Close()
             End If
         Catch ex As Exception
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 
@@ -402,7 +402,7 @@ Public Class frmEfeitoSuspensivo
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            CFunGen.TrataErro(ex)
+            JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
 End Class

@@ -102,7 +102,7 @@ Partial Class frmEnderecoAlternativo
         Me.prStatus.TabelaNaoAceitos = ""
         Me.prStatus.TabIndex = 7
         Me.prStatus.TextValor = 0
-        Me.prStatus.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prStatus.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prStatus.UsarAceitosNaoAceitos = False
         Me.prStatus.UseWaitCursor = Nothing
         Me.prStatus.VlrMaxDecimais = CType(0, Short)
@@ -146,7 +146,7 @@ Partial Class frmEnderecoAlternativo
         Me.prJustificativa.TabelaNaoAceitos = ""
         Me.prJustificativa.TabIndex = 6
         Me.prJustificativa.TextValor = 0
-        Me.prJustificativa.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prJustificativa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prJustificativa.UsarAceitosNaoAceitos = False
         Me.prJustificativa.UseWaitCursor = Nothing
         Me.prJustificativa.VlrMaxDecimais = CType(0, Short)
@@ -190,7 +190,7 @@ Partial Class frmEnderecoAlternativo
         Me.prCEP.TabelaNaoAceitos = ""
         Me.prCEP.TabIndex = 5
         Me.prCEP.TextValor = 0
-        Me.prCEP.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prCEP.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCEP.UsarAceitosNaoAceitos = False
         Me.prCEP.UseWaitCursor = Nothing
         Me.prCEP.VlrMaxDecimais = CType(0, Short)
@@ -234,7 +234,7 @@ Partial Class frmEnderecoAlternativo
         Me.prUF.TabelaNaoAceitos = ""
         Me.prUF.TabIndex = 4
         Me.prUF.TextValor = 0
-        Me.prUF.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prUF.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUF.UsarAceitosNaoAceitos = False
         Me.prUF.UseWaitCursor = Nothing
         Me.prUF.VlrMaxDecimais = CType(0, Short)
@@ -278,7 +278,7 @@ Partial Class frmEnderecoAlternativo
         Me.prMunicipio.TabelaNaoAceitos = ""
         Me.prMunicipio.TabIndex = 3
         Me.prMunicipio.TextValor = 0
-        Me.prMunicipio.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prMunicipio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMunicipio.UsarAceitosNaoAceitos = False
         Me.prMunicipio.UseWaitCursor = Nothing
         Me.prMunicipio.VlrMaxDecimais = CType(0, Short)
@@ -322,7 +322,7 @@ Partial Class frmEnderecoAlternativo
         Me.prEndereco.TabelaNaoAceitos = ""
         Me.prEndereco.TabIndex = 2
         Me.prEndereco.TextValor = 0
-        Me.prEndereco.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prEndereco.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEndereco.UsarAceitosNaoAceitos = False
         Me.prEndereco.UseWaitCursor = Nothing
         Me.prEndereco.VlrMaxDecimais = CType(0, Short)
@@ -366,7 +366,7 @@ Partial Class frmEnderecoAlternativo
         Me.txtCondutor.TabelaNaoAceitos = ""
         Me.txtCondutor.TabIndex = 0
         Me.txtCondutor.TextValor = 0
-        Me.txtCondutor.Tipo = JalsaRia.prTextBase.enTipo.Custom
+        Me.txtCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCondutor.UsarAceitosNaoAceitos = False
         Me.txtCondutor.UseWaitCursor = Nothing
         Me.txtCondutor.VlrMaxDecimais = CType(0, Short)

@@ -78,7 +78,7 @@ Public Class frmEnderecoAlternativo
 
             Dim loCondutorED As ZALVORO.GpnCondutorWS.condutorGpnED = New ZALVORO.GpnCondutorWS.condutorGpnED()
             loCondutorED.tipoConsultaSpecified = True
-            loCondutorED.tipoConsulta = ZALVORO.GpnCondutorWS.tipoPesquisaIndividuoEnum.pesquisaCondutorCodInd
+            loCondutorED.tipoConsulta = ZALVORO.GpnCondutorWS.tipoPesquisaIndividuoEnum.COD_INDIV
             loCondutorED.codIndivSpecified = True
             loCondutorED.codIndiv = EnderecoED.codIndiv
 

@@ -114,7 +114,7 @@ Partial Class frmEquivalencia
         Me.prInfracaoOrigem.TabelaAceitos = ""
         Me.prInfracaoOrigem.TabelaNaoAceitos = ""
         Me.prInfracaoOrigem.TabIndex = 115
-        Me.prInfracaoOrigem.Tipo = JalsaRia.prTextBase.enTipo.NUM
+        Me.prInfracaoOrigem.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prInfracaoOrigem.UsarAceitosNaoAceitos = False
         Me.prInfracaoOrigem.UseWaitCursor = Nothing
         '

@@ -89,7 +89,7 @@ Partial Class frmEtapa
         Me.prOperador.TabelaAceitos = ""
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 7
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         '
@@ -125,7 +125,7 @@ Partial Class frmEtapa
         Me.prUltimaAlteracao.TabelaAceitos = ""
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 6
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         '
@@ -160,7 +160,7 @@ Partial Class frmEtapa
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = """'"
         Me.prDescricao.TabIndex = 1
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = True
         Me.prDescricao.UseWaitCursor = Nothing
         '
@@ -195,7 +195,7 @@ Partial Class frmEtapa
         Me.prCodigo.TabelaAceitos = ""
         Me.prCodigo.TabelaNaoAceitos = ""
         Me.prCodigo.TabIndex = 0
-        Me.prCodigo.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prCodigo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodigo.UsarAceitosNaoAceitos = False
         Me.prCodigo.UseWaitCursor = Nothing
         '

@@ -70,7 +70,7 @@ Partial Class frmEvento
         Me.prCodigo.TabelaAceitos = ""
         Me.prCodigo.TabelaNaoAceitos = ""
         Me.prCodigo.TabIndex = 1
-        Me.prCodigo.Tipo = JalsaRia.prTextBase.enTipo.prInteger
+        Me.prCodigo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodigo.UsarAceitosNaoAceitos = False
         Me.prCodigo.UseWaitCursor = Nothing
         '
@@ -108,7 +108,7 @@ Partial Class frmEvento
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 2
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.prString
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         '
@@ -187,7 +187,7 @@ Partial Class frmEvento
         Me.prSituacao.TabelaAceitos = ""
         Me.prSituacao.TabelaNaoAceitos = ""
         Me.prSituacao.TabIndex = 6
-        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.prString
+        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacao.UsarAceitosNaoAceitos = False
         Me.prSituacao.UseWaitCursor = Nothing
         Me.prSituacao.Visible = False
@@ -260,7 +260,7 @@ Partial Class frmEvento
         Me.prOperador.TabelaAceitos = ""
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 9
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.prString
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         '
@@ -299,7 +299,7 @@ Partial Class frmEvento
         Me.prUltimaAlteracao.TabelaAceitos = ""
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 8
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.prString
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         '

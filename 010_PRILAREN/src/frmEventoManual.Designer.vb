@@ -54,7 +54,7 @@ Partial Class frmEventoManual
         Me.cmbCodProcPen.SomenteMaiusculas = False
         Me.cmbCodProcPen.Sorted = False
         Me.cmbCodProcPen.TabIndex = 0
-        Me.cmbCodProcPen.Tipo = JalsaRia.CFunGen.enTipo.Inteiro
+        Me.cmbCodProcPen.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.cmbCodProcPen.UsarHistorico = False
         Me.cmbCodProcPen.Value = Nothing
         Me.cmbCodProcPen.ValueCol = 1
@@ -98,7 +98,7 @@ Partial Class frmEventoManual
         Me.prTxtMotivo.TabelaNaoAceitos = ""
         Me.prTxtMotivo.TabIndex = 3
         Me.prTxtMotivo.TextValor = 0
-        Me.prTxtMotivo.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.prTxtMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtMotivo.UsarAceitosNaoAceitos = False
         Me.prTxtMotivo.UseWaitCursor = Nothing
         Me.prTxtMotivo.VlrMaxDecimais = CType(0, Short)
@@ -155,7 +155,7 @@ Partial Class frmEventoManual
         Me.prDthEvento.TabelaNaoAceitos = ""
         Me.prDthEvento.TabIndex = 2
         Me.prDthEvento.TextValor = 0
-        Me.prDthEvento.Tipo = JalsaRia.prTextBase.enTipo.Data
+        Me.prDthEvento.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prDthEvento.UsarAceitosNaoAceitos = False
         Me.prDthEvento.UseWaitCursor = Nothing
         Me.prDthEvento.VlrMaxDecimais = CType(0, Short)
@@ -186,7 +186,7 @@ Partial Class frmEventoManual
         Me.prCbmEvento.SomenteMaiusculas = False
         Me.prCbmEvento.Sorted = False
         Me.prCbmEvento.TabIndex = 1
-        Me.prCbmEvento.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.prCbmEvento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCbmEvento.UsarHistorico = False
         Me.prCbmEvento.Value = Nothing
         Me.prCbmEvento.ValueCol = 1

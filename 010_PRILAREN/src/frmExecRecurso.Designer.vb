@@ -88,7 +88,7 @@ Partial Class frmExecRecurso
         Me.prProcPenalidade.TabelaNaoAceitos = ""
         Me.prProcPenalidade.TabIndex = 7
         Me.prProcPenalidade.TabStop = False
-        Me.prProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.gNormal
+        Me.prProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prProcPenalidade.UseWaitCursor = Nothing
         '

@@ -77,7 +77,7 @@ Partial Class frmExecRecursoLote
         Me.cboServico.SomenteMaiusculas = False
         Me.cboServico.Sorted = False
         Me.cboServico.TabIndex = 0
-        Me.cboServico.Tipo = JalsaRia.CFunGen.enTipo.STexto
+        Me.cboServico.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboServico.UsarHistorico = False
         Me.cboServico.Value = Nothing
         Me.cboServico.ValueCol = 1
@@ -141,7 +141,7 @@ Partial Class frmExecRecursoLote
         Me.prlRequerimentos.BotoesAlinharAoTopoDoGrid = True
         Me.prlRequerimentos.BotoesFecharAjuda = False
         Me.prlRequerimentos.BotoesLaterais = False
-        Me.prlRequerimentos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Vertical
+        Me.prlRequerimentos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.MostrarNaDireita
         Me.prlRequerimentos.CabecalhoColunasVisivel = True
         Me.prlRequerimentos.CabecalhoMultiLinha = False
         Me.prlRequerimentos.CabecalhoTituloImpressao = Nothing
@@ -163,8 +163,8 @@ Partial Class frmExecRecursoLote
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.STexto
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -183,8 +183,8 @@ Partial Class frmExecRecursoLote
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.STexto
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 80
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -203,8 +203,8 @@ Partial Class frmExecRecursoLote
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.STexto
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 140
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -223,8 +223,8 @@ Partial Class frmExecRecursoLote
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.STexto
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 130
         Me.prlRequerimentos.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})
@@ -235,13 +235,13 @@ Partial Class frmExecRecursoLote
         Me.prlRequerimentos.GridLines = True
         Me.prlRequerimentos.InfoStatus = ""
         Me.prlRequerimentos.ItemEDSelecionado = Nothing
-        Me.prlRequerimentos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Menor
+        Me.prlRequerimentos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlRequerimentos.LinhaColunaBaseZERO = True
         Me.prlRequerimentos.ListaDragImage = Nothing
         Me.prlRequerimentos.Location = New System.Drawing.Point(6, 45)
         Me.prlRequerimentos.MultiSelect = True
         Me.prlRequerimentos.Name = "prlRequerimentos"
-        Me.prlRequerimentos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Horizontal
+        Me.prlRequerimentos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Paisagem
         Me.prlRequerimentos.PermitirExclusaoLinhasPeloUsuario = False
         Me.prlRequerimentos.PermitirInclusaoLinhasPeloUsuario = False
         Me.prlRequerimentos.SelecaoDesabilitada = False
@@ -324,7 +324,7 @@ Partial Class frmExecRecursoLote
         Me.txtNroReq.TabelaNaoAceitos = ""
         Me.txtNroReq.TabIndex = 0
         Me.txtNroReq.TextValor = 0.0R
-        Me.txtNroReq.Tipo = JalsaRia.prTextBase.enTipo.STexto
+        Me.txtNroReq.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroReq.UsarAceitosNaoAceitos = False
         Me.txtNroReq.UseWaitCursor = Nothing
         Me.txtNroReq.VlrMaxDecimais = CType(0, Short)

@@ -187,7 +187,7 @@ Partial Class frmFaixaSedex
         Me.prSerieAR.TabelaNaoAceitos = ""
         Me.prSerieAR.TabIndex = 0
         Me.prSerieAR.TextValor = 0
-        Me.prSerieAR.Tipo = JalsaRia.prTextBase.enTipo.AlfaNumerico
+        Me.prSerieAR.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSerieAR.UsarAceitosNaoAceitos = False
         Me.prSerieAR.UseWaitCursor = Nothing
         Me.prSerieAR.VlrMaxDecimais = CType(0, Short)
@@ -244,7 +244,7 @@ Partial Class frmFaixaSedex
         Me.prSituacao.TabelaNaoAceitos = ""
         Me.prSituacao.TabIndex = 4
         Me.prSituacao.TextValor = 0
-        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.AlfaNumerico
+        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacao.UsarAceitosNaoAceitos = False
         Me.prSituacao.UseWaitCursor = Nothing
         Me.prSituacao.VlrMaxDecimais = CType(0, Short)
@@ -376,7 +376,7 @@ Partial Class frmFaixaSedex
         Me.prCliente.TabelaNaoAceitos = ""
         Me.prCliente.TabIndex = 2
         Me.prCliente.TextValor = 0
-        Me.prCliente.Tipo = JalsaRia.prTextBase.enTipo.AlfaNumerico
+        Me.prCliente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCliente.UsarAceitosNaoAceitos = False
         Me.prCliente.UseWaitCursor = Nothing
         Me.prCliente.VlrMaxDecimais = CType(0, Short)
@@ -420,7 +420,7 @@ Partial Class frmFaixaSedex
         Me.prDivisao.TabelaNaoAceitos = ""
         Me.prDivisao.TabIndex = 3
         Me.prDivisao.TextValor = 0
-        Me.prDivisao.Tipo = JalsaRia.prTextBase.enTipo.AlfaNumerico
+        Me.prDivisao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDivisao.UsarAceitosNaoAceitos = False
         Me.prDivisao.UseWaitCursor = Nothing
         Me.prDivisao.VlrMaxDecimais = CType(0, Short)

@@ -147,7 +147,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlProcesso.BotoesAlinharAoTopoDoGrid = True
         Me.prlProcesso.BotoesFecharAjuda = False
         Me.prlProcesso.BotoesLaterais = False
-        Me.prlProcesso.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prlProcesso.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlProcesso.CabecalhoColunasVisivel = True
         Me.prlProcesso.CabecalhoMultiLinha = False
         Me.prlProcesso.CabecalhoTituloImpressao = Nothing
@@ -169,8 +169,8 @@ Partial Class frmHistoricoPenalidade
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 55
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -190,7 +190,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
         ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 80
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -210,7 +210,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
         ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 64
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -230,7 +230,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
         ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 113
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -250,7 +250,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
         ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 98
         Me.prlProcesso.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5})
@@ -262,7 +262,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlProcesso.GridLines = True
         Me.prlProcesso.InfoStatus = ""
         Me.prlProcesso.ItemEDSelecionado = Nothing
-        Me.prlProcesso.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Normal
+        Me.prlProcesso.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlProcesso.LinhaColunaBaseZERO = True
         Me.prlProcesso.ListaDragImage = Nothing
         Me.prlProcesso.Location = New System.Drawing.Point(3, 3)
@@ -354,7 +354,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtReqDefesa.TabIndex = 4
         Me.txtReqDefesa.TabStop = False
         Me.txtReqDefesa.TextValor = 0R
-        Me.txtReqDefesa.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtReqDefesa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtReqDefesa.UsarAceitosNaoAceitos = False
         Me.txtReqDefesa.UseWaitCursor = Nothing
         Me.txtReqDefesa.VlrMaxDecimais = 0S
@@ -416,7 +416,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlDefesa.BotoesAlinharAoTopoDoGrid = True
         Me.prlDefesa.BotoesFecharAjuda = False
         Me.prlDefesa.BotoesLaterais = False
-        Me.prlDefesa.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prlDefesa.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlDefesa.CabecalhoColunasVisivel = True
         Me.prlDefesa.CabecalhoMultiLinha = False
         Me.prlDefesa.CabecalhoTituloImpressao = Nothing
@@ -439,7 +439,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
         ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 98
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -459,7 +459,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
         ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 125
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -479,7 +479,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
         ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 80
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -499,7 +499,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
         ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 68
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -519,7 +519,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
         ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 76
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -539,7 +539,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
         ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 78
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -559,7 +559,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
         ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = True
         ColunaED12.Width = 90
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -579,7 +579,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED13.Somatorio = False
         ColunaED13.Tabela_Dominio = ""
         ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = False
         ColunaED13.Width = 82
         ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -599,7 +599,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED14.Somatorio = False
         ColunaED14.Tabela_Dominio = ""
         ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED14.Visible = False
         ColunaED14.Width = 83
         Me.prlDefesa.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11, ColunaED12, ColunaED13, ColunaED14})
@@ -610,7 +610,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlDefesa.GridLines = True
         Me.prlDefesa.InfoStatus = ""
         Me.prlDefesa.ItemEDSelecionado = Nothing
-        Me.prlDefesa.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Normal
+        Me.prlDefesa.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlDefesa.LinhaColunaBaseZERO = True
         Me.prlDefesa.ListaDragImage = Nothing
         Me.prlDefesa.Location = New System.Drawing.Point(3, 23)
@@ -694,7 +694,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlRecurso1.BotoesAlinharAoTopoDoGrid = True
         Me.prlRecurso1.BotoesFecharAjuda = False
         Me.prlRecurso1.BotoesLaterais = False
-        Me.prlRecurso1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prlRecurso1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlRecurso1.CabecalhoColunasVisivel = True
         Me.prlRecurso1.CabecalhoMultiLinha = False
         Me.prlRecurso1.CabecalhoTituloImpressao = Nothing
@@ -717,7 +717,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED15.Somatorio = False
         ColunaED15.Tabela_Dominio = ""
         ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED15.Visible = True
         ColunaED15.Width = 98
         ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -737,7 +737,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED16.Somatorio = False
         ColunaED16.Tabela_Dominio = ""
         ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED16.Visible = True
         ColunaED16.Width = 125
         ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -757,7 +757,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED17.Somatorio = False
         ColunaED17.Tabela_Dominio = ""
         ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED17.Visible = True
         ColunaED17.Width = 80
         ColunaED18.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -777,7 +777,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED18.Somatorio = False
         ColunaED18.Tabela_Dominio = ""
         ColunaED18.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED18.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED18.Visible = True
         ColunaED18.Width = 68
         ColunaED19.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -797,7 +797,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED19.Somatorio = False
         ColunaED19.Tabela_Dominio = ""
         ColunaED19.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED19.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED19.Visible = True
         ColunaED19.Width = 76
         ColunaED20.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -817,7 +817,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED20.Somatorio = False
         ColunaED20.Tabela_Dominio = ""
         ColunaED20.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED20.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED20.Visible = True
         ColunaED20.Width = 78
         ColunaED21.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -837,7 +837,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED21.Somatorio = False
         ColunaED21.Tabela_Dominio = ""
         ColunaED21.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED21.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED21.Visible = True
         ColunaED21.Width = 90
         ColunaED22.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -857,7 +857,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED22.Somatorio = False
         ColunaED22.Tabela_Dominio = ""
         ColunaED22.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED22.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED22.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED22.Visible = False
         ColunaED22.Width = 82
         ColunaED23.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -877,7 +877,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED23.Somatorio = False
         ColunaED23.Tabela_Dominio = ""
         ColunaED23.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED23.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED23.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED23.Visible = False
         ColunaED23.Width = 83
         Me.prlRecurso1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED15, ColunaED16, ColunaED17, ColunaED18, ColunaED19, ColunaED20, ColunaED21, ColunaED22, ColunaED23})
@@ -888,7 +888,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlRecurso1.GridLines = True
         Me.prlRecurso1.InfoStatus = ""
         Me.prlRecurso1.ItemEDSelecionado = Nothing
-        Me.prlRecurso1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Normal
+        Me.prlRecurso1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlRecurso1.LinhaColunaBaseZERO = True
         Me.prlRecurso1.ListaDragImage = Nothing
         Me.prlRecurso1.Location = New System.Drawing.Point(3, 23)
@@ -943,7 +943,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtReqRecurso1.TabIndex = 4
         Me.txtReqRecurso1.TabStop = False
         Me.txtReqRecurso1.TextValor = 0R
-        Me.txtReqRecurso1.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtReqRecurso1.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtReqRecurso1.UsarAceitosNaoAceitos = False
         Me.txtReqRecurso1.UseWaitCursor = Nothing
         Me.txtReqRecurso1.VlrMaxDecimais = 0S
@@ -999,7 +999,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtReqRecurso2.TabIndex = 5
         Me.txtReqRecurso2.TabStop = False
         Me.txtReqRecurso2.TextValor = 0R
-        Me.txtReqRecurso2.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtReqRecurso2.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtReqRecurso2.UsarAceitosNaoAceitos = False
         Me.txtReqRecurso2.UseWaitCursor = Nothing
         Me.txtReqRecurso2.VlrMaxDecimais = 0S
@@ -1061,7 +1061,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlRecurso2.BotoesAlinharAoTopoDoGrid = True
         Me.prlRecurso2.BotoesFecharAjuda = False
         Me.prlRecurso2.BotoesLaterais = False
-        Me.prlRecurso2.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prlRecurso2.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prlRecurso2.CabecalhoColunasVisivel = True
         Me.prlRecurso2.CabecalhoMultiLinha = False
         Me.prlRecurso2.CabecalhoTituloImpressao = Nothing
@@ -1084,7 +1084,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED24.Somatorio = False
         ColunaED24.Tabela_Dominio = ""
         ColunaED24.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED24.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED24.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED24.Visible = True
         ColunaED24.Width = 98
         ColunaED25.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1104,7 +1104,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED25.Somatorio = False
         ColunaED25.Tabela_Dominio = ""
         ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED25.Visible = True
         ColunaED25.Width = 125
         ColunaED26.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1124,7 +1124,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED26.Somatorio = False
         ColunaED26.Tabela_Dominio = ""
         ColunaED26.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED26.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED26.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED26.Visible = True
         ColunaED26.Width = 80
         ColunaED27.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1144,7 +1144,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED27.Somatorio = False
         ColunaED27.Tabela_Dominio = ""
         ColunaED27.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED27.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED27.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED27.Visible = True
         ColunaED27.Width = 68
         ColunaED28.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1164,7 +1164,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED28.Somatorio = False
         ColunaED28.Tabela_Dominio = ""
         ColunaED28.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED28.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED28.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED28.Visible = True
         ColunaED28.Width = 76
         ColunaED29.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1184,7 +1184,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED29.Somatorio = False
         ColunaED29.Tabela_Dominio = ""
         ColunaED29.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED29.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED29.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED29.Visible = True
         ColunaED29.Width = 78
         ColunaED30.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1204,7 +1204,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED30.Somatorio = False
         ColunaED30.Tabela_Dominio = ""
         ColunaED30.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED30.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED30.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED30.Visible = True
         ColunaED30.Width = 90
         ColunaED31.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1224,7 +1224,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED31.Somatorio = False
         ColunaED31.Tabela_Dominio = ""
         ColunaED31.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED31.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED31.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED31.Visible = False
         ColunaED31.Width = 82
         ColunaED32.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1244,7 +1244,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED32.Somatorio = False
         ColunaED32.Tabela_Dominio = ""
         ColunaED32.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED32.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED32.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED32.Visible = False
         ColunaED32.Width = 83
         Me.prlRecurso2.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED24, ColunaED25, ColunaED26, ColunaED27, ColunaED28, ColunaED29, ColunaED30, ColunaED31, ColunaED32})
@@ -1255,7 +1255,7 @@ Partial Class frmHistoricoPenalidade
         Me.prlRecurso2.GridLines = True
         Me.prlRecurso2.InfoStatus = ""
         Me.prlRecurso2.ItemEDSelecionado = Nothing
-        Me.prlRecurso2.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Normal
+        Me.prlRecurso2.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prlRecurso2.LinhaColunaBaseZERO = True
         Me.prlRecurso2.ListaDragImage = Nothing
         Me.prlRecurso2.Location = New System.Drawing.Point(3, 23)
@@ -1338,7 +1338,7 @@ Partial Class frmHistoricoPenalidade
         Me.prListaProcVinculados.BotoesAlinharAoTopoDoGrid = True
         Me.prListaProcVinculados.BotoesFecharAjuda = True
         Me.prListaProcVinculados.BotoesLaterais = False
-        Me.prListaProcVinculados.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaProcVinculados.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaProcVinculados.CabecalhoColunasVisivel = True
         Me.prListaProcVinculados.CabecalhoMultiLinha = False
         Me.prListaProcVinculados.CabecalhoTituloImpressao = Nothing
@@ -1361,7 +1361,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED33.Somatorio = False
         ColunaED33.Tabela_Dominio = ""
         ColunaED33.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED33.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED33.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED33.Visible = True
         ColunaED33.Width = 115
         ColunaED34.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1381,7 +1381,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED34.Somatorio = False
         ColunaED34.Tabela_Dominio = ""
         ColunaED34.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED34.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED34.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED34.Visible = True
         ColunaED34.Width = 53
         ColunaED35.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1401,7 +1401,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED35.Somatorio = False
         ColunaED35.Tabela_Dominio = "GPNSITUACAOVINCULO"
         ColunaED35.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED35.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED35.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED35.Visible = True
         ColunaED35.Width = 105
         ColunaED36.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1421,7 +1421,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED36.Somatorio = False
         ColunaED36.Tabela_Dominio = ""
         ColunaED36.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED36.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED36.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED36.Visible = True
         ColunaED36.Width = 88
         ColunaED37.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1440,8 +1440,8 @@ Partial Class frmHistoricoPenalidade
         ColunaED37.ReadOnly_ = True
         ColunaED37.Somatorio = False
         ColunaED37.Tabela_Dominio = ""
-        ColunaED37.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED37.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED37.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED37.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED37.Visible = True
         ColunaED37.Width = 105
         ColunaED38.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1460,8 +1460,8 @@ Partial Class frmHistoricoPenalidade
         ColunaED38.ReadOnly_ = True
         ColunaED38.Somatorio = False
         ColunaED38.Tabela_Dominio = ""
-        ColunaED38.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED38.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED38.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED38.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED38.Visible = True
         ColunaED38.Width = 108
         ColunaED39.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1480,8 +1480,8 @@ Partial Class frmHistoricoPenalidade
         ColunaED39.ReadOnly_ = True
         ColunaED39.Somatorio = False
         ColunaED39.Tabela_Dominio = ""
-        ColunaED39.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED39.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED39.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED39.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED39.Visible = True
         ColunaED39.Width = 128
         ColunaED40.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1501,7 +1501,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED40.Somatorio = False
         ColunaED40.Tabela_Dominio = ""
         ColunaED40.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED40.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED40.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED40.Visible = True
         ColunaED40.Width = 136
         ColunaED41.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1521,7 +1521,7 @@ Partial Class frmHistoricoPenalidade
         ColunaED41.Somatorio = False
         ColunaED41.Tabela_Dominio = ""
         ColunaED41.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED41.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        ColunaED41.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED41.Visible = True
         ColunaED41.Width = 100
         Me.prListaProcVinculados.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED33, ColunaED34, ColunaED35, ColunaED36, ColunaED37, ColunaED38, ColunaED39, ColunaED40, ColunaED41})
@@ -1532,7 +1532,7 @@ Partial Class frmHistoricoPenalidade
         Me.prListaProcVinculados.GridLines = False
         Me.prListaProcVinculados.InfoStatus = ""
         Me.prListaProcVinculados.ItemEDSelecionado = Nothing
-        Me.prListaProcVinculados.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Normal
+        Me.prListaProcVinculados.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaProcVinculados.LinhaColunaBaseZERO = True
         Me.prListaProcVinculados.ListaDragImage = Nothing
         Me.prListaProcVinculados.Location = New System.Drawing.Point(6, 6)
@@ -1616,7 +1616,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtDataMig.TabelaNaoAceitos = ""
         Me.txtDataMig.TabIndex = 40
         Me.txtDataMig.TextValor = 0R
-        Me.txtDataMig.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtDataMig.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataMig.UsarAceitosNaoAceitos = False
         Me.txtDataMig.UseWaitCursor = Nothing
         Me.txtDataMig.Visible = False
@@ -1661,7 +1661,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtProcPenal.TabelaNaoAceitos = ""
         Me.txtProcPenal.TabIndex = 1
         Me.txtProcPenal.TextValor = 0R
-        Me.txtProcPenal.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtProcPenal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtProcPenal.UsarAceitosNaoAceitos = False
         Me.txtProcPenal.UseWaitCursor = Nothing
         Me.txtProcPenal.VlrMaxDecimais = 0S
@@ -1706,7 +1706,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtCateg.TabIndex = 4
         Me.txtCateg.Text = " "
         Me.txtCateg.TextValor = 0R
-        Me.txtCateg.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtCateg.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCateg.UsarAceitosNaoAceitos = False
         Me.txtCateg.UseWaitCursor = Nothing
         Me.txtCateg.VlrMaxDecimais = 0S
@@ -1752,7 +1752,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtCodutor.TabIndex = 2
         Me.txtCodutor.Text = " "
         Me.txtCodutor.TextValor = 0R
-        Me.txtCodutor.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtCodutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCodutor.UsarAceitosNaoAceitos = False
         Me.txtCodutor.UseWaitCursor = Nothing
         Me.txtCodutor.VlrMaxDecimais = 0S
@@ -1796,7 +1796,7 @@ Partial Class frmHistoricoPenalidade
         Me.prTxtTipo.TabelaNaoAceitos = ""
         Me.prTxtTipo.TabIndex = 36
         Me.prTxtTipo.TextValor = 0R
-        Me.prTxtTipo.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prTxtTipo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtTipo.UsarAceitosNaoAceitos = False
         Me.prTxtTipo.UseWaitCursor = Nothing
         Me.prTxtTipo.VlrMaxDecimais = 0S
@@ -1841,7 +1841,7 @@ Partial Class frmHistoricoPenalidade
         Me.prTxtSituacao.TabelaNaoAceitos = ""
         Me.prTxtSituacao.TabIndex = 39
         Me.prTxtSituacao.TextValor = 0R
-        Me.prTxtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prTxtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtSituacao.UsarAceitosNaoAceitos = False
         Me.prTxtSituacao.UseWaitCursor = Nothing
         Me.prTxtSituacao.VlrMaxDecimais = 0S
@@ -1886,7 +1886,7 @@ Partial Class frmHistoricoPenalidade
         Me.txtCNH.TabIndex = 3
         Me.txtCNH.Text = " "
         Me.txtCNH.TextValor = 0R
-        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCNH.UsarAceitosNaoAceitos = False
         Me.txtCNH.UseWaitCursor = Nothing
         Me.txtCNH.VlrMaxDecimais = 0S

@@ -57,7 +57,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.prDataNotificacao.ComMascara = True
         Me.prDataNotificacao.DataMaxima = ""
         Me.prDataNotificacao.DataMinima = ""
-        Me.prDataNotificacao.Estilo = JalsaRia.prDataHora.TipoEstilo.Dia
+        Me.prDataNotificacao.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataNotificacao.ExibeCalendario = False
         Me.prDataNotificacao.HM = "0000"
         Me.prDataNotificacao.HMS = "000000"
@@ -82,7 +82,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.prDataNotificacao.TabelaAceitos = ""
         Me.prDataNotificacao.TabelaNaoAceitos = ""
         Me.prDataNotificacao.TabIndex = 1
-        Me.prDataNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Alfa
+        Me.prDataNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataNotificacao.UsarAceitosNaoAceitos = False
         Me.prDataNotificacao.UseWaitCursor = Nothing
         Me.prDataNotificacao.ValorObrigatorio = False
@@ -122,7 +122,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.txtNumeroNotificacao.TabelaNaoAceitos = ""
         Me.txtNumeroNotificacao.TabIndex = 0
         Me.txtNumeroNotificacao.TextValor = CType(0, Double)
-        Me.txtNumeroNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.txtNumeroNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtNumeroNotificacao.UsarAceitosNaoAceitos = False
         Me.txtNumeroNotificacao.UseWaitCursor = Nothing
         Me.txtNumeroNotificacao.VlrMaxDecimais = CType(0, Short)
@@ -234,7 +234,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.PrListaLancNotificacao.BotoesAlinharAoTopoDoGrid = True
         Me.PrListaLancNotificacao.BotoesFecharAjuda = False
         Me.PrListaLancNotificacao.BotoesLaterais = False
-        Me.PrListaLancNotificacao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhuns
+        Me.PrListaLancNotificacao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrListaLancNotificacao.CabecalhoMultiLinha = False
         Me.PrListaLancNotificacao.CabecalhoTituloImpressao = Nothing
         Me.PrListaLancNotificacao.CausesValidation = Nothing
@@ -254,8 +254,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         NumeroNotificacao.ReadOnly_ = True
         NumeroNotificacao.Somatorio = False
         NumeroNotificacao.Tabela_Dominio = ""
-        NumeroNotificacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero3
-        NumeroNotificacao.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        NumeroNotificacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        NumeroNotificacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         NumeroNotificacao.Visible = True
         NumeroNotificacao.Width = 140
         Condutor.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -274,8 +274,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         Condutor.ReadOnly_ = True
         Condutor.Somatorio = False
         Condutor.Tabela_Dominio = ""
-        Condutor.Tag = JalsaRia.BaseColunaED.enTypeTag.Alfa
-        Condutor.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        Condutor.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Condutor.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Condutor.Visible = True
         Condutor.Width = 100
         DataNotificacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -294,8 +294,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         DataNotificacao.ReadOnly_ = True
         DataNotificacao.Somatorio = False
         DataNotificacao.Tabela_Dominio = ""
-        DataNotificacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        DataNotificacao.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        DataNotificacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        DataNotificacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataNotificacao.Visible = True
         DataNotificacao.Width = 130
         tipoLancamento.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -314,8 +314,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         tipoLancamento.ReadOnly_ = True
         tipoLancamento.Somatorio = False
         tipoLancamento.Tabela_Dominio = ""
-        tipoLancamento.Tag = JalsaRia.BaseColunaED.enTypeTag.Alfa
-        tipoLancamento.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        tipoLancamento.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        tipoLancamento.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         tipoLancamento.Visible = True
         tipoLancamento.Width = 100
         observacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -334,8 +334,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         observacao.ReadOnly_ = True
         observacao.Somatorio = False
         observacao.Tabela_Dominio = ""
-        observacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Alfa
-        observacao.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        observacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        observacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         observacao.Visible = True
         observacao.Width = 100
         CNH.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -354,8 +354,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         CNH.ReadOnly_ = True
         CNH.Somatorio = False
         CNH.Tabela_Dominio = ""
-        CNH.Tag = JalsaRia.BaseColunaED.enTypeTag.Alfa
-        CNH.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        CNH.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        CNH.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         CNH.Visible = True
         CNH.Width = 100
         Processo.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -374,8 +374,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         Processo.ReadOnly_ = True
         Processo.Somatorio = False
         Processo.Tabela_Dominio = ""
-        Processo.Tag = JalsaRia.BaseColunaED.enTypeTag.Alfa
-        Processo.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        Processo.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Processo.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Processo.Visible = True
         Processo.Width = 100
         Sistema.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -394,8 +394,8 @@ Partial Class frmLancamentoNotificacaoPessoal
         Sistema.ReadOnly_ = True
         Sistema.Somatorio = False
         Sistema.Tabela_Dominio = ""
-        Sistema.Tag = JalsaRia.BaseColunaED.enTypeTag.Alfa
-        Sistema.Type = JalsaRia.BaseColunaED.enTypeColunm.prCelulaTextBox
+        Sistema.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Sistema.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Sistema.Visible = False
         Sistema.Width = 100
         Me.PrListaLancNotificacao.Colunas.AddRange(New JalsaRia.ColunaED() {NumeroNotificacao, Condutor, DataNotificacao, tipoLancamento, observacao, CNH, Processo, Sistema})
@@ -406,7 +406,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.PrListaLancNotificacao.GridLines = True
         Me.PrListaLancNotificacao.InfoStatus = ""
         Me.PrListaLancNotificacao.ItemEDSelecionado = Nothing
-        Me.PrListaLancNotificacao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Extra9
+        Me.PrListaLancNotificacao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrListaLancNotificacao.LinhaColunaBaseZERO = True
         Me.PrListaLancNotificacao.Location = New System.Drawing.Point(6, 61)
         Me.PrListaLancNotificacao.MultiSelect = True
@@ -444,7 +444,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.cmbTipoLancamento.Size = New System.Drawing.Size(412, 21)
         Me.cmbTipoLancamento.Sorted = False
         Me.cmbTipoLancamento.TabIndex = 0
-        Me.cmbTipoLancamento.Tipo = JalsaRia.CFunGen.enTipo.Alfa
+        Me.cmbTipoLancamento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbTipoLancamento.UsarHistorico = False
         Me.cmbTipoLancamento.Value = Nothing
         Me.cmbTipoLancamento.ValueCol = 1
@@ -487,7 +487,7 @@ Partial Class frmLancamentoNotificacaoPessoal
         Me.txtObs.TabelaNaoAceitos = ""
         Me.txtObs.TabIndex = 2
         Me.txtObs.TextValor = CType(0, Double)
-        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Alfa
+        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtObs.UsarAceitosNaoAceitos = False
         Me.txtObs.UseWaitCursor = Nothing
         Me.txtObs.VlrMaxDecimais = CType(0, Short)

@@ -53,7 +53,7 @@ Public Class frmLiberarCumprimentoPena
             ' and the dialog stays open.
             If msFuncao.Equals("LIB") Then
                 Dim oOperacaoED As New GpnEventoWS.operacaoED
-                oOperacaoED.codigoEventoEnum = GpnEventoWS.codigoEventoEnum.SUSPENDER_PRAZO_CUMPRIMENTO_PENA_CONDUTOR
+                oOperacaoED.codigoEventoEnum = GpnEventoWS.codigoEventoEnum.LIBERACAO_CUMPRIMENTO_PENA
                 ' Without the Specified flag set to True, the serializer omits the value-type
                 ' field from the request.
                 oOperacaoED.codigoEventoEnumSpecified = True
@@ -80,7 +80,7 @@ Public Class frmLiberarCumprimentoPena
                 ' Same payload as the "LIB" branch; only the event code and the success message
                 ' differ.
                 Dim oOperacaoED As New GpnEventoWS.operacaoED
-                oOperacaoED.codigoEventoEnum = GpnEventoWS.codigoEventoEnum.CONCLUSAO_CUMPRIMENTO_PENA
+                oOperacaoED.codigoEventoEnum = GpnEventoWS.codigoEventoEnum.ANTECIPACAO_CUMPRIMENTO_PENA
                 oOperacaoED.codigoEventoEnumSpecified = True
                 oOperacaoED.cumprimentoCondutorED = New GpnEventoWS.cumprimentoCondutorED
                 oOperacaoED.cumprimentoCondutorED.codProcessoPenalidade = moProcesso.codProcessoPenalidade

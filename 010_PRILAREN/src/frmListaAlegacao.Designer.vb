@@ -87,7 +87,7 @@ Partial Class frmListaAlegacao
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
         Me.prLista.CausesValidation = Nothing
@@ -107,8 +107,8 @@ Partial Class frmListaAlegacao
         Colunaed1.ReadOnly_ = True
         Colunaed1.Somatorio = False
         Colunaed1.Tabela_Dominio = ""
-        Colunaed1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Colunaed1.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        Colunaed1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed1.Visible = True
         Colunaed1.Width = 250
         Colunaed2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -127,8 +127,8 @@ Partial Class frmListaAlegacao
         Colunaed2.ReadOnly_ = True
         Colunaed2.Somatorio = False
         Colunaed2.Tabela_Dominio = ""
-        Colunaed2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Colunaed2.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        Colunaed2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed2.Visible = True
         Colunaed2.Width = 250
         Colunaed3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -147,8 +147,8 @@ Partial Class frmListaAlegacao
         Colunaed3.ReadOnly_ = True
         Colunaed3.Somatorio = False
         Colunaed3.Tabela_Dominio = ""
-        Colunaed3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Colunaed3.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        Colunaed3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed3.Visible = True
         Colunaed3.Width = 250
         Colunaed6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -167,8 +167,8 @@ Partial Class frmListaAlegacao
         Colunaed6.ReadOnly_ = True
         Colunaed6.Somatorio = False
         Colunaed6.Tabela_Dominio = "S=Ativo|N=Inativo"
-        Colunaed6.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Colunaed6.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        Colunaed6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed6.Visible = True
         Colunaed6.Width = 60
         Colunaed4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -187,8 +187,8 @@ Partial Class frmListaAlegacao
         Colunaed4.ReadOnly_ = True
         Colunaed4.Somatorio = False
         Colunaed4.Tabela_Dominio = ""
-        Colunaed4.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Colunaed4.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        Colunaed4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed4.Visible = True
         Colunaed4.Width = 120
         Colunaed5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -207,8 +207,8 @@ Partial Class frmListaAlegacao
         Colunaed5.ReadOnly_ = True
         Colunaed5.Somatorio = False
         Colunaed5.Tabela_Dominio = ""
-        Colunaed5.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Colunaed5.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        Colunaed5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed5.Visible = True
         Colunaed5.Width = 100
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {Colunaed1, Colunaed2, Colunaed3, Colunaed6, Colunaed4, Colunaed5})
@@ -220,7 +220,7 @@ Partial Class frmListaAlegacao
         Me.prLista.GridLines = True
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Normal
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True

@@ -85,7 +85,7 @@ Partial Class frmListaAutorizacao
         Me.prListaAutorizacao.BotoesAlinharAoTopoDoGrid = True
         Me.prListaAutorizacao.BotoesFecharAjuda = True
         Me.prListaAutorizacao.BotoesLaterais = True
-        Me.prListaAutorizacao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaAutorizacao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaAutorizacao.CabecalhoColunasVisivel = True
         Me.prListaAutorizacao.CabecalhoMultiLinha = False
         Me.prListaAutorizacao.CabecalhoTituloImpressao = Nothing
@@ -124,8 +124,8 @@ Partial Class frmListaAutorizacao
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.[String]
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.[String]
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -144,8 +144,8 @@ Partial Class frmListaAutorizacao
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = "GPNTPAUTORIZACAO"
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.[String]
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.[String]
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -164,8 +164,8 @@ Partial Class frmListaAutorizacao
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.[Date]
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.[String]
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -184,8 +184,8 @@ Partial Class frmListaAutorizacao
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.[Date]
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.[String]
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         Me.prListaAutorizacao.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})
@@ -197,7 +197,7 @@ Partial Class frmListaAutorizacao
         Me.prListaAutorizacao.GridLines = False
         Me.prListaAutorizacao.InfoStatus = ""
         Me.prListaAutorizacao.ItemEDSelecionado = Nothing
-        Me.prListaAutorizacao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Media
+        Me.prListaAutorizacao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaAutorizacao.LinhaColunaBaseZERO = True
         Me.prListaAutorizacao.ListaDragImage = Nothing
         Me.prListaAutorizacao.Location = New System.Drawing.Point(0, 0)

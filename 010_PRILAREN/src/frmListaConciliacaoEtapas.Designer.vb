@@ -92,7 +92,7 @@ Partial Class frmListaConciliacaoEtapas
         Me.prConciliacaoEtapas.BotoesAlinharAoTopoDoGrid = True
         Me.prConciliacaoEtapas.BotoesFecharAjuda = True
         Me.prConciliacaoEtapas.BotoesLaterais = True
-        Me.prConciliacaoEtapas.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prConciliacaoEtapas.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prConciliacaoEtapas.CabecalhoColunasVisivel = True
         Me.prConciliacaoEtapas.CabecalhoMultiLinha = False
         Me.prConciliacaoEtapas.CabecalhoTituloImpressao = Nothing
@@ -114,8 +114,8 @@ Partial Class frmListaConciliacaoEtapas
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 46
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -134,8 +134,8 @@ Partial Class frmListaConciliacaoEtapas
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -154,8 +154,8 @@ Partial Class frmListaConciliacaoEtapas
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         Me.prConciliacaoEtapas.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3})
@@ -240,7 +240,7 @@ Partial Class frmListaConciliacaoEtapas
         Me.prCodBcaUF.TabelaNaoAceitos = ""
         Me.prCodBcaUF.TabIndex = 2
         Me.prCodBcaUF.TextValor = 0
-        Me.prCodBcaUF.Tipo = JalsaRia.prTextBase.enTipo.Numeric
+        Me.prCodBcaUF.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodBcaUF.UsarAceitosNaoAceitos = False
         Me.prCodBcaUF.UseWaitCursor = Nothing
         Me.prCodBcaUF.VlrMaxDecimais = CType(0, Short)
@@ -284,7 +284,7 @@ Partial Class frmListaConciliacaoEtapas
         Me.prCodBcaRS.TabelaNaoAceitos = ""
         Me.prCodBcaRS.TabIndex = 1
         Me.prCodBcaRS.TextValor = 0
-        Me.prCodBcaRS.Tipo = JalsaRia.prTextBase.enTipo.Numeric
+        Me.prCodBcaRS.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodBcaRS.UsarAceitosNaoAceitos = False
         Me.prCodBcaRS.UseWaitCursor = Nothing
         Me.prCodBcaRS.VlrMaxDecimais = CType(0, Short)

@@ -99,7 +99,7 @@ Partial Class frmListaEnderecoAlternativo
         Me.prListaEnderecoAlternativo.BotoesAlinharAoTopoDoGrid = True
         Me.prListaEnderecoAlternativo.BotoesFecharAjuda = True
         Me.prListaEnderecoAlternativo.BotoesLaterais = True
-        Me.prListaEnderecoAlternativo.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaEnderecoAlternativo.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaEnderecoAlternativo.CabecalhoColunasVisivel = True
         Me.prListaEnderecoAlternativo.CabecalhoMultiLinha = False
         Me.prListaEnderecoAlternativo.CabecalhoTituloImpressao = Nothing
@@ -138,8 +138,8 @@ Partial Class frmListaEnderecoAlternativo
         prColunaED1.ReadOnly_ = True
         prColunaED1.Somatorio = False
         prColunaED1.Tabela_Dominio = ""
-        prColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        prColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        prColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prColunaED1.Visible = True
         prColunaED1.Width = 60
         prColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -158,8 +158,8 @@ Partial Class frmListaEnderecoAlternativo
         prColunaED2.ReadOnly_ = True
         prColunaED2.Somatorio = False
         prColunaED2.Tabela_Dominio = ""
-        prColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        prColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        prColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prColunaED2.Visible = True
         prColunaED2.Width = 78
         prColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -178,8 +178,8 @@ Partial Class frmListaEnderecoAlternativo
         prColunaED3.ReadOnly_ = True
         prColunaED3.Somatorio = False
         prColunaED3.Tabela_Dominio = ""
-        prColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        prColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        prColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prColunaED3.Visible = True
         prColunaED3.Width = 79
         prColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -198,8 +198,8 @@ Partial Class frmListaEnderecoAlternativo
         prColunaED4.ReadOnly_ = True
         prColunaED4.Somatorio = False
         prColunaED4.Tabela_Dominio = ""
-        prColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        prColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        prColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prColunaED4.Visible = True
         prColunaED4.Width = 46
         prColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -218,8 +218,8 @@ Partial Class frmListaEnderecoAlternativo
         prColunaED5.ReadOnly_ = True
         prColunaED5.Somatorio = False
         prColunaED5.Tabela_Dominio = ""
-        prColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        prColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        prColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prColunaED5.Visible = True
         prColunaED5.Width = 53
         prColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -238,8 +238,8 @@ Partial Class frmListaEnderecoAlternativo
         prColunaED6.ReadOnly_ = True
         prColunaED6.Somatorio = False
         prColunaED6.Tabela_Dominio = ""
-        prColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        prColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        prColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prColunaED6.Visible = True
         prColunaED6.Width = 56
         Me.prListaEnderecoAlternativo.Colunas.AddRange(New JalsaRia.ColunaED() {prColunaED1, prColunaED2, prColunaED3, prColunaED4, prColunaED5, prColunaED6})
@@ -254,7 +254,7 @@ Partial Class frmListaEnderecoAlternativo
         Me.prListaEnderecoAlternativo.GridLines = False
         Me.prListaEnderecoAlternativo.InfoStatus = ""
         Me.prListaEnderecoAlternativo.ItemEDSelecionado = Nothing
-        Me.prListaEnderecoAlternativo.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Padrao
+        Me.prListaEnderecoAlternativo.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaEnderecoAlternativo.LinhaColunaBaseZERO = True
         Me.prListaEnderecoAlternativo.ListaDragImage = Nothing
         Me.prListaEnderecoAlternativo.Location = New System.Drawing.Point(0, 0)
@@ -360,7 +360,7 @@ Partial Class frmListaEnderecoAlternativo
         Me.txtCondutor.TabelaNaoAceitos = ""
         Me.txtCondutor.TabIndex = 44
         Me.txtCondutor.TextValor = CType(0, Double)
-        Me.txtCondutor.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCondutor.UsarAceitosNaoAceitos = False
         Me.txtCondutor.UseWaitCursor = Nothing
         Me.txtCondutor.VlrMaxDecimais = CType(0, Short)

@@ -87,7 +87,7 @@ Partial Class frmListaEtapa
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Direita_Esquerda
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.MostrarNaDireita
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
         Me.prLista.CausesValidation = Nothing
@@ -124,7 +124,7 @@ Partial Class frmListaEtapa
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 200
@@ -144,7 +144,7 @@ Partial Class frmListaEtapa
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = "S=Ativa|N=Inativa"
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 60
@@ -164,7 +164,7 @@ Partial Class frmListaEtapa
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 120
@@ -184,7 +184,7 @@ Partial Class frmListaEtapa
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
@@ -204,7 +204,7 @@ Partial Class frmListaEtapa
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = False
         ColunaED5.Width = 100
@@ -217,7 +217,7 @@ Partial Class frmListaEtapa
         Me.prLista.GridLines = True
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Padrao
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True

@@ -106,8 +106,8 @@ Partial Class frmListaEvento
         Colunaed1.ReadOnly_ = True
         Colunaed1.Somatorio = False
         Colunaed1.Tabela_Dominio = ""
-        Colunaed1.Tag = JalsaRia.ColunaED.enTypeTag.ctNone
-        Colunaed1.Type = JalsaRia.ColunaED.enTypeColunm.ctLabel
+        Colunaed1.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        Colunaed1.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         Colunaed1.Visible = True
         Colunaed1.Width = 100
         Colunaed2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -126,8 +126,8 @@ Partial Class frmListaEvento
         Colunaed2.ReadOnly_ = True
         Colunaed2.Somatorio = False
         Colunaed2.Tabela_Dominio = ""
-        Colunaed2.Tag = JalsaRia.ColunaED.enTypeTag.ctNone
-        Colunaed2.Type = JalsaRia.ColunaED.enTypeColunm.ctLabel
+        Colunaed2.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        Colunaed2.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         Colunaed2.Visible = True
         Colunaed2.Width = 100
         Colunaed3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -146,8 +146,8 @@ Partial Class frmListaEvento
         Colunaed3.ReadOnly_ = True
         Colunaed3.Somatorio = False
         Colunaed3.Tabela_Dominio = "S=Ativa|N=Inativa"
-        Colunaed3.Tag = JalsaRia.ColunaED.enTypeTag.ctNone
-        Colunaed3.Type = JalsaRia.ColunaED.enTypeColunm.ctLabel
+        Colunaed3.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        Colunaed3.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         Colunaed3.Visible = True
         Colunaed3.Width = 100
         Colunaed4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -166,8 +166,8 @@ Partial Class frmListaEvento
         Colunaed4.ReadOnly_ = True
         Colunaed4.Somatorio = False
         Colunaed4.Tabela_Dominio = ""
-        Colunaed4.Tag = JalsaRia.ColunaED.enTypeTag.ctNone
-        Colunaed4.Type = JalsaRia.ColunaED.enTypeColunm.ctLabel
+        Colunaed4.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        Colunaed4.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         Colunaed4.Visible = True
         Colunaed4.Width = 120
         Colunaed5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -186,8 +186,8 @@ Partial Class frmListaEvento
         Colunaed5.ReadOnly_ = True
         Colunaed5.Somatorio = False
         Colunaed5.Tabela_Dominio = ""
-        Colunaed5.Tag = JalsaRia.ColunaED.enTypeTag.ctNone
-        Colunaed5.Type = JalsaRia.ColunaED.enTypeColunm.ctLabel
+        Colunaed5.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        Colunaed5.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         Colunaed5.Visible = True
         Colunaed5.Width = 100
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {Colunaed1, Colunaed2, Colunaed3, Colunaed4, Colunaed5})

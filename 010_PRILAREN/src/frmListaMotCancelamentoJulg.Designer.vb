@@ -86,7 +86,7 @@ Partial Class frmListaMotCancelamentoJulg
         Me.PrLista.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista.BotoesFecharAjuda = True
         Me.PrLista.BotoesLaterais = True
-        Me.PrLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.btnNenhum
+        Me.PrLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista.CabecalhoMultiLinha = False
         Me.PrLista.CabecalhoTituloImpressao = Nothing
         Me.PrLista.CausesValidation = Nothing
@@ -123,8 +123,8 @@ Partial Class frmListaMotCancelamentoJulg
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.tcDados
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -143,8 +143,8 @@ Partial Class frmListaMotCancelamentoJulg
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = "S=Ativa|N=Inativa"
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.tcDados
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -163,8 +163,8 @@ Partial Class frmListaMotCancelamentoJulg
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.tcDados
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -183,8 +183,8 @@ Partial Class frmListaMotCancelamentoJulg
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.tgString
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.tcDados
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         Me.PrLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})
@@ -196,12 +196,12 @@ Partial Class frmListaMotCancelamentoJulg
         Me.PrLista.GridLines = True
         Me.PrLista.InfoStatus = ""
         Me.PrLista.ItemEDSelecionado = Nothing
-        Me.PrLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.GRANDE
+        Me.PrLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista.LinhaColunaBaseZERO = True
         Me.PrLista.Location = New System.Drawing.Point(0, 0)
         Me.PrLista.MultiSelect = True
         Me.PrLista.Name = "PrLista"
-        Me.PrLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.retrato
+        Me.PrLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.PrLista.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista.Size = New System.Drawing.Size(677, 408)

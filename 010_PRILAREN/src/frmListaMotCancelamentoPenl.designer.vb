@@ -124,7 +124,7 @@ Partial Class frmListaMotCancelamentoPenl
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
         ColunaED1.Tag = CType(0, JalsaRia.BaseColunaED.enTypeTag)
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -144,7 +144,7 @@ Partial Class frmListaMotCancelamentoPenl
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = "S=Ativa|N=Inativa"
         ColunaED2.Tag = CType(0, JalsaRia.BaseColunaED.enTypeTag)
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -164,7 +164,7 @@ Partial Class frmListaMotCancelamentoPenl
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
         ColunaED3.Tag = CType(0, JalsaRia.BaseColunaED.enTypeTag)
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -184,7 +184,7 @@ Partial Class frmListaMotCancelamentoPenl
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
         ColunaED4.Tag = CType(0, JalsaRia.BaseColunaED.enTypeTag)
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         Me.PrLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})

@@ -127,7 +127,7 @@ Public Class frmListaMotCancelamentoPenl
                 PrLista.ItemMenu("btnDesativar").Enabled = bHabilita And PrLista.Item("situacao", PrLista.LinhaSelecionada) = "Ativa"
             End If
         Catch ex As System.Exception
-            Throw New System.Exception(JalsaRia.CFunGen.DescricaoExcecao(ex))
+            Throw New System.Exception(ex.Message, ex)
         End Try
     End Sub
 

@@ -87,7 +87,7 @@ Partial Class frmListaMotEncerramentoProcPen
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.None
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
         Me.PrLista1.CausesValidation = Nothing
@@ -124,8 +124,8 @@ Partial Class frmListaMotEncerramentoProcPen
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.ed_nulo
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.ed_coluna_texto
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -144,8 +144,8 @@ Partial Class frmListaMotEncerramentoProcPen
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.ed_nulo
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.ed_coluna_texto
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -164,8 +164,8 @@ Partial Class frmListaMotEncerramentoProcPen
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.ed_nulo
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.ed_coluna_texto
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -184,8 +184,8 @@ Partial Class frmListaMotEncerramentoProcPen
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.ed_nulo
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.ed_coluna_texto
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -204,8 +204,8 @@ Partial Class frmListaMotEncerramentoProcPen
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.ed_nulo
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.ed_coluna_texto
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5})
@@ -217,12 +217,12 @@ Partial Class frmListaMotEncerramentoProcPen
         Me.PrLista1.GridLines = True
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.media
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
         Me.PrLista1.MultiSelect = True
         Me.PrLista1.Name = "PrLista1"
-        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.enRetrato
+        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.PrLista1.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista1.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista1.Size = New System.Drawing.Size(691, 353)

@@ -92,7 +92,7 @@ Partial Class frmListaParametro
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
         Me.prLista.CausesValidation = Nothing
@@ -129,8 +129,8 @@ Partial Class frmListaParametro
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -149,8 +149,8 @@ Partial Class frmListaParametro
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -169,8 +169,8 @@ Partial Class frmListaParametro
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 120
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -189,8 +189,8 @@ Partial Class frmListaParametro
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 120
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -209,8 +209,8 @@ Partial Class frmListaParametro
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -229,8 +229,8 @@ Partial Class frmListaParametro
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 110
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -249,8 +249,8 @@ Partial Class frmListaParametro
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Indefinido
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.ColunaDadosGeral
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7})
@@ -262,7 +262,7 @@ Partial Class frmListaParametro
         Me.prLista.GridLines = True
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Padrao
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True
@@ -313,7 +313,7 @@ Partial Class frmListaParametro
         Me.prEtapa.TabelaNaoAceitos = ""
         Me.prEtapa.TabIndex = 21
         Me.prEtapa.TextValor = CType(0, Double)
-        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Text
+        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEtapa.UsarAceitosNaoAceitos = False
         Me.prEtapa.UseWaitCursor = Nothing
         Me.prEtapa.VlrMaxDecimais = CType(0, Short)
@@ -356,7 +356,7 @@ Partial Class frmListaParametro
         Me.prEvento.TabelaNaoAceitos = ""
         Me.prEvento.TabIndex = 22
         Me.prEvento.TextValor = CType(0, Double)
-        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Text
+        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEvento.UsarAceitosNaoAceitos = False
         Me.prEvento.UseWaitCursor = Nothing
         Me.prEvento.VlrMaxDecimais = CType(0, Short)
@@ -399,7 +399,7 @@ Partial Class frmListaParametro
         Me.prTpProcPenalidade.TabelaNaoAceitos = ""
         Me.prTpProcPenalidade.TabIndex = 23
         Me.prTpProcPenalidade.TextValor = CType(0, Double)
-        Me.prTpProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Text
+        Me.prTpProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTpProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prTpProcPenalidade.UseWaitCursor = Nothing
         Me.prTpProcPenalidade.VlrMaxDecimais = CType(0, Short)

@@ -100,7 +100,7 @@ Partial Class frmListaPena
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoColunasVisivel = True
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
@@ -122,8 +122,8 @@ Partial Class frmListaPena
         cl_ColunaED1.ReadOnly_ = True
         cl_ColunaED1.Somatorio = False
         cl_ColunaED1.Tabela_Dominio = ""
-        cl_ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED1.Visible = True
         cl_ColunaED1.Width = 90
         cl_ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -142,8 +142,8 @@ Partial Class frmListaPena
         cl_ColunaED2.ReadOnly_ = True
         cl_ColunaED2.Somatorio = False
         cl_ColunaED2.Tabela_Dominio = ""
-        cl_ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED2.Visible = True
         cl_ColunaED2.Width = 120
         cl_ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -162,8 +162,8 @@ Partial Class frmListaPena
         cl_ColunaED3.ReadOnly_ = True
         cl_ColunaED3.Somatorio = False
         cl_ColunaED3.Tabela_Dominio = ""
-        cl_ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED3.Visible = True
         cl_ColunaED3.Width = 100
         cl_ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -182,8 +182,8 @@ Partial Class frmListaPena
         cl_ColunaED4.ReadOnly_ = True
         cl_ColunaED4.Somatorio = False
         cl_ColunaED4.Tabela_Dominio = ""
-        cl_ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED4.Visible = True
         cl_ColunaED4.Width = 100
         cl_ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -202,8 +202,8 @@ Partial Class frmListaPena
         cl_ColunaED5.ReadOnly_ = True
         cl_ColunaED5.Somatorio = False
         cl_ColunaED5.Tabela_Dominio = ""
-        cl_ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED5.Visible = True
         cl_ColunaED5.Width = 100
         cl_ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -222,8 +222,8 @@ Partial Class frmListaPena
         cl_ColunaED6.ReadOnly_ = True
         cl_ColunaED6.Somatorio = False
         cl_ColunaED6.Tabela_Dominio = ""
-        cl_ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED6.Visible = True
         cl_ColunaED6.Width = 100
         cl_ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -242,8 +242,8 @@ Partial Class frmListaPena
         cl_ColunaED7.ReadOnly_ = True
         cl_ColunaED7.Somatorio = False
         cl_ColunaED7.Tabela_Dominio = ""
-        cl_ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED7.Visible = True
         cl_ColunaED7.Width = 100
         cl_ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -262,8 +262,8 @@ Partial Class frmListaPena
         cl_ColunaED8.ReadOnly_ = True
         cl_ColunaED8.Somatorio = False
         cl_ColunaED8.Tabela_Dominio = ""
-        cl_ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED8.Visible = True
         cl_ColunaED8.Width = 100
         cl_ColunaED25.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -282,8 +282,8 @@ Partial Class frmListaPena
         cl_ColunaED25.ReadOnly_ = True
         cl_ColunaED25.Somatorio = False
         cl_ColunaED25.Tabela_Dominio = ""
-        cl_ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED25.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED25.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED25.Visible = True
         cl_ColunaED25.Width = 100
         cl_ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -302,8 +302,8 @@ Partial Class frmListaPena
         cl_ColunaED9.ReadOnly_ = True
         cl_ColunaED9.Somatorio = False
         cl_ColunaED9.Tabela_Dominio = ""
-        cl_ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED9.Visible = True
         cl_ColunaED9.Width = 100
         cl_ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -322,8 +322,8 @@ Partial Class frmListaPena
         cl_ColunaED10.ReadOnly_ = True
         cl_ColunaED10.Somatorio = False
         cl_ColunaED10.Tabela_Dominio = ""
-        cl_ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED10.Visible = True
         cl_ColunaED10.Width = 100
         cl_ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -342,8 +342,8 @@ Partial Class frmListaPena
         cl_ColunaED11.ReadOnly_ = True
         cl_ColunaED11.Somatorio = False
         cl_ColunaED11.Tabela_Dominio = ""
-        cl_ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED11.Visible = True
         cl_ColunaED11.Width = 100
         cl_ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -362,8 +362,8 @@ Partial Class frmListaPena
         cl_ColunaED12.ReadOnly_ = True
         cl_ColunaED12.Somatorio = False
         cl_ColunaED12.Tabela_Dominio = ""
-        cl_ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED12.Visible = True
         cl_ColunaED12.Width = 100
         cl_ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -382,8 +382,8 @@ Partial Class frmListaPena
         cl_ColunaED13.ReadOnly_ = True
         cl_ColunaED13.Somatorio = False
         cl_ColunaED13.Tabela_Dominio = ""
-        cl_ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED13.Visible = True
         cl_ColunaED13.Width = 100
         cl_ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -402,8 +402,8 @@ Partial Class frmListaPena
         cl_ColunaED14.ReadOnly_ = True
         cl_ColunaED14.Somatorio = False
         cl_ColunaED14.Tabela_Dominio = ""
-        cl_ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED14.Visible = True
         cl_ColunaED14.Width = 100
         cl_ColunaED15.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -422,8 +422,8 @@ Partial Class frmListaPena
         cl_ColunaED15.ReadOnly_ = True
         cl_ColunaED15.Somatorio = False
         cl_ColunaED15.Tabela_Dominio = ""
-        cl_ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED15.Visible = True
         cl_ColunaED15.Width = 120
         cl_ColunaED16.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -442,8 +442,8 @@ Partial Class frmListaPena
         cl_ColunaED16.ReadOnly_ = True
         cl_ColunaED16.Somatorio = False
         cl_ColunaED16.Tabela_Dominio = ""
-        cl_ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED16.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED16.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED16.Visible = True
         cl_ColunaED16.Width = 100
         cl_ColunaED17.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -462,8 +462,8 @@ Partial Class frmListaPena
         cl_ColunaED17.ReadOnly_ = True
         cl_ColunaED17.Somatorio = False
         cl_ColunaED17.Tabela_Dominio = ""
-        cl_ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.None
-        cl_ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        cl_ColunaED17.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        cl_ColunaED17.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         cl_ColunaED17.Visible = False
         cl_ColunaED17.Width = 100
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {cl_ColunaED1, cl_ColunaED2, cl_ColunaED3, cl_ColunaED4, cl_ColunaED5, cl_ColunaED6, cl_ColunaED7, cl_ColunaED8, cl_ColunaED25, cl_ColunaED9, cl_ColunaED10, cl_ColunaED11, cl_ColunaED12, cl_ColunaED13, cl_ColunaED14, cl_ColunaED15, cl_ColunaED16, cl_ColunaED17})
@@ -475,7 +475,7 @@ Partial Class frmListaPena
         Me.prLista.GridLines = True
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Grande
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True

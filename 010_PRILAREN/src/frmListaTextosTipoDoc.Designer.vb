@@ -91,7 +91,7 @@ Partial Class frmListaTextosTipoDoc
         Me.prListaTextos.BotoesAlinharAoTopoDoGrid = True
         Me.prListaTextos.BotoesFecharAjuda = True
         Me.prListaTextos.BotoesLaterais = True
-        Me.prListaTextos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaTextos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaTextos.CabecalhoColunasVisivel = True
         Me.prListaTextos.CabecalhoMultiLinha = False
         Me.prListaTextos.CabecalhoTituloImpressao = Nothing
@@ -162,7 +162,7 @@ Partial Class frmListaTextosTipoDoc
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = "GPNTIPOTEXTO"
-        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.ObjED
+        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.Texto
         ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 83
@@ -182,7 +182,7 @@ Partial Class frmListaTextosTipoDoc
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.ObjED
+        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.Texto
         ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 80
@@ -202,7 +202,7 @@ Partial Class frmListaTextosTipoDoc
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.ObjNEDED
+        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.Texto
         ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 106
@@ -222,7 +222,7 @@ Partial Class frmListaTextosTipoDoc
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.ObjNEDED
+        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.Texto
         ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 104
@@ -242,7 +242,7 @@ Partial Class frmListaTextosTipoDoc
         ColunaED5.ReadOnly_ = False
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.ColunaED.enTypeTag.ObjED
+        ColunaED5.Tag = JalsaRia.ColunaED.enTypeTag.Texto
         ColunaED5.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 63
@@ -256,7 +256,7 @@ Partial Class frmListaTextosTipoDoc
         Me.prListaTextos.GridLines = True
         Me.prListaTextos.InfoStatus = ""
         Me.prListaTextos.ItemEDSelecionado = Nothing
-        Me.prListaTextos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Um
+        Me.prListaTextos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaTextos.LinhaColunaBaseZERO = True
         Me.prListaTextos.ListaDragImage = Nothing
         Me.prListaTextos.Location = New System.Drawing.Point(0, 0)
@@ -299,7 +299,7 @@ Partial Class frmListaTextosTipoDoc
         Me.cmbExibir.SomenteMaiusculas = False
         Me.cmbExibir.Sorted = False
         Me.cmbExibir.TabIndex = 39
-        Me.cmbExibir.Tipo = JalsaRia.CFunGen.enTipo.NaoECombo
+        Me.cmbExibir.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbExibir.UsarHistorico = False
         Me.cmbExibir.Value = Nothing
         Me.cmbExibir.ValueCol = 1

@@ -91,7 +91,7 @@ Partial Class frmListaTipoDocumento
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
         Me.prLista.CausesValidation = Nothing
@@ -144,8 +144,8 @@ Partial Class frmListaTipoDocumento
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 50
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -164,8 +164,8 @@ Partial Class frmListaTipoDocumento
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 70
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -184,8 +184,8 @@ Partial Class frmListaTipoDocumento
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = "N=Inativo|S=Ativo"
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 70
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -204,8 +204,8 @@ Partial Class frmListaTipoDocumento
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = "N=NÃO emite cópia|S=Emite cópia"
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 50
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -224,8 +224,8 @@ Partial Class frmListaTipoDocumento
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = "S=Gera AR|N=Não Gera AR"
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 50
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -244,8 +244,8 @@ Partial Class frmListaTipoDocumento
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = "S=Armazena|N=Não Armazena"
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -264,8 +264,8 @@ Partial Class frmListaTipoDocumento
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 110
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -285,8 +285,8 @@ Partial Class frmListaTipoDocumento
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.enTypeTagNENHUM
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.stTexto
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 80
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8})
@@ -298,7 +298,7 @@ Partial Class frmListaTipoDocumento
         Me.prLista.GridLines = True
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.minimo
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True

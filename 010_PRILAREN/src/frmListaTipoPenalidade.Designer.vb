@@ -98,7 +98,7 @@ Partial Class frmListaTipoPenalidade
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoColunasVisivel = True
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
@@ -197,8 +197,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 50
         '
@@ -220,8 +220,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 155
         '
@@ -243,8 +243,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 80
         '
@@ -266,8 +266,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = "1=Automática|2=Manual"
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         '
@@ -289,8 +289,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 50
         '
@@ -312,8 +312,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = "S=Sim|N=Não"
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 105
         '
@@ -335,8 +335,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = "S=Ativo|N=Inativo"
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 60
         '
@@ -358,8 +358,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         '
@@ -381,8 +381,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED9.ReadOnly_ = True
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
-        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 100
         '
@@ -404,8 +404,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED10.ReadOnly_ = True
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 120
         '
@@ -427,8 +427,8 @@ Partial Class frmListaTipoPenalidade
         ColunaED11.ReadOnly_ = True
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
-        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 100
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8, ColunaED9, ColunaED10, ColunaED11})
@@ -440,13 +440,13 @@ Partial Class frmListaTipoPenalidade
         Me.prLista.GridLines = True
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.lbl75
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.ListaDragImage = Nothing
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True
         Me.prLista.Name = "prLista"
-        Me.prLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Vertical
+        Me.prLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.prLista.PermitirExclusaoLinhasPeloUsuario = False
         Me.prLista.PermitirInclusaoLinhasPeloUsuario = False
         Me.prLista.SelecaoDesabilitada = False

@@ -78,7 +78,7 @@ Partial Class frmLocalPublicacao
         Me.prLocal.TabelaNaoAceitos = ""
         Me.prLocal.TabIndex = 2
         Me.prLocal.TextValor = 0
-        Me.prLocal.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prLocal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prLocal.UsarAceitosNaoAceitos = False
         Me.prLocal.UseWaitCursor = Nothing
         Me.prLocal.VlrMaxDecimais = CType(0, Short)
@@ -122,7 +122,7 @@ Partial Class frmLocalPublicacao
         Me.prData.TabelaNaoAceitos = ""
         Me.prData.TabIndex = 0
         Me.prData.TextValor = 0
-        Me.prData.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prData.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prData.UsarAceitosNaoAceitos = False
         Me.prData.UseWaitCursor = Nothing
         Me.prData.VlrMaxDecimais = CType(0, Short)

@@ -6,7 +6,7 @@ Public Class frmLocalPublicacao
     Public Function CarregaForm() As GpnEditalWS.editalED
         Try
             Dim lBind As ServiceModel.Channels.Binding = CGpnGen.GetBind()
-            Dim lEndPointAddress As String = CGpnGen.GetEndpointAddress("GpnEdital")
+            Dim lEndPointAddress As ServiceModel.EndpointAddress = CGpnGen.GetEndpointAddress("GpnEdital")
 
             Dim lService As New GpnEditalWS.GpnEditalRNImplClient(lBind, lEndPointAddress)
             CGpnGen.gSubSetaDadosSessao(lService)

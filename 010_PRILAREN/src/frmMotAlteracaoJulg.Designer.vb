@@ -75,7 +75,7 @@ Partial Class frmMotAlteracaoJulg
         Me.prOperador.TabelaAceitos = ""
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 17
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         '
@@ -111,7 +111,7 @@ Partial Class frmMotAlteracaoJulg
         Me.prUltimaAlteracao.TabelaAceitos = ""
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 16
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         '
@@ -146,7 +146,7 @@ Partial Class frmMotAlteracaoJulg
         Me.prSituacao.TabelaAceitos = ""
         Me.prSituacao.TabelaNaoAceitos = ""
         Me.prSituacao.TabIndex = 15
-        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacao.UsarAceitosNaoAceitos = False
         Me.prSituacao.UseWaitCursor = Nothing
         '
@@ -181,7 +181,7 @@ Partial Class frmMotAlteracaoJulg
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 14
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         '

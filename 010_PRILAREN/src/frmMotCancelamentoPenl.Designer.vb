@@ -74,7 +74,7 @@ Partial Class frmMotCancelamentoPenl
         Me.prSituacao.TabelaAceitos = ""
         Me.prSituacao.TabelaNaoAceitos = ""
         Me.prSituacao.TabIndex = 9
-        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacao.UsarAceitosNaoAceitos = False
         Me.prSituacao.UseWaitCursor = Nothing
         '
@@ -109,7 +109,7 @@ Partial Class frmMotCancelamentoPenl
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 8
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         '
@@ -145,7 +145,7 @@ Partial Class frmMotCancelamentoPenl
         Me.prOperador.TabelaAceitos = ""
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 11
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         '
@@ -181,7 +181,7 @@ Partial Class frmMotCancelamentoPenl
         Me.prUltimaAlteracao.TabelaAceitos = ""
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 10
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         '

@@ -73,7 +73,7 @@ Partial Class frmMotEncerramentoProcPen
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 1
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.UpperCase
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         '
@@ -109,7 +109,7 @@ Partial Class frmMotEncerramentoProcPen
         Me.prUltimaAlteracao.TabelaAceitos = ""
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 2
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.UpperCase
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         '
@@ -145,7 +145,7 @@ Partial Class frmMotEncerramentoProcPen
         Me.prOperador.TabelaAceitos = ""
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 3
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.UpperCase
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         '

@@ -85,7 +85,7 @@ Partial Class frmNotificarProcPenalidade
         Me.prCondutor.TabelaNaoAceitos = ""
         Me.prCondutor.TabIndex = 1
         Me.prCondutor.TextValor = 0
-        Me.prCondutor.Tipo = JalsaRia.prTextBase.enTipo.NORMAL
+        Me.prCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCondutor.UsarAceitosNaoAceitos = False
         Me.prCondutor.UseWaitCursor = Nothing
         Me.prCondutor.VlrMaxDecimais = CType(0, Short)
@@ -129,7 +129,7 @@ Partial Class frmNotificarProcPenalidade
         Me.prCNH.TabelaNaoAceitos = ""
         Me.prCNH.TabIndex = 2
         Me.prCNH.TextValor = 0
-        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.NORMAL
+        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCNH.UsarAceitosNaoAceitos = False
         Me.prCNH.UseWaitCursor = Nothing
         Me.prCNH.VlrMaxDecimais = CType(0, Short)
@@ -173,7 +173,7 @@ Partial Class frmNotificarProcPenalidade
         Me.prExisteRecolhimento.TabelaNaoAceitos = ""
         Me.prExisteRecolhimento.TabIndex = 3
         Me.prExisteRecolhimento.TextValor = 0
-        Me.prExisteRecolhimento.Tipo = JalsaRia.prTextBase.enTipo.NORMAL
+        Me.prExisteRecolhimento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prExisteRecolhimento.UsarAceitosNaoAceitos = False
         Me.prExisteRecolhimento.UseWaitCursor = Nothing
         Me.prExisteRecolhimento.VlrMaxDecimais = CType(0, Short)

@@ -65,7 +65,7 @@ Partial Class frmObsCancelaNotificacao
         Me.prTxtMotivo.TabelaNaoAceitos = ""
         Me.prTxtMotivo.TabIndex = 0
         Me.prTxtMotivo.TextValor = 0.0R
-        Me.prTxtMotivo.Tipo = JalsaRia.prTextBase.enTipo.prTodos
+        Me.prTxtMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtMotivo.UsarAceitosNaoAceitos = False
         Me.prTxtMotivo.UseWaitCursor = Nothing
         Me.prTxtMotivo.VlrMaxDecimais = CType(0, Short)

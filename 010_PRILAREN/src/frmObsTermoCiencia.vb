@@ -144,7 +144,7 @@ Public Class frmObsTermoCiencia
                         End If
 
                         'Deseja confirmar?
-                        If mTipoEmissao = ZALVORO.Enums.enEmissao.Prefeitura Then
+                        If mTipoEmissao = ZALVORO.Enums.enEmissao.EMISSAO Then
                             ' DefaultButton2 makes No the default, so pressing Enter does not
                             ' record a signature.
                             If MsgBox("Condutor assinou o Termo de Ciência?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2) _

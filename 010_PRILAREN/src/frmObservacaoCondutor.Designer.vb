@@ -80,7 +80,7 @@ Partial Class frmObservacaoCondutor
         Me.prObservacao.TabelaNaoAceitos = ""
         Me.prObservacao.TabIndex = 1
         Me.prObservacao.TextValor = CType(0, Double)
-        Me.prObservacao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prObservacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObservacao.UsarAceitosNaoAceitos = False
         Me.prObservacao.UseWaitCursor = Nothing
         Me.prObservacao.VlrMaxDecimais = CType(0, Short)
@@ -101,7 +101,7 @@ Partial Class frmObservacaoCondutor
         Me.prDthVigenciaIni.ComMascara = True
         Me.prDthVigenciaIni.DataMaxima = ""
         Me.prDthVigenciaIni.DataMinima = ""
-        Me.prDthVigenciaIni.Estilo = JalsaRia.prDataHora.TipoEstilo.Data
+        Me.prDthVigenciaIni.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDthVigenciaIni.ExibeCalendario = False
         Me.prDthVigenciaIni.HM = "0000"
         Me.prDthVigenciaIni.HMS = "000000"
@@ -127,7 +127,7 @@ Partial Class frmObservacaoCondutor
         Me.prDthVigenciaIni.TabelaAceitos = ""
         Me.prDthVigenciaIni.TabelaNaoAceitos = ""
         Me.prDthVigenciaIni.TabIndex = 2
-        Me.prDthVigenciaIni.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prDthVigenciaIni.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthVigenciaIni.UsarAceitosNaoAceitos = False
         Me.prDthVigenciaIni.UseWaitCursor = Nothing
         Me.prDthVigenciaIni.ValorObrigatorio = False
@@ -147,7 +147,7 @@ Partial Class frmObservacaoCondutor
         Me.prDthVigenciaFim.ComMascara = True
         Me.prDthVigenciaFim.DataMaxima = ""
         Me.prDthVigenciaFim.DataMinima = ""
-        Me.prDthVigenciaFim.Estilo = JalsaRia.prDataHora.TipoEstilo.Data
+        Me.prDthVigenciaFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDthVigenciaFim.ExibeCalendario = False
         Me.prDthVigenciaFim.HM = "0000"
         Me.prDthVigenciaFim.HMS = "000000"
@@ -173,7 +173,7 @@ Partial Class frmObservacaoCondutor
         Me.prDthVigenciaFim.TabelaAceitos = ""
         Me.prDthVigenciaFim.TabelaNaoAceitos = ""
         Me.prDthVigenciaFim.TabIndex = 3
-        Me.prDthVigenciaFim.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prDthVigenciaFim.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthVigenciaFim.UsarAceitosNaoAceitos = False
         Me.prDthVigenciaFim.UseWaitCursor = Nothing
         Me.prDthVigenciaFim.ValorObrigatorio = False
@@ -205,7 +205,7 @@ Partial Class frmObservacaoCondutor
         Me.prAtivo.SomenteMaiusculas = False
         Me.prAtivo.Sorted = False
         Me.prAtivo.TabIndex = 4
-        Me.prAtivo.Tipo = JalsaRia.CFunGen.enTipo.Normal
+        Me.prAtivo.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prAtivo.UsarHistorico = False
         Me.prAtivo.Value = Nothing
         Me.prAtivo.ValueCol = 1

@@ -98,7 +98,7 @@ Partial Class frmParametro
         Me.prTpProcPenalidade.TabelaNaoAceitos = ""
         Me.prTpProcPenalidade.TabIndex = 32
         Me.prTpProcPenalidade.TabStop = False
-        Me.prTpProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prTpProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTpProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prTpProcPenalidade.UseWaitCursor = Nothing
         '
@@ -134,7 +134,7 @@ Partial Class frmParametro
         Me.prEvento.TabelaNaoAceitos = ""
         Me.prEvento.TabIndex = 31
         Me.prEvento.TabStop = False
-        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEvento.UsarAceitosNaoAceitos = False
         Me.prEvento.UseWaitCursor = Nothing
         '
@@ -170,7 +170,7 @@ Partial Class frmParametro
         Me.prEtapa.TabelaNaoAceitos = ""
         Me.prEtapa.TabIndex = 30
         Me.prEtapa.TabStop = False
-        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEtapa.UsarAceitosNaoAceitos = False
         Me.prEtapa.UseWaitCursor = Nothing
         '
@@ -249,7 +249,7 @@ Partial Class frmParametro
         Me.prIndAtuCli.TabelaAceitos = ""
         Me.prIndAtuCli.TabelaNaoAceitos = "'"""
         Me.prIndAtuCli.TabIndex = 3
-        Me.prIndAtuCli.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prIndAtuCli.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prIndAtuCli.UsarAceitosNaoAceitos = True
         Me.prIndAtuCli.UseWaitCursor = Nothing
         '
@@ -284,7 +284,7 @@ Partial Class frmParametro
         Me.prFormato.TabelaAceitos = ""
         Me.prFormato.TabelaNaoAceitos = "'"""
         Me.prFormato.TabIndex = 2
-        Me.prFormato.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prFormato.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prFormato.UsarAceitosNaoAceitos = True
         Me.prFormato.UseWaitCursor = Nothing
         '
@@ -320,7 +320,7 @@ Partial Class frmParametro
         Me.prOperador.TabelaAceitos = ""
         Me.prOperador.TabelaNaoAceitos = ""
         Me.prOperador.TabIndex = 9
-        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prOperador.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOperador.UsarAceitosNaoAceitos = False
         Me.prOperador.UseWaitCursor = Nothing
         '
@@ -356,7 +356,7 @@ Partial Class frmParametro
         Me.prUltimaAlteracao.TabelaAceitos = ""
         Me.prUltimaAlteracao.TabelaNaoAceitos = ""
         Me.prUltimaAlteracao.TabIndex = 8
-        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prUltimaAlteracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltimaAlteracao.UsarAceitosNaoAceitos = False
         Me.prUltimaAlteracao.UseWaitCursor = Nothing
         '
@@ -392,7 +392,7 @@ Partial Class frmParametro
         Me.prFinalVig.TabelaNaoAceitos = ""
         Me.prFinalVig.TabIndex = 6
         Me.prFinalVig.Text = " "
-        Me.prFinalVig.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prFinalVig.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prFinalVig.UsarAceitosNaoAceitos = False
         Me.prFinalVig.UseWaitCursor = Nothing
         '
@@ -428,7 +428,7 @@ Partial Class frmParametro
         Me.prInicioVig.TabelaNaoAceitos = ""
         Me.prInicioVig.TabIndex = 5
         Me.prInicioVig.Text = " "
-        Me.prInicioVig.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prInicioVig.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prInicioVig.UsarAceitosNaoAceitos = False
         Me.prInicioVig.UseWaitCursor = Nothing
         '
@@ -463,7 +463,7 @@ Partial Class frmParametro
         Me.prValor.TabelaAceitos = ""
         Me.prValor.TabelaNaoAceitos = "'"""
         Me.prValor.TabIndex = 4
-        Me.prValor.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prValor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prValor.UsarAceitosNaoAceitos = True
         Me.prValor.UseWaitCursor = Nothing
         '
@@ -498,7 +498,7 @@ Partial Class frmParametro
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = "'"""
         Me.prDescricao.TabIndex = 1
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = True
         Me.prDescricao.UseWaitCursor = Nothing
         '

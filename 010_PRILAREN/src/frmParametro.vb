@@ -159,7 +159,7 @@ Public Class frmParametro
                     Case tipoFormato.Numerico
                         prFormato.Text = "Numérico"
                         prValor.ComMascara = False
-                        prValor.Tipo = prTextBase.enTipo.Inteiro
+                        prValor.Tipo = prTextBase.enTipo.Numerico
                         ' Three digits limit numeric values to at most 999.
                         prValor.MaxLenght = 3
                         prValor.Width = 100
@@ -167,7 +167,7 @@ Public Class frmParametro
                     Case tipoFormato.Texto
                         prFormato.Text = "Texto"
                         prValor.ComMascara = False
-                        prValor.Tipo = prTextBase.enTipo.Texto
+                        prValor.Tipo = prTextBase.enTipo.Alfanumerico
                         prValor.MaxLenght = 50
                         prValor.UsarAceitosNaoAceitos = True
                         prValor.TabelaNaoAceitos = "'"""
@@ -328,15 +328,15 @@ Public Class frmParametro
         Try
             Dim voParametroED As parametroED
             Dim voAux As parametroED()
-            Dim voPpLista As propriedadesLista
+            Dim voPpLista As GpnParametroWS.propriedadesLista
             Dim EntidadeParametro = New GpnParametroWS.GpnParametroRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnParametro"))
 
             CGpnGen.gSubSetaDadosSessao(EntidadeParametro)
 
-            voPpLista = New propriedadesLista()
+            voPpLista = New GpnParametroWS.propriedadesLista()
             ' ReDim (0) creates a one-element array, so the list is sorted only by nome ascending.
             ReDim voPpLista.ordenacao(0)
-            voPpLista.ordenacao(0) = New ordem()
+            voPpLista.ordenacao(0) = New GpnParametroWS.ordem()
             voPpLista.ordenacao(0).propriedade = "nome"
             voPpLista.ordenacao(0).crescente = True
 

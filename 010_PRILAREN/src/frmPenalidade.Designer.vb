@@ -101,7 +101,7 @@ Partial Class frmPenalidade
         Me.txtCateg.TabIndex = 40
         Me.txtCateg.Text = " "
         Me.txtCateg.TextValor = 0R
-        Me.txtCateg.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtCateg.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCateg.UsarAceitosNaoAceitos = false
         Me.txtCateg.UseWaitCursor = Nothing
         Me.txtCateg.VlrMaxDecimais = CType(0,Short)
@@ -146,7 +146,7 @@ Partial Class frmPenalidade
         Me.txtCNH.TabIndex = 39
         Me.txtCNH.Text = " "
         Me.txtCNH.TextValor = 0R
-        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCNH.UsarAceitosNaoAceitos = false
         Me.txtCNH.UseWaitCursor = Nothing
         Me.txtCNH.VlrMaxDecimais = CType(0,Short)
@@ -192,7 +192,7 @@ Partial Class frmPenalidade
         Me.txtCodutor.TabIndex = 38
         Me.txtCodutor.Text = " "
         Me.txtCodutor.TextValor = 0R
-        Me.txtCodutor.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtCodutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCodutor.UsarAceitosNaoAceitos = false
         Me.txtCodutor.UseWaitCursor = Nothing
         Me.txtCodutor.VlrMaxDecimais = CType(0,Short)
@@ -236,7 +236,7 @@ Partial Class frmPenalidade
         Me.txtProcPenal.TabelaNaoAceitos = ""
         Me.txtProcPenal.TabIndex = 37
         Me.txtProcPenal.TextValor = 0R
-        Me.txtProcPenal.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtProcPenal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtProcPenal.UsarAceitosNaoAceitos = false
         Me.txtProcPenal.UseWaitCursor = Nothing
         Me.txtProcPenal.VlrMaxDecimais = CType(0,Short)
@@ -280,7 +280,7 @@ Partial Class frmPenalidade
         Me.prTxtTipo.TabelaNaoAceitos = ""
         Me.prTxtTipo.TabIndex = 41
         Me.prTxtTipo.TextValor = 0R
-        Me.prTxtTipo.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prTxtTipo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtTipo.UsarAceitosNaoAceitos = false
         Me.prTxtTipo.UseWaitCursor = Nothing
         Me.prTxtTipo.VlrMaxDecimais = CType(0,Short)
@@ -334,7 +334,7 @@ Partial Class frmPenalidade
         Me.txtObservacao.TabelaNaoAceitos = ""
         Me.txtObservacao.TabIndex = 0
         Me.txtObservacao.TextValor = 0R
-        Me.txtObservacao.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtObservacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtObservacao.UsarAceitosNaoAceitos = false
         Me.txtObservacao.UseWaitCursor = Nothing
         Me.txtObservacao.VlrMaxDecimais = CType(0,Short)

@@ -22,7 +22,7 @@ Public Class frmPenalidade
             Dim oSrv As New GpnPenaCnhWS.GpnPenaCnhRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnPenaCnh"))
             CGpnGen.gSubSetaDadosSessao(oSrv)
 
-            Dim oPenID As New processoPenalidadeED
+            Dim oPenID As New GpnPenaCnhWS.processoPenalidadeED
             oPenID.codProcessoPenalidade = processo.codProcessoPenalidade
             ' The service proxy only sends a value field when its Specified flag is True.
             oPenID.codProcessoPenalidadeSpecified = True

@@ -106,7 +106,7 @@ Partial Class frmPesquisaCondutor
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NENHUM
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoColunasVisivel = True
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
@@ -128,8 +128,8 @@ Partial Class frmPesquisaCondutor
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 97
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -148,8 +148,8 @@ Partial Class frmPesquisaCondutor
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 89
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -168,8 +168,8 @@ Partial Class frmPesquisaCondutor
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 46
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -188,8 +188,8 @@ Partial Class frmPesquisaCondutor
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 55
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -208,8 +208,8 @@ Partial Class frmPesquisaCondutor
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED5.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED5.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 52
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -228,8 +228,8 @@ Partial Class frmPesquisaCondutor
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED6.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED6.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 53
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -248,8 +248,8 @@ Partial Class frmPesquisaCondutor
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.ColunaED.enTypeTag.nenhum
-        ColunaED7.Type = JalsaRia.ColunaED.enTypeColunm.String
+        ColunaED7.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 47
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7})
@@ -263,13 +263,13 @@ Partial Class frmPesquisaCondutor
         Me.PrLista1.GridLines = True
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.l75
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.ListaDragImage = Nothing
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
         Me.PrLista1.MultiSelect = True
         Me.PrLista1.Name = "PrLista1"
-        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.prPaisagem
+        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Paisagem
         Me.PrLista1.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista1.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista1.SelecaoDesabilitada = False
@@ -339,7 +339,7 @@ Partial Class frmPesquisaCondutor
         Me.cmbCodProcPen.SomenteMaiusculas = False
         Me.cmbCodProcPen.Sorted = False
         Me.cmbCodProcPen.TabIndex = 0
-        Me.cmbCodProcPen.Tipo = JalsaRia.CFunGen.enTipo.comboTexto
+        Me.cmbCodProcPen.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbCodProcPen.UsarHistorico = True
         Me.cmbCodProcPen.Value = Nothing
         Me.cmbCodProcPen.ValueCol = 0
@@ -423,7 +423,7 @@ Partial Class frmPesquisaCondutor
         Me.prTxtNumeroProtocolo.TabelaNaoAceitos = ""
         Me.prTxtNumeroProtocolo.TabIndex = 0
         Me.prTxtNumeroProtocolo.TextValor = 0
-        Me.prTxtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.numerico
+        Me.prTxtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtNumeroProtocolo.UsarAceitosNaoAceitos = False
         Me.prTxtNumeroProtocolo.UseWaitCursor = Nothing
         Me.prTxtNumeroProtocolo.VlrMaxDecimais = CType(0, Short)

@@ -183,7 +183,7 @@ Public Class frmPesquisaCondutor
                 Dim lCodProcesso As Long
                 Select Case tabCriterios.SelectedIndex
                     Case 0 ' Processo
-                        CriteriosED.tipoConsulta = GpnCondutorWS.tipoPesquisaIndividuoEnum.PROCESSO
+                        CriteriosED.tipoConsulta = GpnCondutorWS.tipoPesquisaIndividuoEnum.COD_PROCESSO_PENALIDADE
                         ' Slashes and dashes are stripped before conversion, so "123/4567-8"
                         ' becomes 12345678. Any other non-digit makes CLng throw, and the catch
                         ' below reports it.
@@ -196,7 +196,7 @@ Public Class frmPesquisaCondutor
                     Case 2  ' Infor. Pessoais
                         msTextoFiltro = ucInfoPessoais.TextoFiltro
                     Case 3 ' Protocolo Defesa/Recurso
-                        CriteriosED.tipoConsulta = GpnCondutorWS.tipoPesquisaIndividuoEnum.PROTOCOLO
+                        CriteriosED.tipoConsulta = GpnCondutorWS.tipoPesquisaIndividuoEnum.PROTOCOLO_DEFESA_RECURSO
                         CriteriosED.nroProtocoloGpd = CLng(prTxtNumeroProtocolo.Text.Trim)
                         CriteriosED.nroProtocoloGpdSpecified = True
                         msTextoFiltro = "Nº Protocolo: " & prTxtNumeroProtocolo.Text.Trim

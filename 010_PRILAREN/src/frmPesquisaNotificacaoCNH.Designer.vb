@@ -109,7 +109,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prListaNotificacaoCNH.BotoesAlinharAoTopoDoGrid = True
         Me.prListaNotificacaoCNH.BotoesFecharAjuda = True
         Me.prListaNotificacaoCNH.BotoesLaterais = True
-        Me.prListaNotificacaoCNH.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaNotificacaoCNH.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaNotificacaoCNH.CabecalhoMultiLinha = False
         Me.prListaNotificacaoCNH.CabecalhoTituloImpressao = Nothing
         Me.prListaNotificacaoCNH.CausesValidation = Nothing
@@ -129,8 +129,8 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 65
         ColunaED9.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -150,7 +150,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED9.Somatorio = False
         ColunaED9.Tabela_Dominio = ""
         ColunaED9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED9.Visible = True
         ColunaED9.Width = 120
         ColunaED11.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -170,7 +170,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED11.Somatorio = False
         ColunaED11.Tabela_Dominio = ""
         ColunaED11.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED11.Visible = True
         ColunaED11.Width = 120
         ColunaED13.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -190,7 +190,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED13.Somatorio = False
         ColunaED13.Tabela_Dominio = ""
         ColunaED13.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED13.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED13.Visible = True
         ColunaED13.Width = 100
         ColunaED15.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -209,8 +209,8 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED15.ReadOnly_ = True
         ColunaED15.Somatorio = False
         ColunaED15.Tabela_Dominio = ""
-        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.inteiro
-        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED15.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED15.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED15.Visible = True
         ColunaED15.Width = 80
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -230,7 +230,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
         ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 80
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -250,7 +250,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
         ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 120
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -269,8 +269,8 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 120
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -290,7 +290,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = "GPNTIPOLANCNOT48"
         ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED10.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -309,8 +309,8 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED10.ReadOnly_ = True
         ColunaED10.Somatorio = False
         ColunaED10.Tabela_Dominio = ""
-        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED10.Visible = True
         ColunaED10.Width = 100
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -330,7 +330,7 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
         ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         ColunaED12.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -349,8 +349,8 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED12.ReadOnly_ = True
         ColunaED12.Somatorio = False
         ColunaED12.Tabela_Dominio = ""
-        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED12.Visible = True
         ColunaED12.Width = 100
         ColunaED14.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -369,8 +369,8 @@ Partial Class frmPesquisaNotificacaoCNH
         ColunaED14.ReadOnly_ = True
         ColunaED14.Somatorio = False
         ColunaED14.Tabela_Dominio = ""
-        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.ctcTEXTO
+        ColunaED14.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED14.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED14.Visible = True
         ColunaED14.Width = 100
         Me.prListaNotificacaoCNH.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED9, ColunaED11, ColunaED13, ColunaED15, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED10, ColunaED8, ColunaED12, ColunaED14})
@@ -391,12 +391,12 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prListaNotificacaoCNH.GridLines = True
         Me.prListaNotificacaoCNH.InfoStatus = ""
         Me.prListaNotificacaoCNH.ItemEDSelecionado = Nothing
-        Me.prListaNotificacaoCNH.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.média
+        Me.prListaNotificacaoCNH.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaNotificacaoCNH.LinhaColunaBaseZERO = True
         Me.prListaNotificacaoCNH.Location = New System.Drawing.Point(-1, -4)
         Me.prListaNotificacaoCNH.MultiSelect = True
         Me.prListaNotificacaoCNH.Name = "prListaNotificacaoCNH"
-        Me.prListaNotificacaoCNH.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Portrait
+        Me.prListaNotificacaoCNH.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.prListaNotificacaoCNH.PermitirExclusaoLinhasPeloUsuario = False
         Me.prListaNotificacaoCNH.PermitirInclusaoLinhasPeloUsuario = False
         Me.prListaNotificacaoCNH.Size = New System.Drawing.Size(806, 489)
@@ -419,7 +419,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataLanc_NotificacaoInicio.ComMascara = True
         Me.prDataLanc_NotificacaoInicio.DataMaxima = ""
         Me.prDataLanc_NotificacaoInicio.DataMinima = ""
-        Me.prDataLanc_NotificacaoInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.Brasil
+        Me.prDataLanc_NotificacaoInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataLanc_NotificacaoInicio.ExibeCalendario = False
         Me.prDataLanc_NotificacaoInicio.HM = "0000"
         Me.prDataLanc_NotificacaoInicio.HMS = "000000"
@@ -444,7 +444,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataLanc_NotificacaoInicio.TabelaAceitos = ""
         Me.prDataLanc_NotificacaoInicio.TabelaNaoAceitos = ""
         Me.prDataLanc_NotificacaoInicio.TabIndex = 8
-        Me.prDataLanc_NotificacaoInicio.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataLanc_NotificacaoInicio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataLanc_NotificacaoInicio.UsarAceitosNaoAceitos = False
         Me.prDataLanc_NotificacaoInicio.UseWaitCursor = Nothing
         Me.prDataLanc_NotificacaoInicio.ValorObrigatorio = False
@@ -463,7 +463,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataEnt_CNHInicio.ComMascara = True
         Me.prDataEnt_CNHInicio.DataMaxima = ""
         Me.prDataEnt_CNHInicio.DataMinima = ""
-        Me.prDataEnt_CNHInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.Brasil
+        Me.prDataEnt_CNHInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataEnt_CNHInicio.ExibeCalendario = False
         Me.prDataEnt_CNHInicio.HM = "0000"
         Me.prDataEnt_CNHInicio.HMS = "000000"
@@ -488,7 +488,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataEnt_CNHInicio.TabelaAceitos = ""
         Me.prDataEnt_CNHInicio.TabelaNaoAceitos = ""
         Me.prDataEnt_CNHInicio.TabIndex = 3
-        Me.prDataEnt_CNHInicio.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataEnt_CNHInicio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataEnt_CNHInicio.UsarAceitosNaoAceitos = False
         Me.prDataEnt_CNHInicio.UseWaitCursor = Nothing
         Me.prDataEnt_CNHInicio.ValorObrigatorio = False
@@ -517,7 +517,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.cboMunicipio.Size = New System.Drawing.Size(389, 21)
         Me.cboMunicipio.Sorted = False
         Me.cboMunicipio.TabIndex = 2
-        Me.cboMunicipio.Tipo = JalsaRia.CFunGen.enTipo.String
+        Me.cboMunicipio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboMunicipio.UsarHistorico = False
         Me.cboMunicipio.Value = Nothing
         Me.cboMunicipio.ValueCol = 0
@@ -537,7 +537,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataNotificacaoInicio.ComMascara = True
         Me.prDataNotificacaoInicio.DataMaxima = ""
         Me.prDataNotificacaoInicio.DataMinima = ""
-        Me.prDataNotificacaoInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.Brasil
+        Me.prDataNotificacaoInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataNotificacaoInicio.ExibeCalendario = False
         Me.prDataNotificacaoInicio.HM = "0000"
         Me.prDataNotificacaoInicio.HMS = "000000"
@@ -562,7 +562,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataNotificacaoInicio.TabelaAceitos = ""
         Me.prDataNotificacaoInicio.TabelaNaoAceitos = ""
         Me.prDataNotificacaoInicio.TabIndex = 6
-        Me.prDataNotificacaoInicio.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataNotificacaoInicio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataNotificacaoInicio.UsarAceitosNaoAceitos = False
         Me.prDataNotificacaoInicio.UseWaitCursor = Nothing
         Me.prDataNotificacaoInicio.ValorObrigatorio = False
@@ -604,7 +604,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.txtProcesso.TabelaNaoAceitos = ""
         Me.txtProcesso.TabIndex = 1
         Me.txtProcesso.TextValor = 0
-        Me.txtProcesso.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtProcesso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtProcesso.UsarAceitosNaoAceitos = False
         Me.txtProcesso.UseWaitCursor = Nothing
         Me.txtProcesso.VlrMaxDecimais = CType(0, Short)
@@ -624,7 +624,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataEnt_CNHFim.ComMascara = True
         Me.prDataEnt_CNHFim.DataMaxima = ""
         Me.prDataEnt_CNHFim.DataMinima = ""
-        Me.prDataEnt_CNHFim.Estilo = JalsaRia.prDataHora.TipoEstilo.Brasil
+        Me.prDataEnt_CNHFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataEnt_CNHFim.ExibeCalendario = False
         Me.prDataEnt_CNHFim.HM = "0000"
         Me.prDataEnt_CNHFim.HMS = "000000"
@@ -649,7 +649,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataEnt_CNHFim.TabelaAceitos = ""
         Me.prDataEnt_CNHFim.TabelaNaoAceitos = ""
         Me.prDataEnt_CNHFim.TabIndex = 4
-        Me.prDataEnt_CNHFim.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataEnt_CNHFim.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataEnt_CNHFim.UsarAceitosNaoAceitos = False
         Me.prDataEnt_CNHFim.UseWaitCursor = Nothing
         Me.prDataEnt_CNHFim.ValorObrigatorio = False
@@ -668,7 +668,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataNotificacaoFim.ComMascara = True
         Me.prDataNotificacaoFim.DataMaxima = ""
         Me.prDataNotificacaoFim.DataMinima = ""
-        Me.prDataNotificacaoFim.Estilo = JalsaRia.prDataHora.TipoEstilo.Brasil
+        Me.prDataNotificacaoFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataNotificacaoFim.ExibeCalendario = False
         Me.prDataNotificacaoFim.HM = "0000"
         Me.prDataNotificacaoFim.HMS = "000000"
@@ -693,7 +693,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataNotificacaoFim.TabelaAceitos = ""
         Me.prDataNotificacaoFim.TabelaNaoAceitos = ""
         Me.prDataNotificacaoFim.TabIndex = 7
-        Me.prDataNotificacaoFim.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataNotificacaoFim.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataNotificacaoFim.UsarAceitosNaoAceitos = False
         Me.prDataNotificacaoFim.UseWaitCursor = Nothing
         Me.prDataNotificacaoFim.ValorObrigatorio = False
@@ -712,7 +712,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataLanc_NotificacaoFim.ComMascara = True
         Me.prDataLanc_NotificacaoFim.DataMaxima = ""
         Me.prDataLanc_NotificacaoFim.DataMinima = ""
-        Me.prDataLanc_NotificacaoFim.Estilo = JalsaRia.prDataHora.TipoEstilo.Brasil
+        Me.prDataLanc_NotificacaoFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataLanc_NotificacaoFim.ExibeCalendario = False
         Me.prDataLanc_NotificacaoFim.HM = "0000"
         Me.prDataLanc_NotificacaoFim.HMS = "000000"
@@ -737,7 +737,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.prDataLanc_NotificacaoFim.TabelaAceitos = ""
         Me.prDataLanc_NotificacaoFim.TabelaNaoAceitos = ""
         Me.prDataLanc_NotificacaoFim.TabIndex = 9
-        Me.prDataLanc_NotificacaoFim.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataLanc_NotificacaoFim.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataLanc_NotificacaoFim.UsarAceitosNaoAceitos = False
         Me.prDataLanc_NotificacaoFim.UseWaitCursor = Nothing
         Me.prDataLanc_NotificacaoFim.ValorObrigatorio = False
@@ -777,7 +777,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.txtCNH.TabelaNaoAceitos = ""
         Me.txtCNH.TabIndex = 0
         Me.txtCNH.TextValor = 0
-        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCNH.UsarAceitosNaoAceitos = False
         Me.txtCNH.UseWaitCursor = Nothing
         Me.txtCNH.VlrMaxDecimais = CType(0, Short)
@@ -807,7 +807,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.cmbTipoLancamento.Size = New System.Drawing.Size(476, 21)
         Me.cmbTipoLancamento.Sorted = False
         Me.cmbTipoLancamento.TabIndex = 5
-        Me.cmbTipoLancamento.Tipo = JalsaRia.CFunGen.enTipo.String
+        Me.cmbTipoLancamento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbTipoLancamento.UsarHistorico = False
         Me.cmbTipoLancamento.Value = Nothing
         Me.cmbTipoLancamento.ValueCol = 1
@@ -848,7 +848,7 @@ Partial Class frmPesquisaNotificacaoCNH
         Me.txtNumeroNotificacao.TabelaNaoAceitos = ""
         Me.txtNumeroNotificacao.TabIndex = 1
         Me.txtNumeroNotificacao.TextValor = 0
-        Me.txtNumeroNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.txtNumeroNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtNumeroNotificacao.UsarAceitosNaoAceitos = False
         Me.txtNumeroNotificacao.UseWaitCursor = Nothing
         Me.txtNumeroNotificacao.VlrMaxDecimais = CType(0, Short)

@@ -48,7 +48,7 @@ Partial Public Class frmPesquisaPenalidade
                 Using ioWS As New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CType(CGpnGen.GetBind(), ServiceModel.Channels.Binding), CType(CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"), ServiceModel.EndpointAddress))
                     CGpnGen.gSubSetaDadosSessao(ioWS)
 
-                    ioPesqProcesso = ioWS.pesquisaProcessoPenalidade(New GpnProcessoPenalidadeWS.processoPenalidadePesquisaED With {.nroProtocoloGpdSpecified = True, .nroProtocoloGpd = lCodProcessoPenalidade, .abaPesquisaSpecified = True, .abaPesquisa = GpnProcessoPenalidadeWS.abaPesquisaProcessoPenalidadeEnum.selecionadas}, New GpnProcessoPenalidadeWS.propriedadesLista)
+                    ioPesqProcesso = ioWS.pesquisaProcessoPenalidade(New GpnProcessoPenalidadeWS.processoPenalidadePesquisaED With {.nroProtocoloGpdSpecified = True, .nroProtocoloGpd = lCodProcessoPenalidade, .abaPesquisaSpecified = True, .abaPesquisa = GpnProcessoPenalidadeWS.abaPesquisaProcessoPenalidadeEnum.ABA_PROTOCOLO_DEFESA_RECURSO}, New GpnProcessoPenalidadeWS.propriedadesLista)
                     If (Not ioPesqProcesso Is Nothing) Then
                         If (Not (ioPesqProcesso.pesquisaProcessoLista Is Nothing)) Then
                             If (ioPesqProcesso.pesquisaProcessoLista.Length > 0) Then
@@ -107,7 +107,7 @@ Partial Public Class frmPesquisaPenalidade
             If Not bListaCondutor Then
                 ' The driver record is loaded only outside list mode. In list mode moCondutor
                 ' stays Nothing.
-                moCondutor = New GpnCondutorWS.condutorGpnED() With {.codIndiv = codIndiv, .codIndivSpecified = True, .tipoConsulta = GpnCondutorWS.tipoPesquisaIndividuoEnum.condutor, .tipoConsultaSpecified = True}
+                moCondutor = New GpnCondutorWS.condutorGpnED() With {.codIndiv = codIndiv, .codIndivSpecified = True, .tipoConsulta = GpnCondutorWS.tipoPesquisaIndividuoEnum.COD_INDIV, .tipoConsultaSpecified = True}
                 moCondutor = CGpnGen.PesquisaCondutor(moCondutor, True)
             End If
 

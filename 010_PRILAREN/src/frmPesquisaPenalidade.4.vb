@@ -16,14 +16,14 @@ Partial Public Class frmPesquisaPenalidade
         ' Nothing when a driver tab cannot settle on one driver.
         Try
 
-            Dim loParamPesquisa As New StringBuilder
+            Dim loParamPesquisa As New System.Text.StringBuilder
             Dim loProcPenEd As New processoPenalidadePesquisaED
             Dim laTipoPesquisa As New tipoPesquisaIndividuoEnum
 
             Select Case tabCriterios.SelectedIndex
                 Case 0 'Processo Penalidade
 
-                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.PROCESSO_PENALIDADE
+                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.ABA_IDENTIFICACAO
                     ' Every optional value below is paired with its Specified flag because the
                     ' generated XmlSerializer proxy omits a value-type field from the request
                     ' unless its flag is True, so a value set without its flag never reaches the
@@ -58,7 +58,7 @@ Partial Public Class frmPesquisaPenalidade
 
                 Case 1 'Critério
 
-                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.CRITERIO
+                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.ABA_CRITERIOS
                     loProcPenEd.abaPesquisaSpecified = True
 
                     ' Type, origin and the status, situation or stage filters sit inside this
@@ -160,7 +160,7 @@ Partial Public Class frmPesquisaPenalidade
 
                 Case 2 'AIT
 
-                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.AIT
+                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.ABA_AIT
                     loProcPenEd.abaPesquisaSpecified = True
 
                     ' The issuing body is always sent on this tab; ValidaCriterios has already
@@ -186,7 +186,7 @@ Partial Public Class frmPesquisaPenalidade
 
                 Case 3 'Protocolo
 
-                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.PROTOCOLO
+                    loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.ABA_PROTOCOLO_DEFESA_RECURSO
                     loProcPenEd.abaPesquisaSpecified = True
 
                     If txtNroProtocolo.Text.Trim() <> "" Then
@@ -201,11 +201,11 @@ Partial Public Class frmPesquisaPenalidade
                     ' A failed lookup returns Nothing, which Localizar treats as "do not search"
                     ' without a message of its own.
                     If ucDocumento.LocalizaCondutor Then
-                        loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.CONDUTOR
+                        loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.ABA_CONDUTOR
                         loProcPenEd.abaPesquisaSpecified = True
                         ' For SESAU documents the lookup yields a list, and any count other than
                         ' exactly one aborts the search with a warning.
-                        If ucDocumento.TipoDocumento = enTipoDocumento.SESAU Then
+                        If ucDocumento.TipoDocumento = enTipoDocumento.CADASTRAMENTO_DE_BIOMETRIA Then
                             If ucDocumento.ListaCondutorED.Length = 1 Then
                                 loProcPenEd.codIndivKgid251 = ucDocumento.ListaCondutorED(0).codIndiv
                                 loProcPenEd.codIndivKgid251Specified = True
@@ -222,7 +222,7 @@ Partial Public Class frmPesquisaPenalidade
                     End If
                 Case 5
                     If ucInfoPessoais.LocalizaCondutor Then
-                        loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.CONDUTOR
+                        loProcPenEd.abaPesquisa = abaPesquisaProcessoPenalidadeEnum.ABA_CONDUTOR
                         loProcPenEd.abaPesquisaSpecified = True
                         ' Only exactly one matching driver is accepted; any other count aborts
                         ' with a warning.
@@ -414,7 +414,7 @@ Partial Public Class frmPesquisaPenalidade
                 Me.Cursor = Cursors.WaitCursor
 
                 'obtém registros desejados
-                Dim oresultadoWS As processoPenalidadePesquisaED = GpnServico.pesquisaProcessoPenalidade(processoPenalidadePesquisaED, New propriedadesLista With {.primeiro = miContinuacao, .quantidade = miQtdReg})
+                Dim oresultadoWS As processoPenalidadePesquisaED = GpnServico.pesquisaProcessoPenalidade(processoPenalidadePesquisaED, New GpnProcessoPenalidadeWS.propriedadesLista With {.primeiro = miContinuacao, .quantidade = miQtdReg})
 
                 ' A null result, null list or empty list is treated alike as no rows.
                 If Not oresultadoWS Is Nothing AndAlso Not oresultadoWS.pesquisaProcessoLista Is Nothing AndAlso oresultadoWS.pesquisaProcessoLista.Length > 0 Then

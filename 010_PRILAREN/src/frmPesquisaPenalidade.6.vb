@@ -63,13 +63,13 @@ Partial Public Class frmPesquisaPenalidade
                 If .codEventoProximo.Equals(103) Or .codEventoProximo.Equals(104) _
                     Or .codEventoProximo.Equals(105) Or .codEventoProximo.Equals(107) Then
 
-                    lEvento = GpnEventoWS.codigoEventoEnum.GeracaoNotificacaoPenalidade
+                    lEvento = GpnEventoWS.codigoEventoEnum.GERACAO_NOTIFICACAO_PESSOAL_INSTAURACAO
 
                 ElseIf .codEventoProximo.Equals(303) Or .codEventoProximo.Equals(304) _
                  Or .codEventoProximo.Equals(305) Or .codEventoProximo.Equals(307) _
                  Or .codEventoProximo.Equals(638) Then
 
-                    lEvento = GpnEventoWS.codigoEventoEnum.GeracaoNotificacaoEnderecoIncorreto
+                    lEvento = GpnEventoWS.codigoEventoEnum.GERACAO_NOTIFICACAO_PESSOAL_IMPOSICAO
 
 
                 Else
@@ -100,14 +100,14 @@ Partial Public Class frmPesquisaPenalidade
                                                             Date.Now.ToString("ddMMyyyyHHmmss") & ".pdf"
 
 
-                Case Enums.enTipoEmissaoNotificacaoPessoal.SegundaViaInstauracao
+                Case Enums.enTipoEmissaoNotificacaoPessoal.SEGUNDA_VIA_INSTAURACAO
                     Cursor = Cursors.WaitCursor
                     lPdfED = lGpnProcessoPenalidadeRNImplClient.executaSegundaViaInstauracao(lProcessoPenalidadeED)
                     Cursor = Cursors.Default
                     lArquivoTemp = "~SegundaViaInstauracao" & lProcessoPenalidadeED.codProcessoPenalidade & "_" & _
                                                             Date.Now.ToString("ddMMyyyyHHmmss") & ".pdf"
 
-                Case Enums.enTipoEmissaoNotificacaoPessoal.SegundaViaImposicao
+                Case Enums.enTipoEmissaoNotificacaoPessoal.SEGUNDA_VIA_IMPOSICAO
                     Cursor = Cursors.WaitCursor
                     lPdfED = lGpnProcessoPenalidadeRNImplClient.executaSegundaViaImposicao(lProcessoPenalidadeED)
                     Cursor = Cursors.Default
@@ -233,7 +233,7 @@ Partial Public Class frmPesquisaPenalidade
 
                         lArquivoTemp = "~Emissao" & .codProcessoPenalidade & "_" & Date.Now.ToString("ddMMyyyyHHmmss") & ".pdf"
 
-                    Case Enums.enEmissao.SegundaVia
+                    Case Enums.enEmissao.REEMISSAO
 
                         lAndamentoProcessoED.codEvento = IIf(.codTipoProcessoPenalidade = 25 OrElse .tipoInstauracao = GpnProcessoPenalidadeWS.tipoInstauracaoProcessoEnum.Farol, 182, 382)
                         lAndamentoProcessoED.codEventoSpecified = True
@@ -344,7 +344,7 @@ Partial Public Class frmPesquisaPenalidade
         End Try
     End Sub
 
-    Private Sub txtCodutor_TextChanged()
+    Private Sub txtCodutor_TextChanged() Handles txtCodutor.TextChanged
 
         Try
 
@@ -400,7 +400,7 @@ Partial Public Class frmPesquisaPenalidade
             End With
 
 
-            If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.ImprimirRequerimentoJari Then
+            If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.EMISSAO Then
                 ' When detranlogado is set, the user must pick the event date, and the case's
                 ' dthInstauracao is passed to that dialog. Cancelling exits before any document is
                 ' produced.
@@ -424,10 +424,10 @@ Partial Public Class frmPesquisaPenalidade
                     End If
                 End If
                 lPdfED = lGpnProcessoPenalidadeRNImplClient.executaEmissaoRequerimentoAntecipado(lProcessoPenalidadeED)
-            ElseIf eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.ImprimirSegundaViaJARI Then
+            ElseIf eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.SEGUNDA_VIA_JARI Then
                 lArquivoTemp = "~" & CType(prLista.ItemEDSelecionado, GpnProcessoPenalidadeWS.pesquisaProcessoED).codProcessoPenalidade & "_Requerimento_de_Antecipacao_JARI_Segunda_Via_" & Date.Now.ToString("ddMMyyyyHHmmss") & ".pdf"
                 lPdfED = lGpnProcessoPenalidadeRNImplClient.executa2ViaRequerimentoAntecipadoJari(lProcessoPenalidadeED)
-            ElseIf eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.ImprimirSegundaViaCETRAN Then
+            ElseIf eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.SEGUNDA_VIA_CETRAN Then
                 'Emissão da requerimento de antecipação da segunda via do CETRAN. 
                 lArquivoTemp = "~" & CType(prLista.ItemEDSelecionado, GpnProcessoPenalidadeWS.pesquisaProcessoED).codProcessoPenalidade & "_Requerimento_de_Antecipacao_CETRAN_Segunda_Via_" & Date.Now.ToString("ddMMyyyyHHmmss") & ".pdf"
                 lPdfED = lGpnProcessoPenalidadeRNImplClient.executa2ViaRequerimentoAntecipadoCetran(lProcessoPenalidadeED)
@@ -435,7 +435,7 @@ Partial Public Class frmPesquisaPenalidade
 
             If lPdfED IsNot Nothing Then
                 If lPdfED.pdfBase64 <> "" Then
-                    If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.ImprimirRequerimentoJari Then
+                    If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.EMISSAO Then
                         'Realiza a conversao e imprime
                         If ConvertFileFromBase64(lPdfED.pdfBase64, CGpnGen.PastaTemp & lArquivoTemp) Then
                             ImprimirArquivo(CGpnGen.PastaTemp & lArquivoTemp, ipFalso, False)
@@ -444,13 +444,13 @@ Partial Public Class frmPesquisaPenalidade
                         AbrirArquivo(lPdfED.pdfBase64, lArquivoTemp, CGpnGen.PastaTemp & lArquivoTemp, True)
                     End If
 
-                    If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.ImprimirRequerimentoJari Then
+                    If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.EMISSAO Then
                         If MsgBox("Condutor assinou o requerimento?", vbDefaultButton2 Or vbYesNo Or vbQuestion) = vbYes Then
                             Dim lGpnEventoRNClientMain As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
                             gSubSetaDadosSessao(lGpnEventoRNClientMain)
 
                             Dim lOperacaoGenED As New GpnEventoWS.operacaoED()
-                            lOperacaoGenED.codigoEventoEnum = GpnEventoWS.codigoEventoEnum.ARRequerimentoAntecipadoJari
+                            lOperacaoGenED.codigoEventoEnum = GpnEventoWS.codigoEventoEnum.REQUERIMENTO_DE_ANTECIPACAO_JARI
                             lOperacaoGenED.codigoEventoEnumSpecified = True
                             lOperacaoGenED.andamentoProcessoED = New GpnEventoWS.andamentoProcessoED()
 

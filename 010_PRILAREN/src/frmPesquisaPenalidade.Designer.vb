@@ -131,7 +131,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtSerieAIT = New JalsaRia.prTextBox
         Me.txtDtInstFinalAIT = New JalsaRia.prTextBox
         Me.txtDtInstInicialAIT = New JalsaRia.prTextBox
-        Me.prLocalizaOrgao = New JalsaRia.prLocalizaOrgao
+        Me.prLocalizaOrgao = New prLocalizaOrgao
         Me.tpgProtocolo = New System.Windows.Forms.TabPage
         Me.txtNroProtocolo = New JalsaRia.prTextBox
         Me.tgpCondutor = New System.Windows.Forms.TabPage
@@ -209,7 +209,7 @@ Partial Class frmPesquisaPenalidade
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoColunasVisivel = True
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
@@ -1407,8 +1407,8 @@ Partial Class frmPesquisaPenalidade
         DataInstauracao.ReadOnly_ = True
         DataInstauracao.Somatorio = False
         DataInstauracao.Tabela_Dominio = ""
-        DataInstauracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        DataInstauracao.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        DataInstauracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        DataInstauracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataInstauracao.Visible = True
         DataInstauracao.Width = 118
         CodProcessoPenalidade.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1428,7 +1428,7 @@ Partial Class frmPesquisaPenalidade
         CodProcessoPenalidade.Somatorio = False
         CodProcessoPenalidade.Tabela_Dominio = ""
         CodProcessoPenalidade.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        CodProcessoPenalidade.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        CodProcessoPenalidade.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         CodProcessoPenalidade.Visible = True
         CodProcessoPenalidade.Width = 143
         TipoProcessoPenalidade.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1448,7 +1448,7 @@ Partial Class frmPesquisaPenalidade
         TipoProcessoPenalidade.Somatorio = False
         TipoProcessoPenalidade.Tabela_Dominio = ""
         TipoProcessoPenalidade.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        TipoProcessoPenalidade.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        TipoProcessoPenalidade.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         TipoProcessoPenalidade.Visible = True
         TipoProcessoPenalidade.Width = 142
         StatusAtual.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1468,7 +1468,7 @@ Partial Class frmPesquisaPenalidade
         StatusAtual.Somatorio = False
         StatusAtual.Tabela_Dominio = "GPNSITUACAOPENL"
         StatusAtual.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        StatusAtual.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        StatusAtual.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         StatusAtual.Visible = True
         StatusAtual.Width = 82
         Situacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1488,7 +1488,7 @@ Partial Class frmPesquisaPenalidade
         Situacao.Somatorio = False
         Situacao.Tabela_Dominio = ""
         Situacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        Situacao.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        Situacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Situacao.Visible = True
         Situacao.Width = 74
         EventoAtual.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1508,7 +1508,7 @@ Partial Class frmPesquisaPenalidade
         EventoAtual.Somatorio = False
         EventoAtual.Tabela_Dominio = ""
         EventoAtual.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        EventoAtual.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        EventoAtual.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         EventoAtual.Visible = True
         EventoAtual.Width = 86
         NomeCondutor.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1528,7 +1528,7 @@ Partial Class frmPesquisaPenalidade
         NomeCondutor.Somatorio = False
         NomeCondutor.Tabela_Dominio = ""
         NomeCondutor.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        NomeCondutor.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        NomeCondutor.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         NomeCondutor.Visible = True
         NomeCondutor.Width = 97
         CNH.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1548,7 +1548,7 @@ Partial Class frmPesquisaPenalidade
         CNH.Somatorio = False
         CNH.Tabela_Dominio = ""
         CNH.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        CNH.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        CNH.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         CNH.Visible = True
         CNH.Width = 55
         NroIdentidade.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1568,7 +1568,7 @@ Partial Class frmPesquisaPenalidade
         NroIdentidade.Somatorio = False
         NroIdentidade.Tabela_Dominio = ""
         NroIdentidade.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        NroIdentidade.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        NroIdentidade.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         NroIdentidade.Visible = True
         NroIdentidade.Width = 89
         UF.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1588,7 +1588,7 @@ Partial Class frmPesquisaPenalidade
         UF.Somatorio = False
         UF.Tabela_Dominio = ""
         UF.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        UF.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        UF.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         UF.Visible = True
         UF.Width = 46
         OrigemMedAdm.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1608,7 +1608,7 @@ Partial Class frmPesquisaPenalidade
         OrigemMedAdm.Somatorio = False
         OrigemMedAdm.Tabela_Dominio = ""
         OrigemMedAdm.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        OrigemMedAdm.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        OrigemMedAdm.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         OrigemMedAdm.Visible = True
         OrigemMedAdm.Width = 88
         PrazoDefesa.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1627,8 +1627,8 @@ Partial Class frmPesquisaPenalidade
         PrazoDefesa.ReadOnly_ = True
         PrazoDefesa.Somatorio = False
         PrazoDefesa.Tabela_Dominio = ""
-        PrazoDefesa.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        PrazoDefesa.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        PrazoDefesa.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrazoDefesa.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrazoDefesa.Visible = True
         PrazoDefesa.Width = 88
         PrazoJari.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1647,8 +1647,8 @@ Partial Class frmPesquisaPenalidade
         PrazoJari.ReadOnly_ = True
         PrazoJari.Somatorio = False
         PrazoJari.Tabela_Dominio = ""
-        PrazoJari.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        PrazoJari.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        PrazoJari.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrazoJari.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrazoJari.Visible = True
         PrazoJari.Width = 79
         PrazoCetran.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1667,8 +1667,8 @@ Partial Class frmPesquisaPenalidade
         PrazoCetran.ReadOnly_ = True
         PrazoCetran.Somatorio = False
         PrazoCetran.Tabela_Dominio = ""
-        PrazoCetran.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        PrazoCetran.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        PrazoCetran.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        PrazoCetran.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         PrazoCetran.Visible = True
         PrazoCetran.Width = 97
         Sistema.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1688,7 +1688,7 @@ Partial Class frmPesquisaPenalidade
         Sistema.Somatorio = False
         Sistema.Tabela_Dominio = ""
         Sistema.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
-        Sistema.Type = JalsaRia.BaseColunaED.enTypeColunm.DataGridViewTextBoxColumn
+        Sistema.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Sistema.Visible = False
         Sistema.Width = 69
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {DataInstauracao, CodProcessoPenalidade, TipoProcessoPenalidade, StatusAtual, Situacao, EventoAtual, NomeCondutor, CNH, NroIdentidade, UF, OrigemMedAdm, PrazoDefesa, PrazoJari, PrazoCetran, Sistema})
@@ -1783,7 +1783,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtInicialMigracao.TabelaNaoAceitos = ""
         Me.txtDtInicialMigracao.TabIndex = 4
         Me.txtDtInicialMigracao.TextValor = 0.0R
-        Me.txtDtInicialMigracao.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtInicialMigracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtInicialMigracao.UsarAceitosNaoAceitos = False
         Me.txtDtInicialMigracao.UseWaitCursor = Nothing
         Me.txtDtInicialMigracao.VlrMaxDecimais = CType(0, Short)
@@ -1827,7 +1827,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtFinalMigracao.TabelaNaoAceitos = ""
         Me.txtDtFinalMigracao.TabIndex = 5
         Me.txtDtFinalMigracao.TextValor = 0.0R
-        Me.txtDtFinalMigracao.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtFinalMigracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtFinalMigracao.UsarAceitosNaoAceitos = False
         Me.txtDtFinalMigracao.UseWaitCursor = Nothing
         Me.txtDtFinalMigracao.VlrMaxDecimais = CType(0, Short)
@@ -1911,7 +1911,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtCodutor.TabelaNaoAceitos = ""
         Me.txtCodutor.TabIndex = 2
         Me.txtCodutor.TextValor = 0.0R
-        Me.txtCodutor.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtCodutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCodutor.UsarAceitosNaoAceitos = False
         Me.txtCodutor.UseWaitCursor = Nothing
         Me.txtCodutor.VlrMaxDecimais = CType(0, Short)
@@ -1960,7 +1960,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboOrigem.SomenteMaiusculas = False
         Me.cboOrigem.Sorted = False
         Me.cboOrigem.TabIndex = 48
-        Me.cboOrigem.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboOrigem.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboOrigem.UsarHistorico = False
         Me.cboOrigem.Value = Nothing
         Me.cboOrigem.ValueCol = 0
@@ -1991,7 +1991,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboTPP.SomenteMaiusculas = False
         Me.cboTPP.Sorted = True
         Me.cboTPP.TabIndex = 2
-        Me.cboTPP.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboTPP.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboTPP.UsarHistorico = False
         Me.cboTPP.Value = Nothing
         Me.cboTPP.ValueCol = 1
@@ -2058,7 +2058,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboEvento.SomenteMaiusculas = False
         Me.cboEvento.Sorted = False
         Me.cboEvento.TabIndex = 5
-        Me.cboEvento.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboEvento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboEvento.UsarHistorico = False
         Me.cboEvento.Value = Nothing
         Me.cboEvento.ValueCol = 1
@@ -2089,7 +2089,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboEtapa.SomenteMaiusculas = False
         Me.cboEtapa.Sorted = False
         Me.cboEtapa.TabIndex = 4
-        Me.cboEtapa.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboEtapa.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboEtapa.UsarHistorico = False
         Me.cboEtapa.Value = Nothing
         Me.cboEtapa.ValueCol = 1
@@ -2133,7 +2133,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtEtapaFinal.TabelaNaoAceitos = ""
         Me.txtDtEtapaFinal.TabIndex = 9
         Me.txtDtEtapaFinal.TextValor = 0.0R
-        Me.txtDtEtapaFinal.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtEtapaFinal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtEtapaFinal.UsarAceitosNaoAceitos = False
         Me.txtDtEtapaFinal.UseWaitCursor = Nothing
         Me.txtDtEtapaFinal.VlrMaxDecimais = CType(0, Short)
@@ -2177,7 +2177,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtEtapaInicial.TabelaNaoAceitos = ""
         Me.txtDtEtapaInicial.TabIndex = 8
         Me.txtDtEtapaInicial.TextValor = 0.0R
-        Me.txtDtEtapaInicial.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtEtapaInicial.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtEtapaInicial.UsarAceitosNaoAceitos = False
         Me.txtDtEtapaInicial.UseWaitCursor = Nothing
         Me.txtDtEtapaInicial.VlrMaxDecimais = CType(0, Short)
@@ -2256,7 +2256,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtSituacaoFinal.TabelaNaoAceitos = ""
         Me.txtDtSituacaoFinal.TabIndex = 8
         Me.txtDtSituacaoFinal.TextValor = 0.0R
-        Me.txtDtSituacaoFinal.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtSituacaoFinal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtSituacaoFinal.UsarAceitosNaoAceitos = False
         Me.txtDtSituacaoFinal.UseWaitCursor = Nothing
         Me.txtDtSituacaoFinal.VlrMaxDecimais = CType(0, Short)
@@ -2300,7 +2300,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtSituacaoInicial.TabelaNaoAceitos = ""
         Me.txtDtSituacaoInicial.TabIndex = 7
         Me.txtDtSituacaoInicial.TextValor = 0.0R
-        Me.txtDtSituacaoInicial.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtSituacaoInicial.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtSituacaoInicial.UsarAceitosNaoAceitos = False
         Me.txtDtSituacaoInicial.UseWaitCursor = Nothing
         Me.txtDtSituacaoInicial.VlrMaxDecimais = CType(0, Short)
@@ -2331,7 +2331,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboSituacaoProcesso.SomenteMaiusculas = False
         Me.cboSituacaoProcesso.Sorted = False
         Me.cboSituacaoProcesso.TabIndex = 4
-        Me.cboSituacaoProcesso.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboSituacaoProcesso.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboSituacaoProcesso.UsarHistorico = False
         Me.cboSituacaoProcesso.Value = Nothing
         Me.cboSituacaoProcesso.ValueCol = 1
@@ -2377,7 +2377,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboMotCancelamento.SomenteMaiusculas = False
         Me.cboMotCancelamento.Sorted = False
         Me.cboMotCancelamento.TabIndex = 9
-        Me.cboMotCancelamento.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboMotCancelamento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboMotCancelamento.UsarHistorico = False
         Me.cboMotCancelamento.Value = Nothing
         Me.cboMotCancelamento.ValueCol = 1
@@ -2408,7 +2408,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboMotEncerramento.SomenteMaiusculas = False
         Me.cboMotEncerramento.Sorted = False
         Me.cboMotEncerramento.TabIndex = 10
-        Me.cboMotEncerramento.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboMotEncerramento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboMotEncerramento.UsarHistorico = False
         Me.cboMotEncerramento.Value = Nothing
         Me.cboMotEncerramento.ValueCol = 1
@@ -2476,7 +2476,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtStatusFinal.TabelaNaoAceitos = ""
         Me.txtDtStatusFinal.TabIndex = 8
         Me.txtDtStatusFinal.TextValor = 0.0R
-        Me.txtDtStatusFinal.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtStatusFinal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtStatusFinal.UsarAceitosNaoAceitos = False
         Me.txtDtStatusFinal.UseWaitCursor = Nothing
         Me.txtDtStatusFinal.VlrMaxDecimais = CType(0, Short)
@@ -2521,7 +2521,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtStatusInicial.TabelaNaoAceitos = ""
         Me.txtDtStatusInicial.TabIndex = 7
         Me.txtDtStatusInicial.TextValor = 0.0R
-        Me.txtDtStatusInicial.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtStatusInicial.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtStatusInicial.UsarAceitosNaoAceitos = False
         Me.txtDtStatusInicial.UseWaitCursor = Nothing
         Me.txtDtStatusInicial.VlrMaxDecimais = CType(0, Short)
@@ -2552,7 +2552,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboStatusAtual.SomenteMaiusculas = False
         Me.cboStatusAtual.Sorted = False
         Me.cboStatusAtual.TabIndex = 4
-        Me.cboStatusAtual.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboStatusAtual.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboStatusAtual.UsarHistorico = False
         Me.cboStatusAtual.Value = Nothing
         Me.cboStatusAtual.ValueCol = 1
@@ -2587,7 +2587,7 @@ Partial Class frmPesquisaPenalidade
         Me.cboCriterio.SomenteMaiusculas = False
         Me.cboCriterio.Sorted = False
         Me.cboCriterio.TabIndex = 3
-        Me.cboCriterio.Tipo = JalsaRia.CFunGen.enTipo.Literal
+        Me.cboCriterio.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboCriterio.UsarHistorico = False
         Me.cboCriterio.Value = Nothing
         Me.cboCriterio.ValueCol = 1
@@ -2631,7 +2631,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtInstFinalCRIT.TabelaNaoAceitos = ""
         Me.txtDtInstFinalCRIT.TabIndex = 1
         Me.txtDtInstFinalCRIT.TextValor = 0.0R
-        Me.txtDtInstFinalCRIT.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtInstFinalCRIT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtInstFinalCRIT.UsarAceitosNaoAceitos = False
         Me.txtDtInstFinalCRIT.UseWaitCursor = Nothing
         Me.txtDtInstFinalCRIT.VlrMaxDecimais = CType(0, Short)
@@ -2675,7 +2675,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtInstInicialCRIT.TabelaNaoAceitos = ""
         Me.txtDtInstInicialCRIT.TabIndex = 0
         Me.txtDtInstInicialCRIT.TextValor = 0.0R
-        Me.txtDtInstInicialCRIT.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtInstInicialCRIT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtInstInicialCRIT.UsarAceitosNaoAceitos = False
         Me.txtDtInstInicialCRIT.UseWaitCursor = Nothing
         Me.txtDtInstInicialCRIT.VlrMaxDecimais = CType(0, Short)
@@ -2733,7 +2733,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtSerieAIT.TabelaNaoAceitos = ""
         Me.txtSerieAIT.TabIndex = 1
         Me.txtSerieAIT.TextValor = 0.0R
-        Me.txtSerieAIT.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtSerieAIT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtSerieAIT.UsarAceitosNaoAceitos = False
         Me.txtSerieAIT.UseWaitCursor = Nothing
         Me.txtSerieAIT.VlrMaxDecimais = CType(0, Short)
@@ -2777,7 +2777,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtInstFinalAIT.TabelaNaoAceitos = ""
         Me.txtDtInstFinalAIT.TabIndex = 3
         Me.txtDtInstFinalAIT.TextValor = 0.0R
-        Me.txtDtInstFinalAIT.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtInstFinalAIT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtInstFinalAIT.UsarAceitosNaoAceitos = False
         Me.txtDtInstFinalAIT.UseWaitCursor = Nothing
         Me.txtDtInstFinalAIT.VlrMaxDecimais = CType(0, Short)
@@ -2821,7 +2821,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtDtInstInicialAIT.TabelaNaoAceitos = ""
         Me.txtDtInstInicialAIT.TabIndex = 2
         Me.txtDtInstInicialAIT.TextValor = 0.0R
-        Me.txtDtInstInicialAIT.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtDtInstInicialAIT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDtInstInicialAIT.UsarAceitosNaoAceitos = False
         Me.txtDtInstInicialAIT.UseWaitCursor = Nothing
         Me.txtDtInstInicialAIT.VlrMaxDecimais = CType(0, Short)
@@ -2892,7 +2892,7 @@ Partial Class frmPesquisaPenalidade
         Me.txtNroProtocolo.TabelaNaoAceitos = ""
         Me.txtNroProtocolo.TabIndex = 0
         Me.txtNroProtocolo.TextValor = 0.0R
-        Me.txtNroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Literal
+        Me.txtNroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroProtocolo.UsarAceitosNaoAceitos = False
         Me.txtNroProtocolo.UseWaitCursor = Nothing
         Me.txtNroProtocolo.VlrMaxDecimais = CType(0, Short)

@@ -104,7 +104,7 @@ Partial Class frmPesquisarEdital
         Me.txtPena.TabelaNaoAceitos = ""
         Me.txtPena.TabIndex = 7
         Me.txtPena.TextValor = 0
-        Me.txtPena.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.txtPena.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtPena.UsarAceitosNaoAceitos = False
         Me.txtPena.UseWaitCursor = Nothing
         Me.txtPena.VlrMaxDecimais = CType(0, Short)
@@ -148,7 +148,7 @@ Partial Class frmPesquisarEdital
         Me.txtPeriodoFinal.TabelaNaoAceitos = ""
         Me.txtPeriodoFinal.TabIndex = 6
         Me.txtPeriodoFinal.TextValor = 0
-        Me.txtPeriodoFinal.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.txtPeriodoFinal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtPeriodoFinal.UsarAceitosNaoAceitos = False
         Me.txtPeriodoFinal.UseWaitCursor = Nothing
         Me.txtPeriodoFinal.VlrMaxDecimais = CType(0, Short)
@@ -192,7 +192,7 @@ Partial Class frmPesquisarEdital
         Me.txtPeriodoInicial.TabelaNaoAceitos = ""
         Me.txtPeriodoInicial.TabIndex = 5
         Me.txtPeriodoInicial.TextValor = 0
-        Me.txtPeriodoInicial.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.txtPeriodoInicial.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtPeriodoInicial.UsarAceitosNaoAceitos = False
         Me.txtPeriodoInicial.UseWaitCursor = Nothing
         Me.txtPeriodoInicial.VlrMaxDecimais = CType(0, Short)
@@ -223,7 +223,7 @@ Partial Class frmPesquisarEdital
         Me.cmbSituacao.SomenteMaiusculas = False
         Me.cmbSituacao.Sorted = False
         Me.cmbSituacao.TabIndex = 4
-        Me.cmbSituacao.Tipo = JalsaRia.CFunGen.enTipo.CHARACTER
+        Me.cmbSituacao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbSituacao.UsarHistorico = False
         Me.cmbSituacao.Value = Nothing
         Me.cmbSituacao.ValueCol = 1
@@ -254,7 +254,7 @@ Partial Class frmPesquisarEdital
         Me.cmbTipoDocumento.SomenteMaiusculas = False
         Me.cmbTipoDocumento.Sorted = False
         Me.cmbTipoDocumento.TabIndex = 2
-        Me.cmbTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.CHARACTER
+        Me.cmbTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbTipoDocumento.UsarHistorico = False
         Me.cmbTipoDocumento.Value = Nothing
         Me.cmbTipoDocumento.ValueCol = 0
@@ -298,7 +298,7 @@ Partial Class frmPesquisarEdital
         Me.txtNroEdital.TabelaNaoAceitos = ""
         Me.txtNroEdital.TabIndex = 1
         Me.txtNroEdital.TextValor = 0
-        Me.txtNroEdital.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.txtNroEdital.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroEdital.UsarAceitosNaoAceitos = False
         Me.txtNroEdital.UseWaitCursor = Nothing
         Me.txtNroEdital.VlrMaxDecimais = CType(0, Short)
@@ -360,7 +360,7 @@ Partial Class frmPesquisarEdital
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoColunasVisivel = True
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
@@ -500,8 +500,8 @@ Partial Class frmPesquisarEdital
         Colunaed3.ReadOnly_ = True
         Colunaed3.Somatorio = False
         Colunaed3.Tabela_Dominio = ""
-        Colunaed3.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed3.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed3.Visible = True
         Colunaed3.Width = 5
         '
@@ -523,8 +523,8 @@ Partial Class frmPesquisarEdital
         Colunaed4.ReadOnly_ = True
         Colunaed4.Somatorio = False
         Colunaed4.Tabela_Dominio = ""
-        Colunaed4.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed4.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed4.Visible = True
         Colunaed4.Width = 97
         '
@@ -546,8 +546,8 @@ Partial Class frmPesquisarEdital
         Colunaed5.ReadOnly_ = True
         Colunaed5.Somatorio = False
         Colunaed5.Tabela_Dominio = ""
-        Colunaed5.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed5.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed5.Visible = True
         Colunaed5.Width = 68
         '
@@ -569,8 +569,8 @@ Partial Class frmPesquisarEdital
         Colunaed6.ReadOnly_ = True
         Colunaed6.Somatorio = False
         Colunaed6.Tabela_Dominio = ""
-        Colunaed6.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed6.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed6.Visible = True
         Colunaed6.Width = 102
         '
@@ -592,8 +592,8 @@ Partial Class frmPesquisarEdital
         Colunaed7.ReadOnly_ = True
         Colunaed7.Somatorio = False
         Colunaed7.Tabela_Dominio = "GPNSITUACAOEDITAL"
-        Colunaed7.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed7.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed7.Visible = True
         Colunaed7.Width = 74
         '
@@ -615,8 +615,8 @@ Partial Class frmPesquisarEdital
         Colunaed8.ReadOnly_ = True
         Colunaed8.Somatorio = False
         Colunaed8.Tabela_Dominio = ""
-        Colunaed8.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        Colunaed8.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed8.Visible = True
         Colunaed8.Width = 91
         '
@@ -638,8 +638,8 @@ Partial Class frmPesquisarEdital
         Colunaed9.ReadOnly_ = True
         Colunaed9.Somatorio = False
         Colunaed9.Tabela_Dominio = ""
-        Colunaed9.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        Colunaed9.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed9.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed9.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed9.Visible = True
         Colunaed9.Width = 107
         '
@@ -661,8 +661,8 @@ Partial Class frmPesquisarEdital
         Colunaed10.ReadOnly_ = True
         Colunaed10.Somatorio = False
         Colunaed10.Tabela_Dominio = ""
-        Colunaed10.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        Colunaed10.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed10.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed10.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed10.Visible = True
         Colunaed10.Width = 79
         '
@@ -684,8 +684,8 @@ Partial Class frmPesquisarEdital
         Colunaed11.ReadOnly_ = True
         Colunaed11.Somatorio = False
         Colunaed11.Tabela_Dominio = ""
-        Colunaed11.Tag = JalsaRia.BaseColunaED.enTypeTag.DATETIME
-        Colunaed11.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed11.Tag = JalsaRia.BaseColunaED.enTypeTag.data_hms
+        Colunaed11.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed11.Visible = True
         Colunaed11.Width = 102
         '
@@ -707,8 +707,8 @@ Partial Class frmPesquisarEdital
         Colunaed12.ReadOnly_ = True
         Colunaed12.Somatorio = False
         Colunaed12.Tabela_Dominio = ""
-        Colunaed12.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        Colunaed12.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed12.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed12.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed12.Visible = True
         Colunaed12.Width = 115
         '
@@ -730,8 +730,8 @@ Partial Class frmPesquisarEdital
         Colunaed1.ReadOnly_ = True
         Colunaed1.Somatorio = False
         Colunaed1.Tabela_Dominio = ""
-        Colunaed1.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed1.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed1.Visible = True
         Colunaed1.Width = 146
         '
@@ -753,8 +753,8 @@ Partial Class frmPesquisarEdital
         Colunaed2.ReadOnly_ = True
         Colunaed2.Somatorio = False
         Colunaed2.Tabela_Dominio = ""
-        Colunaed2.Tag = JalsaRia.BaseColunaED.enTypeTag.STRING
-        Colunaed2.Type = JalsaRia.BaseColunaED.enTypeColunm.Text
+        Colunaed2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Colunaed2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed2.Visible = False
         Colunaed2.Width = 117
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {Colunaed3, Colunaed4, Colunaed5, Colunaed6, Colunaed7, Colunaed8, Colunaed9, Colunaed10, Colunaed11, Colunaed12, Colunaed1, Colunaed2})
@@ -768,13 +768,13 @@ Partial Class frmPesquisarEdital
         Me.PrLista1.GridLines = True
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.p75
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.ListaDragImage = Nothing
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
         Me.PrLista1.MultiSelect = True
         Me.PrLista1.Name = "PrLista1"
-        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.AUTO
+        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.PrLista1.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista1.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista1.SelecaoDesabilitada = True
@@ -812,7 +812,7 @@ Partial Class frmPesquisarEdital
         Me.cmbSistemaOrigem.SomenteMaiusculas = False
         Me.cmbSistemaOrigem.Sorted = False
         Me.cmbSistemaOrigem.TabIndex = 45
-        Me.cmbSistemaOrigem.Tipo = JalsaRia.CFunGen.enTipo.CHARACTER
+        Me.cmbSistemaOrigem.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cmbSistemaOrigem.UsarHistorico = False
         Me.cmbSistemaOrigem.Value = Nothing
         Me.cmbSistemaOrigem.ValueCol = 0

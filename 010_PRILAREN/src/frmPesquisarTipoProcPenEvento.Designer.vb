@@ -88,7 +88,7 @@ Partial Class frmPesquisarTipoProcPenEvento
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = True
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NENHUM
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
         Me.PrLista1.CausesValidation = Nothing
@@ -125,8 +125,8 @@ Partial Class frmPesquisarTipoProcPenEvento
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.NUM_INT
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXT
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -145,8 +145,8 @@ Partial Class frmPesquisarTipoProcPenEvento
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.NUM_INT
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXT
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -165,8 +165,8 @@ Partial Class frmPesquisarTipoProcPenEvento
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.NUM_INT
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXT
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -185,8 +185,8 @@ Partial Class frmPesquisarTipoProcPenEvento
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.NUM_INT
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXT
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -205,8 +205,8 @@ Partial Class frmPesquisarTipoProcPenEvento
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.NUM_INT
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXT
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Numero
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5})
@@ -218,12 +218,12 @@ Partial Class frmPesquisarTipoProcPenEvento
         Me.PrLista1.GridLines = True
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.PEQUENA
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
         Me.PrLista1.MultiSelect = True
         Me.PrLista1.Name = "PrLista1"
-        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.STANDARD
+        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.PrLista1.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista1.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista1.Size = New System.Drawing.Size(677, 373)
@@ -256,7 +256,7 @@ Partial Class frmPesquisarTipoProcPenEvento
         Me.prTpProcPenalidade.Size = New System.Drawing.Size(454, 21)
         Me.prTpProcPenalidade.Sorted = False
         Me.prTpProcPenalidade.TabIndex = 1
-        Me.prTpProcPenalidade.Tipo = JalsaRia.CFunGen.enTipo.EDIT
+        Me.prTpProcPenalidade.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTpProcPenalidade.UsarHistorico = False
         Me.prTpProcPenalidade.Value = Nothing
         Me.prTpProcPenalidade.ValueCol = 0

@@ -310,7 +310,7 @@ Partial Public Class frmRecolhimentoCNH
                     prTipoArquivaAtivo.Text = goTrataBD.DescrDominio("GPDTPDOCTORECOLHE", mRecExecArqquivadoED.tipoDocRecolhe)
                     prNumeroArquivaAtivo.LabelText = "Número:"
                     prNumeroArquivaAtivo.Text = mRecExecArqquivadoED.nroDocRecolhe
-                    dtDocArquivaAtivo.Text = CFunGen.ForData(mRecExecArqquivadoED.samdDocRecolhe)
+                    dtDocArquivaAtivo.Text = JalsaRia.CFunGen.ForData(mRecExecArqquivadoED.samdDocRecolhe)
                     prOrgArquivaAtivo.Text = mRecExecArqquivadoED.orgaoDocRecolhe
                     dtDocArquivaAtivo.Visible = True
                     prOrgArquivaAtivo.Visible = True

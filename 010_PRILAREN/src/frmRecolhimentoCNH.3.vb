@@ -25,7 +25,7 @@ Partial Public Class frmRecolhimentoCNH
             oProcessoLista = New ZALVORO.GpnProcessoPenalidadeWS.processoPenalidadePesquisaED
             oProcessoLista.codIndivKgid251 = lCodIndiv
             oProcessoLista.codIndivKgid251Specified = True
-            oProcessoLista.abaPesquisa = ZALVORO.GpnProcessoPenalidadeWS.abaPesquisaProcessoPenalidadeEnum.Tudo
+            oProcessoLista.abaPesquisa = ZALVORO.GpnProcessoPenalidadeWS.abaPesquisaProcessoPenalidadeEnum.ABA_CONDUTOR
             oProcessoLista.abaPesquisaSpecified = True
 
             oProp.quantidade = 20

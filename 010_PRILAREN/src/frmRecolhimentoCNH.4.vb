@@ -17,7 +17,7 @@ Partial Public Class frmRecolhimentoCNH
             oEntrada = Nothing
             'SETA AS VARIAVEIS DE ENTRADA
             oEntrada = CreateObject("PRGPDLIB.DADOSSERVICOED")
-            Dim m As Object = New ObveTra.CMfTransacaoClass
+            Dim m As Object = CreateObject("ObveTra.CMfTransacao")
             oEntrada.campos = m.NewCollection
             If Not (oEntrada Is Nothing) Then
                 oEntrada.campos.Add(montaCampo("HOMOLOGACAO-RESULT", prResultado.Value(2)))

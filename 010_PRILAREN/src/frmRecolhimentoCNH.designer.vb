@@ -272,7 +272,7 @@ Partial Class frmRecolhimentoCNH
         Me.prObservacao.TabelaNaoAceitos = ""
         Me.prObservacao.TabIndex = 14
         Me.prObservacao.TextValor = 0R
-        Me.prObservacao.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prObservacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObservacao.UsarAceitosNaoAceitos = False
         Me.prObservacao.UseWaitCursor = Nothing
         Me.prObservacao.VlrMaxDecimais = CType(0, Short)
@@ -331,7 +331,7 @@ Partial Class frmRecolhimentoCNH
         Me.prTipoRecolheHomolog.TabelaNaoAceitos = ""
         Me.prTipoRecolheHomolog.TabIndex = 0
         Me.prTipoRecolheHomolog.TextValor = 0R
-        Me.prTipoRecolheHomolog.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prTipoRecolheHomolog.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoRecolheHomolog.UsarAceitosNaoAceitos = False
         Me.prTipoRecolheHomolog.UseWaitCursor = Nothing
         Me.prTipoRecolheHomolog.VlrMaxDecimais = CType(0, Short)
@@ -352,7 +352,7 @@ Partial Class frmRecolhimentoCNH
         Me.prDataRecolheHomolog.ComMascara = True
         Me.prDataRecolheHomolog.DataMaxima = ""
         Me.prDataRecolheHomolog.DataMinima = ""
-        Me.prDataRecolheHomolog.Estilo = JalsaRia.prDataHora.TipoEstilo.Data
+        Me.prDataRecolheHomolog.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDataRecolheHomolog.ExibeCalendario = False
         Me.prDataRecolheHomolog.HM = "0000"
         Me.prDataRecolheHomolog.HMS = "000000"
@@ -378,7 +378,7 @@ Partial Class frmRecolhimentoCNH
         Me.prDataRecolheHomolog.TabelaAceitos = ""
         Me.prDataRecolheHomolog.TabelaNaoAceitos = ""
         Me.prDataRecolheHomolog.TabIndex = 4
-        Me.prDataRecolheHomolog.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prDataRecolheHomolog.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataRecolheHomolog.UsarAceitosNaoAceitos = False
         Me.prDataRecolheHomolog.UseWaitCursor = Nothing
         Me.prDataRecolheHomolog.ValorObrigatorio = False
@@ -408,7 +408,7 @@ Partial Class frmRecolhimentoCNH
         Me.prCboPosse.SomenteMaiusculas = False
         Me.prCboPosse.Sorted = False
         Me.prCboPosse.TabIndex = 5
-        Me.prCboPosse.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.prCboPosse.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCboPosse.UsarHistorico = False
         Me.prCboPosse.Value = Nothing
         Me.prCboPosse.ValueCol = 0
@@ -429,7 +429,7 @@ Partial Class frmRecolhimentoCNH
         Me.prDtDocHomolog.ComMascara = True
         Me.prDtDocHomolog.DataMaxima = ""
         Me.prDtDocHomolog.DataMinima = ""
-        Me.prDtDocHomolog.Estilo = JalsaRia.prDataHora.TipoEstilo.Data
+        Me.prDtDocHomolog.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDtDocHomolog.ExibeCalendario = False
         Me.prDtDocHomolog.HM = "0000"
         Me.prDtDocHomolog.HMS = "000000"
@@ -455,7 +455,7 @@ Partial Class frmRecolhimentoCNH
         Me.prDtDocHomolog.TabelaAceitos = ""
         Me.prDtDocHomolog.TabelaNaoAceitos = ""
         Me.prDtDocHomolog.TabIndex = 2
-        Me.prDtDocHomolog.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prDtDocHomolog.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDtDocHomolog.UsarAceitosNaoAceitos = False
         Me.prDtDocHomolog.UseWaitCursor = Nothing
         Me.prDtDocHomolog.ValorObrigatorio = False
@@ -498,7 +498,7 @@ Partial Class frmRecolhimentoCNH
         Me.prOrgDocHomolog.TabelaNaoAceitos = ""
         Me.prOrgDocHomolog.TabIndex = 3
         Me.prOrgDocHomolog.TextValor = 0R
-        Me.prOrgDocHomolog.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prOrgDocHomolog.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOrgDocHomolog.UsarAceitosNaoAceitos = False
         Me.prOrgDocHomolog.UseWaitCursor = Nothing
         Me.prOrgDocHomolog.VlrMaxDecimais = CType(0, Short)
@@ -542,7 +542,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNroDocHomolog.TabelaNaoAceitos = ""
         Me.prNroDocHomolog.TabIndex = 1
         Me.prNroDocHomolog.TextValor = 0R
-        Me.prNroDocHomolog.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prNroDocHomolog.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNroDocHomolog.UsarAceitosNaoAceitos = False
         Me.prNroDocHomolog.UseWaitCursor = Nothing
         Me.prNroDocHomolog.VlrMaxDecimais = CType(0, Short)
@@ -625,7 +625,7 @@ Partial Class frmRecolhimentoCNH
         Me.prParamDestino.TabelaNaoAceitos = ""
         Me.prParamDestino.TabIndex = 5
         Me.prParamDestino.TextValor = 0R
-        Me.prParamDestino.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prParamDestino.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParamDestino.UsarAceitosNaoAceitos = False
         Me.prParamDestino.UseWaitCursor = Nothing
         Me.prParamDestino.VlrMaxDecimais = CType(0, Short)
@@ -669,7 +669,7 @@ Partial Class frmRecolhimentoCNH
         Me.prParamProcessoGPN.TabelaNaoAceitos = ""
         Me.prParamProcessoGPN.TabIndex = 3
         Me.prParamProcessoGPN.TextValor = 0R
-        Me.prParamProcessoGPN.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prParamProcessoGPN.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParamProcessoGPN.UsarAceitosNaoAceitos = False
         Me.prParamProcessoGPN.UseWaitCursor = Nothing
         Me.prParamProcessoGPN.VlrMaxDecimais = CType(0, Short)
@@ -713,7 +713,7 @@ Partial Class frmRecolhimentoCNH
         Me.prParamBloqueado.TabelaNaoAceitos = ""
         Me.prParamBloqueado.TabIndex = 1
         Me.prParamBloqueado.TextValor = 0R
-        Me.prParamBloqueado.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prParamBloqueado.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParamBloqueado.UsarAceitosNaoAceitos = False
         Me.prParamBloqueado.UseWaitCursor = Nothing
         Me.prParamBloqueado.VlrMaxDecimais = CType(0, Short)
@@ -757,7 +757,7 @@ Partial Class frmRecolhimentoCNH
         Me.prParamUltimaVia.TabelaNaoAceitos = ""
         Me.prParamUltimaVia.TabIndex = 4
         Me.prParamUltimaVia.TextValor = 0R
-        Me.prParamUltimaVia.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prParamUltimaVia.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParamUltimaVia.UsarAceitosNaoAceitos = False
         Me.prParamUltimaVia.UseWaitCursor = Nothing
         Me.prParamUltimaVia.VlrMaxDecimais = CType(0, Short)
@@ -801,7 +801,7 @@ Partial Class frmRecolhimentoCNH
         Me.prParamDanificada.TabelaNaoAceitos = ""
         Me.prParamDanificada.TabIndex = 2
         Me.prParamDanificada.TextValor = 0R
-        Me.prParamDanificada.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prParamDanificada.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParamDanificada.UsarAceitosNaoAceitos = False
         Me.prParamDanificada.UseWaitCursor = Nothing
         Me.prParamDanificada.VlrMaxDecimais = CType(0, Short)
@@ -845,7 +845,7 @@ Partial Class frmRecolhimentoCNH
         Me.prParamVencida.TabelaNaoAceitos = ""
         Me.prParamVencida.TabIndex = 0
         Me.prParamVencida.TextValor = 0R
-        Me.prParamVencida.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prParamVencida.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prParamVencida.UsarAceitosNaoAceitos = False
         Me.prParamVencida.UseWaitCursor = Nothing
         Me.prParamVencida.VlrMaxDecimais = CType(0, Short)
@@ -889,7 +889,7 @@ Partial Class frmRecolhimentoCNH
         Me.prAcao.TabelaNaoAceitos = ""
         Me.prAcao.TabIndex = 1
         Me.prAcao.TextValor = 0R
-        Me.prAcao.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prAcao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prAcao.UsarAceitosNaoAceitos = False
         Me.prAcao.UseWaitCursor = Nothing
         Me.prAcao.VlrMaxDecimais = CType(0, Short)
@@ -939,7 +939,7 @@ Partial Class frmRecolhimentoCNH
         Me.prResultado.SomenteMaiusculas = False
         Me.prResultado.Sorted = False
         Me.prResultado.TabIndex = 0
-        Me.prResultado.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.prResultado.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prResultado.UsarHistorico = False
         Me.prResultado.Value = Nothing
         Me.prResultado.ValueCol = 0
@@ -1011,7 +1011,7 @@ Partial Class frmRecolhimentoCNH
         Me.prDataAbert.TabelaNaoAceitos = ""
         Me.prDataAbert.TabIndex = 8
         Me.prDataAbert.TextValor = 0R
-        Me.prDataAbert.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prDataAbert.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataAbert.UsarAceitosNaoAceitos = False
         Me.prDataAbert.UseWaitCursor = Nothing
         Me.prDataAbert.VlrMaxDecimais = CType(0, Short)
@@ -1055,7 +1055,7 @@ Partial Class frmRecolhimentoCNH
         Me.prMunicRemet.TabelaNaoAceitos = ""
         Me.prMunicRemet.TabIndex = 7
         Me.prMunicRemet.TextValor = 0R
-        Me.prMunicRemet.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prMunicRemet.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMunicRemet.UsarAceitosNaoAceitos = False
         Me.prMunicRemet.UseWaitCursor = Nothing
         Me.prMunicRemet.VlrMaxDecimais = CType(0, Short)
@@ -1099,7 +1099,7 @@ Partial Class frmRecolhimentoCNH
         Me.prDataRecolhe.TabelaNaoAceitos = ""
         Me.prDataRecolhe.TabIndex = 9
         Me.prDataRecolhe.TextValor = 0R
-        Me.prDataRecolhe.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prDataRecolhe.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataRecolhe.UsarAceitosNaoAceitos = False
         Me.prDataRecolhe.UseWaitCursor = Nothing
         Me.prDataRecolhe.VlrMaxDecimais = CType(0, Short)
@@ -1143,7 +1143,7 @@ Partial Class frmRecolhimentoCNH
         Me.prOrigRecolhe.TabelaNaoAceitos = ""
         Me.prOrigRecolhe.TabIndex = 6
         Me.prOrigRecolhe.TextValor = 0R
-        Me.prOrigRecolhe.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prOrigRecolhe.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOrigRecolhe.UsarAceitosNaoAceitos = False
         Me.prOrigRecolhe.UseWaitCursor = Nothing
         Me.prOrigRecolhe.VlrMaxDecimais = CType(0, Short)
@@ -1187,7 +1187,7 @@ Partial Class frmRecolhimentoCNH
         Me.prMotivo.TabelaNaoAceitos = ""
         Me.prMotivo.TabIndex = 5
         Me.prMotivo.TextValor = 0R
-        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMotivo.UsarAceitosNaoAceitos = False
         Me.prMotivo.UseWaitCursor = Nothing
         Me.prMotivo.VlrMaxDecimais = CType(0, Short)
@@ -1244,7 +1244,7 @@ Partial Class frmRecolhimentoCNH
         Me.prObsInfracao.TabelaNaoAceitos = ""
         Me.prObsInfracao.TabIndex = 12
         Me.prObsInfracao.TextValor = 0R
-        Me.prObsInfracao.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prObsInfracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObsInfracao.UsarAceitosNaoAceitos = False
         Me.prObsInfracao.UseWaitCursor = Nothing
         Me.prObsInfracao.Visible = False
@@ -1289,7 +1289,7 @@ Partial Class frmRecolhimentoCNH
         Me.dthInfracao.TabelaNaoAceitos = ""
         Me.dthInfracao.TabIndex = 11
         Me.dthInfracao.TextValor = 0R
-        Me.dthInfracao.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.dthInfracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dthInfracao.UsarAceitosNaoAceitos = False
         Me.dthInfracao.UseWaitCursor = Nothing
         Me.dthInfracao.Visible = False
@@ -1334,7 +1334,7 @@ Partial Class frmRecolhimentoCNH
         Me.prSerie.TabelaNaoAceitos = ""
         Me.prSerie.TabIndex = 3
         Me.prSerie.TextValor = 0R
-        Me.prSerie.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prSerie.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSerie.UsarAceitosNaoAceitos = False
         Me.prSerie.UseWaitCursor = Nothing
         Me.prSerie.VlrMaxDecimais = CType(0, Short)
@@ -1378,7 +1378,7 @@ Partial Class frmRecolhimentoCNH
         Me.prOAT.TabelaNaoAceitos = ""
         Me.prOAT.TabIndex = 2
         Me.prOAT.TextValor = 0R
-        Me.prOAT.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prOAT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOAT.UsarAceitosNaoAceitos = False
         Me.prOAT.UseWaitCursor = Nothing
         Me.prOAT.VlrMaxDecimais = CType(0, Short)
@@ -1435,7 +1435,7 @@ Partial Class frmRecolhimentoCNH
         Me.prBoData.TabelaNaoAceitos = ""
         Me.prBoData.TabIndex = 14
         Me.prBoData.TextValor = 0R
-        Me.prBoData.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prBoData.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prBoData.UsarAceitosNaoAceitos = False
         Me.prBoData.UseWaitCursor = Nothing
         Me.prBoData.VlrMaxDecimais = CType(0, Short)
@@ -1479,7 +1479,7 @@ Partial Class frmRecolhimentoCNH
         Me.prBoOrgao.TabelaNaoAceitos = ""
         Me.prBoOrgao.TabIndex = 13
         Me.prBoOrgao.TextValor = 0R
-        Me.prBoOrgao.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prBoOrgao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prBoOrgao.UsarAceitosNaoAceitos = False
         Me.prBoOrgao.UseWaitCursor = Nothing
         Me.prBoOrgao.VlrMaxDecimais = CType(0, Short)
@@ -1523,7 +1523,7 @@ Partial Class frmRecolhimentoCNH
         Me.prBoNumero.TabelaNaoAceitos = ""
         Me.prBoNumero.TabIndex = 12
         Me.prBoNumero.TextValor = 0R
-        Me.prBoNumero.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prBoNumero.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prBoNumero.UsarAceitosNaoAceitos = False
         Me.prBoNumero.UseWaitCursor = Nothing
         Me.prBoNumero.VlrMaxDecimais = CType(0, Short)
@@ -1567,7 +1567,7 @@ Partial Class frmRecolhimentoCNH
         Me.prBoTipo.TabelaNaoAceitos = ""
         Me.prBoTipo.TabIndex = 11
         Me.prBoTipo.TextValor = 0R
-        Me.prBoTipo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prBoTipo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prBoTipo.UsarAceitosNaoAceitos = False
         Me.prBoTipo.UseWaitCursor = Nothing
         Me.prBoTipo.VlrMaxDecimais = CType(0, Short)
@@ -1627,7 +1627,7 @@ Partial Class frmRecolhimentoCNH
         Me.prCnhDanificadaProt.TabelaNaoAceitos = ""
         Me.prCnhDanificadaProt.TabIndex = 13
         Me.prCnhDanificadaProt.TextValor = 0R
-        Me.prCnhDanificadaProt.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prCnhDanificadaProt.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCnhDanificadaProt.UsarAceitosNaoAceitos = False
         Me.prCnhDanificadaProt.UseWaitCursor = Nothing
         Me.prCnhDanificadaProt.VlrMaxDecimais = CType(0, Short)
@@ -1671,7 +1671,7 @@ Partial Class frmRecolhimentoCNH
         Me.prSamdEmissao.TabelaNaoAceitos = ""
         Me.prSamdEmissao.TabIndex = 12
         Me.prSamdEmissao.TextValor = 0R
-        Me.prSamdEmissao.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prSamdEmissao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSamdEmissao.UsarAceitosNaoAceitos = False
         Me.prSamdEmissao.UseWaitCursor = Nothing
         Me.prSamdEmissao.VlrMaxDecimais = CType(0, Short)
@@ -1715,7 +1715,7 @@ Partial Class frmRecolhimentoCNH
         Me.prSamdValid.TabelaNaoAceitos = ""
         Me.prSamdValid.TabIndex = 11
         Me.prSamdValid.TextValor = 0R
-        Me.prSamdValid.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prSamdValid.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSamdValid.UsarAceitosNaoAceitos = False
         Me.prSamdValid.UseWaitCursor = Nothing
         Me.prSamdValid.VlrMaxDecimais = CType(0, Short)
@@ -1759,7 +1759,7 @@ Partial Class frmRecolhimentoCNH
         Me.prCnh.TabelaNaoAceitos = ""
         Me.prCnh.TabIndex = 10
         Me.prCnh.TextValor = 0R
-        Me.prCnh.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prCnh.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCnh.UsarAceitosNaoAceitos = False
         Me.prCnh.UseWaitCursor = Nothing
         Me.prCnh.VlrMaxDecimais = CType(0, Short)
@@ -1803,7 +1803,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNome.TabelaNaoAceitos = ""
         Me.prNome.TabIndex = 9
         Me.prNome.TextValor = 0R
-        Me.prNome.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prNome.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNome.UsarAceitosNaoAceitos = False
         Me.prNome.UseWaitCursor = Nothing
         Me.prNome.VlrMaxDecimais = CType(0, Short)
@@ -1847,7 +1847,7 @@ Partial Class frmRecolhimentoCNH
         Me.prUltForm.TabelaNaoAceitos = ""
         Me.prUltForm.TabIndex = 8
         Me.prUltForm.TextValor = 0R
-        Me.prUltForm.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prUltForm.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUltForm.UsarAceitosNaoAceitos = False
         Me.prUltForm.UseWaitCursor = Nothing
         Me.prUltForm.VlrMaxDecimais = CType(0, Short)
@@ -1891,7 +1891,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNroFormCnh.TabelaNaoAceitos = ""
         Me.prNroFormCnh.TabIndex = 7
         Me.prNroFormCnh.TextValor = 0R
-        Me.prNroFormCnh.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prNroFormCnh.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNroFormCnh.UsarAceitosNaoAceitos = False
         Me.prNroFormCnh.UseWaitCursor = Nothing
         Me.prNroFormCnh.VlrMaxDecimais = CType(0, Short)
@@ -1971,7 +1971,7 @@ Partial Class frmRecolhimentoCNH
         Me.prSamdEmissaoIdent.TabelaNaoAceitos = ""
         Me.prSamdEmissaoIdent.TabIndex = 20
         Me.prSamdEmissaoIdent.TextValor = 0R
-        Me.prSamdEmissaoIdent.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prSamdEmissaoIdent.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSamdEmissaoIdent.UsarAceitosNaoAceitos = False
         Me.prSamdEmissaoIdent.UseWaitCursor = Nothing
         Me.prSamdEmissaoIdent.VlrMaxDecimais = CType(0, Short)
@@ -2015,7 +2015,7 @@ Partial Class frmRecolhimentoCNH
         Me.prSituacaoCond.TabelaNaoAceitos = ""
         Me.prSituacaoCond.TabIndex = 16
         Me.prSituacaoCond.TextValor = 0R
-        Me.prSituacaoCond.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prSituacaoCond.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacaoCond.UsarAceitosNaoAceitos = False
         Me.prSituacaoCond.UseWaitCursor = Nothing
         Me.prSituacaoCond.VlrMaxDecimais = CType(0, Short)
@@ -2059,7 +2059,7 @@ Partial Class frmRecolhimentoCNH
         Me.prSamdValidIdent.TabelaNaoAceitos = ""
         Me.prSamdValidIdent.TabIndex = 19
         Me.prSamdValidIdent.TextValor = 0R
-        Me.prSamdValidIdent.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prSamdValidIdent.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSamdValidIdent.UsarAceitosNaoAceitos = False
         Me.prSamdValidIdent.UseWaitCursor = Nothing
         Me.prSamdValidIdent.VlrMaxDecimais = CType(0, Short)
@@ -2103,7 +2103,7 @@ Partial Class frmRecolhimentoCNH
         Me.prCnhIdent.TabelaNaoAceitos = ""
         Me.prCnhIdent.TabIndex = 18
         Me.prCnhIdent.TextValor = 0R
-        Me.prCnhIdent.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prCnhIdent.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCnhIdent.UsarAceitosNaoAceitos = False
         Me.prCnhIdent.UseWaitCursor = Nothing
         Me.prCnhIdent.VlrMaxDecimais = CType(0, Short)
@@ -2147,7 +2147,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNomeIdent.TabelaNaoAceitos = ""
         Me.prNomeIdent.TabIndex = 17
         Me.prNomeIdent.TextValor = 0R
-        Me.prNomeIdent.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prNomeIdent.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNomeIdent.UsarAceitosNaoAceitos = False
         Me.prNomeIdent.UseWaitCursor = Nothing
         Me.prNomeIdent.VlrMaxDecimais = CType(0, Short)
@@ -2191,7 +2191,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNroFormCnhIdent.TabelaNaoAceitos = ""
         Me.prNroFormCnhIdent.TabIndex = 15
         Me.prNroFormCnhIdent.TextValor = 0R
-        Me.prNroFormCnhIdent.Tipo = JalsaRia.prTextBase.enTipo.tLong
+        Me.prNroFormCnhIdent.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prNroFormCnhIdent.UsarAceitosNaoAceitos = False
         Me.prNroFormCnhIdent.UseWaitCursor = Nothing
         Me.prNroFormCnhIdent.VlrMaxDecimais = CType(0, Short)
@@ -2263,7 +2263,7 @@ Partial Class frmRecolhimentoCNH
         Me.prListaProcessos.BotoesAlinharAoTopoDoGrid = False
         Me.prListaProcessos.BotoesFecharAjuda = False
         Me.prListaProcessos.BotoesLaterais = False
-        Me.prListaProcessos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.enSemBotao
+        Me.prListaProcessos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaProcessos.CabecalhoColunasVisivel = True
         Me.prListaProcessos.CabecalhoMultiLinha = False
         Me.prListaProcessos.CabecalhoTituloImpressao = Nothing
@@ -2285,8 +2285,8 @@ Partial Class frmRecolhimentoCNH
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.PRCode
-        ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.prString
+        ColunaED1.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 101
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -2305,8 +2305,8 @@ Partial Class frmRecolhimentoCNH
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.PRCode
-        ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.prString
+        ColunaED2.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -2325,8 +2325,8 @@ Partial Class frmRecolhimentoCNH
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = "GPNSITUACAOPENL"
-        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.PRCode
-        ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.prString
+        ColunaED3.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 89
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -2345,8 +2345,8 @@ Partial Class frmRecolhimentoCNH
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.PRCode
-        ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.prString
+        ColunaED4.Tag = JalsaRia.ColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.ColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 74
         Me.prListaProcessos.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4})
@@ -2358,7 +2358,7 @@ Partial Class frmRecolhimentoCNH
         Me.prListaProcessos.GridLines = False
         Me.prListaProcessos.InfoStatus = ""
         Me.prListaProcessos.ItemEDSelecionado = Nothing
-        Me.prListaProcessos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.enLargura75px
+        Me.prListaProcessos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaProcessos.LinhaColunaBaseZERO = True
         Me.prListaProcessos.ListaDragImage = Nothing
         Me.prListaProcessos.Location = New System.Drawing.Point(3, 3)
@@ -2438,7 +2438,7 @@ Partial Class frmRecolhimentoCNH
         Me.prOrgDocRecolheAtivo.TabelaNaoAceitos = ""
         Me.prOrgDocRecolheAtivo.TabIndex = 21
         Me.prOrgDocRecolheAtivo.TextValor = 0R
-        Me.prOrgDocRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prOrgDocRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOrgDocRecolheAtivo.UsarAceitosNaoAceitos = False
         Me.prOrgDocRecolheAtivo.UseWaitCursor = Nothing
         Me.prOrgDocRecolheAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2482,7 +2482,7 @@ Partial Class frmRecolhimentoCNH
         Me.dthDocRecolheAtivo.TabelaNaoAceitos = ""
         Me.dthDocRecolheAtivo.TabIndex = 20
         Me.dthDocRecolheAtivo.TextValor = 0R
-        Me.dthDocRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.dthDocRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dthDocRecolheAtivo.UsarAceitosNaoAceitos = False
         Me.dthDocRecolheAtivo.UseWaitCursor = Nothing
         Me.dthDocRecolheAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2526,7 +2526,7 @@ Partial Class frmRecolhimentoCNH
         Me.prPosseRecolheAtivo.TabelaNaoAceitos = ""
         Me.prPosseRecolheAtivo.TabIndex = 19
         Me.prPosseRecolheAtivo.TextValor = 0R
-        Me.prPosseRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prPosseRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPosseRecolheAtivo.UsarAceitosNaoAceitos = False
         Me.prPosseRecolheAtivo.UseWaitCursor = Nothing
         Me.prPosseRecolheAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2570,7 +2570,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNroDocRecolheAtivo.TabelaNaoAceitos = ""
         Me.prNroDocRecolheAtivo.TabIndex = 17
         Me.prNroDocRecolheAtivo.TextValor = 0R
-        Me.prNroDocRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prNroDocRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNroDocRecolheAtivo.UsarAceitosNaoAceitos = False
         Me.prNroDocRecolheAtivo.UseWaitCursor = Nothing
         Me.prNroDocRecolheAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2614,7 +2614,7 @@ Partial Class frmRecolhimentoCNH
         Me.prTpRecolheAtivo.TabelaNaoAceitos = ""
         Me.prTpRecolheAtivo.TabIndex = 16
         Me.prTpRecolheAtivo.TextValor = 0R
-        Me.prTpRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prTpRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTpRecolheAtivo.UsarAceitosNaoAceitos = False
         Me.prTpRecolheAtivo.UseWaitCursor = Nothing
         Me.prTpRecolheAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2658,7 +2658,7 @@ Partial Class frmRecolhimentoCNH
         Me.dthRecolheAtivo.TabelaNaoAceitos = ""
         Me.dthRecolheAtivo.TabIndex = 15
         Me.dthRecolheAtivo.TextValor = 0R
-        Me.dthRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.dthRecolheAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dthRecolheAtivo.UsarAceitosNaoAceitos = False
         Me.dthRecolheAtivo.UseWaitCursor = Nothing
         Me.dthRecolheAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2728,7 +2728,7 @@ Partial Class frmRecolhimentoCNH
         Me.prOrgArquivaAtivo.TabelaNaoAceitos = ""
         Me.prOrgArquivaAtivo.TabIndex = 21
         Me.prOrgArquivaAtivo.TextValor = 0R
-        Me.prOrgArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prOrgArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prOrgArquivaAtivo.UsarAceitosNaoAceitos = False
         Me.prOrgArquivaAtivo.UseWaitCursor = Nothing
         Me.prOrgArquivaAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2772,7 +2772,7 @@ Partial Class frmRecolhimentoCNH
         Me.dtDocArquivaAtivo.TabelaNaoAceitos = ""
         Me.dtDocArquivaAtivo.TabIndex = 20
         Me.dtDocArquivaAtivo.TextValor = 0R
-        Me.dtDocArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.dtDocArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dtDocArquivaAtivo.UsarAceitosNaoAceitos = False
         Me.dtDocArquivaAtivo.UseWaitCursor = Nothing
         Me.dtDocArquivaAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2816,7 +2816,7 @@ Partial Class frmRecolhimentoCNH
         Me.prPosseArquivaAtivo.TabelaNaoAceitos = ""
         Me.prPosseArquivaAtivo.TabIndex = 19
         Me.prPosseArquivaAtivo.TextValor = 0R
-        Me.prPosseArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prPosseArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPosseArquivaAtivo.UsarAceitosNaoAceitos = False
         Me.prPosseArquivaAtivo.UseWaitCursor = Nothing
         Me.prPosseArquivaAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2860,7 +2860,7 @@ Partial Class frmRecolhimentoCNH
         Me.prNumeroArquivaAtivo.TabelaNaoAceitos = ""
         Me.prNumeroArquivaAtivo.TabIndex = 17
         Me.prNumeroArquivaAtivo.TextValor = 0R
-        Me.prNumeroArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prNumeroArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNumeroArquivaAtivo.UsarAceitosNaoAceitos = False
         Me.prNumeroArquivaAtivo.UseWaitCursor = Nothing
         Me.prNumeroArquivaAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2904,7 +2904,7 @@ Partial Class frmRecolhimentoCNH
         Me.prTipoArquivaAtivo.TabelaNaoAceitos = ""
         Me.prTipoArquivaAtivo.TabIndex = 16
         Me.prTipoArquivaAtivo.TextValor = 0R
-        Me.prTipoArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.prTipoArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoArquivaAtivo.UsarAceitosNaoAceitos = False
         Me.prTipoArquivaAtivo.UseWaitCursor = Nothing
         Me.prTipoArquivaAtivo.VlrMaxDecimais = CType(0, Short)
@@ -2948,7 +2948,7 @@ Partial Class frmRecolhimentoCNH
         Me.dthArquivaAtivo.TabelaNaoAceitos = ""
         Me.dthArquivaAtivo.TabIndex = 15
         Me.dthArquivaAtivo.TextValor = 0R
-        Me.dthArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.tString
+        Me.dthArquivaAtivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dthArquivaAtivo.UsarAceitosNaoAceitos = False
         Me.dthArquivaAtivo.UseWaitCursor = Nothing
         Me.dthArquivaAtivo.VlrMaxDecimais = CType(0, Short)

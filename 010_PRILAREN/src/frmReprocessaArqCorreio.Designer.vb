@@ -64,7 +64,7 @@ Partial Class frmReprocessaArqCorreio
         Me.prArquivo.TabelaNaoAceitos = ""
         Me.prArquivo.TabIndex = 0
         Me.prArquivo.TextValor = CType(0, Double)
-        Me.prArquivo.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prArquivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prArquivo.UsarAceitosNaoAceitos = False
         Me.prArquivo.UseWaitCursor = Nothing
         Me.prArquivo.VlrMaxDecimais = CType(0, Short)

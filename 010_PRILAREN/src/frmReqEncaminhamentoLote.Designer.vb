@@ -149,7 +149,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prLista.BotoesAlinharAoTopoDoGrid = True
         Me.prLista.BotoesFecharAjuda = True
         Me.prLista.BotoesLaterais = True
-        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.EvraRia_auto
+        Me.prLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLista.CabecalhoColunasVisivel = True
         Me.prLista.CabecalhoMultiLinha = False
         Me.prLista.CabecalhoTituloImpressao = Nothing
@@ -204,8 +204,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoEspecificado
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 98
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -224,8 +224,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoEspecificado
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 58
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -244,8 +244,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 111
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -264,8 +264,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoEspecificado
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 88
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -284,8 +284,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoEspecificado
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 92
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -304,8 +304,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoEspecificado
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 111
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -324,8 +324,8 @@ Partial Class frmReqEncaminhamentoLote
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.NaoEspecificado
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.prTextBox
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 129
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7})
@@ -337,13 +337,13 @@ Partial Class frmReqEncaminhamentoLote
         Me.prLista.GridLines = False
         Me.prLista.InfoStatus = ""
         Me.prLista.ItemEDSelecionado = Nothing
-        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais._75
+        Me.prLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLista.LinhaColunaBaseZERO = True
         Me.prLista.ListaDragImage = Nothing
         Me.prLista.Location = New System.Drawing.Point(0, 0)
         Me.prLista.MultiSelect = True
         Me.prLista.Name = "prLista"
-        Me.prLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.EvraRia_auto
+        Me.prLista.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Automatico
         Me.prLista.PermitirExclusaoLinhasPeloUsuario = False
         Me.prLista.PermitirInclusaoLinhasPeloUsuario = False
         Me.prLista.SelecaoDesabilitada = False
@@ -398,7 +398,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prDthFinal.ComMascara = True
         Me.prDthFinal.DataMaxima = ""
         Me.prDthFinal.DataMinima = ""
-        Me.prDthFinal.Estilo = JalsaRia.prDataHora.TipoEstilo.enDataHoraMinutoSegundo
+        Me.prDthFinal.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDthFinal.ExibeCalendario = False
         Me.prDthFinal.HM = "0000"
         Me.prDthFinal.HMS = "000000"
@@ -424,7 +424,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prDthFinal.TabelaAceitos = ""
         Me.prDthFinal.TabelaNaoAceitos = ""
         Me.prDthFinal.TabIndex = 1
-        Me.prDthFinal.Tipo = JalsaRia.prTextBase.enTipo.enTexto
+        Me.prDthFinal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthFinal.UsarAceitosNaoAceitos = False
         Me.prDthFinal.UseWaitCursor = Nothing
         Me.prDthFinal.ValorObrigatorio = False
@@ -444,7 +444,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prDthInicial.ComMascara = True
         Me.prDthInicial.DataMaxima = ""
         Me.prDthInicial.DataMinima = ""
-        Me.prDthInicial.Estilo = JalsaRia.prDataHora.TipoEstilo.enDataHoraMinutoSegundo
+        Me.prDthInicial.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.prDthInicial.ExibeCalendario = False
         Me.prDthInicial.HM = "0000"
         Me.prDthInicial.HMS = "000000"
@@ -470,7 +470,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prDthInicial.TabelaAceitos = ""
         Me.prDthInicial.TabelaNaoAceitos = ""
         Me.prDthInicial.TabIndex = 0
-        Me.prDthInicial.Tipo = JalsaRia.prTextBase.enTipo.enTexto
+        Me.prDthInicial.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthInicial.UsarAceitosNaoAceitos = False
         Me.prDthInicial.UseWaitCursor = Nothing
         Me.prDthInicial.ValorObrigatorio = False
@@ -500,7 +500,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prServico.SomenteMaiusculas = False
         Me.prServico.Sorted = False
         Me.prServico.TabIndex = 2
-        Me.prServico.Tipo = JalsaRia.CFunGen.enTipo.enTexto
+        Me.prServico.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prServico.UsarHistorico = False
         Me.prServico.Value = Nothing
         Me.prServico.ValueCol = 1
@@ -544,7 +544,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prSetorPosse.TabelaNaoAceitos = ""
         Me.prSetorPosse.TabIndex = 4
         Me.prSetorPosse.TextValor = 0R
-        Me.prSetorPosse.Tipo = JalsaRia.prTextBase.enTipo.enTexto
+        Me.prSetorPosse.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSetorPosse.UsarAceitosNaoAceitos = False
         Me.prSetorPosse.UseWaitCursor = Nothing
         Me.prSetorPosse.VlrMaxDecimais = CType(0, Short)
@@ -588,7 +588,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prClientePosse.TabelaNaoAceitos = ""
         Me.prClientePosse.TabIndex = 3
         Me.prClientePosse.TextValor = 0R
-        Me.prClientePosse.Tipo = JalsaRia.prTextBase.enTipo.enTexto
+        Me.prClientePosse.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prClientePosse.UsarAceitosNaoAceitos = False
         Me.prClientePosse.UseWaitCursor = Nothing
         Me.prClientePosse.VlrMaxDecimais = CType(0, Short)
@@ -1069,7 +1069,7 @@ Partial Class frmReqEncaminhamentoLote
         Me.prCmbAgrupadores.SomenteMaiusculas = False
         Me.prCmbAgrupadores.Sorted = False
         Me.prCmbAgrupadores.TabIndex = 5
-        Me.prCmbAgrupadores.Tipo = JalsaRia.CFunGen.enTipo.enTexto
+        Me.prCmbAgrupadores.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prCmbAgrupadores.UsarHistorico = False
         Me.prCmbAgrupadores.Value = Nothing
         Me.prCmbAgrupadores.ValueCol = 1

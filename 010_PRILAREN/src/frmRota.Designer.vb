@@ -79,7 +79,7 @@ Partial Class frmRota
         Me.prTpProcPenalidade.TabelaNaoAceitos = ""
         Me.prTpProcPenalidade.TabIndex = 32
         Me.prTpProcPenalidade.TabStop = False
-        Me.prTpProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Caracteres
+        Me.prTpProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTpProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prTpProcPenalidade.UseWaitCursor = Nothing
         '
@@ -115,7 +115,7 @@ Partial Class frmRota
         Me.prEvento.TabelaNaoAceitos = ""
         Me.prEvento.TabIndex = 31
         Me.prEvento.TabStop = False
-        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Caracteres
+        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEvento.UsarAceitosNaoAceitos = False
         Me.prEvento.UseWaitCursor = Nothing
         '
@@ -151,7 +151,7 @@ Partial Class frmRota
         Me.prEtapa.TabelaNaoAceitos = ""
         Me.prEtapa.TabIndex = 30
         Me.prEtapa.TabStop = False
-        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Caracteres
+        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEtapa.UsarAceitosNaoAceitos = False
         Me.prEtapa.UseWaitCursor = Nothing
         '
@@ -270,7 +270,7 @@ Partial Class frmRota
         Me.prEventoOrigem.TabelaAceitos = ""
         Me.prEventoOrigem.TabelaNaoAceitos = ""
         Me.prEventoOrigem.TabIndex = 130
-        Me.prEventoOrigem.Tipo = JalsaRia.prTextBase.enTipo.Caracteres
+        Me.prEventoOrigem.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEventoOrigem.UsarAceitosNaoAceitos = False
         Me.prEventoOrigem.UseWaitCursor = Nothing
         '

@@ -90,7 +90,7 @@ Partial Class frmRotaTpPenl
         Me.prTipoProcPenalidade.TabelaAceitos = ""
         Me.prTipoProcPenalidade.TabelaNaoAceitos = ""
         Me.prTipoProcPenalidade.TabIndex = 127
-        Me.prTipoProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prTipoProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prTipoProcPenalidade.UseWaitCursor = Nothing
         '
@@ -126,7 +126,7 @@ Partial Class frmRotaTpPenl
         Me.prEtapa.TabelaAceitos = ""
         Me.prEtapa.TabelaNaoAceitos = ""
         Me.prEtapa.TabIndex = 128
-        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prEtapa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEtapa.UsarAceitosNaoAceitos = False
         Me.prEtapa.UseWaitCursor = Nothing
         '
@@ -162,7 +162,7 @@ Partial Class frmRotaTpPenl
         Me.prEvento.TabelaAceitos = ""
         Me.prEvento.TabelaNaoAceitos = ""
         Me.prEvento.TabIndex = 129
-        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prEvento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEvento.UsarAceitosNaoAceitos = False
         Me.prEvento.UseWaitCursor = Nothing
         '
@@ -224,7 +224,7 @@ Partial Class frmRotaTpPenl
         Me.prDescricaoRota.TabelaAceitos = ""
         Me.prDescricaoRota.TabelaNaoAceitos = ""
         Me.prDescricaoRota.TabIndex = 145
-        Me.prDescricaoRota.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prDescricaoRota.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricaoRota.UsarAceitosNaoAceitos = False
         Me.prDescricaoRota.UseWaitCursor = Nothing
         '

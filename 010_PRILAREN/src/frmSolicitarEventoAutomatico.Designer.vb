@@ -137,7 +137,7 @@ Partial Class frmSolicitarEventoAutomatico
         Me.txtCodProcesso.TabelaAceitos = ""
         Me.txtCodProcesso.TabelaNaoAceitos = ""
         Me.txtCodProcesso.TabIndex = 7
-        Me.txtCodProcesso.Tipo = JalsaRia.prTextBase.enTipo.Int
+        Me.txtCodProcesso.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtCodProcesso.UsarAceitosNaoAceitos = False
         Me.txtCodProcesso.UseWaitCursor = Nothing
         '
@@ -225,7 +225,7 @@ Partial Class frmSolicitarEventoAutomatico
         Me.cboEvento.Size = New System.Drawing.Size(402, 21)
         Me.cboEvento.Sorted = False
         Me.cboEvento.TabIndex = 0
-        Me.cboEvento.Tipo = JalsaRia.CFunGen.enTipo.Inteiro
+        Me.cboEvento.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.cboEvento.UsarHistorico = False
         Me.cboEvento.Value = Nothing
         Me.cboEvento.ValueCol = 1
@@ -279,7 +279,7 @@ Partial Class frmSolicitarEventoAutomatico
         Me.txtResultado.TabelaAceitos = ""
         Me.txtResultado.TabelaNaoAceitos = ""
         Me.txtResultado.TabIndex = 1
-        Me.txtResultado.Tipo = JalsaRia.prTextBase.enTipo.Str
+        Me.txtResultado.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtResultado.UsarAceitosNaoAceitos = False
         Me.txtResultado.UseWaitCursor = Nothing
         '

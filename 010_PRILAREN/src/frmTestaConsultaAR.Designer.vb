@@ -87,7 +87,7 @@ Partial Class frmTestaConsultaAR
         Me.prCodProcesso.TabelaNaoAceitos = ""
         Me.prCodProcesso.TabIndex = 3
         Me.prCodProcesso.TextValor = CType(0, Long)
-        Me.prCodProcesso.Tipo = JalsaRia.prTextBase.enTipo.NUMBER
+        Me.prCodProcesso.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prCodProcesso.UsarAceitosNaoAceitos = False
         Me.prCodProcesso.UseWaitCursor = Nothing
         Me.prCodProcesso.VlrMaxDecimais = CType(0, Short)

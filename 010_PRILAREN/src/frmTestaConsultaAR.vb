@@ -40,7 +40,7 @@ Public Class frmTestaConsultaAR
 
             CGpnGen.gSubSetaDadosSessao(ws)
 
-            Dim PrcPen = New processoPenalidadeED()
+            Dim PrcPen = New GpnInformacaoPostalWS.processoPenalidadeED()
             ' The Specified flag must be True, or the serializer leaves the process code out of
             ' the request.
             PrcPen.codProcessoPenalidadeSpecified = True

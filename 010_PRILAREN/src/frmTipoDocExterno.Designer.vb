@@ -71,7 +71,7 @@ Partial Class frmTipoDocExterno
         Me.prDescricao.TabelaAceitos = ""
         Me.prDescricao.TabelaNaoAceitos = ""
         Me.prDescricao.TabIndex = 1
-        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.SemControle
+        Me.prDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDescricao.UsarAceitosNaoAceitos = False
         Me.prDescricao.UseWaitCursor = Nothing
         '

@@ -143,7 +143,7 @@ Partial Class frmVerificarProntuario
         Me.txtLocalExame.TabelaNaoAceitos = ""
         Me.txtLocalExame.TabIndex = 135
         Me.txtLocalExame.TextValor = CType(0, Double)
-        Me.txtLocalExame.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtLocalExame.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtLocalExame.UsarAceitosNaoAceitos = False
         Me.txtLocalExame.UseWaitCursor = Nothing
         Me.txtLocalExame.VlrMaxDecimais = CType(0, Short)
@@ -187,7 +187,7 @@ Partial Class frmVerificarProntuario
         Me.txtResultado.TabelaNaoAceitos = ""
         Me.txtResultado.TabIndex = 134
         Me.txtResultado.TextValor = CType(0, Double)
-        Me.txtResultado.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtResultado.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtResultado.UsarAceitosNaoAceitos = False
         Me.txtResultado.UseWaitCursor = Nothing
         Me.txtResultado.VlrMaxDecimais = CType(0, Short)
@@ -231,7 +231,7 @@ Partial Class frmVerificarProntuario
         Me.txtDataRealizacao.TabelaNaoAceitos = ""
         Me.txtDataRealizacao.TabIndex = 133
         Me.txtDataRealizacao.TextValor = CType(0, Double)
-        Me.txtDataRealizacao.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtDataRealizacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataRealizacao.UsarAceitosNaoAceitos = False
         Me.txtDataRealizacao.UseWaitCursor = Nothing
         Me.txtDataRealizacao.VlrMaxDecimais = CType(0, Short)
@@ -275,7 +275,7 @@ Partial Class frmVerificarProntuario
         Me.txtExame.TabelaNaoAceitos = ""
         Me.txtExame.TabIndex = 132
         Me.txtExame.TextValor = CType(0, Double)
-        Me.txtExame.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtExame.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtExame.UsarAceitosNaoAceitos = False
         Me.txtExame.UseWaitCursor = Nothing
         Me.txtExame.VlrMaxDecimais = CType(0, Short)
@@ -319,7 +319,7 @@ Partial Class frmVerificarProntuario
         Me.txtUFRG.TabelaNaoAceitos = ""
         Me.txtUFRG.TabIndex = 131
         Me.txtUFRG.TextValor = CType(0, Double)
-        Me.txtUFRG.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtUFRG.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtUFRG.UsarAceitosNaoAceitos = False
         Me.txtUFRG.UseWaitCursor = Nothing
         Me.txtUFRG.VlrMaxDecimais = CType(0, Short)
@@ -363,7 +363,7 @@ Partial Class frmVerificarProntuario
         Me.txtRG.TabelaNaoAceitos = ""
         Me.txtRG.TabIndex = 130
         Me.txtRG.TextValor = CType(0, Double)
-        Me.txtRG.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtRG.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtRG.UsarAceitosNaoAceitos = False
         Me.txtRG.UseWaitCursor = Nothing
         Me.txtRG.VlrMaxDecimais = CType(0, Short)
@@ -407,7 +407,7 @@ Partial Class frmVerificarProntuario
         Me.txtCNH.TabelaNaoAceitos = ""
         Me.txtCNH.TabIndex = 129
         Me.txtCNH.TextValor = CType(0, Double)
-        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtCNH.UsarAceitosNaoAceitos = False
         Me.txtCNH.UseWaitCursor = Nothing
         Me.txtCNH.VlrMaxDecimais = CType(0, Short)
@@ -451,7 +451,7 @@ Partial Class frmVerificarProntuario
         Me.txtNomeCondutor.TabelaNaoAceitos = ""
         Me.txtNomeCondutor.TabIndex = 128
         Me.txtNomeCondutor.TextValor = CType(0, Double)
-        Me.txtNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNomeCondutor.UsarAceitosNaoAceitos = False
         Me.txtNomeCondutor.UseWaitCursor = Nothing
         Me.txtNomeCondutor.VlrMaxDecimais = CType(0, Short)
@@ -553,7 +553,7 @@ Partial Class frmVerificarProntuario
         Me.PrLista.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista.BotoesFecharAjuda = False
         Me.PrLista.BotoesLaterais = False
-        Me.PrLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.PrLista.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista.CabecalhoColunasVisivel = False
         Me.PrLista.CabecalhoMultiLinha = False
         Me.PrLista.CabecalhoTituloImpressao = Nothing
@@ -575,8 +575,8 @@ Partial Class frmVerificarProntuario
         DataEnvio.ReadOnly_ = True
         DataEnvio.Somatorio = False
         DataEnvio.Tabela_Dominio = ""
-        DataEnvio.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        DataEnvio.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        DataEnvio.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        DataEnvio.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         DataEnvio.Visible = True
         DataEnvio.Width = 5
         Destino.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -595,8 +595,8 @@ Partial Class frmVerificarProntuario
         Destino.ReadOnly_ = True
         Destino.Somatorio = False
         Destino.Tabela_Dominio = ""
-        Destino.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Destino.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        Destino.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Destino.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Destino.Visible = True
         Destino.Width = 5
         Assunto.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -615,8 +615,8 @@ Partial Class frmVerificarProntuario
         Assunto.ReadOnly_ = True
         Assunto.Somatorio = False
         Assunto.Tabela_Dominio = ""
-        Assunto.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Assunto.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        Assunto.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Assunto.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Assunto.Visible = True
         Assunto.Width = 5
         Operador.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -635,8 +635,8 @@ Partial Class frmVerificarProntuario
         Operador.ReadOnly_ = True
         Operador.Somatorio = False
         Operador.Tabela_Dominio = ""
-        Operador.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        Operador.Type = JalsaRia.BaseColunaED.enTypeColunm.Texto
+        Operador.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        Operador.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Operador.Visible = True
         Operador.Width = 5
         Me.PrLista.Colunas.AddRange(New JalsaRia.ColunaED() {DataEnvio, Destino, Assunto, Operador})
@@ -648,7 +648,7 @@ Partial Class frmVerificarProntuario
         Me.PrLista.GridLines = False
         Me.PrLista.InfoStatus = ""
         Me.PrLista.ItemEDSelecionado = Nothing
-        Me.PrLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.x75
+        Me.PrLista.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista.LinhaColunaBaseZERO = True
         Me.PrLista.ListaDragImage = Nothing
         Me.PrLista.Location = New System.Drawing.Point(3, 3)
@@ -722,7 +722,7 @@ Partial Class frmVerificarProntuario
         Me.prDthInfMed.TabelaNaoAceitos = ""
         Me.prDthInfMed.TabIndex = 136
         Me.prDthInfMed.TextValor = CType(0, Double)
-        Me.prDthInfMed.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prDthInfMed.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthInfMed.UsarAceitosNaoAceitos = False
         Me.prDthInfMed.UseWaitCursor = Nothing
         Me.prDthInfMed.VlrMaxDecimais = CType(0, Short)

@@ -33,7 +33,7 @@ Public Class frmVerificarProntuario
             Me.mlCodProcessoPenalidade = lCodProcessoPenalidade
             Dim oGpnProcessoPenalidadeManualWS As New GpnProcessoPenalidadeManualRNImplClient(GetBind(), GetEndpointAddress("GpnProcessoPenalidadeManual"))
             CGpnGen.gSubSetaDadosSessao(oGpnProcessoPenalidadeManualWS)
-            Dim oED As New processoPenalidadeManualED
+            Dim oED As New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
             Dim oProntuarioED As New exameMedicoProntuarioED
             Dim sDataInfMedica As String
             oED.codProcessoPenalidade = Me.mlCodProcessoPenalidade
@@ -100,8 +100,8 @@ Public Class frmVerificarProntuario
 
                 Dim oGpnProcessoPennalidatereManualWS As New GpnProcessoPenalidadeManualRNImplClient(GetBind(), GetEndpointAddress("GpnProcessoPenalidadeManual"))
                 CGpnGen.gSubSetaDadosSessao(oGpnProcessoPennalidatereManualWS)
-                Dim oED As New processoPenalidadeManualED
-                oED = New processoPenalidadeManualED
+                Dim oED As New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
+                oED = New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
                 oED.codProcessoPenalidade = Me.mlCodProcessoPenalidade
                 oED.codProcessoPenalidadeSpecified = True
 
@@ -113,7 +113,7 @@ Public Class frmVerificarProntuario
 
                 Dim oGpnDocumentoArmazenadoWS As New GpnDocumentoArmazenadoRNImplClient(GetBind(), GetEndpointAddress("GpnDocumentoArmazenado"))
                 CGpnGen.gSubSetaDadosSessao(oGpnDocumentoArmazenadoWS)
-                Dim andamentoED As New andamentoProcessoED
+                Dim andamentoED As New GpnDocumentoArmazenadoWS.andamentoProcessoED
 
                 mensagem = MessageBox.Show(Me, "Visualizar preview da Notifição Postal?", _
                                    "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes
@@ -125,7 +125,7 @@ Public Class frmVerificarProntuario
                     andamentoED.codProcessoPenalidade = oED.codProcessoPenalidade
                     andamentoED.codProcessoPenalidadeSpecified = True
                     Me.Cursor = Cursors.WaitCursor
-                    Dim oPdf As pdfED = oGpnDocumentoArmazenadoWS.geraPreviewDocumentoArmazenado(andamentoED)
+                    Dim oPdf As GpnDocumentoArmazenadoWS.pdfED = oGpnDocumentoArmazenadoWS.geraPreviewDocumentoArmazenado(andamentoED)
                     Me.Cursor = Cursors.Default
                     If (Not oPdf Is Nothing) Then
                         ' The preview opens only when both the pdf and pdfBase64 fields are

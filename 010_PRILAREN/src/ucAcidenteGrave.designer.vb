@@ -115,7 +115,7 @@ Partial Class ucAcidenteGrave
         Me.cbTipOrgao.SomenteMaiusculas = False
         Me.cbTipOrgao.Sorted = False
         Me.cbTipOrgao.TabIndex = 4
-        Me.cbTipOrgao.Tipo = JalsaRia.CFunGen.enTipo.NoRestriction
+        Me.cbTipOrgao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cbTipOrgao.UsarHistorico = False
         Me.cbTipOrgao.Value = Nothing
         Me.cbTipOrgao.ValueCol = 0
@@ -159,7 +159,7 @@ Partial Class ucAcidenteGrave
         Me.prTxtDescricao.TabelaNaoAceitos = ""
         Me.prTxtDescricao.TabIndex = 9
         Me.prTxtDescricao.TextValor = 0
-        Me.prTxtDescricao.Tipo = JalsaRia.prTextBase.enTipo.SemRestricao
+        Me.prTxtDescricao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtDescricao.UsarAceitosNaoAceitos = False
         Me.prTxtDescricao.UseWaitCursor = Nothing
         Me.prTxtDescricao.VlrMaxDecimais = CType(0, Short)
@@ -221,7 +221,7 @@ Partial Class ucAcidenteGrave
         Me.txtNumeroProtocolo.TabelaNaoAceitos = ""
         Me.txtNumeroProtocolo.TabIndex = 8
         Me.txtNumeroProtocolo.TextValor = 0
-        Me.txtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.SemRestricao
+        Me.txtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroProtocolo.UsarAceitosNaoAceitos = False
         Me.txtNumeroProtocolo.UseWaitCursor = Nothing
         Me.txtNumeroProtocolo.VlrMaxDecimais = CType(0, Short)
@@ -265,7 +265,7 @@ Partial Class ucAcidenteGrave
         Me.txtNumeroProcesso.TabelaNaoAceitos = ""
         Me.txtNumeroProcesso.TabIndex = 7
         Me.txtNumeroProcesso.TextValor = 0
-        Me.txtNumeroProcesso.Tipo = JalsaRia.prTextBase.enTipo.SemRestricao
+        Me.txtNumeroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroProcesso.UsarAceitosNaoAceitos = False
         Me.txtNumeroProcesso.UseWaitCursor = Nothing
         Me.txtNumeroProcesso.VlrMaxDecimais = CType(0, Short)
@@ -296,7 +296,7 @@ Partial Class ucAcidenteGrave
         Me.prVaraJudicial.SomenteMaiusculas = False
         Me.prVaraJudicial.Sorted = False
         Me.prVaraJudicial.TabIndex = 5
-        Me.prVaraJudicial.Tipo = JalsaRia.CFunGen.enTipo.NoRestriction
+        Me.prVaraJudicial.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prVaraJudicial.UsarHistorico = False
         Me.prVaraJudicial.Value = Nothing
         Me.prVaraJudicial.ValueCol = 0
@@ -317,7 +317,7 @@ Partial Class ucAcidenteGrave
         Me.txtDataDocumento.ComMascara = True
         Me.txtDataDocumento.DataMaxima = ""
         Me.txtDataDocumento.DataMinima = ""
-        Me.txtDataDocumento.Estilo = JalsaRia.prDataHora.TipoEstilo.Data
+        Me.txtDataDocumento.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.txtDataDocumento.ExibeCalendario = False
         Me.txtDataDocumento.HM = "0000"
         Me.txtDataDocumento.HMS = "000000"
@@ -343,7 +343,7 @@ Partial Class ucAcidenteGrave
         Me.txtDataDocumento.TabelaAceitos = ""
         Me.txtDataDocumento.TabelaNaoAceitos = ""
         Me.txtDataDocumento.TabIndex = 3
-        Me.txtDataDocumento.Tipo = JalsaRia.prTextBase.enTipo.SemRestricao
+        Me.txtDataDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataDocumento.UsarAceitosNaoAceitos = False
         Me.txtDataDocumento.UseWaitCursor = Nothing
         Me.txtDataDocumento.ValorObrigatorio = False
@@ -386,7 +386,7 @@ Partial Class ucAcidenteGrave
         Me.txtNumeroDocumento.TabelaNaoAceitos = ""
         Me.txtNumeroDocumento.TabIndex = 2
         Me.txtNumeroDocumento.TextValor = 0
-        Me.txtNumeroDocumento.Tipo = JalsaRia.prTextBase.enTipo.SemRestricao
+        Me.txtNumeroDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroDocumento.UsarAceitosNaoAceitos = False
         Me.txtNumeroDocumento.UseWaitCursor = Nothing
         Me.txtNumeroDocumento.VlrMaxDecimais = CType(0, Short)
@@ -417,7 +417,7 @@ Partial Class ucAcidenteGrave
         Me.prTipoDocumento.SomenteMaiusculas = False
         Me.prTipoDocumento.Sorted = False
         Me.prTipoDocumento.TabIndex = 0
-        Me.prTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.NoRestriction
+        Me.prTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTipoDocumento.UsarHistorico = False
         Me.prTipoDocumento.Value = Nothing
         Me.prTipoDocumento.ValueCol = 0

@@ -402,7 +402,7 @@ Public Class ucAcidenteGrave
             ' are empty, combinado is returned.
             If moCondutorED.categoria IsNot Nothing Then
                 If moCondutorED.categoria.Trim = oHabCategUmaRodaED.Categoria.Trim Then
-                    Return GpnPenaCnhWS.categoriaEnum.duasRodas
+                    Return GpnPenaCnhWS.categoriaEnum.DUAS_RODAS
                 End If
             Else
                 Throw New Exception("A categoria do condutor não foi encontrada")
@@ -415,7 +415,7 @@ Public Class ucAcidenteGrave
         For Each oHabCategQuatroRodasED As HabCategoriaED In oListaQuatroRodas
             If moCondutorED.categoria IsNot Nothing Then
                 If moCondutorED.categoria.Trim = oHabCategQuatroRodasED.Categoria.Trim Then
-                    Return GpnPenaCnhWS.categoriaEnum.quatroRodas
+                    Return GpnPenaCnhWS.categoriaEnum.QUATRO_RODAS
                 End If
             Else
                 Throw New Exception("A categoria do condutor não foi encontrada")
@@ -427,7 +427,7 @@ Public Class ucAcidenteGrave
             For Each oHabCategQuatroRodasED As HabCategoriaED In oListaQuatroRodas
                 If moCondutorED.categoria IsNot Nothing Then
                     If moCondutorED.categoria.Trim = oHabCategUmaRodaED.Categoria.Trim + oHabCategQuatroRodasED.Categoria.Trim Then
-                        Return GpnPenaCnhWS.categoriaEnum.combinado
+                        Return GpnPenaCnhWS.categoriaEnum.AMBAS
                     End If
                 Else
                     Throw New Exception("A categoria do condutor não foi encontrada")
@@ -435,7 +435,7 @@ Public Class ucAcidenteGrave
             Next
         Next
 
-        Return GpnPenaCnhWS.categoriaEnum.combinado
+        Return GpnPenaCnhWS.categoriaEnum.AMBAS
 
     End Function
 

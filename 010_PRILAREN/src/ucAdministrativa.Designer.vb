@@ -130,7 +130,7 @@ Partial Class ucAdministrativa
         Me.cboBeneficioTipo.SomenteMaiusculas = False
         Me.cboBeneficioTipo.Sorted = False
         Me.cboBeneficioTipo.TabIndex = 10
-        Me.cboBeneficioTipo.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.cboBeneficioTipo.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboBeneficioTipo.UsarHistorico = False
         Me.cboBeneficioTipo.Value = Nothing
         Me.cboBeneficioTipo.ValueCol = 0
@@ -184,7 +184,7 @@ Partial Class ucAdministrativa
         Me.txtBeneficioDias.TabelaNaoAceitos = ""
         Me.txtBeneficioDias.TabIndex = 8
         Me.txtBeneficioDias.TextValor = 0R
-        Me.txtBeneficioDias.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.txtBeneficioDias.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtBeneficioDias.UsarAceitosNaoAceitos = False
         Me.txtBeneficioDias.UseWaitCursor = Nothing
         Me.txtBeneficioDias.VlrMaxDecimais = CType(0, Short)
@@ -205,7 +205,7 @@ Partial Class ucAdministrativa
         Me.dtBeneficioCessacao.ComMascara = True
         Me.dtBeneficioCessacao.DataMaxima = ""
         Me.dtBeneficioCessacao.DataMinima = ""
-        Me.dtBeneficioCessacao.Estilo = JalsaRia.prDataHora.TipoEstilo.Todos
+        Me.dtBeneficioCessacao.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.dtBeneficioCessacao.ExibeCalendario = False
         Me.dtBeneficioCessacao.HM = "0000"
         Me.dtBeneficioCessacao.HMS = "000000"
@@ -231,7 +231,7 @@ Partial Class ucAdministrativa
         Me.dtBeneficioCessacao.TabelaAceitos = ""
         Me.dtBeneficioCessacao.TabelaNaoAceitos = ""
         Me.dtBeneficioCessacao.TabIndex = 7
-        Me.dtBeneficioCessacao.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.dtBeneficioCessacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dtBeneficioCessacao.UsarAceitosNaoAceitos = False
         Me.dtBeneficioCessacao.UseWaitCursor = Nothing
         Me.dtBeneficioCessacao.ValorObrigatorio = False
@@ -251,7 +251,7 @@ Partial Class ucAdministrativa
         Me.dtBeneficioConcessao.ComMascara = True
         Me.dtBeneficioConcessao.DataMaxima = ""
         Me.dtBeneficioConcessao.DataMinima = ""
-        Me.dtBeneficioConcessao.Estilo = JalsaRia.prDataHora.TipoEstilo.Todos
+        Me.dtBeneficioConcessao.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.dtBeneficioConcessao.ExibeCalendario = False
         Me.dtBeneficioConcessao.HM = "0000"
         Me.dtBeneficioConcessao.HMS = "000000"
@@ -277,7 +277,7 @@ Partial Class ucAdministrativa
         Me.dtBeneficioConcessao.TabelaAceitos = ""
         Me.dtBeneficioConcessao.TabelaNaoAceitos = ""
         Me.dtBeneficioConcessao.TabIndex = 6
-        Me.dtBeneficioConcessao.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.dtBeneficioConcessao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.dtBeneficioConcessao.UsarAceitosNaoAceitos = False
         Me.dtBeneficioConcessao.UseWaitCursor = Nothing
         Me.dtBeneficioConcessao.ValorObrigatorio = False
@@ -325,7 +325,7 @@ Partial Class ucAdministrativa
         Me.cbEmail.SomenteMaiusculas = False
         Me.cbEmail.Sorted = False
         Me.cbEmail.TabIndex = 8
-        Me.cbEmail.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.cbEmail.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cbEmail.UsarHistorico = False
         Me.cbEmail.Value = Nothing
         Me.cbEmail.ValueCol = 0
@@ -365,7 +365,7 @@ Partial Class ucAdministrativa
         Me.cbTipOrgao.SomenteMaiusculas = False
         Me.cbTipOrgao.Sorted = False
         Me.cbTipOrgao.TabIndex = 5
-        Me.cbTipOrgao.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.cbTipOrgao.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cbTipOrgao.UsarHistorico = False
         Me.cbTipOrgao.Value = Nothing
         Me.cbTipOrgao.ValueCol = 0
@@ -409,7 +409,7 @@ Partial Class ucAdministrativa
         Me.txtNroDocumento.TabelaNaoAceitos = ""
         Me.txtNroDocumento.TabIndex = 2
         Me.txtNroDocumento.TextValor = 0R
-        Me.txtNroDocumento.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.txtNroDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroDocumento.UsarAceitosNaoAceitos = False
         Me.txtNroDocumento.UseWaitCursor = Nothing
         Me.txtNroDocumento.VlrMaxDecimais = CType(0, Short)
@@ -440,7 +440,7 @@ Partial Class ucAdministrativa
         Me.cbTipoDocumento.SomenteMaiusculas = False
         Me.cbTipoDocumento.Sorted = False
         Me.cbTipoDocumento.TabIndex = 4
-        Me.cbTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.cbTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cbTipoDocumento.UsarHistorico = False
         Me.cbTipoDocumento.Value = Nothing
         Me.cbTipoDocumento.ValueCol = 0
@@ -471,7 +471,7 @@ Partial Class ucAdministrativa
         Me.cbOrigem.SomenteMaiusculas = False
         Me.cbOrigem.Sorted = False
         Me.cbOrigem.TabIndex = 1
-        Me.cbOrigem.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.cbOrigem.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cbOrigem.UsarHistorico = False
         Me.cbOrigem.Value = Nothing
         Me.cbOrigem.ValueCol = 0
@@ -502,7 +502,7 @@ Partial Class ucAdministrativa
         Me.cbOrgaoOficial.SomenteMaiusculas = False
         Me.cbOrgaoOficial.Sorted = False
         Me.cbOrgaoOficial.TabIndex = 6
-        Me.cbOrgaoOficial.Tipo = JalsaRia.CFunGen.enTipo.Caracter
+        Me.cbOrgaoOficial.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cbOrgaoOficial.UsarHistorico = False
         Me.cbOrgaoOficial.Value = Nothing
         Me.cbOrgaoOficial.ValueCol = 0
@@ -548,7 +548,7 @@ Partial Class ucAdministrativa
         Me.txtNumeroProtocolo.TabelaNaoAceitos = ""
         Me.txtNumeroProtocolo.TabIndex = 3
         Me.txtNumeroProtocolo.TextValor = 0R
-        Me.txtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.CaracterNumero
+        Me.txtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroProtocolo.UsarAceitosNaoAceitos = False
         Me.txtNumeroProtocolo.UseWaitCursor = Nothing
         Me.txtNumeroProtocolo.VlrMaxDecimais = CType(0, Short)
@@ -615,7 +615,7 @@ Partial Class ucAdministrativa
         Me.txtObs.TabelaNaoAceitos = ""
         Me.txtObs.TabIndex = 3
         Me.txtObs.TextValor = 0R
-        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtObs.UsarAceitosNaoAceitos = False
         Me.txtObs.UseWaitCursor = Nothing
         Me.txtObs.VlrMaxDecimais = CType(0, Short)
@@ -697,7 +697,7 @@ Partial Class ucAdministrativa
         Me.txtTexto.TabelaNaoAceitos = ""
         Me.txtTexto.TabIndex = 2
         Me.txtTexto.TextValor = 0R
-        Me.txtTexto.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.txtTexto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtTexto.UsarAceitosNaoAceitos = False
         Me.txtTexto.UseWaitCursor = Nothing
         Me.txtTexto.Visible = False
@@ -745,7 +745,7 @@ Partial Class ucAdministrativa
         Me.prNotificaCondutor.TabelaNaoAceitos = ""
         Me.prNotificaCondutor.TabIndex = 55
         Me.prNotificaCondutor.TextValor = 0R
-        Me.prNotificaCondutor.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.prNotificaCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNotificaCondutor.UsarAceitosNaoAceitos = False
         Me.prNotificaCondutor.UseWaitCursor = Nothing
         Me.prNotificaCondutor.Visible = False

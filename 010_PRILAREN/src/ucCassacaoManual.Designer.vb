@@ -126,7 +126,7 @@ Partial Class ucCassacaoManual
         Me.txtOrigem.TabelaNaoAceitos = ""
         Me.txtOrigem.TabIndex = 12
         Me.txtOrigem.TextValor = CType(0, Double)
-        Me.txtOrigem.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtOrigem.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtOrigem.UsarAceitosNaoAceitos = False
         Me.txtOrigem.UseWaitCursor = Nothing
         Me.txtOrigem.Visible = False
@@ -192,7 +192,7 @@ Partial Class ucCassacaoManual
         Me.prNotificaCondutor.TabelaNaoAceitos = ""
         Me.prNotificaCondutor.TabIndex = 9
         Me.prNotificaCondutor.TextValor = CType(0, Double)
-        Me.prNotificaCondutor.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prNotificaCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNotificaCondutor.UsarAceitosNaoAceitos = False
         Me.prNotificaCondutor.UseWaitCursor = Nothing
         Me.prNotificaCondutor.VlrMaxDecimais = 0
@@ -223,7 +223,7 @@ Partial Class ucCassacaoManual
         Me.prVaraJudicial.SomenteMaiusculas = False
         Me.prVaraJudicial.Sorted = False
         Me.prVaraJudicial.TabIndex = 5
-        Me.prVaraJudicial.Tipo = JalsaRia.CFunGen.enTipo.Text
+        Me.prVaraJudicial.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prVaraJudicial.UsarHistorico = False
         Me.prVaraJudicial.Value = Nothing
         Me.prVaraJudicial.ValueCol = 0
@@ -267,7 +267,7 @@ Partial Class ucCassacaoManual
         Me.txtNumeroProtocolo.TabelaNaoAceitos = ""
         Me.txtNumeroProtocolo.TabIndex = 8
         Me.txtNumeroProtocolo.TextValor = CType(0, Double)
-        Me.txtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.NumberDecimal
+        Me.txtNumeroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.NumericoComDecimais
         Me.txtNumeroProtocolo.UsarAceitosNaoAceitos = False
         Me.txtNumeroProtocolo.UseWaitCursor = Nothing
         Me.txtNumeroProtocolo.VlrMaxDecimais = 0
@@ -298,7 +298,7 @@ Partial Class ucCassacaoManual
         Me.prTipoDocumento.SomenteMaiusculas = False
         Me.prTipoDocumento.Sorted = False
         Me.prTipoDocumento.TabIndex = 1
-        Me.prTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.Text
+        Me.prTipoDocumento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTipoDocumento.UsarHistorico = False
         Me.prTipoDocumento.Value = Nothing
         Me.prTipoDocumento.ValueCol = 0
@@ -342,7 +342,7 @@ Partial Class ucCassacaoManual
         Me.txtNumeroProcesso.TabelaNaoAceitos = ""
         Me.txtNumeroProcesso.TabIndex = 7
         Me.txtNumeroProcesso.TextValor = CType(0, Double)
-        Me.txtNumeroProcesso.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtNumeroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroProcesso.UsarAceitosNaoAceitos = False
         Me.txtNumeroProcesso.UseWaitCursor = Nothing
         Me.txtNumeroProcesso.VlrMaxDecimais = 0
@@ -386,7 +386,7 @@ Partial Class ucCassacaoManual
         Me.txtDataDocumento.TabelaNaoAceitos = ""
         Me.txtDataDocumento.TabIndex = 4
         Me.txtDataDocumento.TextValor = CType(0, Double)
-        Me.txtDataDocumento.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtDataDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataDocumento.UsarAceitosNaoAceitos = False
         Me.txtDataDocumento.UseWaitCursor = Nothing
         Me.txtDataDocumento.VlrMaxDecimais = 0
@@ -430,7 +430,7 @@ Partial Class ucCassacaoManual
         Me.txtNumeroDocumento.TabelaNaoAceitos = ""
         Me.txtNumeroDocumento.TabIndex = 3
         Me.txtNumeroDocumento.TextValor = CType(0, Double)
-        Me.txtNumeroDocumento.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.txtNumeroDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroDocumento.UsarAceitosNaoAceitos = False
         Me.txtNumeroDocumento.UseWaitCursor = Nothing
         Me.txtNumeroDocumento.VlrMaxDecimais = 0

@@ -356,7 +356,7 @@ Public Class ucCassacaoManual
 
         For Each oDuasRodasED As HabCategoriaED In oListaDuasRodas
             If moCondutorED.categoria.Trim = oDuasRodasED.Categoria.Trim Then
-                Return GpnPenaCnhWS.categoriaEnum.DuasRodas
+                Return GpnPenaCnhWS.categoriaEnum.DUAS_RODAS
             End If
         Next
 
@@ -364,19 +364,19 @@ Public Class ucCassacaoManual
 
         For Each oQuatroRodasED As HabCategoriaED In oListaQuatroRodas
             If moCondutorED.categoria.Trim = oQuatroRodasED.Categoria.Trim Then
-                Return GpnPenaCnhWS.categoriaEnum.QuatroRodas
+                Return GpnPenaCnhWS.categoriaEnum.QUATRO_RODAS
             End If
         Next
 
         For Each oDuasRodasED As HabCategoriaED In oListaDuasRodas
             For Each oQuatroRodasED As HabCategoriaED In oListaQuatroRodas
                 If moCondutorED.categoria.Trim = oDuasRodasED.Categoria.Trim + oQuatroRodasED.Categoria.Trim Then
-                    Return GpnPenaCnhWS.categoriaEnum.DuasQuatroRodas
+                    Return GpnPenaCnhWS.categoriaEnum.AMBAS
                 End If
             Next
         Next
 
-        Return GpnPenaCnhWS.categoriaEnum.DuasQuatroRodas
+        Return GpnPenaCnhWS.categoriaEnum.AMBAS
     End Function
 
     Private Sub DesabilitarControles()

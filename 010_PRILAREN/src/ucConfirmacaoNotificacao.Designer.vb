@@ -61,7 +61,7 @@ Partial Class ucConfirmacaoNotificacao
         Me.prDataNotificacao.TabelaAceitos = ""
         Me.prDataNotificacao.TabelaNaoAceitos = ""
         Me.prDataNotificacao.TabIndex = 0
-        Me.prDataNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prDataNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prDataNotificacao.UsarAceitosNaoAceitos = False
         Me.prDataNotificacao.UseWaitCursor = Nothing
         '
@@ -99,7 +99,7 @@ Partial Class ucConfirmacaoNotificacao
         Me.prFormaNotificacao.TabelaAceitos = ""
         Me.prFormaNotificacao.TabelaNaoAceitos = ""
         Me.prFormaNotificacao.TabIndex = 1
-        Me.prFormaNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prFormaNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prFormaNotificacao.UsarAceitosNaoAceitos = False
         Me.prFormaNotificacao.UseWaitCursor = Nothing
         '
@@ -137,7 +137,7 @@ Partial Class ucConfirmacaoNotificacao
         Me.prDataLimiteRecurso.TabelaAceitos = ""
         Me.prDataLimiteRecurso.TabelaNaoAceitos = ""
         Me.prDataLimiteRecurso.TabIndex = 2
-        Me.prDataLimiteRecurso.Tipo = JalsaRia.prTextBase.enTipo.Inteiro
+        Me.prDataLimiteRecurso.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prDataLimiteRecurso.UsarAceitosNaoAceitos = False
         Me.prDataLimiteRecurso.UseWaitCursor = Nothing
         '

@@ -207,7 +207,7 @@ Partial Class ucConsultaCondutor
       Me.prDocumento.TabelaNaoAceitos = ""
       Me.prDocumento.TabIndex = 12
       Me.prDocumento.TextValor = 0
-      Me.prDocumento.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prDocumento.UsarAceitosNaoAceitos = False
       Me.prDocumento.UseWaitCursor = Nothing
       Me.prDocumento.VlrMaxDecimais = 0
@@ -251,7 +251,7 @@ Partial Class ucConsultaCondutor
       Me.prNome.TabelaNaoAceitos = ""
       Me.prNome.TabIndex = 0
       Me.prNome.TextValor = 0
-      Me.prNome.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prNome.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prNome.UsarAceitosNaoAceitos = False
       Me.prNome.UseWaitCursor = Nothing
       Me.prNome.VlrMaxDecimais = 0
@@ -292,8 +292,8 @@ Partial Class ucConsultaCondutor
       Me.prCPF.TabelaAceitos = ""
       Me.prCPF.TabelaNaoAceitos = ""
       Me.prCPF.TabIndex = 1
-      Me.prCPF.Tipo = JalsaRia.prTextBase.enTipo.Doc
-      Me.prCPF.TipoDocumento = JalsaRia.enumTipoDocumento.CPF
+      Me.prCPF.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
+      Me.prCPF.TipoDocumento = JalsaRia.enumTipoDocumento.TextCPF
       Me.prCPF.UsarAceitosNaoAceitos = False
       Me.prCPF.UseWaitCursor = Nothing
       '
@@ -335,7 +335,7 @@ Partial Class ucConsultaCondutor
       Me.txtDataEmissao.TabelaNaoAceitos = ""
       Me.txtDataEmissao.TabIndex = 8
       Me.txtDataEmissao.TextValor = 0
-      Me.txtDataEmissao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.txtDataEmissao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.txtDataEmissao.UsarAceitosNaoAceitos = False
       Me.txtDataEmissao.UseWaitCursor = Nothing
       Me.txtDataEmissao.VlrMaxDecimais = 0
@@ -379,7 +379,7 @@ Partial Class ucConsultaCondutor
       Me.prUf.TabelaNaoAceitos = ""
       Me.prUf.TabIndex = 13
       Me.prUf.TextValor = 0
-      Me.prUf.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prUf.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prUf.UsarAceitosNaoAceitos = False
       Me.prUf.UseWaitCursor = Nothing
       Me.prUf.VlrMaxDecimais = 0
@@ -423,7 +423,7 @@ Partial Class ucConsultaCondutor
       Me.prSituacao.TabelaNaoAceitos = ""
       Me.prSituacao.TabIndex = 3
       Me.prSituacao.TextValor = 0
-      Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prSituacao.UsarAceitosNaoAceitos = False
       Me.prSituacao.UseWaitCursor = Nothing
       Me.prSituacao.VlrMaxDecimais = 0
@@ -467,7 +467,7 @@ Partial Class ucConsultaCondutor
       Me.prPermissionario.TabelaNaoAceitos = ""
       Me.prPermissionario.TabIndex = 10
       Me.prPermissionario.TextValor = 0
-      Me.prPermissionario.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prPermissionario.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prPermissionario.UsarAceitosNaoAceitos = False
       Me.prPermissionario.UseWaitCursor = Nothing
       Me.prPermissionario.VlrMaxDecimais = 0
@@ -511,7 +511,7 @@ Partial Class ucConsultaCondutor
       Me.prValidade.TabelaNaoAceitos = ""
       Me.prValidade.TabIndex = 6
       Me.prValidade.TextValor = 0
-      Me.prValidade.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prValidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prValidade.UsarAceitosNaoAceitos = False
       Me.prValidade.UseWaitCursor = Nothing
       Me.prValidade.VlrMaxDecimais = 0
@@ -555,7 +555,7 @@ Partial Class ucConsultaCondutor
       Me.prFormCNH.TabelaNaoAceitos = ""
       Me.prFormCNH.TabIndex = 5
       Me.prFormCNH.TextValor = 0
-      Me.prFormCNH.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prFormCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prFormCNH.UsarAceitosNaoAceitos = False
       Me.prFormCNH.UseWaitCursor = Nothing
       Me.prFormCNH.VlrMaxDecimais = 0
@@ -599,7 +599,7 @@ Partial Class ucConsultaCondutor
       Me.prDataNascimento.TabelaNaoAceitos = ""
       Me.prDataNascimento.TabIndex = 7
       Me.prDataNascimento.TextValor = 0
-      Me.prDataNascimento.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prDataNascimento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prDataNascimento.UsarAceitosNaoAceitos = False
       Me.prDataNascimento.UseWaitCursor = Nothing
       Me.prDataNascimento.VlrMaxDecimais = 0
@@ -643,7 +643,7 @@ Partial Class ucConsultaCondutor
       Me.prEndPostal.TabelaNaoAceitos = ""
       Me.prEndPostal.TabIndex = 16
       Me.prEndPostal.TextValor = 0
-      Me.prEndPostal.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prEndPostal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prEndPostal.UsarAceitosNaoAceitos = False
       Me.prEndPostal.UseWaitCursor = Nothing
       Me.prEndPostal.VlrMaxDecimais = 0
@@ -687,7 +687,7 @@ Partial Class ucConsultaCondutor
       Me.prMae.TabelaNaoAceitos = ""
       Me.prMae.TabIndex = 14
       Me.prMae.TextValor = 0
-      Me.prMae.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prMae.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prMae.UsarAceitosNaoAceitos = False
       Me.prMae.UseWaitCursor = Nothing
       Me.prMae.VlrMaxDecimais = 0
@@ -731,7 +731,7 @@ Partial Class ucConsultaCondutor
       Me.prCNH.TabelaNaoAceitos = ""
       Me.prCNH.TabIndex = 2
       Me.prCNH.TextValor = 0
-      Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prCNH.UsarAceitosNaoAceitos = False
       Me.prCNH.UseWaitCursor = Nothing
       Me.prCNH.VlrMaxDecimais = 0
@@ -775,7 +775,7 @@ Partial Class ucConsultaCondutor
       Me.prSexo.TabelaNaoAceitos = ""
       Me.prSexo.TabIndex = 4
       Me.prSexo.TextValor = 0
-      Me.prSexo.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prSexo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prSexo.UsarAceitosNaoAceitos = False
       Me.prSexo.UseWaitCursor = Nothing
       Me.prSexo.VlrMaxDecimais = 0
@@ -819,7 +819,7 @@ Partial Class ucConsultaCondutor
       Me.prPai.TabelaNaoAceitos = ""
       Me.prPai.TabIndex = 15
       Me.prPai.TextValor = 0
-      Me.prPai.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prPai.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prPai.UsarAceitosNaoAceitos = False
       Me.prPai.UseWaitCursor = Nothing
       Me.prPai.VlrMaxDecimais = 0
@@ -863,7 +863,7 @@ Partial Class ucConsultaCondutor
       Me.prCategoria.TabelaNaoAceitos = ""
       Me.prCategoria.TabIndex = 9
       Me.prCategoria.TextValor = 0
-      Me.prCategoria.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prCategoria.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prCategoria.UsarAceitosNaoAceitos = False
       Me.prCategoria.UseWaitCursor = Nothing
       Me.prCategoria.VlrMaxDecimais = 0
@@ -907,7 +907,7 @@ Partial Class ucConsultaCondutor
       Me.prEndereco.TabelaNaoAceitos = ""
       Me.prEndereco.TabIndex = 11
       Me.prEndereco.TextValor = 0
-      Me.prEndereco.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prEndereco.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prEndereco.UsarAceitosNaoAceitos = False
       Me.prEndereco.UseWaitCursor = Nothing
       Me.prEndereco.VlrMaxDecimais = 0
@@ -1040,7 +1040,7 @@ Partial Class ucConsultaCondutor
       Me.prCodIndiv.TabIndex = 17
       Me.prCodIndiv.Text = "CodIndiv:"
       Me.prCodIndiv.TextValor = 0
-      Me.prCodIndiv.Tipo = JalsaRia.prTextBase.enTipo.Normal
+      Me.prCodIndiv.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
       Me.prCodIndiv.UsarAceitosNaoAceitos = False
       Me.prCodIndiv.UseWaitCursor = Nothing
       Me.prCodIndiv.VlrMaxDecimais = 0

@@ -353,9 +353,9 @@ Public Class ucConsultaCondutor
             ' No processes shows a message. The enSGMADProcesso result opens the summary from the
             ' GID module. Any other result opens the local compliance list.
             Select Case locais
-                Case enLocalProcesso.enSemProcesso
+                Case enLocalProcesso.NENHUM
                     goGeral.FunGen.Aviso("Nenhum processo encontrado", Nothing)
-                Case enLocalProcesso.enSGMADProcesso
+                Case enLocalProcesso.HAB
                     If Not (goGeral.PegaAutoModulo("PRAGIDPROCESSO") Is Nothing) Then
                         ' Missing.Value passes an omitted optional argument in this late-bound
                         ' call.

@@ -70,7 +70,7 @@ Partial Class ucDetalhesDefesaRecurso
         Me.txtTipoDefesa.TabelaNaoAceitos = ""
         Me.txtTipoDefesa.TabIndex = 0
         Me.txtTipoDefesa.TextValor = 0.0R
-        Me.txtTipoDefesa.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtTipoDefesa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtTipoDefesa.UsarAceitosNaoAceitos = False
         Me.txtTipoDefesa.UseWaitCursor = Nothing
         Me.txtTipoDefesa.VlrMaxDecimais = CType(0, Short)
@@ -114,7 +114,7 @@ Partial Class ucDetalhesDefesaRecurso
         Me.prMotivo.TabelaNaoAceitos = ""
         Me.prMotivo.TabIndex = 1
         Me.prMotivo.TextValor = 0.0R
-        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMotivo.UsarAceitosNaoAceitos = False
         Me.prMotivo.UseWaitCursor = Nothing
         Me.prMotivo.VlrMaxDecimais = CType(0, Short)
@@ -160,7 +160,7 @@ Partial Class ucDetalhesDefesaRecurso
         Me.txtProtocolo.TabelaNaoAceitos = ""
         Me.txtProtocolo.TabIndex = 3
         Me.txtProtocolo.TextValor = 0.0R
-        Me.txtProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtProtocolo.UsarAceitosNaoAceitos = False
         Me.txtProtocolo.UseWaitCursor = Nothing
         Me.txtProtocolo.VlrMaxDecimais = CType(0, Short)
@@ -207,7 +207,7 @@ Partial Class ucDetalhesDefesaRecurso
         Me.txtObs.TabelaNaoAceitos = ""
         Me.txtObs.TabIndex = 4
         Me.txtObs.TextValor = 0.0R
-        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtObs.UsarAceitosNaoAceitos = False
         Me.txtObs.UseWaitCursor = Nothing
         Me.txtObs.Visible = False
@@ -254,7 +254,7 @@ Partial Class ucDetalhesDefesaRecurso
         Me.txtRecorrente.TabelaNaoAceitos = ""
         Me.txtRecorrente.TabIndex = 5
         Me.txtRecorrente.TextValor = 0.0R
-        Me.txtRecorrente.Tipo = JalsaRia.prTextBase.enTipo.Texto
+        Me.txtRecorrente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtRecorrente.UsarAceitosNaoAceitos = False
         Me.txtRecorrente.UseWaitCursor = Nothing
         Me.txtRecorrente.VlrMaxDecimais = CType(0, Short)

@@ -68,7 +68,7 @@ Partial Class ucDetalhesDevolucaoCNH
         Me.txtDataDevolucao.TabelaNaoAceitos = ""
         Me.txtDataDevolucao.TabIndex = 0
         Me.txtDataDevolucao.TextValor = 0.0R
-        Me.txtDataDevolucao.Tipo = JalsaRia.prTextBase.enTipo.prTPNormal
+        Me.txtDataDevolucao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataDevolucao.UsarAceitosNaoAceitos = False
         Me.txtDataDevolucao.UseWaitCursor = Nothing
         Me.txtDataDevolucao.VlrMaxDecimais = CType(0, Short)
@@ -112,7 +112,7 @@ Partial Class ucDetalhesDevolucaoCNH
         Me.txtTipoDocumento.TabelaNaoAceitos = ""
         Me.txtTipoDocumento.TabIndex = 1
         Me.txtTipoDocumento.TextValor = 0.0R
-        Me.txtTipoDocumento.Tipo = JalsaRia.prTextBase.enTipo.prTPNormal
+        Me.txtTipoDocumento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtTipoDocumento.UsarAceitosNaoAceitos = False
         Me.txtTipoDocumento.UseWaitCursor = Nothing
         Me.txtTipoDocumento.VlrMaxDecimais = CType(0, Short)
@@ -156,7 +156,7 @@ Partial Class ucDetalhesDevolucaoCNH
         Me.txtSituacao.TabelaNaoAceitos = ""
         Me.txtSituacao.TabIndex = 2
         Me.txtSituacao.TextValor = 0.0R
-        Me.txtSituacao.Tipo = JalsaRia.prTextBase.enTipo.prTPNormal
+        Me.txtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtSituacao.UsarAceitosNaoAceitos = False
         Me.txtSituacao.UseWaitCursor = Nothing
         Me.txtSituacao.VlrMaxDecimais = CType(0, Short)
@@ -200,7 +200,7 @@ Partial Class ucDetalhesDevolucaoCNH
         Me.txtPosseCNH.TabelaNaoAceitos = ""
         Me.txtPosseCNH.TabIndex = 3
         Me.txtPosseCNH.TextValor = 0.0R
-        Me.txtPosseCNH.Tipo = JalsaRia.prTextBase.enTipo.prTPNormal
+        Me.txtPosseCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtPosseCNH.UsarAceitosNaoAceitos = False
         Me.txtPosseCNH.UseWaitCursor = Nothing
         Me.txtPosseCNH.VlrMaxDecimais = CType(0, Short)
@@ -246,7 +246,7 @@ Partial Class ucDetalhesDevolucaoCNH
         Me.txtObs.TabelaNaoAceitos = ""
         Me.txtObs.TabIndex = 4
         Me.txtObs.TextValor = 0.0R
-        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.prTPNormal
+        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtObs.UsarAceitosNaoAceitos = False
         Me.txtObs.UseWaitCursor = Nothing
         Me.txtObs.Visible = False
@@ -291,7 +291,7 @@ Partial Class ucDetalhesDevolucaoCNH
         Me.txtNroReqRecCnh.TabelaNaoAceitos = ""
         Me.txtNroReqRecCnh.TabIndex = 5
         Me.txtNroReqRecCnh.TextValor = 0.0R
-        Me.txtNroReqRecCnh.Tipo = JalsaRia.prTextBase.enTipo.prTPNormal
+        Me.txtNroReqRecCnh.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroReqRecCnh.UsarAceitosNaoAceitos = False
         Me.txtNroReqRecCnh.UseWaitCursor = Nothing
         Me.txtNroReqRecCnh.VlrMaxDecimais = CType(0, Short)

@@ -110,7 +110,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prObsLiberacao.TabelaNaoAceitos = ""
         Me.prObsLiberacao.TabIndex = 6
         Me.prObsLiberacao.TextValor = 0.0R
-        Me.prObsLiberacao.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prObsLiberacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObsLiberacao.UsarAceitosNaoAceitos = False
         Me.prObsLiberacao.UseWaitCursor = Nothing
         Me.prObsLiberacao.VlrMaxDecimais = CType(0, Short)
@@ -153,7 +153,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prMotivoEfeitoLib.TabelaNaoAceitos = ""
         Me.prMotivoEfeitoLib.TabIndex = 5
         Me.prMotivoEfeitoLib.TextValor = 0.0R
-        Me.prMotivoEfeitoLib.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prMotivoEfeitoLib.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMotivoEfeitoLib.UsarAceitosNaoAceitos = False
         Me.prMotivoEfeitoLib.UseWaitCursor = Nothing
         Me.prMotivoEfeitoLib.VlrMaxDecimais = CType(0, Short)
@@ -196,7 +196,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prDataLiberacao.TabelaNaoAceitos = ""
         Me.prDataLiberacao.TabIndex = 4
         Me.prDataLiberacao.TextValor = 0.0R
-        Me.prDataLiberacao.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataLiberacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataLiberacao.UsarAceitosNaoAceitos = False
         Me.prDataLiberacao.UseWaitCursor = Nothing
         Me.prDataLiberacao.VlrMaxDecimais = CType(0, Short)
@@ -241,7 +241,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prObsEfeito.TabelaNaoAceitos = ""
         Me.prObsEfeito.TabIndex = 3
         Me.prObsEfeito.TextValor = 0.0R
-        Me.prObsEfeito.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prObsEfeito.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObsEfeito.UsarAceitosNaoAceitos = False
         Me.prObsEfeito.UseWaitCursor = Nothing
         Me.prObsEfeito.VlrMaxDecimais = CType(0, Short)
@@ -284,7 +284,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prDataInicio.TabelaNaoAceitos = ""
         Me.prDataInicio.TabIndex = 2
         Me.prDataInicio.TextValor = 0.0R
-        Me.prDataInicio.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prDataInicio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataInicio.UsarAceitosNaoAceitos = False
         Me.prDataInicio.UseWaitCursor = Nothing
         Me.prDataInicio.VlrMaxDecimais = CType(0, Short)
@@ -329,7 +329,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prMotivoEfeitoSusp.TabelaNaoAceitos = ""
         Me.prMotivoEfeitoSusp.TabIndex = 1
         Me.prMotivoEfeitoSusp.TextValor = 0.0R
-        Me.prMotivoEfeitoSusp.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prMotivoEfeitoSusp.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMotivoEfeitoSusp.UsarAceitosNaoAceitos = False
         Me.prMotivoEfeitoSusp.UseWaitCursor = Nothing
         Me.prMotivoEfeitoSusp.VlrMaxDecimais = CType(0, Short)
@@ -374,7 +374,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prTpEfeitoSusp.TabelaNaoAceitos = ""
         Me.prTpEfeitoSusp.TabIndex = 0
         Me.prTpEfeitoSusp.TextValor = 0.0R
-        Me.prTpEfeitoSusp.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prTpEfeitoSusp.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTpEfeitoSusp.UsarAceitosNaoAceitos = False
         Me.prTpEfeitoSusp.UseWaitCursor = Nothing
         Me.prTpEfeitoSusp.VlrMaxDecimais = CType(0, Short)
@@ -442,7 +442,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prEfeitoNroProt.TabelaNaoAceitos = ""
         Me.prEfeitoNroProt.TabIndex = 8
         Me.prEfeitoNroProt.TextValor = 0.0R
-        Me.prEfeitoNroProt.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prEfeitoNroProt.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEfeitoNroProt.UsarAceitosNaoAceitos = False
         Me.prEfeitoNroProt.UseWaitCursor = Nothing
         Me.prEfeitoNroProt.VlrMaxDecimais = CType(0, Short)
@@ -485,7 +485,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prEfeitoNroProc.TabelaNaoAceitos = ""
         Me.prEfeitoNroProc.TabIndex = 7
         Me.prEfeitoNroProc.TextValor = 0.0R
-        Me.prEfeitoNroProc.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prEfeitoNroProc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEfeitoNroProc.UsarAceitosNaoAceitos = False
         Me.prEfeitoNroProc.UseWaitCursor = Nothing
         Me.prEfeitoNroProc.VlrMaxDecimais = CType(0, Short)
@@ -530,7 +530,7 @@ Partial Class ucEfeitoSuspensivoConsulta
         Me.prEfeitoVara.TabelaNaoAceitos = ""
         Me.prEfeitoVara.TabIndex = 6
         Me.prEfeitoVara.TextValor = 0.0R
-        Me.prEfeitoVara.Tipo = JalsaRia.prTextBase.enTipo.String
+        Me.prEfeitoVara.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prEfeitoVara.UsarAceitosNaoAceitos = False
         Me.prEfeitoVara.UseWaitCursor = Nothing
         Me.prEfeitoVara.VlrMaxDecimais = CType(0, Short)

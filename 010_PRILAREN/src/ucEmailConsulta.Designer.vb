@@ -70,7 +70,7 @@ Partial Class ucEmailConsulta
         Me.prRemetente.TabelaNaoAceitos = ""
         Me.prRemetente.TabIndex = 0
         Me.prRemetente.TextValor = 0.0R
-        Me.prRemetente.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prRemetente.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prRemetente.UsarAceitosNaoAceitos = False
         Me.prRemetente.UseWaitCursor = Nothing
         Me.prRemetente.VlrMaxDecimais = CType(0, Short)
@@ -114,7 +114,7 @@ Partial Class ucEmailConsulta
         Me.prPara.TabelaNaoAceitos = ""
         Me.prPara.TabIndex = 1
         Me.prPara.TextValor = 0.0R
-        Me.prPara.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prPara.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPara.UsarAceitosNaoAceitos = False
         Me.prPara.UseWaitCursor = Nothing
         Me.prPara.VlrMaxDecimais = CType(0, Short)
@@ -158,7 +158,7 @@ Partial Class ucEmailConsulta
         Me.prCc.TabelaNaoAceitos = ""
         Me.prCc.TabIndex = 2
         Me.prCc.TextValor = 0.0R
-        Me.prCc.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prCc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCc.UsarAceitosNaoAceitos = False
         Me.prCc.UseWaitCursor = Nothing
         Me.prCc.VlrMaxDecimais = CType(0, Short)
@@ -202,7 +202,7 @@ Partial Class ucEmailConsulta
         Me.prAssunto.TabelaNaoAceitos = ""
         Me.prAssunto.TabIndex = 3
         Me.prAssunto.TextValor = 0.0R
-        Me.prAssunto.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prAssunto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prAssunto.UsarAceitosNaoAceitos = False
         Me.prAssunto.UseWaitCursor = Nothing
         Me.prAssunto.VlrMaxDecimais = CType(0, Short)
@@ -246,7 +246,7 @@ Partial Class ucEmailConsulta
         Me.prDataEnvio.TabelaNaoAceitos = ""
         Me.prDataEnvio.TabIndex = 4
         Me.prDataEnvio.TextValor = 0.0R
-        Me.prDataEnvio.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prDataEnvio.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataEnvio.UsarAceitosNaoAceitos = False
         Me.prDataEnvio.UseWaitCursor = Nothing
         Me.prDataEnvio.VlrMaxDecimais = CType(0, Short)

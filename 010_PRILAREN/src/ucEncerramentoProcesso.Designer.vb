@@ -88,7 +88,7 @@ Partial Class ucEncerramentoProcesso
         Me.txtNroProcesso.TabelaAceitos = ""
         Me.txtNroProcesso.TabelaNaoAceitos = ""
         Me.txtNroProcesso.TabIndex = 7
-        Me.txtNroProcesso.Tipo = JalsaRia.prTextBase.enTipo.tudo
+        Me.txtNroProcesso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNroProcesso.UsarAceitosNaoAceitos = False
         Me.txtNroProcesso.UseWaitCursor = Nothing
         '
@@ -127,7 +127,7 @@ Partial Class ucEncerramentoProcesso
         Me.txtNroProtocolo.TabelaAceitos = ""
         Me.txtNroProtocolo.TabelaNaoAceitos = ""
         Me.txtNroProtocolo.TabIndex = 8
-        Me.txtNroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.numero
+        Me.txtNroProtocolo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtNroProtocolo.UsarAceitosNaoAceitos = False
         Me.txtNroProtocolo.UseWaitCursor = Nothing
         '
@@ -158,7 +158,7 @@ Partial Class ucEncerramentoProcesso
         Me.cboVara.Size = New System.Drawing.Size(552, 21)
         Me.cboVara.Sorted = False
         Me.cboVara.TabIndex = 6
-        Me.cboVara.Tipo = JalsaRia.CFunGen.enTipo.Texto
+        Me.cboVara.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboVara.UsarHistorico = False
         Me.cboVara.Value = Nothing
         Me.cboVara.ValueCol = 1
@@ -199,7 +199,7 @@ Partial Class ucEncerramentoProcesso
         Me.txtDataDoc.TabelaAceitos = ""
         Me.txtDataDoc.TabelaNaoAceitos = ""
         Me.txtDataDoc.TabIndex = 5
-        Me.txtDataDoc.Tipo = JalsaRia.prTextBase.enTipo.tudo
+        Me.txtDataDoc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataDoc.UsarAceitosNaoAceitos = False
         Me.txtDataDoc.UseWaitCursor = Nothing
         '
@@ -238,7 +238,7 @@ Partial Class ucEncerramentoProcesso
         Me.txtNroDoc.TabelaAceitos = ""
         Me.txtNroDoc.TabelaNaoAceitos = ""
         Me.txtNroDoc.TabIndex = 4
-        Me.txtNroDoc.Tipo = JalsaRia.prTextBase.enTipo.numero
+        Me.txtNroDoc.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.txtNroDoc.UsarAceitosNaoAceitos = False
         Me.txtNroDoc.UseWaitCursor = Nothing
         '
@@ -277,7 +277,7 @@ Partial Class ucEncerramentoProcesso
         Me.txtDataEnc.TabelaAceitos = ""
         Me.txtDataEnc.TabelaNaoAceitos = ""
         Me.txtDataEnc.TabIndex = 2
-        Me.txtDataEnc.Tipo = JalsaRia.prTextBase.enTipo.tudo
+        Me.txtDataEnc.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataEnc.UsarAceitosNaoAceitos = False
         Me.txtDataEnc.UseWaitCursor = Nothing
         '
@@ -317,7 +317,7 @@ Partial Class ucEncerramentoProcesso
         Me.txtObs.TabelaAceitos = ""
         Me.txtObs.TabelaNaoAceitos = "'"""
         Me.txtObs.TabIndex = 1
-        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.tudo
+        Me.txtObs.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtObs.UsarAceitosNaoAceitos = True
         Me.txtObs.UseWaitCursor = Nothing
         '
@@ -348,7 +348,7 @@ Partial Class ucEncerramentoProcesso
         Me.cboTipoDoc.Size = New System.Drawing.Size(555, 21)
         Me.cboTipoDoc.Sorted = False
         Me.cboTipoDoc.TabIndex = 3
-        Me.cboTipoDoc.Tipo = JalsaRia.CFunGen.enTipo.Texto
+        Me.cboTipoDoc.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboTipoDoc.UsarHistorico = False
         Me.cboTipoDoc.Value = Nothing
         Me.cboTipoDoc.ValueCol = 1
@@ -381,7 +381,7 @@ Partial Class ucEncerramentoProcesso
         Me.cboMotEncerramento.Size = New System.Drawing.Size(552, 21)
         Me.cboMotEncerramento.Sorted = False
         Me.cboMotEncerramento.TabIndex = 0
-        Me.cboMotEncerramento.Tipo = JalsaRia.CFunGen.enTipo.Texto
+        Me.cboMotEncerramento.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.cboMotEncerramento.UsarHistorico = False
         Me.cboMotEncerramento.Value = Nothing
         Me.cboMotEncerramento.ValueCol = 1

@@ -25,7 +25,7 @@ Public Class ucEncerramentoProcesso
             If Not (encerramentoED Is Nothing) Then
 
                 ' Tipo de processo
-                Dim blTipo As Boolean = (encerramentoED.motivoEncerramentoPenalidadeED.tpEncerramento <> GpnCadastroTipoEncerrWS.enumTpEncerramentoPenalidade.O)
+                Dim blTipo As Boolean = (encerramentoED.motivoEncerramentoPenalidadeED.tpEncerramento = 2) ' 2 = manual closure, as frmListaMotEncerramentoProcPen lists it
 
                 ' Carrega ComboBox de Motivo de Encerramento
                 CGpnGen.goMontaCombo.MontaComboMotEncer(cboMotEncerramento, blTipo)

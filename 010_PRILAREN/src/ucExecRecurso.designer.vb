@@ -67,7 +67,7 @@ Partial Class ucExecRecurso
         Me.txtData.TabelaNaoAceitos = ""
         Me.txtData.TabIndex = 0
         Me.txtData.TextValor = 0
-        Me.txtData.Tipo = JalsaRia.prTextBase.enTipo.ALFA_NUMERICO
+        Me.txtData.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtData.UsarAceitosNaoAceitos = False
         Me.txtData.UseWaitCursor = Nothing
         Me.txtData.VlrMaxDecimais = CType(0, Short)
@@ -98,7 +98,7 @@ Partial Class ucExecRecurso
         Me.prResultado.SomenteMaiusculas = False
         Me.prResultado.Sorted = False
         Me.prResultado.TabIndex = 1
-        Me.prResultado.Tipo = JalsaRia.CFunGen.enTipo.ALFA
+        Me.prResultado.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prResultado.UsarHistorico = False
         Me.prResultado.Value = Nothing
         Me.prResultado.ValueCol = 0
@@ -129,7 +129,7 @@ Partial Class ucExecRecurso
         Me.prTituloParecer.SomenteMaiusculas = False
         Me.prTituloParecer.Sorted = False
         Me.prTituloParecer.TabIndex = 2
-        Me.prTituloParecer.Tipo = JalsaRia.CFunGen.enTipo.ALFA
+        Me.prTituloParecer.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTituloParecer.UsarHistorico = False
         Me.prTituloParecer.Value = Nothing
         Me.prTituloParecer.ValueCol = 0

@@ -84,7 +84,7 @@ Public Class ucExecRecurso
         Dim moTrans As Object
         Try
             oDados = CreateObject("PRGPDLIB.DADOSSERVICOED")
-            moTrans = New ObveTra.CMfTransacao
+            moTrans = CreateObject("ObveTra.CMfTransacao")
 
             oDados.campos = moTrans.NewCollection
 
@@ -199,7 +199,7 @@ Public Class ucExecRecurso
             Dim iNroIntPena As Integer
 
             oDadosServ = CreateObject("PRGPDLIB.DADOSSERVICOED")
-            moTrans = New ObveTra.CMfTransacao
+            moTrans = CreateObject("ObveTra.CMfTransacao")
 
             oDadosServ.campos = moTrans.NewCollection
 

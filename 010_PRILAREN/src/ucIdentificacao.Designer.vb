@@ -143,7 +143,7 @@ Partial Class ucIdentificacao
         Me.prCodigo.TabelaNaoAceitos = ""
         Me.prCodigo.TabIndex = 0
         Me.prCodigo.TextValor = 0
-        Me.prCodigo.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prCodigo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCodigo.UsarAceitosNaoAceitos = False
         Me.prCodigo.UseWaitCursor = Nothing
         Me.prCodigo.VlrMaxDecimais = CType(0, Short)
@@ -190,7 +190,7 @@ Partial Class ucIdentificacao
         Me.prSituacao.TabelaNaoAceitos = ""
         Me.prSituacao.TabIndex = 1
         Me.prSituacao.TextValor = 0
-        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prSituacao.UsarAceitosNaoAceitos = False
         Me.prSituacao.UseWaitCursor = Nothing
         Me.prSituacao.VlrMaxDecimais = CType(0, Short)
@@ -237,7 +237,7 @@ Partial Class ucIdentificacao
         Me.prStatusAtual.TabelaNaoAceitos = ""
         Me.prStatusAtual.TabIndex = 2
         Me.prStatusAtual.TextValor = 0
-        Me.prStatusAtual.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prStatusAtual.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prStatusAtual.UsarAceitosNaoAceitos = False
         Me.prStatusAtual.UseWaitCursor = Nothing
         Me.prStatusAtual.VlrMaxDecimais = CType(0, Short)
@@ -284,7 +284,7 @@ Partial Class ucIdentificacao
         Me.prTipoProcessoPenalidade.TabelaNaoAceitos = ""
         Me.prTipoProcessoPenalidade.TabIndex = 3
         Me.prTipoProcessoPenalidade.TextValor = 0
-        Me.prTipoProcessoPenalidade.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prTipoProcessoPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTipoProcessoPenalidade.UsarAceitosNaoAceitos = False
         Me.prTipoProcessoPenalidade.UseWaitCursor = Nothing
         Me.prTipoProcessoPenalidade.VlrMaxDecimais = CType(0, Short)
@@ -331,7 +331,7 @@ Partial Class ucIdentificacao
         Me.prFato.TabelaNaoAceitos = ""
         Me.prFato.TabIndex = 4
         Me.prFato.TextValor = 0
-        Me.prFato.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prFato.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prFato.UsarAceitosNaoAceitos = False
         Me.prFato.UseWaitCursor = Nothing
         Me.prFato.VlrMaxDecimais = CType(0, Short)
@@ -378,7 +378,7 @@ Partial Class ucIdentificacao
         Me.prNomeCondutor.TabelaNaoAceitos = ""
         Me.prNomeCondutor.TabIndex = 5
         Me.prNomeCondutor.TextValor = 0
-        Me.prNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNomeCondutor.UsarAceitosNaoAceitos = False
         Me.prNomeCondutor.UseWaitCursor = Nothing
         Me.prNomeCondutor.VlrMaxDecimais = CType(0, Short)
@@ -425,7 +425,7 @@ Partial Class ucIdentificacao
         Me.prCNH.TabelaNaoAceitos = ""
         Me.prCNH.TabIndex = 6
         Me.prCNH.TextValor = 0
-        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCNH.UsarAceitosNaoAceitos = False
         Me.prCNH.UseWaitCursor = Nothing
         Me.prCNH.VlrMaxDecimais = CType(0, Short)
@@ -472,7 +472,7 @@ Partial Class ucIdentificacao
         Me.prUFOrigem.TabelaNaoAceitos = ""
         Me.prUFOrigem.TabIndex = 9
         Me.prUFOrigem.TextValor = 0
-        Me.prUFOrigem.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prUFOrigem.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prUFOrigem.UsarAceitosNaoAceitos = False
         Me.prUFOrigem.UseWaitCursor = Nothing
         Me.prUFOrigem.VlrMaxDecimais = CType(0, Short)
@@ -519,7 +519,7 @@ Partial Class ucIdentificacao
         Me.prObservacao.TabelaNaoAceitos = ""
         Me.prObservacao.TabIndex = 10
         Me.prObservacao.TextValor = 0
-        Me.prObservacao.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prObservacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObservacao.UsarAceitosNaoAceitos = False
         Me.prObservacao.UseWaitCursor = Nothing
         Me.prObservacao.VlrMaxDecimais = CType(0, Short)
@@ -566,7 +566,7 @@ Partial Class ucIdentificacao
         Me.prDataMigracao.TabelaNaoAceitos = ""
         Me.prDataMigracao.TabIndex = 7
         Me.prDataMigracao.TextValor = 0
-        Me.prDataMigracao.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prDataMigracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataMigracao.UsarAceitosNaoAceitos = False
         Me.prDataMigracao.UseWaitCursor = Nothing
         Me.prDataMigracao.VlrMaxDecimais = CType(0, Short)
@@ -613,7 +613,7 @@ Partial Class ucIdentificacao
         Me.prNumProcessoSSD.TabelaNaoAceitos = ""
         Me.prNumProcessoSSD.TabIndex = 8
         Me.prNumProcessoSSD.TextValor = 0
-        Me.prNumProcessoSSD.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prNumProcessoSSD.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNumProcessoSSD.UsarAceitosNaoAceitos = False
         Me.prNumProcessoSSD.UseWaitCursor = Nothing
         Me.prNumProcessoSSD.VlrMaxDecimais = CType(0, Short)
@@ -657,7 +657,7 @@ Partial Class ucIdentificacao
         Me.prPontosBaixado.TabelaNaoAceitos = ""
         Me.prPontosBaixado.TabIndex = 1
         Me.prPontosBaixado.TextValor = 0
-        Me.prPontosBaixado.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prPontosBaixado.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosBaixado.UsarAceitosNaoAceitos = False
         Me.prPontosBaixado.UseWaitCursor = Nothing
         Me.prPontosBaixado.VlrMaxDecimais = CType(0, Short)
@@ -701,7 +701,7 @@ Partial Class ucIdentificacao
         Me.prPontosSuspenso.TabelaNaoAceitos = ""
         Me.prPontosSuspenso.TabIndex = 6
         Me.prPontosSuspenso.TextValor = 0
-        Me.prPontosSuspenso.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prPontosSuspenso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosSuspenso.UsarAceitosNaoAceitos = False
         Me.prPontosSuspenso.UseWaitCursor = Nothing
         Me.prPontosSuspenso.VlrMaxDecimais = CType(0, Short)
@@ -745,7 +745,7 @@ Partial Class ucIdentificacao
         Me.prPontosValidos.TabelaNaoAceitos = ""
         Me.prPontosValidos.TabIndex = 0
         Me.prPontosValidos.TextValor = 0
-        Me.prPontosValidos.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prPontosValidos.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosValidos.UsarAceitosNaoAceitos = False
         Me.prPontosValidos.UseWaitCursor = Nothing
         Me.prPontosValidos.VlrMaxDecimais = CType(0, Short)
@@ -789,7 +789,7 @@ Partial Class ucIdentificacao
         Me.prPontosTotal.TabelaNaoAceitos = ""
         Me.prPontosTotal.TabIndex = 5
         Me.prPontosTotal.TextValor = 0
-        Me.prPontosTotal.Tipo = JalsaRia.prTextBase.enTipo.texto
+        Me.prPontosTotal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosTotal.UsarAceitosNaoAceitos = False
         Me.prPontosTotal.UseWaitCursor = Nothing
         Me.prPontosTotal.VlrMaxDecimais = CType(0, Short)
@@ -853,7 +853,7 @@ Partial Class ucIdentificacao
         Me.prLstInfracoes.BotoesAlinharAoTopoDoGrid = True
         Me.prLstInfracoes.BotoesFecharAjuda = False
         Me.prLstInfracoes.BotoesLaterais = True
-        Me.prLstInfracoes.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NenhumBotao
+        Me.prLstInfracoes.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prLstInfracoes.CabecalhoColunasVisivel = True
         Me.prLstInfracoes.CabecalhoMultiLinha = False
         Me.prLstInfracoes.CabecalhoTituloImpressao = Nothing
@@ -875,8 +875,8 @@ Partial Class ucIdentificacao
         data.ReadOnly_ = True
         data.Somatorio = False
         data.Tabela_Dominio = ""
-        data.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        data.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        data.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        data.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         data.Visible = True
         data.Width = 55
         hora.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -895,8 +895,8 @@ Partial Class ucIdentificacao
         hora.ReadOnly_ = True
         hora.Somatorio = False
         hora.Tabela_Dominio = ""
-        hora.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        hora.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        hora.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        hora.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         hora.Visible = True
         hora.Width = 55
         oat.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -915,8 +915,8 @@ Partial Class ucIdentificacao
         oat.ReadOnly_ = True
         oat.Somatorio = False
         oat.Tabela_Dominio = ""
-        oat.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        oat.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        oat.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        oat.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         oat.Visible = True
         oat.Width = 109
         nsuAinfr.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -935,8 +935,8 @@ Partial Class ucIdentificacao
         nsuAinfr.ReadOnly_ = True
         nsuAinfr.Somatorio = False
         nsuAinfr.Tabela_Dominio = ""
-        nsuAinfr.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        nsuAinfr.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        nsuAinfr.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        nsuAinfr.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         nsuAinfr.Visible = True
         nsuAinfr.Width = 56
         infracao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -955,8 +955,8 @@ Partial Class ucIdentificacao
         infracao.ReadOnly_ = True
         infracao.Somatorio = False
         infracao.Tabela_Dominio = ""
-        infracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        infracao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        infracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        infracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         infracao.Visible = True
         infracao.Width = 71
         artigo.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -975,8 +975,8 @@ Partial Class ucIdentificacao
         artigo.ReadOnly_ = True
         artigo.Somatorio = False
         artigo.Tabela_Dominio = ""
-        artigo.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        artigo.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        artigo.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        artigo.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         artigo.Visible = True
         artigo.Width = 59
         localInfracao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -995,8 +995,8 @@ Partial Class ucIdentificacao
         localInfracao.ReadOnly_ = True
         localInfracao.Somatorio = False
         localInfracao.Tabela_Dominio = ""
-        localInfracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        localInfracao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        localInfracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        localInfracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         localInfracao.Visible = True
         localInfracao.Width = 92
         pontos.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1015,8 +1015,8 @@ Partial Class ucIdentificacao
         pontos.ReadOnly_ = True
         pontos.Somatorio = False
         pontos.Tabela_Dominio = ""
-        pontos.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        pontos.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        pontos.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        pontos.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         pontos.Visible = True
         pontos.Width = 65
         motCancInfracao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1035,8 +1035,8 @@ Partial Class ucIdentificacao
         motCancInfracao.ReadOnly_ = True
         motCancInfracao.Somatorio = False
         motCancInfracao.Tabela_Dominio = ""
-        motCancInfracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        motCancInfracao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        motCancInfracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        motCancInfracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         motCancInfracao.Visible = True
         motCancInfracao.Width = 153
         dthLimiteReativacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1055,8 +1055,8 @@ Partial Class ucIdentificacao
         dthLimiteReativacao.ReadOnly_ = True
         dthLimiteReativacao.Somatorio = False
         dthLimiteReativacao.Tabela_Dominio = ""
-        dthLimiteReativacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        dthLimiteReativacao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        dthLimiteReativacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dthLimiteReativacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dthLimiteReativacao.Visible = True
         dthLimiteReativacao.Width = 131
         tipoResp.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1075,8 +1075,8 @@ Partial Class ucIdentificacao
         tipoResp.ReadOnly_ = True
         tipoResp.Somatorio = False
         tipoResp.Tabela_Dominio = ""
-        tipoResp.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        tipoResp.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        tipoResp.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        tipoResp.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         tipoResp.Visible = True
         tipoResp.Width = 78
         placa.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1095,8 +1095,8 @@ Partial Class ucIdentificacao
         placa.ReadOnly_ = True
         placa.Somatorio = False
         placa.Tabela_Dominio = ""
-        placa.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        placa.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        placa.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        placa.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         placa.Visible = True
         placa.Width = 59
         uf.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1115,8 +1115,8 @@ Partial Class ucIdentificacao
         uf.ReadOnly_ = True
         uf.Somatorio = False
         uf.Tabela_Dominio = ""
-        uf.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        uf.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        uf.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        uf.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         uf.Visible = True
         uf.Width = 46
         marca.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1135,8 +1135,8 @@ Partial Class ucIdentificacao
         marca.ReadOnly_ = True
         marca.Somatorio = False
         marca.Tabela_Dominio = ""
-        marca.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        marca.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        marca.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        marca.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         marca.Visible = True
         marca.Width = 62
         situacaoAIT.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1155,8 +1155,8 @@ Partial Class ucIdentificacao
         situacaoAIT.ReadOnly_ = True
         situacaoAIT.Somatorio = False
         situacaoAIT.Tabela_Dominio = ""
-        situacaoAIT.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        situacaoAIT.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        situacaoAIT.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        situacaoAIT.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         situacaoAIT.Visible = True
         situacaoAIT.Width = 87
         reutilizacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1175,8 +1175,8 @@ Partial Class ucIdentificacao
         reutilizacao.ReadOnly_ = True
         reutilizacao.Somatorio = False
         reutilizacao.Tabela_Dominio = ""
-        reutilizacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        reutilizacao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        reutilizacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        reutilizacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         reutilizacao.Visible = True
         reutilizacao.Width = 90
         Me.prLstInfracoes.Colunas.AddRange(New JalsaRia.ColunaED() {data, hora, oat, nsuAinfr, infracao, artigo, localInfracao, pontos, motCancInfracao, dthLimiteReativacao, tipoResp, placa, uf, marca, situacaoAIT, reutilizacao})
@@ -1192,7 +1192,7 @@ Partial Class ucIdentificacao
         Me.prLstInfracoes.GridLines = True
         Me.prLstInfracoes.InfoStatus = ""
         Me.prLstInfracoes.ItemEDSelecionado = Nothing
-        Me.prLstInfracoes.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais._75
+        Me.prLstInfracoes.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prLstInfracoes.LinhaColunaBaseZERO = True
         Me.prLstInfracoes.ListaDragImage = Nothing
         Me.prLstInfracoes.Location = New System.Drawing.Point(3, 377)
@@ -1265,7 +1265,7 @@ Partial Class ucIdentificacao
         Me.prListaProcVinculados.BotoesAlinharAoTopoDoGrid = True
         Me.prListaProcVinculados.BotoesFecharAjuda = True
         Me.prListaProcVinculados.BotoesLaterais = False
-        Me.prListaProcVinculados.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NenhumBotao
+        Me.prListaProcVinculados.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaProcVinculados.CabecalhoColunasVisivel = True
         Me.prListaProcVinculados.CabecalhoMultiLinha = False
         Me.prListaProcVinculados.CabecalhoTituloImpressao = Nothing
@@ -1287,8 +1287,8 @@ Partial Class ucIdentificacao
         procVinculado.ReadOnly_ = True
         procVinculado.Somatorio = False
         procVinculado.Tabela_Dominio = ""
-        procVinculado.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        procVinculado.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        procVinculado.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        procVinculado.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         procVinculado.Visible = True
         procVinculado.Width = 76
         tipo.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1307,8 +1307,8 @@ Partial Class ucIdentificacao
         tipo.ReadOnly_ = True
         tipo.Somatorio = False
         tipo.Tabela_Dominio = ""
-        tipo.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        tipo.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        tipo.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        tipo.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         tipo.Visible = True
         tipo.Width = 53
         situacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1327,8 +1327,8 @@ Partial Class ucIdentificacao
         situacao.ReadOnly_ = True
         situacao.Somatorio = False
         situacao.Tabela_Dominio = "GPNSITUACAOVINCULO"
-        situacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        situacao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        situacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        situacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         situacao.Visible = True
         situacao.Width = 105
         posseReq.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1347,8 +1347,8 @@ Partial Class ucIdentificacao
         posseReq.ReadOnly_ = True
         posseReq.Somatorio = False
         posseReq.Tabela_Dominio = ""
-        posseReq.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        posseReq.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        posseReq.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        posseReq.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         posseReq.Visible = True
         posseReq.Width = 88
         dthInstauracao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1367,8 +1367,8 @@ Partial Class ucIdentificacao
         dthInstauracao.ReadOnly_ = True
         dthInstauracao.Somatorio = False
         dthInstauracao.Tabela_Dominio = ""
-        dthInstauracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        dthInstauracao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        dthInstauracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dthInstauracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dthInstauracao.Visible = True
         dthInstauracao.Width = 105
         dthImpedimento.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1387,8 +1387,8 @@ Partial Class ucIdentificacao
         dthImpedimento.ReadOnly_ = True
         dthImpedimento.Somatorio = False
         dthImpedimento.Tabela_Dominio = ""
-        dthImpedimento.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        dthImpedimento.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        dthImpedimento.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dthImpedimento.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dthImpedimento.Visible = True
         dthImpedimento.Width = 108
         dthLiberacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1407,8 +1407,8 @@ Partial Class ucIdentificacao
         dthLiberacao.ReadOnly_ = True
         dthLiberacao.Somatorio = False
         dthLiberacao.Tabela_Dominio = ""
-        dthLiberacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Data
-        dthLiberacao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        dthLiberacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        dthLiberacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         dthLiberacao.Visible = True
         dthLiberacao.Width = 128
         motLiberacao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1427,8 +1427,8 @@ Partial Class ucIdentificacao
         motLiberacao.ReadOnly_ = True
         motLiberacao.Somatorio = False
         motLiberacao.Tabela_Dominio = ""
-        motLiberacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        motLiberacao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        motLiberacao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        motLiberacao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         motLiberacao.Visible = True
         motLiberacao.Width = 136
         ultimaAlteracao.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -1447,8 +1447,8 @@ Partial Class ucIdentificacao
         ultimaAlteracao.ReadOnly_ = True
         ultimaAlteracao.Somatorio = False
         ultimaAlteracao.Tabela_Dominio = ""
-        ultimaAlteracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ultimaAlteracao.Type = JalsaRia.BaseColunaED.enTypeColunm.Standart
+        ultimaAlteracao.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ultimaAlteracao.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ultimaAlteracao.Visible = True
         ultimaAlteracao.Width = 100
         Me.prListaProcVinculados.Colunas.AddRange(New JalsaRia.ColunaED() {procVinculado, tipo, situacao, posseReq, dthInstauracao, dthImpedimento, dthLiberacao, motLiberacao, ultimaAlteracao})
@@ -1459,7 +1459,7 @@ Partial Class ucIdentificacao
         Me.prListaProcVinculados.GridLines = False
         Me.prListaProcVinculados.InfoStatus = ""
         Me.prListaProcVinculados.ItemEDSelecionado = Nothing
-        Me.prListaProcVinculados.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais._75
+        Me.prListaProcVinculados.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaProcVinculados.LinhaColunaBaseZERO = True
         Me.prListaProcVinculados.ListaDragImage = Nothing
         Me.prListaProcVinculados.Location = New System.Drawing.Point(0, 660)

@@ -90,7 +90,7 @@ Partial Class ucInformacaoPostal
         Me.txtNome.TabelaNaoAceitos = ""
         Me.txtNome.TabIndex = 0
         Me.txtNome.TextValor = 0.0R
-        Me.txtNome.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtNome.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNome.UsarAceitosNaoAceitos = False
         Me.txtNome.UseWaitCursor = Nothing
         Me.txtNome.VlrMaxDecimais = CType(0, Short)
@@ -133,7 +133,7 @@ Partial Class ucInformacaoPostal
         Me.txtEndereco.TabelaNaoAceitos = ""
         Me.txtEndereco.TabIndex = 1
         Me.txtEndereco.TextValor = 0.0R
-        Me.txtEndereco.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtEndereco.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtEndereco.UsarAceitosNaoAceitos = False
         Me.txtEndereco.UseWaitCursor = Nothing
         Me.txtEndereco.VlrMaxDecimais = CType(0, Short)
@@ -168,7 +168,7 @@ Partial Class ucInformacaoPostal
         Me.txtDatRegSis.ComMascara = True
         Me.txtDatRegSis.DataMaxima = ""
         Me.txtDatRegSis.DataMinima = ""
-        Me.txtDatRegSis.Estilo = JalsaRia.prDataHora.TipoEstilo.DataHora
+        Me.txtDatRegSis.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.txtDatRegSis.ExibeCalendario = False
         Me.txtDatRegSis.HM = "0000"
         Me.txtDatRegSis.HMS = "000000"
@@ -194,7 +194,7 @@ Partial Class ucInformacaoPostal
         Me.txtDatRegSis.TabelaAceitos = ""
         Me.txtDatRegSis.TabelaNaoAceitos = ""
         Me.txtDatRegSis.TabIndex = 6
-        Me.txtDatRegSis.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtDatRegSis.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDatRegSis.UsarAceitosNaoAceitos = False
         Me.txtDatRegSis.UseWaitCursor = Nothing
         Me.txtDatRegSis.ValorObrigatorio = False
@@ -213,7 +213,7 @@ Partial Class ucInformacaoPostal
         Me.txtDataRetorno.ComMascara = True
         Me.txtDataRetorno.DataMaxima = ""
         Me.txtDataRetorno.DataMinima = ""
-        Me.txtDataRetorno.Estilo = JalsaRia.prDataHora.TipoEstilo.DataHora
+        Me.txtDataRetorno.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.txtDataRetorno.ExibeCalendario = False
         Me.txtDataRetorno.HM = "0000"
         Me.txtDataRetorno.HMS = "000000"
@@ -239,7 +239,7 @@ Partial Class ucInformacaoPostal
         Me.txtDataRetorno.TabelaAceitos = ""
         Me.txtDataRetorno.TabelaNaoAceitos = ""
         Me.txtDataRetorno.TabIndex = 5
-        Me.txtDataRetorno.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtDataRetorno.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataRetorno.UsarAceitosNaoAceitos = False
         Me.txtDataRetorno.UseWaitCursor = Nothing
         Me.txtDataRetorno.ValorObrigatorio = False
@@ -258,7 +258,7 @@ Partial Class ucInformacaoPostal
         Me.txtDataSedex.ComMascara = True
         Me.txtDataSedex.DataMaxima = ""
         Me.txtDataSedex.DataMinima = ""
-        Me.txtDataSedex.Estilo = JalsaRia.prDataHora.TipoEstilo.DataHora
+        Me.txtDataSedex.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         Me.txtDataSedex.ExibeCalendario = False
         Me.txtDataSedex.HM = "0000"
         Me.txtDataSedex.HMS = "000000"
@@ -284,7 +284,7 @@ Partial Class ucInformacaoPostal
         Me.txtDataSedex.TabelaAceitos = ""
         Me.txtDataSedex.TabelaNaoAceitos = ""
         Me.txtDataSedex.TabIndex = 4
-        Me.txtDataSedex.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtDataSedex.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtDataSedex.UsarAceitosNaoAceitos = False
         Me.txtDataSedex.UseWaitCursor = Nothing
         Me.txtDataSedex.ValorObrigatorio = False
@@ -326,7 +326,7 @@ Partial Class ucInformacaoPostal
         Me.txtOrigem.TabelaNaoAceitos = ""
         Me.txtOrigem.TabIndex = 3
         Me.txtOrigem.TextValor = 0.0R
-        Me.txtOrigem.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtOrigem.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtOrigem.UsarAceitosNaoAceitos = False
         Me.txtOrigem.UseWaitCursor = Nothing
         Me.txtOrigem.VlrMaxDecimais = CType(0, Short)
@@ -384,7 +384,7 @@ Partial Class ucInformacaoPostal
         Me.txtSituacao.TabelaNaoAceitos = ""
         Me.txtSituacao.TabIndex = 5
         Me.txtSituacao.TextValor = 0.0R
-        Me.txtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtSituacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtSituacao.UsarAceitosNaoAceitos = False
         Me.txtSituacao.UseWaitCursor = Nothing
         Me.txtSituacao.VlrMaxDecimais = CType(0, Short)
@@ -445,7 +445,7 @@ Partial Class ucInformacaoPostal
         Me.txtNumeroSedex.TabelaNaoAceitos = ""
         Me.txtNumeroSedex.TabIndex = 2
         Me.txtNumeroSedex.TextValor = 0.0R
-        Me.txtNumeroSedex.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtNumeroSedex.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtNumeroSedex.UsarAceitosNaoAceitos = False
         Me.txtNumeroSedex.UseWaitCursor = Nothing
         Me.txtNumeroSedex.VlrMaxDecimais = CType(0, Short)
@@ -488,7 +488,7 @@ Partial Class ucInformacaoPostal
         Me.txtSerie.TabelaNaoAceitos = ""
         Me.txtSerie.TabIndex = 0
         Me.txtSerie.TextValor = 0.0R
-        Me.txtSerie.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtSerie.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtSerie.UsarAceitosNaoAceitos = False
         Me.txtSerie.UseWaitCursor = Nothing
         Me.txtSerie.VlrMaxDecimais = CType(0, Short)
@@ -531,7 +531,7 @@ Partial Class ucInformacaoPostal
         Me.txtPlaca.TabelaNaoAceitos = ""
         Me.txtPlaca.TabIndex = 7
         Me.txtPlaca.TextValor = 0.0R
-        Me.txtPlaca.Tipo = JalsaRia.prTextBase.enTipo.Caixa
+        Me.txtPlaca.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.txtPlaca.UsarAceitosNaoAceitos = False
         Me.txtPlaca.UseWaitCursor = Nothing
         Me.txtPlaca.Visible = False

@@ -86,7 +86,7 @@ Public Class ucInformacaoPostal
     Private Sub btnImagemAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImagemAR.Click
         Dim strObjeto As String = Me.informacaoPostalED.serieAR & Me.informacaoPostalED.nroSedex.ToString.PadLeft(9, "0") & "BR"
 
-        ZALVORO.CGpnGen.goInterface.CarregaEspelhoAR(Nothing, EvraRia.enTipoDocECT.AR, strObjeto)
+        ZALVORO.CGpnGen.goInterface.CarregaEspelhoAR(Nothing, EvraRia.enTipoDocECT.enAR, strObjeto)
     End Sub
 
 End Class

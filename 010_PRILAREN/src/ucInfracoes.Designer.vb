@@ -70,7 +70,7 @@ Partial Class ucInfracoes
         Me.prPontosBaixado.TabelaNaoAceitos = ""
         Me.prPontosBaixado.TabIndex = 4
         Me.prPontosBaixado.TextValor = 0R
-        Me.prPontosBaixado.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prPontosBaixado.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosBaixado.UsarAceitosNaoAceitos = False
         Me.prPontosBaixado.UseWaitCursor = Nothing
         Me.prPontosBaixado.VlrMaxDecimais = 0
@@ -111,7 +111,7 @@ Partial Class ucInfracoes
         Me.prPontosSuspenso.TabelaNaoAceitos = ""
         Me.prPontosSuspenso.TabIndex = 3
         Me.prPontosSuspenso.TextValor = 0R
-        Me.prPontosSuspenso.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prPontosSuspenso.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosSuspenso.UsarAceitosNaoAceitos = False
         Me.prPontosSuspenso.UseWaitCursor = Nothing
         Me.prPontosSuspenso.VlrMaxDecimais = 0
@@ -152,7 +152,7 @@ Partial Class ucInfracoes
         Me.prPontosValidos.TabelaNaoAceitos = ""
         Me.prPontosValidos.TabIndex = 2
         Me.prPontosValidos.TextValor = 0R
-        Me.prPontosValidos.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prPontosValidos.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosValidos.UsarAceitosNaoAceitos = False
         Me.prPontosValidos.UseWaitCursor = Nothing
         Me.prPontosValidos.VlrMaxDecimais = 0
@@ -193,7 +193,7 @@ Partial Class ucInfracoes
         Me.prPontosTotal.TabelaNaoAceitos = ""
         Me.prPontosTotal.TabIndex = 1
         Me.prPontosTotal.TextValor = 0R
-        Me.prPontosTotal.Tipo = JalsaRia.prTextBase.enTipo.Normal
+        Me.prPontosTotal.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prPontosTotal.UsarAceitosNaoAceitos = False
         Me.prPontosTotal.UseWaitCursor = Nothing
         Me.prPontosTotal.VlrMaxDecimais = 0
@@ -254,7 +254,7 @@ Partial Class ucInfracoes
         Me.PrLista1.BotoesAlinharAoTopoDoGrid = True
         Me.PrLista1.BotoesFecharAjuda = False
         Me.PrLista1.BotoesLaterais = True
-        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.btMovNenhum
+        Me.PrLista1.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.PrLista1.CabecalhoMultiLinha = False
         Me.PrLista1.CabecalhoTituloImpressao = Nothing
         Me.PrLista1.CausesValidation = Nothing
@@ -274,8 +274,8 @@ Partial Class ucInfracoes
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -294,8 +294,8 @@ Partial Class ucInfracoes
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -314,8 +314,8 @@ Partial Class ucInfracoes
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -334,8 +334,8 @@ Partial Class ucInfracoes
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -354,8 +354,8 @@ Partial Class ucInfracoes
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -374,8 +374,8 @@ Partial Class ucInfracoes
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -394,8 +394,8 @@ Partial Class ucInfracoes
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Nenhum
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.prDataGridViewTextBoxColumn
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         Me.PrLista1.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7})
@@ -407,12 +407,12 @@ Partial Class ucInfracoes
         Me.PrLista1.GridLines = True
         Me.PrLista1.InfoStatus = ""
         Me.PrLista1.ItemEDSelecionado = Nothing
-        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.W75
+        Me.PrLista1.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.PrLista1.LinhaColunaBaseZERO = True
         Me.PrLista1.Location = New System.Drawing.Point(0, 0)
         Me.PrLista1.MultiSelect = True
         Me.PrLista1.Name = "PrLista1"
-        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.oiPaisagem
+        Me.PrLista1.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Paisagem
         Me.PrLista1.PermitirExclusaoLinhasPeloUsuario = False
         Me.PrLista1.PermitirInclusaoLinhasPeloUsuario = False
         Me.PrLista1.Size = New System.Drawing.Size(534, 363)

@@ -75,7 +75,7 @@ Partial Class ucInstauracao
         Me.prDataLimDefesa.TabelaNaoAceitos = ""
         Me.prDataLimDefesa.TabIndex = 2
         Me.prDataLimDefesa.TextValor = 0.0R
-        Me.prDataLimDefesa.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prDataLimDefesa.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataLimDefesa.UsarAceitosNaoAceitos = False
         Me.prDataLimDefesa.UseWaitCursor = Nothing
         Me.prDataLimDefesa.VlrMaxDecimais = CType(0, Short)
@@ -119,7 +119,7 @@ Partial Class ucInstauracao
         Me.prDataNotificacao.TabelaNaoAceitos = ""
         Me.prDataNotificacao.TabIndex = 0
         Me.prDataNotificacao.TextValor = 0.0R
-        Me.prDataNotificacao.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prDataNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDataNotificacao.UsarAceitosNaoAceitos = False
         Me.prDataNotificacao.UseWaitCursor = Nothing
         Me.prDataNotificacao.VlrMaxDecimais = CType(0, Short)
@@ -163,7 +163,7 @@ Partial Class ucInstauracao
         Me.prFormaNotificacao.TabelaNaoAceitos = ""
         Me.prFormaNotificacao.TabIndex = 1
         Me.prFormaNotificacao.TextValor = 0.0R
-        Me.prFormaNotificacao.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prFormaNotificacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prFormaNotificacao.UsarAceitosNaoAceitos = False
         Me.prFormaNotificacao.UseWaitCursor = Nothing
         Me.prFormaNotificacao.VlrMaxDecimais = CType(0, Short)
@@ -207,7 +207,7 @@ Partial Class ucInstauracao
         Me.prCodEdital.TabelaNaoAceitos = ""
         Me.prCodEdital.TabIndex = 3
         Me.prCodEdital.TextValor = 0.0R
-        Me.prCodEdital.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prCodEdital.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCodEdital.UsarAceitosNaoAceitos = False
         Me.prCodEdital.UseWaitCursor = Nothing
         Me.prCodEdital.VlrMaxDecimais = CType(0, Short)
@@ -251,7 +251,7 @@ Partial Class ucInstauracao
         Me.prDthGeracao.TabelaNaoAceitos = ""
         Me.prDthGeracao.TabIndex = 4
         Me.prDthGeracao.TextValor = 0.0R
-        Me.prDthGeracao.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prDthGeracao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthGeracao.UsarAceitosNaoAceitos = False
         Me.prDthGeracao.UseWaitCursor = Nothing
         Me.prDthGeracao.VlrMaxDecimais = CType(0, Short)
@@ -295,7 +295,7 @@ Partial Class ucInstauracao
         Me.prQtdNotif.TabelaNaoAceitos = ""
         Me.prQtdNotif.TabIndex = 8
         Me.prQtdNotif.TextValor = 0.0R
-        Me.prQtdNotif.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prQtdNotif.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prQtdNotif.UsarAceitosNaoAceitos = False
         Me.prQtdNotif.UseWaitCursor = Nothing
         Me.prQtdNotif.VlrMaxDecimais = CType(0, Short)
@@ -339,7 +339,7 @@ Partial Class ucInstauracao
         Me.prLocalPublicacao.TabelaNaoAceitos = ""
         Me.prLocalPublicacao.TabIndex = 9
         Me.prLocalPublicacao.TextValor = 0.0R
-        Me.prLocalPublicacao.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prLocalPublicacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prLocalPublicacao.UsarAceitosNaoAceitos = False
         Me.prLocalPublicacao.UseWaitCursor = Nothing
         Me.prLocalPublicacao.VlrMaxDecimais = CType(0, Short)
@@ -383,7 +383,7 @@ Partial Class ucInstauracao
         Me.prDthConfirmacao.TabelaNaoAceitos = ""
         Me.prDthConfirmacao.TabIndex = 5
         Me.prDthConfirmacao.TextValor = 0.0R
-        Me.prDthConfirmacao.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prDthConfirmacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthConfirmacao.UsarAceitosNaoAceitos = False
         Me.prDthConfirmacao.UseWaitCursor = Nothing
         Me.prDthConfirmacao.VlrMaxDecimais = CType(0, Short)
@@ -427,7 +427,7 @@ Partial Class ucInstauracao
         Me.prDthPublicacao.TabelaNaoAceitos = ""
         Me.prDthPublicacao.TabIndex = 6
         Me.prDthPublicacao.TextValor = 0.0R
-        Me.prDthPublicacao.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prDthPublicacao.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthPublicacao.UsarAceitosNaoAceitos = False
         Me.prDthPublicacao.UseWaitCursor = Nothing
         Me.prDthPublicacao.VlrMaxDecimais = CType(0, Short)
@@ -471,7 +471,7 @@ Partial Class ucInstauracao
         Me.prDthCancelamento.TabelaNaoAceitos = ""
         Me.prDthCancelamento.TabIndex = 7
         Me.prDthCancelamento.TextValor = 0.0R
-        Me.prDthCancelamento.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prDthCancelamento.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prDthCancelamento.UsarAceitosNaoAceitos = False
         Me.prDthCancelamento.UseWaitCursor = Nothing
         Me.prDthCancelamento.VlrMaxDecimais = CType(0, Short)
@@ -515,7 +515,7 @@ Partial Class ucInstauracao
         Me.prMotivo.TabelaNaoAceitos = ""
         Me.prMotivo.TabIndex = 10
         Me.prMotivo.TextValor = 0.0R
-        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prMotivo.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prMotivo.UsarAceitosNaoAceitos = False
         Me.prMotivo.UseWaitCursor = Nothing
         Me.prMotivo.VlrMaxDecimais = CType(0, Short)
@@ -559,7 +559,7 @@ Partial Class ucInstauracao
         Me.prNroProtocGPD.TabelaNaoAceitos = ""
         Me.prNroProtocGPD.TabIndex = 11
         Me.prNroProtocGPD.TextValor = 0.0R
-        Me.prNroProtocGPD.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prNroProtocGPD.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNroProtocGPD.UsarAceitosNaoAceitos = False
         Me.prNroProtocGPD.UseWaitCursor = Nothing
         Me.prNroProtocGPD.VlrMaxDecimais = CType(0, Short)
@@ -603,7 +603,7 @@ Partial Class ucInstauracao
         Me.prObs.TabelaNaoAceitos = ""
         Me.prObs.TabIndex = 12
         Me.prObs.TextValor = 0.0R
-        Me.prObs.Tipo = JalsaRia.prTextBase.enTipo.auto
+        Me.prObs.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prObs.UsarAceitosNaoAceitos = False
         Me.prObs.UseWaitCursor = Nothing
         Me.prObs.VlrMaxDecimais = CType(0, Short)

@@ -94,7 +94,7 @@ Partial Class ucJulgamento
         Me.prCNH.TabelaNaoAceitos = ""
         Me.prCNH.TabIndex = 5
         Me.prCNH.TextValor = 0
-        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.prCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prCNH.UsarAceitosNaoAceitos = False
         Me.prCNH.UseWaitCursor = Nothing
         Me.prCNH.VlrMaxDecimais = CType(0, Short)
@@ -138,7 +138,7 @@ Partial Class ucJulgamento
         Me.prNomeCondutor.TabelaNaoAceitos = ""
         Me.prNomeCondutor.TabIndex = 4
         Me.prNomeCondutor.TextValor = 0
-        Me.prNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.prNomeCondutor.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prNomeCondutor.UsarAceitosNaoAceitos = False
         Me.prNomeCondutor.UseWaitCursor = Nothing
         Me.prNomeCondutor.VlrMaxDecimais = CType(0, Short)
@@ -182,7 +182,7 @@ Partial Class ucJulgamento
         Me.prProcPenalidade.TabelaNaoAceitos = ""
         Me.prProcPenalidade.TabIndex = 3
         Me.prProcPenalidade.TextValor = 0
-        Me.prProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Caracter
+        Me.prProcPenalidade.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prProcPenalidade.UsarAceitosNaoAceitos = False
         Me.prProcPenalidade.UseWaitCursor = Nothing
         Me.prProcPenalidade.VlrMaxDecimais = CType(0, Short)
@@ -251,7 +251,7 @@ Partial Class ucJulgamento
         Me.prResultado.SomenteMaiusculas = False
         Me.prResultado.Sorted = False
         Me.prResultado.TabIndex = 0
-        Me.prResultado.Tipo = JalsaRia.CFunGen.enTipo.vlrCadeia
+        Me.prResultado.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prResultado.UsarHistorico = False
         Me.prResultado.Value = Nothing
         Me.prResultado.ValueCol = 1
@@ -360,7 +360,7 @@ Partial Class ucJulgamento
         Me.prTituloParecer.SomenteMaiusculas = False
         Me.prTituloParecer.Sorted = False
         Me.prTituloParecer.TabIndex = 7
-        Me.prTituloParecer.Tipo = JalsaRia.CFunGen.enTipo.vlrCadeia
+        Me.prTituloParecer.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTituloParecer.UsarHistorico = False
         Me.prTituloParecer.Value = Nothing
         Me.prTituloParecer.ValueCol = 1

@@ -86,7 +86,7 @@ Partial Class ucListaCumprimentoPena
         Me.prTxtCNH.TabelaNaoAceitos = ""
         Me.prTxtCNH.TabIndex = 6
         Me.prTxtCNH.TextValor = 0.0R
-        Me.prTxtCNH.Tipo = JalsaRia.prTextBase.enTipo.TEXTO
+        Me.prTxtCNH.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtCNH.UsarAceitosNaoAceitos = False
         Me.prTxtCNH.UseWaitCursor = Nothing
         Me.prTxtCNH.VlrMaxDecimais = CType(0, Short)
@@ -127,7 +127,7 @@ Partial Class ucListaCumprimentoPena
         Me.prTxtNome.TabelaNaoAceitos = ""
         Me.prTxtNome.TabIndex = 5
         Me.prTxtNome.TextValor = 0.0R
-        Me.prTxtNome.Tipo = JalsaRia.prTextBase.enTipo.TEXTO
+        Me.prTxtNome.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         Me.prTxtNome.UsarAceitosNaoAceitos = False
         Me.prTxtNome.UseWaitCursor = Nothing
         Me.prTxtNome.VlrMaxDecimais = CType(0, Short)
@@ -188,7 +188,7 @@ Partial Class ucListaCumprimentoPena
         Me.prListaCumprimento.BotoesAlinharAoTopoDoGrid = True
         Me.prListaCumprimento.BotoesFecharAjuda = True
         Me.prListaCumprimento.BotoesLaterais = True
-        Me.prListaCumprimento.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.Nenhum
+        Me.prListaCumprimento.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prListaCumprimento.CabecalhoMultiLinha = False
         Me.prListaCumprimento.CabecalhoTituloImpressao = Nothing
         Me.prListaCumprimento.CausesValidation = Nothing
@@ -208,8 +208,8 @@ Partial Class ucListaCumprimentoPena
         prControleED1.ReadOnly_ = True
         prControleED1.Somatorio = False
         prControleED1.Tabela_Dominio = ""
-        prControleED1.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        prControleED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTBOX
+        prControleED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prControleED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prControleED1.Visible = True
         prControleED1.Width = 100
         prControleED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -228,8 +228,8 @@ Partial Class ucListaCumprimentoPena
         prControleED2.ReadOnly_ = True
         prControleED2.Somatorio = False
         prControleED2.Tabela_Dominio = ""
-        prControleED2.Tag = JalsaRia.BaseColunaED.enTypeTag.TEXTO
-        prControleED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTBOX
+        prControleED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prControleED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prControleED2.Visible = True
         prControleED2.Width = 100
         prControleED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -248,8 +248,8 @@ Partial Class ucListaCumprimentoPena
         prControleED3.ReadOnly_ = True
         prControleED3.Somatorio = False
         prControleED3.Tabela_Dominio = ""
-        prControleED3.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        prControleED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTBOX
+        prControleED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prControleED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prControleED3.Visible = True
         prControleED3.Width = 100
         prControleED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -268,8 +268,8 @@ Partial Class ucListaCumprimentoPena
         prControleED4.ReadOnly_ = True
         prControleED4.Somatorio = False
         prControleED4.Tabela_Dominio = ""
-        prControleED4.Tag = JalsaRia.BaseColunaED.enTypeTag.DATA
-        prControleED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTBOX
+        prControleED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prControleED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prControleED4.Visible = True
         prControleED4.Width = 100
         prControleED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -288,8 +288,8 @@ Partial Class ucListaCumprimentoPena
         prControleED5.ReadOnly_ = True
         prControleED5.Somatorio = False
         prControleED5.Tabela_Dominio = ""
-        prControleED5.Tag = JalsaRia.BaseColunaED.enTypeTag.TEXTO
-        prControleED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TEXTBOX
+        prControleED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        prControleED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         prControleED5.Visible = True
         prControleED5.Width = 100
         Me.prListaCumprimento.Colunas.AddRange(New JalsaRia.ColunaED() {prControleED1, prControleED2, prControleED3, prControleED4, prControleED5})
@@ -301,7 +301,7 @@ Partial Class ucListaCumprimentoPena
         Me.prListaCumprimento.GridLines = True
         Me.prListaCumprimento.InfoStatus = ""
         Me.prListaCumprimento.ItemEDSelecionado = Nothing
-        Me.prListaCumprimento.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Padrao
+        Me.prListaCumprimento.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prListaCumprimento.LinhaColunaBaseZERO = True
         Me.prListaCumprimento.Location = New System.Drawing.Point(0, 0)
         Me.prListaCumprimento.MultiSelect = False

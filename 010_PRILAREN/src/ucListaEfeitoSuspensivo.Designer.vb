@@ -143,8 +143,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED1.ReadOnly_ = True
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.tpDataHora
-        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.data_hms
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED1.Visible = True
         ColunaED1.Width = 100
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -163,8 +163,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED2.ReadOnly_ = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = "GPNEFEITOSUSPENSIVO"
-        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.tpString
-        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -183,8 +183,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED3.ReadOnly_ = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.tpDataHora
-        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.data_hms
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -203,8 +203,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED4.ReadOnly_ = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = "GPNLIBEFEITOSUSPENS"
-        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.tpString
-        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -223,8 +223,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED5.ReadOnly_ = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = "1=Ativo|2=Alterado|3=Cancelado"
-        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.tpString
-        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -243,8 +243,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED6.ReadOnly_ = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = "1=Automático|2=Manual"
-        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.tpString
-        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -263,8 +263,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED7.ReadOnly_ = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.tpString
-        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -283,8 +283,8 @@ Partial Class ucListaEfeitoSuspensivo
         ColunaED8.ReadOnly_ = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.tpString
-        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.Caracter
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = True
         ColunaED8.Width = 100
         Me.prLista.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8})

@@ -101,7 +101,7 @@ Partial Class ucPenaCNH
         Me.prTipoPena.SomenteMaiusculas = False
         Me.prTipoPena.Sorted = False
         Me.prTipoPena.TabIndex = 1
-        Me.prTipoPena.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.prTipoPena.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prTipoPena.UsarHistorico = False
         Me.prTipoPena.Value = Nothing
         Me.prTipoPena.ValueCol = 1
@@ -218,7 +218,7 @@ Partial Class ucPenaCNH
         Me.prQtdDia.TabIndex = 6
         Me.prQtdDia.Text = "0"
         Me.prQtdDia.TextValor = 0.0R
-        Me.prQtdDia.Tipo = JalsaRia.prTextBase.enTipo.tDecimal
+        Me.prQtdDia.Tipo = JalsaRia.prTextBase.enTipo.NumericoComDecimais
         Me.prQtdDia.UsarAceitosNaoAceitos = False
         Me.prQtdDia.UseWaitCursor = Nothing
         Me.prQtdDia.VlrMaxDecimais = CType(0, Short)
@@ -263,7 +263,7 @@ Partial Class ucPenaCNH
         Me.prQtdMes.TabIndex = 5
         Me.prQtdMes.Text = "0"
         Me.prQtdMes.TextValor = 0.0R
-        Me.prQtdMes.Tipo = JalsaRia.prTextBase.enTipo.tDecimal
+        Me.prQtdMes.Tipo = JalsaRia.prTextBase.enTipo.NumericoComDecimais
         Me.prQtdMes.UsarAceitosNaoAceitos = False
         Me.prQtdMes.UseWaitCursor = Nothing
         Me.prQtdMes.VlrMaxDecimais = CType(0, Short)
@@ -308,7 +308,7 @@ Partial Class ucPenaCNH
         Me.prQtdAno.TabIndex = 4
         Me.prQtdAno.Text = "0"
         Me.prQtdAno.TextValor = 0.0R
-        Me.prQtdAno.Tipo = JalsaRia.prTextBase.enTipo.tDecimal
+        Me.prQtdAno.Tipo = JalsaRia.prTextBase.enTipo.NumericoComDecimais
         Me.prQtdAno.UsarAceitosNaoAceitos = False
         Me.prQtdAno.UseWaitCursor = Nothing
         Me.prQtdAno.VlrMaxDecimais = CType(0, Short)
@@ -421,7 +421,7 @@ Partial Class ucPenaCNH
         Me.prReciclagem.SomenteMaiusculas = False
         Me.prReciclagem.Sorted = False
         Me.prReciclagem.TabIndex = 17
-        Me.prReciclagem.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.prReciclagem.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.prReciclagem.UsarHistorico = False
         Me.prReciclagem.Value = Nothing
         Me.prReciclagem.ValueCol = 1
@@ -502,7 +502,7 @@ Partial Class ucPenaCNH
         Me.PrPagtoPratico4Rodas.SomenteMaiusculas = False
         Me.PrPagtoPratico4Rodas.Sorted = False
         Me.PrPagtoPratico4Rodas.TabIndex = 98
-        Me.PrPagtoPratico4Rodas.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.PrPagtoPratico4Rodas.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.PrPagtoPratico4Rodas.UsarHistorico = False
         Me.PrPagtoPratico4Rodas.Value = Nothing
         Me.PrPagtoPratico4Rodas.ValueCol = 1
@@ -534,7 +534,7 @@ Partial Class ucPenaCNH
         Me.PrPagtoPratico2Rodas.SomenteMaiusculas = False
         Me.PrPagtoPratico2Rodas.Sorted = False
         Me.PrPagtoPratico2Rodas.TabIndex = 97
-        Me.PrPagtoPratico2Rodas.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.PrPagtoPratico2Rodas.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.PrPagtoPratico2Rodas.UsarHistorico = False
         Me.PrPagtoPratico2Rodas.Value = Nothing
         Me.PrPagtoPratico2Rodas.ValueCol = 1
@@ -566,7 +566,7 @@ Partial Class ucPenaCNH
         Me.PrPagtoTeorico.SomenteMaiusculas = False
         Me.PrPagtoTeorico.Sorted = False
         Me.PrPagtoTeorico.TabIndex = 96
-        Me.PrPagtoTeorico.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.PrPagtoTeorico.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.PrPagtoTeorico.UsarHistorico = False
         Me.PrPagtoTeorico.Value = Nothing
         Me.PrPagtoTeorico.ValueCol = 1
@@ -598,7 +598,7 @@ Partial Class ucPenaCNH
         Me.PrPagtoPsicologico.SomenteMaiusculas = False
         Me.PrPagtoPsicologico.Sorted = False
         Me.PrPagtoPsicologico.TabIndex = 95
-        Me.PrPagtoPsicologico.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.PrPagtoPsicologico.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.PrPagtoPsicologico.UsarHistorico = False
         Me.PrPagtoPsicologico.Value = Nothing
         Me.PrPagtoPsicologico.ValueCol = 1
@@ -630,7 +630,7 @@ Partial Class ucPenaCNH
         Me.PrPagtoMedico.SomenteMaiusculas = False
         Me.PrPagtoMedico.Sorted = False
         Me.PrPagtoMedico.TabIndex = 94
-        Me.PrPagtoMedico.Tipo = JalsaRia.CFunGen.enTipo.tString
+        Me.PrPagtoMedico.Tipo = JalsaRia.CFunGen.enTipo.Alfanumerico
         Me.PrPagtoMedico.UsarHistorico = False
         Me.PrPagtoMedico.Value = Nothing
         Me.PrPagtoMedico.ValueCol = 1

@@ -186,7 +186,7 @@ Partial Class ucPesquisarIndividuoInfoPessoais
         Me.prDthNascimento.TabelaNaoAceitos = ""
         Me.prDthNascimento.TabIndex = 20
         Me.prDthNascimento.TextValor = 0
-        Me.prDthNascimento.Tipo = JalsaRia.prTextBase.enTipo.Data
+        Me.prDthNascimento.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         Me.prDthNascimento.UsarAceitosNaoAceitos = False
         Me.prDthNascimento.UseWaitCursor = Nothing
         Me.prDthNascimento.VlrMaxDecimais = CType(0, Short)
@@ -217,7 +217,7 @@ Partial Class ucPesquisarIndividuoInfoPessoais
         Me.prSexo.SomenteMaiusculas = False
         Me.prSexo.Sorted = False
         Me.prSexo.TabIndex = 22
-        Me.prSexo.Tipo = JalsaRia.CFunGen.enTipo.Inteiro
+        Me.prSexo.Tipo = JalsaRia.CFunGen.enTipo.Numerico
         Me.prSexo.UsarHistorico = False
         Me.prSexo.Value = Nothing
         Me.prSexo.ValueCol = 1

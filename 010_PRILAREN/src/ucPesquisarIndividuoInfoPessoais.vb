@@ -159,7 +159,7 @@ Public Class ucPesquisarIndividuoInfoPessoais
             ZALVORO.CGpnGen.gSubSetaDadosSessao(svcLocalizaCondutor)
             Dim lCondutor As New ZALVORO.GpnCondutorWS.condutorGpnED
             With lCondutor
-                .tipoConsulta = ZALVORO.GpnCondutorWS.tipoPesquisaIndividuoEnum.NOME_PARCIAL_INI
+                .tipoConsulta = ZALVORO.GpnCondutorWS.tipoPesquisaIndividuoEnum.INFO_PESSOAIS
                 ' Generated WCF data contracts send an optional value only when its Specified flag
                 ' is True. Without it the query type would be left out.
                 .tipoConsultaSpecified = True

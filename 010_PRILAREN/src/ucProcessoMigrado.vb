@@ -91,75 +91,75 @@ Partial Public Class ucProcessoMigrado: Implements ICadastroProcessoManual
                             ' leaves it unshown.
                             Select Case AndamentoProcessoED.processoPenalidadeED.codTpProcPenl
                                 Case 6
-                                    prFatoLocal.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                                    prFatoLocal.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                                 Case 1, 7, 11
-                                    prInfracaoLocal.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                                    prInfracaoLocal.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                             End Select
                         Case 60
                             ' Field 60 follows its own type split: type 2 fills the incident
                             ' municipality, while types 1, 7 and 11 fill the infraction one.
                             Select Case AndamentoProcessoED.processoPenalidadeED.codTpProcPenl
                                 Case 2
-                                    prFatoMunicipio.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                                    prFatoMunicipio.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                                 Case 1, 7, 11
-                                    prInfracaoMunicipio.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                                    prInfracaoMunicipio.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                             End Select
                         Case 78
-                            prFatoDescricao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prFatoDescricao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 75
-                            prSIPAno.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prSIPAno.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 91
-                            prSIPNumeroOcorrencia.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prSIPNumeroOcorrencia.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 94
-                            prSIPOrgao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prSIPOrgao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 88
-                            prDocumentoNroDocto.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prDocumentoNroDocto.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 89
-                            prDocumentoNroLaudo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prDocumentoNroLaudo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 90
-                            prDocumentoNroPre.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prDocumentoNroPre.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 92
-                            prDocumentoNroTermo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prDocumentoNroTermo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 95
-                            prDocumentoOrigemDocto.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prDocumentoOrigemDocto.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 98
-                            prDocumentoProntuario.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prDocumentoProntuario.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 79
-                            prDocumentoNroFicha.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prDocumentoNroFicha.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 77
-                            prDocumentoCodigoCID.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prDocumentoCodigoCID.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 96
-                            prInfracaoPlacaVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoPlacaVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 104
-                            prInfracaoUFVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoUFVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 84
-                            prInfracaoMarcaVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoMarcaVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 86
-                            prInfracaoMunicipioVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoMunicipioVeiculo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 81
-                            prInfracaoLista.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoLista.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 80
-                            prInfracaoComplementares.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoComplementares.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 76
-                            prInfracaoArtigo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prInfracaoArtigo.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 82
-                            prInfracaoItem.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoItem.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 103
-                            prInfracaoTeorAlcoolico.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoTeorAlcoolico.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 87
-                            prInfracaoNroAuto.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoNroAuto.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 93
-                            prInfracaoOrgaoOAT.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prInfracaoOrgaoOAT.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 85
-                            prInfracaoMatricula.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoMatricula.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 101
-                            prInfracaoRegistroPRE.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Numero)
+                            prInfracaoRegistroPRE.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.NUMERICO)
                         Case 102
-                            prInfracaoResponsavel.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoResponsavel.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 105
-                            prInfracaoUnidadeMilitar.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prInfracaoUnidadeMilitar.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                         Case 51
-                            prObservacao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.Texto)
+                            prObservacao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                     End Select
                 Next
             End If
@@ -178,11 +178,11 @@ Partial Public Class ucProcessoMigrado: Implements ICadastroProcessoManual
                     ' Where those are "/" and ":", 5 Mar 2010 14:07:09 gives "05/03/2010
                     ' 14:07:09".
                     Return valorCampoED.valorDth.ToString("dd/MM/yyyy HH:mm:ss")
-                Case ZALVORO.Enums.enTipoValor.Numero
+                Case ZALVORO.Enums.enTipoValor.NUMERICO
                     ' A zero value gives "0", which is non-empty text and counts as data in
                     ' PossuiDados.
                     Return valorCampoED.valorNum.ToString
-                Case ZALVORO.Enums.enTipoValor.Texto
+                Case ZALVORO.Enums.enTipoValor.ALFANUMERICO
                     ' Null text, and any type not handled above, give an empty string.
                     If valorCampoED.valorTxt IsNot Nothing Then
                         Return valorCampoED.valorTxt.Trim

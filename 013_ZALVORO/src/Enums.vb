@@ -229,6 +229,10 @@ Public Class Enums
         PASSAPORTE = 11
         'Novo tipo de pesquisa - CH 140177
         FORMULARIO_CNH = 12
+        ''' <summary>
+        ''' A biometric registration: a search by it may find several drivers.
+        ''' </summary>
+        CADASTRAMENTO_DE_BIOMETRIA = 13
     End Enum
 
     Public Enum enTipoInstauracao

@@ -89,8 +89,8 @@ Partial Class MyApplication
         Try
             'Kill de arquivos
             For Each f In My.Computer.FileSystem.GetFiles(ZALVORO.CGpnGen.PastaTemp)
-                If f.Contains("\PRTmp\~") Then
-                    ' The match on "\PRTmp\~" is case-sensitive, while the extension test is not
+                If f.Contains(IO.Path.DirectorySeparatorChar & "PRTmp" & IO.Path.DirectorySeparatorChar & "~") Then
+                    ' The match on "PRTmp/~" is case-sensitive, while the extension test is not
                     ' because of ToUpper.
                     If Not f.Substring(f.Length - 4, 4).ToUpper.Equals(".TMP") Then
                         Try

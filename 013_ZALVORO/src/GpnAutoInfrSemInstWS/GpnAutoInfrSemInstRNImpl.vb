@@ -65,6 +65,10 @@ Namespace GpnAutoInfrSemInstWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(ZALVORO.GpnAutoInfrSemInstWS.desativar)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(ZALVORO.GpnAutoInfrSemInstWS.desativarResponse))>  _
         Function listaAutoInfrSemInst(ByVal request As ZALVORO.GpnAutoInfrSemInstWS.listaAutoInfrSemInst1) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> ZALVORO.GpnAutoInfrSemInstWS.listaAutoInfrSemInstResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute()>  _
+        Function altera(ByVal request As ZALVORO.GpnAutoInfrSemInstWS.altera1) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> ZALVORO.GpnAutoInfrSemInstWS.alteraResponse1
     End Interface
     
 End Namespace

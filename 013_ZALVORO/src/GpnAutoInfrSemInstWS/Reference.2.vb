@@ -892,5 +892,19 @@ Namespace GpnAutoInfrSemInstWS
             ' well as for zero length before iterating.
             Return retVal.return
         End Function
+        
+        '''<remarks/>
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function GpnAutoInfrSemInstWS_GpnAutoInfrSemInstRNImpl_altera(ByVal request As ZALVORO.GpnAutoInfrSemInstWS.altera1) As ZALVORO.GpnAutoInfrSemInstWS.alteraResponse1 Implements ZALVORO.GpnAutoInfrSemInstWS.GpnAutoInfrSemInstRNImpl.altera
+            Return MyBase.Channel.altera(request)
+        End Function
+        
+        '''<remarks/>
+        Public Function altera(ByVal arg0 As autoInfrSemInstED) As autoInfrSemInstED
+            Dim inValue As ZALVORO.GpnAutoInfrSemInstWS.altera1 = New ZALVORO.GpnAutoInfrSemInstWS.altera1()
+            inValue.arg0 = arg0
+            Dim retVal As ZALVORO.GpnAutoInfrSemInstWS.alteraResponse1 = CType(Me,ZALVORO.GpnAutoInfrSemInstWS.GpnAutoInfrSemInstRNImpl).altera(inValue)
+            Return retVal.return
+        End Function
     End Class
 End Namespace

@@ -1925,3 +1925,16 @@ Namespace GpnProcessoPenalidadeWS
     End Class
 
 End Namespace
+
+Namespace GpnProcessoPenalidadeWS
+    
+    ''' <summary>
+    ''' How a case was opened (processoPenalidadeED.tipoInstauracao, sent as a number): by the
+    ''' automatic routine, by hand, or from the Farol panel.
+    ''' </summary>
+    Public Enum tipoInstauracaoProcessoEnum
+        Automatica = 1
+        Manual = 2
+        Farol = 3
+    End Enum
+End Namespace
