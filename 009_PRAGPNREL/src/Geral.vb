@@ -120,7 +120,7 @@ Public Class Geral
 
     Public Overrides Sub Encerra()
         ' Module state is cleared before the base shutdown runs.
-        Modulo.Encerrar()
+        PRAGPNREL.Modulo.Encerrar()
         MyBase.Encerra()
     End Sub
 

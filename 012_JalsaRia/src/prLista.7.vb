@@ -352,6 +352,9 @@ Partial Public Class prLista
             mbExecutaEventoSelectChange = True
             m_habilitandoItensMenu = True
 
+            ' Under Mono a form's tabs raise SelectedIndexChanged while the form is still being
+            ' built, before the list has a parent form: there is nothing of the form to clear yet.
+            If Me.ParentForm IsNot Nothing Then
             For Each control As Control In Me.ParentForm.Controls
                 If control.GetType.Equals(Me.GetType) Then
                     deltaX += control.Location.X
@@ -364,6 +367,7 @@ Partial Public Class prLista
                     LimpaCriterios(controlAux)
                 End If
             Next
+            End If
             For Each controlAux As Control In Me.Controls
                 If controlAux.Location.X > deltaX And controlAux.Location.X < deltaX + width And controlAux.Location.Y > deltaY And controlAux.Location.Y < deltaY + height Then
                     LimpaCriterios(controlAux)
