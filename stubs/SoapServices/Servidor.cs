@@ -77,7 +77,12 @@ namespace SoapServices
             try
             {
                 if (ctx.Request.HttpMethod != "POST") throw new InvalidOperationException("only SOAP POST requests are served");
-                resposta = Executa(ctx.Request.Url.AbsolutePath, ctx.Request.InputStream);
+                // The whole body is read before it is parsed, so that no unread byte is left on the
+                // connection.
+                var corpo = new MemoryStream();
+                ctx.Request.InputStream.CopyTo(corpo);
+                corpo.Position = 0;
+                resposta = Executa(ctx.Request.Url.AbsolutePath, corpo);
                 ctx.Response.StatusCode = 200;
             }
             catch (Exception ex)
@@ -91,6 +96,8 @@ namespace SoapServices
             {
                 var bytes = new UTF8Encoding(false).GetBytes(resposta);
                 ctx.Response.ContentType = "text/xml; charset=utf-8";
+                // One connection per call: Mono's listener can stall on a kept-alive connection.
+                ctx.Response.KeepAlive = false;
                 ctx.Response.ContentLength64 = bytes.Length;
                 ctx.Response.OutputStream.Write(bytes, 0, bytes.Length);
                 ctx.Response.Close();
