@@ -94,7 +94,8 @@ Partial Class frmDetalhesProcesso
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "setaNova32.gif")
+        ' The resources carry no image list (ImageListStreamer) in this build: the list may be empty.
+        If Me.ImageList1.Images.Count > 0 Then Me.ImageList1.Images.SetKeyName(0, "setaNova32.gif")
         '
         'lblEventoCancelado
         '

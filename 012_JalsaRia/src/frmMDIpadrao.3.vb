@@ -75,6 +75,11 @@ Partial Public Class frmMDIpadrao
     ''Finalidade..: cria o formulário principal da aplicação
     ''--------------------------------------------------------------------------
     Public Sub New()
+        ' Under Mono the web client hands its completions to the window thread's synchronization
+        ' context, so a web-service call made from a window waits for itself until it times out:
+        ' the program's windows run without one.
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        System.Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
         InitializeComponent()
         moMDIvb6 = Nothing
         If DesignMode Then

@@ -342,7 +342,8 @@ namespace SoapServices
                 ordem.InsertRange(0, Campos(b).Where(m => m.DeclaringType == b).OrderBy(m =>
                 {
                     var xe = (XmlElementAttribute)m.GetCustomAttributes(typeof(XmlElementAttribute), true).FirstOrDefault();
-                    return xe != null && xe.Order > 0 ? xe.Order : 0;
+                    var xa = (XmlArrayAttribute)m.GetCustomAttributes(typeof(XmlArrayAttribute), true).FirstOrDefault();
+                    return xe != null && xe.Order > 0 ? xe.Order : xa != null && xa.Order > 0 ? xa.Order : 0;
                 }));
             var nomes = ordem.Select(NomeXml).ToList();
             var filhos = e.Elements().OrderBy(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 ? int.MaxValue : i; })

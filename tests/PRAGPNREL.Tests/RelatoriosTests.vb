@@ -116,6 +116,21 @@ Public Class RelatoriosTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MedidasAdministrativas()
+        Using oTela = AbreTela("mnuRelMedidaAdm")
+            Dim oLista = Controle(Of JalsaRia.prLista)(oTela, "dgMedidasAdm")
+            Controle(Of CheckBox)(oTela, "chkSomenteUltima").Checked = True
+            Controle(Of JalsaRia.prDataHora)(oTela, "prDtInicial").Text = "01/2026"
+            Dim sDialogos = Hospedeiro.FechaDialogos(Sub() Hospedeiro.Clica(oLista, "btnLocalizar"))
+            Assert.True(sDialogos = "", sDialogos)
+            Assert.Equal(1, oLista.ContaItens)
+            Dim sLinhas = Exporta(oLista, "btnCopiarExcell")
+            Assert.Equal(3, sLinhas.Length)
+            Assert.Equal("Médica;EXAME MÉDICO;20230001;20260115;F10;TRANSTORNOS POR USO DE ÁLCOOL;MARIA SOUZA", sLinhas(2))
+        End Using
+    End Sub
+
     ' The list of suspended drivers needs a reason (suspension or revocation): without one the
     ' search is not sent, and the list stays empty.
     <Fact>

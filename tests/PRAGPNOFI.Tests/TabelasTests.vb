@@ -1,0 +1,133 @@
+Imports ZALVORO
+
+''' <summary>
+''' Each table of the Tabelas menu: Novo in its list opens the edit window, OK saves the record
+''' through the service, and the saved record joins the list.
+''' </summary>
+Public Class TabelasTests
+
+    ' Opens the menu's list, clicks Novo, lets preenche fill the edit window and clicks its OK;
+    ' returns the list and the dialogs' texts.
+    Private Shared Function Inclui(ByVal oMDI As Programa.MDI, ByVal sMenu As String, ByVal sJanela As String, ByVal sBotaoOK As String,
+                                   ByVal preenche As Action(Of Form), ByRef iAntes As Integer) As prLista
+        Dim sDialogos As String = ""
+        CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
+        Application.DoEvents()
+        Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
+        iAntes = oLista.ContaItens()
+        sDialogos = Programa.FechaDialogos(
+            Sub() oLista.ItemMenuClick("btnNovo"),
+            Function(oJanela As Form)
+                If oJanela.GetType.Name <> sJanela Then Return False
+                preenche(oJanela)
+                Programa.Clica(oJanela, sBotaoOK)
+                Return True
+            End Function)
+        Assert.True(sDialogos.Contains("com sucesso"), sDialogos)
+        Return oLista
+    End Function
+
+    <Fact>
+    Public Sub SetorIncluido()
+        Dim sDialogos As String = "", iAntes As Integer
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Inclui(oMDI, "mnuTabSetor", "frmSetor", "prOk",
+                Sub(oJanela)
+                    Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "ARQUIVO"
+                    Programa.Controle(Of prTextBox)(oJanela, "prEmail").Text = "arquivo@example.org"
+                End Sub, iAntes)
+            Assert.Equal(iAntes + 1, oLista.ContaItens())
+            Dim oSetor As GpnSetorWS.setorED = oLista.ItemED(iAntes)
+            Assert.Equal("ARQUIVO", oSetor.descricao)
+            Assert.Equal("arquivo@example.org", oSetor.email)
+            Assert.True(oSetor.nroIntSetor > 0)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DestinatarioVocativoIncluido()
+        Dim sDialogos As String = "", iAntes As Integer
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Inclui(oMDI, "mnuDestinatarioVocativo", "frmDestinatarioVocativo", "btnOK",
+                Sub(oJanela)
+                    Programa.Controle(Of prTextBox)(oJanela, "prVocativo").Text = "Excelentíssimo Senhor"
+                    Programa.Controle(Of prTextBox)(oJanela, "prDestinatario").Text = "Juiz de Direito"
+                End Sub, iAntes)
+            Assert.Equal(iAntes + 1, oLista.ContaItens())
+            Dim oDest As GpnDestinatarioVocativoWS.destinatarioVocativoED = oLista.ItemED(iAntes)
+            Assert.Equal("Excelentíssimo Senhor", oDest.vocativo)
+            Assert.Equal("S", oDest.indAtivo)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TipoOrgaoOficialIncluido()
+        Dim sDialogos As String = "", iAntes As Integer
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Inclui(oMDI, "mnuTabTpOrgaoOficial", "frmTipoOrgaoOficial", "btnOK",
+                Sub(oJanela)
+                    Programa.Controle(Of prTextBox)(oJanela, "prSigla").Text = "DP"
+                    Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "DEFENSORIA PUBLICA"
+                End Sub, iAntes)
+            Assert.Equal(iAntes + 1, oLista.ContaItens())
+            Dim oTipo As GpnTipoOrgaoOficialWS.tipoOrgaoOficialED = oLista.ItemED(iAntes)
+            Assert.Equal("DEFENSORIA PUBLICA", oTipo.descricao)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OrgaoOficialIncluido()
+        Dim sDialogos As String = "", iAntes As Integer
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Inclui(oMDI, "mnuOrgaoOficial", "frmOrgaoOficial", "btnOK",
+                Sub(oJanela)
+                    Programa.Controle(Of prCombo)(oJanela, "prTipoOrgao").SelectedIndex = 0
+                    Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "1A VARA CRIMINAL"
+                    Programa.Controle(Of prTextBox)(oJanela, "prEmail").Text = "vara@example.org"
+                End Sub, iAntes)
+            Assert.Equal(iAntes + 1, oLista.ContaItens())
+            Dim oVara As GpnVaraWS.varaED = oLista.ItemED(iAntes)
+            Assert.Equal("1A VARA CRIMINAL", oVara.descricao)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    ' A sector's e-mail must be a valid address: OK with an invalid one says so and saves
+    ' nothing.
+    <Fact>
+    Public Sub SetorComEmailInvalidoNaoEIncluido()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            CType(oMDI.AutoModulos, Object).ClickMenu("mnuTabSetor")
+            Application.DoEvents()
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
+            Dim iLog As Integer = Programa.Chamadas().Length
+            sDialogos = Programa.FechaDialogos(
+                Sub() oLista.ItemMenuClick("btnNovo"),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmSetor" Then Return False
+                    Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "ARQUIVO"
+                    Programa.Controle(Of prTextBox)(oJanela, "prEmail").Text = "arquivo@example"
+                    Programa.Clica(oJanela, "prOk")
+                    Return True
+                End Function)
+            Assert.Contains("Email inválido", sDialogos)
+            Assert.DoesNotContain(Programa.Chamadas(iLog), Function(l) l.Contains("GpnSetor.inclui"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+End Class

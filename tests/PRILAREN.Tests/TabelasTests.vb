@@ -1,0 +1,85 @@
+Imports ZALVORO
+
+''' <summary>
+''' The tables of the Tabelas menu and the calls other modules make on PRILAREN.
+''' </summary>
+Public Class TabelasTests
+
+    ' Tipo Documento: Novo opens the edit window, OK saves the type through the service and the
+    ' saved type joins the list.
+    <Fact>
+    Public Sub TipoDocumentoIncluido()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            sDialogos &= Programa.FechaDialogos(
+                Sub()
+                    CType(oMDI.AutoModulos, Object).ClickMenu("mnuTabTipoDocumento")
+                    Application.DoEvents()
+                End Sub)
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmListaTipoDocumento"))
+            Dim iAntes As Integer = oLista.ContaItens()
+            sDialogos &= Programa.FechaDialogos(
+                Sub() oLista.ItemMenuClick("btnNovo"),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmTipoDocumento" Then Return False
+                    Programa.Controle(Of prTextBox)(oJanela, "prsigla").Text = "NotifPessoal"
+                    Programa.Controle(Of prTextBox)(oJanela, "prdescricao").Text = "Notificação Pessoal"
+                    Programa.Clica(oJanela, "btnOK")
+                    Return True
+                End Function)
+            Assert.True(sDialogos.Contains("Registro incluído com sucesso!"), sDialogos)
+            Assert.Equal(iAntes + 1, oLista.ContaItens())
+            Assert.Equal("NotifPessoal", oLista.Item("sigla", iAntes))
+            Assert.Contains(Programa.Chamadas(), Function(l) l.Contains("GpnTipoDocumento.inclui: stored tipoDocumentoED{") AndAlso l.Contains("sigla=NotifPessoal"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    ' A text edited from a list (mode EDITAR) is saved by the service's altera.
+    <Fact>
+    Public Sub TextoEditadoEAlterado()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim iLinhas As Integer = Programa.Chamadas().Length
+            Dim oTexto As New GpnTextoWS.textoED With {.nroIntTexto = 3, .nroIntTextoSpecified = True, .codGddTipoTexto = 1, .codGddTipoTextoSpecified = True,
+                                                       .descricao = "Cabeçalho", .texto = "Prezado condutor"}
+            Dim bSalvou As Boolean
+            sDialogos &= Programa.FechaDialogos(
+                Sub() bSalvou = (New PRILAREN.frmCadastroTexto).CarregaForm(PRILAREN.Geral.Permissoes.EDITAR, oTexto),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmCadastroTexto" Then Return False
+                    Programa.Controle(Of prTextBox)(oJanela, "txtDescricao").Text = "Cabeçalho novo"
+                    Programa.Clica(oJanela, "btnOK")
+                    Return True
+                End Function)
+            Assert.True(bSalvou, sDialogos)
+            Assert.Equal("Cabeçalho novo", oTexto.descricao)
+            Assert.Contains(Programa.Chamadas(iLinhas), Function(l) l.Contains("GpnTexto.altera"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    ' The letters' module fills its combo of letter types through PRILAREN (CEspecifica, late
+    ' bound): shown by description, valued by sigla.
+    <Fact>
+    Public Sub TiposDeDocumentoDoOficioMontados()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oCombo As New prCombo
+            Dim oModulo As Object = CType(oMDI.AutoModulos, Object).PegaAutoModulo("PRILAREN")
+            oModulo.CEspecifica.fShowMontaComboTipoDocumento(oCombo, True, False)
+            Assert.Equal(1, oCombo.ItensCount)
+            oCombo.SelectedIndex = 0
+            Assert.Equal("OficioPSDDE", CStr(oCombo.Value))
+            Assert.Equal("Ofício PSDDE", oCombo.Text)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+End Class
