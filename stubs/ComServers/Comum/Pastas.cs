@@ -74,7 +74,11 @@ namespace ComServers
                     oDoc.Root.Add(oItem);
                 }
                 oItem.Value = sValor ?? "";
-                oDoc.Save(ArquivoRegistro);
+                // Written beside and then renamed over the store, so that another process of the
+                // program never reads it half written.
+                string sTemp = ArquivoRegistro + "." + System.Diagnostics.Process.GetCurrentProcess().Id + ".tmp";
+                oDoc.Save(sTemp);
+                if (File.Exists(ArquivoRegistro)) File.Replace(sTemp, ArquivoRegistro, null); else File.Move(sTemp, ArquivoRegistro);
             }
         }
 
