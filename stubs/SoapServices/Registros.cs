@@ -1,6 +1,6 @@
 // Stand-in for the penalty system's SOAP back end (the real one can't be had): this file keeps
 // the records of each service in memory and answers an operation by its verb, from what the
-// client sent and what was stored before.
+// client sent and what was stored before; a document reply (pdfED) is a PDF made of a record.
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -55,14 +55,16 @@ namespace SoapServices
         public static object Executa(Operacao op, object pedido, out string feito)
         {
             var membros = Operacao.Membros(op.TipoPedido);
-            object ed = null;
+            object ed = null, segundo = null;
             var valores = new List<string>();
             foreach (var m in membros)
             {
                 var v = Valor(m, pedido);
                 if (v == null) continue;
                 if (Simples(v.GetType())) { var s = Texto(v); if (!Vazio(s)) valores.Add(s); }
-                else if (ed == null && !v.GetType().IsArray && !ignorados.Contains(NomeXml(TipoDe(m)))) ed = v;
+                else if (v.GetType().IsArray || ignorados.Contains(NomeXml(TipoDe(m)))) continue;
+                else if (ed == null) ed = v;
+                else if (segundo == null) segundo = v;
             }
             var edTipo = ed == null ? null : TipoDe(membros.First(m => Valor(m, pedido) == ed));
 
@@ -74,6 +76,7 @@ namespace SoapServices
             {
                 var lista = Lista(op.Servico);
                 var verbo = Verbo(op.Nome);
+                Registro guardado = null;
                 if (verbo == "inclui" && ed != null)
                 {
                     var chave = Chave(ed.GetType());
@@ -83,18 +86,20 @@ namespace SoapServices
                         var proximo = lista.Where(r => r.Tipo == NomeXml(edTipo)).Select(r => Numero((string)r.Dados.Element(nomeChave))).DefaultIfEmpty(0).Max() + 1;
                         Atribui(chave, ed, proximo);
                     }
-                    var novo = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
-                    lista.Add(novo);
-                    feito = "stored " + Mostra(novo);
-                    resultado = Converte(new[] { novo }, tipoRetorno, chave == null ? null : Valor(chave, ed));
+                    Audita(ed, true);
+                    guardado = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
+                    lista.Add(guardado);
+                    feito = "stored " + Mostra(guardado);
+                    resultado = Converte(new[] { guardado }, tipoRetorno, chave == null ? null : Valor(chave, ed));
                 }
                 else if (verbo == "altera" && ed != null)
                 {
-                    var novo = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
+                    Audita(ed, false);
+                    guardado = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
                     var i = lista.FindIndex(r => MesmaChave(r, ed));
-                    if (i >= 0) lista[i] = novo; else lista.Add(novo);
-                    feito = (i >= 0 ? "replaced " : "stored ") + Mostra(novo);
-                    resultado = Converte(new[] { novo }, tipoRetorno, null);
+                    if (i >= 0) lista[i] = guardado; else lista.Add(guardado);
+                    feito = (i >= 0 ? "replaced " : "stored ") + Mostra(guardado);
+                    resultado = Converte(new[] { guardado }, tipoRetorno, null);
                 }
                 else if (verbo == "desativa" && ed != null)
                 {
@@ -112,32 +117,75 @@ namespace SoapServices
                 else if (verbo == "lista")
                 {
                     var filtro = ed == null ? null : ParaXml(ed);
-                    var achados = lista.Where(r => (filtro == null || Casa(filtro, r.Dados)) && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
-                    resultado = Converte(achados, tipoRetorno, null, ed);
-                    feito = "returned " + Conta(resultado) + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
+                    // The records of the kind the reply lists (a document is made of a record of any
+                    // kind), each matched on the fields its own type has.
+                    var tipoLista = Documento(tipoRetorno) ? null : TipoListado(tipoRetorno, lista);
+                    var achados = lista.Where(r => (tipoLista == null || DoTipo(r, tipoLista))
+                        && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
+                        && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
+                    resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
+                    var n = resultado == null ? 0 : resultado is Array || ListaPropria(tipoRetorno, lista) != null ? achados.Count : 1;
+                    feito = "returned " + n + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
                         + (achados.Count == 0 ? "" : ": " + string.Join(" ", achados.Take(5).Select(Mostra)) + (achados.Count > 5 ? " …" : ""));
                 }
-                else feito = "empty reply";
+                else if (verbo == "prepara" && ed != null)
+                {
+                    var linhas = Linhas(ParaXml(ed)).ToArray();
+                    resultado = tipoRetorno == typeof(string) ? (object)string.Join(Environment.NewLine, linhas) : tipoRetorno == typeof(string[]) ? linhas : null;
+                    feito = "prepared " + linhas.Length + " line(s) of " + Mostra(ParaXml(ed));
+                }
+                else if (verbo == "adiciona" && ed != null && segundo != null && tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed))
+                {
+                    resultado = Adiciona(ed, segundo);
+                    feito = "added " + segundo.GetType().Name + " to " + Mostra(ParaXml(ed));
+                }
+                else feito = Documento(tipoRetorno) && ed != null ? "made the document of " + Mostra(ParaXml(ed)) : "empty reply";
+                // A document (pdfED) asked for is made of the record stored, or else of the ED sent.
+                if (Documento(tipoRetorno) && verbo != "lista" && ed != null)
+                {
+                    resultado = Pdf(guardado ?? new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) }, tipoRetorno);
+                    if (guardado != null) feito += "; made its document";
+                }
             }
             if (retorno != null && resultado != null) Atribui(retorno, resposta, resultado);
             return resposta;
         }
 
+        /// <summary>
+        /// Stamps the audit part of an ED stored (its controlePropriedades, as the back end keeps
+        /// it): the time of the inclusion and of the last change.
+        /// </summary>
+        static void Audita(object ed, bool inclusao)
+        {
+            var m = Campos(ed.GetType()).FirstOrDefault(c => c.Name == "controlePropriedades");
+            if (m == null) return;
+            var ctr = Valor(m, ed) ?? Activator.CreateInstance(TipoDe(m));
+            foreach (var nome in inclusao ? new[] { "ctrDthInc", "ctrDthAtu" } : new[] { "ctrDthAtu" })
+            {
+                var campo = Campos(ctr.GetType()).FirstOrDefault(c => c.Name == nome);
+                if (campo != null) Atribui(campo, ctr, DateTime.Now);
+            }
+            Atribui(m, ed, ctr);
+        }
+
         static string Verbo(string op)
         {
             foreach (var v in new[] { "inclui", "grava", "salva" }) if (op.StartsWith(v)) return "inclui";
-            if (op.StartsWith("altera")) return "altera";
+            if (op == "gera") return "inclui";
+            if (op.StartsWith("altera") || op.StartsWith("confirma")) return "altera";
             foreach (var v in new[] { "desativa", "exclui", "cancela" }) if (op.StartsWith(v)) return "desativa";
-            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel" }) if (op.StartsWith(v)) return "lista";
+            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza" }) if (op.StartsWith(v)) return "lista";
+            if (op.StartsWith("prepara")) return "prepara";
+            if (op.StartsWith("adiciona")) return "adiciona";
             return "";
         }
 
         /// <summary>
         /// Turns the records found into the reply's type: an array gets them all, an ED the first
         /// (or, when it holds an array of its own kind, like tipoTalaoPesqED.lista, the ED sent
-        /// with that array filled), a number the key given.
+        /// with its list filled: see ListaPropria), a number the key given.
         /// </summary>
-        static object Converte(IList<Registro> achados, Type tipo, object chave, object enviado = null)
+        static object Converte(IList<Registro> achados, Type tipo, object chave, IList<Registro> registros = null, object enviado = null)
         {
             if (tipo == null) return null;
             if (tipo.IsArray)
@@ -150,7 +198,7 @@ namespace SoapServices
             }
             if (Simples(tipo))
                 return chave != null && Simples(chave.GetType()) && !tipo.IsEnum && tipo != typeof(DateTime) ? Convert.ChangeType(chave, Nullable.GetUnderlyingType(tipo) ?? tipo, CultureInfo.InvariantCulture) : null;
-            var listaPropria = ListaPropria(tipo);
+            var listaPropria = ListaPropria(tipo, registros ?? achados);
             if (listaPropria != null && enviado != null)
             {
                 var r = tipo.IsInstanceOfType(enviado) ? enviado : Activator.CreateInstance(tipo);
@@ -161,18 +209,35 @@ namespace SoapServices
             return primeiro == null ? null : DeXml(primeiro.Dados, tipo);
         }
 
-        /// <summary>The array an ED holds of its own kind (tipoTalaoPesqED.lista of tipoTalaoED), if any.</summary>
-        static MemberInfo ListaPropria(Type tipo)
+        /// <summary>
+        /// The list a search ED is answered in. An ED that holds an array of its own kind
+        /// (tipoTalaoPesqED.lista of tipoTalaoED) is a search ED; of its arrays, the first whose
+        /// kind the service has records of is filled (processoPenalidadePesquisaED's
+        /// pesquisaProcessoLista when pesquisaProcessoED records are stored, else its ppLista).
+        /// </summary>
+        static MemberInfo ListaPropria(Type tipo, IList<Registro> registros)
         {
-            return Campos(tipo).FirstOrDefault(m => TipoDe(m).IsArray && Tipos(tipo).Contains(NomeXml(TipoDe(m).GetElementType())));
+            if (tipo == null || tipo.IsArray || Simples(tipo)) return null;
+            var listas = Campos(tipo).Where(m => TipoDe(m).IsArray && !Simples(TipoDe(m).GetElementType())).ToList();
+            var propria = listas.FirstOrDefault(m => Tipos(tipo).Contains(NomeXml(TipoDe(m).GetElementType())));
+            if (propria == null) return null;
+            return listas.FirstOrDefault(m => registros.Any(r => DoTipo(r, TipoDe(m).GetElementType()))) ?? propria;
         }
 
-        static int Conta(object resultado)
+        /// <summary>The type of the records a reply of that type lists (Nothing for a plain value).</summary>
+        static Type TipoListado(Type tipo, IList<Registro> registros)
         {
-            if (resultado == null) return 0;
-            if (resultado is Array) return ((Array)resultado).Length;
-            var lista = ListaPropria(resultado.GetType());
-            return lista == null ? 1 : Conta(Valor(lista, resultado));
+            if (tipo == null || Simples(tipo)) return null;
+            if (tipo.IsArray) return tipo.GetElementType();
+            var lista = ListaPropria(tipo, registros);
+            return lista == null ? tipo : TipoDe(lista).GetElementType();
+        }
+
+        /// <summary>The type a record was stored as: t, or the base of t it names.</summary>
+        static Type TipoDoRegistro(Registro r, Type t)
+        {
+            for (var b = t; b != null && b != typeof(object); b = b.BaseType) if (NomeXml(b) == r.Tipo) return b;
+            return t;
         }
 
         /// <summary>A record fits a type when it was stored as that type or one of its bases.</summary>
@@ -185,14 +250,25 @@ namespace SoapServices
             return l;
         }
 
-        /// <summary>Every non-empty field of the filter is in the record with the same value (nested EDs alike).</summary>
-        static bool Casa(XElement filtro, XElement registro)
+        /// <summary>
+        /// Every non-empty field of the filter is in the record with the same value (nested EDs
+        /// alike). Given the record's type, a field that type does not have is no criterion
+        /// (abaPesquisa of a search ED, matched against pesquisaProcessoED records).
+        /// </summary>
+        static bool Casa(XElement filtro, XElement registro, Type tipo = null)
         {
             foreach (var f in filtro.Elements())
             {
                 if (ignorados.Contains(f.Name.LocalName) || SemValor(f)) continue;
+                Type sub = null;
+                if (tipo != null && !Simples(tipo))
+                {
+                    var campo = Campos(tipo).FirstOrDefault(m => NomeXml(m) == f.Name.LocalName);
+                    if (campo == null) continue;
+                    sub = TipoDe(campo).IsArray ? TipoDe(campo).GetElementType() : TipoDe(campo);
+                }
                 var nos = registro.Elements(f.Name.LocalName);
-                if (f.HasElements ? !nos.Any(r => Casa(f, r)) : !nos.Any(r => Igual(r.Value, f.Value))) return false;
+                if (f.HasElements ? !nos.Any(r => Casa(f, r, sub)) : !nos.Any(r => Igual(r.Value, f.Value))) return false;
             }
             return true;
         }
@@ -268,6 +344,101 @@ namespace SoapServices
             int j = 0;
             foreach (var c in nome) if (j < abreviacao.Length && char.ToLowerInvariant(c) == char.ToLowerInvariant(abreviacao[j])) j++;
             return j == abreviacao.Length;
+        }
+
+        // --- documents, prepared texts and attachments ---
+
+        /// <summary>A document reply: a pdfED.</summary>
+        static bool Documento(Type t) { return t != null && NomeXml(t) == "pdfED"; }
+
+        /// <summary>
+        /// The document of a record: a PDF of its text (its field texto, or else a line per filled
+        /// field), with the record's fields of the same name (nroIntOficio) and a file name of the
+        /// record's kind and key ("oficio-3").
+        /// </summary>
+        static object Pdf(Registro fonte, Type tipo)
+        {
+            var simples = new HashSet<string>(Campos(tipo).Where(m => Simples(TipoDe(m))).Select(NomeXml));
+            var doc = DeXml(new XElement("r", fonte.Dados.Elements().Where(e => simples.Contains(e.Name.LocalName))), tipo);
+            var texto = (string)fonte.Dados.Element("texto");
+            var bytes = PdfDe(string.IsNullOrWhiteSpace(texto) ? Linhas(fonte.Dados) : texto.Split('\n').Select(l => l.TrimEnd('\r')));
+            foreach (var m in Campos(tipo))
+            {
+                if (m.Name == "pdf") Atribui(m, doc, bytes);
+                else if (m.Name == "pdfBase64") Atribui(m, doc, Convert.ToBase64String(bytes));
+                else if (m.Name == "nomeDoArquivo") Atribui(m, doc, NomeArquivo(fonte));
+            }
+            return doc;
+        }
+
+        static string NomeArquivo(Registro r)
+        {
+            var nome = r.Tipo.EndsWith("ED") ? r.Tipo.Substring(0, r.Tipo.Length - 2) : r.Tipo;
+            long n;
+            var chave = r.Dados.Elements().FirstOrDefault(e => !e.HasElements && long.TryParse(e.Value, out n) && n != 0
+                && new[] { "nroInt", "cod", "nro", "id", "seq" }.Any(p => e.Name.LocalName.StartsWith(p) && Abrevia(e.Name.LocalName.Substring(p.Length), nome)));
+            return chave == null ? nome : nome + "-" + chave.Value;
+        }
+
+        /// <summary>A PDF (iTextSharp) with one paragraph per line.</summary>
+        static byte[] PdfDe(IEnumerable<string> linhas)
+        {
+            using (var saida = new MemoryStream())
+            {
+                var doc = new iTextSharp.text.Document(iTextSharp.text.PageSize.A4, 56, 56, 56, 56);
+                iTextSharp.text.pdf.PdfWriter.GetInstance(doc, saida);
+                doc.Open();
+                foreach (var l in linhas.DefaultIfEmpty("")) doc.Add(new iTextSharp.text.Paragraph(l.Length == 0 ? " " : l));
+                doc.Close();
+                return saida.ToArray();
+            }
+        }
+
+        /// <summary>
+        /// The lines of an ED's filled fields, "campo: valor" (nested EDs as "ed.campo: valor"); a
+        /// formatted (RTF) text is no line.
+        /// </summary>
+        static IEnumerable<string> Linhas(XElement e, string prefixo = "")
+        {
+            foreach (var c in e.Elements().Where(c => !ignorados.Contains(c.Name.LocalName)))
+            {
+                if (c.HasElements) foreach (var l in Linhas(c, prefixo + c.Name.LocalName + ".")) yield return l;
+                else if (!Vazio(c.Value) && !c.Value.StartsWith("{\\rtf")) yield return prefixo + c.Name.LocalName + ": " + c.Value;
+            }
+        }
+
+        /// <summary>
+        /// The ED with the item added to its array (emailED.listaAnexos): the item itself where it
+        /// is of the array's kind, or else an element made of it (see Anexo).
+        /// </summary>
+        static object Adiciona(object ed, object item)
+        {
+            var campo = Campos(ed.GetType()).FirstOrDefault(m => TipoDe(m).IsArray && !Simples(TipoDe(m).GetElementType()));
+            if (campo == null) return ed;
+            var tipo = TipoDe(campo).GetElementType();
+            var antes = (Array)Valor(campo, ed) ?? Array.CreateInstance(tipo, 0);
+            var depois = Array.CreateInstance(tipo, antes.Length + 1);
+            antes.CopyTo(depois, 0);
+            depois.SetValue(tipo.IsInstanceOfType(item) ? item : Anexo(item, tipo), antes.Length);
+            Atribui(campo, ed, depois);
+            return ed;
+        }
+
+        /// <summary>An attachment made of a file sent (a pdfED): its bytes (or Base64 text), its name and, for a PDF, its type.</summary>
+        static object Anexo(object item, Type tipo)
+        {
+            var campos = Campos(item.GetType()).ToList();
+            var bytes = campos.Where(m => TipoDe(m) == typeof(byte[])).Select(m => (byte[])Valor(m, item)).FirstOrDefault(b => b != null && b.Length > 0)
+                ?? campos.Where(m => TipoDe(m) == typeof(string) && m.Name.EndsWith("Base64")).Select(m => (string)Valor(m, item)).Where(t => !string.IsNullOrEmpty(t)).Select(Convert.FromBase64String).FirstOrDefault();
+            var nome = campos.Where(m => TipoDe(m) == typeof(string) && m.Name.StartsWith("nome")).Select(m => (string)Valor(m, item)).FirstOrDefault(t => !string.IsNullOrEmpty(t));
+            var novo = Activator.CreateInstance(tipo);
+            foreach (var m in Campos(tipo))
+            {
+                if (TipoDe(m) == typeof(byte[]) && bytes != null) Atribui(m, novo, bytes);
+                else if (TipoDe(m) == typeof(string) && m.Name.StartsWith("nome") && nome != null) Atribui(m, novo, nome);
+                else if (m.Name == "mimeType" && Documento(item.GetType())) Atribui(m, novo, "application/pdf");
+            }
+            return novo;
         }
 
         // --- reflection and XML helpers ---
@@ -353,13 +524,12 @@ namespace SoapServices
             return e;
         }
 
-        /// <summary>A copy with element names stripped of their namespaces, and no xsi:type, xmlns or session parts.</summary>
+        /// <summary>A copy with element names stripped of their namespaces, and no xsi:type or xmlns.</summary>
         static XElement Limpa(XElement e)
         {
             return new XElement(e.Name.LocalName,
                 e.Attributes().Where(a => !a.IsNamespaceDeclaration && a.Name != xsi + "type"),
-                e.Nodes().Where(n => !(n is XElement) || !ignorados.Contains(((XElement)n).Name.LocalName))
-                    .Select(n => n is XElement ? Limpa((XElement)n) : n));
+                e.Nodes().Select(n => n is XElement ? Limpa((XElement)n) : n));
         }
 
         static string Mostra(Registro r) { return r.Tipo + Mostra(r.Dados); }
@@ -367,7 +537,7 @@ namespace SoapServices
         static string Mostra(XElement e)
         {
             var s = string.Concat(e.Elements().Where(c => !SemValor(c) && !ignorados.Contains(c.Name.LocalName))
-                .Select(c => c.HasElements ? " " + c.Name.LocalName + "{" + Mostra(c).Trim() + "}" : " " + c.Name.LocalName + "=" + c.Value));
+                .Select(c => c.HasElements ? " " + c.Name.LocalName + "{" + Mostra(c).Trim() + "}" : " " + c.Name.LocalName + "=" + c.Value.Replace("\r", "").Replace('\n', ' ')));
             return "{" + (s.Length > 400 ? s.Substring(0, 400) + "…" : s.Trim()) + "}";
         }
     }

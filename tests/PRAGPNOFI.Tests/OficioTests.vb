@@ -34,7 +34,7 @@ Public Class OficioTests
 
     ' From the driver's consultation: the standard letter opens with the driver; Preparar brings
     ' the text, Gerar stores the letter and saves its PDF in the letters' folder.
-    <Fact(Skip:=Programa.EsperaOficio)>
+    <Fact>
     Public Sub OficioGeradoParaOCondutor()
         Dim oMDI As Programa.MDI = Abre()
         Try
@@ -75,7 +75,7 @@ Public Class OficioTests
 
     ' From Novo of the search: a blank letter is typed by the user; Preview shows the PDF the
     ' service makes of it, and Gerar Ofício of the preview stores it and saves the PDF.
-    <Fact(Skip:=Programa.EsperaOficio)>
+    <Fact>
     Public Sub OficioGeradoDoPreview()
         Dim oMDI As Programa.MDI = Abre()
         Try
@@ -126,7 +126,7 @@ Public Class OficioTests
 
     ' Each type of letter shows the fields and tabs its group asks for, laid out from the top; a
     ' body typed as free text (Outros) asks for its address too.
-    <Fact(Skip:=Programa.EsperaOficio)>
+    <Fact>
     Public Sub CamposSeguemOTipoDeOficio()
         Dim oMDI As Programa.MDI = Abre()
         Try
@@ -164,7 +164,7 @@ Public Class OficioTests
 
     ' A field the type requires and the user left empty stops the preparation: the user is told
     ' which, and the service is not called.
-    <Fact(Skip:=Programa.EsperaOficio)>
+    <Fact>
     Public Sub CampoObrigatorioVazioNaoPreparaOOficio()
         Dim oMDI As Programa.MDI = Abre()
         Try

@@ -18,7 +18,7 @@ Public Class PesquisaOficioTests
 
     ' The letter 00001-2024 of the back end's data is found by its code and listed with its
     ' body's and driver's names.
-    <Fact(Skip:=Programa.EsperaLocalizar)>
+    <Fact>
     Public Sub OficioLocalizadoPeloCodigo()
         Dim sDialogos As String = "", oLista As prLista = Nothing
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)

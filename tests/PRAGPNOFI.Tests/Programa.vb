@@ -114,11 +114,6 @@ Friend Class Programa
         End Property
     End Class
 
-    ' Jobs that wait for the stand-ins to serve them (README, 002_PRAGPNOFI, Tests): drop the
-    ' Skip of their tests once the stand-ins do.
-    Friend Const EsperaLocalizar As String = "Waits for stubs/SoapServices to answer GpnOficio.localizar as a list."
-    Friend Const EsperaOficio As String = "Waits for a numeric operator in stubs/ComServers' settings, letter types, a signer and a vocative in stubs/SoapServices/Dados.xml, and GpnOficio.prepara/preview/gera answered by stubs/SoapServices."
-
     Private Shared moServidor As SoapServices.Servidor
 
     ''' <summary>

@@ -41,7 +41,7 @@ Friend Module Dados
         Dim oOrigem As New GpnProcessoPenalidadeManualWS.origemMedidaAdmED With {.nroIntOrigemMedAdm = 7, .nroIntOrigemMedAdmSpecified = True, .descricao = "JUNTA MEDICA", .indAtivo = "S"}
 
         Dim oDados As New XElement("dados",
-            Servico("GpnProcessoPenalidade", oCaso),
+            Servico("GpnProcessoPenalidade", oCaso, Processo()),
             Servico("GpnDetalhesProcessoPenalidade", oEtapa),
             Servico("GpnTipoDocumento", oTipoDocumento),
             Servico("GpnProcessoPenalidadeManual", oOrigem),

@@ -1,14 +1,14 @@
 Public Class MenusTests
 
     ' Each menu of mdiPRP that PRILAREN enables, and the screen it opens (a window of the main
-    ' window, or a dialog). The batch judgments (mnuGPNExecRecursoLote, mnuGPNJugDefesaEmLote) need
-    ' the requests library PRGPDLIB, which has no stand-in.
+    ' window, or a dialog).
     Private Shared ReadOnly Telas As String(,) = {
         {"mnuProcessoPenalidade", "frmPesquisaPenalidade"}, {"mnuPesquisaProcesso", "frmPesquisaPenalidade"},
         {"mnuEdital", "frmPesquisarEdital"}, {"mnuEventoManual", "frmEventoManual"}, {"mnuCondutor", "frmPesquisaCondutor"},
         {"mnuPesquisaNotificacaoEntregaCNH", "frmPesquisaNotificacaoCNH"}, {"mnuLancamentoNotificacaoPessoal", "frmLancamentoNotificacaoPessoal"},
         {"mnuCancelamentoNotificacaoPessoal", "frmLancamentoNotificacaoPessoal"}, {"mnuConsultaFluxoTpProcPen", "frmConsultaFluxoTpProcPen"},
-        {"mnuReqEncaminhamentoLote", "frmReqEncaminhamentoLote"}, {"mnuConsultaTextoTipoDocumento", "frmListaTipoDocumento"},
+        {"mnuReqEncaminhamentoLote", "frmReqEncaminhamentoLote"},
+        {"mnuGPNExecRecursoLote", "frmExecRecursoLote"}, {"mnuGPNJugDefesaEmLote", "frmExecRecursoLote"}, {"mnuConsultaTextoTipoDocumento", "frmListaTipoDocumento"},
         {"mnuTabAITSemInst", "frmAutosSemInstLista"}, {"mnuTabAlegacao", "frmListaAlegacao"}, {"mnuAutorizacao", "frmListaAutorizacao"},
         {"mnuConciliacaoEtapasBCA", "frmListaConciliacaoEtapas"}, {"mnuEnderecoAlternativo", "frmListaEnderecoAlternativo"},
         {"mnuTabEtapas", "frmListaEtapa"}, {"mnuTabEvento", "frmListaEvento"}, {"mnuMotivoEncProcPenManual", "frmListaMotEncerramentoProcPen"},

@@ -16,7 +16,7 @@ Public Class PesquisaTests
     End Function
 
     ' The list's Localizar (BotaoLocalizarEnvia) sends the code typed on the case tab to the
-    ' service's search.
+    ' service's search, and lists the case it finds.
     <Fact>
     Public Sub ProcessoPesquisadoPeloCodigo()
         Dim sDialogos As String = ""
@@ -32,6 +32,9 @@ Public Class PesquisaTests
                     Application.DoEvents()
                 End Sub)
             Assert.Contains(Programa.Chamadas(iLinhas), Function(l) l.Contains("GpnProcessoPenalidade.pesquisaProcessoPenalidade") AndAlso l.Contains("{codProcessoPenalidade=1001 abaPesquisa=ABA_IDENTIFICACAO}"))
+            Assert.True(sDialogos = "", sDialogos)
+            Assert.Equal(1, oLista.ContaItens())
+            Assert.Equal(Dados.CodProcesso, CType(oLista.ItemED(0), pesquisaProcessoED).codProcessoPenalidade)
         Finally
             oMDI.Dispose()
         End Try
@@ -39,7 +42,7 @@ Public Class PesquisaTests
 
     ' Selecting a listed case enables its menu (SelectionChanged); its Consulta (MenuClick) opens
     ' the case's details with the stages and events the service holds.
-    <Fact(Skip:="stubs/SoapServices drops every record's controlePropriedades, which the details read (frmDetalhesProcesso.CarregaIdentificacao)")>
+    <Fact>
     Public Sub ProcessoDetalhado()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
@@ -59,7 +62,8 @@ Public Class PesquisaTests
                 End Sub)
             Assert.True(oMDI.MdiChildren.Any(Function(f) f.GetType.Name = "frmDetalhesProcesso"), sDialogos)
             Dim oDetalhes As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmDetalhesProcesso")
-            Assert.Contains("1001/2024", Programa.Controle(Of GroupBox)(oDetalhes, "GroupBox1").Text)
+            ' The window's own GroupBox1 (the identification panel it shows holds another).
+            Assert.Contains("1001/2024", Programa.Controle(Of SplitContainer)(oDetalhes, "SplitContainer1").Panel1.Controls("GroupBox1").Text)
             Dim oEtapas As TreeNode = Programa.Controle(Of TreeView)(oDetalhes, "treeMenu").Nodes("nodoEtapas")
             Assert.Equal("Instauração", oEtapas.Nodes(0).Text)
             Assert.Contains("INSTAURACAO PROCESSO", oEtapas.Nodes(0).Nodes(0).Text)
