@@ -36,7 +36,7 @@ Public Class DevedoresTests
         Programa.Controle(Of prCombo)(oJanela, "prDocumento").Value = 1
         Programa.Controle(Of prCombo)(oJanela, "cboDoc").Text = "11122233344"
         Dim oLista = Programa.Controle(Of prLista)(oJanela, "PrLista1")
-        Assert.Equal("", Programa.FechaDialogos(Sub() Programa.Localiza(oLista)))
+        Assert.Equal("", Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar")))
 
         Assert.Equal("JOSE DA SILVA", Programa.Controle(Of prTextBox)(oJanela, "txtNome").Text)
         Assert.Equal(2, oLista.ContaItens)
@@ -52,7 +52,7 @@ Public Class DevedoresTests
         Programa.Controle(Of CheckBox)(oJanela, "chkMultas").Checked = True
         Programa.Controle(Of prTextBox)(oJanela, "txtQuantDevedores").Text = "10"
         Dim oLista = Programa.Controle(Of prLista)(oJanela, "prLista")
-        Assert.Equal("", Programa.FechaDialogos(Sub() Programa.Localiza(oLista)))
+        Assert.Equal("", Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar")))
 
         Assert.Equal({"1|12.345.678/0001-90|TRANSPORTES EXEMPLO LTDA", "2|111.222.333-44|JOSE DA SILVA"}, Programa.Linhas(oLista, "ordem", "documento", "nome"))
         oJanela.Close()

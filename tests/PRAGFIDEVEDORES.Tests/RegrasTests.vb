@@ -63,7 +63,7 @@ Public Class RegrasTests
         Programa.Controle(Of prCombo)(oJanela, "prDocumento").Value = 1
         Programa.Controle(Of prCombo)(oJanela, "cboDoc").Text = ""
         Dim oLista = Programa.Controle(Of prLista)(oJanela, "PrLista1")
-        Assert.Contains("Preencha o campo CPF/CNPJ corretamente", Programa.FechaDialogos(Sub() Programa.Localiza(oLista)))
+        Assert.Contains("Preencha o campo CPF/CNPJ corretamente", Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar")))
         Assert.Equal(0, oLista.ContaItens)
         oJanela.Close()
     End Sub

@@ -24,7 +24,7 @@ Public Class EmailTests
                     Programa.Controle(Of prTextBox)(oJanela, "prCC").Text = "protocolo@example.org, arquivo@example.org"
                     Programa.Controle(Of prTextBox)(oJanela, "prAssunto").Text = "Processo 1001"
                     Programa.Controle(Of Control)(oJanela, "prCorpo").Text = "Segue a carta."
-                    Programa.Clica(oJanela, "btnOK")
+                    Programa.ClicaDepois(oJanela, "btnOK")
                     Return True
                 End Function)
             Assert.True(sDialogos.Contains("Email enviado com sucesso!"), sDialogos)

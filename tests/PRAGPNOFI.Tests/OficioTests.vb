@@ -102,7 +102,7 @@ Public Class OficioTests
                 Function(oPreview As Form)
                     If oPreview.GetType.Name <> "frmPreviewOficio" Then Return False
                     sPdf = Programa.Primeiro(Of AxAcroPDFLib.AxAcroPDF)(oPreview).src
-                    Programa.Clica(oPreview, "btnGerarOficio")
+                    Programa.ClicaDepois(oPreview, "btnGerarOficio")
                     Return True
                 End Function)
             Assert.Contains("Ofício salvo com sucesso no sistema e na pasta: " & msPasta, sDialogos)

@@ -20,7 +20,7 @@ Public Class TabelasTests
             Function(oJanela As Form)
                 If oJanela.GetType.Name <> sJanela Then Return False
                 preenche(oJanela)
-                Programa.Clica(oJanela, sBotaoOK)
+                Programa.ClicaDepois(oJanela, sBotaoOK)
                 Return True
             End Function)
         Assert.True(sDialogos.Contains("com sucesso"), sDialogos)
@@ -120,7 +120,7 @@ Public Class TabelasTests
                     If oJanela.GetType.Name <> "frmSetor" Then Return False
                     Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "ARQUIVO"
                     Programa.Controle(Of prTextBox)(oJanela, "prEmail").Text = "arquivo@example"
-                    Programa.Clica(oJanela, "prOk")
+                    Programa.ClicaDepois(oJanela, "prOk")
                     Return True
                 End Function)
             Assert.Contains("Email inválido", sDialogos)

@@ -2,189 +2,33 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The host's part, as the main window (006's mdiPRP) does it: a main window on JalsaRia's
-''' frmMDIpadrao that registers PRAGPNREL with the module host before it logs on; the session ticket
-''' the sign-in host hands over; and the SOAP stand-in with the test's records, where ZALVORO's
-''' settings point.
+''' This project's part of the host (tests/Comum/Hospedeiro.vb), as the main window (006's mdiPRP)
+''' does it: PRAGPNREL registered before the logon; the session ticket the sign-in host hands over;
+''' and the SOAP stand-in with the test's records, where ZALVORO's settings point.
 ''' </summary>
-Friend Class Hospedeiro
+Partial Friend Class Hospedeiro
 
-    Private Class PRP
-        Inherits CGeralPRP
-        Public Sub New()
-            moApp = New CAppVB6(GetType(PRP).Assembly)
-        End Sub
-        Public Overrides ReadOnly Property CodeName() As String
-            Get
-                Return "GPN"
-            End Get
-        End Property
-        Public Overrides Function Title() As String
-            Return "Teste"
-        End Function
-        Public Overrides Sub ShowPreferencias()
-        End Sub
-        Public Overrides ReadOnly Property AtivarProgressaoNosPrControls() As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-        Public Overrides ReadOnly Property UsarPRBarraStatus() As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-        Public Overrides ReadOnly Property GDDModuloID() As String
-            Get
-                Return "GPT"
-            End Get
-        End Property
-        Public Overrides ReadOnly Property GDDVersaoModulo() As Integer
-            Get
-                Return 1
-            End Get
-        End Property
-        Public Overrides ReadOnly Property UsarMTM() As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-        Public Overrides ReadOnly Property SistemaCALMETEC() As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-        Public Overrides ReadOnly Property IsOffline() As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-        Public Overrides ReadOnly Property AmbienteOffLine() As Byte
-            Get
-                Return 0
-            End Get
-        End Property
-        Public Overrides ReadOnly Property ArquivoINI() As String
-            Get
-                Return ""
-            End Get
-        End Property
-        Public Overrides ReadOnly Property WindowPadraoMTM() As String
-            Get
-                Return "GID"
-            End Get
-        End Property
-        Public Overrides ReadOnly Property PathPRP() As String
-            Get
-                Return ""
-            End Get
-        End Property
-    End Class
+    Private Shared ReadOnly Modulos As String() = {"PRAGPNREL"}
+    Private Const Aplicacao As String = "EVNOZO"
+    ' CodeName, GDDModuloID, WindowPadraoMTM.
+    Private Shared ReadOnly Codigos As String() = {"GPN", "GPT", "GID"}
 
-    Private Class Janela
-        Inherits frmMDIpadrao
-        Private moPRP As New PRP
-        Public Overrides ReadOnly Property objPRP() As CGeralPRP
-            Get
-                Return moPRP
-            End Get
-        End Property
-        Public ReadOnly Property AutoModulos() As Object
-            Get
-                Return goAutoMod
-            End Get
-        End Property
-        Protected Overrides Function EfetuaLogon() As Boolean
-            goAutoMod.RegistraAM("PRAGPNREL", "pragpnrel.geral", "EVNOZO")
-            Return MyBase.EfetuaLogon()
-        End Function
-    End Class
+    Private Shared Function IniciaServidor() As SoapServices.Servidor
+        Return SoapServices.Servidor.Inicia(0, {GetType(ZALVORO.CGpnGen).Assembly.Location}, Arquivo("Dados.xml"))
+    End Function
 
-    Private Shared moJanela As Janela
-    Private Shared moServidor As SoapServices.Servidor
+    Private Shared Sub Aponta(ByVal sEndereco As String)
+        Aponta(Configuracoes(GetType(ZALVORO.CGpnGen)), sEndereco)
+    End Sub
 
-    ''' <summary>
-    ''' The module host of the main window, started once for every test.
-    ''' </summary>
-    Friend Shared ReadOnly Property AutoModulos() As Object
-        Get
-            Inicia()
-            Return moJanela.AutoModulos
-        End Get
-    End Property
-
-    Friend Shared ReadOnly Property Modulo() As JalsaRia.CGeralPRA
-        Get
-            Return AutoModulos.PegaAutoModulo("PRAGPNREL")
-        End Get
-    End Property
-
-    Private Shared Sub Inicia()
-        If moJanela IsNot Nothing Then Return
-        moServidor = SoapServices.Servidor.Inicia(0, {GetType(ZALVORO.CGpnGen).Assembly.Location},
-                                                  IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Hospedeiro).Assembly.CodeBase).LocalPath), "Dados.xml"))
-        Dim oConfig As System.Configuration.SettingsBase = GetType(ZALVORO.CGpnGen).Assembly.GetType("ZALVORO.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
-        For Each sChave In {"EnderecoServicosProducao", "EnderecoServicosDesenvolvimento", "EnderecoServicosHomologacao"}
-            oConfig(sChave) = moServidor.EnderecoBase
-        Next
-        moJanela = New Janela
-        Dim sDialogos As String = FechaDialogos(
-            Sub()
-                moJanela.Show()
-                Dim tLimite As Date = Now.AddSeconds(30)
-                Do While moJanela.AutoModulos Is Nothing OrElse moJanela.AutoModulos.PegaAutoModulo("PRAGPNREL") Is Nothing
-                    If Now > tLimite Then Throw New TimeoutException("O módulo PRAGPNREL não foi carregado.")
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(20)
-                Loop
-            End Sub)
+    Private Shared Sub Prepara(ByVal oMDI As MDI)
         ' The sign-in host's part: the session's ticket, which the service clients send.
         CFunGen.pSysComInterno.SetObjSessao("LG30JV3gT30", "T1")
         ' The GPN module the service clients work for (in the program, PRILAREN's).
-        ZALVORO.CGpnGen.goGeral = Modulo
+        ZALVORO.CGpnGen.goGeral = Modulo(oMDI)
         ' The user's preference of the main window: the lists keep their criteria shown after a
         ' search.
-        Modulo.ObjInterface.NaoAutoOcultarPainelCriterios = True
-    End Sub
-
-    ''' <summary>
-    ''' Runs the action; every modal window that opens meanwhile is closed, and its texts returned.
-    ''' </summary>
-    Friend Shared Function FechaDialogos(ByVal oAcao As Action) As String
-        Dim sDialogos As String = ""
-        Dim oGuarda As New Timer With {.Interval = 200}
-        AddHandler oGuarda.Tick, Sub()
-                                     For Each oJanela As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                         If oJanela.Modal Then
-                                             sDialogos &= Textos(oJanela) & vbNewLine
-                                             oJanela.Close()
-                                         End If
-                                     Next
-                                 End Sub
-        oGuarda.Start()
-        Try
-            oAcao()
-        Finally
-            oGuarda.Stop()
-        End Try
-        Return sDialogos
-    End Function
-
-    Private Shared Function Textos(ByVal oControle As Control) As String
-        Dim sTexto As String = oControle.Text
-        For Each oFilho As Control In oControle.Controls
-            sTexto &= "|" & Textos(oFilho)
-        Next
-        Return sTexto
-    End Function
-
-    ''' <summary>
-    ''' Clicks a button of the list (its search "btnLocalizar") as the user would.
-    ''' </summary>
-    Friend Shared Sub Clica(ByVal oControle As Control, ByVal sNome As String)
-        Dim oBotao As Button = oControle.Controls.Find(sNome, True).OfType(Of Button).First()
-        oBotao.PerformClick()
-        Application.DoEvents()
+        Modulo(oMDI).ObjInterface.NaoAutoOcultarPainelCriterios = True
     End Sub
 
 End Class

@@ -25,7 +25,7 @@ Public Class TabelasTests
                     If oJanela.GetType.Name <> "frmTipoDocumento" Then Return False
                     Programa.Controle(Of prTextBox)(oJanela, "prsigla").Text = "NotifPessoal"
                     Programa.Controle(Of prTextBox)(oJanela, "prdescricao").Text = "Notificação Pessoal"
-                    Programa.Clica(oJanela, "btnOK")
+                    Programa.ClicaDepois(oJanela, "btnOK")
                     Return True
                 End Function)
             Assert.True(sDialogos.Contains("Registro incluído com sucesso!"), sDialogos)
@@ -52,7 +52,7 @@ Public Class TabelasTests
                 Function(oJanela As Form)
                     If oJanela.GetType.Name <> "frmCadastroTexto" Then Return False
                     Programa.Controle(Of prTextBox)(oJanela, "txtDescricao").Text = "Cabeçalho novo"
-                    Programa.Clica(oJanela, "btnOK")
+                    Programa.ClicaDepois(oJanela, "btnOK")
                     Return True
                 End Function)
             Assert.True(bSalvou, sDialogos)
