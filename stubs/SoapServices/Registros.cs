@@ -66,6 +66,8 @@ namespace SoapServices
                 else if (ed == null) ed = v;
                 else if (segundo == null) segundo = v;
             }
+            // A plain value beside an ED is an option of the operation (obtemDocumentoArmazenado(ed, True)), no criterion.
+            if (ed != null) valores.Clear();
             var edTipo = ed == null ? null : TipoDe(membros.First(m => Valor(m, pedido) == ed));
 
             var resposta = Activator.CreateInstance(op.TipoResposta);
@@ -79,6 +81,7 @@ namespace SoapServices
                 Registro guardado = null;
                 if (verbo == "inclui" && ed != null)
                 {
+                    Completa(ed, lista);
                     var chave = Chave(ed.GetType());
                     if (chave != null && Vazio(Texto(Valor(chave, ed))))
                     {
@@ -109,12 +112,27 @@ namespace SoapServices
                     {
                         // Marked inactive where the record has the flag, removed otherwise; exclui always removes.
                         var ativo = op.Nome.StartsWith("exclui") ? null : r.Dados.Element("indAtivo") ?? r.Dados.Element("ativo");
-                        if (ativo == null) lista.Remove(r); else ativo.Value = ativo.Name.LocalName == "ativo" ? "0" : "N";
-                        feito += (ativo == null ? "removed " : "marked ") + Mostra(r) + " ";
+                        // cancela… keeps a record without the flag, marked cancelled (see Cancelado).
+                        var marcado = ativo == null && op.Nome.StartsWith("cancela") && Cancelado(r, ed.GetType());
+                        if (ativo != null) ativo.Value = ativo.Name.LocalName == "ativo" ? "0" : "N";
+                        else if (!marcado) lista.Remove(r);
+                        feito += (ativo == null && !marcado ? "removed " : "marked ") + Mostra(r) + " ";
                     }
                     resultado = Converte(achados, tipoRetorno, null);
                 }
-                else if (verbo == "lista")
+                else if (verbo == "executa" && ed != null)
+                {
+                    // Stored as sent: its fields sent replace those of the record with its key, or it is added.
+                    Audita(ed, false);
+                    var i = lista.FindIndex(r => MesmaChave(r, ed));
+                    if (i >= 0) Mescla(lista[i].Dados, ParaXml(ed)); else lista.Add(new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) });
+                    guardado = lista[i >= 0 ? i : lista.Count - 1];
+                    feito = (i >= 0 ? "updated " : "stored ") + Mostra(guardado);
+                    // A text reply tells what was done: the operation, then the record's lines.
+                    var linhas = new[] { op.Nome + ": " + guardado.Tipo }.Concat(Linhas(guardado.Dados)).ToArray();
+                    resultado = tipoRetorno == typeof(string) ? (object)string.Join(Environment.NewLine, linhas) : tipoRetorno == typeof(string[]) ? linhas : Converte(new[] { guardado }, tipoRetorno, null);
+                }
+                else if (verbo == "lista" || verbo == "valida")
                 {
                     var filtro = ed == null ? null : ParaXml(ed);
                     // The records of the kind the reply lists (a document is made of a record of any
@@ -124,6 +142,8 @@ namespace SoapServices
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
                         && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
                     resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
+                    // valida… answers with the record the ED names, or else with the ED sent.
+                    if (resultado == null && verbo == "valida" && tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed)) resultado = ed;
                     var n = resultado == null ? 0 : resultado is Array || ListaPropria(tipoRetorno, lista) != null ? achados.Count : 1;
                     feito = "returned " + n + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
                         + (achados.Count == 0 ? "" : ": " + string.Join(" ", achados.Take(5).Select(Mostra)) + (achados.Count > 5 ? " …" : ""));
@@ -168,13 +188,82 @@ namespace SoapServices
             Atribui(m, ed, ctr);
         }
 
+        /// <summary>
+        /// What the back end fills in an ED it stores: with no indAtivo/ativo sent it is active; an
+        /// empty situation (cod…Situac…) is the first, 1; an empty formatted code (codXFormatado) is
+        /// made of its seqX (the next one when empty) and anoX (this year when empty): "00001-2024".
+        /// </summary>
+        static void Completa(object ed, List<Registro> lista)
+        {
+            var campos = Campos(ed.GetType()).Where(m => Simples(TipoDe(m))).ToList();
+            var xml = ParaXml(ed);
+            Func<MemberInfo, string> valor = m => (string)xml.Element(NomeXml(m));
+            foreach (var m in campos.Where(c => (c.Name == "indAtivo" || c.Name == "ativo") && string.IsNullOrWhiteSpace(valor(c))))
+                Atribui(m, ed, TipoDe(m) == typeof(string) ? "S" : TipoDe(m) == typeof(bool) ? (object)true : 1m);
+            foreach (var m in campos.Where(c => c.Name.StartsWith("cod") && c.Name.Contains("Situac") && TipoDe(c) != typeof(string) && Vazio(valor(c))))
+                Atribui(m, ed, 1m);
+            foreach (var f in campos.Where(c => c.Name.StartsWith("cod") && c.Name.EndsWith("Formatado") && TipoDe(c) == typeof(string) && Vazio(valor(c))))
+            {
+                var x = f.Name.Substring(3, f.Name.Length - 3 - "Formatado".Length);
+                var seq = campos.FirstOrDefault(c => c.Name == "seq" + x);
+                var ano = campos.FirstOrDefault(c => c.Name == "ano" + x);
+                if (seq == null || ano == null) continue;
+                if (Vazio(valor(seq)))
+                    Atribui(seq, ed, lista.Where(r => DoTipo(r, ed.GetType())).Select(r => Numero((string)r.Dados.Element(seq.Name))).DefaultIfEmpty(0).Max() + 1);
+                if (Vazio(valor(ano))) Atribui(ano, ed, (decimal)DateTime.Now.Year);
+                Atribui(f, ed, Texto(Valor(seq, ed)).PadLeft(5, '0') + "-" + Texto(Valor(ano, ed)));
+            }
+        }
+
+        /// <summary>
+        /// Marks a record without an active flag cancelled, keeping it: its cancellation date
+        /// (dthCancel…) is now, and its situation takes the code the setting "Cancelado" gives
+        /// ("codGddSituacOfi=3"). False when its type has neither.
+        /// </summary>
+        static bool Cancelado(Registro r, Type tipo)
+        {
+            var marcado = false;
+            foreach (var m in Campos(tipo).Where(c => c.Name.StartsWith("dthCancel") && (Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)) == typeof(DateTime)))
+            {
+                Define(r.Dados, NomeXml(m), Texto(DateTime.Now));
+                marcado = true;
+            }
+            foreach (var par in (System.Configuration.ConfigurationManager.AppSettings["Cancelado"] ?? "").Split(';').Select(p => p.Split('=')).Where(p => p.Length == 2))
+                if (Campos(tipo).Any(c => NomeXml(c) == par[0].Trim()))
+                {
+                    Define(r.Dados, par[0].Trim(), par[1].Trim());
+                    marcado = true;
+                }
+            return marcado;
+        }
+
+        static void Define(XElement registro, string campo, string valor)
+        {
+            var e = registro.Element(campo);
+            if (e == null) registro.Add(new XElement(campo, valor)); else e.Value = valor;
+        }
+
+        /// <summary>The filled fields sent replace the record's (a nested ED field by field; repeated fields as a whole).</summary>
+        static void Mescla(XElement registro, XElement enviado)
+        {
+            foreach (var grupo in enviado.Elements().Where(e => !SemValor(e)).GroupBy(e => e.Name.LocalName).ToList())
+            {
+                var antes = registro.Elements(grupo.Key).ToList();
+                if (grupo.Count() == 1 && antes.Count == 1 && grupo.First().HasElements && antes[0].HasElements) { Mescla(antes[0], grupo.First()); continue; }
+                antes.ForEach(e => e.Remove());
+                registro.Add(grupo.Select(e => new XElement(e)));
+            }
+        }
+
         static string Verbo(string op)
         {
             foreach (var v in new[] { "inclui", "grava", "salva" }) if (op.StartsWith(v)) return "inclui";
             if (op == "gera") return "inclui";
             if (op.StartsWith("altera") || op.StartsWith("confirma")) return "altera";
+            if (op.StartsWith("executa") || op.StartsWith("edita")) return "executa";
+            if (op.StartsWith("valida")) return "valida";
             foreach (var v in new[] { "desativa", "exclui", "cancela" }) if (op.StartsWith(v)) return "desativa";
-            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza" }) if (op.StartsWith(v)) return "lista";
+            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza", "habilita" }) if (op.StartsWith(v)) return "lista";
             if (op.StartsWith("prepara")) return "prepara";
             if (op.StartsWith("adiciona")) return "adiciona";
             return "";
@@ -252,25 +341,122 @@ namespace SoapServices
 
         /// <summary>
         /// Every non-empty field of the filter is in the record with the same value (nested EDs
-        /// alike). Given the record's type, a field that type does not have is no criterion
-        /// (abaPesquisa of a search ED, matched against pesquisaProcessoED records).
+        /// alike). Given the record's type, a field the record does not hold is read as the back
+        /// end reads a search ED: a list (listaCodTpProcPenl) as "one of" on its field, a bound of
+        /// a period (dataInicial/dataFinal) on the record's date, a field the type lacks under
+        /// another name of the type (codTpProcPenl: codTipoProcessoPenalidade), or else as no
+        /// criterion (abaPesquisa); search modes (tipoConsulta, consulta…) are none either.
         /// </summary>
         static bool Casa(XElement filtro, XElement registro, Type tipo = null)
         {
             foreach (var f in filtro.Elements())
             {
-                if (ignorados.Contains(f.Name.LocalName) || SemValor(f)) continue;
+                var n = f.Name.LocalName;
+                if (ignorados.Contains(n) || SemValor(f) || Modo(n)) continue;
                 Type sub = null;
+                if (tipo != null && !Simples(tipo) && !f.HasElements && registro.Element(n) == null)
+                {
+                    // A list of values (listaCodTpProcPenl) selects the records whose field (codTpProcPenl) is one of them.
+                    if (n.Length > 5 && n.StartsWith("lista") && char.IsUpper(n[5]))
+                    {
+                        if (f.ElementsBeforeSelf(f.Name).Any()) continue;
+                        var alvo = char.ToLowerInvariant(n[5]) + n.Substring(6);
+                        var valores = filtro.Elements(f.Name).Select(e => e.Value).ToList();
+                        var campoAlvo = registro.Element(alvo);
+                        if (Campos(tipo).Any(m => NomeXml(m) == alvo) && (campoAlvo == null || !valores.Any(v => Igual(campoAlvo.Value, v)))) return false;
+                        continue;
+                    }
+                    // A bound of a period (dataInicial, dataFinal) on the record's date.
+                    bool inicial;
+                    var data = Limite(f, tipo, out inicial);
+                    if (data != null)
+                    {
+                        var d = registro.Element(NomeXml(data));
+                        if (d == null || Vazio(d.Value) || (inicial ? Data(d.Value) < Data(f.Value) : Data(d.Value) > Data(f.Value))) return false;
+                        continue;
+                    }
+                }
                 if (tipo != null && !Simples(tipo))
                 {
-                    var campo = Campos(tipo).FirstOrDefault(m => NomeXml(m) == f.Name.LocalName);
+                    var campo = Campos(tipo).FirstOrDefault(m => NomeXml(m) == n);
+                    if (campo == null && !f.HasElements)
+                    {
+                        // A field the record holds all the same (in a nested ED, or seeded beside its type's fields),
+                        // or the record's field of another name (codTipoProcessoPenalidade for codTpProcPenl).
+                        var guardados = registro.Descendants(n).Where(e => !e.HasElements).ToList();
+                        campo = guardados.Count > 0 ? null : OutroNome(n, tipo);
+                        if (campo != null) guardados = registro.Elements(NomeXml(campo)).ToList();
+                        if ((guardados.Count > 0 || campo != null) && !guardados.Any(e => Igual(e.Value, f.Value))) return false;
+                        continue;
+                    }
                     if (campo == null) continue;
                     sub = TipoDe(campo).IsArray ? TipoDe(campo).GetElementType() : TipoDe(campo);
                 }
-                var nos = registro.Elements(f.Name.LocalName);
+                var nos = registro.Elements(n);
                 if (f.HasElements ? !nos.Any(r => Casa(f, r, sub)) : !nos.Any(r => Igual(r.Value, f.Value))) return false;
             }
             return true;
+        }
+
+        /// <summary>A field that tells how to search, not what (tipoConsulta, consultaEndereco of a driver search).</summary>
+        static bool Modo(string nome)
+        {
+            return nome == "tipoConsulta" || (nome.StartsWith("consulta") && nome.Length > 8 && char.IsUpper(nome[8]));
+        }
+
+        /// <summary>
+        /// The date field of the record's type that a bound of a period names (dataInicial, dataFinal:
+        /// its first date; dataInicialMigracao: dthMigracao); inicial tells the lower bound.
+        /// </summary>
+        static MemberInfo Limite(XElement f, Type tipo, out bool inicial)
+        {
+            var m = System.Text.RegularExpressions.Regex.Match(f.Name.LocalName, "^([a-z]+)([A-Za-z]*?)(Inicial|Inicio|Ini|Final|Fim)([A-Z][A-Za-z0-9]*)?$");
+            inicial = m.Success && m.Groups[3].Value.StartsWith("Ini");
+            if (!m.Success || Data(f.Value) == null) return null;
+            var resto = m.Groups[2].Value + m.Groups[4].Value;
+            var datas = Campos(tipo).Where(c => (Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)) == typeof(DateTime)
+                && !System.Text.RegularExpressions.Regex.IsMatch(c.Name, "(Inicial|Inicio|Ini|Final|Fim)")).ToList();
+            return resto.Length == 0 ? datas.FirstOrDefault() : datas.FirstOrDefault(c => c.Name.Substring(Prefixo(c.Name).Length) == resto);
+        }
+
+        static DateTime? Data(string s)
+        {
+            DateTime d;
+            return s != null && s.Contains("-") && DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, out d) ? d.Date : (DateTime?)null;
+        }
+
+        /// <summary>
+        /// The field of the record's type that a search field names otherwise: the same first word
+        /// and the rest of one abbreviating the other (codTpProcPenl: codTipoProcessoPenalidade;
+        /// codIndivKgid251: codIndiv; cnhRegistroKgid251: cnh).
+        /// </summary>
+        static MemberInfo OutroNome(string nome, Type tipo)
+        {
+            var prefixo = Prefixo(nome);
+            var resto = nome.Substring(prefixo.Length);
+            return Campos(tipo).Where(c => Simples(TipoDe(c)) && Prefixo(NomeXml(c)) == prefixo).FirstOrDefault(c =>
+            {
+                var outro = NomeXml(c).Substring(prefixo.Length);
+                return resto.Length == 0 || outro.Length == 0 || Palavras(resto, outro) || Palavras(outro, resto);
+            });
+        }
+
+        /// <summary>The words of a name (Tp Proc Penl) abbreviate, in order, words of the other (Tipo Processo Penalidade).</summary>
+        static bool Palavras(string abreviacao, string nome)
+        {
+            Func<string, List<string>> palavras = t => System.Text.RegularExpressions.Regex.Matches(t, "[A-Z][^A-Z]*").Cast<System.Text.RegularExpressions.Match>().Select(m => m.Value).ToList();
+            var curtas = palavras(abreviacao);
+            int j = 0;
+            foreach (var p in palavras(nome)) if (j < curtas.Count && Abrevia(curtas[j], p)) j++;
+            return curtas.Count > 0 && j == curtas.Count;
+        }
+
+        /// <summary>The first word of a field's name: its leading lower-case letters (cod, nroInt → nro, dth).</summary>
+        static string Prefixo(string nome)
+        {
+            int i = 0;
+            while (i < nome.Length && char.IsLower(nome[i])) i++;
+            return nome.Substring(0, i);
         }
 
         /// <summary>A value sent alone: the field the operation names after "Por", else any field of the record.</summary>
