@@ -220,3 +220,9 @@ CREATE TABLE TEXTOPADRAO (codigo INTEGER PRIMARY KEY, cliente TEXT, cod_servico 
 INSERT INTO TEXTOPADRAO VALUES (1, '*', 2, 3, '3', 'RECURSO DEFERIDO', 'Recurso deferido. Arquive-se o processo de penalidade.');
 INSERT INTO TEXTOPADRAO VALUES (2, '*', 2, 3, '4', 'RECURSO INDEFERIDO', 'Recurso indeferido. Mantida a penalidade aplicada.');
 INSERT INTO TEXTOPADRAO VALUES (3, '*', 2, 3, '5', 'RECURSO INTEMPESTIVO', 'Recurso não conhecido por intempestividade.');
+INSERT INTO TEXTOPADRAO VALUES (4, '*', 1, 3, '1', 'DEFESA DEFERIDA', 'Defesa prévia deferida. Arquive-se o processo de suspensão.');
+INSERT INTO TEXTOPADRAO VALUES (5, '*', 1, 3, '2', 'DEFESA INDEFERIDA', 'Defesa prévia indeferida. Prossiga-se com a imposição da penalidade.');
+INSERT INTO TEXTOPADRAO VALUES (6, '*', 4, 3, '8', 'DEFESA DEFERIDA', 'Defesa prévia deferida. Arquive-se o processo de cassação.');
+INSERT INTO TEXTOPADRAO VALUES (7, '*', 4, 3, '9', 'DEFESA INDEFERIDA', 'Defesa prévia indeferida. Prossiga-se com a cassação.');
+INSERT INTO TEXTOPADRAO VALUES (8, '*', 7, 3, '14', 'DEFESA DEFERIDA', 'Defesa prévia deferida. Arquive-se o processo.');
+INSERT INTO TEXTOPADRAO VALUES (9, '*', 7, 3, '15', 'DEFESA INDEFERIDA', 'Defesa prévia indeferida. Prossiga-se com o processo.');
