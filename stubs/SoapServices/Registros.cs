@@ -163,6 +163,7 @@ namespace SoapServices
                 // A document (pdfED) asked for is made of the record stored, or else of the ED sent.
                 if (Documento(tipoRetorno) && verbo != "lista" && ed != null)
                 {
+                    if (verbo == "inclui" && guardado != null) feito += Arquiva(guardado, ed.GetType(), op.Servico);
                     resultado = Pdf(guardado ?? new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) }, tipoRetorno);
                     if (guardado != null) feito += "; made its document";
                 }
@@ -235,6 +236,25 @@ namespace SoapServices
                     marcado = true;
                 }
             return marcado;
+        }
+
+        /// <summary>
+        /// A record stored with its document (gera of a letter) keeps it as the back end does: as a
+        /// documentoArmazenadoED of the documents' service beside its own (GpnDocumentoArmazenado
+        /// beside GpnOficio) holding the document's text, whose number the record takes.
+        /// </summary>
+        static string Arquiva(Registro r, Type tipo, string servico)
+        {
+            var campo = Campos(tipo).FirstOrDefault(m => m.Name == "nroIntDocArmazenado");
+            var nome = r.Tipo.EndsWith("ED") ? r.Tipo.Substring(0, r.Tipo.Length - 2) : r.Tipo;
+            if (campo == null || !Vazio((string)r.Dados.Element(campo.Name)) || !servico.EndsWith(nome, StringComparison.OrdinalIgnoreCase)) return "";
+            var docs = Lista(servico.Substring(0, servico.Length - nome.Length) + "DocumentoArmazenado");
+            var n = docs.Where(d => d.Tipo == "documentoArmazenadoED").Select(d => Numero((string)d.Dados.Element("nroIntDocArmazenado"))).DefaultIfEmpty(0).Max() + 1;
+            var texto = (string)r.Dados.Element("texto");
+            docs.Add(new Registro { Tipo = "documentoArmazenadoED", Dados = new XElement("documentoArmazenadoED", new XElement("dthInclusao", Texto(DateTime.Now)),
+                new XElement("nroIntDocArmazenado", n), new XElement("texto", string.IsNullOrWhiteSpace(texto) ? string.Join("\n", Linhas(r.Dados)) : texto)) });
+            Define(r.Dados, campo.Name, n.ToString(CultureInfo.InvariantCulture));
+            return "; kept its document as documentoArmazenadoED " + n;
         }
 
         static void Define(XElement registro, string campo, string valor)
