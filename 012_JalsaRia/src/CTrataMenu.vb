@@ -321,11 +321,11 @@ Public Class CTrataMenu
             End If
             If TypeOf (sender) Is ToolStripMenuItem Then
                 For a = 0 To menuContexto.Items.Count - 1
-                    ' Adding an item to another ToolStrip collection removes it from its
-                    ' current owner, so index 0 always holds the next item. The loop count is
-                    ' read once, before the first move. Every context menu item ends up under
-                    ' the Actions menu.
-                    sender.DropDownItems.Add(menuContexto.Items.Item(0))
+                    ' Inserting an item into another ToolStrip collection removes it from its
+                    ' current owner (under Mono, Add does not), so index 0 always holds the next
+                    ' item. The loop count is read once, before the first move. Every context
+                    ' menu item ends up under the Actions menu.
+                    sender.DropDownItems.Insert(sender.DropDownItems.Count, menuContexto.Items.Item(0))
                 Next
             End If
         Catch ex As Exception
@@ -350,8 +350,11 @@ Public Class CTrataMenu
                 For a = 0 To CInt(sender.DropDownItems.Count - 1)
                     ' This reverses the move made on opening. Each pass takes the first
                     ' remaining drop-down item back into the context menu, in the same order.
-                    menuContexto.Items.Add(sender.DropDownItems(0))
+                    menuContexto.Items.Insert(menuContexto.Items.Count, sender.DropDownItems(0))
                 Next
+                ' The layout makes the context menu each item's strip again: a clicked item
+                ' closes its strip after raising Click, and under Mono it needs one then.
+                menuContexto.PerformLayout()
             End If
         Catch ex As Exception
             CFunGen.TrataErro(ex)
@@ -728,9 +731,9 @@ Public Class CTrataMenu
             If CType(menuContexto.Items.Item(sName), ToolStripMenuItem).DropDownItems.Count > 0 Then
                 For b = 0 To CType(menuContexto.Items.Item(sName), ToolStripMenuItem).DropDownItems.Count - 1
                     ' This moves the submenu items, not copies of them, into the button's
-                    ' menu. Until ResetaSubMenuBotao moves them back, the context menu entry
-                    ' has no children.
-                    menuBotao.Items.Add(CType(menuContexto.Items.Item(sName), ToolStripMenuItem).DropDownItems.Item(0))
+                    ' menu (Insert takes each out of the entry's submenu). Until
+                    ' ResetaSubMenuBotao moves them back, the context menu entry has no children.
+                    menuBotao.Items.Insert(menuBotao.Items.Count, CType(menuContexto.Items.Item(sName), ToolStripMenuItem).DropDownItems.Item(0))
                 Next
                 ' Raised after the items are moved and before the menu is shown, so handlers
                 ' see the items in menuBotao.
@@ -753,9 +756,13 @@ Public Class CTrataMenu
 
             For a = 0 To menuBotao.Items.Count - 1
                 ' The items go back under the context menu entry named sNomeMenu. Index 0 is
-                ' read each pass because each Add takes the item out of menuBotao.
-                CType(menuContexto.Items.Item(sNomeMenu), ToolStripMenuItem).DropDownItems.Add(menuBotao.Items.Item(0))
+                ' read each pass because each Insert takes the item out of menuBotao.
+                With CType(menuContexto.Items.Item(sNomeMenu), ToolStripMenuItem).DropDownItems
+                    .Insert(.Count, menuBotao.Items.Item(0))
+                End With
             Next
+            ' The layout makes the entry's submenu each item's strip again, as in VoltaMenuMDI.
+            CType(menuContexto.Items.Item(sNomeMenu), ToolStripMenuItem).DropDown.PerformLayout()
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
