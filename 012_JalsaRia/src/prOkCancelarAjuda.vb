@@ -2,7 +2,8 @@
 ''' The OK, Cancelar and Ajuda buttons of an edit form. OK only raises OKClick; the form's handler
 ''' saves and closes. Cancelar raises CancelarClick and then closes the form, unless a handler
 ''' cancels the closing. Ajuda opens the help of the form's caption. The buttons stand one under
-''' the other, or side by side when the control is wider than tall.
+''' the other, or side by side when the control is a bar too low for two of them (the font scaling
+''' of a form can leave a designed 75x81 column wider than tall).
 ''' </summary>
 Public Class prOkCancelarAjuda
     Inherits System.Windows.Forms.UserControl
@@ -89,7 +90,7 @@ Public Class prOkCancelarAjuda
     Private Sub prOkCancelarAjuda_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim iPos As Integer = 0
         For Each oBotao As prButton In New prButton() {btnOK, btnCancelar, btnAjuda}
-            If Me.Width > Me.Height Then
+            If Me.Height < 2 * oBotao.Height Then
                 oBotao.Location = New Point(iPos, 0)
                 iPos += oBotao.Width + 6
             Else
