@@ -554,6 +554,7 @@ Partial Public Class prLista
                                 End If
                             Next
                         Next
+                        mListaAuxItens.Clear()
                     End If
 
                 End If

@@ -415,7 +415,7 @@ Partial Public Class prLista
     'no layout desses controles. Abaixo estão criadas algumas variaveis
     'que vão ajudar a resolver esses problemas de layout
     Private moFrameSubLista As Object
-    Private mListaAuxItens As List(Of CItemMenu)
+    Private mListaAuxItens As New List(Of CItemMenu)
     ''' <summary>
     ''' Until it is assigned, this holds the Point default of (0, 0).
     ''' </summary>
