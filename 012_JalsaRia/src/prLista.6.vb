@@ -297,15 +297,15 @@ Partial Public Class prLista
 	End Function
 
 	''' <summary>
-	''' ByRef. A header text matched without regard to case replaces the caller's value with the
-	''' column Name, so later grid lookups use the Name.
+	''' ByRef. A Name or header text matched without regard to case (Mono's Contains minds it)
+	''' replaces the caller's value with the column Name, so later grid lookups use the Name.
 	''' </summary>
 	Private Sub ValidaColuna(ByRef coluna As String)
 		Dim i As Integer
 		Try
 			If dgvLista.Columns.Contains(coluna) = False Then
 				For i = 0 To dgvLista.Columns.Count - 1
-					If dgvLista.Columns.Item(i).HeaderText.ToUpper = coluna.ToUpper Then
+					If dgvLista.Columns.Item(i).HeaderText.ToUpper = coluna.ToUpper OrElse dgvLista.Columns.Item(i).Name.ToUpper = coluna.ToUpper Then
 						coluna = dgvLista.Columns.Item(i).Name
 						Exit Sub
 					End If
