@@ -213,9 +213,14 @@ Public Class prEditorRTF
     End Sub
 
     Private Sub AtualizaAlinhamento()
-        chkAlignLeft.Checked = (rtfRichTextBox.SelectionAlignment = HorizontalAlignment.Left)
-        chkAlignCenter.Checked = (rtfRichTextBox.SelectionAlignment = HorizontalAlignment.Center)
-        chkAlignRight.Checked = (rtfRichTextBox.SelectionAlignment = HorizontalAlignment.Right)
+        ' Mono's RichTextBox throws reading the alignment where the text has wrapped to another
+        ' line; the boxes then keep what they show.
+        Try
+            chkAlignLeft.Checked = (rtfRichTextBox.SelectionAlignment = HorizontalAlignment.Left)
+            chkAlignCenter.Checked = (rtfRichTextBox.SelectionAlignment = HorizontalAlignment.Center)
+            chkAlignRight.Checked = (rtfRichTextBox.SelectionAlignment = HorizontalAlignment.Right)
+        Catch ex As NullReferenceException
+        End Try
     End Sub
 
 End Class
