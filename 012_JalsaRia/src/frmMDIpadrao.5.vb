@@ -370,6 +370,8 @@ Err_Renamed:
     '  'Help topics
     Private Sub ContentsToolStripMenuItem_Click()
         Try
+            ' The help of the active window, or the application's when no window is open.
+            objAjuda.TrataAjuda(If(Me.ActiveMdiChild Is Nothing, objPRP.Title, Me.ActiveMdiChild.Text))
         Catch
             goFunGen.TrataErro("gsubTopicosAjuda", Err)
         End Try
