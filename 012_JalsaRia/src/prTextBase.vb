@@ -441,6 +441,12 @@ Public MustInherit Class prTextBase
 
     End Sub
 
+    Private Sub MaskedTextBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MaskedTextBox1.MouseDown
+        ' Under Mono a click on the masked box after a modal window has closed (a refusal of the
+        ' form's OK) leaves the keyboard focus nowhere, so no key could correct it; the box takes it.
+        If Not MaskedTextBox1.Focused Then MaskedTextBox1.Focus()
+    End Sub
+
     Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown, MaskedTextBox1.KeyDown
         Try
             If e.Control Or e.Shift Then
