@@ -23,8 +23,8 @@ Partial Public Class prLista
             End If
             btnLocalizar.Enabled = True
             ' The criteria panel is hidden after every search unless the interface option
-            ' NaoAutoOcultarPainelCriterios is set.
-            If Not goMDI.objInterface.NaoAutoOcultarPainelCriterios Then
+            ' NaoAutoOcultarPainelCriterios is set (a list without a main window has no option).
+            If goMDI Is Nothing OrElse goMDI.objInterface Is Nothing OrElse Not goMDI.objInterface.NaoAutoOcultarPainelCriterios Then
                 btnEscondeCriterios_Click(btnLocalizar, New System.EventArgs)
             End If
         Catch ex As Exception
