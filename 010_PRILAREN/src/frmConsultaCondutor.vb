@@ -12,9 +12,10 @@ Public Class frmConsultaCondutor
         Try
 
             Detalhes = New ucConsultaCondutor(True, condutorED, False, "")
+            ' The form takes the control's designed size first (Mono grows it only to the control's
+            ' minimum): GrowOnly lets it enlarge to fit the docked control but never shrink.
+            Me.ClientSize = Detalhes.Size
             Detalhes.Dock = DockStyle.Fill
-            ' GrowOnly lets the form enlarge to fit the docked control but never shrink below its
-            ' designed size.
             Me.AutoSize = True
             Me.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowOnly
             Me.Controls.Add(Detalhes)

@@ -1896,8 +1896,6 @@ Partial Class frmHistoricoPenalidade
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(748, 406)
         Me.Controls.Add(Me.PrFrame1)
         Me.Controls.Add(Me.PrOk)

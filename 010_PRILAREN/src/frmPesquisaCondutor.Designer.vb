@@ -440,8 +440,6 @@ Partial Class frmPesquisaCondutor
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(698, 521)
         Me.Controls.Add(Me.PrLista1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
