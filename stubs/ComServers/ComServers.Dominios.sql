@@ -220,3 +220,30 @@ CREATE TABLE TEXTOPADRAO (codigo INTEGER PRIMARY KEY, cliente TEXT, cod_servico 
 INSERT INTO TEXTOPADRAO VALUES (1, '*', 2, 3, '3', 'RECURSO DEFERIDO', 'Recurso deferido. Arquive-se o processo de penalidade.');
 INSERT INTO TEXTOPADRAO VALUES (2, '*', 2, 3, '4', 'RECURSO INDEFERIDO', 'Recurso indeferido. Mantida a penalidade aplicada.');
 INSERT INTO TEXTOPADRAO VALUES (3, '*', 2, 3, '5', 'RECURSO INTEMPESTIVO', 'Recurso não conhecido por intempestividade.');
+
+-- The store of the requests module's stand-in (PRAGPDREQ): the GPD requests, each with its service
+-- (GPDSERVICO), situation (GPDSITUACAOREQ), routing (GPDENCAMINHAMENTO) and destination, whether
+-- it went to the rapporteur (ind_enc_relator 1), ativo (2: removed), the case and driver it
+-- belongs to, and its judgment (result GPDRESULTSERV, opinion, standard text, date yyyymmdd).
+-- Seeded with the requests of the sample cases 1001 and 1002.
+CREATE TABLE GPDREQUERIMENTO (nro_req INTEGER PRIMARY KEY, cod_servico INTEGER, cod_situacao INTEGER, nro_int_encam INTEGER, destino TEXT, ind_enc_relator INTEGER, ativo INTEGER, cod_processo INTEGER, cod_indiv INTEGER, requerente TEXT, nro_int_result_serv INTEGER, parecer TEXT, cod_texto_exec INTEGER, samd_execucao TEXT, observacao TEXT);
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000011, 1, 2, 2, 'JULGAMENTO', 1, 1, 1001, 5001, 'JOSE DA SILVA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000022, 2, 2, 2, 'JARI', 1, 1, 1001, 5001, 'JOSE DA SILVA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000033, 1, 1, 1, 'PROTOCOLO', 0, 1, 1002, 5002, 'MARIA SOUZA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000044, 8, 2, 2, 'RECOLHIMENTO', 0, 1, 1001, 5001, 'JOSE DA SILVA');
+
+-- The history of each request: a line per routing (sequence), with the date and time
+-- (yyyymmdd, hhmmss), the routing and destination, the operator and the text.
+CREATE TABLE GPDHISTORICOREQ (nro_req INTEGER, seq_encam INTEGER, samd_encam TEXT, samd_trans TEXT, hms_trans INTEGER, nro_int_encam INTEGER, destino TEXT, operador TEXT, txt_hist TEXT, PRIMARY KEY (nro_req, seq_encam));
+INSERT INTO GPDHISTORICOREQ VALUES (20260000011, 1, '20260302', '20260302', 93000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (20260000011, 2, '20260303', '20260303', 101500, 2, 'JULGAMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+INSERT INTO GPDHISTORICOREQ VALUES (20260000022, 1, '20260310', '20260310', 140000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (20260000022, 2, '20260311', '20260311', 90500, 2, 'JARI', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+INSERT INTO GPDHISTORICOREQ VALUES (20260000033, 1, '20260305', '20260305', 113000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (20260000044, 1, '20260312', '20260312', 160000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (20260000044, 2, '20260312', '20260312', 161000, 2, 'RECOLHIMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+
+-- The routings of a homologated CNH seizure (the keys HabRecRecolhimentoCnh's
+-- obtemChaveInternaEncaminhamentoAutomatico gives).
+INSERT INTO GPDENCAMINHAMENTO VALUES (11, 'ENCAMINHADO AO COFRE', 'ENCAMCOFRE');
+INSERT INTO GPDENCAMINHAMENTO VALUES (12, 'ENCAMINHADO PARA FRAGMENTAÇÃO', 'ENCAMFRAG');

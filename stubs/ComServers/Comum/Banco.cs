@@ -97,6 +97,24 @@ namespace ComServers
         }
 
         /// <summary>
+        /// Runs a statement that changes rows (values as parameters @p0, @p1, ...) and returns how
+        /// many it changed.
+        /// </summary>
+        internal static int Executa(string sSQL, params object[] aValores)
+        {
+            using (SqliteConnection oCon = Abre(Arquivo))
+            using (SqliteCommand oCmd = oCon.CreateCommand())
+            {
+                oCmd.CommandText = sSQL;
+                for (int i = 0; i < aValores.Length; i++)
+                {
+                    oCmd.Parameters.AddWithValue("@p" + i, aValores[i]);
+                }
+                return oCmd.ExecuteNonQuery();
+            }
+        }
+
+        /// <summary>
         /// The tables of the database with their row counts.
         /// </summary>
         internal static List<KeyValuePair<string, long>> Tabelas()

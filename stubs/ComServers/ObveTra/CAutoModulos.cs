@@ -3,15 +3,19 @@
 // <NAME>.Geral in <NAME>.dll beside the program) or else through JalsaRia's CAutoModulosNET,
 // then does what JalsaRia's CGeralPRA asks of its host: Parametros, then ObjInterface and
 // cGlobal, then Logon. The modules are Visual Basic classes this assembly does not reference, so
-// they are called late-bound.
+// they are called late-bound. Besides the modules the program registers, it loads those
+// installed on this machine, listed in the Modulos section of ComServers.settings.xml (here the
+// replacements of the other systems' modules in this assembly: PRAGPDREQ, PRASITINF…).
 namespace ComServers
 {
     using System;
     using System.Collections.Generic;
+    using System.IO;
     using System.Linq;
     using System.Runtime.InteropServices;
     using Microsoft.VisualBasic;
     using Microsoft.VisualBasic.CompilerServices;
+    using System.Xml.Linq;
     using ObveTra;
 
     [ProgId("ObveTra.CAutoModulos"), ComVisible(true), ClassInterface(ClassInterfaceType.None)]
@@ -70,6 +74,7 @@ namespace ComServers
         public void Carregar2(object oFormMDI, object oMenuDestino, object oRelatorios, object oAjuda, object oAppEXE, object oInterface)
         {
             moInterface = oInterface;
+            RegistraInstalados();
             foreach (Registro oReg in moModulos)
             {
                 try
@@ -87,6 +92,24 @@ namespace ComServers
                 {
                     oReg.Modulo = null;
                     Pastas.GravaLog("CAutoModulos.Carregar2 - automódulo " + oReg.Nome + " (" + oReg.ProgId + ") não carregado: " + ex.Message);
+                }
+            }
+        }
+
+        /// <summary>
+        /// Registers the modules installed on this machine (Modulos section of the settings
+        /// file: name, ProgId, application) that are not registered yet.
+        /// </summary>
+        private void RegistraInstalados()
+        {
+            string sArquivo = Path.Combine(Configuracao.PastaAssembly, Configuracao.NomeArquivo);
+            if (!File.Exists(sArquivo)) return;
+            foreach (XElement oModulo in XDocument.Load(sArquivo).Root.Elements("Modulos").Elements("Modulo"))
+            {
+                string sNome = (string)oModulo.Attribute("nome");
+                if (!moModulos.Any(r => string.Equals(r.Nome, sNome, StringComparison.OrdinalIgnoreCase)))
+                {
+                    RegistraAM(sNome, (string)oModulo.Attribute("progId"), (string)oModulo.Attribute("app"));
                 }
             }
         }
