@@ -234,7 +234,7 @@ INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, 
 
 -- The history of each request: a line per routing (sequence), with the date and time
 -- (yyyymmdd, hhmmss), the routing and destination, the operator and the text.
-CREATE TABLE GPDHISTORICOREQ (nro_req INTEGER, seq_encam INTEGER, samd_encam TEXT, samd_trans TEXT, hms_trans INTEGER, nro_int_encam INTEGER, destino TEXT, operador TEXT, txt_hist TEXT, PRIMARY KEY (nro_req, seq_encam));
+CREATE TABLE GPDHISTORICOREQ (nro_req INTEGER, seq_encam INTEGER, samd_encam TEXT, samd_trans TEXT, hms_trans INTEGER, nro_int_encam INTEGER, destino TEXT, operador TEXT, txt_hist TEXT);
 INSERT INTO GPDHISTORICOREQ VALUES (20260000011, 1, '20260302', '20260302', 93000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
 INSERT INTO GPDHISTORICOREQ VALUES (20260000011, 2, '20260303', '20260303', 101500, 2, 'JULGAMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
 INSERT INTO GPDHISTORICOREQ VALUES (20260000022, 1, '20260310', '20260310', 140000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');

@@ -57,10 +57,10 @@ namespace ComServers
                 return Aviso("Operador sem permissão para executar o serviço " + oReq.Sigla + ".");
             }
             int iResultado = Conversions.ToInteger(iNroIntResultServ);
-            DataTable oResultado = Banco.Consulta("SELECT efetiva FROM GPDRESULTSERV WHERE codigo = @p0 AND cod_servico = @p1", iResultado, oReq.CodServico);
+            DataTable oResultado = Banco.Consulta("SELECT efetiva FROM GPDRESULTSERV WHERE codigo = @p0", iResultado);
             if (oResultado.Rows.Count == 0)
             {
-                return Aviso("Resultado " + iResultado + " inválido para o serviço " + oReq.Sigla + ".");
+                return Aviso("Resultado " + iResultado + " inválido.");
             }
             Dictionary<string, object> aCampos = Campos(oDados);
             string sData = aCampos.ContainsKey("DATA-EXECUCAO") ? Conversions.ToString(aCampos["DATA-EXECUCAO"]) : DateTime.Today.ToString("yyyyMMdd");
