@@ -57,6 +57,9 @@ Public Class JulgamentoTests
             Dim iEvento As Integer = Array.FindIndex(asChamadas, Function(l) l.Contains("GpnEvento.executaOperacao") AndAlso l.Contains("codProcesso=1001") AndAlso l.Contains("codigoEventoEnum=JULGAMENTO_DEFESA"))
             Assert.True(iEvento >= 0, String.Join(vbNewLine, asChamadas))
             Assert.Contains(asChamadas.Skip(iEvento), Function(l) l.Contains("GpnProcessoPenalidade.pesquisaProcessoPenalidade") AndAlso l.Contains("codProcessoPenalidade=1001"))
+            ' The row now holds the case as the back end gives it after the judgment.
+            Assert.NotSame(oCaso, oLista.ItemED(0))
+            Assert.Equal(Dados.CodProcesso, CType(oLista.ItemED(0), pesquisaProcessoED).codProcessoPenalidade)
         Finally
             oMDI.Dispose()
         End Try
