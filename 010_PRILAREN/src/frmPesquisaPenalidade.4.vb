@@ -408,8 +408,8 @@ Partial Public Class frmPesquisaPenalidade
                 ' Set only while the request is in flight and cleared on both success and error.
                 mbPesquisando = True
 
-                'zera contador de registros inscritos em uma pesquisa nova
-                If bMais = False Then miContinuacao = 0
+                'zera contador de registros inscritos e a lista em uma pesquisa nova
+                If bMais = False Then miContinuacao = 0 : prLista.LimpaLista()
 
                 Me.Cursor = Cursors.WaitCursor
 

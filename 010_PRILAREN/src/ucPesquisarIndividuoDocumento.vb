@@ -19,6 +19,8 @@ Public Class ucPesquisarIndividuoDocumento
         prTipoDocumento.LabelText = "Documento:"
         prTipoDocumento.LeftControl = 70
         prTipoDocumento.SetBounds(3, 3, 470, 21)
+        ' The items are "text|code": Value reads the code.
+        prTipoDocumento.ValueCol = 1
         prNumero.LabelText = "Número:"
         prNumero.LeftControl = 70
         prNumero.SetBounds(3, 29, 300, 21)

@@ -790,13 +790,14 @@ Public Class MontaCombo
                 Next
 
                 If oTPPs.Length > 0 Then
-                    cboTPP.AddItem(oTPPs)
+                    ' The empty first row (blank text) goes in before the service rows, with the
+                    ' list already bound, so a sorted combo keeps it above them also under Mono,
+                    ' which sorts an item inserted later by its type name. It is not added when the
+                    ' result is empty or Nothing, because an exception is thrown first.
                     cboTPP.DisplayMember = "descricao"
                     cboTPP.ValueMember = "codTpProcPenl"
-                    ' The empty first row is inserted at position 0 only after the list is bound,
-                    ' so it sits above the sorted service rows. It is not added when the result is
-                    ' empty or Nothing, because an exception is thrown first.
-                    cboTPP.AddItem(New GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED, 0)
+                    cboTPP.AddItem(New GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED With {.descricao = ""})
+                    cboTPP.AddItem(oTPPs)
                 Else
                     Throw New Exception("A pesquisa de tipo processo penalidade retornou uma lista vazia.")
                 End If
