@@ -8,15 +8,21 @@ Public Class frmExecRecurso
     Private mlNroReq As Long
     Private miInstancia As Integer
     Private moPpED As GpnProcessoPenalidadeWS.pesquisaProcessoED
+    Private moJulgamento As GpnJulgamentoWS.julgamentoED
 
-    Public Function CarregaForm(ByVal lNroReq As Long, ByVal iCodServ As Integer, ByVal iInstancia As Integer, ByVal oPpED As GpnProcessoPenalidadeWS.pesquisaProcessoED) As Boolean
+    ''' <summary>
+    ''' With oJulgamento (the judgment with the motive of its alteration) OK alters that judgment
+    ''' instead of executing the request.
+    ''' </summary>
+    Public Function CarregaForm(ByVal lNroReq As Long, ByVal iCodServ As Integer, ByVal iInstancia As Integer, ByVal oPpED As GpnProcessoPenalidadeWS.pesquisaProcessoED, Optional ByVal oJulgamento As GpnJulgamentoWS.julgamentoED = Nothing) As Boolean
         Try
+            moJulgamento = oJulgamento
             prExecRecurso.CodigoServico = iCodServ
             mlNroReq = lNroReq
             miInstancia = iInstancia
             moPpED = oPpED
             prProcPenalidade.Text = oPpED.codigoProcessoFormatado
-            Me.Text = "Execução de Recurso de PSDD " & iInstancia & "ª Instância [" & lNroReq & "]"
+            Me.Text = IIf(moJulgamento Is Nothing, "Execução", "Alteração do Julgamento") & " de Recurso de PSDD " & iInstancia & "ª Instância [" & lNroReq & "]"
 
             Dim poGpnRecursoRN As New ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(poGpnRecursoRN)
@@ -62,7 +68,13 @@ Public Class frmExecRecurso
     Private Sub prOK_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOK.OKClick
         Try
             ' If this returns False, the dialog stays open for another try.
-            If prExecRecurso.ExecutarRecurso(mlNroReq, miInstancia, moPpED.nroRequerimentoGpd, False) Then
+            If moJulgamento IsNot Nothing Then
+                If prExecRecurso.AlterarJulgamento(moJulgamento, mlNroReq, miInstancia, moPpED.codProcessoPenalidade) Then
+                    goGeral.FunGen.Aviso("Julgamento alterado com sucesso.", Nothing)
+                    mbOK = True
+                    Me.Close()
+                End If
+            ElseIf prExecRecurso.ExecutarRecurso(mlNroReq, miInstancia, moPpED.nroRequerimentoGpd, False) Then
                 goGeral.FunGen.Aviso("Recurso executado com sucesso.", Nothing)
                 mbOK = True
                 Me.Close()

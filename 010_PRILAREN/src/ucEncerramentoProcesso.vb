@@ -80,6 +80,16 @@ Public Class ucEncerramentoProcesso
                 ' every type except O.
                 CGpnGen.goMontaCombo.MontaComboMotEncer(cboMotEncerramento, True)
 
+                ' A new closure is typed in (RecuperarEncerramento reads it); its date is today's.
+                For Each oCombo As JalsaRia.prCombo In New JalsaRia.prCombo() {cboMotEncerramento, cboTipoDoc, cboVara}
+                    oCombo.Enabled = True
+                Next
+                For Each oTexto As JalsaRia.prTextBox In New JalsaRia.prTextBox() {txtDataEnc, txtNroDoc, txtDataDoc, txtNroProcesso, txtNroProtocolo}
+                    oTexto.Enabled = True
+                Next
+                txtObs.ReadOnly = False
+                txtDataEnc.Text = Date.Today.ToString("dd/MM/yyyy")
+
             End If
 
         Catch ex As Exception
@@ -88,5 +98,41 @@ Public Class ucEncerramentoProcesso
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' The closure typed in, as the event of a manual closure takes it; Nothing (the operator told)
+    ''' while the motive or a date is missing or invalid. The justifying document goes only with its
+    ''' type.
+    ''' </summary>
+    Public Function RecuperarEncerramento(ByVal lCodProcessoPenalidade As Long) As GpnEventoWS.encerramentoProcessoPenalidadeED
+        If cboMotEncerramento.SelectedIndex < 0 Then
+            goGeral.FunGen.Aviso("Campo Motivo Encerramento deve ser informado.", Nothing)
+            Return Nothing
+        End If
+        If Not IsDate(txtDataEnc.TextMask) Then
+            goGeral.FunGen.Aviso("Campo Data Encerramento inválido.", Nothing)
+            Return Nothing
+        End If
+        Dim oEncerramento As New GpnEventoWS.encerramentoProcessoPenalidadeED With {
+            .codProcessoPenalidade = lCodProcessoPenalidade, .codProcessoPenalidadeSpecified = True,
+            .nroIntMotEncerrPenl = CInt(cboMotEncerramento.Value), .nroIntMotEncerrPenlSpecified = True,
+            .dthEncerramento = CDate(txtDataEnc.TextMask), .dthEncerramentoSpecified = True,
+            .observacao = txtObs.Text.Trim}
+        If cboTipoDoc.SelectedIndex > 0 Then
+            If Not IsDate(txtDataDoc.TextMask) Then
+                goGeral.FunGen.Aviso("Campo Data Documento inválido.", Nothing)
+                Return Nothing
+            End If
+            oEncerramento.documentoExternoED = New GpnEventoWS.documentoExternoED With {
+                .nroIntTpDocExterno = CInt(cboTipoDoc.Value), .nroIntTpDocExternoSpecified = True,
+                .nroDoc = txtNroDoc.Text.Trim, .dthDoc = CDate(txtDataDoc.TextMask), .dthDocSpecified = True,
+                .nroProcesso = txtNroProcesso.Text.Trim, .nroProtocolo = CLng(Val(txtNroProtocolo.Text)), .nroProtocoloSpecified = Val(txtNroProtocolo.Text) > 0}
+            If cboVara.SelectedIndex > 0 Then
+                oEncerramento.documentoExternoED.nroIntVara = CInt(cboVara.Value)
+                oEncerramento.documentoExternoED.nroIntVaraSpecified = True
+            End If
+        End If
+        Return oEncerramento
+    End Function
 
 End Class

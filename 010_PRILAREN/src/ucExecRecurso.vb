@@ -74,6 +74,31 @@ Public Class ucExecRecurso
 
 
     ''' <summary>
+    ''' Alters the judgment given, which carries the motive chosen for it (frmSelMotAltJulg): the
+    ''' result, date, opinion and title typed, checked as for an execution. False when a check fails.
+    ''' </summary>
+    Public Function AlterarJulgamento(ByVal oJulgamento As julgamentoED, ByVal lNroReqRecurso As Long, ByVal iTpRecurso As Integer, ByVal lCodProcesso As Long) As Boolean
+        If Valida(lNroReqRecurso, iTpRecurso, lCodProcesso) Is Nothing Then Return False
+        With oJulgamento
+            .nroIntResultServGpd = CShort(prResultado.Value(1))
+            .nroIntResultServGpdSpecified = True
+            .dthJulgamento = CDate(txtData.TextMask)
+            .dthJulgamentoSpecified = True
+            .parecer = txtParecer.Text.Trim
+            .observacao = txtObs.Text.Trim
+            If prTituloParecer.Value(1) > 0 Then
+                .codTextoExecGpd = CInt(prTituloParecer.Value(1))
+                .codTextoExecGpdSpecified = True
+            End If
+        End With
+        Using oServico As New GpnJulgamentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnJulgamento"))
+            ZALVORO.CGpnGen.gSubSetaDadosSessao(oServico)
+            oServico.alteraExecucaoJulgamentoDefesa(oJulgamento)
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>
     ''' Returns Nothing as soon as one check fails, after showing its warning. The partly filled
     ''' object is dropped. Fields are added in a fixed order, and the last two are added only when
     ''' their codes are positive.

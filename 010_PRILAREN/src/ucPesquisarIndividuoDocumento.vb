@@ -127,10 +127,13 @@ Public Class ucPesquisarIndividuoDocumento
                 Select Case TipoDocumento
                     Case ZALVORO.Enums.enTipoDocumento.CPF
                         .cpf = CLng(Val(sNumero))
+                        .cpfSpecified = True
                     Case ZALVORO.Enums.enTipoDocumento.CNH, ZALVORO.Enums.enTipoDocumento.PGU, ZALVORO.Enums.enTipoDocumento.FORMULARIO_RENACH
                         .registro = CLng(Val(sNumero))
+                        .registroSpecified = True
                     Case ZALVORO.Enums.enTipoDocumento.FORMULARIO_CNH
                         .nroFormCnh = CLng(Val(sNumero))
+                        .nroFormCnhSpecified = True
                     Case Else
                         .identidade = sNumero
                 End Select

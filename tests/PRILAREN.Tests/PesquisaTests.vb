@@ -40,7 +40,7 @@ Public Class PesquisaTests
         End Try
     End Sub
 
-    ' Selecting a listed case enables its menu (SelectionChanged); its Consulta (MenuClick) opens
+    ' Selecting a listed case enables its menu (SelectionChanged); its Detalhes... (MenuClick) opens
     ' the case's details with the stages and events the service holds.
     <Fact>
     Public Sub ProcessoDetalhado()
@@ -52,12 +52,12 @@ Public Class PesquisaTests
             oLista.AddElemento(Dados.Processo(), True)
             oLista.SelecionarLinha(0)
             Application.DoEvents()
-            Assert.True(oLista.ItemMenu("btnConsultaProcesso").Enabled)
+            Assert.True(oLista.ItemMenu("btnDetalhes").Enabled)
             Assert.True(oLista.ItemMenu("btnHistorico").Enabled)
 
             sDialogos &= Programa.FechaDialogos(
                 Sub()
-                    oLista.ItemMenuClick("btnConsultaProcesso")
+                    oLista.ItemMenuClick("btnDetalhes")
                     Application.DoEvents()
                 End Sub)
             Assert.True(oMDI.MdiChildren.Any(Function(f) f.GetType.Name = "frmDetalhesProcesso"), sDialogos)
