@@ -16,10 +16,12 @@ Public Class AcoesProcessoTests
         Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaPenalidade")
     End Function
 
-    ' The list with the case 1001 selected.
-    Private Shared Function ListaComProcesso(ByVal oPesquisa As Form) As prLista
+    ' The list with the case 1001 (or another code) selected.
+    Private Shared Function ListaComProcesso(ByVal oPesquisa As Form, Optional ByVal lCodigo As Long = Dados.CodProcesso) As prLista
         Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
-        oLista.AddElemento(Dados.Processo(), True)
+        Dim oProcesso As pesquisaProcessoED = Dados.Processo()
+        oProcesso.codProcessoPenalidade = lCodigo
+        oLista.AddElemento(oProcesso, True)
         oLista.SelecionarLinha(0)
         Application.DoEvents()
         Return oLista
@@ -36,20 +38,21 @@ Public Class AcoesProcessoTests
 
     ' An item that records an event of the case sends it to the events' service once confirmed
     ' (Reativar), or with the motive typed (a cancellation of the personal notice); a No sends
-    ' nothing. The case's row is read again after each.
+    ' nothing. The case's row is read again after each. (A case of its own: the stand-in keeps one
+    ' operation per case, the last one merged into it.)
     <Fact>
     Public Sub AcaoDoMenuRegistraOEventoDoProcesso()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oLista As prLista = ListaComProcesso(AbrePesquisa(oMDI, sDialogos))
+            Dim oLista As prLista = ListaComProcesso(AbrePesquisa(oMDI, sDialogos), 1003)
             Assert.True(oLista.ItemMenu("btnReativar").Enabled)
             Dim iLog As Integer = Programa.Chamadas().Length
             sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnReativar"), Function(j) Responde(j, False))
             Assert.DoesNotContain(Programa.Chamadas(iLog), Function(l) l.Contains("GpnEvento.executaOperacao"))
 
             sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnReativar"), Function(j) Responde(j, True))
-            Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("GpnEvento.executaOperacao") AndAlso l.Contains("REATIVACAO_DE_PROCESSO") AndAlso l.Contains("codProcesso=1001"))
+            Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("GpnEvento.executaOperacao") AndAlso l.Contains("REATIVACAO_DE_PROCESSO") AndAlso l.Contains("codProcesso=1003"))
             Assert.Contains("Operação realizada com sucesso.", sDialogos)
 
             iLog = Programa.Chamadas().Length
@@ -61,7 +64,7 @@ Public Class AcoesProcessoTests
                     Return True
                 End Function)
             Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("CANCELAMENTO_NOTIFICACAO_PESSOAL_DE_INSTAURACAO") AndAlso l.Contains("ENDERECO ERRADO"))
-            Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("GpnProcessoPenalidade.pesquisaProcessoPenalidade") AndAlso l.Contains("codProcessoPenalidade=1001"))
+            Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("GpnProcessoPenalidade.pesquisaProcessoPenalidade") AndAlso l.Contains("codProcessoPenalidade=1003"))
         Finally
             oMDI.Dispose()
         End Try
@@ -104,8 +107,8 @@ Public Class AcoesProcessoTests
                             Programa.ClicaDepois(j, "btnOK")
                         Case "frmExecRecurso"
                             Dim oResultado As prCombo = Programa.Controle(Of prCombo)(j, "prResultado")
-                            oResultado.SelectedIndex = oResultado.ItensCount - 1
-                            Programa.Controle(Of prTextBox)(j, "txtParecer").Text = "ALTERADO POR ERRO MATERIAL"
+                            oResultado.SelectedIndex = oResultado.IndexOfText("INDEFERIDO")
+                            Programa.Controle(Of ZALVORO.prTextoOBS)(j, "txtParecer").Text = "ALTERADO POR ERRO MATERIAL"
                             Programa.ClicaDepois(j, "btnOK")
                         Case Else
                             Return False
