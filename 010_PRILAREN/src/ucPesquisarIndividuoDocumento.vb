@@ -19,6 +19,8 @@ Public Class ucPesquisarIndividuoDocumento
         prTipoDocumento.LabelText = "Documento:"
         prTipoDocumento.LeftControl = 70
         prTipoDocumento.SetBounds(3, 3, 470, 21)
+        ' The items are "text|code": Value reads the code.
+        prTipoDocumento.ValueCol = 1
         prNumero.LabelText = "Número:"
         prNumero.LeftControl = 70
         prNumero.SetBounds(3, 29, 300, 21)
@@ -125,10 +127,13 @@ Public Class ucPesquisarIndividuoDocumento
                 Select Case TipoDocumento
                     Case ZALVORO.Enums.enTipoDocumento.CPF
                         .cpf = CLng(Val(sNumero))
+                        .cpfSpecified = True
                     Case ZALVORO.Enums.enTipoDocumento.CNH, ZALVORO.Enums.enTipoDocumento.PGU, ZALVORO.Enums.enTipoDocumento.FORMULARIO_RENACH
                         .registro = CLng(Val(sNumero))
+                        .registroSpecified = True
                     Case ZALVORO.Enums.enTipoDocumento.FORMULARIO_CNH
                         .nroFormCnh = CLng(Val(sNumero))
+                        .nroFormCnhSpecified = True
                     Case Else
                         .identidade = sNumero
                 End Select
