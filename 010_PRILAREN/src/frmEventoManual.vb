@@ -23,6 +23,7 @@ Public Class frmEventoManual
     Private msFuncao As String
     Private mbSalvou As Boolean
     Private mAndamentoProcessoED As andamentoProcessoED
+    Private mAndamentoEdicaoED As GpnAndamentoProcessoWS.andamentoProcessoED
 
 #Region " New() "
 
@@ -145,6 +146,28 @@ Public Class frmEventoManual
 
     End Function
 
+    ''' <summary>
+    ''' Edits a step of a case (TELTALIX > Manutenção > Andamentos): its date and its observation
+    ''' (Motivo), saved by GpnAndamentoProcesso.alteraAndamentoManualmente. True when it was saved.
+    ''' </summary>
+    Public Function CarregaForm(ByVal andamentoED As GpnAndamentoProcessoWS.andamentoProcessoED) As Boolean
+
+        msFuncao = "A"
+        Me.Text = "Editar Andamento"
+        mAndamentoEdicaoED = andamentoED
+        Me.cmbCodProcPen.Text = CStr(andamentoED.codProcessoPenalidade)
+        Me.cmbCodProcPen.ReadOnly = True
+        Me.prCbmEvento.AddItem(If(andamentoED.eventoED Is Nothing, "", andamentoED.eventoED.descricao) & ";" & andamentoED.codEvento, -1)
+        Me.prCbmEvento.SelectedIndex = 0
+        Me.prCbmEvento.ReadOnly = True
+        Me.prDthEvento.Text = andamentoED.dthEvento.ToString("dd/MM/yyyy")
+        Me.prTxtMotivo.Text = andamentoED.observacao
+
+        goGeral.ShowForm(Me, True)
+        Return mbSalvou
+
+    End Function
+
 #End Region
 
 #Region " PopulaComboEventosAutomaticos "
@@ -182,7 +205,7 @@ Public Class frmEventoManual
 
         Try
 
-            ' In detail mode ("D") the OK button does nothing; only insert mode ("I") saves.
+            ' In detail mode ("D") the OK button does nothing; insert mode ("I") and edit mode ("A") save.
             If Me.msFuncao = "I" Then
 
                 If Me.ValidaDados Then
@@ -217,6 +240,19 @@ Public Class frmEventoManual
                     End If
 
                 End If
+
+            ElseIf Me.msFuncao = "A" AndAlso Me.ValidaDados Then
+
+                Using oServico As New GpnAndamentoProcessoWS.GpnAndamentoProcessoRNImplClient(GetBind, GetEndpointAddress("GpnAndamentoProcesso"))
+                    gSubSetaDadosSessao(oServico)
+                    mAndamentoEdicaoED.dthEvento = CType(Me.prDthEvento.TextMask, Date)
+                    mAndamentoEdicaoED.dthEventoSpecified = True
+                    mAndamentoEdicaoED.observacao = Me.prTxtMotivo.Text
+                    oServico.alteraAndamentoManualmente(mAndamentoEdicaoED)
+                End Using
+                goGeral.FunGen.Aviso("Andamento alterado com sucesso.", Nothing)
+                Me.mbSalvou = True
+                Me.Close()
 
             End If
 
