@@ -27,7 +27,7 @@ Public Class frmAutosSemInst
     Protected Overrides Function Grava(ByVal oED As Object, ByVal sFuncao As String) As Object
         Using oServico As New GpnAutoInfrSemInstWS.GpnAutoInfrSemInstRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnAutoInfrSemInst"))
             CGpnGen.gSubSetaDadosSessao(oServico)
-            Return IIf(sFuncao = "I", oServico.inclui(oED), oServico.altera(oED))
+            Return If(sFuncao = "I", oServico.inclui(oED), oServico.altera(oED))
         End Using
     End Function
 

@@ -55,7 +55,7 @@ Public Class frmListaEnderecoAlternativo
             laEnderecos = lorefGpnEnderecoAlternativoRNImpl.listaEnderecos(loEnd, New ZALVORO.GpnEnderecoAlternativoWS.propriedadesLista)
 
             If Not laEnderecos Is Nothing Then
-                prListaEnderecoAlternativo.AddElemento(laEnderecos)
+                prListaEnderecoAlternativo.AddElemento(laEnderecos, True)
                 ' LinhaColunaBaseZERO is True, so 0 sorts by the first column, Nome, ascending.
                 prListaEnderecoAlternativo.OrdenarColuna(0, True)
                 prListaEnderecoAlternativo.AjustaColunas()
@@ -157,7 +157,7 @@ Public Class frmListaEnderecoAlternativo
             ' The row is updated only when the returned record reads "N". Otherwise nothing
             ' changes and no message is shown.
             If Not loEnd Is Nothing AndAlso loEnd.indAtivo.Equals("N") Then
-                prListaEnderecoAlternativo.AtualizaElemento(loEnd, prListaEnderecoAlternativo.LinhaSelecionada)
+                prListaEnderecoAlternativo.AtualizaElemento(loEnd, prListaEnderecoAlternativo.LinhaSelecionada, True)
                 goGeral.FunGen.Aviso("Endereço Alternativo desativado com sucesso.")
             End If
         Catch Exception As Exception
@@ -184,7 +184,7 @@ Public Class frmListaEnderecoAlternativo
 
             ' Nothing adds no row.
             If Not loEnd Is Nothing Then
-                prListaEnderecoAlternativo.AddElemento(loEnd)
+                prListaEnderecoAlternativo.AddElemento(loEnd, True)
             End If
         Catch Exception As Exception
             CFunGen.TrataErro(Exception)

@@ -57,8 +57,8 @@ Public Class frmListaMotEncerramentoProcPen
                 Me.PrLista1.ItemMenu("btnExcluir").Enabled = True
                 ' Editar and Desativar stay enabled only for active ("S") records; inactive ones
                 ' can still be viewed through Detalhes.
-                Me.PrLista1.ItemMenu("btnDesativar").Enabled = Me.PrLista1.ItemEDSelecionado.indAtivo.Equals("S")
-                Me.PrLista1.ItemMenu("btnEditar").Enabled = Me.PrLista1.ItemEDSelecionado.indAtivo.Equals("S")
+                Me.PrLista1.ItemMenu("btnDesativar").Enabled = "S".Equals(Me.PrLista1.ItemEDSelecionado.indAtivo)
+                Me.PrLista1.ItemMenu("btnEditar").Enabled = "S".Equals(Me.PrLista1.ItemEDSelecionado.indAtivo)
             Else
                 Me.PrLista1.ItemMenu("btnEditar").Enabled = False
                 Me.PrLista1.ItemMenu("btnDetalhes").Enabled = False
@@ -78,7 +78,8 @@ Public Class frmListaMotEncerramentoProcPen
     Private Sub PrLista1_MenuClick(ByRef texto As String) Handles PrLista1.MenuClick
         Try
             Dim formmotivoEncerrProcPen As New frmMotEncerramentoProcPen
-            Dim motivoEncerrProcPen As New ZALVORO.GpnMotivoEncerramentoPenalidadeWS.motivoEncerramentoPenalidadeED
+            ' A new motive is of type 2 (manual), the type this list asks for.
+            Dim motivoEncerrProcPen As New ZALVORO.GpnMotivoEncerramentoPenalidadeWS.motivoEncerramentoPenalidadeED With {.tpEncerramento = 2, .tpEncerramentoSpecified = True}
 
             Select Case texto
                 Case "btnNovo"
@@ -145,8 +146,8 @@ Public Class frmListaMotEncerramentoProcPen
             If Not Me.PrLista1.ItemEDSelecionado Is Nothing Then
                 ' This reruns whenever the list asks for its menu state; with no record selected
                 ' both actions are disabled.
-                Me.PrLista1.ItemMenu("btnDesativar").Enabled = Me.PrLista1.ItemEDSelecionado.indAtivo.Equals("S")
-                Me.PrLista1.ItemMenu("btnEditar").Enabled = Me.PrLista1.ItemEDSelecionado.indAtivo.Equals("S")
+                Me.PrLista1.ItemMenu("btnDesativar").Enabled = "S".Equals(Me.PrLista1.ItemEDSelecionado.indAtivo)
+                Me.PrLista1.ItemMenu("btnEditar").Enabled = "S".Equals(Me.PrLista1.ItemEDSelecionado.indAtivo)
             Else
                 Me.PrLista1.ItemMenu("btnDesativar").Enabled = False
                 Me.PrLista1.ItemMenu("btnEditar").Enabled = False

@@ -234,7 +234,7 @@ Public Class frmListaTextosTipoDoc
             ' A Value of 1 is the "Somente os Vigêntes" item (ValueCol 1 after the "|"). Here only
             ' rows with no final date, still at the default Date, are kept, so a row with any end
             ' date is dropped, even a future one.
-            If Me.cmbExibir.Value = 1 Then
+            If Me.cmbExibir.Value = 1 AndAlso Resultado IsNot Nothing Then
                 For Each objText As GpnTextoTipoDocWS.textoTipoDocED In Resultado
                     If objText.dthFinalVigencia = #12:00:00 AM# Then
 

@@ -58,7 +58,7 @@ Public Class frmListaTipoDocumento
                     ' The row is added only when the dialog returns True. It is appended at the
                     ' end, not in sigla order.
                     If frmTipoDocumento.CarregaForm(tipoDocumentoED, "I") Then
-                        prLista.AddElemento(tipoDocumentoED)
+                        prLista.AddElemento(tipoDocumentoED, True)
                         prLista.AjustaColunas()
                     End If
                 Case "btnEditar"
@@ -107,7 +107,7 @@ Public Class frmListaTipoDocumento
                 tipoDocumento.nroIntTipoDocumentoSpecified = True
                 tipoDocumento = gpnTipoDocumentoRN.consultaSimples(tipoDocumento)
                 If Not tipoDocumento Is Nothing Then
-                    prLista.AddElemento(tipoDocumento)
+                    prLista.AddElemento(tipoDocumento, True)
                 End If
             End Using
         Catch ex As Exception
@@ -146,7 +146,7 @@ Public Class frmListaTipoDocumento
             gpnTipoDocumentoED = New ZALVORO.GpnTipoDocumentoWS.tipoDocumentoED
             gpnTipoDoc = gpnTipoDocumentoRN.lista(gpnTipoDocumentoED, propriedadesLista)
             If Not gpnTipoDoc Is Nothing Then
-                prLista.AddElemento(gpnTipoDoc)
+                prLista.AddElemento(gpnTipoDoc, True)
                 prLista.AjustaColunas()
                 ' The offset advances by the page size, not by the rows received. This holds
                 ' because a short page stops further loading.

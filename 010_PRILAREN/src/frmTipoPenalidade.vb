@@ -27,7 +27,7 @@ Public Class frmTipoPenalidade
     Protected Overrides Function Grava(ByVal oED As Object, ByVal sFuncao As String) As Object
         Using oServico As New GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidade"))
             CGpnGen.gSubSetaDadosSessao(oServico)
-            Return IIf(sFuncao = "I", oServico.inclui(oED), oServico.altera(oED))
+            Return If(sFuncao = "I", oServico.inclui(oED), oServico.altera(oED))
         End Using
     End Function
 
