@@ -263,6 +263,7 @@ Public Class frmListaTextosTipoDoc
                 Call goGeral.FunGen.Aviso("Nenhum Texto associado ao Tipo de Documento.", Nothing)
 
             End If
+            HabilitarBotoes()
 
         Catch ex As Exception
             Call CFunGen.TrataErro(ex)

@@ -161,7 +161,7 @@ Public Class ManutencaoTests
     End Sub
 
     ' Each row of Tipo Documento keeps its record: Editar opens it filled and saves it by altera;
-    ' Textos opens the texts of that type, and says when it has none.
+    ' Textos opens the texts of that type, and says when it has none (with nothing to deactivate).
     <Fact>
     Public Sub TipoDocumentoEditadoESeusTextos()
         CarregaRegistros()
@@ -193,9 +193,11 @@ Public Class ManutencaoTests
                     oLista.ItemMenuClick("btnTextos")
                     Application.DoEvents()
                 End Sub)
-            Assert.Contains(oMDI.MdiChildren, Function(f) f.GetType.Name = "frmListaTextosTipoDoc" AndAlso f.Text.EndsWith(": Ofício PSDDE GPN"))
+            Dim oTextos As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmListaTextosTipoDoc")
+            Assert.EndsWith(": Ofício PSDDE GPN", oTextos.Text)
             Assert.Contains("Nenhum Texto associado ao Tipo de Documento.", sDialogos)
             Assert.DoesNotContain("Erro", sDialogos)
+            Assert.False(Programa.Primeiro(Of prLista)(oTextos).ItemMenu("btnDesativar").Enabled)
         Finally
             oMDI.Dispose()
         End Try
