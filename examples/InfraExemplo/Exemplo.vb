@@ -1,3 +1,5 @@
+Imports System.IdentityModel.Selectors
+Imports System.IdentityModel.Tokens
 Imports System.Net
 Imports System.ServiceModel
 Imports Teltalix.Infra
@@ -9,6 +11,7 @@ Imports Teltalix.Infra.Persist
 Imports Teltalix.Infra.Persist.BD
 Imports Teltalix.Infra.Proxy
 Imports Teltalix.Infra.Seguranca
+Imports Teltalix.Infra.Seguranca.Servico
 Imports Teltalix.Infra.Servico.Cliente
 Imports Teltalix.Service.Dne
 
@@ -58,6 +61,14 @@ Public Interface IEco
     <OperationContract()>
     Function Eco(ByVal texto As String) As String
 End Interface
+
+' The password the sign-in service (not in this tree) takes for ABC#123, as the service sets it on UsuarioSenhaCredential.
+Public Class SenhaExemplo
+    Inherits UserNamePasswordValidator
+    Public Overrides Sub Validate(ByVal usuario As String, ByVal senha As String)
+        If senha <> "TCK=ticket" Then Throw New SecurityTokenValidationException("Senha inválida para o usuário '" & usuario & "'.")
+    End Sub
+End Class
 
 Public Module Exemplo
 
@@ -148,27 +159,45 @@ Public Module Exemplo
     End Sub
 
     Private Sub ServicoCliente()
-        Titulo("004 SecurityBehavior: WS-Security header of a request (to a listener on 127.0.0.1)")
+        Titulo("004 SecurityBehavior to a service on 127.0.0.1 that checks the header with 014's UsuarioSenhaCredential")
+        ' The service side: the token manager of UsuarioSenhaCredential, with the password check the service sets on it.
+        Dim credencial As New UsuarioSenhaCredential
+        credencial.UserNameAuthentication.UserNamePasswordValidationMode = System.ServiceModel.Security.UserNamePasswordValidationMode.Custom
+        credencial.UserNameAuthentication.CustomUserNamePasswordValidator = New SenhaExemplo
+        Dim autenticador = credencial.CreateSecurityTokenManager().CreateSecurityTokenAuthenticator(New SecurityTokenRequirement With {.TokenType = SecurityTokenTypes.UserName}, Nothing)
         Dim ouvinte As New HttpListener
         ouvinte.Prefixes.Add("http://127.0.0.1:18481/")
         ouvinte.Start()
         Dim servidor = Threading.Tasks.Task.Run(Sub()
-                                                    Dim ctx = ouvinte.GetContext()
-                                                    Using leitor As New IO.StreamReader(ctx.Request.InputStream)
+                                                    For i = 1 To 2
+                                                        Dim ctx = ouvinte.GetContext()
                                                         Dim doc As New Xml.XmlDocument
-                                                        doc.LoadXml(leitor.ReadToEnd())
+                                                        doc.Load(ctx.Request.InputStream)
                                                         Console.WriteLine(doc.DocumentElement.FirstChild.OuterXml)
-                                                    End Using
-                                                    Dim resposta = Text.Encoding.UTF8.GetBytes("<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><EcoResponse xmlns=""http://exemplo/""><EcoResult>ok</EcoResult></EcoResponse></s:Body></s:Envelope>")
-                                                    ctx.Response.ContentType = "text/xml; charset=utf-8"
-                                                    ctx.Response.OutputStream.Write(resposta, 0, resposta.Length)
-                                                    ctx.Response.Close()
+                                                        Dim corpo = "<EcoResponse xmlns=""http://exemplo/""><EcoResult>ok</EcoResult></EcoResponse>"
+                                                        Try
+                                                            autenticador.ValidateToken(New UserNameSecurityToken(doc.GetElementsByTagName("wsse:Username")(0).InnerText, doc.GetElementsByTagName("wsse:Password")(0).InnerText))
+                                                        Catch ex As SecurityTokenException
+                                                            corpo = "<s:Fault><faultcode>s:Client</faultcode><faultstring>" & System.Security.SecurityElement.Escape(ex.Message) & "</faultstring></s:Fault>"
+                                                            ctx.Response.StatusCode = 500
+                                                        End Try
+                                                        Dim resposta = Text.Encoding.UTF8.GetBytes("<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body>" & corpo & "</s:Body></s:Envelope>")
+                                                        ctx.Response.ContentType = "text/xml; charset=utf-8"
+                                                        ctx.Response.OutputStream.Write(resposta, 0, resposta.Length)
+                                                        ctx.Response.Close()
+                                                    Next
                                                 End Sub)
-        Dim fabrica As New ChannelFactory(Of IEco)(New BasicHttpBinding, New EndpointAddress("http://127.0.0.1:18481/"))
-        fabrica.Credentials.UserName.UserName = "ABC#123"
-        fabrica.Credentials.UserName.Password = "TCK=ticket"
-        fabrica.Endpoint.Behaviors.Add(New SecurityBehavior)
-        Console.WriteLine("resposta: " & fabrica.CreateChannel().Eco("x"))
+        For Each senha In {"TCK=ticket", "TCK=outro"}
+            Dim fabrica As New ChannelFactory(Of IEco)(New BasicHttpBinding, New EndpointAddress("http://127.0.0.1:18481/"))
+            fabrica.Credentials.UserName.UserName = "ABC#123"
+            fabrica.Credentials.UserName.Password = senha
+            fabrica.Endpoint.Behaviors.Add(New SecurityBehavior)
+            Try
+                Console.WriteLine("senha " & senha & ": resposta " & fabrica.CreateChannel().Eco("x"))
+            Catch ex As FaultException
+                Console.WriteLine("senha " & senha & ": recusada: " & ex.Message)
+            End Try
+        Next
         servidor.Wait()
         ouvinte.Close()
     End Sub

@@ -22,7 +22,7 @@ Namespace Seguranca.Servico
                 ' Cleared so the caller gets no resolver for user-name tokens.
                 outOfBandTokenResolver = Nothing
                 ' A new authenticator is built on every call.
-                Return New UsuarioSenhaTokenAuthenticator()
+                Return New UsuarioSenhaTokenAuthenticator(m_usuarioSenhaCredential)
             End If
             Return MyBase.CreateSecurityTokenAuthenticator(tokenRequirement, outOfBandTokenResolver)
         End Function
