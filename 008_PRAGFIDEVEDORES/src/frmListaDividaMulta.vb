@@ -55,9 +55,9 @@ Public Class frmListaDividaMulta
 
             prNomeDeposito.Text = nome
 
-            ' The CNPJ mask is used only when tpDocumento equals enumTipoDocumento.TextCGC; any other
-            ' value is shown as CPF.
-            If tpDocumento = enumTipoDocumento.TextCGC Then
+            ' tpDocumento is the search screen's choice, 1 CPF and 2 CNPJ (as the deposit and auction
+            ' details read it): the CNPJ mask for 2, the CPF mask for any other value.
+            If tpDocumento = 2 Then
                 prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
                 prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
@@ -200,7 +200,7 @@ Public Class frmListaDividaMulta
 
             prNomeDeposito.Text = nome
 
-            If tpDocumento = enumTipoDocumento.TextCGC Then
+            If tpDocumento = 2 Then
                 prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
                 prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
@@ -663,7 +663,7 @@ Public Class frmListaDividaMulta
 
             prNomeDeposito.Text = nome
 
-            If tpDocumento = enumTipoDocumento.TextCGC Then
+            If tpDocumento = 2 Then
                 prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCGC
             Else
                 prCpfCnpj.TipoDocumento = enumTipoDocumento.TextCPF
