@@ -391,6 +391,7 @@ Partial Public Class frmOficio
                     If prDestVocativo.SelectedItem IsNot Nothing Then
                         .destinatario = prDestVocativo.SelectedItem.destinatario
                         .vocativo = prDestVocativo.SelectedItem.vocativo
+                        .destVocativo = prDestVocativo.SelectedItem.vocativoDestFormatado
                     End If
 
                     If prInicialDR.Text <> String.Empty Then

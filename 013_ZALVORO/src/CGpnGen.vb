@@ -283,6 +283,9 @@ Public Module CGpnGen
             oInfo.Verb = sVerbo
             Dim oProcesso As Process = Process.Start(oInfo)
             If bAguardar AndAlso oProcesso IsNot Nothing Then oProcesso.WaitForExit()
+        Catch ex As System.ComponentModel.Win32Exception When IO.File.Exists(sCaminho)
+            ' No program opens the file's type here (no viewer such as xdg-open): the file stays where it was written.
+            goGeral.FunGen.Aviso("Nenhum programa para abrir o arquivo. Arquivo gerado: " & sCaminho)
         Catch ex As Exception
             Throw New Exception("Erro ao abrir o arquivo " & sCaminho & ".", ex)
         End Try
