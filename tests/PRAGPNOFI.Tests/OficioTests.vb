@@ -22,7 +22,7 @@ Public Class OficioTests
 
     ' Fills the general tab as the user does: the body (Poder Judiciário, its first court), the
     ' subject, the writer's initials, the vocative and the addressee.
-    Private Shared Sub PreencheGeral(ByVal oJanela As Form)
+    Friend Shared Sub PreencheGeral(ByVal oJanela As Form)
         Dim oTipoOrgao As prCombo = Programa.Controle(Of prCombo)(oJanela, "prTipoOrgao")
         oTipoOrgao.SelectedIndex = oTipoOrgao.IndexOfText("PODER JUDICIARIO")
         Programa.Controle(Of prCombo)(oJanela, "prOrgaoOficial").SelectedIndex = 0
