@@ -729,7 +729,7 @@ Partial Class FrmLoteAITSelecao
         End If
     End Sub
 
-    Private Sub cboCriterio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCriterio.TextChanged
+    Private Sub cboCriterio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCriterio.SelectedIndexChanged
         Try
             Limpar()
 
@@ -853,7 +853,7 @@ Partial Class FrmLoteAITSelecao
         If chkConferencia.Checked Then chkBloqueado.Checked = False
     End Sub
 
-    Private Sub cboLocal_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLocal.TextChanged
+    Private Sub cboLocal_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLocal.SelectedIndexChanged
         Limpar()
     End Sub
 

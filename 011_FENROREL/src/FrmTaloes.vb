@@ -197,7 +197,7 @@ Public Class FrmTaloes
         prSituacao.SelectedIndex = 0
     End Sub
 
-    Private Sub prCriterio_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles prCriterio.TextChanged
+    Private Sub prCriterio_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles prCriterio.SelectedIndexChanged
         Select Case prCriterio.Value
             Case 1
                 fraEquipto.Visible = True
@@ -211,7 +211,7 @@ Public Class FrmTaloes
         LimpaPesquisa()
     End Sub
 
-    Private Sub prSituacao_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles prSituacao.TextChanged
+    Private Sub prSituacao_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles prSituacao.SelectedIndexChanged
         LimpaPesquisa()
     End Sub
 

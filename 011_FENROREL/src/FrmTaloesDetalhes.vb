@@ -172,7 +172,7 @@ Public Class FrmTaloesDetalhes
 
     End Sub
 
-    Private Sub prSituacao_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prSituacao.TextChanged
+    Private Sub prSituacao_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prSituacao.SelectedIndexChanged
         ' Changing the filter empties the list so shown rows never disagree with the chosen status
         ' until Localizar is pressed.
         dtgLista.LimpaLista()

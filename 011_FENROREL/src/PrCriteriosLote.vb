@@ -248,7 +248,7 @@ Public Class PrCriteriosLote
         End Set
     End Property
 
-    Private Sub prCrterio_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles prCrterio.TextChanged
+    Private Sub prCrterio_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles prCrterio.SelectedIndexChanged
         Dim ctrl As Control
 
         Try

@@ -181,7 +181,7 @@ Public Class PrLocalizaEquipto
 
     End Sub
 
-    Private Sub prCodigo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prCodigo.TextChanged
+    Private Sub prCodigo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prCodigo.Changed
         Try
 
             txtDescEquipto.Text = String.Empty

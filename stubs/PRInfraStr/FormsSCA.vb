@@ -150,12 +150,18 @@ Namespace Util.Forms.SCA
             For Each sColuna As String() In {New String() {"descricao", "Descrição"}, New String() {"imei", "IMEI"}, New String() {"modelo", "Modelo"}, New String() {"cliente", "Cliente"}, New String() {"descrTipo", "Tipo"}}
                 dtgEquiptos.Colunas.Add(New JalsaRia.ColunaED With {.Name = sColuna(0), .DataPropertyName = sColuna(0), .HeaderText = sColuna(1), .Width = 110, .Visible = True})
             Next
+            dtgEquiptos.AlturaCriterio = iTop + 10
             dtgEquiptos.TemCriterios = True
             dtgEquiptos.BotaoLocalizarVisible = True
             dtgEquiptos.BotaoRodapeVisible = True
             dtgEquiptos.BotaoNovoVisible = True
             dtgEquiptos.BotaoEditarVisible = True
             dtgEquiptos.BotaoDetalhesVisible = True
+            dtgEquiptos.BotaoNovoTitulo = "Novo..."
+            dtgEquiptos.BotaoEditarTitulo = "Editar..."
+            dtgEquiptos.BotaoDetalhesTitulo = "Detalhes..."
+            dtgEquiptos.BotaoOkTitulo = "OK"
+            dtgEquiptos.BotaoOkEnabled = True
             Controls.Add(dtgEquiptos)
         End Sub
 
