@@ -49,7 +49,7 @@ Partial Class PrLocalizaEquipto
         Me.txtDescEquipto.SomenteMaiusculas = True
         Me.txtDescEquipto.UsarAceitosNaoAceitos = False
         Me.txtDescEquipto.TabIndex = 4
-        Me.txtDescEquipto.Tipo = JalsaRia.prTextBase.enTipo.SomenteTabelaAceitos
+        Me.txtDescEquipto.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'cmdLocalizar
         '

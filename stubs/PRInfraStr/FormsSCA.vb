@@ -142,7 +142,7 @@ Namespace Util.Forms.SCA
             Text = "Equipamentos"
             ClientSize = New Size(628, 382)
             Dim iTop As Integer = 20
-            For Each oCampo As Control In New Control() {txtDescricao, txtIMEI, txtCliente, cmbTipoConsulta, chkInativos}
+            For Each oCampo As Control In Campos()
                 oCampo.SetBounds(19, iTop, 300, 20)
                 dtgEquiptos.Controls.Add(oCampo)
                 iTop += 23
@@ -163,6 +163,24 @@ Namespace Util.Forms.SCA
             dtgEquiptos.BotaoOkTitulo = "OK"
             dtgEquiptos.BotaoOkEnabled = True
             Controls.Add(dtgEquiptos)
+        End Sub
+
+        ''' <summary>
+        ''' The criteria fields, top to bottom (FrmLocalizarEquiptoTEM's designer puts the IMEI third).
+        ''' </summary>
+        Private Function Campos() As Control()
+            Return New Control() {txtDescricao, txtCliente, txtIMEI, cmbTipoConsulta, chkInativos}
+        End Function
+
+        ''' <summary>
+        ''' The criteria fields lie under the list's grid, so that the grid covers them when the list
+        ''' hides its criteria (FrmLocalizarEquiptoTEM's designer brings them to the front).
+        ''' </summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            For Each oCampo As Control In Campos()
+                oCampo.SendToBack()
+            Next
+            MyBase.OnLoad(e)
         End Sub
 
         Private miContinuacao As Integer

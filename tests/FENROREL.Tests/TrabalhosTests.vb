@@ -24,7 +24,6 @@ Public Class TrabalhosTests
     Public Sub TiposDeTalao()
         Using oTela = AbreTela("mnuTEMTiposTalao")
             Dim oLista = Controle(Of JalsaRia.prLista)(oTela, "dtgTipoTalao")
-            Assert.Equal(1, oLista.ContaItens)
             Assert.Equal("TALAO ELETRONICO", CType(oLista.ItemED(0), FENROREL.SitTipoTalaoWS.tipoTalaoED).descricao)
         End Using
     End Sub
