@@ -23,8 +23,8 @@ Partial Class UCPassoFiltro
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.prLocOAT = New PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-        Me.prDthFim = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prDthInicio = New PRInfraStr.Controls.Gerais.prDataHora
+        Me.prDthFim = New JalsaRia.prDataHora
+        Me.prDthInicio = New JalsaRia.prDataHora
         Me.SuspendLayout()
         '
         'prLocOAT
@@ -38,56 +38,43 @@ Partial Class UCPassoFiltro
         Me.prLocOAT.Size = New System.Drawing.Size(509, 21)
         Me.prLocOAT.TabIndex = 7
         Me.prLocOAT.TabStopBotao = True
-        Me.prLocOAT.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.Autuador
-        Me.prLocOAT.ToolTipText = ""
+        Me.prLocOAT.TipoOrgao = PRInfraStr.Util.Infracoes.TiposDeOrgao.OrgaoAutuador
         '
         'prDthFim
         '
-        Me.prDthFim.AutoTab = False
         Me.prDthFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDthFim.DataMaxima = ""
         Me.prDthFim.DataMinima = ""
         Me.prDthFim.ExibeCalendario = False
-        Me.prDthFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDthFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDthFim.LabelText = "até"
         Me.prDthFim.LeftControl = 25
         Me.prDthFim.Location = New System.Drawing.Point(173, 30)
         Me.prDthFim.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDthFim.Name = "prDthFim"
         Me.prDthFim.NoBorderReadOnly = False
-        Me.prDthFim.Obrigatorio = False
+        Me.prDthFim.ValorObrigatorio = False
         Me.prDthFim.ReadOnly = False
-        Me.prDthFim.SelTextNoFoco = False
         Me.prDthFim.Size = New System.Drawing.Size(79, 20)
         Me.prDthFim.TabIndex = 6
-        Me.prDthFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDthFim.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDthFim.ToolTipText = ""
+        Me.prDthFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDthInicio
         '
-        Me.prDthInicio.AutoTab = False
         Me.prDthInicio.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDthInicio.DataMaxima = ""
         Me.prDthInicio.DataMinima = ""
         Me.prDthInicio.ExibeCalendario = False
-        Me.prDthInicio.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDthInicio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDthInicio.LabelText = "Data da Infração: de"
         Me.prDthInicio.LeftControl = 110
         Me.prDthInicio.Location = New System.Drawing.Point(3, 30)
         Me.prDthInicio.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDthInicio.Name = "prDthInicio"
         Me.prDthInicio.NoBorderReadOnly = False
-        Me.prDthInicio.Obrigatorio = False
+        Me.prDthInicio.ValorObrigatorio = False
         Me.prDthInicio.ReadOnly = False
-        Me.prDthInicio.SelTextNoFoco = False
         Me.prDthInicio.Size = New System.Drawing.Size(164, 20)
         Me.prDthInicio.TabIndex = 5
-        Me.prDthInicio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDthInicio.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDthInicio.ToolTipText = ""
+        Me.prDthInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'UCPassoFiltro
         '
@@ -102,7 +89,7 @@ Partial Class UCPassoFiltro
 
     End Sub
     Friend WithEvents prLocOAT As PRInfraStr.Controls.Infracoes.SitLocalizaOrgao
-    Friend WithEvents prDthFim As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDthInicio As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents prDthFim As JalsaRia.prDataHora
+    Friend WithEvents prDthInicio As JalsaRia.prDataHora
 
 End Class

@@ -22,18 +22,18 @@ Partial Class UCPassoSelecao
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED7 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Dim ColunaED8 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED()
-        Me.prDtgSelecao = New PRInfraStr.Controls.Listas.prDataGrid()
-        Me.prOAT = New PRInfraStr.Controls.Gerais.prMask()
-        Me.prDthFim = New PRInfraStr.Controls.Gerais.prDataHora()
-        Me.prDthInicio = New PRInfraStr.Controls.Gerais.prDataHora()
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED7 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Dim ColunaED8 As JalsaRia.ColunaED = New JalsaRia.ColunaED()
+        Me.prDtgSelecao = New JalsaRia.prLista()
+        Me.prOAT = New JalsaRia.prTextBox()
+        Me.prDthFim = New JalsaRia.prDataHora()
+        Me.prDthInicio = New JalsaRia.prDataHora()
         Me.SuspendLayout()
         '
         'prDtgSelecao
@@ -42,9 +42,8 @@ Partial Class UCPassoSelecao
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.prDtgSelecao.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.prDtgSelecao.BarraCriteriosAltura = 88
-        Me.prDtgSelecao.BarraCriteriosAtiva = False
-        Me.prDtgSelecao.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prDtgSelecao.AlturaCriterio = 88
+        Me.prDtgSelecao.TemCriterios = False
         Me.prDtgSelecao.BarraCriteriosInfoMsg = ""
         Me.prDtgSelecao.BarraCriteriosSSTab = Nothing
         Me.prDtgSelecao.BotaoDetalhesAlturaBotao = 23
@@ -59,19 +58,18 @@ Partial Class UCPassoSelecao
         Me.prDtgSelecao.BotaoEditarTituloBotao = "Editar..."
         Me.prDtgSelecao.BotaoEditarToolTip = "Editar"
         Me.prDtgSelecao.BotaoEditarVisible = False
-        Me.prDtgSelecao.BotaoEliminar = False
         Me.prDtgSelecao.BotaoExcluirAlturaBotao = 23
         Me.prDtgSelecao.BotaoExcluirGerarBotao = True
         Me.prDtgSelecao.BotaoExcluirTitulo = "Excluir"
         Me.prDtgSelecao.BotaoExcluirTituloBotao = "Excluir"
         Me.prDtgSelecao.BotaoExcluirToolTip = "Excluir"
         Me.prDtgSelecao.BotaoExcluirVisible = False
-        Me.prDtgSelecao.BotaoImprimirEnabled = False
+        Me.prDtgSelecao.BotaoImprimirEnable = False
         Me.prDtgSelecao.BotaoImprimirText = "Imprimir"
         Me.prDtgSelecao.BotaoImprimirVisible = False
         Me.prDtgSelecao.BotaoLimparVisible = True
         Me.prDtgSelecao.BotaoLocalizarDefault = True
-        Me.prDtgSelecao.BotaoLocalizarEnabled = True
+        Me.prDtgSelecao.BotaoLocalizarEnable = True
         Me.prDtgSelecao.BotaoLocalizarText = "Localizar"
         Me.prDtgSelecao.BotaoLocalizarVisible = True
         Me.prDtgSelecao.BotaoMovBaixo = True
@@ -84,18 +82,16 @@ Partial Class UCPassoSelecao
         Me.prDtgSelecao.BotaoNovoVisible = False
         Me.prDtgSelecao.BotaoOkEnabled = True
         Me.prDtgSelecao.BotaoOkTitulo = "OK"
-        Me.prDtgSelecao.BotaoRecolherVisible = True
-        Me.prDtgSelecao.BotaoRodapeEnabled = True
+        Me.prDtgSelecao.BotaoRodapeEnable = True
         Me.prDtgSelecao.BotaoRodapeText = "Mais"
         Me.prDtgSelecao.BotaoRodapeVisible = False
         Me.prDtgSelecao.BotoesAlinharAoTopoDoGrid = True
         Me.prDtgSelecao.BotoesFecharAjuda = True
         Me.prDtgSelecao.BotoesLaterais = False
-        Me.prDtgSelecao.BotoesMovimentoItens = CType(0, PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento)
+        Me.prDtgSelecao.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.prDtgSelecao.CabecalhoMultiLinha = False
-        Me.prDtgSelecao.CancelaImpressao = False
         Me.prDtgSelecao.CheckBoxes = False
-        Me.prDtgSelecao.ColumnHeadersVisible = True
+        Me.prDtgSelecao.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -111,8 +107,8 @@ Partial Class UCPassoSelecao
         ColunaED1.ReadOnly = False
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRCheck
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.CheckBox
         ColunaED1.Visible = True
         ColunaED1.Width = 40
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -130,8 +126,8 @@ Partial Class UCPassoSelecao
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -149,8 +145,8 @@ Partial Class UCPassoSelecao
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -168,8 +164,8 @@ Partial Class UCPassoSelecao
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -187,8 +183,8 @@ Partial Class UCPassoSelecao
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -206,8 +202,8 @@ Partial Class UCPassoSelecao
         ColunaED6.ReadOnly = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED6.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -225,8 +221,8 @@ Partial Class UCPassoSelecao
         ColunaED7.ReadOnly = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED7.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = True
         ColunaED7.Width = 100
         ColunaED8.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -244,50 +240,36 @@ Partial Class UCPassoSelecao
         ColunaED8.ReadOnly = True
         ColunaED8.Somatorio = False
         ColunaED8.Tabela_Dominio = ""
-        ColunaED8.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Tbt_texto
-        ColunaED8.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.PRInteiro
+        ColunaED8.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED8.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED8.Visible = False
         ColunaED8.Width = 100
-        Me.prDtgSelecao.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8})
+        Me.prDtgSelecao.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7, ColunaED8})
         Me.prDtgSelecao.ContadorPlural = "itens listados"
         Me.prDtgSelecao.ContadorSingular = "item listado"
         Me.prDtgSelecao.Dialogo = False
         Me.prDtgSelecao.GridLines = False
         Me.prDtgSelecao.InfoStatus = ""
-        Me.prDtgSelecao.LaguraBotoesLaterais = CType(75, PRInfraStr.Controls.Listas.enLarguraBotoesLaterais)
+        Me.prDtgSelecao.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.prDtgSelecao.LinhaColunaBaseZERO = True
         Me.prDtgSelecao.ListaDragImage = Nothing
         Me.prDtgSelecao.Location = New System.Drawing.Point(0, 55)
-        Me.prDtgSelecao.MargemLateralExterna = 7
-        Me.prDtgSelecao.MargemVerticalExterna = 3
         Me.prDtgSelecao.MultiSelect = False
         Me.prDtgSelecao.Name = "prDtgSelecao"
-        Me.prDtgSelecao.NaoSelecionar = False
-        Me.prDtgSelecao.NiveisTreeView = ""
-        Me.prDtgSelecao.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.prDtgSelecao.SelecaoDesabilitada = False
+        Me.prDtgSelecao.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.prDtgSelecao.PermitirExclusaoLinhasPeloUsuario = False
         Me.prDtgSelecao.PermitirInclusaoLinhasPeloUsuario = False
-        Me.prDtgSelecao.PermitirOrdenacaoPorColuna = False
-        Me.prDtgSelecao.PodeCopiar = True
-        Me.prDtgSelecao.ReadOnly = False
         Me.prDtgSelecao.Size = New System.Drawing.Size(676, 306)
-        Me.prDtgSelecao.SmallIcons = Nothing
-        Me.prDtgSelecao.StatusBarVisible = True
+        Me.prDtgSelecao.BarraStatus = True
         Me.prDtgSelecao.TabIndex = 1
-        Me.prDtgSelecao.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Grid
-        Me.prDtgSelecao.TituloItemTreeView = ""
-        Me.prDtgSelecao.ToolTipText = ""
         Me.prDtgSelecao.TotalizacaoAtiva = False
-        Me.prDtgSelecao.VisualizacaoListaArvore = False
         '
         'prOAT
         '
-        Me.prOAT.AcceptsReturn = False
-        Me.prOAT.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.prOAT.CaracteresAceitos = ""
-        Me.prOAT.CaracteresNaoAceitos = ""
-        Me.prOAT.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prOAT.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.prOAT.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.prOAT.TabelaAceitos = ""
+        Me.prOAT.TabelaNaoAceitos = ""
         Me.prOAT.LabelText = "Órgão Autuador:"
         Me.prOAT.LeftControl = 110
         Me.prOAT.Location = New System.Drawing.Point(3, 3)
@@ -297,66 +279,49 @@ Partial Class UCPassoSelecao
         Me.prOAT.Multiline = False
         Me.prOAT.Name = "prOAT"
         Me.prOAT.NoBorderReadOnly = True
-        Me.prOAT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.prOAT.ReadOnly = True
         Me.prOAT.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.prOAT.SelTextNoFoco = False
         Me.prOAT.Size = New System.Drawing.Size(658, 20)
         Me.prOAT.SomenteMaiusculas = True
-        Me.prOAT.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.DadosCF
+        Me.prOAT.UsarAceitosNaoAceitos = False
         Me.prOAT.TabIndex = 2
-        Me.prOAT.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prOAT.TextMask = ""
-        Me.prOAT.Tipo = PRInfraStr.Controls.TipoDigitacao.Alfa
-        Me.prOAT.ToolTipText = ""
+        Me.prOAT.Tipo = JalsaRia.prTextBase.enTipo.Alfanumerico
         '
         'prDthFim
         '
-        Me.prDthFim.AutoTab = False
         Me.prDthFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDthFim.DataMaxima = ""
         Me.prDthFim.DataMinima = ""
         Me.prDthFim.ExibeCalendario = False
-        Me.prDthFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prDthFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDthFim.LabelText = "até"
         Me.prDthFim.LeftControl = 25
         Me.prDthFim.Location = New System.Drawing.Point(173, 29)
         Me.prDthFim.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDthFim.Name = "prDthFim"
         Me.prDthFim.NoBorderReadOnly = True
-        Me.prDthFim.Obrigatorio = False
+        Me.prDthFim.ValorObrigatorio = False
         Me.prDthFim.ReadOnly = True
-        Me.prDthFim.SelTextNoFoco = False
         Me.prDthFim.Size = New System.Drawing.Size(79, 20)
         Me.prDthFim.TabIndex = 8
-        Me.prDthFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDthFim.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDthFim.ToolTipText = ""
+        Me.prDthFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDthInicio
         '
-        Me.prDthInicio.AutoTab = False
         Me.prDthInicio.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDthInicio.DataMaxima = ""
         Me.prDthInicio.DataMinima = ""
         Me.prDthInicio.ExibeCalendario = False
-        Me.prDthInicio.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
-        Me.prDthInicio.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDthInicio.LabelText = "Data da Infração: de"
         Me.prDthInicio.LeftControl = 110
         Me.prDthInicio.Location = New System.Drawing.Point(3, 29)
         Me.prDthInicio.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDthInicio.Name = "prDthInicio"
         Me.prDthInicio.NoBorderReadOnly = True
-        Me.prDthInicio.Obrigatorio = False
+        Me.prDthInicio.ValorObrigatorio = False
         Me.prDthInicio.ReadOnly = True
-        Me.prDthInicio.SelTextNoFoco = False
         Me.prDthInicio.Size = New System.Drawing.Size(164, 20)
         Me.prDthInicio.TabIndex = 7
-        Me.prDthInicio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDthInicio.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Data
-        Me.prDthInicio.ToolTipText = ""
+        Me.prDthInicio.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'UCPassoSelecao
         '
@@ -371,9 +336,9 @@ Partial Class UCPassoSelecao
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents prDtgSelecao As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prOAT As PRInfraStr.Controls.Gerais.prMask
-    Friend WithEvents prDthFim As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDthInicio As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents prDtgSelecao As JalsaRia.prLista
+    Friend WithEvents prOAT As JalsaRia.prTextBox
+    Friend WithEvents prDthFim As JalsaRia.prDataHora
+    Friend WithEvents prDthInicio As JalsaRia.prDataHora
 
 End Class

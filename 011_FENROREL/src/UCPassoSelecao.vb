@@ -94,14 +94,14 @@ Public Class UCPassoSelecao
             prOAT.Text = moAnaliseAutoVO.AutoPesqED.codOat
 
             ' Clearing first keeps rows from piling up when the step is shown again.
-            prDtgSelecao.ListClear()
+            prDtgSelecao.LimpaLista()
 
             Dim pesquisa As autoPesqED = moAnaliseAutoVO.AutoPesqED
 
             If meTipoSelecao = TipoSelecao.Consitente Then
 
                 If pesquisa.lista IsNot Nothing Then
-                    prDtgSelecao.AddElemento(pesquisa.lista)
+                    prDtgSelecao.AddElemento(pesquisa.lista, True)
                     ' Autos keeps the full search result.
                     moAnaliseAutoVO.Autos = pesquisa.lista
                 End If
@@ -110,7 +110,7 @@ Public Class UCPassoSelecao
                 ' With no unselected tickets the grid stays empty.
                 If AnaliseAuto IsNot Nothing AndAlso moAnaliseAutoVO.AutosNaoSelecionados.Length > 0 Then
 
-                    prDtgSelecao.AddElemento(moAnaliseAutoVO.AutosNaoSelecionados)
+                    prDtgSelecao.AddElemento(moAnaliseAutoVO.AutosNaoSelecionados, True)
 
                 End If
             End If

@@ -22,30 +22,29 @@ Partial Class FrmListaAutos
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim btnIncluirConsistente As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim btnIncluirAnulado As PRInfraStr.Controls.Listas.ItemMenu = New PRInfraStr.Controls.Listas.ItemMenu
-        Dim ColunaED1 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED2 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED3 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED4 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED5 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED6 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
-        Dim ColunaED7 As PRInfraStr.Controls.Listas.ColunaED = New PRInfraStr.Controls.Listas.ColunaED
+        Dim btnIncluirConsistente As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim btnIncluirAnulado As JalsaRia.CItemMenu = New JalsaRia.CItemMenu
+        Dim ColunaED1 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED2 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED3 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED4 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED5 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED6 As JalsaRia.ColunaED = New JalsaRia.ColunaED
+        Dim ColunaED7 As JalsaRia.ColunaED = New JalsaRia.ColunaED
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmListaAutos))
-        Me.dtgAutos = New PRInfraStr.Controls.Listas.prDataGrid
-        Me.prDthIni = New PRInfraStr.Controls.Gerais.prDataHora
-        Me.prDthFim = New PRInfraStr.Controls.Gerais.prDataHora
+        Me.dtgAutos = New JalsaRia.prLista
+        Me.prDthIni = New JalsaRia.prDataHora
+        Me.prDthFim = New JalsaRia.prDataHora
         Me.prLocEquipto = New FENROREL.PrLocalizaEquipto
-        Me.txtCliente = New PRInfraStr.Controls.Gerais.prMask
+        Me.txtCliente = New JalsaRia.prTextBox
         Me.dtgAutos.SuspendLayout()
         Me.SuspendLayout()
         '
         'dtgAutos
         '
         Me.dtgAutos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.dtgAutos.BarraCriteriosAltura = 88
-        Me.dtgAutos.BarraCriteriosAtiva = True
-        Me.dtgAutos.BarraCriteriosBorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dtgAutos.AlturaCriterio = 88
+        Me.dtgAutos.TemCriterios = True
         Me.dtgAutos.BarraCriteriosInfoMsg = ""
         Me.dtgAutos.BarraCriteriosSSTab = Nothing
         Me.dtgAutos.BotaoDetalhesAlturaBotao = 23
@@ -60,19 +59,18 @@ Partial Class FrmListaAutos
         Me.dtgAutos.BotaoEditarTituloBotao = "Editar..."
         Me.dtgAutos.BotaoEditarToolTip = "Editar"
         Me.dtgAutos.BotaoEditarVisible = False
-        Me.dtgAutos.BotaoEliminar = False
         Me.dtgAutos.BotaoExcluirAlturaBotao = 23
         Me.dtgAutos.BotaoExcluirGerarBotao = True
         Me.dtgAutos.BotaoExcluirTitulo = "Excluir"
         Me.dtgAutos.BotaoExcluirTituloBotao = "Excluir"
         Me.dtgAutos.BotaoExcluirToolTip = "Excluir"
         Me.dtgAutos.BotaoExcluirVisible = False
-        Me.dtgAutos.BotaoImprimirEnabled = False
+        Me.dtgAutos.BotaoImprimirEnable = False
         Me.dtgAutos.BotaoImprimirText = "Imprimir"
         Me.dtgAutos.BotaoImprimirVisible = False
         Me.dtgAutos.BotaoLimparVisible = True
         Me.dtgAutos.BotaoLocalizarDefault = True
-        Me.dtgAutos.BotaoLocalizarEnabled = True
+        Me.dtgAutos.BotaoLocalizarEnable = True
         Me.dtgAutos.BotaoLocalizarText = "Localizar"
         Me.dtgAutos.BotaoLocalizarVisible = True
         Me.dtgAutos.BotaoMovBaixo = True
@@ -85,29 +83,26 @@ Partial Class FrmListaAutos
         Me.dtgAutos.BotaoNovoVisible = False
         Me.dtgAutos.BotaoOkEnabled = True
         Me.dtgAutos.BotaoOkTitulo = "OK"
-        Me.dtgAutos.BotaoRecolherVisible = True
-        Me.dtgAutos.BotaoRodapeEnabled = True
+        Me.dtgAutos.BotaoRodapeEnable = True
         Me.dtgAutos.BotaoRodapeText = "Mais"
         Me.dtgAutos.BotaoRodapeVisible = True
         Me.dtgAutos.BotoesAlinharAoTopoDoGrid = True
         Me.dtgAutos.BotoesFecharAjuda = True
         Me.dtgAutos.BotoesLaterais = True
-        Me.dtgAutos.BotoesMovimentoItens = PRInfraStr.Controls.Listas.prDataGrid.OpcoesBotoesMovimento.estrutura_Tabela
+        Me.dtgAutos.BotoesMovimentoItens = JalsaRia.enBotoesMovimentoItens.NaoMostrar
         Me.dtgAutos.CabecalhoMultiLinha = False
-        Me.dtgAutos.CancelaImpressao = False
         Me.dtgAutos.CheckBoxes = False
         btnIncluirConsistente.AlturaBotao = 36
         btnIncluirConsistente.BeginGroup = False
         btnIncluirConsistente.Checked = False
         btnIncluirConsistente.DefaultDblClick = False
-        btnIncluirConsistente.DisponivelEmReadOnly = True
         btnIncluirConsistente.Enabled = True
         btnIncluirConsistente.GerarBotao = True
         btnIncluirConsistente.Icone = Nothing
         btnIncluirConsistente.ItemMenuPai = ""
         btnIncluirConsistente.Name = "btnIncluirConsistente"
         btnIncluirConsistente.Nome = "btnIncluirConsistente"
-        btnIncluirConsistente.PossuiPermissao = True
+        btnIncluirConsistente.TemPermissao = True
         btnIncluirConsistente.Titulo = "Incluir Consistente"
         btnIncluirConsistente.TituloBotao = "Incluir<br>Consistente"
         btnIncluirConsistente.ToolTip = ""
@@ -117,21 +112,20 @@ Partial Class FrmListaAutos
         btnIncluirAnulado.BeginGroup = False
         btnIncluirAnulado.Checked = False
         btnIncluirAnulado.DefaultDblClick = False
-        btnIncluirAnulado.DisponivelEmReadOnly = True
         btnIncluirAnulado.Enabled = True
         btnIncluirAnulado.GerarBotao = True
         btnIncluirAnulado.Icone = Nothing
         btnIncluirAnulado.ItemMenuPai = ""
         btnIncluirAnulado.Name = "btnIncluirAnulado"
         btnIncluirAnulado.Nome = "btnIncluirAnulado"
-        btnIncluirAnulado.PossuiPermissao = True
+        btnIncluirAnulado.TemPermissao = True
         btnIncluirAnulado.Titulo = "Incluir Anulado"
         btnIncluirAnulado.TituloBotao = "Incluir<br>Anulado"
         btnIncluirAnulado.ToolTip = ""
         btnIncluirAnulado.TransacoesAssociadas = ""
         btnIncluirAnulado.Visible = True
-        Me.dtgAutos.ColecaoMenusPersonalizados.AddRange(New PRInfraStr.Controls.Listas.ItemMenu() {btnIncluirConsistente, btnIncluirAnulado})
-        Me.dtgAutos.ColumnHeadersVisible = True
+        Me.dtgAutos.ColecaoMenusPersonalizados.AddRange(New JalsaRia.CItemMenu() {btnIncluirConsistente, btnIncluirAnulado})
+        Me.dtgAutos.CabecalhoColunasVisivel = True
         ColunaED1.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         ColunaED1.ColunaFinal = -1
         ColunaED1.ColunaInicial = -1
@@ -147,8 +141,8 @@ Partial Class FrmListaAutos
         ColunaED1.ReadOnly = False
         ColunaED1.Somatorio = False
         ColunaED1.Tabela_Dominio = ""
-        ColunaED1.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED1.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.CheckBox
+        ColunaED1.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED1.Type = JalsaRia.BaseColunaED.enTypeColunm.CheckBox
         ColunaED1.Visible = True
         ColunaED1.Width = 40
         ColunaED2.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -166,8 +160,8 @@ Partial Class FrmListaAutos
         ColunaED2.ReadOnly = True
         ColunaED2.Somatorio = False
         ColunaED2.Tabela_Dominio = ""
-        ColunaED2.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED2.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Texto
+        ColunaED2.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED2.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED2.Visible = True
         ColunaED2.Width = 100
         ColunaED3.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -185,8 +179,8 @@ Partial Class FrmListaAutos
         ColunaED3.ReadOnly = True
         ColunaED3.Somatorio = False
         ColunaED3.Tabela_Dominio = ""
-        ColunaED3.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Data
-        ColunaED3.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Texto
+        ColunaED3.Tag = JalsaRia.BaseColunaED.enTypeTag.data
+        ColunaED3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED3.Visible = True
         ColunaED3.Width = 100
         ColunaED4.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -204,8 +198,8 @@ Partial Class FrmListaAutos
         ColunaED4.ReadOnly = True
         ColunaED4.Somatorio = False
         ColunaED4.Tabela_Dominio = ""
-        ColunaED4.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED4.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Texto
+        ColunaED4.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED4.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED4.Visible = True
         ColunaED4.Width = 100
         ColunaED5.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -223,8 +217,8 @@ Partial Class FrmListaAutos
         ColunaED5.ReadOnly = True
         ColunaED5.Somatorio = False
         ColunaED5.Tabela_Dominio = ""
-        ColunaED5.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED5.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Texto
+        ColunaED5.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED5.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED5.Visible = True
         ColunaED5.Width = 100
         ColunaED6.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -242,8 +236,8 @@ Partial Class FrmListaAutos
         ColunaED6.ReadOnly = True
         ColunaED6.Somatorio = False
         ColunaED6.Tabela_Dominio = ""
-        ColunaED6.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED6.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Texto
+        ColunaED6.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED6.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED6.Visible = True
         ColunaED6.Width = 100
         ColunaED7.Alinhamento = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -261,11 +255,11 @@ Partial Class FrmListaAutos
         ColunaED7.ReadOnly = True
         ColunaED7.Somatorio = False
         ColunaED7.Tabela_Dominio = ""
-        ColunaED7.Tag = PRInfraStr.Controls.Listas.BaseColunaED.enTypeTag.Nenhum
-        ColunaED7.Type = PRInfraStr.Controls.Listas.BaseColunaED.enTypeColunm.Texto
+        ColunaED7.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
+        ColunaED7.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         ColunaED7.Visible = False
         ColunaED7.Width = 100
-        Me.dtgAutos.Colunas.AddRange(New PRInfraStr.Controls.Listas.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7})
+        Me.dtgAutos.Colunas.AddRange(New JalsaRia.ColunaED() {ColunaED1, ColunaED2, ColunaED3, ColunaED4, ColunaED5, ColunaED6, ColunaED7})
         Me.dtgAutos.ContadorPlural = "itens listados"
         Me.dtgAutos.ContadorSingular = "item listado"
         Me.dtgAutos.Controls.Add(Me.txtCliente)
@@ -276,79 +270,56 @@ Partial Class FrmListaAutos
         Me.dtgAutos.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtgAutos.GridLines = False
         Me.dtgAutos.InfoStatus = ""
-        Me.dtgAutos.LaguraBotoesLaterais = PRInfraStr.Controls.Listas.enLarguraBotoesLaterais.normal_75
+        Me.dtgAutos.LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno
         Me.dtgAutos.LinhaColunaBaseZERO = True
         Me.dtgAutos.ListaDragImage = Nothing
         Me.dtgAutos.Location = New System.Drawing.Point(0, 0)
-        Me.dtgAutos.MargemLateralExterna = 7
-        Me.dtgAutos.MargemVerticalExterna = 3
         Me.dtgAutos.MultiSelect = False
         Me.dtgAutos.Name = "dtgAutos"
-        Me.dtgAutos.NaoSelecionar = False
-        Me.dtgAutos.NiveisTreeView = ""
-        Me.dtgAutos.OrientacaoImpressao = PRInfraStr.Util.Relatorios.OrientacaoImpressao.Retrato
+        Me.dtgAutos.SelecaoDesabilitada = False
+        Me.dtgAutos.OrientacaoImpressao = JalsaRia.enOrientacaoImpressao.Retrato
         Me.dtgAutos.PermitirExclusaoLinhasPeloUsuario = False
         Me.dtgAutos.PermitirInclusaoLinhasPeloUsuario = False
-        Me.dtgAutos.PermitirOrdenacaoPorColuna = False
-        Me.dtgAutos.PodeCopiar = True
-        Me.dtgAutos.ReadOnly = False
         Me.dtgAutos.Size = New System.Drawing.Size(850, 512)
-        Me.dtgAutos.SmallIcons = Nothing
-        Me.dtgAutos.StatusBarVisible = True
+        Me.dtgAutos.BarraStatus = True
         Me.dtgAutos.TabIndex = 0
-        Me.dtgAutos.TipoDeVisualizacaoSelecionado = PRInfraStr.Controls.Listas.prDataGrid.OpcoesVisualizacao.Grid
-        Me.dtgAutos.TituloItemTreeView = ""
-        Me.dtgAutos.ToolTipText = ""
         Me.dtgAutos.TotalizacaoAtiva = False
-        Me.dtgAutos.VisualizacaoListaArvore = False
         '
         'prDthIni
         '
-        Me.prDthIni.AutoTab = False
         Me.prDthIni.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDthIni.DataMaxima = ""
         Me.prDthIni.DataMinima = ""
         Me.prDthIni.ExibeCalendario = True
-        Me.prDthIni.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDthIni.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDthIni.LabelText = "Data da Infração: Início"
         Me.prDthIni.LeftControl = 130
         Me.prDthIni.Location = New System.Drawing.Point(13, 53)
         Me.prDthIni.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDthIni.Name = "prDthIni"
         Me.prDthIni.NoBorderReadOnly = False
-        Me.prDthIni.Obrigatorio = False
+        Me.prDthIni.ValorObrigatorio = False
         Me.prDthIni.ReadOnly = False
-        Me.prDthIni.SelTextNoFoco = False
         Me.prDthIni.Size = New System.Drawing.Size(220, 20)
         Me.prDthIni.TabIndex = 2
-        Me.prDthIni.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDthIni.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Personalizado
-        Me.prDthIni.ToolTipText = ""
+        Me.prDthIni.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prDthFim
         '
-        Me.prDthFim.AutoTab = False
         Me.prDthFim.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.prDthFim.DataMaxima = ""
         Me.prDthFim.DataMinima = ""
         Me.prDthFim.ExibeCalendario = True
-        Me.prDthFim.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.prDthFim.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.prDthFim.LabelText = "Fim"
         Me.prDthFim.LeftControl = 30
         Me.prDthFim.Location = New System.Drawing.Point(253, 53)
         Me.prDthFim.MinimumSize = New System.Drawing.Size(5, 20)
         Me.prDthFim.Name = "prDthFim"
         Me.prDthFim.NoBorderReadOnly = False
-        Me.prDthFim.Obrigatorio = False
+        Me.prDthFim.ValorObrigatorio = False
         Me.prDthFim.ReadOnly = False
-        Me.prDthFim.SelTextNoFoco = False
         Me.prDthFim.Size = New System.Drawing.Size(121, 20)
         Me.prDthFim.TabIndex = 3
-        Me.prDthFim.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.prDthFim.Tipo = PRInfraStr.Controls.Gerais.prDataHora.TipoEstilo.Personalizado
-        Me.prDthFim.ToolTipText = ""
+        Me.prDthFim.Estilo = JalsaRia.prDataHora.TipoEstilo.EstiloDiaMesAno
         '
         'prLocEquipto
         '
@@ -363,12 +334,9 @@ Partial Class FrmListaAutos
         '
         'txtCliente
         '
-        Me.txtCliente.AcceptsReturn = False
-        Me.txtCliente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtCliente.CaracteresAceitos = ""
-        Me.txtCliente.CaracteresNaoAceitos = ""
-        Me.txtCliente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.Default
-        Me.txtCliente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtCliente.Borda = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtCliente.TabelaAceitos = ""
+        Me.txtCliente.TabelaNaoAceitos = ""
         Me.txtCliente.LabelText = "Cliente:"
         Me.txtCliente.LeftControl = 130
         Me.txtCliente.Location = New System.Drawing.Point(13, 3)
@@ -378,18 +346,13 @@ Partial Class FrmListaAutos
         Me.txtCliente.Multiline = False
         Me.txtCliente.Name = "txtCliente"
         Me.txtCliente.NoBorderReadOnly = False
-        Me.txtCliente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.txtCliente.ReadOnly = False
         Me.txtCliente.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.txtCliente.SelTextNoFoco = False
         Me.txtCliente.Size = New System.Drawing.Size(220, 20)
         Me.txtCliente.SomenteMaiusculas = True
-        Me.txtCliente.TabelaCaracteres = PRInfraStr.Controls.prBaseText.UsoTabelaCaracteres.Nenhum
+        Me.txtCliente.UsarAceitosNaoAceitos = False
         Me.txtCliente.TabIndex = 0
-        Me.txtCliente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtCliente.TextMask = ""
-        Me.txtCliente.Tipo = PRInfraStr.Controls.TipoDigitacao.Letras
-        Me.txtCliente.ToolTipText = ""
+        Me.txtCliente.Tipo = JalsaRia.prTextBase.enTipo.Alfabetico
         '
         'FrmListaAutos
         '
@@ -406,10 +369,10 @@ Partial Class FrmListaAutos
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtgAutos As PRInfraStr.Controls.Listas.prDataGrid
-    Friend WithEvents prDthFim As PRInfraStr.Controls.Gerais.prDataHora
-    Friend WithEvents prDthIni As PRInfraStr.Controls.Gerais.prDataHora
+    Friend WithEvents dtgAutos As JalsaRia.prLista
+    Friend WithEvents prDthFim As JalsaRia.prDataHora
+    Friend WithEvents prDthIni As JalsaRia.prDataHora
     Friend WithEvents prLocEquipto As FENROREL.PrLocalizaEquipto
-    Protected Friend WithEvents txtCliente As PRInfraStr.Controls.Gerais.prMask
+    Protected Friend WithEvents txtCliente As JalsaRia.prTextBox
 
 End Class

@@ -48,9 +48,9 @@ Public Class FrmListaAutos
 
             With dtgAutos
                 ' These names must match the Name of the menu items set in the designer.
-                .getItemMenu("mnuPRLObjDetalhes").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-TAL-AIT-CS", "C"))
-                .getItemMenu("btnIncluirConsistente").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-AIT-INC-CS", "I"))
-                .getItemMenu("btnIncluirAnulado").SetaPermissao(New PRInfraStr.Servidor.Permissoes.Transacao("SIT", "TEM-AIT-ANU-CS", ""))
+                .ItemMenu("btnDetalhes").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-TAL-AIT-CS", "C"))
+                .ItemMenu("btnIncluirConsistente").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-AIT-INC-CS", "I"))
+                .ItemMenu("btnIncluirAnulado").SetaPermissao(New JalsaRia.CPermTrans("SIT", "TEM-AIT-ANU-CS", ""))
 
             End With
 
@@ -59,7 +59,7 @@ Public Class FrmListaAutos
         End Try
     End Sub
 
-    Private Sub prDtgSelecao_BotaoLocalizarEnvia(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgAutos.BotaoLocalizarEnvia
+    Private Sub prDtgSelecao_BotaoLocalizarEnvia() Handles dtgAutos.BotaoLocalizarEnvia
         Try
             If ValidarFiltro() Then
                 Localizar(False)
@@ -70,21 +70,21 @@ Public Class FrmListaAutos
     End Sub
 
 
-    Private Sub dtgAutos_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgAutos.HabilitaItensMenuLista
+    Private Sub dtgAutos_HabilitaItensMenuLista() Handles dtgAutos.HabilitaItensMenuLista
         Try
             Dim bSelecionado As Boolean = Not dtgAutos.ItemEDSelecionado Is Nothing
 
-            dtgAutos.getItemMenu("mnuPRLObjDetalhes").Enabled = bSelecionado
+            dtgAutos.ItemMenu("btnDetalhes").Enabled = bSelecionado
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
     End Sub
 
-    Private Sub prDtgSelecao_ItemMenuClicado(ByVal sender As System.Object, ByVal e As prDataGrid.ItemMenuClicadoEventArgs) Handles dtgAutos.ItemMenuClicado
+    Private Sub prDtgSelecao_ItemMenuClicado(ByRef sToolName As String) Handles dtgAutos.MenuClick
         Try
-            Select Case e.sToolName
-                Case "mnuPRLObjDetalhes"
+            Select Case sToolName
+                Case "btnDetalhes"
                     Dim oED As autoED
                     oED = CType(dtgAutos.ItemEDSelecionado, autoED)
                     Dim frm As FrmAutoDetalhes
@@ -139,7 +139,7 @@ Public Class FrmListaAutos
                         FunGen.Aviso("Pelo menos um Auto deve ser selecionado.", Nothing)
                     End If
 
-                Case "mnuPRLObjMais"
+                Case "btnRodape"
                     Localizar(True)
 
             End Select
@@ -183,9 +183,9 @@ Public Class FrmListaAutos
         oED.tpListaSpecified = True
         oED.indSituacao = 3
         oED.indSituacaoSpecified = True
-        oED.dtInfrIni = CDate(FunGen.ForData(prDthIni.SAMD, False))
+        oED.dtInfrIni = CDate(FunGen.ForData(prDthIni.SAMD))
         oED.dtInfrIniSpecified = True
-        oED.dtInfrFim = CDate(FunGen.ForData(prDthFim.SAMD, False))
+        oED.dtInfrFim = CDate(FunGen.ForData(prDthFim.SAMD))
         oED.dtInfrFimSpecified = True
 
         ' The filter is stored only when every check passes, so a failed validation leaves the
@@ -197,7 +197,7 @@ Public Class FrmListaAutos
     End Function
 
     Private Sub Localizar(ByVal bMais As Boolean)
-        Dim oListAuto As autoListaED
+        Dim oListAuto As autoPesqED
         Dim svc As TalonarioSoapClient = CType(gFunCreateObjWebService(GetType(TalonarioSoapClient)), TalonarioSoapClient)
         Dim oPropLista As New propListaED
 
@@ -205,7 +205,7 @@ Public Class FrmListaAutos
         ' them.
         If Not bMais Then
             miContinuacao = 0
-            dtgAutos.ListClear()
+            dtgAutos.LimpaLista()
         End If
 
         oPropLista.qtdeReg = miQtdReg
@@ -229,19 +229,19 @@ Public Class FrmListaAutos
 
                 For i As Integer = 0 To oListAuto.lista.Length - 1
 
-                    dtgAutos.ItemValue(iIndice, "nroIntAuto") = CStr(oListAuto.lista(i).nroIntAuto)
-                    dtgAutos.ItemValue(iIndice, "nsuAinfr") = oListAuto.lista(i).nsuAinfr
-                    dtgAutos.ItemValue(iIndice, "dthInfracao") = CStr(oListAuto.lista(i).dthInfracao)
+                    dtgAutos.Item("nroIntAuto", iIndice) = CStr(oListAuto.lista(i).nroIntAuto)
+                    dtgAutos.Item("nsuAinfr", iIndice) = oListAuto.lista(i).nsuAinfr
+                    dtgAutos.Item("dthInfracao", iIndice) = CStr(oListAuto.lista(i).dthInfracao)
 
                     Dim oOrgao As OrgaoED
-                    oOrgao = FunSit.BuscaDadosOrgao(TiposDeOrgao.tpOrgaoMunic, oListAuto.lista(i).codOtrHom)
-                    dtgAutos.ItemValue(iIndice, "codOtrMun") = String.Format("{0} - {1}", oOrgao.CodOrgao, oOrgao.NomeOrgao)
+                    oOrgao = FunSit.BuscaDadosOrgao(TiposDeOrgao.OrgaoTransito, oListAuto.lista(i).codOtrHom)
+                    dtgAutos.Item("codOtrMun", iIndice) = String.Format("{0} - {1}", oOrgao.CodOrgao, oOrgao.NomeOrgao)
 
-                    dtgAutos.ItemValue(iIndice, "placaVeic") = oListAuto.lista(i).placaVeic
+                    dtgAutos.Item("placaVeic", iIndice) = oListAuto.lista(i).placaVeic
 
                     Dim oInfracaoED As InfracaoED
                     oInfracaoED = FunSit.BuscarInfracao(oListAuto.lista(i).codInfr)
-                    dtgAutos.ItemValue(iIndice, "codInfr") = String.Format("{0} - {1}", oInfracaoED.Codigo, oInfracaoED.Abreviatura)
+                    dtgAutos.Item("codInfr", iIndice) = String.Format("{0} - {1}", oInfracaoED.Codigo, oInfracaoED.Abreviatura)
 
                     ' The row's ED is what the details and bulk actions read back, not the grid
                     ' cell values.
@@ -257,14 +257,14 @@ Public Class FrmListaAutos
 
                 ' More is enabled only when a full page came back. If exactly 50 rows remain, one
                 ' more request returns an empty list and the button is disabled below.
-                dtgAutos.BotaoRodapeEnabled = miQtdReg = oListAuto.lista.Length
+                dtgAutos.BotaoRodapeEnable = miQtdReg = oListAuto.lista.Length
 
-                dtgAutos.AjustaTamanhoColunas()
+                dtgAutos.AjustaColunas()
             Else
-                dtgAutos.BotaoRodapeEnabled = False
+                dtgAutos.BotaoRodapeEnable = False
             End If
         Else
-            dtgAutos.BotaoRodapeEnabled = False
+            dtgAutos.BotaoRodapeEnable = False
         End If
     End Sub
 
@@ -273,7 +273,7 @@ Public Class FrmListaAutos
     ''' </summary>
     Private Sub prDthFim_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prDthFim.TextChanged
         Try
-            dtgAutos.ListClear()
+            dtgAutos.LimpaLista()
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
@@ -281,7 +281,7 @@ Public Class FrmListaAutos
 
     Private Sub prDthIni_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prDthIni.TextChanged
         Try
-            dtgAutos.ListClear()
+            dtgAutos.LimpaLista()
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
@@ -289,7 +289,7 @@ Public Class FrmListaAutos
 
     Private Sub prOAT_TextChanged(ByVal Sender As System.Object, ByVal e As System.EventArgs)
         Try
-            dtgAutos.ListClear()
+            dtgAutos.LimpaLista()
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
@@ -297,7 +297,7 @@ Public Class FrmListaAutos
 
     Private Sub txtEquipamento_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            dtgAutos.ListClear()
+            dtgAutos.LimpaLista()
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try

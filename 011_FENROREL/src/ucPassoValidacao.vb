@@ -54,7 +54,7 @@ Public Class UCPassoValidacao
 
 #End Region
 
-    Public Sub Iniciar()
+    Public Sub Iniciar() Implements PRInfraStr.Controls.Wizards.IprWizard.Iniciar
 
         Try
 
@@ -65,12 +65,11 @@ Public Class UCPassoValidacao
             'Verifica se há autos de infração para serem incluídos no sistema
             If Not moAnaliseAutoVO.AutosInclusao Is Nothing AndAlso moAnaliseAutoVO.AutosInclusao.Length > 0 Then
                 'Atualiza os números de série dos autos que serão incluídos
-                prDgdValidacao.NaoSelecionar = True
-                prDgdValidacao.SmallIcons = ImageList1
+                prDgdValidacao.SelecaoDesabilitada = True
                 ' The grid is cleared before the notices are added so that row i matches
                 ' AutosInclusao(i), which DoWork relies on.
-                prDgdValidacao.ListClear()
-                prDgdValidacao.AddElemento(moAnaliseAutoVO.AutosInclusao)
+                prDgdValidacao.LimpaLista()
+                prDgdValidacao.AddElemento(moAnaliseAutoVO.AutosInclusao, True)
 
                 'Inicializa barra de progresso e label
                 prgProgresso.Style = ProgressBarStyle.Blocks
@@ -108,13 +107,13 @@ Public Class UCPassoValidacao
                 ' Column 1 is the serial number column; "certo" and "errado" are the ImageList1
                 ' keys, which the grid can show only because SmallIcons was set before the rows
                 ' were added.
-                prDgdValidacao.ItemIcone(i, 1) = "certo"
-                prDgdValidacao.ItemValue(i, "obs") = "Auto incluído com sucesso."
+                prDgdValidacao.set_ListItemTag(i, 1, "certo")
+                prDgdValidacao.Item("obs", i) = "Auto incluído com sucesso."
             Else
-                prDgdValidacao.ItemIcone(i, 1) = "errado"
+                prDgdValidacao.set_ListItemTag(i, 1, "errado")
                 ' Error rows are pre-checked; the check column stays hidden until completion.
-                prDgdValidacao.ItemValue(i, "selecionar") = True
-                prDgdValidacao.ItemValue(i, "obs") = "Mensagem de erro de inclusão do auto."
+                prDgdValidacao.ItemChecked("selecionar", i) = True
+                prDgdValidacao.Item("obs", i) = "Mensagem de erro de inclusão do auto."
             End If
 
             prDgdValidacao.SelecionarLinha(i)
@@ -140,7 +139,7 @@ Public Class UCPassoValidacao
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         'Finaliza processamento
-        prDgdValidacao.NaoSelecionar = False
+        prDgdValidacao.SelecaoDesabilitada = False
         ' Row selection is re-enabled first, then the first row is selected.
         prDgdValidacao.SelecionarLinha(0)
         prValidandoLabel.Text = "Inclusão Completa."

@@ -1,6 +1,7 @@
 ' Stand-in for the look-ups of PRInfraStr.Util (the PRInfraStr framework is not in this tree):
 ' infractions, units, municipalities and countries by code, read from the program's domain tables
-' (the local database of the GDD, GDDtrataBD.AbrePRBanco), and the SIT parameters of the operator.
+' (the local database of the GDD, GDDtrataBD.AbrePRBanco), government bodies from the COM server's
+' CSitGen, and the SIT parameters of the operator.
 ' A code that is not in the tables (or a table the database lacks) gives Nothing.
 Namespace Util
 
@@ -71,6 +72,18 @@ Namespace Util
             End Function
 
             ''' <summary>
+            ''' The body of that code (the COM server's CSitGen, table ORGAOS), among the bodies that issue
+            ''' tickets for TiposDeOrgao.OrgaoAutuador and among all for the other kinds; Nothing when
+            ''' there is none.
+            ''' </summary>
+            Public Shared Function BuscaDadosOrgao(ByVal eTipo As TiposDeOrgao, ByVal lCodigo As Long) As ED.OrgaoED
+                Dim oSitGen As Object = JalsaRia.CFunGen.pSysComInterno.CreateGDD().CreateTrataBD().CreateCSitGen()
+                Dim aElem As Array = Nothing
+                If oSitGen.LocalizarOrgaoPorCodigo(If(eTipo = TiposDeOrgao.OrgaoAutuador, ObveTra.enTipoOrgao.Autuador, ObveTra.enTipoOrgao.Todos), aElem, CInt(lCodigo)) = 0 Then Return Nothing
+                Return New ED.OrgaoED With {.CodOrgao = CInt(lCodigo), .NomeOrgao = CStr(aElem.GetValue(2, 1))}
+            End Function
+
+            ''' <summary>
             ''' The operator's SIT parameters. The system that keeps them can't be had: the code of the
             ''' operator's body comes from the appSettings key "PRInfraStr.OperCodOat" (0 when unset).
             ''' </summary>
@@ -100,6 +113,11 @@ Namespace Util
             Public Class UnidadeED
                 Public Property Codigo As Integer
                 Public Property Unidade As String = ""
+            End Class
+
+            Public Class OrgaoED
+                Public Property CodOrgao As Integer
+                Public Property NomeOrgao As String
             End Class
         End Namespace
 

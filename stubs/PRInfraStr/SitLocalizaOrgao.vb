@@ -85,10 +85,8 @@ Namespace Controls.Infracoes
 
         Private Function NomeOrgao(ByVal iCodigo As Integer) As String
             If iCodigo = 0 OrElse DesignMode OrElse JalsaRia.CFunGen.pSysComInterno Is Nothing Then Return ""
-            Dim oSitGen As Object = JalsaRia.CFunGen.pSysComInterno.CreateGDD().CreateTrataBD().CreateCSitGen()
-            Dim aElem As Array = Nothing
-            If oSitGen.LocalizarOrgaoPorCodigo(TipoCOM(), aElem, iCodigo) = 0 Then Return ""
-            Return CStr(aElem.GetValue(2, 1))
+            Dim oOrgao = PRInfraStr.Util.Infracoes.FunSit.BuscaDadosOrgao(TipoOrgao, iCodigo)
+            Return If(oOrgao Is Nothing, "", oOrgao.NomeOrgao)
         End Function
 
         Private Function TipoCOM() As ObveTra.enTipoOrgao
