@@ -10,6 +10,11 @@ Module Exemplo
 
     Sub Main()
         Application.EnableVisualStyles()
+        ' As the main window (JalsaRia's frmMDIpadrao) does: under Mono the web client hands its
+        ' completions to the window thread's synchronization context, so that a call made from a
+        ' window now and then waits for itself until it times out; the windows run without one.
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
         Dim oSysCom As Object = CreateObject("ObveTra.CSysCom")
         If Not oSysCom.EfetuaLogon() Then
             MsgBox("Logon não efetuado.")
