@@ -142,7 +142,7 @@ Namespace Util.Forms.SCA
             Text = "Equipamentos"
             ClientSize = New Size(628, 382)
             Dim iTop As Integer = 20
-            For Each oCampo As Control In New Control() {txtDescricao, txtIMEI, txtCliente, cmbTipoConsulta, chkInativos}
+            For Each oCampo As Control In Campos()
                 oCampo.SetBounds(19, iTop, 300, 20)
                 dtgEquiptos.Controls.Add(oCampo)
                 iTop += 23
@@ -150,13 +150,37 @@ Namespace Util.Forms.SCA
             For Each sColuna As String() In {New String() {"descricao", "Descrição"}, New String() {"imei", "IMEI"}, New String() {"modelo", "Modelo"}, New String() {"cliente", "Cliente"}, New String() {"descrTipo", "Tipo"}}
                 dtgEquiptos.Colunas.Add(New JalsaRia.ColunaED With {.Name = sColuna(0), .DataPropertyName = sColuna(0), .HeaderText = sColuna(1), .Width = 110, .Visible = True})
             Next
+            dtgEquiptos.AlturaCriterio = iTop + 10
             dtgEquiptos.TemCriterios = True
             dtgEquiptos.BotaoLocalizarVisible = True
             dtgEquiptos.BotaoRodapeVisible = True
             dtgEquiptos.BotaoNovoVisible = True
             dtgEquiptos.BotaoEditarVisible = True
             dtgEquiptos.BotaoDetalhesVisible = True
+            dtgEquiptos.BotaoNovoTitulo = "Novo..."
+            dtgEquiptos.BotaoEditarTitulo = "Editar..."
+            dtgEquiptos.BotaoDetalhesTitulo = "Detalhes..."
+            dtgEquiptos.BotaoOkTitulo = "OK"
+            dtgEquiptos.BotaoOkEnabled = True
             Controls.Add(dtgEquiptos)
+        End Sub
+
+        ''' <summary>
+        ''' The criteria fields, top to bottom (FrmLocalizarEquiptoTEM's designer puts the IMEI third).
+        ''' </summary>
+        Private Function Campos() As Control()
+            Return New Control() {txtDescricao, txtCliente, txtIMEI, cmbTipoConsulta, chkInativos}
+        End Function
+
+        ''' <summary>
+        ''' The criteria fields lie under the list's grid, so that the grid covers them when the list
+        ''' hides its criteria (FrmLocalizarEquiptoTEM's designer brings them to the front).
+        ''' </summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            For Each oCampo As Control In Campos()
+                oCampo.SendToBack()
+            Next
+            MyBase.OnLoad(e)
         End Sub
 
         Private miContinuacao As Integer
