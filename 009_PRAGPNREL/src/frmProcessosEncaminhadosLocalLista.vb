@@ -74,7 +74,7 @@ Public Class frmProcessosEncaminhadosLocalLista
         End Try
     End Sub
     '
-    Private Sub prCmbAgrupadores_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prCmbAgrupadores.TextChanged
+    Private Sub prCmbAgrupadores_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prCmbAgrupadores.SelectedIndexChanged
         Try
             ' Changing the group clears the grid so it never shows another group's rows.
             LimpaLista()

@@ -532,7 +532,7 @@ Partial Public Class prLista
             ' A row off screen is scrolled into view by making its selected cell in the first
             ' visible column the first displayed cell.
             If dgvLista.Rows.Item(Me.AjustaIndex(iLinha, True)).Displayed = False Then
-                dgvLista.FirstDisplayedCell = dgvLista.SelectedCells.Item(funPrimeiraColunaVisivel)
+                dgvLista.FirstDisplayedCell = dgvLista.Rows.Item(Me.AjustaIndex(iLinha, True)).Cells(funPrimeiraColunaVisivel)
             End If
         Catch ex As Exception
 

@@ -285,7 +285,7 @@ Public Module CGpnGen
             If bAguardar AndAlso oProcesso IsNot Nothing Then oProcesso.WaitForExit()
         Catch ex As System.ComponentModel.Win32Exception When IO.File.Exists(sCaminho)
             ' No program opens the file's type here (no viewer such as xdg-open): the file stays where it was written.
-            goGeral.FunGen.Aviso("Nenhum programa para abrir o arquivo. Arquivo gerado: " & sCaminho)
+            Call New JalsaRia.CFunGen().Aviso("Nenhum programa para abrir o arquivo. Arquivo gerado: " & sCaminho)
         Catch ex As Exception
             Throw New Exception("Erro ao abrir o arquivo " & sCaminho & ".", ex)
         End Try
