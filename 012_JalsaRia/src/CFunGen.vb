@@ -950,12 +950,17 @@ Public Class CFunGen
             Throw New Exception(IIf(sObs = "", "Erro na impressão do Rodapé do relatório", sObs), exp)
         End Try
     End Sub
+    ' The process name, read once: the lists ask for DesignMode on every menu refresh, and under
+    ' Mono each read of the name costs about half a millisecond (a case search took a minute to open).
+    Private Shared msNomeProcesso As String
+
     Public Shared ReadOnly Property DesignMode() As Boolean
         Get
             Try
                 ' True while the code runs inside the Visual Studio process. Any failure reading
                 ' the process name gives False.
-                If LCase(Process.GetCurrentProcess.ProcessName) = "devenv" Then
+                If msNomeProcesso Is Nothing Then msNomeProcesso = LCase(Process.GetCurrentProcess.ProcessName)
+                If msNomeProcesso = "devenv" Then
                     Return True
                 End If
 
