@@ -119,6 +119,12 @@ namespace SoapServices
             return ((ServiceContractAttribute)contrato.GetCustomAttributes(typeof(ServiceContractAttribute), false)[0]).Namespace;
         }
 
+        /// <summary>The names of the services served.</summary>
+        public static List<string> Servicos()
+        {
+            lock (lidos) return porServico.Keys.ToList();
+        }
+
         /// <summary>"GpnSetorRNImpl" and "GpnSetorRNImplService" give "GpnSetor"; "TalonarioSoap" gives "Talonario".</summary>
         public static string NomeServico(string nome)
         {

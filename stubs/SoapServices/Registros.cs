@@ -74,10 +74,35 @@ namespace SoapServices
             var retorno = Operacao.Membros(op.TipoResposta).FirstOrDefault();
             var tipoRetorno = retorno == null ? null : TipoDe(retorno);
             object resultado = null;
+            var verbo = Verbo(op.Nome);
+            // A verb that names a flag of the ED (bloqueia: indBloqueado, see Bandeira) stores it as executa… does.
+            var desliga = false;
+            var bandeira = verbo == "" && ed != null ? Bandeira(op.Nome, ed.GetType(), out desliga) : null;
+            if (bandeira != null)
+            {
+                var v = Texto(Valor(bandeira, ed));
+                Atribui(bandeira, ed, TipoDe(bandeira) == typeof(string) ? (desliga ? "N" : Vazio(v) ? "S" : v) : (object)(desliga ? 0m : Vazio(v) ? 1m : decimal.Parse(v, CultureInfo.InvariantCulture)));
+                verbo = "executa";
+            }
+            // associa… keeps the association its reply names (associarTexto(textoED): a textoTipoDocED),
+            // made of the ED sent: the fields they share by name, and the ED in the field of its type.
+            // It is a new record, or with its key given the one it changes.
+            if (verbo == "associa" && ed != null && tipoRetorno != null && !Simples(tipoRetorno) && !tipoRetorno.IsArray && !tipoRetorno.IsInstanceOfType(ed))
+            {
+                var enviado = ParaXml(ed);
+                var campos = Campos(tipoRetorno).ToList();
+                var associacao = new XElement("r",
+                    enviado.Elements().Where(e => !e.HasElements && campos.Any(c => NomeXml(c) == e.Name.LocalName && Simples(TipoDe(c)))),
+                    campos.Where(c => TipoDe(c) == ed.GetType()).Select(c => new XElement(NomeXml(c), enviado.Elements())));
+                ed = DeXml(associacao, tipoRetorno);
+                edTipo = tipoRetorno;
+                var chave = Chave(tipoRetorno);
+                verbo = chave != null && !Vazio(Texto(Valor(chave, ed))) ? "executa" : "inclui";
+            }
             lock (porServico)
             {
-                var lista = Lista(op.Servico);
-                var verbo = Verbo(op.Nome);
+                // A new record is kept by the service of its kind (see Dono).
+                var lista = Lista(ed != null && (verbo == "inclui" || Verbo(op.Nome) == "associa") ? Dono(op.Servico, edTipo) : op.Servico);
                 Registro guardado = null;
                 if (verbo == "inclui" && ed != null)
                 {
@@ -100,6 +125,8 @@ namespace SoapServices
                     Audita(ed, false);
                     guardado = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
                     var i = lista.FindIndex(r => MesmaChave(r, ed));
+                    // The fields the ED does not carry (ativo not sent) stay as stored, as the back end keeps the columns not sent.
+                    if (i >= 0) Conserva(guardado.Dados, lista[i].Dados);
                     if (i >= 0) lista[i] = guardado; else lista.Add(guardado);
                     feito = (i >= 0 ? "replaced " : "stored ") + Mostra(guardado);
                     resultado = Converte(new[] { guardado }, tipoRetorno, null);
@@ -127,7 +154,9 @@ namespace SoapServices
                     var i = lista.FindIndex(r => MesmaChave(r, ed));
                     if (i >= 0) Mescla(lista[i].Dados, ParaXml(ed)); else lista.Add(new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) });
                     guardado = lista[i >= 0 ? i : lista.Count - 1];
-                    feito = (i >= 0 ? "updated " : "stored ") + Mostra(guardado);
+                    // A flag turned off (0) is an empty value, which Mescla does not copy.
+                    if (bandeira != null) Define(guardado.Dados, NomeXml(bandeira), Texto(Valor(bandeira, ed)));
+                    feito = (i >= 0 ? "updated " : "stored ") + Mostra(guardado) + Repassa(ed, guardado);
                     // A text reply tells what was done: the operation, then the record's lines.
                     var linhas = new[] { op.Nome + ": " + guardado.Tipo }.Concat(Linhas(guardado.Dados)).ToArray();
                     resultado = tipoRetorno == typeof(string) ? (object)string.Join(Environment.NewLine, linhas) : tipoRetorno == typeof(string[]) ? linhas : Converte(new[] { guardado }, tipoRetorno, null);
@@ -138,6 +167,10 @@ namespace SoapServices
                     // The records of the kind the reply lists (a document is made of a record of any
                     // kind), each matched on the fields its own type has.
                     var tipoLista = Documento(tipoRetorno) ? null : TipoListado(tipoRetorno, lista);
+                    // A search by an ED of the kind listed, in a service that holds none of that kind, reads
+                    // the records of the service of its kind (andamentoProcessoED: GpnAndamentoProcesso).
+                    if (tipoLista != null && ed != null && NomeXml(ed.GetType()) == NomeXml(tipoLista) && !lista.Any(r => DoTipo(r, tipoLista)))
+                        lista = Lista(Dono(op.Servico, tipoLista));
                     var achados = lista.Where(r => (tipoLista == null || DoTipo(r, tipoLista))
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
                         && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
@@ -190,7 +223,7 @@ namespace SoapServices
         }
 
         /// <summary>
-        /// What the back end fills in an ED it stores: with no indAtivo/ativo sent it is active; an
+        /// What the back end fills in an ED it stores: with no indAtivo/ativo/vigente sent it is active (in force); an
         /// empty situation (cod…Situac…) is the first, 1; an empty formatted code (codXFormatado) is
         /// made of its seqX (the next one when empty) and anoX (this year when empty): "00001-2024".
         /// </summary>
@@ -199,7 +232,7 @@ namespace SoapServices
             var campos = Campos(ed.GetType()).Where(m => Simples(TipoDe(m))).ToList();
             var xml = ParaXml(ed);
             Func<MemberInfo, string> valor = m => (string)xml.Element(NomeXml(m));
-            foreach (var m in campos.Where(c => (c.Name == "indAtivo" || c.Name == "ativo") && string.IsNullOrWhiteSpace(valor(c))))
+            foreach (var m in campos.Where(c => (c.Name == "indAtivo" || c.Name == "ativo" || c.Name == "vigente") && string.IsNullOrWhiteSpace(valor(c))))
                 Atribui(m, ed, TipoDe(m) == typeof(string) ? "S" : TipoDe(m) == typeof(bool) ? (object)true : 1m);
             foreach (var m in campos.Where(c => c.Name.StartsWith("cod") && c.Name.Contains("Situac") && TipoDe(c) != typeof(string) && Vazio(valor(c))))
                 Atribui(m, ed, 1m);
@@ -257,6 +290,75 @@ namespace SoapServices
             return "; kept its document as documentoArmazenadoED " + n;
         }
 
+        /// <summary>
+        /// The flag a verb names by its stem (bloqueia, desbloqueia: indBloqueado of loteAutoED):
+        /// the verb sets it, as sent or else on (1, "S"); with des… it sets it off (0, "N").
+        /// </summary>
+        static MemberInfo Bandeira(string op, Type tipo, out bool desliga)
+        {
+            desliga = op.StartsWith("des");
+            var radical = new string(op.Substring(desliga ? 3 : 0).TakeWhile(char.IsLower).ToArray()).TrimEnd('a', 'e', 'i');
+            if (radical.Length < 3) return null;
+            var nome = "ind" + char.ToUpperInvariant(radical[0]) + radical.Substring(1);
+            return Campos(tipo).FirstOrDefault(c => c.Name.StartsWith(nome) && Simples(TipoDe(c)) && !TipoDe(c).IsEnum && TipoDe(c) != typeof(bool) && TipoDe(c) != typeof(DateTime));
+        }
+
+        /// <summary>
+        /// The service that keeps the records of a type: the one named after it beside the service
+        /// called (andamentoProcessoED: GpnAndamentoProcesso, beside GpnProcessoPenalidade;
+        /// textoTipoDocED: GpnTextoTipoDoc), else the service called.
+        /// </summary>
+        static string Dono(string servico, Type tipo)
+        {
+            var nome = NomeXml(tipo);
+            if (nome.EndsWith("ED")) nome = nome.Substring(0, nome.Length - 2);
+            if (nome.Length == 0) return servico;
+            nome = char.ToUpperInvariant(nome[0]) + nome.Substring(1);
+            return Contratos.Servicos().Where(s => s.EndsWith(nome, StringComparison.Ordinal)
+                && servico.StartsWith(s.Substring(0, s.Length - nome.Length), StringComparison.Ordinal)).OrderBy(s => s.Length).FirstOrDefault() ?? servico;
+        }
+
+        /// <summary>The fields the record stored holds and the ED sent does not carry are kept (a nested ED field by field).</summary>
+        static void Conserva(XElement enviado, XElement guardado)
+        {
+            foreach (var grupo in guardado.Elements().GroupBy(e => e.Name.LocalName).ToList())
+            {
+                var novos = enviado.Elements(grupo.Key).ToList();
+                if (novos.Count == 0) enviado.Add(grupo.Select(e => new XElement(e)));
+                else if (novos.Count == 1 && grupo.Count() == 1 && novos[0].HasElements && grupo.First().HasElements) Conserva(novos[0], grupo.First());
+            }
+        }
+
+        /// <summary>
+        /// An ED whose key names records of another kind under another name (operacaoED.codProcesso:
+        /// the case's codProcessoPenalidade) is an operation on them: the records holding that field
+        /// with its value take the fields of the ED that they hold too (the case as the case search
+        /// lists it takes the codigoEventoEnum executed).
+        /// </summary>
+        static string Repassa(object ed, Registro guardado)
+        {
+            var chave = Chave(ed.GetType());
+            var valor = chave == null ? null : Texto(Valor(chave, ed));
+            if (Vazio(valor)) return "";
+            var nome = NomeXml(chave);
+            // A key of its own kind (nroIntSetor of setorED) names no other record.
+            var tipo = NomeXml(ed.GetType());
+            var prefixo = new[] { "nroInt", "cod", "nro", "id", "seq" }.First(p => chave.Name.StartsWith(p));
+            if (Abrevia(chave.Name.Substring(prefixo.Length), tipo.EndsWith("ED") ? tipo.Substring(0, tipo.Length - 2) : tipo)) return "";
+            var enviado = ParaXml(ed);
+            int n = 0;
+            foreach (var r in porServico.Values.SelectMany(l => l).Where(r => r != guardado && r.Tipo != guardado.Tipo))
+            {
+                var campo = r.Dados.Elements().FirstOrDefault(e => !e.HasElements && e.Name.LocalName != nome && OutroNome(nome, e.Name.LocalName));
+                if (campo == null || !Igual(campo.Value, valor)) continue;
+                var comuns = enviado.Elements().Where(e => e.Name.LocalName != nome && !ignorados.Contains(e.Name.LocalName) && !SemValor(e) && r.Dados.Element(e.Name.LocalName) != null).ToList();
+                if (comuns.Count == 0) continue;
+                Mescla(r.Dados, new XElement("r", comuns));
+                n++;
+            }
+            return n == 0 ? "" : "; gave its fields to " + n + " record(s) of " + nome + " " + valor;
+        }
+
         static void Define(XElement registro, string campo, string valor)
         {
             var e = registro.Element(campo);
@@ -286,6 +388,7 @@ namespace SoapServices
             foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza", "habilita" }) if (op.StartsWith(v)) return "lista";
             if (op.StartsWith("prepara")) return "prepara";
             if (op.StartsWith("adiciona")) return "adiciona";
+            if (op.StartsWith("associa")) return "associa";
             return "";
         }
 
@@ -461,6 +564,14 @@ namespace SoapServices
             });
         }
 
+        /// <summary>Two field names of one thing: the same first word, the rest of one abbreviating the other's (codProcesso, codProcessoPenalidade).</summary>
+        static bool OutroNome(string nome, string outro)
+        {
+            var prefixo = Prefixo(nome);
+            if (prefixo.Length == 0 || Prefixo(outro) != prefixo || nome.Length == prefixo.Length || outro.Length == prefixo.Length) return false;
+            return Palavras(nome.Substring(prefixo.Length), outro.Substring(prefixo.Length)) || Palavras(outro.Substring(prefixo.Length), nome.Substring(prefixo.Length));
+        }
+
         /// <summary>The words of a name (Tp Proc Penl) abbreviate, in order, words of the other (Tipo Processo Penalidade).</summary>
         static bool Palavras(string abreviacao, string nome)
         {
@@ -524,9 +635,10 @@ namespace SoapServices
         }
 
         /// <summary>
-        /// The key of an ED: its first whole-number field named cod…/nroInt…/nro…/id…/seq… whose
-        /// rest abbreviates the ED's name (codTpProcPenl in tipoProcessoPenalidadeED,
-        /// nroIntSetor in setorED); failing that, its first such field.
+        /// The key of an ED: its whole-number field named cod…/nroInt…/nro…/id…/seq… whose rest is
+        /// the ED's name (nroIntTextoTipoDoc in textoTipoDocED, beside nroIntTexto), else the first
+        /// whose rest abbreviates it (codTpProcPenl in tipoProcessoPenalidadeED, nroIntSetor in
+        /// setorED); failing that, its first such field.
         /// </summary>
         static MemberInfo Chave(Type t)
         {
@@ -540,7 +652,7 @@ namespace SoapServices
                 var prefixo = new[] { "nroInt", "cod", "nro", "id", "seq" }.FirstOrDefault(p => m.Name.StartsWith(p) && m.Name.Length > p.Length);
                 if (prefixo != null) candidatos.Add(new KeyValuePair<MemberInfo, string>(m, m.Name.Substring(prefixo.Length)));
             }
-            var abreviado = candidatos.FirstOrDefault(c => Abrevia(c.Value, nome)).Key;
+            var abreviado = candidatos.Where(c => Abrevia(c.Value, nome)).OrderByDescending(c => string.Equals(c.Value, nome, StringComparison.OrdinalIgnoreCase)).FirstOrDefault().Key;
             return abreviado ?? candidatos.Select(c => c.Key).FirstOrDefault();
         }
 
