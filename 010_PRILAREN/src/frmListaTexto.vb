@@ -33,6 +33,8 @@ Public Class frmListaTexto
     Public Function SelecionarTexto(ByVal iCodTipoTexto As Integer) As DialogResult
         miCodTipoTexto = iCodTipoTexto
         prLista.Dialogo = True
+        prLista.BotaoOkTitulo = "OK"
+        prLista.BotaoOkEnabled = True
         Localizar()
         goGeral.ShowForm(Me, True)
         Return IIf(moTextoSelecionado Is Nothing, DialogResult.Cancel, DialogResult.OK)

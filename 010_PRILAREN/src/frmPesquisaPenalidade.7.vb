@@ -400,7 +400,7 @@ Partial Public Class frmPesquisaPenalidade
         If oCondutor Is Nothing Then Return
 
         Dim oTela As New Panel With {.Size = New Size(690, 640)}
-        Dim cboTipo As New JalsaRia.prCombo With {.LabelText = "Tipo Processo Penalidade:", .LeftControl = 140, .Dock = DockStyle.Top}
+        Dim cboTipo As New JalsaRia.prCombo With {.LabelText = "Tipo Processo Penalidade:", .LeftControl = 140, .Dock = DockStyle.Top, .DropDownStyle = ComboBoxStyle.DropDownList}
         Dim oPainel As ICadastroProcessoManual = Nothing
         oTela.Controls.Add(cboTipo)
         CGpnGen.goMontaCombo.MontaComboTPP(cboTipo, Enums.enTipoInstauracao.MANUAL)
@@ -463,11 +463,9 @@ Partial Public Class frmPesquisaPenalidade
         Dim oDialogo As New frmPainelProcesso
         If oDialogo.CarregaForm("Editar Processo Penalidade " & oProcesso.codigoProcessoFormatado, CType(oPainel, Control),
             Function()
+                ' Nothing: nothing altered, or the panel refused what was typed (it tells which).
                 Dim oAlterado As GpnProcessoPenalidadeManualWS.processoPenalidadeManualED = oPainel.RecuperarProcessoManual(True)
-                If oAlterado Is Nothing Then
-                    goGeral.FunGen.Aviso("Nenhuma alteração foi feita no processo.", Nothing)
-                    Return False
-                End If
+                If oAlterado Is Nothing Then Return False
                 ExecutaProcessoManual(GpnEventoWS.codigoEventoEnum.ALTERACAO_PROCESSO_MANUAL, oAlterado, "Processo Penalidade alterado com sucesso.")
                 Return True
             End Function) Then AtualizaRegistroLinhaSelecionada()

@@ -122,6 +122,43 @@ Public Class AcoesProcessoTests
         End Try
     End Sub
 
+    ' Encerrar takes the closure in its panel and records it as the case's
+    ' manual closure, with its motive and justifying document.
+    <Fact>
+    Public Sub EncerrarRegistraOEncerramentoManual()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            ' A motive of manual closure and a court (the stand-in stores what it is sent).
+            Using oMotivos As New ZALVORO.GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoEncerramentoPenalidade"))
+                ZALVORO.CGpnGen.gSubSetaDadosSessao(oMotivos)
+                oMotivos.inclui(New ZALVORO.GpnMotivoEncerramentoPenalidadeWS.motivoEncerramentoPenalidadeED With {.nroIntMotEncerrPenl = 4, .nroIntMotEncerrPenlSpecified = True, .descricao = "DECISAO JUDICIAL", .indAtivo = "S", .tpEncerramento = 2, .tpEncerramentoSpecified = True})
+            End Using
+            Using oVaras As New ZALVORO.GpnVaraWS.GpnVaraRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnVara"))
+                ZALVORO.CGpnGen.gSubSetaDadosSessao(oVaras)
+                oVaras.inclui(New ZALVORO.GpnVaraWS.varaED With {.nroIntVara = 1, .nroIntVaraSpecified = True, .descricao = "1A VARA CIVEL", .indAtivo = "S", .nroIntTipoOrgaoOficial = 1, .nroIntTipoOrgaoOficialSpecified = True})
+            End Using
+            Dim oLista As prLista = ListaComProcesso(AbrePesquisa(oMDI, sDialogos), 1004)
+            Dim iLog As Integer = Programa.Chamadas().Length
+            sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEncerrar"),
+                Function(j)
+                    If j.GetType.Name <> "frmPainelProcesso" Then Return False
+                    Programa.Controle(Of prCombo)(j, "cboMotEncerramento").SelectedIndex = 0
+                    Dim oTipoDoc As prCombo = Programa.Controle(Of prCombo)(j, "cboTipoDoc")
+                    oTipoDoc.SelectedIndex = oTipoDoc.IndexOfText("LAUDO MEDICO")
+                    Programa.Controle(Of prTextBox)(j, "txtNroDoc").Text = "778"
+                    Programa.Controle(Of prTextBox)(j, "txtDataDoc").Text = "10/12/2026"
+                    Programa.Controle(Of prTextBox)(j, "txtObs").Text = "LIMINAR JUDICIAL"
+                    Programa.ClicaDepois(j, "btnOK")
+                    Return True
+                End Function)
+            Assert.Contains("Operação realizada com sucesso.", sDialogos)
+            Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("ENCERRAMENTO_MANUAL_DE_PROCESSO") AndAlso l.Contains("codProcesso=1004") AndAlso l.Contains("nroIntMotEncerrPenl=4") AndAlso l.Contains("nroDoc=778"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
     ' A second Localizar lists the case found once, not after the first search's rows.
     <Fact>
     Public Sub LocalizarDuasVezesListaCadaProcessoUmaVez()
