@@ -116,6 +116,7 @@ namespace SoapServices
                     }
                     Audita(ed, true);
                     guardado = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
+                    Junta(guardado.Dados, edTipo, op.Servico);
                     lista.Add(guardado);
                     feito = "stored " + Mostra(guardado);
                     resultado = Converte(new[] { guardado }, tipoRetorno, chave == null ? null : Valor(chave, ed));
@@ -318,6 +319,36 @@ namespace SoapServices
                 && servico.StartsWith(s.Substring(0, s.Length - nome.Length), StringComparison.Ordinal)).OrderBy(s => s.Length).FirstOrDefault() ?? servico;
         }
 
+        /// <summary>
+        /// A nested ED the record was sent without (a letter's tipoDocumentoED, varaED) is the stored
+        /// record of its kind that the record names: by its key (nroIntVara; nroIntTipoDoc for
+        /// nroIntTipoDocumento) or by a field named after one of its fields and the record's own kind
+        /// (siglaOficio: the sigla of the letter's type). The record's empty fields take the key (nroIntTipoDoc).
+        /// </summary>
+        static void Junta(XElement dados, Type tipo, string servico)
+        {
+            var proprio = NomeXml(tipo);
+            if (proprio.EndsWith("ED")) proprio = proprio.Substring(0, proprio.Length - 2);
+            if (proprio.Length == 0) return;
+            proprio = char.ToUpperInvariant(proprio[0]) + proprio.Substring(1);
+            foreach (var m in Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && dados.Element(NomeXml(c)) == null))
+            {
+                var sub = TipoDe(m);
+                var chave = Chave(sub);
+                if (chave == null) continue;
+                Func<string, string, bool> nomeia = (campo, nome) => campo == nome + proprio || (nome == NomeXml(chave) && (campo == nome || OutroNome(campo, nome)));
+                var pares = Campos(sub).Where(c => Simples(TipoDe(c))).SelectMany(c => dados.Elements()
+                    .Where(e => !e.HasElements && !Vazio(e.Value) && nomeia(e.Name.LocalName, NomeXml(c))).Select(e => new { Campo = NomeXml(c), e.Value })).ToList();
+                if (pares.Count == 0) continue;
+                var achado = Lista(Dono(servico, sub)).FirstOrDefault(r => DoTipo(r, sub) && pares.All(p => r.Dados.Element(p.Campo) != null && Igual(r.Dados.Element(p.Campo).Value, p.Value)));
+                if (achado == null) continue;
+                dados.Add(new XElement(NomeXml(m), achado.Dados.Elements()));
+                var valor = (string)achado.Dados.Element(NomeXml(chave));
+                foreach (var c in Campos(tipo).Where(c => Simples(TipoDe(c)) && OutroNome(NomeXml(c), NomeXml(chave)) && Vazio((string)dados.Element(NomeXml(c)))))
+                    if (valor != null) Define(dados, NomeXml(c), valor);
+            }
+        }
+
         /// <summary>The fields the record stored holds and the ED sent does not carry are kept (a nested ED field by field).</summary>
         static void Conserva(XElement enviado, XElement guardado)
         {
@@ -495,6 +526,7 @@ namespace SoapServices
                     if (data != null)
                     {
                         var d = registro.Element(NomeXml(data));
+                        if (d != null && d.HasElements) d = d.Element("ctrDthInc");
                         if (d == null || Vazio(d.Value) || (inicial ? Data(d.Value) < Data(f.Value) : Data(d.Value) > Data(f.Value))) return false;
                         continue;
                     }
@@ -539,7 +571,9 @@ namespace SoapServices
             var resto = m.Groups[2].Value + m.Groups[4].Value;
             var datas = Campos(tipo).Where(c => (Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)) == typeof(DateTime)
                 && !System.Text.RegularExpressions.Regex.IsMatch(c.Name, "(Inicial|Inicio|Ini|Final|Fim)")).ToList();
-            return resto.Length == 0 ? datas.FirstOrDefault() : datas.FirstOrDefault(c => c.Name.Substring(Prefixo(c.Name).Length) == resto);
+            if (resto.Length == 0) return datas.FirstOrDefault();
+            // A date the record does not hold (dthGeracaoIni of a letter) is its inclusion: controlePropriedades.ctrDthInc.
+            return datas.FirstOrDefault(c => c.Name.Substring(Prefixo(c.Name).Length) == resto) ?? Campos(tipo).FirstOrDefault(c => c.Name == "controlePropriedades");
         }
 
         static DateTime? Data(string s)
@@ -810,9 +844,10 @@ namespace SoapServices
 
         static XElement ParaXml(object o)
         {
-            var doc = new XDocument();
-            using (var w = doc.CreateWriter()) Contratos.Serializador(o.GetType(), "r", "").Serialize(w, o);
-            return Limpa(doc.Root);
+            // Through text: Mono's XDocument writer can't write base64 (an e-mail's attachment).
+            var sb = new System.Text.StringBuilder();
+            using (var w = XmlWriter.Create(sb)) Contratos.Serializador(o.GetType(), "r", "").Serialize(w, o);
+            return Limpa(XElement.Parse(sb.ToString()));
         }
 
         static object DeXml(XElement e, Type t)

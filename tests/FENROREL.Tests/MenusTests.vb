@@ -1,16 +1,14 @@
 Public Class MenusTests
 
     ' The host loads FENROREL through the module host; each TEM menu is enabled by its permission.
-    ' The operator of the settings has only GPN tools: of the six, only the history types (free)
-    ' are enabled.
+    ' The operator of the settings holds the SIT and SCA ones of the five (the history types are free).
     <Fact>
     Public Sub ModuloCarregadoHabilitaOsMenusPelasPermissoes()
         Dim oModulo As JalsaRia.CGeralPRA = Hospedeiro.Modulo
         Assert.IsType(Of FENROREL.Geral)(oModulo)
-        For Each sMenu In {"mnuTEMAutoAnalise", "mnuTEMEquipamentos", "mnuTEMTaloes", "mnuTEMTiposTalao", "mnuTEMRelConflitoSessao"}
-            Assert.False(oModulo.HabilitaItem(sMenu), sMenu)
+        For Each sMenu In {"mnuTEMAutoAnalise", "mnuTEMEquipamentos", "mnuTEMTaloes", "mnuTEMTiposTalao", "mnuTEMRelConflitoSessao", "mnuTEMTiposHistorico"}
+            Assert.True(oModulo.HabilitaItem(sMenu), sMenu)
         Next
-        Assert.True(oModulo.HabilitaItem("mnuTEMTiposHistorico"))
     End Sub
 
     ' A click on each menu, through the module host, opens its screen.
