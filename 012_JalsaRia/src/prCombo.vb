@@ -1137,12 +1137,18 @@ Public Class prCombo
 
 #Region "Eventos"
     ''' <summary>
-    ''' Custom formatting applies only when DisplayMember contains an apostrophe.
+    ''' Custom formatting applies when DisplayMember contains an apostrophe; an item whose display
+    ''' property is Nothing shows blank.
     ''' </summary>
     Private Sub ComboBox1_Format(ByVal sender As System.Object, e As System.Windows.Forms.ListControlConvertEventArgs) Handles ComboBox1.Format
         Try
             If ComboBox1.DisplayMember.Contains("'") Then
                 e.Value = Module1.PropriedadeFormatada(e.ListItem, DisplayMember, "")
+            ElseIf e.ListItem IsNot Nothing AndAlso e.Value Is e.ListItem AndAlso ComboBox1.DisplayMember <> "" AndAlso
+                   System.ComponentModel.TypeDescriptor.GetProperties(e.ListItem).Find(ComboBox1.DisplayMember, True) IsNot Nothing Then
+                ' Mono hands the item itself when its display property is Nothing (a blank first row);
+                ' Windows shows it blank.
+                e.Value = ""
             End If
         Catch Exp As Exception
             CFunGen.TrataErro(Exp)
