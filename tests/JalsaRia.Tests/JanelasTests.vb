@@ -36,6 +36,23 @@ Public Class JanelasTests
         End Using
     End Sub
 
+    ' A blank first row (an item whose display property is Nothing) shows blank, as on Windows,
+    ' and not its type's name.
+    <Fact>
+    Public Sub LinhaEmBrancoDoComboFicaEmBranco()
+        Using oCombo As New prCombo
+            oCombo.AddItem(New Object() {New ItemDescrito, New ItemDescrito With {.descricao = "LAUDO MEDICO"}})
+            oCombo.DisplayMember = "descricao"
+            Dim oLista As ComboBox = oCombo.Controls.OfType(Of ComboBox).First()
+            Assert.Equal("", oLista.GetItemText(oLista.Items(0)))
+            Assert.Equal("LAUDO MEDICO", oLista.GetItemText(oLista.Items(1)))
+        End Using
+    End Sub
+
+    Public Class ItemDescrito
+        Public Property descricao As String
+    End Class
+
     ' TrataErro opens the error dialog, modal, with the message of the exception.
     <Fact>
     Public Sub AvisoDeErroAbreComAMensagem()
