@@ -144,8 +144,8 @@ Public Class AcoesProcessoTests
                 Function(j)
                     If j.GetType.Name <> "frmPainelProcesso" Then Return False
                     Programa.Controle(Of prCombo)(j, "cboMotEncerramento").SelectedIndex = 0
-                    Dim oTipoDoc As prCombo = Programa.Controle(Of prCombo)(j, "cboTipoDoc")
-                    oTipoDoc.SelectedIndex = oTipoDoc.IndexOfText("LAUDO MEDICO")
+                    ' After the blank row: LAUDO MEDICO, the test records' one type.
+                    Programa.Controle(Of prCombo)(j, "cboTipoDoc").SelectedIndex = 1
                     Programa.Controle(Of prTextBox)(j, "txtNroDoc").Text = "778"
                     Programa.Controle(Of prTextBox)(j, "txtDataDoc").Text = "10/12/2026"
                     Programa.Controle(Of prTextBox)(j, "txtObs").Text = "LIMINAR JUDICIAL"
