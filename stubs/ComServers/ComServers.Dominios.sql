@@ -234,21 +234,21 @@ INSERT INTO TEXTOPADRAO VALUES (9, '*', 7, 3, '15', 'DEFESA INDEFERIDA', 'Defesa
 -- belongs to, and its judgment (result GPDRESULTSERV, opinion, standard text, date yyyymmdd).
 -- Seeded with the requests of the sample cases 1001 and 1002.
 CREATE TABLE GPDREQUERIMENTO (nro_req INTEGER PRIMARY KEY, cod_servico INTEGER, cod_situacao INTEGER, nro_int_encam INTEGER, destino TEXT, ind_enc_relator INTEGER, ativo INTEGER, cod_processo INTEGER, cod_indiv INTEGER, requerente TEXT, nro_int_result_serv INTEGER, parecer TEXT, cod_texto_exec INTEGER, samd_execucao TEXT, observacao TEXT);
-INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000011, 1, 2, 2, 'JULGAMENTO', 1, 1, 1001, 5001, 'JOSE DA SILVA');
-INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000022, 2, 2, 2, 'JARI', 1, 1, 1001, 5001, 'JOSE DA SILVA');
-INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000033, 1, 1, 1, 'PROTOCOLO', 0, 1, 1002, 5002, 'MARIA SOUZA');
-INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (20260000044, 8, 2, 2, 'RECOLHIMENTO', 0, 1, 1001, 5001, 'JOSE DA SILVA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000011, 1, 2, 2, 'JULGAMENTO', 1, 1, 1001, 5001, 'JOSE DA SILVA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000022, 2, 2, 2, 'JARI', 1, 1, 1001, 5001, 'JOSE DA SILVA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000033, 1, 1, 1, 'PROTOCOLO', 0, 1, 1002, 5002, 'MARIA SOUZA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000044, 8, 2, 2, 'RECOLHIMENTO', 0, 1, 1001, 5001, 'JOSE DA SILVA');
 
 -- The history of each request: a line per routing (sequence), with the date and time
 -- (yyyymmdd, hhmmss), the routing and destination, the operator and the text.
 CREATE TABLE GPDHISTORICOREQ (nro_req INTEGER, seq_encam INTEGER, samd_encam TEXT, samd_trans TEXT, hms_trans INTEGER, nro_int_encam INTEGER, destino TEXT, operador TEXT, txt_hist TEXT);
-INSERT INTO GPDHISTORICOREQ VALUES (20260000011, 1, '20260302', '20260302', 93000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
-INSERT INTO GPDHISTORICOREQ VALUES (20260000011, 2, '20260303', '20260303', 101500, 2, 'JULGAMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
-INSERT INTO GPDHISTORICOREQ VALUES (20260000022, 1, '20260310', '20260310', 140000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
-INSERT INTO GPDHISTORICOREQ VALUES (20260000022, 2, '20260311', '20260311', 90500, 2, 'JARI', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
-INSERT INTO GPDHISTORICOREQ VALUES (20260000033, 1, '20260305', '20260305', 113000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
-INSERT INTO GPDHISTORICOREQ VALUES (20260000044, 1, '20260312', '20260312', 160000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
-INSERT INTO GPDHISTORICOREQ VALUES (20260000044, 2, '20260312', '20260312', 161000, 2, 'RECOLHIMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000011, 1, '20260302', '20260302', 93000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000011, 2, '20260303', '20260303', 101500, 2, 'JULGAMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000022, 1, '20260310', '20260310', 140000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000022, 2, '20260311', '20260311', 90500, 2, 'JARI', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000033, 1, '20260305', '20260305', 113000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000044, 1, '20260312', '20260312', 160000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000044, 2, '20260312', '20260312', 161000, 2, 'RECOLHIMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
 
 -- The routings of a homologated CNH seizure (the keys HabRecRecolhimentoCnh's
 -- obtemChaveInternaEncaminhamentoAutomatico gives).

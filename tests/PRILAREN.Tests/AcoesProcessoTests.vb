@@ -95,7 +95,7 @@ Public Class AcoesProcessoTests
             End Using
             Dim oProcesso As pesquisaProcessoED = Dados.Processo()
             oProcesso.tipoServicoGpd = "DEF-SDD"
-            oProcesso.nroRequerimentoGpd = 20260000011
+            oProcesso.nroRequerimentoGpd = 202600000011
             oProcesso.nroRequerimentoGpdSpecified = True
             oLista.AtualizaElemento(oProcesso, 0, True)
             Dim iInicio As Integer = Programa.Chamadas().Length

@@ -8,7 +8,7 @@ Imports ZALVORO.GpnProcessoPenalidadeWS
 Public Class JulgamentoTests
 
     ' The defence of case 1001 (DEF-SDD), awaiting judgment in the requests module's seed.
-    Private Const NroDefesa As Long = 20260000011
+    Private Const NroDefesa As Long = 202600000011
 
     ' Julgamento > Executar (MenuClick) on the case opens the judgment screen for its request; OK
     ' judges it (executed, the result and opinion in its history), the back end gets the
