@@ -526,7 +526,7 @@ namespace SoapServices
                     if (data != null)
                     {
                         var d = registro.Element(NomeXml(data));
-                        if (d != null && d.HasElements) d = d.Element("ctrDthInc");
+                        if (d != null && d.HasElements && (d = d.Element("ctrDthInc")) == null) continue;
                         if (d == null || Vazio(d.Value) || (inicial ? Data(d.Value) < Data(f.Value) : Data(d.Value) > Data(f.Value))) return false;
                         continue;
                     }
@@ -572,8 +572,11 @@ namespace SoapServices
             var datas = Campos(tipo).Where(c => (Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)) == typeof(DateTime)
                 && !System.Text.RegularExpressions.Regex.IsMatch(c.Name, "(Inicial|Inicio|Ini|Final|Fim)")).ToList();
             if (resto.Length == 0) return datas.FirstOrDefault();
-            // A date the record does not hold (dthGeracaoIni of a letter) is its inclusion: controlePropriedades.ctrDthInc.
-            return datas.FirstOrDefault(c => c.Name.Substring(Prefixo(c.Name).Length) == resto) ?? Campos(tipo).FirstOrDefault(c => c.Name == "controlePropriedades");
+            // The date of that rest, or one it abbreviates (dtInfrIni: dthInfracao); a date the record does not
+            // hold (dthGeracaoIni of a letter) is its inclusion, controlePropriedades.ctrDthInc, where it has one.
+            return datas.FirstOrDefault(c => c.Name.Substring(Prefixo(c.Name).Length) == resto)
+                ?? datas.FirstOrDefault(c => Palavras(resto, c.Name.Substring(Prefixo(c.Name).Length)))
+                ?? Campos(tipo).FirstOrDefault(c => c.Name == "controlePropriedades");
         }
 
         static DateTime? Data(string s)
