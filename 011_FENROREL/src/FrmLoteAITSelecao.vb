@@ -36,6 +36,12 @@ Partial Class FrmLoteAITSelecao
             Throw New Exception(ex.Message, ex)
         End Try
     End Sub
+
+    Private Sub FrmLoteAITSelecao_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Mono, scaling the form's font, moves the Situação box (anchored right in its tab page) past
+        ' the page; it is put back at the designer's right margin, where Windows leaves it.
+        grpSituacao.Left = TabPage1.ClientSize.Width - grpSituacao.Width - 6
+    End Sub
 #End Region
 
 #Region "Criação da Tela"

@@ -515,6 +515,10 @@ namespace SoapServices
                     {
                         if (f.ElementsBeforeSelf(f.Name).Any()) continue;
                         var alvo = char.ToLowerInvariant(n[5]) + n.Substring(6);
+                        // A plural names the field of its singular (listaSituacoes: indSituacao).
+                        var singular = System.Text.RegularExpressions.Regex.Replace(n.Substring(5), "(oes|s)$", m => m.Value == "oes" ? "ao" : "");
+                        var doSingular = Campos(tipo).FirstOrDefault(m => NomeXml(m).EndsWith(singular, StringComparison.Ordinal));
+                        if (!Campos(tipo).Any(m => NomeXml(m) == alvo) && doSingular != null) alvo = NomeXml(doSingular);
                         var valores = filtro.Elements(f.Name).Select(e => e.Value).ToList();
                         var campoAlvo = registro.Element(alvo);
                         if (Campos(tipo).Any(m => NomeXml(m) == alvo) && (campoAlvo == null || !valores.Any(v => Igual(campoAlvo.Value, v)))) return false;
