@@ -311,10 +311,8 @@ namespace SoapServices
         /// </summary>
         static string Dono(string servico, Type tipo)
         {
-            var nome = NomeXml(tipo);
-            if (nome.EndsWith("ED")) nome = nome.Substring(0, nome.Length - 2);
+            var nome = Especie(tipo);
             if (nome.Length == 0) return servico;
-            nome = char.ToUpperInvariant(nome[0]) + nome.Substring(1);
             return Contratos.Servicos().Where(s => s.EndsWith(nome, StringComparison.Ordinal)
                 && servico.StartsWith(s.Substring(0, s.Length - nome.Length), StringComparison.Ordinal)).OrderBy(s => s.Length).FirstOrDefault() ?? servico;
         }
@@ -327,10 +325,8 @@ namespace SoapServices
         /// </summary>
         static void Junta(XElement dados, Type tipo, string servico)
         {
-            var proprio = NomeXml(tipo);
-            if (proprio.EndsWith("ED")) proprio = proprio.Substring(0, proprio.Length - 2);
+            var proprio = Especie(tipo);
             if (proprio.Length == 0) return;
-            proprio = char.ToUpperInvariant(proprio[0]) + proprio.Substring(1);
             foreach (var m in Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && dados.Element(NomeXml(c)) == null))
             {
                 var sub = TipoDe(m);
@@ -344,8 +340,9 @@ namespace SoapServices
                 if (achado == null) continue;
                 dados.Add(new XElement(NomeXml(m), achado.Dados.Elements()));
                 var valor = (string)achado.Dados.Element(NomeXml(chave));
+                if (valor == null) continue;
                 foreach (var c in Campos(tipo).Where(c => Simples(TipoDe(c)) && OutroNome(NomeXml(c), NomeXml(chave)) && Vazio((string)dados.Element(NomeXml(c)))))
-                    if (valor != null) Define(dados, NomeXml(c), valor);
+                    Define(dados, NomeXml(c), valor);
             }
         }
 
@@ -373,9 +370,8 @@ namespace SoapServices
             if (Vazio(valor)) return "";
             var nome = NomeXml(chave);
             // A key of its own kind (nroIntSetor of setorED) names no other record.
-            var tipo = NomeXml(ed.GetType());
-            var prefixo = new[] { "nroInt", "cod", "nro", "id", "seq" }.First(p => chave.Name.StartsWith(p));
-            if (Abrevia(chave.Name.Substring(prefixo.Length), tipo.EndsWith("ED") ? tipo.Substring(0, tipo.Length - 2) : tipo)) return "";
+            var prefixo = PrefixosChave.First(p => chave.Name.StartsWith(p));
+            if (Abrevia(chave.Name.Substring(prefixo.Length), Especie(ed.GetType()))) return "";
             var enviado = ParaXml(ed);
             int n = 0;
             foreach (var r in porServico.Values.SelectMany(l => l).Where(r => r != guardado && r.Tipo != guardado.Tipo))
@@ -515,10 +511,13 @@ namespace SoapServices
                     {
                         if (f.ElementsBeforeSelf(f.Name).Any()) continue;
                         var alvo = char.ToLowerInvariant(n[5]) + n.Substring(6);
-                        // A plural names the field of its singular (listaSituacoes: indSituacao).
-                        var singular = System.Text.RegularExpressions.Regex.Replace(n.Substring(5), "(oes|s)$", m => m.Value == "oes" ? "ao" : "");
-                        var doSingular = Campos(tipo).FirstOrDefault(m => NomeXml(m).EndsWith(singular, StringComparison.Ordinal));
-                        if (!Campos(tipo).Any(m => NomeXml(m) == alvo) && doSingular != null) alvo = NomeXml(doSingular);
+                        if (!Campos(tipo).Any(m => NomeXml(m) == alvo))
+                        {
+                            // A plural names the field of its singular (listaSituacoes: indSituacao).
+                            var singular = System.Text.RegularExpressions.Regex.Replace(n.Substring(5), "(oes|s)$", m => m.Value == "oes" ? "ao" : "");
+                            var doSingular = Campos(tipo).FirstOrDefault(m => NomeXml(m).EndsWith(singular, StringComparison.Ordinal));
+                            if (doSingular != null) alvo = NomeXml(doSingular);
+                        }
                         var valores = filtro.Elements(f.Name).Select(e => e.Value).ToList();
                         var campoAlvo = registro.Element(alvo);
                         if (Campos(tipo).Any(m => NomeXml(m) == alvo) && (campoAlvo == null || !valores.Any(v => Igual(campoAlvo.Value, v)))) return false;
@@ -675,6 +674,17 @@ namespace SoapServices
             return !Vazio(v) && el != null && Igual(el.Value, v);
         }
 
+        /// <summary>The first words of a key's name (nroIntSetor, codTpProcPenl).</summary>
+        static readonly string[] PrefixosChave = { "nroInt", "cod", "nro", "id", "seq" };
+
+        /// <summary>The kind of records an ED holds: its XML name without "ED", capitalised (setorED: Setor).</summary>
+        static string Especie(Type tipo)
+        {
+            var nome = NomeXml(tipo);
+            if (nome.EndsWith("ED")) nome = nome.Substring(0, nome.Length - 2);
+            return nome.Length == 0 ? nome : char.ToUpperInvariant(nome[0]) + nome.Substring(1);
+        }
+
         /// <summary>
         /// The key of an ED: its whole-number field named cod…/nroInt…/nro…/id…/seq… whose rest is
         /// the ED's name (nroIntTextoTipoDoc in textoTipoDocED, beside nroIntTexto), else the first
@@ -683,14 +693,13 @@ namespace SoapServices
         /// </summary>
         static MemberInfo Chave(Type t)
         {
-            var nome = NomeXml(t);
-            if (nome.EndsWith("ED")) nome = nome.Substring(0, nome.Length - 2);
+            var nome = Especie(t);
             var candidatos = new List<KeyValuePair<MemberInfo, string>>();
             foreach (var m in Campos(t))
             {
                 var tipo = Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m);
                 if (tipo != typeof(short) && tipo != typeof(int) && tipo != typeof(long)) continue;
-                var prefixo = new[] { "nroInt", "cod", "nro", "id", "seq" }.FirstOrDefault(p => m.Name.StartsWith(p) && m.Name.Length > p.Length);
+                var prefixo = PrefixosChave.FirstOrDefault(p => m.Name.StartsWith(p) && m.Name.Length > p.Length);
                 if (prefixo != null) candidatos.Add(new KeyValuePair<MemberInfo, string>(m, m.Name.Substring(prefixo.Length)));
             }
             var abreviado = candidatos.Where(c => Abrevia(c.Value, nome)).OrderByDescending(c => string.Equals(c.Value, nome, StringComparison.OrdinalIgnoreCase)).FirstOrDefault().Key;
@@ -735,7 +744,7 @@ namespace SoapServices
             var nome = r.Tipo.EndsWith("ED") ? r.Tipo.Substring(0, r.Tipo.Length - 2) : r.Tipo;
             long n;
             var chave = r.Dados.Elements().FirstOrDefault(e => !e.HasElements && long.TryParse(e.Value, out n) && n != 0
-                && new[] { "nroInt", "cod", "nro", "id", "seq" }.Any(p => e.Name.LocalName.StartsWith(p) && Abrevia(e.Name.LocalName.Substring(p.Length), nome)));
+                && PrefixosChave.Any(p => e.Name.LocalName.StartsWith(p) && Abrevia(e.Name.LocalName.Substring(p.Length), nome)));
             return chave == null ? nome : nome + "-" + chave.Value;
         }
 
