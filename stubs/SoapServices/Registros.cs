@@ -84,6 +84,9 @@ namespace SoapServices
                 Atribui(bandeira, ed, TipoDe(bandeira) == typeof(string) ? (desliga ? "N" : Vazio(v) ? "S" : v) : (object)(desliga ? 0m : Vazio(v) ? 1m : decimal.Parse(v, CultureInfo.InvariantCulture)));
                 verbo = "executa";
             }
+            // An operation the setting "Efeitos" names (incluiAuto: indSituacao=4) changes the records with the ED's key (see Efeito).
+            var efeito = ed == null ? null : Efeito(op.Nome);
+            if (efeito != null) verbo = "efeito";
             // associa… keeps the association its reply names (associarTexto(textoED): a textoTipoDocED),
             // made of the ED sent: the fields they share by name, and the ED in the field of its type.
             // It is a new record, or with its key given the one it changes.
@@ -162,12 +165,19 @@ namespace SoapServices
                     var linhas = new[] { op.Nome + ": " + guardado.Tipo }.Concat(Linhas(guardado.Dados)).ToArray();
                     resultado = tipoRetorno == typeof(string) ? (object)string.Join(Environment.NewLine, linhas) : tipoRetorno == typeof(string[]) ? linhas : Converte(new[] { guardado }, tipoRetorno, null);
                 }
+                else if (verbo == "efeito")
+                {
+                    var n = lista.Select(r => new { r.Dados, Tipo = TipoDoNome(r.Tipo, ed.GetType()) }).Where(r => r.Tipo != null).Sum(r => Efeito(efeito, ed, r.Dados, r.Tipo, null, null));
+                    if (n == 0) throw new InvalidOperationException("Registro não encontrado: " + Mostra(ParaXml(ed)));
+                    feito = "set " + string.Join(" ", efeito.Select(c => c.Key + "=" + c.Value)) + " on " + n + " record(s) with the key of " + Mostra(ParaXml(ed));
+                    resultado = tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed) ? ed : null;
+                }
                 else if (verbo == "lista" || verbo == "valida")
                 {
                     var filtro = ed == null ? null : ParaXml(ed);
                     // The records of the kind the reply lists (a document is made of a record of any
                     // kind), each matched on the fields its own type has.
-                    var tipoLista = Documento(tipoRetorno) ? null : TipoListado(tipoRetorno, lista);
+                    var tipoLista = Documento(tipoRetorno) ? null : TipoListado(tipoRetorno, lista, ed);
                     // A search by an ED of the kind listed, in a service that holds none of that kind, reads
                     // the records of the service of its kind (andamentoProcessoED: GpnAndamentoProcesso).
                     if (tipoLista != null && ed != null && NomeXml(ed.GetType()) == NomeXml(tipoLista) && !lista.Any(r => DoTipo(r, tipoLista)))
@@ -175,10 +185,14 @@ namespace SoapServices
                     var achados = lista.Where(r => (tipoLista == null || DoTipo(r, tipoLista))
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
                         && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
+                    // The rows asked for (inicio…fim, counted from 1: the largest debtors) are those of the records found.
+                    int inicio, fim;
+                    if (filtro != null && int.TryParse((string)filtro.Element("inicio"), out inicio) && int.TryParse((string)filtro.Element("fim"), out fim) && inicio > 0 && fim >= inicio)
+                        achados = achados.Skip(inicio - 1).Take(fim - inicio + 1).ToList();
                     resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
                     // valida… answers with the record the ED names, or else with the ED sent.
                     if (resultado == null && verbo == "valida" && tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed)) resultado = ed;
-                    var n = resultado == null ? 0 : resultado is Array || ListaPropria(tipoRetorno, lista) != null ? achados.Count : 1;
+                    var n = resultado == null ? 0 : resultado is Array || ListaPropria(tipoRetorno, lista, ed) != null ? achados.Count : 1;
                     feito = "returned " + n + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
                         + (achados.Count == 0 ? "" : ": " + string.Join(" ", achados.Take(5).Select(Mostra)) + (achados.Count > 5 ? " …" : ""));
                 }
@@ -289,6 +303,56 @@ namespace SoapServices
                 new XElement("nroIntDocArmazenado", n), new XElement("texto", string.IsNullOrWhiteSpace(texto) ? string.Join("\n", Linhas(r.Dados)) : texto)) });
             Define(r.Dados, campo.Name, n.ToString(CultureInfo.InvariantCulture));
             return "; kept its document as documentoArmazenadoED " + n;
+        }
+
+        /// <summary>
+        /// The fields an operation sets, as the setting "Efeitos" gives them:
+        /// "operação:campo=valor,campo=valor;…" (incluiAuto:indSituacao=4,qtdAitAval=+1). Nothing when it names none.
+        /// </summary>
+        static List<KeyValuePair<string, string>> Efeito(string op)
+        {
+            foreach (var e in (System.Configuration.ConfigurationManager.AppSettings["Efeitos"] ?? "").Split(';'))
+            {
+                var partes = e.Split(':');
+                if (partes.Length == 2 && partes[0].Trim() == op)
+                    return partes[1].Split(',').Select(c => c.Split('=')).Where(c => c.Length == 2).Select(c => new KeyValuePair<string, string>(c[0].Trim(), c[1].Trim())).ToList();
+            }
+            return null;
+        }
+
+        /// <summary>
+        /// Gives the effect of an operation to a record and its nested records: each of the ED's kind
+        /// with its key (ticket 501, stored alone, in its lot and in its book) takes the fields
+        /// named; a field its type lacks is that of the record holding it (the lot's qtdAitAval).
+        /// A value "+n" adds n; one that names a field of the ED sent takes its value
+        /// (txtMotivoCanc=txtMotivo). Returns how many records of that key it changed.
+        /// </summary>
+        static int Efeito(List<KeyValuePair<string, string>> efeito, object ed, XElement dados, Type tipo, XElement dono, Type tipoDono)
+        {
+            var n = 0;
+            var chave = Chave(ed.GetType());
+            var valor = chave == null ? null : Texto(Valor(chave, ed));
+            var el = chave == null ? null : dados.Element(NomeXml(chave));
+            if (!Vazio(valor) && el != null && Igual(el.Value, valor) && (Tipos(ed.GetType()).Contains(NomeXml(tipo)) || Tipos(tipo).Contains(NomeXml(ed.GetType()))))
+            {
+                var enviado = ParaXml(ed);
+                foreach (var c in efeito)
+                {
+                    var alvo = Campos(tipo).Any(m => NomeXml(m) == c.Key) ? dados : dono != null && Campos(tipoDono).Any(m => NomeXml(m) == c.Key) ? dono : null;
+                    if (alvo == null) continue;
+                    var novo = c.Value.StartsWith("+") ? Texto(Numero((string)alvo.Element(c.Key)) + Numero(c.Value.Substring(1)))
+                        : enviado.Element(c.Value) != null ? (string)enviado.Element(c.Value) : c.Value;
+                    Define(alvo, c.Key, novo);
+                }
+                n++;
+            }
+            foreach (var m in Campos(tipo).Where(m => !Simples(TipoDe(m)) && !ignorados.Contains(NomeXml(m))))
+            {
+                var sub = TipoDe(m).IsArray ? TipoDe(m).GetElementType() : TipoDe(m);
+                if (Simples(sub)) continue;
+                foreach (var filho in dados.Elements(NomeXml(m)).Where(e => e.HasElements).ToList()) n += Efeito(efeito, ed, filho, sub, dados, tipo);
+            }
+            return n;
         }
 
         /// <summary>
@@ -437,7 +501,7 @@ namespace SoapServices
             }
             if (Simples(tipo))
                 return chave != null && Simples(chave.GetType()) && !tipo.IsEnum && tipo != typeof(DateTime) ? Convert.ChangeType(chave, Nullable.GetUnderlyingType(tipo) ?? tipo, CultureInfo.InvariantCulture) : null;
-            var listaPropria = ListaPropria(tipo, registros ?? achados);
+            var listaPropria = ListaPropria(tipo, registros ?? achados, enviado);
             if (listaPropria != null && enviado != null)
             {
                 var r = tipo.IsInstanceOfType(enviado) ? enviado : Activator.CreateInstance(tipo);
@@ -453,22 +517,26 @@ namespace SoapServices
         /// (tipoTalaoPesqED.lista of tipoTalaoED) is a search ED; of its arrays, the first whose
         /// kind the service has records of is filled (processoPenalidadePesquisaED's
         /// pesquisaProcessoLista when pesquisaProcessoED records are stored, else its ppLista).
+        /// An ED sent and answered that the service holds no record of is one too, answered in its
+        /// array whose kind the service holds (relInfMedED.listaRegistros: relInfMedDadosED).
         /// </summary>
-        static MemberInfo ListaPropria(Type tipo, IList<Registro> registros)
+        static MemberInfo ListaPropria(Type tipo, IList<Registro> registros, object enviado = null)
         {
             if (tipo == null || tipo.IsArray || Simples(tipo)) return null;
             var listas = Campos(tipo).Where(m => TipoDe(m).IsArray && !Simples(TipoDe(m).GetElementType())).ToList();
             var propria = listas.FirstOrDefault(m => Tipos(tipo).Contains(NomeXml(TipoDe(m).GetElementType())));
-            if (propria == null) return null;
+            if (propria == null)
+                return tipo.IsInstanceOfType(enviado) && !registros.Any(r => DoTipo(r, tipo))
+                    ? listas.FirstOrDefault(m => registros.Any(r => DoTipo(r, TipoDe(m).GetElementType()))) : null;
             return listas.FirstOrDefault(m => registros.Any(r => DoTipo(r, TipoDe(m).GetElementType()))) ?? propria;
         }
 
         /// <summary>The type of the records a reply of that type lists (Nothing for a plain value).</summary>
-        static Type TipoListado(Type tipo, IList<Registro> registros)
+        static Type TipoListado(Type tipo, IList<Registro> registros, object enviado = null)
         {
             if (tipo == null || Simples(tipo)) return null;
             if (tipo.IsArray) return tipo.GetElementType();
-            var lista = ListaPropria(tipo, registros);
+            var lista = ListaPropria(tipo, registros, enviado);
             return lista == null ? tipo : TipoDe(lista).GetElementType();
         }
 
@@ -477,6 +545,15 @@ namespace SoapServices
         {
             for (var b = t; b != null && b != typeof(object); b = b.BaseType) if (NomeXml(b) == r.Tipo) return b;
             return t;
+        }
+
+        /// <summary>The type of a record's XML name among the ED's own and those beside it (its proxy's namespace).</summary>
+        static Type TipoDoNome(string nome, Type perto)
+        {
+            for (var b = perto; b != null && b != typeof(object); b = b.BaseType) if (NomeXml(b) == nome) return b;
+            Type[] tipos;
+            try { tipos = perto.Assembly.GetTypes(); } catch (ReflectionTypeLoadException e) { tipos = e.Types.Where(t => t != null).ToArray(); }
+            return tipos.FirstOrDefault(t => t.Namespace == perto.Namespace && t.IsClass && NomeXml(t) == nome);
         }
 
         /// <summary>A record fits a type when it was stored as that type or one of its bases.</summary>
@@ -495,14 +572,20 @@ namespace SoapServices
         /// end reads a search ED: a list (listaCodTpProcPenl) as "one of" on its field, a bound of
         /// a period (dataInicial/dataFinal) on the record's date, a field the type lacks under
         /// another name of the type (codTpProcPenl: codTipoProcessoPenalidade), or else as no
-        /// criterion (abaPesquisa); search modes (tipoConsulta, consulta…) are none either.
+        /// criterion (abaPesquisa); search modes (tipoConsulta, consulta…), the rows asked for
+        /// (see Pagina) and a value the setting "Todos" gives for any are none either. Several
+        /// flags set (suspensao and cassacao: the search asks for at least one) select the records
+        /// holding any of them.
         /// </summary>
         static bool Casa(XElement filtro, XElement registro, Type tipo = null)
         {
+            var bandeiras = tipo == null || Simples(tipo) ? new List<XElement>() : filtro.Elements().Where(f => f.Value == "true"
+                && Campos(tipo).Any(m => NomeXml(m) == f.Name.LocalName && (Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m)) == typeof(bool))).ToList();
+            if (bandeiras.Count > 1 && !bandeiras.Any(b => registro.Elements(b.Name).Any(e => e.Value == "true"))) return false;
             foreach (var f in filtro.Elements())
             {
                 var n = f.Name.LocalName;
-                if (ignorados.Contains(n) || SemValor(f) || Modo(n)) continue;
+                if (ignorados.Contains(n) || SemValor(f) || Modo(n) || Pagina(n) || Todos(n, f.Value) || (bandeiras.Count > 1 && bandeiras.Contains(f))) continue;
                 Type sub = null;
                 if (tipo != null && !Simples(tipo) && !f.HasElements && registro.Element(n) == null)
                 {
@@ -530,7 +613,7 @@ namespace SoapServices
                     {
                         var d = registro.Element(NomeXml(data));
                         if (d != null && d.HasElements && (d = d.Element("ctrDthInc")) == null) continue;
-                        if (d == null || Vazio(d.Value) || (inicial ? Data(d.Value) < Data(f.Value) : Data(d.Value) > Data(f.Value))) return false;
+                        if (d == null || Vazio(d.Value) || (inicial ? Data(d.Value, d.Name.LocalName) < Data(f.Value, n) : Data(d.Value, d.Name.LocalName) > Fim(f.Value, n))) return false;
                         continue;
                     }
                 }
@@ -562,6 +645,19 @@ namespace SoapServices
             return nome == "tipoConsulta" || (nome.StartsWith("consulta") && nome.Length > 8 && char.IsUpper(nome[8]));
         }
 
+        /// <summary>The rows a search asks for, inicio…fim, and how many (quantidade, parametroQuantidade): the page, no criterion.</summary>
+        static bool Pagina(string nome)
+        {
+            return nome == "inicio" || nome == "fim" || nome == "quantidade" || nome.EndsWith("Quantidade");
+        }
+
+        /// <summary>A search value that stands for any, as the setting "Todos" gives it ("tpOrgao=3": the combo's Todas).</summary>
+        static bool Todos(string campo, string valor)
+        {
+            return (System.Configuration.ConfigurationManager.AppSettings["Todos"] ?? "").Split(';').Select(p => p.Split('='))
+                .Any(p => p.Length == 2 && p[0].Trim() == campo && Igual(p[1], valor));
+        }
+
         /// <summary>
         /// The date field of the record's type that a bound of a period names (dataInicial, dataFinal:
         /// its first date; dataInicialMigracao: dthMigracao); inicial tells the lower bound.
@@ -570,10 +666,10 @@ namespace SoapServices
         {
             var m = System.Text.RegularExpressions.Regex.Match(f.Name.LocalName, "^([a-z]+)([A-Za-z]*?)(Inicial|Inicio|Ini|Final|Fim)([A-Z][A-Za-z0-9]*)?$");
             inicial = m.Success && m.Groups[3].Value.StartsWith("Ini");
-            if (!m.Success || Data(f.Value) == null) return null;
+            if (!m.Success || Data(f.Value, f.Name.LocalName) == null) return null;
             var resto = m.Groups[2].Value + m.Groups[4].Value;
-            var datas = Campos(tipo).Where(c => (Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)) == typeof(DateTime)
-                && !System.Text.RegularExpressions.Regex.IsMatch(c.Name, "(Inicial|Inicio|Ini|Final|Fim)")).ToList();
+            var datas = Campos(tipo).Where(c => ((Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)) == typeof(DateTime) || Prefixo(c.Name) == "samd")
+                && !System.Text.RegularExpressions.Regex.IsMatch(c.Name, "(Inicial|Inicio|Ini|Final|Fim)")).OrderBy(c => Prefixo(c.Name) == "samd").ToList();
             if (resto.Length == 0) return datas.FirstOrDefault();
             // The date of that rest, or one it abbreviates (dtInfrIni: dthInfracao); a date the record does not
             // hold (dthGeracaoIni of a letter) is its inclusion, controlePropriedades.ctrDthInc, where it has one.
@@ -582,10 +678,23 @@ namespace SoapServices
                 ?? Campos(tipo).FirstOrDefault(c => c.Name == "controlePropriedades");
         }
 
-        static DateTime? Data(string s)
+        /// <summary>A date: ISO, or yyyymmdd in a field named samd… (samdInf, samdIni).</summary>
+        static DateTime? Data(string s, string nome = null)
         {
             DateTime d;
+            if (s != null && nome != null && Prefixo(nome) == "samd")
+                return DateTime.TryParseExact(s.Trim(), "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None, out d) ? d : (DateTime?)null;
             return s != null && s.Contains("-") && DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, out d) ? d.Date : (DateTime?)null;
+        }
+
+        /// <summary>
+        /// The last day an upper bound holds: a yyyymmdd bound on a month's first day is that month,
+        /// as the month/year box sends its month (prDataHora.SAMD: yyyyMM01).
+        /// </summary>
+        static DateTime? Fim(string s, string nome)
+        {
+            var d = Data(s, nome);
+            return d != null && Prefixo(nome) == "samd" && d.Value.Day == 1 ? d.Value.AddMonths(1).AddDays(-1) : d;
         }
 
         /// <summary>
