@@ -185,10 +185,6 @@ namespace SoapServices
                     var achados = lista.Where(r => (tipoLista == null || DoTipo(r, tipoLista))
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
                         && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
-                    // The rows asked for (inicio…fim, counted from 1: the largest debtors) are those of the records found.
-                    int inicio, fim;
-                    if (filtro != null && int.TryParse((string)filtro.Element("inicio"), out inicio) && int.TryParse((string)filtro.Element("fim"), out fim) && inicio > 0 && fim >= inicio)
-                        achados = achados.Skip(inicio - 1).Take(fim - inicio + 1).ToList();
                     resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
                     // valida… answers with the record the ED names, or else with the ED sent.
                     if (resultado == null && verbo == "valida" && tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed)) resultado = ed;
@@ -341,7 +337,7 @@ namespace SoapServices
                     var alvo = Campos(tipo).Any(m => NomeXml(m) == c.Key) ? dados : dono != null && Campos(tipoDono).Any(m => NomeXml(m) == c.Key) ? dono : null;
                     if (alvo == null) continue;
                     var novo = c.Value.StartsWith("+") ? Texto(Numero((string)alvo.Element(c.Key)) + Numero(c.Value.Substring(1)))
-                        : enviado.Element(c.Value) != null ? (string)enviado.Element(c.Value) : c.Value;
+                        : c.Value.Length > 0 && char.IsLetter(c.Value[0]) && enviado.Element(c.Value) != null ? (string)enviado.Element(c.Value) : c.Value;
                     Define(alvo, c.Key, novo);
                 }
                 n++;
