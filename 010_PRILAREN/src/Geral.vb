@@ -38,7 +38,7 @@ Public Class Geral
                     RetornoClickMenu = True
                 Case "mnuCondutor"
                     Dim oForm As New frmPesquisaCondutor
-                    oForm.CarregaForm(False, True)
+                    oForm.CarregaForm(False, False)
                     RetornoClickMenu = True
                 Case "mnuPesquisaNotificacaoEntregaCNH"
                     Return New frmPesquisaNotificacaoCNH

@@ -79,6 +79,9 @@ Public Class ucConsultaCondutor
            ' Positions are set before HabilitarBotoes hides buttons, so a button hidden by
            ' permission still keeps its slot in the column.
            btnImprimir.Location = New System.Drawing.Point(btnImprimir.Location.X, btnObservacao.Location.Y + btnObservacao.Height + 7)
+           ' The control is at least as high as the column (its AutoSize height on Windows; Mono
+           ' leaves right-anchored buttons out of it, which hid Imprimir in the driver search).
+           Me.MinimumSize = New System.Drawing.Size(Me.MinimumSize.Width, Math.Max(Me.MinimumSize.Height, btnImprimir.Bottom + btnImprimir.Margin.Bottom))
         End If
 
            ' With no driver, all fields stay blank and moCondutor stays Nothing. The click
