@@ -334,6 +334,11 @@ Partial Public Class prLista
         PesquisarItem(sPesquisa, sColuna, False, False, False, False, AjustaIndex(0, False))
     End Function
 
+    ' The flags without a start row: the search starts at the first row, as above.
+    Public Function PesquisarItem(ByVal sPesquisa As String, ByVal sColuna As String, ByVal bPalavraInteira As Boolean, Optional ByVal bDifMaiusMinus As Boolean = False, Optional ByVal bConsiderarAcentos As Boolean = False, Optional ByVal bAgrupar As Boolean = False) As Boolean
+        Return PesquisarItem(sPesquisa, sColuna, bPalavraInteira, bDifMaiusMinus, bConsiderarAcentos, bAgrupar, AjustaIndex(0, False))
+    End Function
+
     Public Function PesquisarItem(ByVal sPesquisa As String, ByVal sColuna As String, ByVal bPalavraInteira As Boolean, ByVal bDifMaiusMinus As Boolean, ByVal bConsiderarAcentos As Boolean, ByVal bAgrupar As Boolean, ByRef iLinhaInicial As Integer) As Boolean
         Dim iIndex As Integer
         Dim LstIndex As List(Of Integer)
