@@ -78,6 +78,10 @@ Public Class frmPesquisaCondutor
         End Try
     End Sub
 
+    Private Sub PrLista1_BotaoCancelarClick(ByRef bTratado As Boolean) Handles PrLista1.BotaoCancelarClick
+        moCondutorSelecionado = Nothing
+    End Sub
+
     Private Function ValidaCampos() As Boolean
         Try
             ' The process and protocol tabs are checked here. The other two delegate to their user
@@ -153,7 +157,7 @@ Public Class frmPesquisaCondutor
 
     ''' <summary>
     ''' Returns the last driver selected or shown in detail, or Nothing once a new search has
-    ''' started.
+    ''' started or Cancelar closed the search.
     ''' </summary>
     Public Function CondutorSelecionado() As GpnCondutorWS.condutorGpnED
         Try
