@@ -7,7 +7,7 @@ Imports ZALVORO
 Public Class frmListaTexto
     Inherits Form
 
-    Private WithEvents prLista As New JalsaRia.prLista With {.Dock = DockStyle.Fill}
+    Private WithEvents prLista As New JalsaRia.prLista With {.Dock = DockStyle.Fill, .BotoesFecharAjuda = True, .BotoesLaterais = True, .LaguraBotoesLaterais = JalsaRia.enLarguraBotoesLaterais.Pequeno}
     Private miCodTipoTexto As Integer = 0
     Private moTextoSelecionado As GpnTextoWS.textoED
 
