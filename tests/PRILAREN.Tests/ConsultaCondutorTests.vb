@@ -1,0 +1,85 @@
+Imports System.Xml.Linq
+
+''' <summary>
+''' The driver search: Condutor > Condutor shows the driver found with the consultation's buttons
+''' and his cases; as a picker, Cancelar chooses no driver.
+''' </summary>
+Public Class ConsultaCondutorTests
+
+    ' The stand-in's records: those of Dados, with the driver of case 1001.
+    Private Shared Sub CarregaRegistros()
+        Programa.Servidor()
+        Dim oDados As XElement = XElement.Load(Dados.Arquivo())
+        oDados.Add(
+            <servico nome="GpnCondutor">
+                <condutorGpnED><codIndiv>5001</codIndiv><cpf>11122233344</cpf><nome>JOSE DA SILVA</nome><registro>1234567890</registro></condutorGpnED>
+            </servico>)
+        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests.ConsultaCondutor.xml")
+        oDados.Save(sArquivo)
+        SoapServices.Registros.Carrega(sArquivo)
+    End Sub
+
+    ' Searches the driver of CPF 11122233344 in the search window oPesquisa.
+    Private Shared Sub Localiza(ByVal oPesquisa As Form)
+        Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 1
+        Dim oDocumento As Control = Programa.Controle(Of Control)(oPesquisa, "ucDocumento")
+        Dim oTipo As prCombo = Programa.Primeiro(Of prCombo)(oDocumento)
+        oTipo.SelectedIndex = oTipo.IndexOfText("Cpf")
+        Programa.Primeiro(Of prTextBox)(oDocumento).Text = "11122233344"
+        Programa.Clica(Programa.Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar")
+    End Sub
+
+    ' Condutor > Condutor is the driver consultation: the driver found is shown with its buttons,
+    ' each one within the panel, and Relação Processos opens the case search listing his cases.
+    <Fact>
+    Public Sub CondutorConsultadoComSeusBotoesEProcessos()
+        CarregaRegistros()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            sDialogos &= Programa.FechaDialogos(Sub() CType(oMDI.AutoModulos, Object).ClickMenu("mnuCondutor"))
+            Dim oPesquisa As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaCondutor")
+            sDialogos &= Programa.FechaDialogos(Sub() Localiza(oPesquisa))
+            Dim oConsulta As Control = Programa.Controle(Of Control)(oPesquisa, "btnRelacaoProcessos").Parent
+            For Each sBotao As String In {"btnRelacaoProcessos", "btnRelacaoCumprimento", "btnImpedimento", "btnHistorico", "btnOficio", "btnObservacao", "btnImprimir"}
+                Dim oBotao As Button = Programa.Controle(Of Button)(oConsulta, sBotao)
+                Assert.True(oBotao.Visible AndAlso oBotao.Bottom <= oConsulta.Height, sBotao)
+            Next
+
+            sDialogos &= Programa.FechaDialogos(Sub() Programa.Clica(oConsulta, "btnRelacaoProcessos"))
+            Assert.True(oMDI.MdiChildren.Any(Function(f) f.GetType.Name = "frmPesquisaPenalidade"), sDialogos)
+            Dim oProcessos As prLista = Programa.Controle(Of prLista)(oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaPenalidade"), "prLista")
+            Assert.Equal({"1001/2024"}, Programa.Linhas(oProcessos, "CodProcessoPenalidade"))
+            Assert.True(sDialogos = "", sDialogos)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    ' TELTALIX > Manutenção > Cumprimento Condutor: Cancelar in the search, after a driver was
+    ' found, chooses none, so his list does not open.
+    <Fact>
+    Public Sub CancelarNaoEscolheCondutor()
+        CarregaRegistros()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            ' As mdiPRP sets it: the criteria, and the dialog's buttons with them, stay after a search.
+            oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
+            sDialogos = Programa.FechaDialogos(
+                Sub() CType(oMDI.AutoModulos, Object).ClickMenu("mnuManutCumprimentoCondutor"),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmPesquisaCondutor" Then Return False
+                    Localiza(oJanela)
+                    Programa.ClicaDepois(Programa.Controle(Of prLista)(oJanela, "PrLista1"), "btnCancelar")
+                    Return True
+                End Function)
+            Assert.Contains(Programa.Chamadas(), Function(l) l.Contains("pesquisaIndividuoHABRest: returned 1 record"))
+            Assert.DoesNotContain(oMDI.MdiChildren, Function(f) f.GetType.Name = "frmListaCumprimentoPena")
+            Assert.True(Not sDialogos.Contains("cumprimento"), sDialogos)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+End Class
