@@ -178,8 +178,11 @@ namespace SoapServices
                     resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
                     // valida… answers with the record the ED names, or else with the ED sent.
                     if (resultado == null && verbo == "valida" && tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed)) resultado = ed;
-                    var n = resultado == null ? 0 : resultado is Array || ListaPropria(tipoRetorno, lista) != null ? achados.Count : 1;
+                    // A whole-number reply is computed from the records found (see Achou).
+                    if (resultado == null && Inteiro(tipoRetorno)) resultado = Achou(op, achados.Count, tipoRetorno);
+                    var n = resultado == null ? 0 : resultado is Array || Inteiro(tipoRetorno) || ListaPropria(tipoRetorno, lista) != null ? achados.Count : 1;
                     feito = "returned " + n + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
+                        + (Inteiro(tipoRetorno) ? ", answered " + Texto(resultado) : "")
                         + (achados.Count == 0 ? "" : ": " + string.Join(" ", achados.Take(5).Select(Mostra)) + (achados.Count > 5 ? " …" : ""));
                 }
                 else if (verbo == "prepara" && ed != null)
@@ -321,18 +324,21 @@ namespace SoapServices
         /// A nested ED the record was sent without (a letter's tipoDocumentoED, varaED) is the stored
         /// record of its kind that the record names: by its key (nroIntVara; nroIntTipoDoc for
         /// nroIntTipoDocumento) or by a field named after one of its fields and the record's own kind
-        /// (siglaOficio: the sigla of the letter's type). The record's empty fields take the key (nroIntTipoDoc).
+        /// (siglaOficio: the sigla of the letter's type). The record's own key names none
+        /// (nroIntValorParametro is no other name of parametroED's nroIntParametro). The record's
+        /// empty fields take the key (nroIntTipoDoc).
         /// </summary>
         static void Junta(XElement dados, Type tipo, string servico)
         {
             var proprio = Especie(tipo);
             if (proprio.Length == 0) return;
+            var propria = Chave(tipo);
             foreach (var m in Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && dados.Element(NomeXml(c)) == null))
             {
                 var sub = TipoDe(m);
                 var chave = Chave(sub);
                 if (chave == null) continue;
-                Func<string, string, bool> nomeia = (campo, nome) => campo == nome + proprio || (nome == NomeXml(chave) && (campo == nome || OutroNome(campo, nome)));
+                Func<string, string, bool> nomeia = (campo, nome) => campo == nome + proprio || (nome == NomeXml(chave) && (campo == nome || (OutroNome(campo, nome) && (propria == null || campo != NomeXml(propria)))));
                 var pares = Campos(sub).Where(c => Simples(TipoDe(c))).SelectMany(c => dados.Elements()
                     .Where(e => !e.HasElements && !Vazio(e.Value) && nomeia(e.Name.LocalName, NomeXml(c))).Select(e => new { Campo = NomeXml(c), e.Value })).ToList();
                 if (pares.Count == 0) continue;
@@ -412,7 +418,7 @@ namespace SoapServices
             if (op.StartsWith("executa") || op.StartsWith("edita")) return "executa";
             if (op.StartsWith("valida")) return "valida";
             foreach (var v in new[] { "desativa", "exclui", "cancela" }) if (op.StartsWith(v)) return "desativa";
-            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza", "habilita" }) if (op.StartsWith(v)) return "lista";
+            foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza", "habilita", "carrega" }) if (op.StartsWith(v)) return "lista";
             if (op.StartsWith("prepara")) return "prepara";
             if (op.StartsWith("adiciona")) return "adiciona";
             if (op.StartsWith("associa")) return "associa";
@@ -446,6 +452,30 @@ namespace SoapServices
             }
             var primeiro = achados.FirstOrDefault(r => DoTipo(r, tipo));
             return primeiro == null ? null : DeXml(primeiro.Dados, tipo);
+        }
+
+        /// <summary>
+        /// A whole-number reply of a search, computed from the records found: none gives 0. Found
+        /// ones give what the program reads the number as: the value that the client assembly's
+        /// enum of the thing asked about (named with a word of the operation's: enLocalProcesso of
+        /// consultaSePossuiProcessos) gives to the system of the service holding them (the
+        /// service's first word: GpnProcessoPenalidade, GPN = 2); without such an enum, their number.
+        /// </summary>
+        static object Achou(Operacao op, int n, Type tipo)
+        {
+            decimal valor = n;
+            var sistema = System.Text.RegularExpressions.Regex.Match(op.Servico, "^[A-Z][a-z]+").Value;
+            if (n > 0 && sistema.Length > 0)
+            {
+                Func<string, IEnumerable<string>> palavras = t => System.Text.RegularExpressions.Regex.Matches(t, "[A-Z][a-z]+").Cast<System.Text.RegularExpressions.Match>().Select(m => m.Value);
+                Type[] tipos;
+                try { tipos = op.TipoResposta.Assembly.GetTypes(); }
+                catch (ReflectionTypeLoadException ex) { tipos = ex.Types.Where(t => t != null).ToArray(); }
+                var enumerado = tipos.FirstOrDefault(t => t.IsEnum && Enum.GetNames(t).Any(m => string.Equals(m, sistema, StringComparison.OrdinalIgnoreCase))
+                    && palavras(t.Name).Any(w => w.Length > 3 && palavras(op.Nome).Any(p => p.StartsWith(w, StringComparison.Ordinal))));
+                if (enumerado != null) valor = Convert.ToDecimal(Enum.Parse(enumerado, sistema, true), CultureInfo.InvariantCulture);
+            }
+            return Convert.ChangeType(valor, Nullable.GetUnderlyingType(tipo) ?? tipo, CultureInfo.InvariantCulture);
         }
 
         /// <summary>
@@ -832,6 +862,12 @@ namespace SoapServices
             if (especificado != null) Atribui(especificado, o, true);
         }
 
+        static bool Inteiro(Type t)
+        {
+            t = t == null ? null : Nullable.GetUnderlyingType(t) ?? t;
+            return t == typeof(short) || t == typeof(int) || t == typeof(long) || t == typeof(byte) || t == typeof(sbyte) || t == typeof(ushort) || t == typeof(uint) || t == typeof(ulong);
+        }
+
         static bool Simples(Type t)
         {
             t = Nullable.GetUnderlyingType(t) ?? t;
@@ -886,7 +922,9 @@ namespace SoapServices
                     return xe != null && xe.Order > 0 ? xe.Order : xa != null && xa.Order > 0 ? xa.Order : 0;
                 }));
             var nomes = ordem.Select(NomeXml).ToList();
-            var filhos = e.Elements().OrderBy(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 ? int.MaxValue : i; })
+            // A plain field held more than once (the protocols of a driver's requests, each a search
+            // key) is read as its first value.
+            var filhos = e.Elements().Where(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 || TipoDe(ordem[i]).IsArray || c == e.Element(c.Name); }).OrderBy(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 ? int.MaxValue : i; })
                 .Select(c => { var i = nomes.IndexOf(c.Name.LocalName); return i < 0 || !c.HasElements ? c : Ordena(c, TipoDe(ordem[i])); }).ToList();
             e.RemoveNodes();
             e.Add(filhos);
