@@ -238,6 +238,7 @@ INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, 
 INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000022, 2, 2, 2, 'JARI', 1, 1, 1001, 5001, 'JOSE DA SILVA');
 INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000033, 1, 1, 1, 'PROTOCOLO', 0, 1, 1002, 5002, 'MARIA SOUZA');
 INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000044, 8, 2, 2, 'RECOLHIMENTO', 0, 1, 1001, 5001, 'JOSE DA SILVA');
+INSERT INTO GPDREQUERIMENTO (nro_req, cod_servico, cod_situacao, nro_int_encam, destino, ind_enc_relator, ativo, cod_processo, cod_indiv, requerente) VALUES (202600000055, 3, 1, 1, 'PROTOCOLO', 0, 1, 1001, 5001, 'JOSE DA SILVA');
 
 -- The history of each request: a line per routing (sequence), with the date and time
 -- (yyyymmdd, hhmmss), the routing and destination, the operator and the text.
@@ -249,6 +250,7 @@ INSERT INTO GPDHISTORICOREQ VALUES (202600000022, 2, '20260311', '20260311', 905
 INSERT INTO GPDHISTORICOREQ VALUES (202600000033, 1, '20260305', '20260305', 113000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
 INSERT INTO GPDHISTORICOREQ VALUES (202600000044, 1, '20260312', '20260312', 160000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
 INSERT INTO GPDHISTORICOREQ VALUES (202600000044, 2, '20260312', '20260312', 161000, 2, 'RECOLHIMENTO', '1234567', 'ENCAMINHADO - ENCAMINHADO PARA JULGAMENTO');
+INSERT INTO GPDHISTORICOREQ VALUES (202600000055, 1, '20260401', '20260401', 103000, 1, 'PROTOCOLO', '1234567', 'PROTOCOLADO');
 
 -- The routings of a homologated CNH seizure (the keys HabRecRecolhimentoCnh's
 -- obtemChaveInternaEncaminhamentoAutomatico gives).
