@@ -49,7 +49,6 @@ Public Class frmExecRecursoLote
                     cboServico.TabStop = False
                 End If
 
-                prExecRecurso.CodigoServico = lServico
                 prExecRecurso.EhDefesa = True
 
                 ' Defence judgements limit the parecer to 1000 characters.
@@ -277,8 +276,9 @@ Public Class frmExecRecursoLote
                     ' For example, "REC-SDD-2" gives 2. Defence mode never sets it, so it stays 0
                     ' there.
                     miInstancia = CInt(cboServico.Value(2).ToString().Substring(cboServico.Value(2).ToString().Length - 1))
-                    prExecRecurso.CodigoServico = cboServico.Value
                 End If
+                ' The service chosen gives the results and texts offered, in both modes.
+                prExecRecurso.CodigoServico = cboServico.Value
             Else
                 miInstancia = 0
             End If
@@ -323,8 +323,8 @@ Public Class frmExecRecursoLote
             If cboServico.SelectedIndex >= 0 Then
                 If Not mbDefesa Then
                     miInstancia = CInt(cboServico.Value(2).ToString().Substring(cboServico.Value(2).ToString().Length - 1))
-                    prExecRecurso.CodigoServico = cboServico.Value
                 End If
+                prExecRecurso.CodigoServico = cboServico.Value
             Else
                 miInstancia = 0
             End If
