@@ -190,7 +190,7 @@ Partial Public Class prLista
 					Throw New Exception("Nenhuma linha selecionada!")
 				End If
 
-				Return Item(coluna, dgvLista.SelectedRows(0).Index)
+				Return Item(coluna, LinhaSelecionada())
 
 			Catch ex As Exception
 				Throw New Exception(ex.Message, ex)

@@ -206,13 +206,14 @@ INSERT INTO Motivos VALUES (1, 'VEÍCULO NÃO IDENTIFICADO', 0, 0, 0);
 INSERT INTO Motivos VALUES (2, 'PLACA ILEGÍVEL', 1, 1, 0);
 INSERT INTO Motivos VALUES (3, 'MOTIVO DESATIVADO', 0, 0, 1);
 
--- Government bodies (CSitGen.LocalizarOrgaoPor*); Autuador 1: the body issues tickets.
+-- Government bodies (CSitGen.LocalizarOrgaoPor*, BuscaNomeOrgao); Autuador 1: the body issues tickets.
 CREATE TABLE ORGAOS (codigo INTEGER PRIMARY KEY, nome TEXT, uf TEXT, autuador INTEGER);
 INSERT INTO ORGAOS VALUES (121100, 'DETRAN/RS', 'RS', 1);
 INSERT INTO ORGAOS VALUES (121110, 'BRIGADA MILITAR/RS', 'RS', 1);
 INSERT INTO ORGAOS VALUES (188801, 'EPTC PORTO ALEGRE', 'RS', 1);
 INSERT INTO ORGAOS VALUES (120000, 'CETRAN/RS', 'RS', 0);
 INSERT INTO ORGAOS VALUES (100000, 'DETRAN/SC', 'SC', 1);
+INSERT INTO ORGAOS VALUES (100, 'DETRAN/SP', 'SP', 1);
 
 -- Standard texts of the opinions (CInterface.MontaComboTituloTextoPadrao2, BuscaTextosPadrao):
 -- by client, service (GPDSERVICO, 0 any), routing (GPDENCAMINHAMENTO, 0 any) and result (the

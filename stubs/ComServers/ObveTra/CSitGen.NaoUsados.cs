@@ -7,7 +7,6 @@ namespace ComServers
 
     public partial class CSitGen
     {
-        string ObveTra._CSitGen.BuscaNomeOrgao(int lCodOrgao, ObveTra.enTipoOrgao iTpOrgao) { throw Membro.NaoUsado(); }
         int ObveTra._CSitGen.BuscaCepMunicOrgao(int lCodOrgao, ObveTra.enTipoOrgao iTpOrgao) { throw Membro.NaoUsado(); }
         string ObveTra._CSitGen.BuscaUFOrgao(int lCodOrgao, ObveTra.enTipoOrgao iTpOrgao) { throw Membro.NaoUsado(); }
         bool ObveTra._CSitGen.BuscaDadosOrgao(ObveTra.enTipoOrgao iTpOrgao, int lCodOrgao, ref string sNomeOrgao, ref int lCEPMunic, ref string sUF) { throw Membro.NaoUsado(); }

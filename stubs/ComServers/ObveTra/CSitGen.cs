@@ -45,6 +45,15 @@ namespace ComServers
         }
 
         /// <summary>
+        /// The name of the body of that code (of the type asked), "" when none.
+        /// </summary>
+        public string BuscaNomeOrgao(int lCodOrgao, enTipoOrgao iTpOrgao)
+        {
+            DataTable oTabela = Banco.Consulta("SELECT nome FROM ORGAOS WHERE (@p0 = 0 OR autuador = 1) AND codigo = @p1", iTpOrgao == enTipoOrgao.Autuador ? 1 : 0, lCodOrgao);
+            return oTabela.Rows.Count == 0 ? "" : Convert.ToString(oTabela.Rows[0][0]);
+        }
+
+        /// <summary>
         /// Fills sElem as a String(3, n) read from index 1 on both dimensions: column 1 the code,
         /// 2 the name, 3 the UF, one row per body (the layout JalsaRia's prLista.AddElemento
         /// takes).
