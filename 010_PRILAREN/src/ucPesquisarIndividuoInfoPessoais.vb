@@ -64,6 +64,12 @@ Public Class ucPesquisarIndividuoInfoPessoais
         End Try
     End Sub
 
+    Private Sub ucPesquisarIndividuoInfoPessoais_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Mono, scaling the font, moves the boxes right while the forms keep the panel 553 wide, so
+        ' the date and Sexo fell outside it; it is widened to hold them (on Windows they fit).
+        Width = Math.Max(Width, prSexo.Right + prNomeCondutor.Left)
+    End Sub
+
 #End Region ' Eventos
 
 #Region "Métodos Privados"
