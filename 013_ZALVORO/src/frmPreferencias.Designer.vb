@@ -56,7 +56,7 @@ Partial Class frmPreferencias
         Me.PrOkCancelarAjuda1.Name = "PrOkCancelarAjuda1"
         Me.PrOkCancelarAjuda1.OKEnabled = True
         Me.PrOkCancelarAjuda1.OKText = "OK"
-        Me.PrOkCancelarAjuda1.Size = New System.Drawing.Size(75, 73)
+        Me.PrOkCancelarAjuda1.Size = New System.Drawing.Size(75, 81)
         Me.PrOkCancelarAjuda1.TabIndex = 2
         '
         'frmPreferencias

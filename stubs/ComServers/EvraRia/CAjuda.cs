@@ -1,6 +1,7 @@
 // Stand-in for EvraRia.CAjuda (ProgId EvraRia.CAjuda): the help of the windows. A window's help is
 // the file named as its title (.htm, .html, .txt or .pdf) in the help folder (Ajuda, under the
-// D1 folder of CPaths), opened by the system; without one, a plain window says so.
+// D1 folder of CPaths), opened in the system's viewer; without one, or without a viewer, a plain
+// window says so.
 namespace ComServers
 {
     using System.Diagnostics;
@@ -25,9 +26,21 @@ namespace ComServers
             }
         }
 
+        /// <summary>
+        /// Hands the file to the system's viewer (xdg-open on the PATH); without one, a plain window
+        /// says which file holds the help.
+        /// </summary>
         public void MostraConteudoAjuda(string sArquivo)
         {
-            Process.Start(new ProcessStartInfo(sArquivo) { UseShellExecute = true });
+            string sVisualizador = (System.Environment.GetEnvironmentVariable("PATH") ?? "").Split(Path.PathSeparator).Where(p => p.Length > 0).Select(p => Path.Combine(p, "xdg-open")).FirstOrDefault(File.Exists);
+            if (sVisualizador == null)
+            {
+                Dialogo.Mostra("Ajuda", "A ajuda está em " + sArquivo + ".");
+            }
+            else
+            {
+                Process.Start(new ProcessStartInfo(sVisualizador, "\"" + sArquivo + "\"") { UseShellExecute = false });
+            }
         }
     }
 }
