@@ -49,6 +49,7 @@ Public Class frmExecRecursoLote
                     cboServico.TabStop = False
                 End If
 
+                prExecRecurso.CodigoServico = cboServico.Value
                 prExecRecurso.EhDefesa = True
 
                 ' Defence judgements limit the parecer to 1000 characters.
