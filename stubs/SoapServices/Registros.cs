@@ -600,12 +600,12 @@ namespace SoapServices
         /// another name of the type (codTpProcPenl: codTipoProcessoPenalidade), or else as no
         /// criterion (abaPesquisa); search modes (tipoConsulta, consulta…), the rows asked for
         /// (see Pagina) and a value the setting "Todos" gives for any are none either. Several
-        /// flags set (suspensao and cassacao: the search asks for at least one) select the records
-        /// holding any of them.
+        /// flags set (suspensao and cassacao: the search asks for at least one), search modes aside,
+        /// select the records holding any of them.
         /// </summary>
         static bool Casa(XElement filtro, XElement registro, Type tipo = null)
         {
-            var bandeiras = tipo == null || Simples(tipo) ? new List<XElement>() : filtro.Elements().Where(f => f.Value == "true"
+            var bandeiras = tipo == null || Simples(tipo) ? new List<XElement>() : filtro.Elements().Where(f => f.Value == "true" && !Modo(f.Name.LocalName)
                 && Campos(tipo).Any(m => NomeXml(m) == f.Name.LocalName && (Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m)) == typeof(bool))).ToList();
             if (bandeiras.Count > 1 && !bandeiras.Any(b => registro.Elements(b.Name).Any(e => e.Value == "true"))) return false;
             foreach (var f in filtro.Elements())
