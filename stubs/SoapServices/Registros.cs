@@ -51,30 +51,56 @@ namespace SoapServices
             return l;
         }
 
-        /// <summary>Answers one request; returns the reply message and tells the log what was done.</summary>
-        public static object Executa(Operacao op, object pedido, out string feito)
+        /// <summary>
+        /// Answers one request; returns the reply message and tells the log what was done. An array
+        /// of EDs sent with no ED beside (lancaNotificacao48Horas(notificacaoEntregaCnhED(), …)) is
+        /// answered element by element, each as if sent alone (item), the reply the last one's;
+        /// comoVerbo answers it under another verb (…OuInclui: inclui).
+        /// </summary>
+        public static object Executa(Operacao op, object pedido, out string feito, object item = null, string comoVerbo = null)
         {
             var membros = Operacao.Membros(op.TipoPedido);
             object ed = null, segundo = null;
+            Type edTipo = null;
+            Array itens = null;
             var valores = new List<string>();
             foreach (var m in membros)
             {
                 var v = Valor(m, pedido);
                 if (v == null) continue;
                 if (Simples(v.GetType())) { var s = Texto(v); if (!Vazio(s)) valores.Add(s); }
-                else if (v.GetType().IsArray || ignorados.Contains(NomeXml(TipoDe(m)))) continue;
-                else if (ed == null) ed = v;
+                else if (ignorados.Contains(NomeXml(TipoDe(m)))) continue;
+                else if (v.GetType().IsArray)
+                {
+                    if (itens != null || Simples(v.GetType().GetElementType())) continue;
+                    itens = (Array)v;
+                    if (item != null && ed == null) { ed = item; edTipo = TipoDe(m).GetElementType(); }
+                }
+                else if (ed == null) { ed = v; edTipo = TipoDe(m); }
                 else if (segundo == null) segundo = v;
             }
+            if (ed == null && itens != null && itens.Length > 0 && !new[] { "lista", "valida", "prepara" }.Contains(comoVerbo ?? Verbo(op.Nome)))
+            {
+                object ultima = null;
+                var feitos = new List<string>();
+                foreach (var elemento in itens)
+                {
+                    string f;
+                    ultima = Executa(op, pedido, out f, elemento, comoVerbo);
+                    feitos.Add(f);
+                }
+                feito = string.Join("; ", feitos);
+                return ultima;
+            }
             // A plain value beside an ED is an option of the operation (obtemDocumentoArmazenado(ed, True)), no criterion.
+            var opcoes = valores.ToList();
             if (ed != null) valores.Clear();
-            var edTipo = ed == null ? null : TipoDe(membros.First(m => Valor(m, pedido) == ed));
 
             var resposta = Activator.CreateInstance(op.TipoResposta);
             var retorno = Operacao.Membros(op.TipoResposta).FirstOrDefault();
             var tipoRetorno = retorno == null ? null : TipoDe(retorno);
             object resultado = null;
-            var verbo = Verbo(op.Nome);
+            var verbo = comoVerbo ?? Verbo(op.Nome);
             // A verb that names a flag of the ED (bloqueia: indBloqueado, see Bandeira) stores it as executa… does.
             var desliga = false;
             var bandeira = verbo == "" && ed != null ? Bandeira(op.Nome, ed.GetType(), out desliga) : null;
@@ -106,16 +132,8 @@ namespace SoapServices
                 Registro guardado = null;
                 if (verbo == "inclui" && ed != null)
                 {
-                    Completa(ed, lista);
+                    guardado = Novo(ed, edTipo, lista);
                     var chave = Chave(ed.GetType());
-                    if (chave != null && Vazio(Texto(Valor(chave, ed))))
-                    {
-                        var nomeChave = NomeXml(chave);
-                        var proximo = lista.Where(r => r.Tipo == NomeXml(edTipo)).Select(r => Numero((string)r.Dados.Element(nomeChave))).DefaultIfEmpty(0).Max() + 1;
-                        Atribui(chave, ed, proximo);
-                    }
-                    Audita(ed, true);
-                    guardado = new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) };
                     Junta(guardado.Dados, edTipo, op.Servico);
                     lista.Add(guardado);
                     feito = "stored " + Mostra(guardado);
@@ -134,18 +152,15 @@ namespace SoapServices
                 }
                 else if (verbo == "desativa" && ed != null)
                 {
-                    var achados = lista.Where(r => MesmaChave(r, ed)).ToList();
-                    feito = achados.Count == 0 ? "no record with the key of " + Mostra(ParaXml(ed)) : "";
-                    foreach (var r in achados)
-                    {
-                        // Marked inactive where the record has the flag, removed otherwise; exclui always removes.
-                        var ativo = op.Nome.StartsWith("exclui") ? null : r.Dados.Element("indAtivo") ?? r.Dados.Element("ativo");
-                        // cancela… keeps a record without the flag, marked cancelled (see Cancelado).
-                        var marcado = ativo == null && op.Nome.StartsWith("cancela") && Cancelado(r, ed.GetType());
-                        if (ativo != null) ativo.Value = ativo.Name.LocalName == "ativo" ? "0" : "N";
-                        else if (!marcado) lista.Remove(r);
-                        feito += (ativo == null && !marcado ? "removed " : "marked ") + Mostra(r) + " ";
-                    }
+                    // The records of its kind are in the service of its kind where the one called holds
+                    // none (cancelaProcessoPenalidadeManual(processoPenalidadeED): GpnProcessoPenalidade).
+                    if (!lista.Any(r => DoTipo(r, edTipo))) lista = Lista(Dono(op.Servico, edTipo));
+                    // A cancela… with no key selects by the ED's other fields (see Selecionados); one
+                    // that selects nothing is a fault.
+                    var cancela = op.Nome.StartsWith("cancela");
+                    var achados = cancela ? Selecionados(lista, ed, edTipo) : lista.Where(r => MesmaChave(r, ed)).ToList();
+                    if (cancela && achados.Count == 0) throw new InvalidOperationException(op.Nome + ": no " + NomeXml(edTipo) + " matches " + Mostra(ParaXml(ed)));
+                    feito = achados.Count == 0 ? "no record with the key of " + Mostra(ParaXml(ed)) : Desativa(lista, achados, ed, op.Nome);
                     resultado = Converte(achados, tipoRetorno, null);
                 }
                 else if (verbo == "executa" && ed != null)
@@ -157,7 +172,8 @@ namespace SoapServices
                     guardado = lista[i >= 0 ? i : lista.Count - 1];
                     // A flag turned off (0) is an empty value, which Mescla does not copy.
                     if (bandeira != null) Define(guardado.Dados, NomeXml(bandeira), Texto(Valor(bandeira, ed)));
-                    feito = (i >= 0 ? "updated " : "stored ") + Mostra(guardado) + Repassa(ed, guardado);
+                    if (op.Nome.StartsWith("lanca")) Lanca(guardado.Dados, edTipo, op.Nome, opcoes.Contains("true"));
+                    feito = (i >= 0 ? "updated " : "stored ") + Mostra(guardado) + Repassa(ed, guardado) + Aninhado(ed, op.Servico);
                     // A text reply tells what was done: the operation, then the record's lines.
                     var linhas = new[] { op.Nome + ": " + guardado.Tipo }.Concat(Linhas(guardado.Dados)).ToArray();
                     resultado = tipoRetorno == typeof(string) ? (object)string.Join(Environment.NewLine, linhas) : tipoRetorno == typeof(string[]) ? linhas : Converte(new[] { guardado }, tipoRetorno, null);
@@ -175,12 +191,26 @@ namespace SoapServices
                     var achados = lista.Where(r => (tipoLista == null || DoTipo(r, tipoLista))
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
                         && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
+                    // …OuInclui stores the ED when nothing matches (consultaCadastradaOuInclui of a penalty).
+                    if (achados.Count == 0 && ed != null && op.Nome.EndsWith("OuInclui")) return Executa(op, pedido, out feito, item, "inclui");
                     resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
                     // valida… answers with the record the ED names, or else with the ED sent.
                     if (resultado == null && verbo == "valida" && tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed)) resultado = ed;
                     var n = resultado == null ? 0 : resultado is Array || ListaPropria(tipoRetorno, lista) != null ? achados.Count : 1;
                     feito = "returned " + n + " record(s) for " + (filtro == null ? "" : Mostra(filtro)) + string.Join(" ", valores)
                         + (achados.Count == 0 ? "" : ": " + string.Join(" ", achados.Take(5).Select(Mostra)) + (achados.Count > 5 ? " …" : ""));
+                }
+                else if (verbo == "documenta" && ed != null)
+                {
+                    // geraDoc…/geraRel… make a stored document of the records of the ED's kind it selects
+                    // (geraDocJulgamento(julgamentoED): the case's judgments), read in the service of
+                    // their kind where the one called holds none; selecting none is a fault.
+                    if (!lista.Any(r => DoTipo(r, edTipo))) lista = Lista(Dono(op.Servico, edTipo));
+                    var filtro = ParaXml(ed);
+                    var achados = lista.Where(r => DoTipo(r, edTipo) && Casa(filtro, r.Dados, TipoDoRegistro(r, edTipo))).ToList();
+                    if (achados.Count == 0) throw new InvalidOperationException(op.Nome + ": no " + NomeXml(edTipo) + " matches " + Mostra(filtro));
+                    guardado = Documenta(achados, op.Servico);
+                    feito = "made the document of " + achados.Count + " record(s): " + string.Join(" ", achados.Take(5).Select(Mostra)) + "; kept as " + Mostra(guardado) + Listado(guardado, achados);
                 }
                 else if (verbo == "prepara" && ed != null)
                 {
@@ -197,7 +227,7 @@ namespace SoapServices
                 // A document (pdfED) asked for is made of the record stored, or else of the ED sent.
                 if (Documento(tipoRetorno) && verbo != "lista" && ed != null)
                 {
-                    if (verbo == "inclui" && guardado != null) feito += Arquiva(guardado, ed.GetType(), op.Servico);
+                    if ((verbo == "inclui" || verbo == "altera") && guardado != null) feito += Arquiva(guardado, ed.GetType(), op.Servico);
                     resultado = Pdf(guardado ?? new Registro { Tipo = NomeXml(edTipo), Dados = ParaXml(ed) }, tipoRetorno);
                     if (guardado != null) feito += "; made its document";
                 }
@@ -250,6 +280,131 @@ namespace SoapServices
             }
         }
 
+        /// <summary>A new record of an ED: completed (see Completa), with the next key where it has none, and its audit part.</summary>
+        static Registro Novo(object ed, Type tipo, List<Registro> lista)
+        {
+            Completa(ed, lista);
+            var chave = Chave(ed.GetType());
+            if (chave != null && Vazio(Texto(Valor(chave, ed))))
+            {
+                var nomeChave = NomeXml(chave);
+                Atribui(chave, ed, lista.Where(r => r.Tipo == NomeXml(tipo)).Select(r => Numero((string)r.Dados.Element(nomeChave))).DefaultIfEmpty(0).Max() + 1);
+            }
+            Audita(ed, true);
+            return new Registro { Tipo = NomeXml(tipo), Dados = ParaXml(ed) };
+        }
+
+        /// <summary>
+        /// The fields of an ED named after the operation's verb: a word of their name is the verb's
+        /// stem or begins it (lanca: tipoLancamento, dataLancamentoNotificacao).
+        /// </summary>
+        static List<string> DoVerbo(Type tipo, string op)
+        {
+            var radical = new string(op.TakeWhile(char.IsLower).ToArray()).TrimEnd('a', 'e', 'i', 'o');
+            return Campos(tipo).Where(c => Simples(TipoDe(c)) && System.Text.RegularExpressions.Regex.Matches(NomeXml(c), "[A-Z][^A-Z]*").Cast<System.Text.RegularExpressions.Match>()
+                .Any(p => p.Value.Length >= 3 && (p.Value.StartsWith(radical, StringComparison.OrdinalIgnoreCase) || radical.StartsWith(p.Value, StringComparison.OrdinalIgnoreCase))))
+                .Select(NomeXml).ToList();
+        }
+
+        /// <summary>
+        /// The records a cancellation selects: the one with the ED's key or, with its key empty,
+        /// those of its kind that hold the ED's other filled fields with the same values (a nested
+        /// ED alike, see Casa); a field a record does not hold (the motive nroIntMotCancJulg,
+        /// observacao) is no criterion for it but what the cancellation records (see Desativa).
+        /// </summary>
+        static List<Registro> Selecionados(List<Registro> lista, object ed, Type tipo)
+        {
+            var chave = Chave(ed.GetType());
+            if (chave != null && !Vazio(Texto(Valor(chave, ed)))) return lista.Where(r => MesmaChave(r, ed)).ToList();
+            var enviado = ParaXml(ed);
+            return lista.Where(r =>
+            {
+                var filtro = new XElement("r", enviado.Elements().Where(e => !ignorados.Contains(e.Name.LocalName) && !SemValor(e) && (e.HasElements || r.Dados.Element(e.Name) != null)));
+                return DoTipo(r, tipo) && filtro.HasElements && Casa(filtro, r.Dados, TipoDoRegistro(r, tipo));
+            }).ToList();
+        }
+
+        /// <summary>
+        /// Marks the records inactive where they have the flag (indAtivo "N", ativo 0), removes them
+        /// otherwise; exclui… always removes them, and cancela… keeps a record without the flag,
+        /// marked cancelled (see Cancelado). A record cancelled takes the fields sent that it did
+        /// not hold (its motive). Tells what was done.
+        /// </summary>
+        static string Desativa(List<Registro> lista, IList<Registro> achados, object ed, string op)
+        {
+            var feito = "";
+            var enviado = ParaXml(ed);
+            foreach (var r in achados)
+            {
+                var ativo = op.StartsWith("exclui") ? null : r.Dados.Element("indAtivo") ?? r.Dados.Element("ativo");
+                var marcado = ativo == null && op.StartsWith("cancela") && Cancelado(r, ed.GetType());
+                if (ativo != null) ativo.Value = ativo.Name.LocalName == "ativo" ? "0" : "N";
+                else if (!marcado) lista.Remove(r);
+                if (op.StartsWith("cancela") && (ativo != null || marcado))
+                    Mescla(r.Dados, new XElement("r", enviado.Elements().Where(e => !ignorados.Contains(e.Name.LocalName) && r.Dados.Element(e.Name) == null)));
+                feito += (ativo == null && !marcado ? "removed " : "marked ") + Mostra(r) + " ";
+            }
+            return feito;
+        }
+
+        /// <summary>
+        /// lanca… dates what it records: its date named after it (dataLancamentoNotificacao) is now.
+        /// With a true beside the EDs (frmLancamentoNotificacaoPessoal.vb:164, the Cancelamento
+        /// screen) it undoes it: the fields named after it (tipoLancamento and that date) are emptied.
+        /// </summary>
+        static void Lanca(XElement dados, Type tipo, string op, bool desfaz)
+        {
+            foreach (var m in Campos(tipo).Where(c => DoVerbo(tipo, op).Contains(NomeXml(c))))
+            {
+                if (desfaz) dados.Elements(NomeXml(m)).Remove();
+                else if ((Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m)) == typeof(DateTime) && !System.Text.RegularExpressions.Regex.IsMatch(m.Name, "(Inicial|Inicio|Ini|Final|Fim)$"))
+                    Define(dados, NomeXml(m), Texto(DateTime.Now));
+            }
+        }
+
+        /// <summary>
+        /// An executed operation keeps the nested ED its event names also under its own kind, in
+        /// the service of its kind: the first word of its event (an enum value, codigoEventoEnum
+        /// JULGAMENTO_DEFESA) that begins the kind of a nested ED sent (its julgamentoED;
+        /// INCLUSAO_PROCESSO: its processoPenalidadeManualED). Its fields replace those of the record
+        /// with its key, or with no key it is a new record (see Novo). An event of a cancellation
+        /// (CANCELAMENTO_JULGAMENTO_DEFESA) cancels the records it selects instead (see Selecionados).
+        /// </summary>
+        static string Aninhado(object ed, string servico)
+        {
+            var enviado = ParaXml(ed);
+            var palavras = Campos(ed.GetType()).Where(c => (Nullable.GetUnderlyingType(TipoDe(c)) ?? TipoDe(c)).IsEnum)
+                .Select(c => (string)enviado.Element(NomeXml(c))).Where(v => !string.IsNullOrEmpty(v)).SelectMany(v => v.Split('_')).ToList();
+            var aninhados = Campos(ed.GetType()).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && enviado.Element(NomeXml(c)) != null && !SemValor(enviado.Element(NomeXml(c)))).ToList();
+            var cancela = palavras.Count > 0 && Verbo(palavras[0].ToLowerInvariant()) == "desativa" ? palavras[0].ToLowerInvariant() : null;
+            foreach (var palavra in palavras)
+            {
+                var nomeados = aninhados.Where(c => string.Equals(System.Text.RegularExpressions.Regex.Match(Especie(TipoDe(c)), "^[A-Z][^A-Z]*").Value, palavra, StringComparison.OrdinalIgnoreCase)).ToList();
+                if (nomeados.Count == 0) continue;
+                var feito = "";
+                foreach (var c in nomeados)
+                {
+                    var sub = Valor(c, ed);
+                    var tipo = TipoDe(c);
+                    var lista = Lista(Dono(servico, tipo));
+                    if (cancela != null)
+                    {
+                        var achados = Selecionados(lista, sub, tipo);
+                        if (achados.Count > 0) feito += "; cancelled its " + NomeXml(tipo) + ": " + Desativa(lista, achados, sub, cancela).Trim();
+                        continue;
+                    }
+                    var i = lista.FindIndex(r => MesmaChave(r, sub));
+                    var chave = Chave(tipo);
+                    if (i >= 0) Mescla(lista[i].Dados, ParaXml(sub));
+                    else if (chave == null || Vazio(Texto(Valor(chave, sub)))) lista.Add(Novo(sub, tipo, lista));
+                    else continue;
+                    feito += "; kept its " + NomeXml(tipo) + " as " + Mostra(lista[i >= 0 ? i : lista.Count - 1]);
+                }
+                return feito;
+            }
+            return "";
+        }
+
         /// <summary>
         /// Marks a record without an active flag cancelled, keeping it: its cancellation date
         /// (dthCancel…) is now, and its situation takes the code the setting "Cancelado" gives
@@ -273,22 +428,63 @@ namespace SoapServices
         }
 
         /// <summary>
-        /// A record stored with its document (gera of a letter) keeps it as the back end does: as a
-        /// documentoArmazenadoED of the documents' service beside its own (GpnDocumentoArmazenado
-        /// beside GpnOficio) holding the document's text, whose number the record takes.
+        /// A record stored or altered with its document (gera, altera of a letter) keeps it as the
+        /// back end does: as a documentoArmazenadoED of the documents' service beside its own
+        /// (GpnDocumentoArmazenado beside GpnOficio) holding the document's text, whose number the
+        /// record takes; the document a record already names takes its new text.
         /// </summary>
         static string Arquiva(Registro r, Type tipo, string servico)
         {
             var campo = Campos(tipo).FirstOrDefault(m => m.Name == "nroIntDocArmazenado");
             var nome = r.Tipo.EndsWith("ED") ? r.Tipo.Substring(0, r.Tipo.Length - 2) : r.Tipo;
-            if (campo == null || !Vazio((string)r.Dados.Element(campo.Name)) || !servico.EndsWith(nome, StringComparison.OrdinalIgnoreCase)) return "";
+            if (campo == null || !servico.EndsWith(nome, StringComparison.OrdinalIgnoreCase)) return "";
             var docs = Lista(servico.Substring(0, servico.Length - nome.Length) + "DocumentoArmazenado");
-            var n = docs.Where(d => d.Tipo == "documentoArmazenadoED").Select(d => Numero((string)d.Dados.Element("nroIntDocArmazenado"))).DefaultIfEmpty(0).Max() + 1;
             var texto = (string)r.Dados.Element("texto");
-            docs.Add(new Registro { Tipo = "documentoArmazenadoED", Dados = new XElement("documentoArmazenadoED", new XElement("dthInclusao", Texto(DateTime.Now)),
-                new XElement("nroIntDocArmazenado", n), new XElement("texto", string.IsNullOrWhiteSpace(texto) ? string.Join("\n", Linhas(r.Dados)) : texto)) });
-            Define(r.Dados, campo.Name, n.ToString(CultureInfo.InvariantCulture));
-            return "; kept its document as documentoArmazenadoED " + n;
+            if (string.IsNullOrWhiteSpace(texto)) texto = string.Join("\n", Linhas(r.Dados));
+            var n = Numero((string)r.Dados.Element(campo.Name));
+            var doc = n == 0 ? null : docs.FirstOrDefault(d => d.Tipo == "documentoArmazenadoED" && Numero((string)d.Dados.Element("nroIntDocArmazenado")) == n);
+            if (doc != null)
+            {
+                Define(doc.Dados, "texto", texto);
+                return "; refiled its document, documentoArmazenadoED " + n;
+            }
+            doc = Guarda(docs, texto);
+            Define(r.Dados, campo.Name, (string)doc.Dados.Element("nroIntDocArmazenado"));
+            return "; kept its document as " + Mostra(doc);
+        }
+
+        /// <summary>Stores a documentoArmazenadoED holding texto, with the next number, in the documents' service docs.</summary>
+        static Registro Guarda(List<Registro> docs, string texto)
+        {
+            var n = docs.Where(d => d.Tipo == "documentoArmazenadoED").Select(d => Numero((string)d.Dados.Element("nroIntDocArmazenado"))).DefaultIfEmpty(0).Max() + 1;
+            var doc = new Registro { Tipo = "documentoArmazenadoED", Dados = new XElement("documentoArmazenadoED", new XElement("dthInclusao", Texto(DateTime.Now)),
+                new XElement("nroIntDocArmazenado", n), new XElement("texto", texto)) };
+            docs.Add(doc);
+            return doc;
+        }
+
+        /// <summary>
+        /// The document geraDoc…/geraRel… make of the records selected: a documentoArmazenadoED of
+        /// the documents' service beside the one called (GpnDocumentoArmazenado beside GpnJulgamento
+        /// or GpnQuantitativoGPT) whose text is each record's lines, a blank line between records.
+        /// </summary>
+        static Registro Documenta(IList<Registro> achados, string servico)
+        {
+            return Guarda(Lista(Dono(servico, "DocumentoArmazenado")), string.Join("\n\n", achados.Select(r => string.Join("\n", Linhas(r.Dados)))));
+        }
+
+        /// <summary>
+        /// A document made of the records of a case (their codProcessoPenalidade) is listed among the
+        /// case's documents, the steps that hold one (frmListaDocumentos): the case's current step
+        /// (indAtual S), kept alone or inside another record, takes its number.
+        /// </summary>
+        static string Listado(Registro doc, IList<Registro> achados)
+        {
+            var casos = achados.SelectMany(r => r.Dados.DescendantsAndSelf().Elements("codProcessoPenalidade")).Select(e => e.Value).Where(v => !Vazio(v)).Distinct().ToList();
+            var passos = porServico.Values.SelectMany(l => l).SelectMany(r => r.Dados.DescendantsAndSelf())
+                .Where(e => (string)e.Element("indAtual") == "S" && e.Element("codProcessoPenalidade") != null && casos.Any(c => Igual(c, e.Element("codProcessoPenalidade").Value))).ToList();
+            foreach (var e in passos) Define(e, "nroIntDocArmazenado", (string)doc.Dados.Element("nroIntDocArmazenado"));
+            return passos.Count == 0 ? "" : "; listed on the current step of case " + string.Join(", ", casos) + " (" + passos.Count + " record(s))";
         }
 
         /// <summary>
@@ -311,7 +507,11 @@ namespace SoapServices
         /// </summary>
         static string Dono(string servico, Type tipo)
         {
-            var nome = Especie(tipo);
+            return Dono(servico, Especie(tipo));
+        }
+
+        static string Dono(string servico, string nome)
+        {
             if (nome.Length == 0) return servico;
             return Contratos.Servicos().Where(s => s.EndsWith(nome, StringComparison.Ordinal)
                 && servico.StartsWith(s.Substring(0, s.Length - nome.Length), StringComparison.Ordinal)).OrderBy(s => s.Length).FirstOrDefault() ?? servico;
@@ -408,6 +608,8 @@ namespace SoapServices
         {
             foreach (var v in new[] { "inclui", "grava", "salva" }) if (op.StartsWith(v)) return "inclui";
             if (op == "gera") return "inclui";
+            if ((op.StartsWith("geraDoc") || op.StartsWith("geraRel")) && !op.EndsWith("NaoArmazenado")) return "documenta";
+            if (op.StartsWith("lanca")) return "executa";
             if (op.StartsWith("altera") || op.StartsWith("confirma")) return "altera";
             if (op.StartsWith("executa") || op.StartsWith("edita")) return "executa";
             if (op.StartsWith("valida")) return "valida";
@@ -551,6 +753,14 @@ namespace SoapServices
                     sub = TipoDe(campo).IsArray ? TipoDe(campo).GetElementType() : TipoDe(campo);
                 }
                 var nos = registro.Elements(n);
+                // A nested ED the record was kept without is read in the record's own fields of the same
+                // names (julgamentoED.processoPenalidadeED.codProcessoPenalidade: the judgment's codProcessoPenalidade).
+                var proprios = f.HasElements && !nos.Any() ? f.Elements().Where(c => !c.HasElements && !SemValor(c) && registro.Element(c.Name) != null).ToList() : null;
+                if (proprios != null && proprios.Count > 0)
+                {
+                    if (!proprios.All(c => Igual(registro.Element(c.Name).Value, c.Value))) return false;
+                    continue;
+                }
                 if (f.HasElements ? !nos.Any(r => Casa(f, r, sub)) : !nos.Any(r => Igual(r.Value, f.Value))) return false;
             }
             return true;
