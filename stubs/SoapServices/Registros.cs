@@ -295,14 +295,14 @@ namespace SoapServices
         }
 
         /// <summary>
-        /// The fields of an ED named after the operation's verb: a word of their name is the verb's
-        /// stem or begins it (lanca: tipoLancamento, dataLancamentoNotificacao).
+        /// The fields of an ED named after the operation's verb: a word of their name begins with
+        /// the verb's stem (lanca: tipoLancamento, dataLancamentoNotificacao).
         /// </summary>
         static List<string> DoVerbo(Type tipo, string op)
         {
             var radical = new string(op.TakeWhile(char.IsLower).ToArray()).TrimEnd('a', 'e', 'i', 'o');
             return Campos(tipo).Where(c => Simples(TipoDe(c)) && System.Text.RegularExpressions.Regex.Matches(NomeXml(c), "[A-Z][^A-Z]*").Cast<System.Text.RegularExpressions.Match>()
-                .Any(p => p.Value.Length >= 3 && (p.Value.StartsWith(radical, StringComparison.OrdinalIgnoreCase) || radical.StartsWith(p.Value, StringComparison.OrdinalIgnoreCase))))
+                .Any(p => radical.Length >= 3 && p.Value.StartsWith(radical, StringComparison.OrdinalIgnoreCase)))
                 .Select(NomeXml).ToList();
         }
 
