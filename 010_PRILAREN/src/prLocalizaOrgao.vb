@@ -6,6 +6,7 @@ Public Class prLocalizaOrgao
     Inherits UserControl
 
     Private WithEvents txtCodigo As New JalsaRia.prTextBox
+    Private ReadOnly pnlCodigo As New Panel
     Private ReadOnly txtNome As New TextBox
     Private WithEvents btnLocalizar As New Button
     Private miTipoOrgao As ObveTra.enTipoOrgao = ObveTra.enTipoOrgao.Todos
@@ -14,7 +15,12 @@ Public Class prLocalizaOrgao
     Public Sub New()
         txtCodigo.Tipo = JalsaRia.prTextBase.enTipo.Numerico
         txtCodigo.Width = 230
-        txtCodigo.Dock = DockStyle.Left
+        ' The code field keeps a single line 20 high: docked itself in this higher control, the two
+        ' set its height in turn (under Mono the AIT tab took minutes to show), so its panel is docked.
+        pnlCodigo.AutoSize = True
+        pnlCodigo.AutoSizeMode = AutoSizeMode.GrowAndShrink
+        pnlCodigo.Dock = DockStyle.Left
+        pnlCodigo.Controls.Add(txtCodigo)
         btnLocalizar.Text = "..."
         btnLocalizar.Width = 24
         btnLocalizar.Dock = DockStyle.Left
@@ -23,7 +29,7 @@ Public Class prLocalizaOrgao
         txtNome.Dock = DockStyle.Fill
         Controls.Add(txtNome)
         Controls.Add(btnLocalizar)
-        Controls.Add(txtCodigo)
+        Controls.Add(pnlCodigo)
     End Sub
 
     Public Property LabelText() As String
