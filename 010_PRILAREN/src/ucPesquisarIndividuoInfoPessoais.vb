@@ -207,6 +207,7 @@ Public Class ucPesquisarIndividuoInfoPessoais
                 ' Packs the birth date as a yyyyMMdd integer, e.g. 15 March 1980 gives "1980" &
                 ' "03" & "15" = 19800315. Month and day are padded so each part keeps its place.
                 lCondutor.samdNasc = CInt(CStr(lDthNasc.Year) + lDthNasc.Month.ToString("00") + lDthNasc.Day.ToString("00"))
+                lCondutor.samdNascSpecified = True
 
                 msTextoFiltro = IIf(msTextoFiltro.Length > 0, String.Concat(msTextoFiltro, ControlChars.NewLine), "") & _
                                               "Data Nascimento: " & prDthNascimento.Text
