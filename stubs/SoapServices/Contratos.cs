@@ -65,14 +65,19 @@ namespace SoapServices
             foreach (var a in AppDomain.CurrentDomain.GetAssemblies()) Le(a);
         }
 
+        /// <summary>The types of an assembly, those that load where some of them don't.</summary>
+        internal static Type[] TiposDe(Assembly a)
+        {
+            try { return a.GetTypes(); }
+            catch (ReflectionTypeLoadException ex) { return ex.Types.Where(t => t != null).ToArray(); }
+        }
+
         static void Le(Assembly a)
         {
             lock (lidos)
             {
                 if (a.IsDynamic || a.GlobalAssemblyCache || !lidos.Add(a.FullName)) return;
-                Type[] tipos;
-                try { tipos = a.GetTypes(); }
-                catch (ReflectionTypeLoadException ex) { tipos = ex.Types.Where(t => t != null).ToArray(); }
+                var tipos = TiposDe(a);
                 // Contracts that a client of the assembly uses come first.
                 var usados = new HashSet<Type>(tipos.Select(t => t.BaseType)
                     .Where(b => b != null && b.IsGenericType && b.GetGenericTypeDefinition() == typeof(ClientBase<>))

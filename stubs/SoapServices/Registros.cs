@@ -311,12 +311,11 @@ namespace SoapServices
         /// The fields of an ED named after the operation's verb: a word of their name begins with
         /// the verb's stem (lanca: tipoLancamento, dataLancamentoNotificacao).
         /// </summary>
-        static List<string> DoVerbo(Type tipo, string op)
+        static List<MemberInfo> DoVerbo(Type tipo, string op)
         {
             var radical = new string(op.TakeWhile(char.IsLower).ToArray()).TrimEnd('a', 'e', 'i', 'o');
             return Campos(tipo).Where(c => Simples(TipoDe(c)) && System.Text.RegularExpressions.Regex.Matches(NomeXml(c), "[A-Z][^A-Z]*").Cast<System.Text.RegularExpressions.Match>()
-                .Any(p => radical.Length >= 3 && p.Value.StartsWith(radical, StringComparison.OrdinalIgnoreCase)))
-                .Select(NomeXml).ToList();
+                .Any(p => radical.Length >= 3 && p.Value.StartsWith(radical, StringComparison.OrdinalIgnoreCase))).ToList();
         }
 
         /// <summary>
@@ -367,7 +366,7 @@ namespace SoapServices
         /// </summary>
         static void Lanca(XElement dados, Type tipo, string op, bool desfaz)
         {
-            foreach (var m in Campos(tipo).Where(c => DoVerbo(tipo, op).Contains(NomeXml(c))))
+            foreach (var m in DoVerbo(tipo, op))
             {
                 if (desfaz) dados.Elements(NomeXml(m)).Remove();
                 else if ((Nullable.GetUnderlyingType(TipoDe(m)) ?? TipoDe(m)) == typeof(DateTime) && !System.Text.RegularExpressions.Regex.IsMatch(m.Name, "(Inicial|Inicio|Ini|Final|Fim)$"))
@@ -431,10 +430,10 @@ namespace SoapServices
                 Define(r.Dados, NomeXml(m), Texto(DateTime.Now));
                 marcado = true;
             }
-            foreach (var par in (System.Configuration.ConfigurationManager.AppSettings["Cancelado"] ?? "").Split(';').Select(p => p.Split('=')).Where(p => p.Length == 2))
-                if (Campos(tipo).Any(c => NomeXml(c) == par[0].Trim()))
+            foreach (var par in Pares("Cancelado"))
+                if (Campos(tipo).Any(c => NomeXml(c) == par.Key))
                 {
-                    Define(r.Dados, par[0].Trim(), par[1].Trim());
+                    Define(r.Dados, par.Key, par.Value);
                     marcado = true;
                 }
             return marcado;
@@ -730,10 +729,7 @@ namespace SoapServices
             if (n > 0 && sistema.Length > 0)
             {
                 Func<string, IEnumerable<string>> palavras = t => System.Text.RegularExpressions.Regex.Matches(t, "[A-Z][a-z]+").Cast<System.Text.RegularExpressions.Match>().Select(m => m.Value);
-                Type[] tipos;
-                try { tipos = op.TipoResposta.Assembly.GetTypes(); }
-                catch (ReflectionTypeLoadException ex) { tipos = ex.Types.Where(t => t != null).ToArray(); }
-                var enumerado = tipos.FirstOrDefault(t => t.IsEnum && Enum.GetNames(t).Any(m => string.Equals(m, sistema, StringComparison.OrdinalIgnoreCase))
+                var enumerado = Contratos.TiposDe(op.TipoResposta.Assembly).FirstOrDefault(t => t.IsEnum && Enum.GetNames(t).Any(m => string.Equals(m, sistema, StringComparison.OrdinalIgnoreCase))
                     && palavras(t.Name).Any(w => w.Length > 3 && palavras(op.Nome).Any(p => p.StartsWith(w, StringComparison.Ordinal))));
                 if (enumerado != null) valor = Convert.ToDecimal(Enum.Parse(enumerado, sistema, true), CultureInfo.InvariantCulture);
             }
@@ -779,9 +775,7 @@ namespace SoapServices
         static Type TipoDoNome(string nome, Type perto)
         {
             for (var b = perto; b != null && b != typeof(object); b = b.BaseType) if (NomeXml(b) == nome) return b;
-            Type[] tipos;
-            try { tipos = perto.Assembly.GetTypes(); } catch (ReflectionTypeLoadException e) { tipos = e.Types.Where(t => t != null).ToArray(); }
-            return tipos.FirstOrDefault(t => t.Namespace == perto.Namespace && t.IsClass && NomeXml(t) == nome);
+            return Contratos.TiposDe(perto.Assembly).FirstOrDefault(t => t.Namespace == perto.Namespace && t.IsClass && NomeXml(t) == nome);
         }
 
         /// <summary>A record fits a type when it was stored as that type or one of its bases.</summary>
@@ -890,8 +884,14 @@ namespace SoapServices
         /// <summary>A search value that stands for any, as the setting "Todos" gives it ("tpOrgao=3": the combo's Todas).</summary>
         static bool Todos(string campo, string valor)
         {
-            return (System.Configuration.ConfigurationManager.AppSettings["Todos"] ?? "").Split(';').Select(p => p.Split('='))
-                .Any(p => p.Length == 2 && p[0].Trim() == campo && Igual(p[1], valor));
+            return Pares("Todos").Any(p => p.Key == campo && Igual(p.Value, valor));
+        }
+
+        /// <summary>The "campo=código" pairs of a setting, separated by ";" (Cancelado, Todos).</summary>
+        static IEnumerable<KeyValuePair<string, string>> Pares(string chave)
+        {
+            return (System.Configuration.ConfigurationManager.AppSettings[chave] ?? "").Split(';').Select(p => p.Split('='))
+                .Where(p => p.Length == 2).Select(p => new KeyValuePair<string, string>(p[0].Trim(), p[1].Trim()));
         }
 
         /// <summary>

@@ -49,8 +49,8 @@ namespace ComServers
         /// </summary>
         public string BuscaNomeOrgao(int lCodOrgao, enTipoOrgao iTpOrgao)
         {
-            DataTable oTabela = Banco.Consulta("SELECT nome FROM ORGAOS WHERE (@p0 = 0 OR autuador = 1) AND codigo = @p1", iTpOrgao == enTipoOrgao.Autuador ? 1 : 0, lCodOrgao);
-            return oTabela.Rows.Count == 0 ? "" : Convert.ToString(oTabela.Rows[0][0]);
+            Array sElem = null;
+            return LocalizarOrgaoPorCodigo(iTpOrgao, ref sElem, lCodOrgao) == 0 ? "" : (string)sElem.GetValue(2, 1);
         }
 
         /// <summary>
