@@ -7,15 +7,6 @@ Imports ZALVORO.GpnProcessoPenalidadeWS
 ''' </summary>
 Public Class AcoesProcessoTests
 
-    Private Shared Function AbrePesquisa(ByVal oMDI As Programa.MDI, ByRef sDialogos As String) As Form
-        sDialogos &= Programa.FechaDialogos(
-            Sub()
-                CType(oMDI.AutoModulos, Object).ClickMenu("mnuProcessoPenalidade")
-                Application.DoEvents()
-            End Sub)
-        Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaPenalidade")
-    End Function
-
     ' The list with the case 1001 (or another code) selected.
     Private Shared Function ListaComProcesso(ByVal oPesquisa As Form, Optional ByVal lCodigo As Long = Dados.CodProcesso) As prLista
         Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
@@ -45,7 +36,7 @@ Public Class AcoesProcessoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oLista As prLista = ListaComProcesso(AbrePesquisa(oMDI, sDialogos), 1003)
+            Dim oLista As prLista = ListaComProcesso(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), 1003)
             Assert.True(oLista.ItemMenu("btnReativar").Enabled)
             Dim iLog As Integer = Programa.Chamadas().Length
             sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnReativar"), Function(j) Responde(j, False))
@@ -77,7 +68,7 @@ Public Class AcoesProcessoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oLista As prLista = ListaComProcesso(AbrePesquisa(oMDI, sDialogos))
+            Dim oLista As prLista = ListaComProcesso(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos))
             For Each oPar As KeyValuePair(Of String, String) In New Dictionary(Of String, String) From {
                     {"btnReveliaJulg", "GpnJulgamento.executaJulgamentoReveliaManual"},
                     {"btnConfDefer", "GpnJulgamento.confirmaDeferimento"},
@@ -138,7 +129,7 @@ Public Class AcoesProcessoTests
                 ZALVORO.CGpnGen.gSubSetaDadosSessao(oVaras)
                 oVaras.inclui(New ZALVORO.GpnVaraWS.varaED With {.nroIntVara = 1, .nroIntVaraSpecified = True, .descricao = "1A VARA CIVEL", .indAtivo = "S", .nroIntTipoOrgaoOficial = 1, .nroIntTipoOrgaoOficialSpecified = True})
             End Using
-            Dim oLista As prLista = ListaComProcesso(AbrePesquisa(oMDI, sDialogos), 1004)
+            Dim oLista As prLista = ListaComProcesso(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), 1004)
             Dim iLog As Integer = Programa.Chamadas().Length
             sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEncerrar"),
                 Function(j)
@@ -165,7 +156,7 @@ Public Class AcoesProcessoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbrePesquisa(oMDI, sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
             Programa.Controle(Of prCombo)(oPesquisa, "cmbCodProcPen").Text = CStr(Dados.CodProcesso)
             sDialogos &= Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar"))
@@ -184,7 +175,7 @@ Public Class AcoesProcessoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbrePesquisa(oMDI, sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             sDialogos &= Programa.FechaDialogos(Sub() Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 1)
             Dim oTipo As prCombo = Programa.Controle(Of prCombo)(oPesquisa, "cboTPP")
             Dim oItens As ComboBox = Programa.Primeiro(Of ComboBox)(oTipo)
@@ -208,7 +199,7 @@ Public Class AcoesProcessoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbrePesquisa(oMDI, sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             sDialogos &= Programa.FechaDialogos(Sub() Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 4)
             Dim oDocumento As Control = Programa.Controle(Of Control)(oPesquisa, "ucDocumento")
             Dim oTipo As prCombo = Programa.Primeiro(Of prCombo)(oDocumento)

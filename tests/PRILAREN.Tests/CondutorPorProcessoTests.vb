@@ -1,5 +1,3 @@
-Imports System.Xml.Linq
-
 ''' <summary>
 ''' Condutor > Condutor, Processo tab: the driver is found by the code of his case.
 ''' </summary>
@@ -10,15 +8,11 @@ Public Class CondutorPorProcessoTests
     <Fact>
     Public Sub CondutorEncontradoPeloProcesso()
         Programa.Servidor()
-        Dim oDados As XElement = XElement.Load(Dados.Arquivo())
-        oDados.Add(
+        SoapServices.Registros.Carrega(Dados.Com("CondutorPorProcesso",
             <servico nome="GpnCondutor">
                 <condutorGpnED><codIndiv>5001</codIndiv><codProcessoPenalidade>1001</codProcessoPenalidade><cpf>11122233344</cpf>
                     <nome>JOSE DA SILVA</nome><registro>1234567890</registro><ufDominio>RS</ufDominio></condutorGpnED>
-            </servico>)
-        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests.CondutorPorProcesso.xml")
-        oDados.Save(sArquivo)
-        SoapServices.Registros.Carrega(sArquivo)
+            </servico>))
 
         Dim oTela As Form = Programa.ClicaMenu("mnuCondutor")
         Try

@@ -1,5 +1,3 @@
-Imports System.Xml.Linq
-
 ''' <summary>
 ''' The driver search: Condutor > Condutor shows the driver found with the consultation's buttons
 ''' and his cases; as a picker, Cancelar chooses no driver.
@@ -9,14 +7,10 @@ Public Class ConsultaCondutorTests
     ' The stand-in's records: those of Dados, with the driver of case 1001.
     Private Shared Sub CarregaRegistros()
         Programa.Servidor()
-        Dim oDados As XElement = XElement.Load(Dados.Arquivo())
-        oDados.Add(
+        SoapServices.Registros.Carrega(Dados.Com("ConsultaCondutor",
             <servico nome="GpnCondutor">
                 <condutorGpnED><codIndiv>5001</codIndiv><cpf>11122233344</cpf><nome>JOSE DA SILVA</nome><registro>1234567890</registro></condutorGpnED>
-            </servico>)
-        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests.ConsultaCondutor.xml")
-        oDados.Save(sArquivo)
-        SoapServices.Registros.Carrega(sArquivo)
+            </servico>))
     End Sub
 
     ' Searches the driver of CPF 11122233344 in the search window oPesquisa.
@@ -37,8 +31,7 @@ Public Class ConsultaCondutorTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            sDialogos &= Programa.FechaDialogos(Sub() CType(oMDI.AutoModulos, Object).ClickMenu("mnuCondutor"))
-            Dim oPesquisa As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaCondutor")
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuCondutor", "frmPesquisaCondutor", sDialogos)
             sDialogos &= Programa.FechaDialogos(Sub() Localiza(oPesquisa))
             Dim oConsulta As Control = Programa.Controle(Of Control)(oPesquisa, "btnRelacaoProcessos").Parent
             For Each sBotao As String In {"btnRelacaoProcessos", "btnRelacaoCumprimento", "btnImpedimento", "btnHistorico", "btnOficio", "btnObservacao", "btnImprimir"}

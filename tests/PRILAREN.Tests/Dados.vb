@@ -56,6 +56,15 @@ Friend Module Dados
         Return sArquivo
     End Function
 
+    ''' <summary>The records of Arquivo with the services added, as the stand-in's data file sNome.</summary>
+    Friend Function Com(ByVal sNome As String, ByVal ParamArray aServicos() As XElement) As String
+        Dim oDados As XElement = XElement.Load(Arquivo())
+        oDados.Add(aServicos)
+        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests." & sNome & ".xml")
+        oDados.Save(sArquivo)
+        Return sArquivo
+    End Function
+
     Private Function Servico(ByVal sNome As String, ByVal ParamArray aEDs() As Object) As XElement
         Dim oServico As New XElement("servico", New XAttribute("nome", sNome))
         For Each oED As Object In aEDs

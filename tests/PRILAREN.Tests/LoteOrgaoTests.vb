@@ -4,15 +4,6 @@
 ''' </summary>
 Public Class LoteOrgaoTests
 
-    Private Shared Function AbreTela(ByVal oMDI As Programa.MDI, ByVal sMenu As String, ByVal sTela As String, ByRef sDialogos As String) As Form
-        sDialogos &= Programa.FechaDialogos(
-            Sub()
-                CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
-                Application.DoEvents()
-            End Sub)
-        Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = sTela)
-    End Function
-
     ' DEF-SDD chosen among the allowed defence services (the screen reads its choices on leaving
     ' each combo, as the user moves on): its results and standard texts are offered (DEFERIDO is
     ' its result 1, whose text orders the suspension case archived), and the request inserted is
@@ -24,7 +15,7 @@ Public Class LoteOrgaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oTela As Form = AbreTela(oMDI, "mnuGPNJugDefesaEmLote", "frmExecRecursoLote", sDialogos)
+            Dim oTela As Form = Programa.AbreTela(oMDI, "mnuGPNJugDefesaEmLote", "frmExecRecursoLote", sDialogos)
             Dim oServico As prCombo = Programa.Controle(Of prCombo)(oTela, "cboServico")
             Dim oResultado As prCombo = Programa.Controle(Of prCombo)(oTela, "prResultado")
             oServico.Focus()
@@ -60,7 +51,7 @@ Public Class LoteOrgaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 2
             Application.DoEvents()
             Dim oCodigo As prTextBox = Programa.Primeiro(Of prTextBox)(Programa.Controle(Of Control)(oPesquisa, "prLocalizaOrgao"))

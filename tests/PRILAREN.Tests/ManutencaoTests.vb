@@ -1,5 +1,3 @@
-Imports System.Xml.Linq
-
 ''' <summary>
 ''' TELTALIX > Manutenção > Andamentos (the steps of a case) and the table screens whose saves and
 ''' rows failed: a save that only includes, rows that keep their records, the manual closing motives.
@@ -12,8 +10,7 @@ Public Class ManutencaoTests
     ''' </summary>
     Private Shared Sub CarregaRegistros()
         Programa.Servidor()
-        Dim oDados As XElement = XElement.Load(Dados.Arquivo())
-        oDados.Add(
+        SoapServices.Registros.Carrega(Dados.Com("Manutencao",
             <servico nome="GpnAndamentoProcesso">
                 <andamentoProcessoED><codEvento>1</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><dthEvento>2024-03-05T00:00:00</dthEvento>
                     <eventoED><codEvento>1</codEvento><descricao>PROCESSO INSTAURADO</descricao></eventoED>
@@ -25,21 +22,8 @@ Public Class ManutencaoTests
             <servico nome="GpnEnderecoAlternativo">
                 <enderecoAlternativoED><cep>90010000</cep><codIndiv>5001</codIndiv><endereco>RUA DOS ANDRADAS, 100</endereco><indAtivo>S</indAtivo>
                     <municipio>PORTO ALEGRE</municipio><nome>JOSE DA SILVA</nome><nroIntEnderecoAlternativo>1</nroIntEnderecoAlternativo><uf>RS</uf></enderecoAlternativoED>
-            </servico>)
-        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests.Manutencao.xml")
-        oDados.Save(sArquivo)
-        SoapServices.Registros.Carrega(sArquivo)
+            </servico>))
     End Sub
-
-    ''' <summary>Opens the screen of the menu in a main window of its own.</summary>
-    Private Shared Function AbreTela(ByVal oMDI As Programa.MDI, ByVal sMenu As String, ByVal sTela As String, ByRef sDialogos As String) As Form
-        sDialogos &= Programa.FechaDialogos(
-            Sub()
-                CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
-                Application.DoEvents()
-            End Sub)
-        Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = sTela)
-    End Function
 
     Private Shared Sub Localiza(ByVal oLista As prLista, ByRef sDialogos As String)
         sDialogos &= Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar"))
@@ -54,7 +38,7 @@ Public Class ManutencaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oTela As Form = AbreTela(oMDI, "mnuManutAndamentosProcesso", "frmAndamentosProcessoLista", sDialogos)
+            Dim oTela As Form = Programa.AbreTela(oMDI, "mnuManutAndamentosProcesso", "frmAndamentosProcessoLista", sDialogos)
             Dim oLista As prLista = Programa.Controle(Of prLista)(oTela, "prListaAndamentos")
             Dim iLinhas As Integer = Programa.Chamadas().Length
             Programa.Controle(Of prCombo)(oTela, "cmbCodProcPen").Text = "1001"
@@ -91,7 +75,7 @@ Public Class ManutencaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oTela As Form = AbreTela(oMDI, "mnuManutAndamentosProcesso", "frmAndamentosProcessoLista", sDialogos)
+            Dim oTela As Form = Programa.AbreTela(oMDI, "mnuManutAndamentosProcesso", "frmAndamentosProcessoLista", sDialogos)
             Dim oLista As prLista = Programa.Controle(Of prLista)(oTela, "prListaAndamentos")
             Programa.Controle(Of prCombo)(oTela, "cmbCodProcPen").Text = "1001"
             Dim iLinhas As Integer = Programa.Chamadas().Length
@@ -122,7 +106,7 @@ Public Class ManutencaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oLista As prLista = Programa.Primeiro(Of prLista)(AbreTela(oMDI, "mnuTabTipoProcessoPenalidade", "frmListaTipoPenalidade", sDialogos))
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuTabTipoProcessoPenalidade", "frmListaTipoPenalidade", sDialogos))
             Dim iAntes As Integer = oLista.ContaItens()
             Dim iLinhas As Integer = Programa.Chamadas().Length
             Dim sCodigo As String = ""
@@ -168,7 +152,7 @@ Public Class ManutencaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oLista As prLista = Programa.Primeiro(Of prLista)(AbreTela(oMDI, "mnuConsultaTextoTipoDocumento", "frmListaTipoDocumento", sDialogos))
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuConsultaTextoTipoDocumento", "frmListaTipoDocumento", sDialogos))
             oLista.SelecionarLinha(0)
             Application.DoEvents()
             Dim iLinhas As Integer = Programa.Chamadas().Length
@@ -211,7 +195,7 @@ Public Class ManutencaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oTela As Form = AbreTela(oMDI, "mnuMotivoEncProcPenManual", "frmListaMotEncerramentoProcPen", sDialogos)
+            Dim oTela As Form = Programa.AbreTela(oMDI, "mnuMotivoEncProcPenManual", "frmListaMotEncerramentoProcPen", sDialogos)
             Dim oLista As prLista = Programa.Primeiro(Of prLista)(oTela)
             Dim iLinhas As Integer = Programa.Chamadas().Length
             Dim sCodigo As String = ""
@@ -227,7 +211,7 @@ Public Class ManutencaoTests
             oTela.Close()
 
             sDialogos = ""
-            oLista = Programa.Primeiro(Of prLista)(AbreTela(oMDI, "mnuMotivoEncProcPenManual", "frmListaMotEncerramentoProcPen", sDialogos))
+            oLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuMotivoEncProcPenManual", "frmListaMotEncerramentoProcPen", sDialogos))
             Assert.Equal({"Falecimento do condutor|2-Manual"}, Programa.Linhas(oLista, "descricao", "tipoEncerramento"))
             sDialogos &= Programa.FechaDialogos(
                 Sub()
@@ -248,7 +232,7 @@ Public Class ManutencaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oLista As prLista = Programa.Primeiro(Of prLista)(AbreTela(oMDI, "mnuEnderecoAlternativo", "frmListaEnderecoAlternativo", sDialogos))
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuEnderecoAlternativo", "frmListaEnderecoAlternativo", sDialogos))
             Localiza(oLista, sDialogos)
             oLista.SelecionarLinha(0)
             Application.DoEvents()

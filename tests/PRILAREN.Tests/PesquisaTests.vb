@@ -6,15 +6,6 @@ Imports ZALVORO.GpnProcessoPenalidadeWS
 ''' </summary>
 Public Class PesquisaTests
 
-    Private Shared Function AbrePesquisa(ByVal oMDI As Programa.MDI, ByRef sDialogos As String) As Form
-        sDialogos &= Programa.FechaDialogos(
-            Sub()
-                CType(oMDI.AutoModulos, Object).ClickMenu("mnuProcessoPenalidade")
-                Application.DoEvents()
-            End Sub)
-        Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaPenalidade")
-    End Function
-
     ' The list's Localizar (BotaoLocalizarEnvia) sends the code typed on the case tab to the
     ' service's search, and lists the case it finds.
     <Fact>
@@ -22,7 +13,7 @@ Public Class PesquisaTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbrePesquisa(oMDI, sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
             Programa.Controle(Of prCombo)(oPesquisa, "cmbCodProcPen").Text = CStr(Dados.CodProcesso)
             Dim iLinhas As Integer = Programa.Chamadas().Length
@@ -47,7 +38,7 @@ Public Class PesquisaTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbrePesquisa(oMDI, sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
             oLista.AddElemento(Dados.Processo(), True)
             oLista.SelecionarLinha(0)
@@ -81,7 +72,7 @@ Public Class PesquisaTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            Dim oPesquisa As Form = AbrePesquisa(oMDI, sDialogos)
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
             Assert.False(oLista.ItemMenu("btnConsultaProcesso").Enabled, "btnConsultaProcesso")
 

@@ -1,4 +1,3 @@
-Imports System.Xml.Linq
 Imports ZALVORO.GpnProcessoPenalidadeWS
 
 ''' <summary>
@@ -10,20 +9,9 @@ Public Class ProcessoManualTests
 
     Private Const CodManual As Long = 1005
 
-    ' The case search, from its menu.
-    Private Shared Function AbrePesquisa(ByVal oMDI As Programa.MDI, ByRef sDialogos As String) As Form
-        sDialogos &= Programa.FechaDialogos(
-            Sub()
-                CType(oMDI.AutoModulos, Object).ClickMenu("mnuProcessoPenalidade")
-                Application.DoEvents()
-            End Sub)
-        Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaPenalidade")
-    End Function
-
     ' Dados with the records of the manual cases, as the stand-in's data file.
     Private Shared Function ComProcessoManual() As String
-        Dim oDados As XElement = XElement.Load(Dados.Arquivo())
-        oDados.Add(
+        Return Dados.Com("Manual",
             <servico nome="GpnCondutor">
                 <condutorGpnED><codIndiv>5009</codIndiv><nome>ANA PEREIRA</nome><registro>11223344556</registro></condutorGpnED>
             </servico>,
@@ -47,9 +35,6 @@ Public Class ProcessoManualTests
                     <processoPenalidadeED><codIndivKgid251>5009</codIndivKgid251><codProcessoPenalidade><%= CodManual %></codProcessoPenalidade><codTpProcPenl>13</codTpProcPenl></processoPenalidadeED>
                 </processoPenalidadeManualED>
             </servico>)
-        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests.Manual.xml")
-        oDados.Save(sArquivo)
-        Return sArquivo
     End Function
 
     ' Novo: the driver is picked by his licence; the type chosen opens its panel; OK with the
@@ -61,7 +46,7 @@ Public Class ProcessoManualTests
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
             SoapServices.Registros.Carrega(ComProcessoManual())
-            Dim oLista As prLista = Programa.Controle(Of prLista)(AbrePesquisa(oMDI, sDialogos), "prLista")
+            Dim oLista As prLista = Programa.Controle(Of prLista)(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), "prLista")
             Dim iLog As Integer = Programa.Chamadas().Length
 
             sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnNovo"),
@@ -108,7 +93,7 @@ Public Class ProcessoManualTests
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
             SoapServices.Registros.Carrega(ComProcessoManual())
-            Dim oLista As prLista = Programa.Controle(Of prLista)(AbrePesquisa(oMDI, sDialogos), "prLista")
+            Dim oLista As prLista = Programa.Controle(Of prLista)(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), "prLista")
             Dim oProcesso As pesquisaProcessoED = Dados.Processo()
             oProcesso.codProcessoPenalidade = CodManual
             oLista.AddElemento(oProcesso, True)

@@ -16,6 +16,19 @@ Partial Friend Class Hospedeiro
         Return SoapServices.Servidor.Inicia(0, Nothing, Dados.Arquivo())
     End Function
 
+    ''' <summary>
+    ''' Opens the screen sTela of the menu sMenu in the main window oMDI; the texts of the dialogs
+    ''' closed on the way are added to sDialogos.
+    ''' </summary>
+    Friend Shared Function AbreTela(ByVal oMDI As MDI, ByVal sMenu As String, ByVal sTela As String, ByRef sDialogos As String) As Form
+        sDialogos &= FechaDialogos(
+            Sub()
+                CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
+                Application.DoEvents()
+            End Sub)
+        Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = sTela)
+    End Function
+
     Private Shared Sub Aponta(ByVal sEndereco As String)
         Aponta(Configuracoes(GetType(ZALVORO.CGpnGen)), sEndereco)
     End Sub
