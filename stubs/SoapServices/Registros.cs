@@ -198,7 +198,11 @@ namespace SoapServices
                     // the records of the service of its kind (andamentoProcessoED: GpnAndamentoProcesso).
                     if (tipoLista != null && ed != null && NomeXml(ed.GetType()) == NomeXml(tipoLista) && !lista.Any(r => DoTipo(r, tipoLista)))
                         lista = Lista(Dono(op.Servico, tipoLista));
-                    var achados = lista.Where(r => (tipoLista == null || DoTipo(r, tipoLista))
+                    // A consulta… that carries the record's own key answers that record (frmEnderecoAlternativo
+                    // sends the whole row, with the driver's name copied in).
+                    var chaveEd = ed == null || tipoLista == null || NomeXml(ed.GetType()) != NomeXml(tipoLista) ? null : Chave(ed.GetType());
+                    var porChave = op.Nome.StartsWith("consulta") && chaveEd != null && !Vazio(Texto(Valor(chaveEd, ed)));
+                    var achados = lista.Where(r => porChave ? MesmaChave(r, ed) : (tipoLista == null || DoTipo(r, tipoLista))
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
                         && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
                     // …OuInclui stores the ED when nothing matches (consultaCadastradaOuInclui of a penalty).
@@ -407,7 +411,7 @@ namespace SoapServices
                     }
                     var i = lista.FindIndex(r => MesmaChave(r, sub));
                     var chave = Chave(tipo);
-                    if (i >= 0) Mescla(lista[i].Dados, ParaXml(sub));
+                    if (i >= 0) Refaz(lista[i].Dados, ParaXml(sub), tipo, servico);
                     else if (chave == null || Vazio(Texto(Valor(chave, sub)))) lista.Add(Novo(sub, tipo, lista));
                     else continue;
                     feito += "; kept its " + NomeXml(tipo) + " as " + Mostra(lista[i >= 0 ? i : lista.Count - 1]);
@@ -415,6 +419,21 @@ namespace SoapServices
                 return feito;
             }
             return "";
+        }
+
+        /// <summary>
+        /// The fields sent replace the record's (see Mescla); a nested ED sent empty is for the back
+        /// end to fill (penaCnhResultante beside a new nroIntPenaCnh, ucAdministrativa's Editar): the
+        /// stored one gives way to the record the fields name (see Junta).
+        /// </summary>
+        static void Refaz(XElement guardado, XElement enviado, Type tipo, string servico)
+        {
+            Mescla(guardado, enviado);
+            var vazios = Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && !ignorados.Contains(NomeXml(c))
+                && enviado.Element(NomeXml(c)) != null && SemValor(enviado.Element(NomeXml(c)))).Select(NomeXml).ToList();
+            if (vazios.Count == 0) return;
+            guardado.Elements().Where(e => vazios.Contains(e.Name.LocalName)).Remove();
+            Junta(guardado, tipo, servico, vazios);
         }
 
         /// <summary>
@@ -585,14 +604,14 @@ namespace SoapServices
         /// nroIntTipoDocumento) or by a field named after one of its fields and the record's own kind
         /// (siglaOficio: the sigla of the letter's type). The record's own key names none
         /// (nroIntValorParametro is no other name of parametroED's nroIntParametro). The record's
-        /// empty fields take the key (nroIntTipoDoc).
+        /// empty fields take the key (nroIntTipoDoc). Given so, only the nested EDs of those names.
         /// </summary>
-        static void Junta(XElement dados, Type tipo, string servico)
+        static void Junta(XElement dados, Type tipo, string servico, ICollection<string> so = null)
         {
             var proprio = Especie(tipo);
             if (proprio.Length == 0) return;
             var propria = Chave(tipo);
-            foreach (var m in Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && dados.Element(NomeXml(c)) == null))
+            foreach (var m in Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && dados.Element(NomeXml(c)) == null && (so == null || so.Contains(NomeXml(c)))))
             {
                 var sub = TipoDe(m);
                 var chave = Chave(sub);
