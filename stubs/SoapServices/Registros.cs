@@ -191,6 +191,8 @@ namespace SoapServices
                 else if (verbo == "lista" || verbo == "valida")
                 {
                     var filtro = ed == null ? null : ParaXml(ed);
+                    // The criteria the setting "Criterios" adds to the operation's search (see Criterios).
+                    if (filtro != null) Criterios(op.Nome, filtro);
                     // The records of the kind the reply lists (a document is made of a record of any
                     // kind), each matched on the fields its own type has.
                     var tipoLista = Documento(tipoRetorno) ? null : TipoListado(tipoRetorno, lista, ed);
@@ -500,18 +502,38 @@ namespace SoapServices
         }
 
         /// <summary>
-        /// The fields an operation sets, as the setting "Efeitos" gives them:
+        /// The fields an operation sets, as the setting "Efeitos" (or another of its form, chave) gives them:
         /// "operação:campo=valor,campo=valor;…" (incluiAuto:indSituacao=4,qtdAitAval=+1). Nothing when it names none.
         /// </summary>
-        static List<KeyValuePair<string, string>> Efeito(string op)
+        static List<KeyValuePair<string, string>> Efeito(string op, string chave = "Efeitos")
         {
-            foreach (var e in (System.Configuration.ConfigurationManager.AppSettings["Efeitos"] ?? "").Split(';'))
+            foreach (var e in (System.Configuration.ConfigurationManager.AppSettings[chave] ?? "").Split(';'))
             {
                 var partes = e.Split(':');
                 if (partes.Length == 2 && partes[0].Trim() == op)
                     return partes[1].Split(',').Select(c => c.Split('=')).Where(c => c.Length == 2).Select(c => new KeyValuePair<string, string>(c[0].Trim(), c[1].Trim())).ToList();
             }
             return null;
+        }
+
+        /// <summary>
+        /// Adds to a search's filter the criteria the setting "Criterios" gives its operation, in the
+        /// form of "Efeitos"; a field of a nested ED is "ed.campo"
+        /// (listaProcessosCassacaoIndividuo:tipoProcessoPenalidadeED.indCassacao=S,codGddSituacPenl=1).
+        /// </summary>
+        static void Criterios(string op, XElement filtro)
+        {
+            foreach (var c in Efeito(op, "Criterios") ?? new List<KeyValuePair<string, string>>())
+            {
+                var partes = c.Key.Split('.');
+                var alvo = filtro;
+                foreach (var parte in partes.Take(partes.Length - 1))
+                {
+                    if (alvo.Element(parte) == null) alvo.Add(new XElement(parte));
+                    alvo = alvo.Element(parte);
+                }
+                Define(alvo, partes.Last(), c.Value);
+            }
         }
 
         /// <summary>

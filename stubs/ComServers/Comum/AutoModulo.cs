@@ -1,5 +1,5 @@
 // Stand-in support: what the replacements of the add-on modules installed on this machine
-// (PRAGPDREQ, PRAGIDEXAME, PRAGIDPROCESSO, PRAGIDCONDUTOR, PRASITINF, in the folders of those
+// (PRAGPDREQ, PRAGIDEXAME, PRAGIDPROCESSO, PRAGIDCONDUTOR, PRASITINF, PRAGIDREC, in the folders of those
 // names) answer to their host, ObveTra.CAutoModulos, which calls them late-bound: Carregar2 hands
 // each one the host's objects (Parametros, ObjInterface, cGlobal, Logon), AppPossuiJanelaEnviaRecebe
 // sets PossuiJanelaEnviaRecebe, the main window asks HabilitarItem for its menu items and the host

@@ -1,0 +1,76 @@
+''' <summary>
+''' A case's details: a step with a panel shows it when selected (the postal information of the AR
+''' returned, the stored document of the notice issued).
+''' </summary>
+Public Class DetalhesAndamentoTests
+
+    ' Clicks the node with the mouse (the window reads a step's details only on a click).
+    Private Shared Sub Clica(ByVal oArvore As TreeView, ByVal oNo As TreeNode)
+        oNo.EnsureVisible()
+        Dim oClique As New MouseEventArgs(MouseButtons.Left, 1, oNo.Bounds.X + 5, oNo.Bounds.Y + 5, 0)
+        For Each sMetodo As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(sMetodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oArvore, {oClique})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub AndamentoMostraSeuPainel()
+        Programa.Servidor()
+        ' Case 1001's steps 103 (its AR) and 112 (its document stored, field 64), listed in stage 1,
+        ' and their details.
+        Dim oControle = <controlePropriedades><ctrOrgInc>GPN</ctrOrgInc><ctrUsuInc>1234567</ctrUsuInc></controlePropriedades>
+        SoapServices.Registros.Carrega(Dados.Com("DetalhesAndamento",
+            <servico nome="GpnDetalhesProcessoPenalidade">
+                <detalhesProcessoPenalidadeED>
+                    <andamentoProcessoEDlista><codEvento>103</codEvento><%= oControle %><dthEvento>2024-03-28T00:00:00</dthEvento>
+                        <eventoED><codEtapa>1</codEtapa><codEvento>103</codEvento><descricao>RETORNO DO AR</descricao></eventoED>
+                        <indAtual>N</indAtual><indCan>N</indCan><nroIntAndamento>7</nroIntAndamento></andamentoProcessoEDlista>
+                    <andamentoProcessoEDlista><codEvento>112</codEvento><%= oControle %><dthEvento>2024-03-19T00:00:00</dthEvento>
+                        <eventoED><codEtapa>1</codEtapa><codEvento>112</codEvento><descricao>NOTIFICACAO EMITIDA</descricao></eventoED>
+                        <indAtual>N</indAtual><indCan>N</indCan><nroIntAndamento>8</nroIntAndamento></andamentoProcessoEDlista>
+                    <etapaED><codEtapa>1</codEtapa><descricao>Notificação</descricao></etapaED>
+                    <codProcessoPenalidade>1001</codProcessoPenalidade>
+                </detalhesProcessoPenalidadeED>
+            </servico>,
+            <servico nome="GpnAndamentoProcesso">
+                <andamentoProcessoED><codEvento>103</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
+                    <detalhesResultadoED><informacaoPostalED><nomeDestinatario>JOSE DA SILVA</nomeDestinatario><serieAR>JR</serieAR></informacaoPostalED></detalhesResultadoED>
+                    <eventoED><codEtapa>1</codEtapa><codEvento>103</codEvento></eventoED><nroIntAndamento>7</nroIntAndamento></andamentoProcessoED>
+                <andamentoProcessoED><codEvento>112</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
+                    <detalhesResultadoED><valorCampoLista><nroIntCampoAndamento>64</nroIntCampoAndamento><valorNum>17</valorNum></valorCampoLista></detalhesResultadoED>
+                    <eventoED><codEtapa>1</codEtapa><codEvento>112</codEvento></eventoED><nroIntAndamento>8</nroIntAndamento></andamentoProcessoED>
+            </servico>,
+            <servico nome="GpnDocumentoArmazenado">
+                <documentoArmazenadoED><nroIntDocArmazenado>17</nroIntDocArmazenado><texto>NOTIFICACAO DE INSTAURACAO</texto></documentoArmazenadoED>
+            </servico>))
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
+            Dim oLista As prLista = Programa.Controle(Of prLista)(oPesquisa, "prLista")
+            oLista.AddElemento(Dados.Processo(), True)
+            oLista.SelecionarLinha(0)
+            sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnDetalhes"))
+            Dim oDetalhes As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmDetalhesProcesso")
+            Dim oArvore As TreeView = Programa.Controle(Of TreeView)(oDetalhes, "treeMenu")
+            Dim oEtapa As TreeNode = oArvore.Nodes("nodoEtapas").Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Notificação")
+            Dim oPainel As Control = Programa.Controle(Of Control)(oDetalhes, "pnlBase")
+
+            sDialogos &= Programa.FechaDialogos(Sub() Clica(oArvore, oEtapa.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains("RETORNO DO AR"))))
+            Assert.Equal("JOSE DA SILVA", Programa.Controle(Of Control)(oPainel.Controls.OfType(Of PRILAREN.ucInformacaoPostal).Single(), "txtNome").Text)
+
+            sDialogos &= Programa.FechaDialogos(Sub() Clica(oArvore, oEtapa.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains("NOTIFICACAO EMITIDA"))))
+            Dim iLinhas As Integer = Programa.Chamadas().Length
+            ' The document is written and handed to the desktop's program for PDFs, which a test
+            ' machine may lack (its notice names the file).
+            Programa.FechaDialogos(Sub() Programa.Primeiro(Of Button)(oPainel.Controls.OfType(Of PRILAREN.ucVisualizarPDF).Single()).PerformClick())
+            Assert.Contains(Programa.Chamadas(iLinhas), Function(l) l.Contains("obtemDocumentoArmazenado: returned 1 record(s) for {nroIntDocArmazenado=17}"))
+            Assert.True(sDialogos = "", sDialogos)
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
+End Class
