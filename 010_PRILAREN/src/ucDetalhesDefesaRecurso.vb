@@ -185,6 +185,8 @@ Public Class ucDetalhesDefesaRecurso
 
                         End If
 
+                        btnRecurso.Visible = blnRecurso
+
                     End With
 
                 End If

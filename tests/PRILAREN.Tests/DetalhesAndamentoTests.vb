@@ -1,6 +1,6 @@
 ''' <summary>
 ''' A case's details: a step with a panel shows it when selected (the postal information of the AR
-''' returned, the stored document of the notice issued).
+''' returned, the stored document of the notice issued, an appeal's Recurso do SIT).
 ''' </summary>
 Public Class DetalhesAndamentoTests
 
@@ -32,6 +32,13 @@ Public Class DetalhesAndamentoTests
                     <etapaED><codEtapa>1</codEtapa><descricao>Notificação</descricao></etapaED>
                     <codProcessoPenalidade>1001</codProcessoPenalidade>
                 </detalhesProcessoPenalidadeED>
+                <detalhesProcessoPenalidadeED>
+                    <andamentoProcessoEDlista><codEvento>401</codEvento><%= oControle %><dthEvento>2024-06-01T00:00:00</dthEvento>
+                        <eventoED><codEtapa>4</codEtapa><codEvento>401</codEvento><descricao>RECURSO JARI</descricao></eventoED>
+                        <indAtual>N</indAtual><indCan>N</indCan><nroIntAndamento>9</nroIntAndamento></andamentoProcessoEDlista>
+                    <etapaED><codEtapa>4</codEtapa><descricao>Recurso</descricao></etapaED>
+                    <codProcessoPenalidade>1001</codProcessoPenalidade>
+                </detalhesProcessoPenalidadeED>
             </servico>,
             <servico nome="GpnAndamentoProcesso">
                 <andamentoProcessoED><codEvento>103</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
@@ -40,6 +47,11 @@ Public Class DetalhesAndamentoTests
                 <andamentoProcessoED><codEvento>112</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
                     <detalhesResultadoED><valorCampoLista><nroIntCampoAndamento>64</nroIntCampoAndamento><valorNum>17</valorNum></valorCampoLista></detalhesResultadoED>
                     <eventoED><codEtapa>1</codEtapa><codEvento>112</codEvento></eventoED><nroIntAndamento>8</nroIntAndamento></andamentoProcessoED>
+                <andamentoProcessoED><codEvento>401</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
+                    <detalhesResultadoED><defesaRecursoED><codGddTpDefesaRecurso>2</codGddTpDefesaRecurso><nroProtocoloGpd>202600000022</nroProtocoloGpd>
+                        <processoPenalidadeED><codTpProcPenl>1</codTpProcPenl></processoPenalidadeED></defesaRecursoED>
+                        <valorCampoLista><nroIntCampoAndamento>53</nroIntCampoAndamento><valorNum>202400012345</valorNum></valorCampoLista></detalhesResultadoED>
+                    <eventoED><codEtapa>4</codEtapa><codEvento>401</codEvento></eventoED><nroIntAndamento>9</nroIntAndamento></andamentoProcessoED>
             </servico>,
             <servico nome="GpnDocumentoArmazenado">
                 <documentoArmazenadoED><nroIntDocArmazenado>17</nroIntDocArmazenado><texto>NOTIFICACAO DE INSTAURACAO</texto></documentoArmazenadoED>
@@ -66,6 +78,16 @@ Public Class DetalhesAndamentoTests
             ' machine may lack (its notice names the file).
             Programa.FechaDialogos(Sub() Programa.Primeiro(Of Button)(oPainel.Controls.OfType(Of PRILAREN.ucVisualizarPDF).Single()).PerformClick())
             Assert.Contains(Programa.Chamadas(iLinhas), Function(l) l.Contains("obtemDocumentoArmazenado: returned 1 record(s) for {nroIntDocArmazenado=17}"))
+
+            ' The appeal's step shows Recurso do SIT, which hands its SIT protocol (field 53) to PRAGIDREC.
+            Dim oRecurso As TreeNode = oArvore.Nodes("nodoEtapas").Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Recurso").Nodes(0)
+            sDialogos &= Programa.FechaDialogos(Sub() Clica(oArvore, oRecurso))
+            Dim oBotao As Control = Programa.Controle(Of Control)(oPainel.Controls.OfType(Of PRILAREN.ucDetalhesDefesaRecurso).Single(), "btnRecurso")
+            Assert.True(oBotao.Visible)
+            Dim iAbertas As Integer = Application.OpenForms.Count
+            sDialogos &= Programa.FechaDialogos(Sub() CType(oBotao, Button).PerformClick())
+            Assert.Contains("202400012345", Application.OpenForms(iAbertas).Controls(0).Text)
+            Application.OpenForms(iAbertas).Close()
             Assert.True(sDialogos = "", sDialogos)
         Finally
             oMDI.Dispose()
