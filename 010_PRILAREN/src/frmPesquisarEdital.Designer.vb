@@ -503,7 +503,7 @@ Partial Class frmPesquisarEdital
         Colunaed3.Tag = JalsaRia.BaseColunaED.enTypeTag.Texto
         Colunaed3.Type = JalsaRia.BaseColunaED.enTypeColunm.TextBox
         Colunaed3.Visible = True
-        Colunaed3.Width = 5
+        Colunaed3.Width = 20
         '
         'Colunaed4
         '

@@ -249,9 +249,9 @@ Partial Public Class prLista
                 sTexto = CStr(e.Value)
                 tamanhoTexto = e.Graphics.MeasureString(sTexto, e.CellStyle.Font)
                 ' The checkbox takes the first 18 pixels, so the text is cut two characters at a
-                ' time until it plus "..." fits the remaining width.
+                ' time until it plus "..." fits the remaining width, or fewer than two are left.
                 If tamanhoTexto.Width > e.CellBounds.Width - 18 Then
-                    Do
+                    Do While sTexto.Length >= 2
                         sTexto = sTexto.Substring(0, sTexto.Length - 2)
                         tamanhoTexto = e.Graphics.MeasureString(sTexto & "...", e.CellStyle.Font)
                         If tamanhoTexto.Width <= e.CellBounds.Width - 18 Then

@@ -414,6 +414,7 @@ Partial Public Class prLista
                     controlAux.Text = String.Empty
                 Case "prTextBox"
                     controlAux.Text = String.Empty
+                    controlAux.Tag = Nothing
                 Case "CheckBox"
                     Dim checkAux As CheckBox
                     checkAux = controlAux

@@ -48,6 +48,10 @@ Partial Public Class prLista
             oColuna.Visible = oColED.Visible
             oColuna.SortMode = CType(IIf(oColED.Ordenavel, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable), DataGridViewColumnSortMode)
             oColuna.Width = oColED.Width
+            oColuna.ReadOnly = oColED.ReadOnly
+            ' With CheckBoxes on, the first column also holds the box (DesenhaItensChecked), which
+            ' the grid's sizing to the cells' contents leaves out: it keeps at least its width.
+            If mbCheckBoxes AndAlso Me.dgvLista.Columns.Count = 0 Then oColuna.MinimumWidth = oColED.Width
             oColuna.DefaultCellStyle.Alignment = oColED.Alinhamento
             oColuna.Tag = oColED.Tag
             oColuna.DataPropertyName = oColED.DataPropertyName
@@ -581,9 +585,9 @@ Partial Public Class prLista
                 Me.lblStbItensNaLista.Top = Me.lblStbBotoes.Top
 
                 ' When totalization is on, the last row holds totals and is not counted as an
-                ' item.
+                ' item, with a floor of 0 as in RowsRemoved.
                 If TotalizacaoAtiva Then
-                    Me.lblStbItensNaLista.Text = ((Me.dgvLista.Rows.Count - 1).ToString & " ") &
+                    Me.lblStbItensNaLista.Text = ((Math.Max(Me.dgvLista.Rows.Count - 1, 0)).ToString & " ") &
                                                  IIf((Me.dgvLista.Rows.Count - 1) = 1, msContadorSingular, msContadorPlural)
                 Else
                     Me.lblStbItensNaLista.Text = ((Me.dgvLista.Rows.Count).ToString & " ") &

@@ -183,10 +183,17 @@ namespace SoapServices
                 }
                 else if (verbo == "efeito")
                 {
-                    var n = lista.Select(r => new { r.Dados, Tipo = TipoDoNome(r.Tipo, ed.GetType()) }).Where(r => r.Tipo != null).Sum(r => Efeito(efeito, ed, r.Dados, r.Tipo, null, null));
+                    // An ED sent with its key empty (editalArqPublicacaoED) acts through the EDs it holds (its editais).
+                    var chave = Chave(ed.GetType());
+                    var eds = chave != null && !Vazio(Texto(Valor(chave, ed))) ? new[] { ed } : Campos(ed.GetType()).Where(c => TipoDe(c).IsArray && !Simples(TipoDe(c).GetElementType()))
+                        .SelectMany(c => ((Array)Valor(c, ed) ?? new object[0]).Cast<object>()).Where(e => e != null).ToArray();
+                    var n = eds.Sum(e => lista.Select(r => new { r.Dados, Tipo = TipoDoNome(r.Tipo, e.GetType()) }).Where(r => r.Tipo != null).Sum(r => Efeito(efeito, e, r.Dados, r.Tipo, null, null)));
                     if (n == 0) throw new InvalidOperationException("Registro não encontrado: " + Mostra(ParaXml(ed)));
                     feito = "set " + string.Join(" ", efeito.Select(c => c.Key + "=" + c.Value)) + " on " + n + " record(s) with the key of " + Mostra(ParaXml(ed));
-                    resultado = tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed) ? ed : null;
+                    // The reply is the ED sent, with the fields named set as on its records.
+                    var efeituado = ParaXml(ed);
+                    if (eds.Length == 1 && eds[0] == ed) Efeito(efeito, ed, efeituado, ed.GetType(), null, null);
+                    resultado = tipoRetorno != null && tipoRetorno.IsInstanceOfType(ed) ? DeXml(efeituado, tipoRetorno) : null;
                 }
                 else if (verbo == "lista" || verbo == "valida")
                 {
@@ -680,7 +687,7 @@ namespace SoapServices
             if (op.StartsWith("valida")) return "valida";
             foreach (var v in new[] { "desativa", "exclui", "cancela" }) if (op.StartsWith(v)) return "desativa";
             foreach (var v in new[] { "lista", "pesquisa", "consulta", "busca", "obtem", "rel", "localiza", "habilita", "carrega" }) if (op.StartsWith(v)) return "lista";
-            if (op.StartsWith("prepara")) return "prepara";
+            if (op.StartsWith("prepara") || op.StartsWith("monta")) return "prepara";
             if (op.StartsWith("adiciona")) return "adiciona";
             if (op.StartsWith("associa")) return "associa";
             return "";
