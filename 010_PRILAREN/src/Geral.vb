@@ -256,14 +256,14 @@ Public Class Geral
     End Sub
 
     ''' <summary>
-    ''' Opens the driver search (modal with bModal) and returns the driver selected in it, or
-    ''' Nothing.
+    ''' Opens the driver search (modal with bModal) and returns the driver selected in it when
+    ''' it is closed by OK, or Nothing.
     ''' </summary>
     Public Function fSHOWPesquisaCondutor(ByVal bModal As Boolean) As condutorGpnED
         Try
             Dim oForm As New frmPesquisaCondutor
             oForm.CarregaForm(bModal, True)
-            Return oForm.CondutorSelecionado
+            If oForm.DialogResult = DialogResult.OK Then Return oForm.CondutorSelecionado
         Catch exc As Exception
             JalsaRia.CFunGen.TrataErro(exc)
         End Try

@@ -78,8 +78,8 @@ Public Class frmPesquisaCondutor
         End Try
     End Sub
 
-    Private Sub PrLista1_BotaoCancelarClick(ByRef bTratado As Boolean) Handles PrLista1.BotaoCancelarClick
-        moCondutorSelecionado = Nothing
+    Private Sub PrLista1_BotaoOKClick(ByRef bCancelaUnloadAutomatico As Boolean) Handles PrLista1.BotaoOKClick
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Function ValidaCampos() As Boolean
@@ -157,7 +157,7 @@ Public Class frmPesquisaCondutor
 
     ''' <summary>
     ''' Returns the last driver selected or shown in detail, or Nothing once a new search has
-    ''' started or Cancelar closed the search.
+    ''' started.
     ''' </summary>
     Public Function CondutorSelecionado() As GpnCondutorWS.condutorGpnED
         Try

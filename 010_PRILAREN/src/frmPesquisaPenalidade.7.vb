@@ -108,8 +108,8 @@ Partial Public Class frmPesquisaPenalidade
                 Case "btnExecutarJulg"
                     ExecutarJulgamento(oProcesso, Nothing)
                 Case "btnEditarJulg"
-                    ' The motive chosen goes with the judgment to its alteration.
-                    Dim oJulgamento As New GpnJulgamentoWS.julgamentoED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True}
+                    ' The motive chosen goes with the case's active judgment to its alteration.
+                    Dim oJulgamento As GpnJulgamentoWS.julgamentoED = If(JulgamentoAtivo(oProcesso), New GpnJulgamentoWS.julgamentoED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True})
                     If (New frmSelMotAltJulg).CarregaForm(oJulgamento) Then ExecutarJulgamento(oProcesso, oJulgamento)
                 Case "btnReveliaJulg", "btnConfDefer", "btnJulgImpRel"
                     ExecutaJulgamento(oProcesso, texto)
@@ -199,12 +199,13 @@ Partial Public Class frmPesquisaPenalidade
     ''' The judgment's actions the judgments' service carries out by itself, once confirmed: the
     ''' judgment by default of a defence (Revelia), the confirmation of a granted one (Confirma
     ''' Deferimento), and the judgment's report (Imprimir Relatório Julgamento: the service makes
-    ''' it a document of the case, which the case's documents then list).
+    ''' it a document of the case, which the case's documents then list). Each acts on the case's
+    ''' active judgment, or, with none, on a new one of the case.
     ''' </summary>
     Private Sub ExecutaJulgamento(ByVal oProcesso As pesquisaProcessoED, ByVal sItem As String)
         If MsgBox(TituloItem(sItem) & ": confirma para o processo " & oProcesso.codigoProcessoFormatado & "?", vbDefaultButton2 Or vbYesNo Or vbQuestion) <> vbYes Then Return
-        Dim oJulgamento As New GpnJulgamentoWS.julgamentoED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True,
-                                                                   .processoPenalidadeED = New GpnJulgamentoWS.processoPenalidadeED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True}}
+        Dim oJulgamento As GpnJulgamentoWS.julgamentoED = If(JulgamentoAtivo(oProcesso), New GpnJulgamentoWS.julgamentoED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True})
+        oJulgamento.processoPenalidadeED = New GpnJulgamentoWS.processoPenalidadeED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True}
         Me.Cursor = Cursors.WaitCursor
         Using oServico As New GpnJulgamentoWS.GpnJulgamentoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnJulgamento"))
             CGpnGen.gSubSetaDadosSessao(oServico)
@@ -231,21 +232,9 @@ Partial Public Class frmPesquisaPenalidade
     ''' appeal at stage 4 (JARI) or 5 (CETRAN).
     ''' </summary>
     Private Sub DetalharJulgamento(ByVal oProcesso As pesquisaProcessoED)
-        Dim oJulgamento As GpnJulgamentoWS.julgamentoED
-        Dim oFiltro As New GpnJulgamentoWS.julgamentoED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True}
         Dim oCaso As GpnProcessoPenalidadeWS.processoPenalidadeED
         Me.Cursor = Cursors.WaitCursor
-        Using oServico As New GpnJulgamentoWS.GpnJulgamentoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnJulgamento"))
-            CGpnGen.gSubSetaDadosSessao(oServico)
-            Select Case oProcesso.codEtapaAtual
-                Case 4
-                    oJulgamento = oServico.consultaJulgamentoRecurso1InstanciaAtivo(oFiltro)
-                Case 5
-                    oJulgamento = oServico.consultaJulgamentoRecurso2InstanciaAtivo(oFiltro)
-                Case Else
-                    oJulgamento = oServico.consultaJulgamentoDefesaAtivo(oFiltro)
-            End Select
-        End Using
+        Dim oJulgamento As GpnJulgamentoWS.julgamentoED = JulgamentoAtivo(oProcesso)
         Using oCasos As New GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
             CGpnGen.gSubSetaDadosSessao(oCasos)
             oCaso = oCasos.consultaSimples(New GpnProcessoPenalidadeWS.processoPenalidadeED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True})
@@ -261,6 +250,25 @@ Partial Public Class frmPesquisaPenalidade
         Dim oDialogo As New frmPainelProcesso
         oDialogo.CarregaForm("Julgamento do Processo " & oProcesso.codigoProcessoFormatado, New ucJulgamento(oDetalhe, oCaso))
     End Sub
+
+    ''' <summary>
+    ''' The active judgment of the case's current stage: of the defence, or of the appeal at stage 4
+    ''' (JARI) or 5 (CETRAN); Nothing when it has none.
+    ''' </summary>
+    Private Function JulgamentoAtivo(ByVal oProcesso As pesquisaProcessoED) As GpnJulgamentoWS.julgamentoED
+        Dim oFiltro As New GpnJulgamentoWS.julgamentoED With {.codProcessoPenalidade = oProcesso.codProcessoPenalidade, .codProcessoPenalidadeSpecified = True}
+        Using oServico As New GpnJulgamentoWS.GpnJulgamentoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnJulgamento"))
+            CGpnGen.gSubSetaDadosSessao(oServico)
+            Select Case oProcesso.codEtapaAtual
+                Case 4
+                    Return oServico.consultaJulgamentoRecurso1InstanciaAtivo(oFiltro)
+                Case 5
+                    Return oServico.consultaJulgamentoRecurso2InstanciaAtivo(oFiltro)
+                Case Else
+                    Return oServico.consultaJulgamentoDefesaAtivo(oFiltro)
+            End Select
+        End Using
+    End Function
 
     ''' <summary>
     ''' Forwards (PRAGPDREQ's Encaminhar2) the case's GPD request of the defence (event 201 of its

@@ -37,10 +37,11 @@ Public Class ucJulgamento
                 prTituloParecer.ReadOnly = True
             Else
                 ' Each item is "text|value", split on ColDelim "|" with ValueCol 1. For example,
-                ' codigoResultado 2 selects "DEFERIDO".
+                ' codigoResultado 2 selects "DEFERIDO"; a judgment with no result (a Revelia)
+                ' selects none.
                 prResultado.AddItem("INDEFERIDO|1", -1)
                 prResultado.AddItem("DEFERIDO|2", -1)
-                prResultado.Value = julgamentoED.codigoResultado
+                If julgamentoED.codigoResultado > 0 Then prResultado.Value = julgamentoED.codigoResultado
                 prTituloParecer.Visible = False
             End If
             ' Without procPenED, the case, name and licence fields stay empty.

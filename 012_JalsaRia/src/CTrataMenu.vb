@@ -61,6 +61,16 @@ Public Class CTrataMenu
         End Try
     End Sub
 
+    Private Sub moFormLista_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles moFormLista.FormClosed
+        Try
+            ' Under Mono a maximized MDI child that closes raises no Deactivate, so the Actions
+            ' menu is detached here too; where Deactivate detaches it, the second call does nothing.
+            RemoveHandlerMenuAcoes()
+        Catch ex As Exception
+            CFunGen.TrataErro(ex)
+        End Try
+    End Sub
+
     Private Sub moItemMenuListaPersonalizados_Add_(ByVal oObjED As CItemMenu) Handles moItemMenuListaPersonalizados.Add_
         Try
             ' In legacy mode MontaItensMenuVB6 adds many items and then rebuilds once, so

@@ -687,8 +687,8 @@ namespace SoapServices
         }
 
         /// <summary>
-        /// Turns the records found into the reply's type: an array gets them all, an ED the first
-        /// (or, when it holds an array of its own kind, like tipoTalaoPesqED.lista, the ED sent
+        /// Turns the records found into the reply's type: an array gets them all, an ED the latest
+        /// stored, the one that stands (or, when it holds an array of its own kind, like tipoTalaoPesqED.lista, the ED sent
         /// with its list filled: see ListaPropria), a number the key given.
         /// </summary>
         static object Converte(IList<Registro> achados, Type tipo, object chave, IList<Registro> registros = null, object enviado = null)
@@ -711,8 +711,8 @@ namespace SoapServices
                 Atribui(listaPropria, r, Converte(achados, TipoDe(listaPropria), null));
                 return r;
             }
-            var primeiro = achados.FirstOrDefault(r => DoTipo(r, tipo));
-            return primeiro == null ? null : DeXml(primeiro.Dados, tipo);
+            var ultimo = achados.LastOrDefault(r => DoTipo(r, tipo));
+            return ultimo == null ? null : DeXml(ultimo.Dados, tipo);
         }
 
         /// <summary>
