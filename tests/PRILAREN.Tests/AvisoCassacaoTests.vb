@@ -6,12 +6,7 @@ Public Class AvisoCassacaoTests
 
     ' Searches the driver of the CPF typed in the search window oPesquisa; the warning shown.
     Private Shared Function Aviso(ByVal oPesquisa As Form, ByVal sCpf As String) As String
-        Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 1
-        Dim oDocumento As Control = Programa.Controle(Of Control)(oPesquisa, "ucDocumento")
-        Dim oTipo As prCombo = Programa.Primeiro(Of prCombo)(oDocumento)
-        oTipo.SelectedIndex = oTipo.IndexOfText("Cpf")
-        Programa.Primeiro(Of prTextBox)(oDocumento).Text = sCpf
-        Programa.Clica(Programa.Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar")
+        Programa.LocalizaCondutor(oPesquisa, "Cpf", sCpf)
         Return Programa.Controle(Of Label)(oPesquisa, "lblAviso").Text
     End Function
 

@@ -15,12 +15,7 @@ Public Class ConsultaCondutorTests
 
     ' Searches the driver of CPF 11122233344 in the search window oPesquisa.
     Private Shared Sub Localiza(ByVal oPesquisa As Form)
-        Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 1
-        Dim oDocumento As Control = Programa.Controle(Of Control)(oPesquisa, "ucDocumento")
-        Dim oTipo As prCombo = Programa.Primeiro(Of prCombo)(oDocumento)
-        oTipo.SelectedIndex = oTipo.IndexOfText("Cpf")
-        Programa.Primeiro(Of prTextBox)(oDocumento).Text = "11122233344"
-        Programa.Clica(Programa.Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar")
+        Programa.LocalizaCondutor(oPesquisa, "Cpf", "11122233344")
     End Sub
 
     ' Condutor > Condutor is the driver consultation: the driver found is shown with its buttons,

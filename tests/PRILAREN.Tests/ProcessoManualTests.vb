@@ -53,14 +53,8 @@ Public Class ProcessoManualTests
                 Function(j)
                     Select Case j.GetType.Name
                         Case "frmPesquisaCondutor"
-                            Programa.Controle(Of TabControl)(j, "tabCriterios").SelectedIndex = 1
-                            Dim oDocumento As Control = Programa.Controle(Of Control)(j, "ucDocumento")
-                            Dim oDoc As prCombo = Programa.Primeiro(Of prCombo)(oDocumento)
-                            oDoc.SelectedIndex = oDoc.IndexOfText("Cnh")
-                            Programa.Primeiro(Of prTextBox)(oDocumento).Text = "11223344556"
-                            Dim oCondutores As prLista = Programa.Controle(Of prLista)(j, "PrLista1")
-                            Programa.Clica(oCondutores, "btnLocalizar")
-                            Programa.ClicaDepois(oCondutores, "btnFechar")
+                            Programa.LocalizaCondutor(j, "Cnh", "11223344556")
+                            Programa.ClicaDepois(Programa.Controle(Of prLista)(j, "PrLista1"), "btnFechar")
                         Case "frmPainelProcesso"
                             Dim oTipo As prCombo = Programa.Primeiro(Of prCombo)(j)
                             oTipo.SelectedIndex = oTipo.IndexOfText("MEDIDA ADMINISTRATIVA - EXAMES")

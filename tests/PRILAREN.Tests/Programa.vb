@@ -29,6 +29,19 @@ Partial Friend Class Hospedeiro
         Return oMDI.MdiChildren.Single(Function(f) f.GetType.Name = sTela)
     End Function
 
+    ''' <summary>
+    ''' In the driver search oPesquisa, searches the driver by the document of type sTipo ("Cpf",
+    ''' "Cnh") numbered sNumero.
+    ''' </summary>
+    Friend Shared Sub LocalizaCondutor(ByVal oPesquisa As Form, ByVal sTipo As String, ByVal sNumero As String)
+        Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 1
+        Dim oDocumento As Control = Controle(Of Control)(oPesquisa, "ucDocumento")
+        Dim oTipo As prCombo = Primeiro(Of prCombo)(oDocumento)
+        oTipo.SelectedIndex = oTipo.IndexOfText(sTipo)
+        Primeiro(Of prTextBox)(oDocumento).Text = sNumero
+        Clica(Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar")
+    End Sub
+
     Private Shared Sub Aponta(ByVal sEndereco As String)
         Aponta(Configuracoes(GetType(ZALVORO.CGpnGen)), sEndereco)
     End Sub
