@@ -139,7 +139,7 @@ Partial Friend Class Hospedeiro
     End Sub
 
     ''' <summary>The file sNome beside the tests' assembly (a data file of the project).</summary>
-    Private Shared Function Arquivo(ByVal sNome As String) As String
+    Friend Shared Function Arquivo(ByVal sNome As String) As String
         Return IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Hospedeiro).Assembly.CodeBase).LocalPath), sNome)
     End Function
 

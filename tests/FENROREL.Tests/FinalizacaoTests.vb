@@ -8,8 +8,7 @@ Public Class FinalizacaoTests
     Public Sub LoteAnalisadoFinalizado()
         ' The tests' records with lot 2 analysed (situation 3), restored afterwards.
         Hospedeiro.Servidor()
-        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(FinalizacaoTests).Assembly.CodeBase).LocalPath), "Dados.xml")
-        Dim oDados = System.Xml.Linq.XElement.Load(sArquivo)
+        Dim oDados = System.Xml.Linq.XElement.Load(Hospedeiro.Arquivo("Dados.xml"))
         oDados.Descendants("loteAutoED").Single(Function(l) CStr(l.Element("nroIntLote")) = "2").Element("indSituacao").Value = "3"
         Dim sAnalisado As String = IO.Path.Combine(IO.Path.GetTempPath(), "FENROREL.Tests.Finalizacao.xml")
         oDados.Save(sAnalisado)
@@ -37,7 +36,7 @@ Public Class FinalizacaoTests
                 Assert.Equal(CShort(4), oLote.indSituacao)
             End Using
         Finally
-            SoapServices.Registros.Carrega(sArquivo)
+            SoapServices.Registros.Carrega(Hospedeiro.Arquivo("Dados.xml"))
         End Try
     End Sub
 

@@ -13,11 +13,6 @@ Public Class ConsultaCondutorTests
             </servico>))
     End Sub
 
-    ' Searches the driver of CPF 11122233344 in the search window oPesquisa.
-    Private Shared Sub Localiza(ByVal oPesquisa As Form)
-        Programa.LocalizaCondutor(oPesquisa, "Cpf", "11122233344")
-    End Sub
-
     ' Condutor > Condutor is the driver consultation: the driver found is shown with its buttons,
     ' each one within the panel, and Relação Processos opens the case search listing his cases.
     <Fact>
@@ -27,7 +22,7 @@ Public Class ConsultaCondutorTests
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
             Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuCondutor", "frmPesquisaCondutor", sDialogos)
-            sDialogos &= Programa.FechaDialogos(Sub() Localiza(oPesquisa))
+            sDialogos &= Programa.FechaDialogos(Sub() Programa.LocalizaCondutor(oPesquisa, "Cpf", "11122233344"))
             Dim oConsulta As Control = Programa.Controle(Of Control)(oPesquisa, "btnRelacaoProcessos").Parent
             For Each sBotao As String In {"btnRelacaoProcessos", "btnRelacaoCumprimento", "btnImpedimento", "btnHistorico", "btnOficio", "btnObservacao", "btnImprimir"}
                 Dim oBotao As Button = Programa.Controle(Of Button)(oConsulta, sBotao)
@@ -58,7 +53,7 @@ Public Class ConsultaCondutorTests
                 Sub() CType(oMDI.AutoModulos, Object).ClickMenu("mnuManutCumprimentoCondutor"),
                 Function(oJanela As Form)
                     If oJanela.GetType.Name <> "frmPesquisaCondutor" Then Return False
-                    Localiza(oJanela)
+                    Programa.LocalizaCondutor(oJanela, "Cpf", "11122233344")
                     Programa.ClicaDepois(Programa.Controle(Of prLista)(oJanela, "PrLista1"), "btnCancelar")
                     Return True
                 End Function)

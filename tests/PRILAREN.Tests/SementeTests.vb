@@ -8,7 +8,7 @@ Imports ZALVORO.GpnProcessoPenalidadeWS
 Public Class SementeTests
 
     Private Shared Function Semente() As String
-        Return IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(SoapServices.Servidor).Assembly.CodeBase).LocalPath), "Dados.xml")
+        Return Programa.Arquivo("Dados.xml")
     End Function
 
     ' TELTALIX > Cancela Recolhimento CNH: JOSE DA SILVA's seizure (seq 1) is cancelled, an
