@@ -82,6 +82,11 @@ Public Class frmPesquisaCondutor
         Me.DialogResult = DialogResult.OK
     End Sub
 
+    Private Sub frmPesquisaCondutor_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Closed by Cancelar or the window's X, the search chooses no driver.
+        If Me.DialogResult <> DialogResult.OK Then moCondutorSelecionado = Nothing
+    End Sub
+
     Private Function ValidaCampos() As Boolean
         Try
             ' The process and protocol tabs are checked here. The other two delegate to their user
@@ -157,7 +162,7 @@ Public Class frmPesquisaCondutor
 
     ''' <summary>
     ''' Returns the last driver selected or shown in detail, or Nothing once a new search has
-    ''' started.
+    ''' started or the search was closed other than by OK.
     ''' </summary>
     Public Function CondutorSelecionado() As GpnCondutorWS.condutorGpnED
         Try

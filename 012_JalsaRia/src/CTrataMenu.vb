@@ -66,6 +66,24 @@ Public Class CTrataMenu
             ' Under Mono a maximized MDI child that closes raises no Deactivate, so the Actions
             ' menu is detached here too; where Deactivate detaches it, the second call does nothing.
             RemoveHandlerMenuAcoes()
+            If moFormMDI IsNot Nothing Then RemoveHandler CType(moFormMDI, Form).MdiChildActivate, AddressOf moFormMDI_MdiChildActivate
+        Catch ex As Exception
+            CFunGen.TrataErro(ex)
+        End Try
+    End Sub
+
+    Private Sub moFormMDI_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' Under Mono the main window's MdiChildActivate is raised where the children's Activated
+            ' and Deactivate are not (a maximized child closed, a child opened from the Actions
+            ' menu). The list's form detaches its items when another child is in front, and
+            ' attaches them when it is, after the closed form's FormClosed has run.
+            If moFormLista Is Nothing Then Exit Sub
+            If moFormMDI.ActiveMdiChild IsNot moFormLista Then moFormLista_Deactivate(moFormLista, EventArgs.Empty)
+            moFormMDI.BeginInvoke(New MethodInvoker(
+                Sub()
+                    If moFormLista IsNot Nothing AndAlso moFormMDI.ActiveMdiChild Is moFormLista Then moFormLista_Activated(moFormLista, EventArgs.Empty)
+                End Sub))
         Catch ex As Exception
             CFunGen.TrataErro(ex)
         End Try
@@ -252,6 +270,7 @@ Public Class CTrataMenu
                 ' is shared.
                 If TypeOf oMDIpadrao Is frmMDIpadrao Then
                     moFormMDI = CType(oMDIpadrao, frmMDIpadrao)
+                    AddHandler CType(moFormMDI, Form).MdiChildActivate, AddressOf moFormMDI_MdiChildActivate
                 End If
             End If
             ' The context menu is bound to the grid, so right-clicks on the rows open it.

@@ -4,15 +4,20 @@
 ''' </summary>
 Public Class CondutorEscolhidoTests
 
-    ' Closed by its window's X after a driver was found, the search chooses none and his list does
-    ' not open; closed by OK, his list opens.
-    <Fact>
-    Public Sub SoOKEscolheOCondutor()
+    ' The stand-in's records: those of Dados, with the driver of case 1001.
+    Private Shared Sub CarregaRegistros()
         Programa.Servidor()
         SoapServices.Registros.Carrega(Dados.Com("CondutorEscolhido",
             <servico nome="GpnCondutor">
                 <condutorGpnED><codIndiv>5001</codIndiv><codProcessoPenalidade>1001</codProcessoPenalidade><cpf>11122233344</cpf><nome>JOSE DA SILVA</nome><registro>1234567890</registro></condutorGpnED>
             </servico>))
+    End Sub
+
+    ' Closed by its window's X after a driver was found, the search chooses none and his list does
+    ' not open; closed by OK, his list opens.
+    <Fact>
+    Public Sub SoOKEscolheOCondutor()
+        CarregaRegistros()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
@@ -29,6 +34,33 @@ Public Class CondutorEscolhidoTests
                         Return True
                     End Function)
                 Assert.Equal(bOK, oMDI.MdiChildren.Any(Function(f) f.GetType.Name = "frmListaCumprimentoPena"))
+            Next
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
+    ' In the case search, "..." closed by its window's X after a driver was found leaves Condutor
+    ' empty; closed by OK, it holds his name.
+    <Fact>
+    Public Sub SoOKPreencheOCondutorDaPesquisa()
+        CarregaRegistros()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
+            Dim oTela As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
+            For Each bOK As Boolean In {False, True}
+                sDialogos &= Programa.FechaDialogos(
+                    Sub() Programa.Clica(oTela, "btnPesqCondutor"),
+                    Function(oJanela As Form)
+                        If oJanela.GetType.Name <> "frmPesquisaCondutor" Then Return False
+                        Programa.LocalizaCondutor(oJanela, "Cpf", "11122233344")
+                        If bOK Then Programa.ClicaDepois(Programa.Controle(Of prLista)(oJanela, "PrLista1"), "btnFechar") Else oJanela.BeginInvoke(New Action(AddressOf oJanela.Close))
+                        Return True
+                    End Function)
+                Assert.Equal(If(bOK, "JOSE DA SILVA", ""), Programa.Controle(Of Control)(oTela, "txtCodutor").Text)
             Next
         Finally
             oMDI.Dispose()

@@ -4,7 +4,7 @@
 Public Class JanelaFechadaTests
 
     ' A case's history, maximized, puts its list's items in Ações; once the window is closed, Ações
-    ' holds none of them.
+    ' holds none of them, and offers the case search's again.
     <Fact>
     Public Sub AcoesNaoGuardaItensDaJanelaFechada()
         Dim sDialogos As String = ""
@@ -37,7 +37,10 @@ Public Class JanelaFechadaTests
 
             oHistorico.Close()
             Application.DoEvents()
-            Assert.Empty(Itens().Intersect(aDoHistorico))
+            Dim aDepois As ToolStripItem() = Itens()
+            Assert.Empty(aDepois.Intersect(aDoHistorico))
+            Assert.True(oAcoes.Enabled)
+            Assert.Contains(aDepois, Function(i) i.Text = "Histórico...")
             Assert.True(sDialogos = "", sDialogos)
         Finally
             oMDI.Dispose()
