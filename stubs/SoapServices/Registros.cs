@@ -198,6 +198,10 @@ namespace SoapServices
                 else if (verbo == "lista" || verbo == "valida")
                 {
                     var filtro = ed == null ? null : ParaXml(ed);
+                    // A search "Por" the ED's own kind (obtemDocumentoArmazenadoPorEdital(editalED)) asks for the
+                    // records of that one: those holding its key.
+                    var chavePor = ed != null && op.Nome.EndsWith("Por" + Especie(ed.GetType())) ? Chave(ed.GetType()) : null;
+                    if (chavePor != null && !Vazio(Texto(Valor(chavePor, ed)))) filtro = new XElement("r", filtro.Element(NomeXml(chavePor)));
                     // The criteria the setting "Criterios" adds to the operation's search (see Criterios).
                     if (filtro != null) Criterios(op.Nome, filtro);
                     // The records of the kind the reply lists (a document is made of a record of any
@@ -213,7 +217,8 @@ namespace SoapServices
                     var porChave = op.Nome.StartsWith("consulta") && chaveEd != null && !Vazio(Texto(Valor(chaveEd, ed)));
                     var achados = lista.Where(r => porChave ? MesmaChave(r, ed) : (tipoLista == null || DoTipo(r, tipoLista))
                         && (filtro == null || Casa(filtro, r.Dados, tipoLista == null ? null : TipoDoRegistro(r, tipoLista)))
-                        && valores.All(v => TemValor(r.Dados, v, op.Nome))).ToList();
+                        && valores.All(v => TemValor(r.Dados, v, op.Nome))
+                        && (filtro == null || !op.Nome.EndsWith("OuInclui") || Mesmo(filtro, r.Dados, TipoDoRegistro(r, tipoLista)))).ToList();
                     // …OuInclui stores the ED when nothing matches (consultaCadastradaOuInclui of a penalty).
                     if (achados.Count == 0 && ed != null && op.Nome.EndsWith("OuInclui")) return Executa(op, pedido, out feito, item, "inclui");
                     resultado = Documento(tipoRetorno) ? (achados.Count == 0 ? null : Pdf(achados[0], tipoRetorno)) : Converte(achados, tipoRetorno, null, lista, ed);
@@ -392,7 +397,8 @@ namespace SoapServices
         /// the service of its kind: the first word of its event (an enum value, codigoEventoEnum
         /// JULGAMENTO_DEFESA) that begins the kind of a nested ED sent (its julgamentoED;
         /// INCLUSAO_PROCESSO: its processoPenalidadeManualED). Its fields replace those of the record
-        /// with its key, or with no key it is a new record (see Novo). An event of a cancellation
+        /// with its key, or with no key it is a new record (see Novo), with the nested EDs its
+        /// fields name (see Junta: a new manual case's penaCnhResultante). An event of a cancellation
         /// (CANCELAMENTO_JULGAMENTO_DEFESA) cancels the records it selects instead (see Selecionados).
         /// </summary>
         static string Aninhado(object ed, string servico)
@@ -421,7 +427,13 @@ namespace SoapServices
                     var i = lista.FindIndex(r => MesmaChave(r, sub));
                     var chave = Chave(tipo);
                     if (i >= 0) Refaz(lista[i].Dados, ParaXml(sub), tipo, servico);
-                    else if (chave == null || Vazio(Texto(Valor(chave, sub)))) lista.Add(Novo(sub, tipo, lista));
+                    else if (chave == null || Vazio(Texto(Valor(chave, sub))))
+                    {
+                        // A new record, as inclui… keeps it: the nested EDs it was sent without are those its fields name (see Junta).
+                        var novo = Novo(sub, tipo, lista);
+                        Junta(novo.Dados, tipo, servico);
+                        lista.Add(novo);
+                    }
                     else continue;
                     feito += "; kept its " + NomeXml(tipo) + " as " + Mostra(lista[i >= 0 ? i : lista.Count - 1]);
                 }
@@ -632,8 +644,10 @@ namespace SoapServices
         /// record of its kind that the record names: by its key (nroIntVara; nroIntTipoDoc for
         /// nroIntTipoDocumento) or by a field named after one of its fields and the record's own kind
         /// (siglaOficio: the sigla of the letter's type). The record's own key names none
-        /// (nroIntValorParametro is no other name of parametroED's nroIntParametro). The record's
-        /// empty fields take the key (nroIntTipoDoc). Given so, only the nested EDs of those names.
+        /// (nroIntValorParametro is no other name of parametroED's nroIntParametro), nor does a longer
+        /// name (a manual case's judicial penalty nroIntPenaCnhJud beside its penalty nroIntPenaCnh).
+        /// The record's empty fields of the key's name take the key (nroIntTipoDoc). Given so, only
+        /// the nested EDs of those names.
         /// </summary>
         static void Junta(XElement dados, Type tipo, string servico, ICollection<string> so = null)
         {
@@ -645,7 +659,8 @@ namespace SoapServices
                 var sub = TipoDe(m);
                 var chave = Chave(sub);
                 if (chave == null) continue;
-                Func<string, string, bool> nomeia = (campo, nome) => campo == nome + proprio || (nome == NomeXml(chave) && (campo == nome || (OutroNome(campo, nome) && (propria == null || campo != NomeXml(propria)))));
+                Func<string, string, bool> encurta = (campo, nome) => OutroNome(campo, nome) && Palavras(campo.Substring(Prefixo(campo).Length), nome.Substring(Prefixo(nome).Length));
+                Func<string, string, bool> nomeia = (campo, nome) => campo == nome + proprio || (nome == NomeXml(chave) && (campo == nome || (encurta(campo, nome) && (propria == null || campo != NomeXml(propria)))));
                 var pares = Campos(sub).Where(c => Simples(TipoDe(c))).SelectMany(c => dados.Elements()
                     .Where(e => !e.HasElements && !Vazio(e.Value) && nomeia(e.Name.LocalName, NomeXml(c))).Select(e => new { Campo = NomeXml(c), e.Value })).ToList();
                 if (pares.Count == 0) continue;
@@ -654,7 +669,7 @@ namespace SoapServices
                 dados.Add(new XElement(NomeXml(m), achado.Dados.Elements()));
                 var valor = (string)achado.Dados.Element(NomeXml(chave));
                 if (valor == null) continue;
-                foreach (var c in Campos(tipo).Where(c => Simples(TipoDe(c)) && OutroNome(NomeXml(c), NomeXml(chave)) && Vazio((string)dados.Element(NomeXml(c)))))
+                foreach (var c in Campos(tipo).Where(c => Simples(TipoDe(c)) && encurta(NomeXml(c), NomeXml(chave)) && Vazio((string)dados.Element(NomeXml(c)))))
                     Define(dados, NomeXml(c), valor);
             }
         }
@@ -719,6 +734,8 @@ namespace SoapServices
 
         static string Verbo(string op)
         {
+            // A preview (obtemPreviewEditalGerado) is a document made of the ED sent, whatever its verb.
+            if (op.Contains("Preview")) return "";
             foreach (var v in new[] { "inclui", "grava", "salva" }) if (op.StartsWith(v)) return "inclui";
             if (op == "gera") return "inclui";
             if ((op.StartsWith("geraDoc") || op.StartsWith("geraRel")) && !op.EndsWith("NaoArmazenado")) return "documenta";
@@ -834,6 +851,31 @@ namespace SoapServices
             var l = new List<string>();
             for (; t != null && t != typeof(object); t = t.BaseType) l.Add(NomeXml(t));
             return l;
+        }
+
+        /// <summary>
+        /// The record is the ED sent, as …OuInclui looks it up (the penalty of these terms and
+        /// exams): besides the fields sent (see Casa), a list of EDs holds the elements sent and no
+        /// other, and a number the ED leaves empty (a whole-number field that is no key, code or
+        /// date: qtdAnoSuspensao, tpExigePagto) is empty in the record too.
+        /// </summary>
+        static bool Mesmo(XElement enviado, XElement registro, Type tipo)
+        {
+            if (tipo == null) return true;
+            foreach (var m in Campos(tipo).Where(c => !ignorados.Contains(NomeXml(c))))
+            {
+                var nome = NomeXml(m);
+                var sub = TipoDe(m).IsArray ? TipoDe(m).GetElementType() : null;
+                if (sub != null && !Simples(sub))
+                {
+                    var enviados = enviado.Elements(nome).Where(e => !SemValor(e)).ToList();
+                    var guardados = registro.Elements(nome).ToList();
+                    if (enviados.Count != guardados.Count || !enviados.All(e => guardados.Any(g => Casa(e, g, sub) && Mesmo(e, g, sub)))) return false;
+                }
+                else if (Inteiro(TipoDe(m)) && !PrefixosChave.Concat(new[] { "samd" }).Any(p => nome.StartsWith(p))
+                    && Vazio((string)enviado.Element(nome)) && !Vazio((string)registro.Element(nome))) return false;
+            }
+            return true;
         }
 
         /// <summary>

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Finalizar on an analysed lot: once confirmed, the service finalizes it, and its row, read
-''' again, shows it Finalizado.
+''' again, shows it Finalizado; Reavaliar returns it to Analisado, to be finalized again.
 ''' </summary>
 Public Class FinalizacaoTests
 
@@ -22,18 +22,25 @@ Public Class FinalizacaoTests
                 Assert.Equal("", Hospedeiro.FechaDialogos(Sub() Hospedeiro.Clica(oLista, "btnLocalizar")))
                 oLista.SelecionarLinha(1)
                 Application.DoEvents()
-                Assert.True(oLista.ItemMenu("mnuPRLObjFinalizarLote").Enabled)
-                ' "Deseja finalizar o lote?" answered Sim.
-                Hospedeiro.FechaDialogos(Sub() oLista.ItemMenuClick("mnuPRLObjFinalizarLote"),
-                                                         Function(oJanela)
-                                                             Dim oSim = oJanela.Controls.OfType(Of Button).FirstOrDefault(Function(b) {"Yes", "Sim"}.Contains(b.Text.Replace("&", "")))
-                                                             If oSim Is Nothing Then Return False
-                                                             oJanela.BeginInvoke(New Action(AddressOf oSim.PerformClick))
-                                                             Return True
-                                                         End Function)
-                Dim oLote = CType(oLista.ItemED(1), FENROREL.SitTalonarioWS.loteAutoED)
-                Assert.Equal(2L, oLote.nroIntLote)
-                Assert.Equal(CShort(4), oLote.indSituacao)
+                ' Finalizar, Reavaliar and Finalizar again, each "Deseja … o lote?" answered Sim: the row,
+                ' read again, is Finalizado (4), Analisado (3), Finalizado.
+                Dim aSituacoes As New List(Of Short)
+                For Each sItem As String In {"mnuPRLObjFinalizarLote", "mnuPRLObjReavaliarLote", "mnuPRLObjFinalizarLote"}
+                    Assert.True(oLista.ItemMenu(sItem).Enabled, sItem)
+                    Hospedeiro.FechaDialogos(Sub() oLista.ItemMenuClick(sItem),
+                                             Function(oJanela)
+                                                 Dim oSim = oJanela.Controls.OfType(Of Button).FirstOrDefault(Function(b) {"Yes", "Sim"}.Contains(b.Text.Replace("&", "")))
+                                                 If oSim Is Nothing Then Return False
+                                                 oJanela.BeginInvoke(New Action(AddressOf oSim.PerformClick))
+                                                 Return True
+                                             End Function)
+                    Dim oLote = CType(oLista.ItemED(1), FENROREL.SitTalonarioWS.loteAutoED)
+                    Assert.Equal(2L, oLote.nroIntLote)
+                    aSituacoes.Add(oLote.indSituacao)
+                    oLista.SelecionarLinha(1)
+                    Application.DoEvents()
+                Next
+                Assert.Equal(New Short() {4, 3, 4}, aSituacoes)
             End Using
         Finally
             SoapServices.Registros.Carrega(Hospedeiro.Arquivo("Dados.xml"))

@@ -2,8 +2,9 @@ Imports ZALVORO.GpnProcessoPenalidadeWS
 
 ''' <summary>
 ''' Jobs that rest on the stand-in's own seed (stubs/SoapServices/Dados.xml, beside the stand-in):
-''' a CNH seizure cancelled, a manual cassation with its default penalty, the Editar of case 1003,
-''' the Detalhes of an address just added, a Termo de Ciência cancelled.
+''' a CNH seizure cancelled, a manual cassation with its default penalty, the exams of a manual case
+''' re-opened, the Detalhes of an address just added, a Termo de Ciência cancelled, the table of
+''' penalties.
 ''' </summary>
 Public Class SementeTests
 
@@ -76,33 +77,73 @@ Public Class SementeTests
         End Try
     End Sub
 
-    ' Editar of case 1003: an exam added is what re-opening it shows.
+    ' The exams of the panel of a manual case (checkbox and payment), for ExamesAoReabrir.
+    Private Shared ReadOnly Exames As String(,) = {{"chkExMedico", "PrPagtoMedico"}, {"chkExPsico", "PrPagtoPsicologico"}, {"chkExTeorico", "PrPagtoTeorico"}}
+
+    ' The exams ticked in the panel; with asExames given, ticks those alone (Isento).
+    Private Shared Function Marcados(ByVal oPainel As Form, Optional ByVal asExames As String() = Nothing) As String
+        Dim sMarcados As String = ""
+        For i As Integer = 0 To Exames.GetLength(0) - 1
+            Dim oExame As CheckBox = Programa.Controle(Of CheckBox)(oPainel, Exames(i, 0))
+            If oExame.Checked Then sMarcados &= " " & oExame.Name
+            If asExames Is Nothing Then Continue For
+            oExame.Checked = asExames.Contains(oExame.Name)
+            Dim oPagamento As prCombo = Programa.Controle(Of prCombo)(oPainel, Exames(i, 1))
+            If oExame.Checked Then oPagamento.SelectedIndex = oPagamento.IndexOfText("Isento")
+        Next
+        Return sMarcados.Trim()
+    End Function
+
+    ' Novo of a case of type 13 with the psychological exam alone (the seed's penalty 4, of case
+    ' 1003, holds it with the medical one), then two Editar in a row: each re-opens with exactly
+    ' the exams chosen.
     <Fact>
-    Public Sub EditarMostraOsExamesNovos()
+    Public Sub ExamesAoReabrir()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
             SoapServices.Registros.Carrega(Semente())
             Dim oLista As prLista = Programa.Controle(Of prLista)(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), "prLista")
-            oLista.AddElemento(New pesquisaProcessoED With {.codProcessoPenalidade = 1003, .codProcessoPenalidadeSpecified = True, .codigoProcessoFormatado = "1003/2026",
+            Dim iLog As Integer = Programa.Chamadas().Length
+            sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnNovo"),
+                Function(j)
+                    Select Case j.GetType.Name
+                        Case "frmPesquisaCondutor"
+                            Programa.LocalizaCondutor(j, "Cnh", "1234567890")
+                            Programa.ClicaDepois(Programa.Controle(Of prLista)(j, "PrLista1"), "btnFechar")
+                        Case "frmPainelProcesso"
+                            Dim oTipo As prCombo = Programa.Primeiro(Of prCombo)(j)
+                            oTipo.SelectedIndex = oTipo.IndexOfText("MEDIDA ADMINISTRATIVA - EXAMES")
+                            Dim oPena As prCombo = Programa.Controle(Of prCombo)(j, "prTipoPena")
+                            oPena.SelectedIndex = oPena.IndexOfText("Exames")
+                            Marcados(j, {"chkExPsico"})
+                            Programa.ClicaDepois(j, "btnOK")
+                        Case Else
+                            Return False
+                    End Select
+                    Return True
+                End Function)
+            Assert.True(sDialogos.Contains("Processo Penalidade incluído com sucesso."), sDialogos)
+            ' The new case, as the event of its inclusion kept it.
+            Dim sCodigo As String = Programa.Chamadas(iLog).Select(Function(l) System.Text.RegularExpressions.Regex.Match(l, "kept its processoPenalidadeManualED as processoPenalidadeManualED\{\s*codProcessoPenalidade=(\d+)").Groups(1).Value).Last(Function(c) c <> "")
+            oLista.LimpaLista()
+            oLista.AddElemento(New pesquisaProcessoED With {.codProcessoPenalidade = CLng(sCodigo), .codProcessoPenalidadeSpecified = True, .codigoProcessoFormatado = sCodigo & "/2026",
                                                             .codIndiv = 5001, .codIndivSpecified = True, .codTipoProcessoPenalidade = 13, .codTipoProcessoPenalidadeSpecified = True}, True)
             oLista.SelecionarLinha(0)
             Application.DoEvents()
-            Dim bTeorico As Boolean
-            For Each bAltera As Boolean In {True, False}
+            Dim asAbertos As New List(Of String)
+            For Each asExames As String() In {New String() {"chkExPsico", "chkExTeorico"}, New String() {"chkExTeorico"}, Nothing}
                 sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEditar"),
                     Function(j)
                         If j.GetType.Name <> "frmPainelProcesso" Then Return False
-                        bTeorico = Programa.Controle(Of CheckBox)(j, "chkExTeorico").Checked
-                        If Not bAltera Then Return False
-                        Programa.Controle(Of CheckBox)(j, "chkExTeorico").Checked = True
-                        Programa.Controle(Of prCombo)(j, "PrPagtoTeorico").SelectedIndex = Programa.Controle(Of prCombo)(j, "PrPagtoTeorico").IndexOfText("Isento")
+                        asAbertos.Add(Marcados(j, asExames))
+                        If asExames Is Nothing Then Return False
                         Programa.ClicaDepois(j, "btnOK")
                         Return True
                     End Function)
             Next
+            Assert.Equal({"chkExPsico", "chkExPsico chkExTeorico", "chkExTeorico"}, asAbertos)
             Assert.True(sDialogos.Contains("Processo Penalidade alterado com sucesso."), sDialogos)
-            Assert.True(bTeorico, sDialogos)
         Finally
             oMDI.Dispose()
             SoapServices.Registros.Carrega(Dados.Arquivo())
@@ -158,6 +199,42 @@ Public Class SementeTests
                     Return True
                 End Function)
             Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("cancelaTermoCiencia: marked andamentoProcessoED{") AndAlso l.Contains("indCan=S"))
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
+    ' Tabelas > Pena CNH: every penalty of the seed is listed (with its last change and operator);
+    ' Detalhes of case 1003's shows its exams, and Novo adds one to the list.
+    <Fact>
+    Public Sub PenasCnh()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            SoapServices.Registros.Carrega(Semente())
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuTabPenaCNH", "frmListaPena", sDialogos))
+            Assert.Equal({"1", "2", "3", "4"}, Programa.Linhas(oLista, "nroIntPenaCnh"))
+            oLista.SelecionarLinha(3)
+            Application.DoEvents()
+            ' Detalhes opens the penalty beside the list, no dialog.
+            sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnDetalhes"))
+            Dim sExames As String
+            Using oDetalhes As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType.Name = "frmPenaCNH")
+                sExames = Marcados(oDetalhes)
+            End Using
+            Assert.Equal("chkExMedico chkExPsico", sExames)
+            sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnNovo"),
+                Function(j)
+                    If j.GetType.Name <> "frmPenaCNH" Then Return False
+                    Dim oPena As prCombo = Programa.Controle(Of prCombo)(j, "prTipoPena")
+                    oPena.SelectedIndex = oPena.IndexOfText("Exames")
+                    Marcados(j, {"chkExTeorico"})
+                    Programa.ClicaDepois(Programa.Controle(Of Control)(j, "prOk"), "btnOK")
+                    Return True
+                End Function)
+            Assert.Contains("Novo Registro Pena CNH cadastrado.", sDialogos)
+            Assert.Equal(5, oLista.ContaItens())
         Finally
             oMDI.Dispose()
             SoapServices.Registros.Carrega(Dados.Arquivo())
