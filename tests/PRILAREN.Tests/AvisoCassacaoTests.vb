@@ -31,8 +31,6 @@ Public Class AvisoCassacaoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            ' As mdiPRP sets it: the criteria stay after a search.
-            oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
             Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuCondutor", "frmPesquisaCondutor", sDialogos)
             Dim sAvisos As String = ""
             sDialogos &= Programa.FechaDialogos(Sub() sAvisos = Aviso(oPesquisa, "11122233344") & "|" & Aviso(oPesquisa, "55566677788"))

@@ -21,7 +21,6 @@ Public Class CondutorEscolhidoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
             For Each bOK As Boolean In {False, True}
                 sDialogos = Programa.FechaDialogos(
                     Sub() CType(oMDI.AutoModulos, Object).ClickMenu("mnuManutCumprimentoCondutor"),
@@ -49,7 +48,6 @@ Public Class CondutorEscolhidoTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
             Dim oTela As Form = Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos)
             For Each bOK As Boolean In {False, True}
                 sDialogos &= Programa.FechaDialogos(

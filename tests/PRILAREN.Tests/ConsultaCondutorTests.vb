@@ -47,8 +47,6 @@ Public Class ConsultaCondutorTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            ' As mdiPRP sets it: the criteria, and the dialog's buttons with them, stay after a search.
-            oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
             sDialogos = Programa.FechaDialogos(
                 Sub() CType(oMDI.AutoModulos, Object).ClickMenu("mnuManutCumprimentoCondutor"),
                 Function(oJanela As Form)

@@ -42,6 +42,12 @@ Partial Friend Class Hospedeiro
         Clica(Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar")
     End Sub
 
+    ' As mdiPRP sets it: the lists keep their criteria, and the driver search its OK, shown after a
+    ' search.
+    Private Shared Sub Prepara(ByVal oMDI As MDI)
+        oMDI.objInterface.NaoAutoOcultarPainelCriterios = True
+    End Sub
+
     Private Shared Sub Aponta(ByVal sEndereco As String)
         Aponta(Configuracoes(GetType(ZALVORO.CGpnGen)), sEndereco)
     End Sub
