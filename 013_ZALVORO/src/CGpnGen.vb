@@ -284,8 +284,16 @@ Public Module CGpnGen
             Dim oProcesso As Process = Process.Start(oInfo)
             If bAguardar AndAlso oProcesso IsNot Nothing Then oProcesso.WaitForExit()
         Catch ex As System.ComponentModel.Win32Exception When IO.File.Exists(sCaminho)
-            ' No program opens the file's type here (no viewer such as xdg-open): the file stays where it was written.
-            Call New JalsaRia.CFunGen().Aviso("Nenhum programa para abrir o arquivo. Arquivo gerado: " & sCaminho)
+            ' Under Mono a document is run as a program (Access denied) instead of going to the program
+            ' of its type, as Windows' shell does: the system's viewer (xdg-open) opens it. With no
+            ' viewer, or to print, the file stays where it was written.
+            Try
+                If sVerbo <> "" Then Throw ex
+                Dim oVisualizador As Process = Process.Start(New ProcessStartInfo("xdg-open", """" & sCaminho & """") With {.UseShellExecute = False})
+                If bAguardar Then oVisualizador.WaitForExit()
+            Catch exVisualizador As System.ComponentModel.Win32Exception
+                Call New JalsaRia.CFunGen().Aviso("Nenhum programa para abrir o arquivo. Arquivo gerado: " & sCaminho)
+            End Try
         Catch ex As Exception
             Throw New Exception("Erro ao abrir o arquivo " & sCaminho & ".", ex)
         End Try
