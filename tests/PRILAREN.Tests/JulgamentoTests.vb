@@ -54,7 +54,7 @@ Public Class JulgamentoTests
             Assert.Equal("EXECUTADO - INDEFERIDO: Defesa sem provas novas.", oHistorico(oHistorico.Count).txtHist)
 
             Dim asChamadas As String() = Programa.Chamadas(iLinhas)
-            Dim iEvento As Integer = Array.FindIndex(asChamadas, Function(l) l.Contains("GpnEvento.executaOperacao") AndAlso l.Contains("codProcesso=1001") AndAlso l.Contains("codigoEventoEnum=JULGAMENTO_DEFESA"))
+            Dim iEvento As Integer = Array.FindIndex(asChamadas, Function(l) l.Contains("GpnEvento.executaOperacao") AndAlso l.Contains("codProcesso=1001") AndAlso l.Contains("kept its julgamentoED"))
             Assert.True(iEvento >= 0, String.Join(vbNewLine, asChamadas))
             Assert.Contains(asChamadas.Skip(iEvento), Function(l) l.Contains("GpnProcessoPenalidade.pesquisaProcessoPenalidade") AndAlso l.Contains("codProcessoPenalidade=1001"))
             ' The row now holds the case as the back end gives it after the judgment.
