@@ -263,7 +263,7 @@ Public Class Geral
         Try
             Dim oForm As New frmPesquisaCondutor
             oForm.CarregaForm(bModal, True)
-            If oForm.DialogResult = DialogResult.OK Then Return oForm.CondutorSelecionado
+            Return oForm.CondutorSelecionado
         Catch exc As Exception
             JalsaRia.CFunGen.TrataErro(exc)
         End Try

@@ -654,12 +654,12 @@ namespace SoapServices
             var proprio = Especie(tipo);
             if (proprio.Length == 0) return;
             var propria = Chave(tipo);
+            Func<string, string, bool> encurta = (campo, nome) => OutroNome(campo, nome) && Palavras(campo.Substring(Prefixo(campo).Length), nome.Substring(Prefixo(nome).Length));
             foreach (var m in Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && dados.Element(NomeXml(c)) == null && (so == null || so.Contains(NomeXml(c)))))
             {
                 var sub = TipoDe(m);
                 var chave = Chave(sub);
                 if (chave == null) continue;
-                Func<string, string, bool> encurta = (campo, nome) => OutroNome(campo, nome) && Palavras(campo.Substring(Prefixo(campo).Length), nome.Substring(Prefixo(nome).Length));
                 Func<string, string, bool> nomeia = (campo, nome) => campo == nome + proprio || (nome == NomeXml(chave) && (campo == nome || (encurta(campo, nome) && (propria == null || campo != NomeXml(propria)))));
                 var pares = Campos(sub).Where(c => Simples(TipoDe(c))).SelectMany(c => dados.Elements()
                     .Where(e => !e.HasElements && !Vazio(e.Value) && nomeia(e.Name.LocalName, NomeXml(c))).Select(e => new { Campo = NomeXml(c), e.Value })).ToList();

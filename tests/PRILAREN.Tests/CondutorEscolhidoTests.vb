@@ -4,20 +4,11 @@
 ''' </summary>
 Public Class CondutorEscolhidoTests
 
-    ' The stand-in's records: those of Dados, with the driver of case 1001.
-    Private Shared Sub CarregaRegistros()
-        Programa.Servidor()
-        SoapServices.Registros.Carrega(Dados.Com("CondutorEscolhido",
-            <servico nome="GpnCondutor">
-                <condutorGpnED><codIndiv>5001</codIndiv><codProcessoPenalidade>1001</codProcessoPenalidade><cpf>11122233344</cpf><nome>JOSE DA SILVA</nome><registro>1234567890</registro></condutorGpnED>
-            </servico>))
-    End Sub
-
     ' Closed by its window's X after a driver was found, the search chooses none and his list does
     ' not open; closed by OK, his list opens.
     <Fact>
     Public Sub SoOKEscolheOCondutor()
-        CarregaRegistros()
+        Programa.CarregaCondutor()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
@@ -44,7 +35,7 @@ Public Class CondutorEscolhidoTests
     ' empty; closed by OK, it holds his name.
     <Fact>
     Public Sub SoOKPreencheOCondutorDaPesquisa()
-        CarregaRegistros()
+        Programa.CarregaCondutor()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try

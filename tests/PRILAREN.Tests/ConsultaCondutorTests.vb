@@ -4,20 +4,11 @@
 ''' </summary>
 Public Class ConsultaCondutorTests
 
-    ' The stand-in's records: those of Dados, with the driver of case 1001.
-    Private Shared Sub CarregaRegistros()
-        Programa.Servidor()
-        SoapServices.Registros.Carrega(Dados.Com("ConsultaCondutor",
-            <servico nome="GpnCondutor">
-                <condutorGpnED><codIndiv>5001</codIndiv><cpf>11122233344</cpf><nome>JOSE DA SILVA</nome><registro>1234567890</registro></condutorGpnED>
-            </servico>))
-    End Sub
-
     ' Condutor > Condutor is the driver consultation: the driver found is shown with its buttons,
     ' each one within the panel, and Relação Processos opens the case search listing his cases.
     <Fact>
     Public Sub CondutorConsultadoComSeusBotoesEProcessos()
-        CarregaRegistros()
+        Programa.CarregaCondutor()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
@@ -43,7 +34,7 @@ Public Class ConsultaCondutorTests
     ' found, chooses none, so his list does not open.
     <Fact>
     Public Sub CancelarNaoEscolheCondutor()
-        CarregaRegistros()
+        Programa.CarregaCondutor()
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try

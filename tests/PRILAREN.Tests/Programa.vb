@@ -42,6 +42,17 @@ Partial Friend Class Hospedeiro
         Clica(Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar")
     End Sub
 
+    ''' <summary>
+    ''' Loads into the stand-in the records of Dados with the driver of case 1001, JOSE DA SILVA.
+    ''' </summary>
+    Friend Shared Sub CarregaCondutor()
+        Servidor()
+        SoapServices.Registros.Carrega(Dados.Com("Condutor",
+            <servico nome="GpnCondutor">
+                <condutorGpnED><codIndiv>5001</codIndiv><codProcessoPenalidade>1001</codProcessoPenalidade><cpf>11122233344</cpf><nome>JOSE DA SILVA</nome><registro>1234567890</registro></condutorGpnED>
+            </servico>))
+    End Sub
+
     ' As mdiPRP sets it: the lists keep their criteria, and the driver search its OK, shown after a
     ' search.
     Private Shared Sub Prepara(ByVal oMDI As MDI)
