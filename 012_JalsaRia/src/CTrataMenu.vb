@@ -34,11 +34,13 @@ Public Class CTrataMenu
     ''' </summary>
     Protected Shared MenuVBNet As Boolean = False
     Protected Shared MenuVB6jaCriado As Boolean = False
+    ''' <summary>The form whose lists hold the shared Actions menu now.</summary>
+    Private Shared moFormMenuAcoes As Form
 
     Private Sub moFormLista_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles moFormLista.Activated
         Try
             MenuVBNet = True
-            AdicionaHandlerMenuAcoes()
+            AcertaMenuAcoes()
             ' HabilitaItensMenuLista is raised only on the first activation. Later activations
             ' only reattach the Actions menu.
             If Not m_primeiroActivate Then
@@ -52,7 +54,7 @@ Public Class CTrataMenu
 
     Private Sub moFormLista_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles moFormLista.Deactivate
         Try
-            RemoveHandlerMenuAcoes()
+            AcertaMenuAcoes()
             ' The Actions menu is detached and its items are returned before the flag says no
             ' .NET list is active.
             MenuVBNet = False
@@ -67,6 +69,7 @@ Public Class CTrataMenu
             ' menu is detached here too; where Deactivate detaches it, the second call does nothing.
             RemoveHandlerMenuAcoes()
             If moFormMDI IsNot Nothing Then RemoveHandler CType(moFormMDI, Form).MdiChildActivate, AddressOf moFormMDI_MdiChildActivate
+            RemoveHandler Application.Idle, AddressOf Application_Idle
         Catch ex As Exception
             CFunGen.TrataErro(ex)
         End Try
@@ -76,17 +79,46 @@ Public Class CTrataMenu
         Try
             ' Under Mono the main window's MdiChildActivate is raised where the children's Activated
             ' and Deactivate are not (a maximized child closed, a child opened from the Actions
-            ' menu). The list's form detaches its items when another child is in front, and
-            ' attaches them when it is, after the closed form's FormClosed has run.
-            If moFormLista Is Nothing Then Exit Sub
-            If moFormMDI.ActiveMdiChild IsNot moFormLista Then moFormLista_Deactivate(moFormLista, EventArgs.Empty)
-            moFormMDI.BeginInvoke(New MethodInvoker(
-                Sub()
-                    If moFormLista IsNot Nothing AndAlso moFormMDI.ActiveMdiChild Is moFormLista Then moFormLista_Activated(moFormLista, EventArgs.Empty)
-                End Sub))
+            ' menu). The menu is set again after the closed form's FormClosed has run.
+            AcertaMenuAcoes()
+            moFormMDI.BeginInvoke(New MethodInvoker(AddressOf AcertaMenuAcoes))
         Catch ex As Exception
             CFunGen.TrataErro(ex)
         End Try
+    End Sub
+
+    Private Sub Application_Idle(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' Under Mono a close or a switch may raise none of the events above, or only some, so
+            ' the menu is also set when the program goes idle.
+            If moFormLista Is Nothing OrElse moFormLista.IsDisposed Then
+                RemoveHandler Application.Idle, AddressOf Application_Idle
+            Else
+                AcertaMenuAcoes()
+            End If
+        Catch ex As Exception
+            CFunGen.TrataErro(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets the Actions menu from the main window's child in front: the lists of that child hold
+    ''' it, enabled, and a list whose form is not in front gives it back.
+    ''' </summary>
+    Private Sub AcertaMenuAcoes()
+        If moFormLista Is Nothing Then Exit Sub
+        ' A list painted before its form was given to the main window (in the form's constructor)
+        ' takes the main window here.
+        If moFormMDI Is Nothing AndAlso TypeOf moFormLista.MdiParent Is frmMDIpadrao Then
+            moFormMDI = CType(moFormLista.MdiParent, frmMDIpadrao)
+            AddHandler CType(moFormMDI, Form).MdiChildActivate, AddressOf moFormMDI_MdiChildActivate
+        End If
+        If moFormMDI Is Nothing Then Exit Sub
+        If moFormMDI.ActiveMdiChild Is moFormLista Then
+            If Not mbAddHandlerMenuAcoes Or moFormMenuAcoes IsNot moFormLista Or Not moFormMDI.mnuAcoes.Enabled Then AdicionaHandlerMenuAcoes()
+        ElseIf mbAddHandlerMenuAcoes Then
+            RemoveHandlerMenuAcoes()
+        End If
     End Sub
 
     Private Sub moItemMenuListaPersonalizados_Add_(ByVal oObjED As CItemMenu) Handles moItemMenuListaPersonalizados.Add_
@@ -264,6 +296,7 @@ Public Class CTrataMenu
             If CFunGen.DesignMode Then Exit Sub
             moFormLista = moPrLista.ParentForm
             moFormMDI = Nothing
+            AddHandler Application.Idle, AddressOf Application_Idle
             If moFormLista.MdiParent IsNot Nothing Then
                 Dim oMDIpadrao As Object = moFormLista.MdiParent
                 ' A parent of any other type leaves moFormMDI as Nothing, so no Actions menu
@@ -393,14 +426,17 @@ Public Class CTrataMenu
     Private Sub AdicionaHandlerMenuAcoes()
         Try
             ' The handlers are attached at most once, and only when the list sits inside a
-            ' frmMDIpadrao.
+            ' frmMDIpadrao. Each call gives the menu to the list's form and enables it.
             If Not mbAddHandlerMenuAcoes Then
                 If moFormMDI IsNot Nothing Then
                     AddHandler moFormMDI.mnuAcoes.DropDownOpening, AddressOf AtualizaMenuMDI
                     AddHandler moFormMDI.mnuAcoes.DropDownClosed, AddressOf VoltaMenuMDI
-                    moFormMDI.mnuAcoes.Enabled = True
                     mbAddHandlerMenuAcoes = True
                 End If
+            End If
+            If mbAddHandlerMenuAcoes Then
+                moFormMenuAcoes = moFormLista
+                moFormMDI.mnuAcoes.Enabled = True
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -417,7 +453,9 @@ Public Class CTrataMenu
                         VoltaMenuMDI(moFormMDI.mnuAcoes, Nothing)
                         RemoveHandler moFormMDI.mnuAcoes.DropDownOpening, AddressOf AtualizaMenuMDI
                         RemoveHandler moFormMDI.mnuAcoes.DropDownClosed, AddressOf VoltaMenuMDI
-                        moFormMDI.mnuAcoes.Enabled = False
+                        ' The menu is greyed only while this list's form holds it: another
+                        ' form's lists may hold it by now.
+                        If moFormMenuAcoes Is moFormLista Then moFormMDI.mnuAcoes.Enabled = False
                     End If
                 End If
                 ' The flag is reset even when the form or MDI window is gone, so a later

@@ -5,7 +5,8 @@
 Public Class ConsultaCondutorTests
 
     ' Condutor > Condutor is the driver consultation: the driver found is shown with its buttons,
-    ' each one within the panel, and Relação Processos opens the case search listing his cases.
+    ' each one within the panel, and Relação Processos opens the case search listing his cases,
+    ' with its items in Ações.
     <Fact>
     Public Sub CondutorConsultadoComSeusBotoesEProcessos()
         Programa.CarregaCondutor()
@@ -24,6 +25,9 @@ Public Class ConsultaCondutorTests
             Assert.True(oMDI.MdiChildren.Any(Function(f) f.GetType.Name = "frmPesquisaPenalidade"), sDialogos)
             Dim oProcessos As prLista = Programa.Controle(Of prLista)(oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmPesquisaPenalidade"), "prLista")
             Assert.Equal({"1001/2024"}, Programa.Linhas(oProcessos, "CodProcessoPenalidade"))
+            ' The list, made before its window is given to the main window, holds Ações.
+            Application.RaiseIdle(EventArgs.Empty)
+            Assert.True(oMDI.MainMenuStrip.Items.Find("mnuAcoes", True).Single().Enabled)
             Assert.True(sDialogos = "", sDialogos)
         Finally
             oMDI.Dispose()
