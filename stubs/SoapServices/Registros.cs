@@ -444,14 +444,19 @@ namespace SoapServices
 
         /// <summary>
         /// The fields sent replace the record's (see Mescla); a nested ED sent empty is for the back
-        /// end to fill (penaCnhResultante beside a new nroIntPenaCnh, ucAdministrativa's Editar): the
-        /// stored one gives way to the record the fields name (see Junta).
+        /// end to fill (penaCnhResultante beside a new nroIntPenaCnh, ucAdministrativa's Editar), and
+        /// so is one whose key the change gives the record another value of (Editar's nroIntVara:
+        /// its documentoExternoED's varaED), in the nested EDs too: the stored one gives way to the
+        /// record the fields name (see Junta).
         /// </summary>
-        static void Refaz(XElement guardado, XElement enviado, Type tipo, string servico)
+        static void Refaz(XElement guardado, XElement enviado, Type tipo, string servico, XElement antes = null)
         {
-            Mescla(guardado, enviado);
-            var vazios = Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && !ignorados.Contains(NomeXml(c))
-                && enviado.Element(NomeXml(c)) != null && SemValor(enviado.Element(NomeXml(c)))).Select(NomeXml).ToList();
+            if (antes == null) { antes = new XElement(guardado); Mescla(guardado, enviado); }
+            var aninhados = Campos(tipo).Where(c => !Simples(TipoDe(c)) && !TipoDe(c).IsArray && !ignorados.Contains(NomeXml(c))).ToList();
+            foreach (var c in aninhados.Where(c => guardado.Elements(NomeXml(c)).Count() == 1 && enviado.Elements(NomeXml(c)).Count() == 1))
+                Refaz(guardado.Element(NomeXml(c)), enviado.Element(NomeXml(c)), TipoDe(c), servico, antes.Element(NomeXml(c)) ?? new XElement("r"));
+            var vazios = aninhados.Where(c => (enviado.Element(NomeXml(c)) != null && SemValor(enviado.Element(NomeXml(c))))
+                || (Chave(TipoDe(c)) != null && (string)antes.Element(NomeXml(Chave(TipoDe(c)))) != (string)guardado.Element(NomeXml(Chave(TipoDe(c)))))).Select(NomeXml).ToList();
             if (vazios.Count == 0) return;
             guardado.Elements().Where(e => vazios.Contains(e.Name.LocalName)).Remove();
             Junta(guardado, tipo, servico, vazios);

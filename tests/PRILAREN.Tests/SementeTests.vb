@@ -2,9 +2,9 @@ Imports ZALVORO.GpnProcessoPenalidadeWS
 
 ''' <summary>
 ''' Jobs that rest on the stand-in's own seed (stubs/SoapServices/Dados.xml, beside the stand-in):
-''' a CNH seizure cancelled, a manual cassation with its default penalty, the exams of a manual case
-''' re-opened, the Detalhes of an address just added, a Termo de Ciência cancelled, the table of
-''' penalties.
+''' a CNH seizure cancelled, the driver of a seizure identified, a manual cassation with its default
+''' penalty, the exams and body of a manual case re-opened, the Detalhes of an address just added, a
+''' Termo de Ciência cancelled, the table of penalties.
 ''' </summary>
 Public Class SementeTests
 
@@ -30,6 +30,48 @@ Public Class SementeTests
             Dim sResultado As String = Programa.Controle(Of TextBox)(oTela, "txtResultado").Text
             Assert.Contains("SEQ-RECOLH 1 - OK", sResultado)
             Assert.Contains("SEQ-RECOLH 9 - ERRO", sResultado)
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
+    ' TELTALIX > Teste Recolhimento of JOSE DA SILVA's request: Identificar Condutor with MARIA
+    ' SOUZA shows her CNH (the seed's, by consultaDadosCNH) and lists her case.
+    <Fact>
+    Public Sub IdentificaCondutorDoRecolhimento()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            SoapServices.Registros.Carrega(Semente())
+            Dim oTela As Form = Programa.AbreTela(oMDI, "mnuTesteRecolhimento", "FrmTesteRecolhimento", sDialogos)
+            Programa.Controle(Of prTextBox)(oTela, "prReq").Text = "202600000044"
+            Dim sCondutor As String = "", asProcessos As String() = Nothing
+            sDialogos &= Programa.FechaDialogos(Sub() Programa.Clica(oTela, "btnRecolhimento"),
+                Function(j)
+                    Select Case j.GetType.Name
+                        Case "frmRecolhimentoCNH"
+                            ' Once the window runs: the driver search opens inside the click.
+                            j.BeginInvoke(New Action(
+                                Sub()
+                                    Dim oAbas As TabControl = Programa.Controle(Of TabControl)(j, "tbcRecolhe")
+                                    oAbas.SelectedTab = Programa.Controle(Of TabPage)(j, "tabCondutor")
+                                    Programa.Clica(j, "btnIndetificaCondutor")
+                                    sCondutor = String.Join("|", {"prNomeIdent", "prCnhIdent", "prSituacaoCond"}.Select(Function(c) Programa.Controle(Of prTextBox)(j, c).Text))
+                                    oAbas.SelectedTab = Programa.Controle(Of TabPage)(j, "tabProcessos")
+                                    Application.DoEvents()
+                                    asProcessos = Programa.Linhas(Programa.Controle(Of prLista)(j, "prListaProcessos"), "codProcesso")
+                                End Sub))
+                        Case "frmPesquisaCondutor"
+                            Programa.LocalizaCondutor(j, "Cnh", "9876543210")
+                            Programa.ClicaDepois(Programa.Controle(Of prLista)(j, "PrLista1"), "btnFechar")
+                        Case Else
+                            Return False
+                    End Select
+                    Return True
+                End Function)
+            Assert.True(sCondutor = "MARIA SOUZA|Modelo novo - 9876543210 - SP - AB|CNH SUSPENSA", sCondutor & vbNewLine & sDialogos)
+            Assert.Equal({"1002/2024"}, asProcessos)
         Finally
             oMDI.Dispose()
             SoapServices.Registros.Carrega(Dados.Arquivo())
@@ -96,7 +138,8 @@ Public Class SementeTests
 
     ' Novo of a case of type 13 with the psychological exam alone (the seed's penalty 4, of case
     ' 1003, holds it with the medical one), then two Editar in a row: each re-opens with exactly
-    ' the exams chosen.
+    ' the exams chosen, and with the Tipo Órgão and Órgão Oficial chosen (the body's type is read
+    ' from the varaED the case is read back with).
     <Fact>
     Public Sub ExamesAoReabrir()
         Dim sDialogos As String = ""
@@ -132,17 +175,23 @@ Public Class SementeTests
             oLista.SelecionarLinha(0)
             Application.DoEvents()
             Dim asAbertos As New List(Of String)
-            For Each asExames As String() In {New String() {"chkExPsico", "chkExTeorico"}, New String() {"chkExTeorico"}, Nothing}
+            For i As Integer = 0 To 2
+                Dim asExames As String() = {New String() {"chkExPsico", "chkExTeorico"}, New String() {"chkExTeorico"}, Nothing}(i)
+                Dim iTipoOrgao As Integer = i + 1
                 sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEditar"),
                     Function(j)
                         If j.GetType.Name <> "frmPainelProcesso" Then Return False
-                        asAbertos.Add(Marcados(j, asExames))
+                        Dim aoOrgao As prCombo() = {Programa.Controle(Of prCombo)(j, "cbTipOrgao"), Programa.Controle(Of prCombo)(j, "cbOrgaoOficial")}
+                        asAbertos.Add(Marcados(j, asExames) & "|" & String.Join("|", aoOrgao.Select(Function(c) c.Text)))
                         If asExames Is Nothing Then Return False
+                        ' Editar: the body type of this round (1 PODER JUDICIARIO, 2 MINISTERIO PUBLICO), then its one body.
+                        aoOrgao(0).SelectedIndex = iTipoOrgao
+                        aoOrgao(1).SelectedIndex = 1
                         Programa.ClicaDepois(j, "btnOK")
                         Return True
                     End Function)
             Next
-            Assert.Equal({"chkExPsico", "chkExPsico chkExTeorico", "chkExTeorico"}, asAbertos)
+            Assert.Equal({"chkExPsico||", "chkExPsico chkExTeorico|PODER JUDICIARIO|1A VARA CRIMINAL", "chkExTeorico|MINISTERIO PUBLICO|PROMOTORIA DE CAMPINAS"}, asAbertos)
             Assert.True(sDialogos.Contains("Processo Penalidade alterado com sucesso."), sDialogos)
         Finally
             oMDI.Dispose()
