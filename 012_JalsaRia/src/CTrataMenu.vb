@@ -106,16 +106,9 @@ Public Class CTrataMenu
     ''' it, enabled, and a list whose form is not in front gives it back.
     ''' </summary>
     Private Sub AcertaMenuAcoes()
-        If moFormLista Is Nothing Then Exit Sub
-        ' A list painted before its form was given to the main window (in the form's constructor)
-        ' takes the main window here.
-        If moFormMDI Is Nothing AndAlso TypeOf moFormLista.MdiParent Is frmMDIpadrao Then
-            moFormMDI = CType(moFormLista.MdiParent, frmMDIpadrao)
-            AddHandler CType(moFormMDI, Form).MdiChildActivate, AddressOf moFormMDI_MdiChildActivate
-        End If
-        If moFormMDI Is Nothing Then Exit Sub
+        If moFormLista Is Nothing Or moFormMDI Is Nothing Then Exit Sub
         If moFormMDI.ActiveMdiChild Is moFormLista Then
-            If Not mbAddHandlerMenuAcoes Or moFormMenuAcoes IsNot moFormLista Or Not moFormMDI.mnuAcoes.Enabled Then AdicionaHandlerMenuAcoes()
+            AdicionaHandlerMenuAcoes()
         ElseIf mbAddHandlerMenuAcoes Then
             RemoveHandlerMenuAcoes()
         End If
@@ -296,7 +289,6 @@ Public Class CTrataMenu
             If CFunGen.DesignMode Then Exit Sub
             moFormLista = moPrLista.ParentForm
             moFormMDI = Nothing
-            AddHandler Application.Idle, AddressOf Application_Idle
             If moFormLista.MdiParent IsNot Nothing Then
                 Dim oMDIpadrao As Object = moFormLista.MdiParent
                 ' A parent of any other type leaves moFormMDI as Nothing, so no Actions menu
@@ -304,6 +296,7 @@ Public Class CTrataMenu
                 If TypeOf oMDIpadrao Is frmMDIpadrao Then
                     moFormMDI = CType(oMDIpadrao, frmMDIpadrao)
                     AddHandler CType(moFormMDI, Form).MdiChildActivate, AddressOf moFormMDI_MdiChildActivate
+                    AddHandler Application.Idle, AddressOf Application_Idle
                 End If
             End If
             ' The context menu is bound to the grid, so right-clicks on the rows open it.

@@ -39,8 +39,10 @@ Partial Public Class prLista : Inherits UserControl
             If Not Me.DesignMode Then
                 ' The menus are built only once, on the first runtime paint on a form. They are
                 ' never built in the designer. A paint before the list sits on its form (Mono paints
-                ' while the form's InitializeComponent still sets the list up) waits for the next.
-                If Not mbFezPaint And Me.ParentForm IsNot Nothing Then
+                ' while the form's InitializeComponent still sets the list up), or before its form is
+                ' shown (Mono paints the list that frmPesquisaPenalidade's constructor fills, before
+                ' ShowForm gives the form to the main window), waits for the next.
+                If Not mbFezPaint And Me.ParentForm IsNot Nothing AndAlso Me.ParentForm.Visible Then
                     mbFezPaint = True
                     moTrataMenu.InicializarMenus()
                 End If

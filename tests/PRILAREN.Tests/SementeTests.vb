@@ -175,8 +175,9 @@ Public Class SementeTests
             oLista.SelecionarLinha(0)
             Application.DoEvents()
             Dim asAbertos As New List(Of String)
+            Dim aasExames As String()() = {New String() {"chkExPsico", "chkExTeorico"}, New String() {"chkExTeorico"}, Nothing}
             For i As Integer = 0 To 2
-                Dim asExames As String() = {New String() {"chkExPsico", "chkExTeorico"}, New String() {"chkExTeorico"}, Nothing}(i)
+                Dim asExames As String() = aasExames(i)
                 Dim iTipoOrgao As Integer = i + 1
                 sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEditar"),
                     Function(j)
