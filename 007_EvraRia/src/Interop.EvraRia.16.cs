@@ -303,22 +303,19 @@ namespace EvraRia
 		}
 
 		/// <summary>
-		/// IndexerName makes this indexer appear as ItemData to other languages. It reads and
-		/// writes the integer attached to each list entry, in step with the entries that get_List
-		/// returns.
+		/// ItemData is declared as separate SpecialName methods because C# cannot express an
+		/// indexer with a by-reference index. They read and write the integer attached to each
+		/// list entry, in step with the entries that get_List returns.
 		/// </summary>
-		[global::System.Runtime.CompilerServices.IndexerName("ItemData")]
+		[global::System.Runtime.CompilerServices.SpecialName]
 		[global::System.Runtime.InteropServices.DispId(1745027085)]
-		int this[[global::System.Runtime.InteropServices.In][global::System.Runtime.InteropServices.Out] ref short Index]
-		{
-			[global::System.Runtime.InteropServices.DispId(1745027085)]
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-			get;
-			[global::System.Runtime.InteropServices.DispId(1745027085)]
-			[param: global::System.Runtime.InteropServices.In]
-			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-			set;
-		}
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		int get_ItemData([global::System.Runtime.InteropServices.In][global::System.Runtime.InteropServices.Out] ref short Index);
+
+		[global::System.Runtime.CompilerServices.SpecialName]
+		[global::System.Runtime.InteropServices.DispId(1745027085)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		void set_ItemData([global::System.Runtime.InteropServices.In][global::System.Runtime.InteropServices.Out] ref short Index, [global::System.Runtime.InteropServices.In] int p1);
 
 		/// <summary>
 		/// Appearance has only a getter here, so it cannot be set through this interface.
