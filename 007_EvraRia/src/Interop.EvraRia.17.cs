@@ -5,7 +5,7 @@ using stdole;
 
 namespace EvraRia
 {
-#if EVRARIA_OTHER_BUILDS // another build of _prCombo (a ref indexer, not valid C#); the build takes prCombo___v0
+#if EVRARIA_OTHER_BUILDS // another build of _prCombo; the build takes prCombo___v0
 	[ComImport]
 	[Guid("88779D25-5AD8-4799-99CD-CCE0C1E4D73E")]
 	[TypeLibType(TypeLibTypeFlags.FHidden)]
@@ -248,15 +248,12 @@ namespace EvraRia
 		}
 
 		[DispId(1745027085)]
-		[IndexerName("ItemData")]
-		int this[[In][Out] ref short Index]
-		{
-			[DispId(1745027085)]
-			get;
-			[param: In]
-			[DispId(1745027085)]
-			set;
-		}
+		[SpecialName]
+		int get_ItemData([In][Out] ref short Index);
+
+		[DispId(1745027085)]
+		[SpecialName]
+		void set_ItemData([In][Out] ref short Index, [In] int p1);
 
 		[DispId(1745027084)]
 		short Appearance
