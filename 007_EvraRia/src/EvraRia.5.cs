@@ -5,7 +5,7 @@ namespace EvraRia
    using System.Runtime.InteropServices;
    using System.Runtime.CompilerServices;
 
-#if EVRARIA_OTHER_BUILDS // another build of _prCombo; the build takes Interop.EvraRia.dll.2.cs (prCombo___v0)
+#if EVRARIA_OTHER_BUILDS // another build of _prCombo; the build takes _prCombo.cs (prCombo___v0)
    /// <summary>
    /// Member order in a dual interface fixes the vtable slots. Reordering, inserting or removing
    /// members here breaks early-bound calls even when the DispIds still match.
