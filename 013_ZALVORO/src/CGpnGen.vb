@@ -176,6 +176,23 @@ Public Module CGpnGen
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Closes a service client once its calls are done. A faulted channel, or one that fails to
+    ''' close, is aborted instead, so that no channel stays open.
+    ''' </summary>
+    Public Sub FechaCliente(ByVal oCliente As System.ServiceModel.ICommunicationObject)
+        If oCliente Is Nothing Then Exit Sub
+        Try
+            If oCliente.State = System.ServiceModel.CommunicationState.Faulted Then
+                oCliente.Abort()
+            Else
+                oCliente.Close()
+            End If
+        Catch
+            oCliente.Abort()
+        End Try
+    End Sub
+
     Public Function getRestClient() As System.Net.WebClient
         Dim oClient As New System.Net.WebClient
         oClient.Encoding = System.Text.Encoding.UTF8
@@ -212,13 +229,16 @@ Public Module CGpnGen
     ''' Reads the properties of the GPN server (GpnPropriedades.consulta) that the menus depend on.
     ''' </summary>
     Public Sub LePreferencias()
+        Dim oWS As GpnPropriedadesWS.GpnPropriedadesRNImplClient = Nothing
         Try
-            Dim oWS As New GpnPropriedadesWS.GpnPropriedadesRNImplClient(GetBind(), GetEndpointAddress("GpnPropriedades"))
+            oWS = New GpnPropriedadesWS.GpnPropriedadesRNImplClient(GetBind(), GetEndpointAddress("GpnPropriedades"))
             Call gSubSetaDadosSessao(oWS)
             Dim oPropriedades As GpnPropriedadesWS.propriedadesGpnED = oWS.consulta(New GpnPropriedadesWS.propriedadesGpnED)
             mbVersaoJadasc = oPropriedades IsNot Nothing AndAlso oPropriedades.versaoJadasc
         Catch ex As Exception
             Throw New Exception("Erro na leitura das preferências do GPN.", ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -316,8 +336,9 @@ Public Module CGpnGen
     ''' Nothing when none is found, telling the operator so when bAvisaNaoEncontrado.
     ''' </summary>
     Public Function PesquisaCondutor(ByVal condutorED As GpnCondutorWS.condutorGpnED, ByVal bAvisaNaoEncontrado As Boolean) As GpnCondutorWS.condutorGpnED
+        Dim oWS As GpnCondutorWS.GpnCondutorRNImplClient = Nothing
         Try
-            Dim oWS As New GpnCondutorWS.GpnCondutorRNImplClient(GetBind(), GetEndpointAddress("GpnCondutor"))
+            oWS = New GpnCondutorWS.GpnCondutorRNImplClient(GetBind(), GetEndpointAddress("GpnCondutor"))
             Call gSubSetaDadosSessao(oWS)
             Dim oCondutor As GpnCondutorWS.condutorGpnED = oWS.pesquisaIndividuoHABRest(condutorED)
             If oCondutor Is Nothing AndAlso bAvisaNaoEncontrado Then
@@ -326,6 +347,8 @@ Public Module CGpnGen
             Return oCondutor
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Function
 
@@ -334,8 +357,9 @@ Public Module CGpnGen
     ''' (GpnCondutor.pesquisaIndividuoInfoPessoaisHABRest), as PesquisaCondutor for one.
     ''' </summary>
     Public Function PesquisaCondutorLista(ByVal condutorED As GpnCondutorWS.condutorGpnED, ByVal bAvisaNaoEncontrado As Boolean) As GpnCondutorWS.condutorGpnED()
+        Dim oWS As GpnCondutorWS.GpnCondutorRNImplClient = Nothing
         Try
-            Dim oWS As New GpnCondutorWS.GpnCondutorRNImplClient(GetBind(), GetEndpointAddress("GpnCondutor"))
+            oWS = New GpnCondutorWS.GpnCondutorRNImplClient(GetBind(), GetEndpointAddress("GpnCondutor"))
             Call gSubSetaDadosSessao(oWS)
             Dim aCondutores() As GpnCondutorWS.condutorGpnED = oWS.pesquisaIndividuoInfoPessoaisHABRest(condutorED)
             If (aCondutores Is Nothing OrElse aCondutores.Length = 0) AndAlso bAvisaNaoEncontrado Then
@@ -344,6 +368,8 @@ Public Module CGpnGen
             Return aCondutores
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Function
 
