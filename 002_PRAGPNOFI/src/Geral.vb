@@ -62,6 +62,7 @@ Public Class Geral
             End Select
         Catch exc As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro durante a habilitação dos menus.", exc)
+            lRetorno = False
         End Try
         Return lRetorno
     End Function
@@ -132,8 +133,9 @@ Public Class Geral
     ''' gives False. ByRef lets the caller receive the number the service assigns.
     ''' </summary>
     Friend Shared Function GerarOficio(ByRef moOficioED As GpnOficioWS.oficioED) As Boolean
+        Dim oSRV As GpnOficioWS.GpnOficioRNImplClient = Nothing
         Try
-            Dim oSRV As GpnOficioWS.GpnOficioRNImplClient = New GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind(),
+            oSRV = New GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind(),
                                                        ZALVORO.CGpnGen.GetEndpointAddress(ZALVORO.CGpnGen.e_servico.GpnOficio))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oSRV)
             Dim oRet As GpnOficioWS.pdfED = New GpnOficioWS.pdfED()
@@ -173,6 +175,8 @@ Public Class Geral
             End If
         Catch exc As Exception
             JalsaRia.CFunGen.TrataErro(exc)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oSRV)
         End Try
     End Function
 
@@ -222,8 +226,9 @@ Public Class Geral
     ' Alteracao: 16/8/2017
     '***************************************************************************
     Public Function fCarregaEmailOficio(oOficio As ZALVORO.GpnOficioWS.oficioED) As Boolean
+        Dim oRet As GpnOficioWS.GpnOficioRNImplClient = Nothing
         Try
-            Dim oRet As GpnOficioWS.GpnOficioRNImplClient = New GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind(),
+            oRet = New GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind(),
                                                                                                  ZALVORO.CGpnGen.GetEndpointAddress(ZALVORO.CGpnGen.e_servico.GpnOficio))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oRet)
             Dim oFiltroED As GpnOficioWS.processoOficioED = New GpnOficioWS.processoOficioED
@@ -234,14 +239,14 @@ Public Class Geral
             Dim apoGpnOficioED() As GpnOficioWS.oficioED = oRet.listaOficiosGeradosOuEnviadosPorCodProc(oFiltroED)
             If apoGpnOficioED IsNot Nothing Then
                 If apoGpnOficioED.Length > 0 Then
-                    'pega o primeiro da lista porque a service já retorna a listas ordenada do mais novo para o mais antigo
+                    'pega o primeiro da lista ainda não enviado, porque a service já retorna a lista ordenada do mais novo para o mais antigo
                     For i As Integer = 0 To apoGpnOficioED.Length - 1
                         If apoGpnOficioED(i).codGddSituacOfi = ZALVORO.CGpnGen.e_gddSituacOfi.OfiCriado Then
                             'só carrega com o oficio se não foi gerado
                             'se é só upload dos documentos já enviados, so manda carregar o orgao
                             Dim oForm As frmEmail = New frmEmail()
                             Dim poGpnOficioED As GpnOficioWS.oficioED
-                            poGpnOficioED = oForm.CarregaForm(apoGpnOficioED(0))
+                            poGpnOficioED = oForm.CarregaForm(apoGpnOficioED(i))
                             Return True
                         End If
                     Next
@@ -253,6 +258,8 @@ Public Class Geral
             Throw New Exception("Não foi localizado oficio pendente de envio.")
         Catch exc As Exception
             JalsaRia.CFunGen.TrataErro(exc)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oRet)
         End Try
     End Function
 
