@@ -100,37 +100,50 @@ Public Class frmDestinatarioVocativo
             If Validar() Then
                 'Chama o WS
                 Dim client As New GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnDestinatarioVocativo"))
+                Try
+                    'envia o Id da sessao
+                    Dim ioBind As Object = client
+                    ' The session helper takes an Object, so the client goes through that variable and
+                    ' is cast back.
+                    gSubSetaDadosSessao(ioBind)
+                    client = DirectCast(ioBind, GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient)
 
-                'envia o Id da sessao
-                Dim ioBind As Object = client
-                ' The session helper takes an Object, so the client goes through that variable and
-                ' is cast back.
-                gSubSetaDadosSessao(ioBind)
-                client = DirectCast(ioBind, GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient)
+                    Dim sVocativoAnt As String = mDestVocativoED.vocativo
+                    Dim sDestinatarioAnt As String = mDestVocativoED.destinatario
+                    Dim sIndAtivoAnt As String = mDestVocativoED.indAtivo
+                    mDestVocativoED.vocativo = Me.prVocativo.Text
+                    mDestVocativoED.destinatario = Me.prDestinatario.Text
 
-                mDestVocativoED.vocativo = Me.prVocativo.Text
-                mDestVocativoED.destinatario = Me.prDestinatario.Text
+                    Try
+                        'Insere ou Altera conforme o flag msFuncao
+                        If msFuncao.Equals("I") Then
+                            ' New entries always start active, since the status combo is hidden on insert.
+                            mDestVocativoED.indAtivo = "S"
+                            ' The entry returned by the service replaces the local one, so the caller
+                            ' receives it.
+                            mDestVocativoED = client.inclui(mDestVocativoED)
+                            goGeral.FunGen.Aviso("Destinatário Vocativo incluído com sucesso!", Nothing)
+                        ElseIf msFuncao.Equals("A") Then
+                            ' Any status text other than "Ativo", including text typed into the combo, is
+                            ' saved as "N".
+                            mDestVocativoED.indAtivo = IIf(Me.prSituacao.Text = "Ativo", "S", "N")
+                            mDestVocativoED = client.altera(mDestVocativoED)
+                            goGeral.FunGen.Aviso("Destinatário Vocativo alterado com sucesso!", Nothing)
+                        End If
+                    Catch
+                        mDestVocativoED.vocativo = sVocativoAnt
+                        mDestVocativoED.destinatario = sDestinatarioAnt
+                        mDestVocativoED.indAtivo = sIndAtivoAnt
+                        Throw
+                    End Try
+                    'Variavel mbOK com valor true
+                    mbOK = True
 
-                'Insere ou Altera conforme o flag msFuncao
-                If msFuncao.Equals("I") Then
-                    ' New entries always start active, since the status combo is hidden on insert.
-                    mDestVocativoED.indAtivo = "S"
-                    ' The entry returned by the service replaces the local one, so the caller
-                    ' receives it.
-                    mDestVocativoED = client.inclui(mDestVocativoED)
-                    goGeral.FunGen.Aviso("Destinatário Vocativo incluído com sucesso!", Nothing)
-                ElseIf msFuncao.Equals("A") Then
-                    ' Any status text other than "Ativo", including text typed into the combo, is
-                    ' saved as "N".
-                    mDestVocativoED.indAtivo = IIf(Me.prSituacao.Text = "Ativo", "S", "N")
-                    mDestVocativoED = client.altera(mDestVocativoED)
-                    goGeral.FunGen.Aviso("Destinatário Vocativo alterado com sucesso!", Nothing)
-                End If
-                'Variavel mbOK com valor true
-                mbOK = True
-
-                'Fecha o formulário
-                Me.Close()
+                    'Fecha o formulário
+                    Me.Close()
+                Finally
+                    CGpnGen.FechaCliente(client)
+                End Try
             End If
         Catch ex As Exception
             TrataErro(ex)
