@@ -16,6 +16,7 @@ Public Class frmEmail
     Private moPPED As Object
 
     Public Function CarregaForm(ByVal oficioED As oficioED) As Object
+        Dim moGpnEmailRN As ZALVORO.GpnEmailWS.GpnEmailRNImplClient = Nothing
         Try
             ' The field must be set first because the helpers below read moOficioED. Each helper
             ' catches its own errors, so one failing does not stop the others.
@@ -40,7 +41,7 @@ Public Class frmEmail
                 ' The client code is the first 8 characters of orgaoDestino.
                 moEmailCFCPesqED.codClienteK200 = Mid(moOficioED.orgaoDestino, 1, 8)
 
-                Dim moGpnEmailRN As New ZALVORO.GpnEmailWS.GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
+                moGpnEmailRN = New ZALVORO.GpnEmailWS.GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
                 gSubSetaDadosSessao(moGpnEmailRN)
                 Dim sEmailCFC As String
                 sEmailCFC = moGpnEmailRN.consultaEmailCredenciadoKGID200(moEmailCFCPesqED)
@@ -66,12 +67,15 @@ Public Class frmEmail
             CarregaForm = moOficioED
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(moGpnEmailRN)
         End Try
     End Function
 
     Public Function CarregaForm(ByVal sTipoEmail As String, ByVal ppED As Object, Optional ByVal sEmailOrgao As String = "") As Object
+        Dim oGpnEmailRN As ZALVORO.GpnEmailWS.GpnEmailRNImplClient = Nothing
         Try
-            Dim oGpnEmailRN As New ZALVORO.GpnEmailWS.GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
+            oGpnEmailRN = New ZALVORO.GpnEmailWS.GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
             gSubSetaDadosSessao(oGpnEmailRN)
             Dim oEmailED As New GpnEmailWS.emailED
 
@@ -110,7 +114,9 @@ Public Class frmEmail
 
                 ' The CC line runs after the sender is set. If the sender change copies into CC,
                 ' the loaded CC value still wins.
-                prCC.Text = oEmailED.destinatariosCC(0)
+                If Not oEmailED.destinatariosCC Is Nothing Then
+                    prCC.Text = oEmailED.destinatariosCC(0)
+                End If
 
                 prAssunto.Text = oEmailED.assunto
                 prCorpo.Text = oEmailED.mensagem
@@ -123,6 +129,8 @@ Public Class frmEmail
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(oGpnEmailRN)
         End Try
     End Function
 
@@ -194,8 +202,9 @@ Public Class frmEmail
     End Sub
 
     Private Sub PopulaListaProcessos()
+        Dim moOficioRN As GpnOficioRNImplClient = Nothing
         Try
-            Dim moOficioRN As New GpnOficioRNImplClient(GetBind, GetEndpointAddress("GpnOficio"))
+            moOficioRN = New GpnOficioRNImplClient(GetBind, GetEndpointAddress("GpnOficio"))
             gSubSetaDadosSessao(moOficioRN)
             Dim ProcessosOficioED() As processoOficioED
             ProcessosOficioED = moOficioRN.consultaListProcessosPorOficio(moOficioED)
@@ -211,6 +220,8 @@ Public Class frmEmail
             End If
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(moOficioRN)
         End Try
     End Sub
 
@@ -218,6 +229,9 @@ Public Class frmEmail
 #Region " OK DO FORM "
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim oOficioMailRN As ZALVORO.GpnOficioWS.GpnOficioRNImplClient = Nothing
+        Dim moOficioRN2 As GpnOficioRNImplClient = Nothing
+        Dim oEmailRN2 As GpnEmailRNImplClient = Nothing
         Try
             Dim oEmailED As New ZALVORO.GpnEmailWS.emailED
             Dim oOficioEmailED As New ZALVORO.GpnOficioWS.emailED
@@ -230,7 +244,7 @@ Public Class frmEmail
                 ' second. Any other type sends nothing and leaves the form open.
                 If msTipoEmail = "OFICIO" Then
                     'Envia o e-mail.
-                    Dim oOficioMailRN As New ZALVORO.GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnOficio"))
+                    oOficioMailRN = New ZALVORO.GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnOficio"))
                     gSubSetaDadosSessao(oOficioMailRN)
                     ' The body goes out as plain text, so formatting from the RTF editor is not
                     ' kept.
@@ -242,7 +256,7 @@ Public Class frmEmail
 
                     ' The success notice comes before the status update. If confirmaEmailEnviado
                     ' fails, the e-mail is already sent and the form stays open.
-                    Dim moOficioRN2 As New GpnOficioRNImplClient(GetBind, GetEndpointAddress("GpnOficio"))
+                    moOficioRN2 = New GpnOficioRNImplClient(GetBind, GetEndpointAddress("GpnOficio"))
                     gSubSetaDadosSessao(moOficioRN2)
 
                     moOficioED.codGddSituacOfi = 2
@@ -252,7 +266,7 @@ Public Class frmEmail
 
                     Call Me.Close()
                 ElseIf msTipoEmail = "CFC" Or msTipoEmail = "ORGAOORIGEM" Then
-                    Dim oEmailRN2 As New GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
+                    oEmailRN2 = New GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
                     gSubSetaDadosSessao(oEmailRN2)
 
                     ' Confirmation is asked only for codTipoProcessoPenalidade 13. No is the
@@ -277,6 +291,10 @@ Public Class frmEmail
             End If
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(oOficioMailRN)
+            FechaCliente(moOficioRN2)
+            FechaCliente(oEmailRN2)
         End Try
     End Sub
     ''' <summary>
@@ -285,11 +303,13 @@ Public Class frmEmail
     ''' </summary>
     Private Function AdicionaAnexosEmail(ByRef emailED As ZALVORO.GpnEmailWS.emailED, ByRef emailOficioED As ZALVORO.GpnOficioWS.emailED) As Boolean
         'Adiciona cada arquivo da lista como anexo (pdfED) aos dois e-mails
+        Dim GpnEmailRN As ZALVORO.GpnEmailWS.GpnEmailRNImplClient = Nothing
+        Dim GpnOficioRN As ZALVORO.GpnOficioWS.GpnOficioRNImplClient = Nothing
         Try
-            Dim GpnEmailRN As New ZALVORO.GpnEmailWS.GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
+            GpnEmailRN = New ZALVORO.GpnEmailWS.GpnEmailRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEmail"))
             gSubSetaDadosSessao(GpnEmailRN)
 
-            Dim GpnOficioRN As New ZALVORO.GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnOficio"))
+            GpnOficioRN = New ZALVORO.GpnOficioWS.GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnOficio"))
             gSubSetaDadosSessao(GpnOficioRN)
 
             For Each fileItem In clbAnexos.Items
@@ -318,6 +338,9 @@ Public Class frmEmail
         Catch ex As Exception
             TrataErro(ex)
 
+        Finally
+            FechaCliente(GpnEmailRN)
+            FechaCliente(GpnOficioRN)
         End Try
         ' Reached only after an exception, so any failing attachment stops the send.
         Return False
@@ -333,8 +356,9 @@ Public Class frmEmail
     End Sub
 
     Private Sub AdicionaOficioComoAnexo()
+        Dim GpnDocumentoArmazenadoRN As ZALVORO.GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient = Nothing
         Try
-            Dim GpnDocumentoArmazenadoRN As New ZALVORO.GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnDocumentoArmazenado"))
+            GpnDocumentoArmazenadoRN = New ZALVORO.GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnDocumentoArmazenado"))
             gSubSetaDadosSessao(GpnDocumentoArmazenadoRN)
 
             Dim documentoArmazenadoED As New ZALVORO.GpnDocumentoArmazenadoWS.documentoArmazenadoED
@@ -358,12 +382,14 @@ Public Class frmEmail
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(GpnDocumentoArmazenadoRN)
         End Try
     End Sub
 
     Private Sub PopulaComboRemetente()
+        Dim oGpnSetorRN As GpnSetorWS.GpnSetorRNImplClient = Nothing
         Try
-            Dim oGpnSetorRN As GpnSetorWS.GpnSetorRNImplClient
 
             oGpnSetorRN = New GpnSetorWS.GpnSetorRNImplClient(GetBind, GetEndpointAddress("GpnSetor"))
             gSubSetaDadosSessao(oGpnSetorRN)
@@ -385,6 +411,8 @@ Public Class frmEmail
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(oGpnSetorRN)
         End Try
     End Sub
 
