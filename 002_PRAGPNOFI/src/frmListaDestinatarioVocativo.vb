@@ -32,7 +32,7 @@ Public Class frmListaDestinatarioVocativo
     End Sub
 
     Private Sub Localizar(ByVal bInativos As Boolean, Optional ByVal bLimpaLista As Boolean = False)
-        Dim oRN As ZALVORO.GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient
+        Dim oRN As ZALVORO.GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient = Nothing
         Dim oED As ZALVORO.GpnDestinatarioVocativoWS.destinatarioVocativoED
         Dim oEDs As ZALVORO.GpnDestinatarioVocativoWS.destinatarioVocativoED()
         Dim ooPropRet As ZALVORO.GpnDestinatarioVocativoWS.propriedadesLista
@@ -64,6 +64,8 @@ Public Class frmListaDestinatarioVocativo
         Catch ex As Exception
             ' Errors are rethrown so the caller's handler reports them.
             Throw ex
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oRN)
         End Try
     End Sub
 
@@ -84,7 +86,7 @@ Public Class frmListaDestinatarioVocativo
     Private Sub prListaTipoOrgao_MenuClick(ByRef texto As String) Handles prListaDestVocativo.MenuClick
         Dim oED As ZALVORO.GpnDestinatarioVocativoWS.destinatarioVocativoED
         Dim oForm As frmDestinatarioVocativo
-        Dim oRN As ZALVORO.GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient
+        Dim oRN As ZALVORO.GpnDestinatarioVocativoWS.GpnDestinatarioVocativoRNImplClient = Nothing
 
         Try
             oForm = New frmDestinatarioVocativo
@@ -112,14 +114,22 @@ Public Class frmListaDestinatarioVocativo
                         ' Deletion is a deactivation: the entry goes to the service marked "N".
                         ' The row is removed only after exclui returns, so a failed call leaves it
                         ' listed.
+                        Dim sIndAtivoAnterior As String = oED.indAtivo
                         oED.indAtivo = "N"
-                        oRN.exclui(oED)
+                        Try
+                            oRN.exclui(oED)
+                        Catch
+                            oED.indAtivo = sIndAtivoAnterior
+                            Throw
+                        End Try
 
                         prListaDestVocativo.RemoveRegistro(prListaDestVocativo.LinhaSelecionada)
                     End If
             End Select
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oRN)
         End Try
     End Sub
 
