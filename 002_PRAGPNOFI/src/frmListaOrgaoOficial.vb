@@ -61,8 +61,16 @@ Public Class frmListaOrgaoOficial
                         ' The flag is set on the row's object before the call so the refreshed row
                         ' shows Inativa. HabilitarBotoes then disables Editar and Desativar for
                         ' it.
+                        Dim sAtivoAnterior As String = lOrgao.indAtivo
                         lOrgao.indAtivo = "N"
-                        proxy.desativa(lOrgao)
+                        Try
+                            proxy.desativa(lOrgao)
+                        Catch
+                            lOrgao.indAtivo = sAtivoAnterior
+                            Throw
+                        Finally
+                            CGpnGen.FechaCliente(proxy)
+                        End Try
                         PrLista.AtualizaElemento(lOrgao, PrLista.LinhaSelecionada, True)
                         HabilitarBotoes()
                     End If
@@ -117,20 +125,28 @@ Public Class frmListaOrgaoOficial
 
             lOrgao.descricao = txtDescricao.Text
 
-            LstOrgao = proxy.lista(lOrgao, propLista)
+            Try
+                LstOrgao = proxy.lista(lOrgao, propLista)
+            Finally
+                CGpnGen.FechaCliente(proxy)
+            End Try
 
             If Not LstOrgao Is Nothing Then
                 PrLista.AddElemento(LstOrgao, True)
-                ' The offset advances by the page size, so later "Mais" clicks request from 200,
-                ' then 400, and so on.
-                miContinuacao = miContinuacao + miQtdReg
-                ' "Mais" stays enabled only when a full page came back. For example, 200 rows
-                ' keeps it on, and 137 rows means there are no more.
-                PrLista.BotaoRodapeEnable = miQtdReg = LstOrgao.Length
+                If Not buscaInativos Then
+                    ' The offset advances by the page size, so later "Mais" clicks request from 200,
+                    ' then 400, and so on.
+                    miContinuacao = miContinuacao + miQtdReg
+                    ' "Mais" stays enabled only when a full page came back. For example, 200 rows
+                    ' keeps it on, and 137 rows means there are no more.
+                    PrLista.BotaoRodapeEnable = miQtdReg = LstOrgao.Length
+                End If
                 HabilitarBotoes()
             Else
                 HabilitarBotoes()
-                PrLista.BotaoRodapeEnable = False
+                If Not buscaInativos Then
+                    PrLista.BotaoRodapeEnable = False
+                End If
                 ' The notice appears only on the first page. An empty later page just turns "Mais"
                 ' off.
                 If miContinuacao = 0 Then
