@@ -98,7 +98,7 @@ Public Class frmListaSetor
             End If
 
             ' Inactive sectors are fetched without primeiro or quantidade, so that request has no
-            ' paging. The offset still advances by 200 afterwards.
+            ' paging, and the offset advances only for active pages.
             If buscaInativos Then
                 setor.indAtivo = "N"
             Else
@@ -108,23 +108,29 @@ Public Class frmListaSetor
                 plista.quantidade = miQtdReg
             End If
 
-            setorArray = gpn.lista(setor, plista)
+            Try
+                setorArray = gpn.lista(setor, plista)
+            Finally
+                CGpnGen.FechaCliente(gpn)
+            End Try
 
             If Not setorArray Is Nothing Then
                 PrLista.AddElemento(setorArray, True)
                 ' The offset grows by the page size, not by the rows received, so after the first
                 ' page it goes from 0 to 200.
-                miContinuacao = miContinuacao + miQtdReg
+                If Not buscaInativos Then
+                    miContinuacao = miContinuacao + miQtdReg
 
-                ' "Mais" stays enabled only when a full page came back. For example, 200 rows
-                ' enable it and 150 disable it.
-                PrLista.BotaoRodapeEnable = (miQtdReg = setorArray.Length)
+                    ' "Mais" stays enabled only when a full page came back. For example, 200 rows
+                    ' enable it and 150 disable it.
+                    PrLista.BotaoRodapeEnable = (miQtdReg = setorArray.Length)
+                End If
 
                 HabilitarBotoes()
             Else
                 HabilitarBotoes()
 
-                PrLista.BotaoRodapeEnable = False
+                If Not buscaInativos Then PrLista.BotaoRodapeEnable = False
             End If
 
         Catch ex As Exception
