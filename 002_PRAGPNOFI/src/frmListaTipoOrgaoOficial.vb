@@ -42,10 +42,12 @@ Public Class frmListaTipoOrgaoOficial
 
     Private Sub Localizar(ByVal bInativos As Boolean, Optional ByVal bLimpaLista As Boolean = False)
 
+        Dim oGpnTipoOrgaoOficialCL As ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient = Nothing
+
         Try
 
             ' Deixa em uma variavel local, dá um ganho de performance, pois evita consulta ao WS toda vez
-            Dim oGpnTipoOrgaoOficialCL As New ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoOrgaoOficial"))
+            oGpnTipoOrgaoOficialCL = New ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoOrgaoOficial"))
             ' Session data must be set on the client before the lista call.
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oGpnTipoOrgaoOficialCL)
 
@@ -76,6 +78,8 @@ Public Class frmListaTipoOrgaoOficial
 
         Catch ex As Exception
             Throw ex
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oGpnTipoOrgaoOficialCL)
         End Try
 
     End Sub
@@ -130,17 +134,27 @@ Public Class frmListaTipoOrgaoOficial
                     ' DefaultButton2 makes "No" the default, so pressing Enter does not confirm.
                     If MsgBox("O Tipo Órgão será excluído. Confirma?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                         Dim oDataSrv As New ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoOrgaoOficial"))
+                        Try
                         ZALVORO.CGpnGen.gSubSetaDadosSessao(oDataSrv)
 
                         oAux = prListaTipoOrgao.LinhaSelecionada(0).Tag
 
                         ' The row is sent to exclui marked inactive ("N").
+                        Dim sIndAtivoAnterior As String = oAux.indAtivo
                         oAux.indAtivo = "N"
-                        oDataSrv.exclui(oAux)
+                        Try
+                            oDataSrv.exclui(oAux)
+                        Catch
+                            oAux.indAtivo = sIndAtivoAnterior
+                            Throw
+                        End Try
 
                         ' The row is removed only after exclui returns; if the call throws,
                         ' TrataErro handles it and the row stays in the list.
                         prListaTipoOrgao.RemoveRegistro(prListaTipoOrgao.LinhaSelecionada)
+                        Finally
+                            ZALVORO.CGpnGen.FechaCliente(oDataSrv)
+                        End Try
                     End If
 
             End Select
