@@ -136,7 +136,11 @@ Partial Public Class frmOficio
                 Call CGpnGen.gSubSetaDadosSessao(oManGpnOficio)
 
 
-                asResultado = oManGpnOficio.prepara(oOficioED)
+                Try
+                    asResultado = oManGpnOficio.prepara(oOficioED)
+                Finally
+                    CGpnGen.FechaCliente(oManGpnOficio)
+                End Try
 
                 If Not asResultado Is Nothing Then
 
@@ -224,7 +228,11 @@ Partial Public Class frmOficio
 
                 Call CGpnGen.gSubSetaDadosSessao(oManGpnOficio)
 
-                asResultado = oManGpnOficio.preview(oOficioED)
+                Try
+                    asResultado = oManGpnOficio.preview(oOficioED)
+                Finally
+                    CGpnGen.FechaCliente(oManGpnOficio)
+                End Try
                 If Not asResultado Is Nothing Then
 
                     ' Ticks make the name unique per click, so an earlier preview file is not
@@ -296,7 +304,11 @@ Partial Public Class frmOficio
 
                             ' The e-mail form receives the consultaSimples result, not the locally
                             ' built object, and it is kept in moOficioED.
-                            moOficioED = oManGpnOficio.consultaSimples(oOficioED)
+                            Try
+                                moOficioED = oManGpnOficio.consultaSimples(oOficioED)
+                            Finally
+                                CGpnGen.FechaCliente(oManGpnOficio)
+                            End Try
 
                             oFrmEmail = New frmEmail()
 
@@ -316,7 +328,11 @@ Partial Public Class frmOficio
 
                             Call CGpnGen.gSubSetaDadosSessao(oManGpnOficio)
 
-                            Me.moOficioED = oManGpnOficio.consultaSimples(oOficioED)
+                            Try
+                                Me.moOficioED = oManGpnOficio.consultaSimples(oOficioED)
+                            Finally
+                                CGpnGen.FechaCliente(oManGpnOficio)
+                            End Try
 
                             ' Generate and preview are disabled, so this letter cannot be
                             ' generated again from the screen. Follow-up goes through the edit,
@@ -387,7 +403,11 @@ Partial Public Class frmOficio
 
                     Call CGpnGen.gSubSetaDadosSessao(oManGpnOficio)
 
-                    asListaCFC = oManGpnOficio.listaCFC(New GpnOficioWS.oficioED)
+                    Try
+                        asListaCFC = oManGpnOficio.listaCFC(New GpnOficioWS.oficioED)
+                    Finally
+                        CGpnGen.FechaCliente(oManGpnOficio)
+                    End Try
 
                     If Not asListaCFC Is Nothing Then
                         Me.prOrgaoOficial.AddItem(asListaCFC)
@@ -435,7 +455,11 @@ Partial Public Class frmOficio
 
                     ' With XmlSerializer proxies, nroIntVara is sent only when nroIntVaraSpecified
                     ' is True.
-                    asListaAutoridadesOrgao = oManGpnVara.listaAutoridadesOrgao(New GpnVaraWS.varaED With {.nroIntVaraSpecified = True, .nroIntVara = Me.prOrgaoOficial.Value})
+                    Try
+                        asListaAutoridadesOrgao = oManGpnVara.listaAutoridadesOrgao(New GpnVaraWS.varaED With {.nroIntVaraSpecified = True, .nroIntVara = Me.prOrgaoOficial.Value})
+                    Finally
+                        CGpnGen.FechaCliente(oManGpnVara)
+                    End Try
 
                     If Not asListaAutoridadesOrgao Is Nothing Then
                         Me.prDestinatario.AddItem(asListaAutoridadesOrgao)
@@ -445,7 +469,11 @@ Partial Public Class frmOficio
 
                         Call CGpnGen.gSubSetaDadosSessao(oManGpnOficio)
 
-                        ultimoDestinatario = oManGpnOficio.consultaUltimoDestinatario(New GpnOficioWS.oficioED With {.nroIntVaraSpecified = True, .nroIntVara = Me.prOrgaoOficial.Value})
+                        Try
+                            ultimoDestinatario = oManGpnOficio.consultaUltimoDestinatario(New GpnOficioWS.oficioED With {.nroIntVaraSpecified = True, .nroIntVara = Me.prOrgaoOficial.Value})
+                        Finally
+                            CGpnGen.FechaCliente(oManGpnOficio)
+                        End Try
 
                         ' Prefills the last recipient used for this court. An empty answer leaves
                         ' the recipient list without a selection.
