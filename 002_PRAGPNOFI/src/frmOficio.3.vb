@@ -88,10 +88,9 @@ Partial Public Class frmOficio
                         msNroDI = prNroDI.Text
                     Else
                         If prEditorRTF.Text.Contains("Em resposta  informamos que") Then
-                            ' This test looks for the phrase without any number, but the Replace
-                            ' below looks for the phrase with msNroDI appended, so the two strings
-                            ' differ whenever msNroDI is not empty.
-                            prEditorRTF.Text = prEditorRTF.Text.Replace("Em resposta  informamos que" + msNroDI, "Em resposta à DI " + prNroDI.Text + " informamos que")
+                            ' This test and the Replace below both look for the phrase without any
+                            ' number.
+                            prEditorRTF.Text = prEditorRTF.Text.Replace("Em resposta  informamos que", "Em resposta à DI " + prNroDI.Text + " informamos que")
                             msNroDI = prNroDI.Text
                         Else
                             If prEditorRTF.Text.Contains(", DI." + msNroDI + ",") Then
@@ -221,7 +220,7 @@ Partial Public Class frmOficio
 #Region "Métodos Privados"
 
     Private Sub MontaComboDestinatarioVocativo()
-        Dim wservice As GpnDestinatarioVocativoRNImplClient
+        Dim wservice As GpnDestinatarioVocativoRNImplClient = Nothing
         Dim res As destinatarioVocativoED()
         Try
             wservice = New GpnDestinatarioVocativoRNImplClient(
@@ -246,6 +245,8 @@ Partial Public Class frmOficio
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(wservice)
         End Try
     End Sub
 
@@ -257,7 +258,7 @@ Partial Public Class frmOficio
     Private Function PopulaCamposOficio(ByRef oficioED As oficioED) As oficioED
 
         Dim res As responsavelED
-        Dim wservice As CgdResponsavelRNImplClient
+        Dim wservice As CgdResponsavelRNImplClient = Nothing
 
         Try
 
@@ -449,6 +450,8 @@ Partial Public Class frmOficio
             End If
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(wservice)
         End Try
     End Function
 
