@@ -28,7 +28,7 @@ Partial Public Class frmOficio
             If Not moOficioED.individuoKgid251ED Is Nothing Then
                 miCodIndiv = moOficioED.individuoKgid251ED.k251CodIndiv
                 Me.txtCondutor.Text = moOficioED.individuoKgid251ED.k251Nome
-            ElseIf moOficioED.nomeCondutor.Trim <> String.Empty Then
+            ElseIf moOficioED.nomeCondutor IsNot Nothing AndAlso moOficioED.nomeCondutor.Trim <> String.Empty Then
                 Me.txtCondutor.Text = moOficioED.nomeCondutor
             Else
                 txtCondutor.ReadOnly = False
@@ -62,7 +62,6 @@ Partial Public Class frmOficio
                 prDestVocativo.SelectedIndex = Me.prDestVocativo.IndexOfText(moOficioED.destVocativo)
             End If
             Me.prAssinatura.Value = moOficioED.usuarioAssinatura
-            prInicialDR.Text = moOficioED.iniciaisDR
             prDestinatario.Text = moOficioED.nomeDestinatario
 
             prEditorRTF.Text = moOficioED.texto
