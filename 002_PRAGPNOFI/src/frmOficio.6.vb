@@ -328,7 +328,7 @@ Partial Public Class frmOficio
             If Not (oOficioED.individuoKgid251ED Is Nothing) Then
                 miCodIndiv = oOficioED.individuoKgid251ED.k251CodIndiv
                 txtCondutor.Text = oOficioED.individuoKgid251ED.k251Nome
-            ElseIf Not (oOficioED.nomeCondutor.Trim = String.Empty) Then
+            ElseIf Not (oOficioED.nomeCondutor Is Nothing) AndAlso Not (oOficioED.nomeCondutor.Trim = String.Empty) Then
                 txtCondutor.Text = oOficioED.nomeCondutor
             End If
 
@@ -367,7 +367,7 @@ Partial Public Class frmOficio
             If Not (oOficioED.usuarioAssinatura Is Nothing) Then _
                 prAssinatura.Value = oOficioED.usuarioAssinatura
 
-            prInicialDR.Text = oOficioED.iniciaisDR
+            If Not (oOficioED.iniciaisDR Is Nothing) Then prInicialDR.Text = oOficioED.iniciaisDR
 
             prDestinatario.Text = oOficioED.nomeDestinatario
 
@@ -442,8 +442,8 @@ Partial Public Class frmOficio
     End Sub
 
     Private Sub btnVisualizar_Click(sender As Object, e As EventArgs) Handles btnVisualizar.Click
+        Dim oWS As GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient = Nothing
         Try
-            Dim oWS As GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient
             oWS = New GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient(GetBind(), GetEndpointAddress("GpnDocumentoArmazenado"))
             ' Session data is set on the client before the service call below.
             gSubSetaDadosSessao(oWS)
@@ -472,6 +472,8 @@ Partial Public Class frmOficio
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(oWS)
         End Try
     End Sub
 
