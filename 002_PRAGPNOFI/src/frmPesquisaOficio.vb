@@ -98,11 +98,13 @@ Public Class frmPesquisaOficio
 
                 Case "btnEnviarEmail"
                     frmEmail = New frmEmail
-                    ' Only the Situação cell is rewritten here. The list item keeps its earlier
-                    ' codGddSituacOfi, which HabilitaItensMenuLista reads.
+                    ' The Situação cell and the list item's codGddSituacOfi, which
+                    ' HabilitaItensMenuLista reads, are both updated here.
                     ed = frmEmail.CarregaForm(prPesqOficio.ItemEDSelecionado)
                     If ed IsNot Nothing Then
                         prPesqOficio("situacao", prPesqOficio.LinhaSelecionada()) = goTrataBD.DescrDominio("GPNSITUACAOOFICIO", ed.codGddSituacOfi)
+                        prPesqOficio.ItemEDSelecionado.codGddSituacOfi = ed.codGddSituacOfi
+                        prPesqOficio_HabilitaItensMenuLista()
                     End If
 
                 Case "btnRodape"
@@ -186,6 +188,8 @@ Public Class frmPesquisaOficio
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(ws)
         End Try
     End Sub
 
@@ -380,6 +384,8 @@ Public Class frmPesquisaOficio
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(ws)
         End Try
     End Sub
 
@@ -412,6 +418,8 @@ Public Class frmPesquisaOficio
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(ws)
         End Try
     End Sub
 
@@ -461,6 +469,8 @@ Public Class frmPesquisaOficio
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(ws)
         End Try
     End Sub
 
