@@ -29,29 +29,34 @@ Public Class frmPreviewOficio
 
         Try
             If Geral.GerarOficio(moOficioED) Then
+                ' Set as soon as the letter exists so that ShowDialog's caller reads True.
+                mbGerou = True
                 ' Exact, case-sensitive match; only these three types offer e-mail.
                 If moOficioED.siglaOficio.Equals("OfMedAdmBPrev") Or _
                     moOficioED.siglaOficio.Equals("OfMedAdmDJud") Or _
                     moOficioED.siglaOficio.Equals("OfMedAdmDen") Then
                     If MessageBox.Show(Me, "Deseja enviar oficio gerado?", "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                         Dim moOficioWS As New GpnOficioRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnOficio"))
-                        ZALVORO.CGpnGen.gSubSetaDadosSessao(moOficioWS)
-                        ' Replaces the letter data with the service's current copy, so the e-mail
-                        ' window gets that data.
-                        moOficioED = moOficioWS.consultaSimples(moOficioED)
+                        Try
+                            ZALVORO.CGpnGen.gSubSetaDadosSessao(moOficioWS)
+                            ' Replaces the letter data with the service's current copy, so the e-mail
+                            ' window gets that data.
+                            moOficioED = moOficioWS.consultaSimples(moOficioED)
+                        Finally
+                            ZALVORO.CGpnGen.FechaCliente(moOficioWS)
+                        End Try
 
                         Dim moFormEMAIL = New frmEmail
                         Dim moEdOficioCARTAO As oficioED = moFormEMAIL.CarregaForm(moOficioED)
 
                     End If
                 End If
-                ' Set before Close so that ShowDialog's caller reads True.
-                mbGerou = True
                 Me.Close()
             End If
 
         Catch ex As Exception
             TrataErro(ex)
+            If mbGerou Then Me.Close()
         End Try
 
     End Sub
