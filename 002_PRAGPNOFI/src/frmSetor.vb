@@ -83,8 +83,9 @@ Public Class frmSetor
 
 
     Private Sub prOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prOk.Click
+        Dim GpnSetorWS As GpnSetorWS.GpnSetorRNImplClient = Nothing
         Try
-            Dim GpnSetorWS As New GpnSetorWS.GpnSetorRNImplClient(GetBind(), GetEndpointAddress("GpnSetor"))
+            GpnSetorWS = New GpnSetorWS.GpnSetorRNImplClient(GetBind(), GetEndpointAddress("GpnSetor"))
 
             gSubSetaDadosSessao(GpnSetorWS)
 
@@ -118,8 +119,9 @@ Public Class frmSetor
                 moSetorED.indAtivo = "S"
                 ' If the service returns Nothing, no message is shown, mbOK stays False and the
                 ' form stays open.
-                moSetorED = GpnSetorWS.inclui(moSetorED)
-                If Not moSetorED Is Nothing Then
+                Dim oRetorno As GpnSetorWS.setorED = GpnSetorWS.inclui(moSetorED)
+                If Not oRetorno Is Nothing Then
+                    moSetorED = oRetorno
                     goGeral.FunGen.Aviso("Setor incluído com sucesso.", Nothing)
                     mbOK = True
                     Me.Close()
@@ -140,8 +142,9 @@ Public Class frmSetor
                     Exit Sub
                 End If
 
-                moSetorED = GpnSetorWS.altera(moSetorED)
-                If Not moSetorED Is Nothing Then
+                Dim oRetorno As GpnSetorWS.setorED = GpnSetorWS.altera(moSetorED)
+                If Not oRetorno Is Nothing Then
+                    moSetorED = oRetorno
                     CGpnGen.goGeral.FunGen.Aviso("Setor alterado com sucesso.", Nothing)
                     mbOK = True
                     Me.Close()
@@ -149,6 +152,8 @@ Public Class frmSetor
             End If
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(GpnSetorWS)
         End Try
     End Sub
 
