@@ -132,14 +132,14 @@ Public Class LogradouroRemoteService
     End Function
 
     ''' <summary>
-    ''' Unlike limpaJava, this removes only the member text itself, not a comma before it.
+    ''' Like limpaJava, this removes the member text together with the comma before it.
     ''' </summary>
     Private Function limpaJavaPais(ByVal str As String) As String
-        Return str.Replace("""class"":""com.teltalix.dne.ed.PaisED""", "")
+        Return str.Replace(",""class"":""com.teltalix.dne.ed.PaisED""", "")
     End Function
 
     Private Function limpaJavaUF(ByVal str As String) As String
-        Return str.Replace("""class"":""com.teltalix.dne.ed.UfED""", "")
+        Return str.Replace(",""class"":""com.teltalix.dne.ed.UfED""", "")
     End Function
 
 End Class
