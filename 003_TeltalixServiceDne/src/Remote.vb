@@ -1,3 +1,4 @@
+Imports System.Net
 Imports System.Text
 Imports System.Xml
 ''' <summary>
@@ -89,10 +90,10 @@ Public Class Remote
 	Private Function montaURI() As String
 		Dim URI As New StringBuilder
 		URI.Append(_url)
-		URI.Append("?action=").Append(_action)
-		URI.Append("&key=").Append(_key)
+		URI.Append("?action=").Append(WebUtility.UrlEncode(_action))
+		URI.Append("&key=").Append(WebUtility.UrlEncode(_key))
 		For Each parametro As ParametroED In parametros
-			URI.Append("&").Append(parametro.Chave).Append("=").Append(parametro.Valor)
+			URI.Append("&").Append(WebUtility.UrlEncode(CStr(parametro.Chave))).Append("=").Append(WebUtility.UrlEncode(CStr(parametro.Valor)))
 		Next
 		Return URI.ToString
 	End Function
