@@ -117,7 +117,7 @@ Partial Public Class mdiPRP
 			HabilitaItemMenu(mnuHREtapas, moAMHab, "mnuHREtapas")
 			HabilitaItemMenu(mnuHRenach, HabilitaBand(mnuHRenach))
 			
-			HabilitaItemMenu(mnuHPCImpedidos, moAMProtocolo, "mnuHProtocolo")
+			HabilitaItemMenu(mnuHPCImpedidos, moAMProtocolo, "mnuHPCImpedidos")
 			HabilitaItemMenu(mnuHPConsultas, HabilitaBand(mnuHPConsultas))
 			HabilitaItemMenu(mnuHProtocolo, HabilitaBand(mnuHProtocolo))
 			' mnuHAB comes after both its RENACH and protocol subgroups.
