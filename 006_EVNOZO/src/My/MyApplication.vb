@@ -23,9 +23,9 @@ Partial Class MyApplication
             Dim sConteudo As System.Text.StringBuilder = New System.Text.StringBuilder(iTamanhoMaxStr)
             GetPrivateProfileString(sSecao, sChave, sValorDefault, sConteudo, iTamanhoMaxStr, Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\TELTALIX\D1\Comum\PRCaminhos.INI")
 
-            ' An empty value makes Substring receive -1 and throw; the Catch rethrows it with the
+            ' The trailing backslash is added only when missing; the Catch rethrows any error with the
             ' same message and the original as inner exception.
-            Return sConteudo.ToString.Trim() & IIf(sConteudo.ToString.Trim.Substring(sConteudo.ToString.Trim.Length - 1) = "\", "", "\")
+            Return sConteudo.ToString.Trim() & IIf(sConteudo.ToString.Trim.EndsWith("\"), "", "\")
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
