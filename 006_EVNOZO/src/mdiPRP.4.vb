@@ -300,7 +300,7 @@ Partial Public Class mdiPRP : Inherits JalsaRia.frmMDIpadrao
         Select Case sNomeMenu
 
             Case "mnuPreferenciasToolStripMenuItem"
-                Dim loFmr As New ZALVORO.frmPreferencias
+                Using loFmr As New ZALVORO.frmPreferencias
 
                 ' Open child windows are closed only when the dialog returns OK. Cancel leaves
                 ' them as they are.
@@ -310,6 +310,7 @@ Partial Public Class mdiPRP : Inherits JalsaRia.frmMDIpadrao
                         loFrm.Close()
                     Next
                 End If
+                End Using
 
             Case Else
 
