@@ -8,8 +8,9 @@ Public Class frmListaDividaDeposito
         ' Esta chamada é exigida pelo Windows Form Designer.
         InitializeComponent()
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
+        Dim clnDeposito As GfiDepositoDevedorWS.GfiDepositoDevedorRNImplClient = Nothing
         Try
-            Dim clnDeposito As New GfiDepositoDevedorWS.GfiDepositoDevedorRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("GfiDepositoDevedor"))
+            clnDeposito = New GfiDepositoDevedorWS.GfiDepositoDevedorRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("GfiDepositoDevedor"))
             Modulo.gSubSetaDadosSessao(clnDeposito)
             Dim propLista As New GfiDepositoDevedorWS.propriedadesLista
             Dim edDeposito As New GfiDepositoDevedorWS.depositoDevedorED
@@ -71,6 +72,14 @@ Public Class frmListaDividaDeposito
         Catch ex As Exception
             ' On failure the form still opens, showing whatever was filled before the error.
             CFunGen.TrataErro(ex)
+        Finally
+            If clnDeposito IsNot Nothing Then
+                Try
+                    clnDeposito.Close()
+                Catch
+                    clnDeposito.Abort()
+                End Try
+            End If
         End Try
     End Sub
 
