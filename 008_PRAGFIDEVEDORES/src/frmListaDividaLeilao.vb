@@ -32,11 +32,12 @@ Public Class frmListaDividaLeilao
 
 #Region " Localizar "
     Private Sub Localizar(ByVal bMais As Boolean)
+        Dim ws As GfiLeilaoDevedorWS.GfiLeilaoDevedorRNImplClient = Nothing
         Try
             Dim eleED As GfiLeilaoDevedorWS.leilaoDevedorED
             Dim eleEDs As GfiLeilaoDevedorWS.leilaoDevedorED()
 
-            Dim ws As New GfiLeilaoDevedorWS.GfiLeilaoDevedorRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("GfiLeilaoDevedor"))
+            ws = New GfiLeilaoDevedorWS.GfiLeilaoDevedorRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("GfiLeilaoDevedor"))
             gSubSetaDadosSessao(ws)
 
             eleED = New GfiLeilaoDevedorWS.leilaoDevedorED
@@ -90,6 +91,14 @@ Public Class frmListaDividaLeilao
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            If ws IsNot Nothing Then
+                Try
+                    ws.Close()
+                Catch
+                    ws.Abort()
+                End Try
+            End If
         End Try
     End Sub
 #End Region
