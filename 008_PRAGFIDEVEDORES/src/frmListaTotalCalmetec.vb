@@ -49,7 +49,15 @@ Partial Public Class frmListaTotalCalmetec
         gSubSetaDadosSessao(oWsGfiDebito)
 
         goGeral.MTM.ZeraTimeoutBloqueio()
-        aDados = oWsGfiDebito.pesquisaTotalDebito(New GfiTotalDebitoWS.totalDebitoED, New GfiTotalDebitoWS.propriedadesLista)
+        Try
+            aDados = oWsGfiDebito.pesquisaTotalDebito(New GfiTotalDebitoWS.totalDebitoED, New GfiTotalDebitoWS.propriedadesLista)
+        Finally
+            Try
+                oWsGfiDebito.Close()
+            Catch
+                oWsGfiDebito.Abort()
+            End Try
+        End Try
 
         If aDados Is Nothing Then
             goGeral.FunGen.Aviso("Nenhum registro encontrado")
@@ -132,9 +140,9 @@ Partial Public Class frmListaTotalCalmetec
     ''' </summary>
     Private Sub CopiarParaExcel(ByVal oLista As JalsaRia.prLista, ByRef oExcel As Object, ByRef iLinha As Integer)
         Dim icX As Short
-        Dim icY As Short
+        Dim icY As Integer
         Dim ilX As Short
-        Dim ilY As Short
+        Dim ilY As Integer
         Try
             Cursor.Current = Cursors.WaitCursor
             ilY = oLista.ContaItens
@@ -172,9 +180,11 @@ Partial Public Class frmListaTotalCalmetec
             Cursor.Current = Cursors.WaitCursor
             'copiando o cabeçalho
             Dim sLinha As String = ""
+            Dim bPrimeira As Boolean = True
             For Each col As ColunaED In oLista.ColunasVisiveis
-                If sLinha.Equals("") Then
+                If bPrimeira Then
                     sLinha = col.HeaderText
+                    bPrimeira = False
                 Else
                     sLinha = sLinha & vbTab & col.HeaderText
                 End If
@@ -184,9 +194,11 @@ Partial Public Class frmListaTotalCalmetec
             'Copiando os dados 
             sLinha = ""
             For iC2 As Integer = 0 To oLista.ContaItens
+                bPrimeira = True
                 For Each col As ColunaED In oLista.ColunasVisiveis
-                    If sLinha.Equals("") Then
+                    If bPrimeira Then
                         sLinha = oLista.Item(col.Name, iC2)
+                        bPrimeira = False
                     Else
                         sLinha = sLinha & vbTab & oLista.Item(col.Name, iC2)
                     End If
