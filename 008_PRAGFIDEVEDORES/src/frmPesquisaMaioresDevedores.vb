@@ -10,6 +10,7 @@ Partial Public Class frmPesquisaMaioresDevedores
     Private maiorDevedorEDWS As GfiTotalDevedorWS.maioresDevedoresED
 
     Private Function ValidaPesquisa() As Boolean
+        Dim iValor As Integer
 
         Try
 
@@ -26,8 +27,8 @@ Partial Public Class frmPesquisaMaioresDevedores
                 Exit Try
             End If
 
-            ' Accepts 10 to 10000 inclusive. Val reads only the leading number in the text.
-            If Val(txtQuantDevedores.Text) < 10 Or Val(txtQuantDevedores.Text) > 10000 Then
+            ' Accepts 10 to 10000 inclusive. The whole text must be an integer.
+            If Not Integer.TryParse(txtQuantDevedores.Text, iValor) OrElse iValor < 10 OrElse iValor > 10000 Then
                 ValidaPesquisa = False
                 goGeral.FunGen.Aviso("Favor informar a quantidade entre 10 e 10000 devedores.")
                 Exit Try
@@ -262,7 +263,7 @@ Partial Public Class frmPesquisaMaioresDevedores
         Dim resultaux() As GfiTotalDevedorWS.maioresDevedoresED
         Dim maiorDevedorEDWS As GfiTotalDevedorWS.maioresDevedoresED
         Dim multa As String
-        Dim GfiTotalDevedorWSClient As GfiTotalDevedorWS.GfiTotalDevedorRNImplClient
+        Dim GfiTotalDevedorWSClient As GfiTotalDevedorWS.GfiTotalDevedorRNImplClient = Nothing
 
         Try
 
@@ -274,7 +275,7 @@ Partial Public Class frmPesquisaMaioresDevedores
 
             maiorDevedorEDWS = New GfiTotalDevedorWS.maioresDevedoresED
 
-            iQuant = Convert.ToInt32(txtQuantDevedores.Text)
+            If Not bMais Then iQuant = Convert.ToInt32(txtQuantDevedores.Text)
 
             ' Page size used both for the requested range and for deciding whether another page
             ' may exist.
@@ -371,6 +372,14 @@ Partial Public Class frmPesquisaMaioresDevedores
             ' reset.
             Me.Cursor = Cursors.Default
             TrataErro(ex)
+        Finally
+            If Not GfiTotalDevedorWSClient Is Nothing Then
+                Try
+                    GfiTotalDevedorWSClient.Close()
+                Catch
+                    GfiTotalDevedorWSClient.Abort()
+                End Try
+            End If
         End Try
     End Sub
 
