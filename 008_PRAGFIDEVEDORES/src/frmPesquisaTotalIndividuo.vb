@@ -72,8 +72,9 @@ Public Class frmPesquisaTotalIndividuo
     End Sub
 
     Private Sub PrLista1_BotaoLocalizarEnvia() Handles PrLista1.BotaoLocalizarEnvia
+        Dim svcGfiTotalDevedor As GfiTotalDevedorRNImplClient = Nothing
         Try
-            Dim svcGfiTotalDevedor As New GfiTotalDevedorRNImplClient(GetBind, GetEndpointAddress("GfiTotalDevedor"))
+            svcGfiTotalDevedor = New GfiTotalDevedorRNImplClient(GetBind, GetEndpointAddress("GfiTotalDevedor"))
             gSubSetaDadosSessao(svcGfiTotalDevedor)
             ' devedorEDWS is reset and the list cleared before validation, so a rejected number
             ' leaves an empty list with nothing to open details from.
@@ -113,6 +114,14 @@ Public Class frmPesquisaTotalIndividuo
             Call HabilitarBotoes()
         Catch ex As Exception
             Call TrataErro(ex)
+        Finally
+            If svcGfiTotalDevedor IsNot Nothing Then
+                Try
+                    svcGfiTotalDevedor.Close()
+                Catch
+                    svcGfiTotalDevedor.Abort()
+                End Try
+            End If
         End Try
     End Sub
 
