@@ -22,9 +22,10 @@ Public Class frmSelecionaDevedor
     End Function
 
     Private Sub AtualizaLista(ByVal bMais As Boolean)
+        Dim oDevedorProxy As GfiDevedorWS.GfiDevedorRNImplClient = Nothing
         Try
 
-            Dim oDevedorProxy As New GfiDevedorWS.GfiDevedorRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("GfiDevedor"))
+            oDevedorProxy = New GfiDevedorWS.GfiDevedorRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("GfiDevedor"))
             Modulo.gSubSetaDadosSessao(oDevedorProxy)
             Dim oDevedor As New GfiDevedorWS.devedorED
             Dim oPropriedades As New GfiDevedorWS.propriedadesLista
@@ -87,6 +88,14 @@ Public Class frmSelecionaDevedor
         Catch ex As Exception
             ' The error is rethrown so the calling handler reports it.
             Throw New Exception(ex.Message, ex)
+        Finally
+            If oDevedorProxy IsNot Nothing Then
+                Try
+                    oDevedorProxy.Close()
+                Catch
+                    oDevedorProxy.Abort()
+                End Try
+            End If
         End Try
     End Sub
 
