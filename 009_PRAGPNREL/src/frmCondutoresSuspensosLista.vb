@@ -97,9 +97,10 @@ Public Class frmCondutoresSuspensosLista
 #Region " BOTAO SALVAR "
 
     Private Sub Localizar()
+        Dim Serv As GpnCondutorRNImplClient = Nothing
         Try
             LimpaLista()
-            Dim Serv As New GpnCondutorRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnCondutor"))
+            Serv = New GpnCondutorRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnCondutor"))
             CGpnGen.gSubSetaDadosSessao(Serv)
 
             '/grava os dados do registro da UI para o ED 
@@ -160,6 +161,8 @@ Public Class frmCondutoresSuspensosLista
         Catch ex As Exception
             System.Windows.Forms.Cursor.Current = Cursors.Default
             FunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(Serv)
         End Try
     End Sub
 
