@@ -110,6 +110,7 @@ Public Class frmConsultaProcessosArquivamento
                     GpnRelatoriosRN = New GpnRelatoriosWS.GpnRelatoriosRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnRelatorios"))
                     CGpnGen.gSubSetaDadosSessao(GpnRelatoriosRN)
                     cProcessosED = GpnRelatoriosRN.listaProcessoArquivamento(cProcessoED, New GpnRelatoriosWS.propriedadesLista)
+                    CGpnGen.FechaCliente(GpnRelatoriosRN)
 
                     If (cProcessosED IsNot Nothing) Then
                         For Each e As GpnRelatoriosWS.processoArquivamentoED In cProcessosED
@@ -136,6 +137,7 @@ Public Class frmConsultaProcessosArquivamento
             dgProcessosArquivamento.InfoStatus = ""
 
         Catch ex As Exception
+            If GpnRelatoriosRN IsNot Nothing Then GpnRelatoriosRN.Abort()
             Cursor = Cursors.Default
             dgProcessosArquivamento.InfoStatus = ""
             FunGen.TrataErro(ex)
@@ -338,6 +340,7 @@ Public Class frmConsultaProcessosArquivamento
             End If
 
             Dim tpProcessosPenalidadeED As GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED() = oTpProcessoPenalidadeRN.lista(tpProcessoPenalidadeED, propLista)
+            CGpnGen.FechaCliente(oTpProcessoPenalidadeRN)
 
             If tpProcessosPenalidadeED IsNot Nothing Then
                 If tpProcessosPenalidadeED.Length > 0 Then
