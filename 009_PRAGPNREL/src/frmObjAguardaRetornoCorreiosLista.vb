@@ -44,7 +44,7 @@ Public Class frmObjAguardaRetornoCorreiosLista
                         End While
                         Novo_NomeArquivo = Novo_NomeArquivo & ".csv"
                         'CriaArquivo
-                        Dim fs As StreamWriter = File.CreateText(ZALVORO.CGpnGen.PastaTemp() & Novo_NomeArquivo)
+                        Dim fs As New StreamWriter(ZALVORO.CGpnGen.PastaTemp() & Novo_NomeArquivo, False, New System.Text.UTF8Encoding(True))
                         fs.WriteLine("Data de Geracao: " & DateTime.Now.ToShortDateString)
                         fs.WriteLine("Objeto;NSA;Data Sedex;Dias Aguardando Retorno;Qtd. Tentativas;Destinatário;Endereço;Município;UF;CEP;Cod. Processo;Evento")
                         For Each lo As relObjAguardaCorreiosED In lstListaLoc
@@ -57,9 +57,9 @@ Public Class frmObjAguardaRetornoCorreiosLista
                                     If((Not lo.informacaoPostalED Is Nothing), lo.informacaoPostalED.dthSedex, "") & ";" & _
                                     If((Not lo.diasAtraso Is Nothing), lo.diasAtraso, "") & ";" & _
                                     If((Not lo.informacaoPostalED Is Nothing AndAlso lo.informacaoPostalED.qtdTentativas > 0), lo.informacaoPostalED.qtdTentativas, "") & ";" & _
-                                    If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.nomeDestinatario Is Nothing), lo.informacaoPostalED.nomeDestinatario, "") & ";" & _
-                                    If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.enderecoDestinatario Is Nothing), lo.informacaoPostalED.enderecoDestinatario, "") & ";" & _
-                                    If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.municipioDestinatario Is Nothing), lo.informacaoPostalED.municipioDestinatario, "") & ";" & _
+                                    CampoCsv(If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.nomeDestinatario Is Nothing), lo.informacaoPostalED.nomeDestinatario, "")) & ";" & _
+                                    CampoCsv(If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.enderecoDestinatario Is Nothing), lo.informacaoPostalED.enderecoDestinatario, "")) & ";" & _
+                                    CampoCsv(If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.municipioDestinatario Is Nothing), lo.informacaoPostalED.municipioDestinatario, "")) & ";" & _
                                     If((Not lo.informacaoPostalED Is Nothing AndAlso Not lo.informacaoPostalED.ufDestinatario Is Nothing), lo.informacaoPostalED.ufDestinatario, "") & ";" & _
                                     If((Not lo.informacaoPostalED Is Nothing AndAlso lo.informacaoPostalED.cepDestinatario > 0), lo.informacaoPostalED.cepDestinatario, "") & ";" & _
                                     If((lo.codProcessoPenalidade > 0), lo.codProcessoPenalidade, "") & ";" & _
@@ -93,6 +93,13 @@ Public Class frmObjAguardaRetornoCorreiosLista
         End Try
     End Sub
 
+    Private Function CampoCsv(ByVal valor As String) As String
+        If valor.Contains(";") OrElse valor.Contains("""") OrElse valor.Contains(vbCr) OrElse valor.Contains(vbLf) Then
+            Return """" & valor.Replace("""", """""") & """"
+        End If
+        Return valor
+    End Function
+
     Private Sub PreencheLista()
         Try
             ' Disabling the export first keeps it off after a failed or empty search.
@@ -119,8 +126,9 @@ Public Class frmObjAguardaRetornoCorreiosLista
     ''' as no records.
     ''' </summary>
     Private Function Localizar() As relObjAguardaCorreiosED()
+        Dim obj As ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient = Nothing
         Try
-            Dim obj As New ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnRelatorios"))
+            obj = New ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnRelatorios"))
 
             ZALVORO.CGpnGen.gSubSetaDadosSessao(obj)
 
@@ -128,6 +136,8 @@ Public Class frmObjAguardaRetornoCorreiosLista
             Return obj.listaObjetosAguardandoRetornoCorreios(New relObjAguardaCorreiosED)
         Catch ex As Exception
             FunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(obj)
         End Try
     End Function
 
