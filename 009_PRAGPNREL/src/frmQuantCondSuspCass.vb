@@ -9,8 +9,9 @@ Public Class frmQuantCondSuspCass
     End Sub
 
     Private Sub Pesquisa()
+        Dim svc As ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient = Nothing
         Try
-            Dim svc As New ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnRelatorios"))
+            svc = New ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnRelatorios"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(svc)
             Dim lRelQuant As New ZALVORO.GpnRelatoriosWS.relCondutoresSuspensosED
 
@@ -30,6 +31,8 @@ Public Class frmQuantCondSuspCass
             ' The original exception stays reachable as InnerException.
             Throw New Exception(ex.Message, ex)
 
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(svc)
         End Try
 
     End Sub
