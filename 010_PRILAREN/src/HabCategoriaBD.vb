@@ -4,7 +4,7 @@ Public Class HabCategoriaBD
 
     Public Sub baca()
 
-        Dim oRst As PRRecordSet
+        Dim oRst As PRRecordSet = Nothing
 
         Try
 
@@ -28,6 +28,8 @@ Public Class HabCategoriaBD
         Catch ex As Exception
 
             Throw New Exception(ex.Message, ex)
+        Finally
+            If oRst IsNot Nothing Then oRst.CloseRSet()
         End Try
 
     End Sub
@@ -39,11 +41,11 @@ Public Class HabCategoriaBD
     Public Function ListarDuasRodas() As List(Of HabCategoriaED)
 
         Dim oLista As New List(Of HabCategoriaED)
+        Dim oRst As PRRecordSet = Nothing
 
         Try
 
             Dim oEntidade As HabCategoriaED
-            Dim oRst As PRRecordSet
 
             Dim sSQL As String = ""
 
@@ -75,6 +77,12 @@ Public Class HabCategoriaBD
             ' partial list reaches the caller.
             Throw New Exception(ex.Message, ex)
 
+        Finally
+
+            If oRst IsNot Nothing Then
+                oRst.CloseRSet()
+            End If
+
         End Try
 
         ' When the loop adds nothing, the list comes back empty rather than Nothing.
@@ -85,11 +93,11 @@ Public Class HabCategoriaBD
     Public Function ListarQuatroRodas() As List(Of HabCategoriaED)
 
         Dim oLista As New List(Of HabCategoriaED)
+        Dim oRst As PRRecordSet = Nothing
 
         Try
 
             Dim oEntidade As HabCategoriaED
-            Dim oRst As PRRecordSet
 
             Dim sSQL As String = ""
             ' Same query as ListarDuasRodas but with tipo 2, the four-wheel group.
@@ -116,6 +124,12 @@ Public Class HabCategoriaBD
         Catch ex As Exception
 
             Throw New Exception(ex.Message, ex)
+
+        Finally
+
+            If oRst IsNot Nothing Then
+                oRst.CloseRSet()
+            End If
 
         End Try
 
