@@ -78,6 +78,8 @@ Public Class InfracaoBD
 
             oRst = goGeral.MDB.OpenPRRecordSet(sSQL, prTipoPRRecordset.prRSTypeDynamic)
 
+            Try
+
             oRst.MoveFirst()
 
             While Not oRst.EOF
@@ -93,6 +95,12 @@ Public Class InfracaoBD
                 oRst.MoveNext()
 
             End While
+
+            Finally
+
+                oRst.CloseRSet()
+
+            End Try
 
         Catch ex As Exception
 
