@@ -23,6 +23,12 @@ Public Class ResultadoBD
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
 
+        Finally
+
+            If rsResultado IsNot Nothing Then
+                rsResultado.CloseRSet()
+            End If
+
         End Try
 
         Return listaResult
@@ -48,8 +54,10 @@ Public Class ResultadoBD
 
         Finally
 
-            ' Runs after success and after failure, closing the recordset either way.
-            rsResultado.CloseRSet()
+            ' Runs after success and after failure, closing the recordset whenever it was opened.
+            If rsResultado IsNot Nothing Then
+                rsResultado.CloseRSet()
+            End If
 
         End Try
 
