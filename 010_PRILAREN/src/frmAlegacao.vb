@@ -86,6 +86,7 @@ Public Class frmAlegacao
         Try
             If Validar() Then
                 Dim WSAlegacao As New GpnAlegacaoWS.GpnAlegacaoRNImplClient(GetBind(), GetEndpointAddress("GpnAlegacao"))
+                Try
                 gSubSetaDadosSessao(WSAlegacao)
 
                 moAlegacaoED.alegacao = Me.prAlegacao.Text.Trim
@@ -108,6 +109,9 @@ Public Class frmAlegacao
 
                 Me.mbOK = True
                 Me.Close()
+                Finally
+                    CGpnGen.FechaCliente(WSAlegacao)
+                End Try
             End If
 
         Catch ex As Exception
