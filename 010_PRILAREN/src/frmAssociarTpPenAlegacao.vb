@@ -31,7 +31,7 @@ Public Class frmAssociarTpPenAlegacao
         Dim oAlegTipProcPenalidadeED As ZALVORO.GpnAlegacaoWS.alegacaoED()
         Dim oListaDirED() As ZALVORO.GpnAlegacaoWS.alegacaoTipoPenalidadeED
         Dim oAlegacaoTipoPenalidadeED As ZALVORO.GpnAlegacaoWS.alegacaoTipoPenalidadeED
-        Dim oGPNAlegacao As ZALVORO.GpnAlegacaoWS.GpnAlegacaoRNImplClient
+        Dim oGPNAlegacao As ZALVORO.GpnAlegacaoWS.GpnAlegacaoRNImplClient = Nothing
 
         Try
 
@@ -95,13 +95,15 @@ Public Class frmAssociarTpPenAlegacao
             ' Rethrown so that the caller handles the failure. The form is not shown when loading
             ' fails.
             Throw New Exception(ex.Message, ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oGPNAlegacao)
         End Try
 
     End Sub
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
 
-        Dim oGPNAlegTipProcPenal As ZALVORO.GpnAlegacaoWS.GpnAlegacaoRNImplClient
+        Dim oGPNAlegTipProcPenal As ZALVORO.GpnAlegacaoWS.GpnAlegacaoRNImplClient = Nothing
         Dim oTipoProcPenED As ZALVORO.GpnAlegacaoWS.tipoProcessoPenalidadeED
         Dim oAlegacaoED() As ZALVORO.GpnAlegacaoWS.alegacaoED
         Dim oListaDirED() As ZALVORO.GpnAlegacaoWS.alegacaoED
@@ -161,6 +163,8 @@ Public Class frmAssociarTpPenAlegacao
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oGPNAlegTipProcPenal)
         End Try
 
 
