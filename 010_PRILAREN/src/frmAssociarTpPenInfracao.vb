@@ -19,7 +19,7 @@ Public Class frmAssociarTpPenInfracao
     ''' Loads the links of this penalty type, fills the legal-basis combo and shows the form.
     ''' </summary>
     Public Sub CarregaForm(ByVal oTipoProcPenED As GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED)
-        Dim oGpnTipoProcessoPenalidadeRN As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient
+        Dim oGpnTipoProcessoPenalidadeRN As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient = Nothing
         Dim aoInfrTipPent() As GpnTipoProcessoPenalidadeWS.infracaoTipoPenalidadeED
         Dim oInfr As GpnTipoProcessoPenalidadeWS.infracaoTipoPenalidadeED
 
@@ -33,6 +33,7 @@ Public Class frmAssociarTpPenInfracao
             ' The filter object is blank, so the loop below has to split the result by penalty
             ' type.
             aoInfrTipPent = oGpnTipoProcessoPenalidadeRN.listaInfracoesAssociadas(New GpnTipoProcessoPenalidadeWS.infracaoTipoPenalidadeED, New GpnTipoProcessoPenalidadeWS.propriedadesLista())
+            CGpnGen.FechaCliente(oGpnTipoProcessoPenalidadeRN)
             ' If the service returns Nothing, the right list stays empty.
             If Not aoInfrTipPent Is Nothing Then
                 'Separação das infrações ja associadas ao tipo processo penalidade.
@@ -53,10 +54,12 @@ Public Class frmAssociarTpPenInfracao
             ' The same message is rethrown with the original as inner exception, so the caller
             ' decides how to report it.
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oGpnTipoProcessoPenalidadeRN)
         End Try
     End Sub
 
-    Private Sub prAmparoLegal_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub prAmparoLegal_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles prAmparoLegal.SelectedIndexChanged
         Try
             PrAssoc.ListaEsquerda.LimpaLista()
         Catch ex As Exception
@@ -89,7 +92,7 @@ Public Class frmAssociarTpPenInfracao
         Dim oItemEDRemovidos As List(Of Object)
         Dim aoInfrTipPentAdicionados() As GpnTipoProcessoPenalidadeWS.infracaoTipoPenalidadeED
         Dim aoInfrTipPentRemovidos() As GpnTipoProcessoPenalidadeWS.infracaoTipoPenalidadeED
-        Dim oGpnTipoProcessoPenalidadeRN As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient
+        Dim oGpnTipoProcessoPenalidadeRN As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient = Nothing
         Dim ni As Integer
         Try
             oItemEDAdicionados = New List(Of Object)
@@ -132,6 +135,8 @@ Public Class frmAssociarTpPenInfracao
             Me.Close()
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(oGpnTipoProcessoPenalidadeRN)
         End Try
     End Sub
 
