@@ -72,9 +72,10 @@ Public Class frmAutorizacao
     End Function
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim ws As GpnAutorizacaoWS.GpnAutorizacaoRNImplClient = Nothing
         Try
 
-            Dim ws As New GpnAutorizacaoWS.GpnAutorizacaoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnAutorizacao"))
+            ws = New GpnAutorizacaoWS.GpnAutorizacaoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnAutorizacao"))
 
             CGpnGen.gSubSetaDadosSessao(ws)
 
@@ -107,6 +108,8 @@ Public Class frmAutorizacao
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(ws)
         End Try
     End Sub
 
