@@ -7,10 +7,11 @@ Public Class frmAutosSemInstLista
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        Dim objRN As ZALVORO.GpnAutoInfrSemInstWS.GpnAutoInfrSemInstRNImplClient = Nothing
         Try
             ' The client uses the shared binding and the endpoint registered under
             ' "GpnAutoInfrSemInst".
-            Dim objRN As New ZALVORO.GpnAutoInfrSemInstWS.GpnAutoInfrSemInstRNImplClient(ZALVORO.CGpnGen.GetBind(), _
+            objRN = New ZALVORO.GpnAutoInfrSemInstWS.GpnAutoInfrSemInstRNImplClient(ZALVORO.CGpnGen.GetBind(), _
                                                                          ZALVORO.CGpnGen.GetEndpointAddress("GpnAutoInfrSemInst"))
             ' Session data is set on the client before lista is called, so the call is made with
             ' it.
@@ -44,6 +45,8 @@ Public Class frmAutosSemInstLista
             ' If loading fails, the permission and enable steps after the failing call are
             ' skipped.
             TrataErro(objException)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(objRN)
         End Try
     End Sub
 
@@ -58,6 +61,8 @@ Public Class frmAutosSemInstLista
 
                     If objED IsNot Nothing Then
                         prLstAutoInfr.AddElemento(objED, True)
+                        prLstAutoInfr.ItemMenu("btnDetalhes").Enabled = prLstAutoInfr.ContaItens() > 0
+                        prLstAutoInfr.ItemMenu("btnEditar").Enabled = prLstAutoInfr.ContaItens() > 0
                     End If
 
                 Case "btnDetalhes"
