@@ -15,7 +15,7 @@ Partial Public Class frmCadastroTexto
                 goGeral.FunGen.Aviso("O tipo de texto deve ser informado.", ddlTipoTexto)
                 Return False
             End If
-            If txtDescricao.Text = String.Empty Then
+            If txtDescricao.Text.Trim = String.Empty Then
                 goGeral.FunGen.Aviso("A descrição deve ser informado.", txtDescricao)
                 Return False
             End If
@@ -90,7 +90,7 @@ Partial Public Class frmCadastroTexto
         Try
             goMontaCombo.MontaComboTipoTexto(ddlTipoTexto)
             ddlTipoTexto.ValueCol = 1
-            mTextoED = oTextoED
+            mTextoED = New GpnTextoWS.textoED
             ' moTextoED keeps the object passed in, because mTextoED is later replaced by the
             ' service result and the link id is read from the original.
             moTextoED = oTextoED
