@@ -91,8 +91,10 @@ Public Class frmCancelaRecohimentoCnh
     End Sub
 
     Private Sub PrOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOk.OKClick
+        Dim gSrvWs As GpnCnhWS.GpnCnhRNImplClient = Nothing
         Try
-            Dim gSrvWs = New GpnCnhWS.GpnCnhRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnCnh"))
+            If Not ValidarCampos() Then Exit Sub
+            gSrvWs = New GpnCnhWS.GpnCnhRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnCnh"))
             CGpnGen.gSubSetaDadosSessao(gSrvWs)
 
             '--
@@ -118,10 +120,13 @@ Public Class frmCancelaRecohimentoCnh
                 End Try
             Next
 
+            CGpnGen.FechaCliente(gSrvWs)
+
             txtResultado.Text = Resultado
             ' Index 1 is the Resultados tab.
             tbcSolicitacaoEvtAuto.SelectedIndex = 1
         Catch ex As Exception
+            If gSrvWs IsNot Nothing Then gSrvWs.Abort()
             CFunGen.TrataErro(ex)
         End Try
     End Sub
