@@ -81,9 +81,9 @@ Public Class frmCancelarJulgamento
     End Function
     Private Function ValidaJulgamentoPodeCancelar() As Boolean
 
+        Dim loDefer As GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient = Nothing
         Try
 
-            Dim loDefer As GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient
             loDefer = New GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
             CGpnGen.gSubSetaDadosSessao(loDefer)
 
@@ -131,14 +131,18 @@ Public Class frmCancelarJulgamento
 
             Throw New Exception(ex.Message, ex)
 
+        Finally
+
+            CGpnGen.FechaCliente(loDefer)
+
         End Try
 
     End Function
     Private Function ValidaJulgamentoReveliaPodeCancelar() As Boolean
 
+        Dim loDefer As GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient = Nothing
         Try
 
-            Dim loDefer As GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient
             loDefer = New GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
             CGpnGen.gSubSetaDadosSessao(loDefer)
 
@@ -155,6 +159,10 @@ Public Class frmCancelarJulgamento
 
             Throw New Exception(ex.Message, ex)
 
+        Finally
+
+            CGpnGen.FechaCliente(loDefer)
+
         End Try
 
     End Function
@@ -168,9 +176,9 @@ Public Class frmCancelarJulgamento
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
+        Dim loCmb As ZALVORO.GpnMotivoCancelamentoJulgamentoWS.GpnMotivoCancelamentoJulgamentoRNImplClient = Nothing
         Try
 
-            Dim loCmb As ZALVORO.GpnMotivoCancelamentoJulgamentoWS.GpnMotivoCancelamentoJulgamentoRNImplClient
             loCmb = New ZALVORO.GpnMotivoCancelamentoJulgamentoWS.GpnMotivoCancelamentoJulgamentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoCancelamentoJulgamento"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(loCmb)
 
@@ -211,6 +219,10 @@ Public Class frmCancelarJulgamento
         Catch ex As Exception
 
             Throw New Exception(ex.Message, ex)
+
+        Finally
+
+            ZALVORO.CGpnGen.FechaCliente(loCmb)
 
         End Try
 
@@ -342,10 +354,15 @@ Public Class frmCancelarJulgamento
     End Function
     Private Function CancelamentoJulgRevelia() As Boolean
 
+        Dim loJulg As ZALVORO.GpnJulgamentoWS.GpnJulgamentoRNImplClient = Nothing
         Try
 
+            If prMotivoCanc.SelectedIndex < 0 Then
+                goGeral.FunGen.Aviso("Campo Motivo Cancelamento deve ser informado.", Nothing)
+                Return False
+            End If
+
             Dim loED As New ZALVORO.GpnJulgamentoWS.julgamentoED
-            Dim loJulg As ZALVORO.GpnJulgamentoWS.GpnJulgamentoRNImplClient
             loJulg = New ZALVORO.GpnJulgamentoWS.GpnJulgamentoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnJulgamento"))
             CGpnGen.gSubSetaDadosSessao(loJulg)
 
@@ -366,6 +383,10 @@ Public Class frmCancelarJulgamento
         Catch ex As Exception
 
             Throw New Exception(ex.Message, ex)
+
+        Finally
+
+            CGpnGen.FechaCliente(loJulg)
 
         End Try
 
