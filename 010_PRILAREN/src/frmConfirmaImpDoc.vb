@@ -37,6 +37,7 @@ Public Class frmConfirmaImpDoc
                 Dim GpnDocumentoArmazenadoRNClient As ZALVORO.GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient
                 ' One client, carrying the session data, is reused for every row.
                 GpnDocumentoArmazenadoRNClient = New ZALVORO.GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnDocumentoArmazenado"))
+                Try
                 ZALVORO.CGpnGen.gSubSetaDadosSessao(GpnDocumentoArmazenadoRNClient)
 
                 Dim GpnDocumentoArmazenadoED As New ZALVORO.GpnDocumentoArmazenadoWS.documentoArmazenadoED
@@ -81,6 +82,10 @@ Public Class frmConfirmaImpDoc
                     End If
 
                 Next
+
+                Finally
+                    ZALVORO.CGpnGen.FechaCliente(GpnDocumentoArmazenadoRNClient)
+                End Try
 
             Else
 
