@@ -25,6 +25,7 @@ Public Class frmConsultaFluxoTpProcPen
             Dim propLista As New ZALVORO.GpnTipoProcessoPenalidadeWS.propriedadesLista()
 
             Dim listaRetorno As ZALVORO.GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED() = ws.lista(ED, propLista)
+            ZALVORO.CGpnGen.FechaCliente(ws)
             If listaRetorno IsNot Nothing Then
                 For Each i As ZALVORO.GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED In listaRetorno
                     ' Inactive types stay selectable; only their description gets the " (INATIVO)"
@@ -52,8 +53,9 @@ Public Class frmConsultaFluxoTpProcPen
     End Sub
 
     Private Sub btnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocalizar.Click
+        Dim ws As ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient = Nothing
         Try
-            Dim ws As New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidadeEvento"))
+            ws = New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidadeEvento"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(ws)
             Dim tipoProcPenalidadeED As New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.tipoProcessoPenalidadeED()
             Dim propLista As New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.propriedadesLista()
@@ -68,6 +70,7 @@ Public Class frmConsultaFluxoTpProcPen
             Dim itemXRota = 560
 
             ' The panel is emptied first, so an attempt without a selection also leaves it blank.
+            LiberaControlesPainel()
             Panel1.Controls.Clear()
             If cmbTpProcPenalidade.SelectedItem IsNot Nothing Then
                 tipoProcPenalidadeED.codTpProcPenl = cmbTpProcPenalidade.SelectedItem.codTpProcPenl
@@ -158,7 +161,15 @@ Public Class frmConsultaFluxoTpProcPen
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(ws)
         End Try
+    End Sub
+
+    Private Sub LiberaControlesPainel()
+        For i As Integer = Panel1.Controls.Count - 1 To 0 Step -1
+            Panel1.Controls(i).Dispose()
+        Next
     End Sub
 
     Private Sub btnFechar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFechar.Click
@@ -183,6 +194,7 @@ Public Class frmConsultaFluxoTpProcPen
     Private Sub cmbTpProcPenalidade_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTpProcPenalidade.SelectedIndexChanged
         Try
             ' A new selection discards the flow drawn for the previous type.
+            LiberaControlesPainel()
             Panel1.Controls.Clear()
         Catch ex As Exception
             CFunGen.TrataErro(ex)
