@@ -18,7 +18,11 @@ Public Class frmConsultaProcessosArquivamento
             prListaArquivamento.ItemMenu("btnArquivamento").TemPermissao = goGeral.PossuiPerm("GPD", "REQ-ARQ-CS", "I", Nothing)
 
             'Método para montar a combo de tipo de rocesso para arquivamento.
-            MontaChkBoxTiposProcesso()
+            Try
+                MontaChkBoxTiposProcesso()
+            Catch Exc As Exception
+                TrataErro(Exc)
+            End Try
 
             If goGeral.MTM.setor.ToString.Equals("CPM") Then
                 ' These keys must match the column Name values set in the designer.
