@@ -78,6 +78,7 @@ Public Class frmDetalhesProcesso
 
             'Recupera detalhes retornando a lista de etapas com ordenocao pelas etapapas 
             Dim loDetProcesso() As GpnDetalhesProcessoPenalidadeWS.detalhesProcessoPenalidadeED = loService.listaDetalhesProcessoOrdenadoPorEtapa(loEdToSend, False)
+            CGpnGen.FechaCliente(loService)
 
             'Verifica se processo foi carregado corretamente
             If Not loDetProcesso Is Nothing Then
@@ -241,6 +242,9 @@ Public Class frmDetalhesProcesso
             If e.Action = TreeViewAction.ByMouse Then
 
                 'Limpa o painel
+                For i As Integer = pnlBase.Controls.Count - 1 To 0 Step -1
+                    pnlBase.Controls(i).Dispose()
+                Next
                 pnlBase.Controls.Clear()
                 lblEventoAtual.Text = String.Empty
                 lblEventoCancelado.Text = String.Empty
@@ -341,6 +345,7 @@ Public Class frmDetalhesProcesso
                                 Else
                                     loAndProcEd = CType(e.Node.Tag, GpnDetalhesProcessoPenalidadeWS.andamentoProcessoED)
                                 End If
+                                CGpnGen.FechaCliente(loService)
 
                                 'Verifica a etapa 1
                                 'INCLUSAO ETAPA 1
@@ -511,6 +516,7 @@ Public Class frmDetalhesProcesso
                                             ' The query runs before the null checks below, so it
                                             ' is made even when there is no judgement to show.
                                             loEdRet = loServiceProc.consultaSimples(loEdSend)
+                                            CGpnGen.FechaCliente(loServiceProc)
                                             If Not loAndProcEd.detalhesResultadoED Is Nothing Then
                                                 If Not loAndProcEd.detalhesResultadoED.julgamentoED Is Nothing Then
 
@@ -675,7 +681,11 @@ Public Class frmDetalhesProcesso
                                                                         ' The width follows the type-specific control, and
                                                                         ' Top puts the note 20 pixels below it. Both rely on
                                                                         ' that control's size before it is docked Fill.
-                                                                        loPTbObServacao.Size = New Size(CType(lEtapa3, UserControl).Width - 20, loPTbObServacao.Height + loPTbObServacao.Height + loPTbObServacao.Height)
+                                                                        If lEtapa3 Is Nothing = False Then
+                                                                            loPTbObServacao.Size = New Size(CType(lEtapa3, UserControl).Width - 20, loPTbObServacao.Height + loPTbObServacao.Height + loPTbObServacao.Height)
+                                                                        Else
+                                                                            loPTbObServacao.Size = New Size(pnlBase.Width - 20, loPTbObServacao.Height + loPTbObServacao.Height + loPTbObServacao.Height)
+                                                                        End If
 
                                                                         If lEtapa3 Is Nothing = False Then
                                                                             loPTbObServacao.Top = CType(lEtapa3, UserControl).Top + CType(lEtapa3, UserControl).Height + 20
@@ -844,6 +854,7 @@ Public Class frmDetalhesProcesso
                                             ' first item's valorNum converted to Integer, so at
                                             ' least one item is expected.
                                             loEdRet = loServiceProc.consultaSimples(loEdSend)
+                                            CGpnGen.FechaCliente(loServiceProc)
 
                                             Dim lloEventoEty As GpnDetalhesProcessoPenalidadeWS.andamentoProcessoED = loAndProcEd
                                             Dim lInfoMed As New ucDetalhesInfoMedica(loEdRet.individuoKgid251ED.k251Nome, CInt(lloEventoEty.detalhesResultadoED.valorCampoLista(0).valorNum), loEdRet.codIndivKgid251)
@@ -856,7 +867,7 @@ Public Class frmDetalhesProcesso
                                             ' More than one item opens the email consultation
                                             ' control. With one item or none, a fixed message is
                                             ' shown instead.
-                                            If loAndProcEd.detalhesResultadoED.valorCampoLista.Length > 1 Then
+                                            If Not loAndProcEd.detalhesResultadoED.valorCampoLista Is Nothing AndAlso loAndProcEd.detalhesResultadoED.valorCampoLista.Length > 1 Then
                                                 Dim lucPenEmailConsulta As New ucEmailConsulta(loAndProcEd.detalhesResultadoED.valorCampoLista)
                                                 lucPenEmailConsulta.Dock = DockStyle.Fill
                                                 pnlBase.Controls.Add(lucPenEmailConsulta)
@@ -971,6 +982,7 @@ Public Class frmDetalhesProcesso
                                             loEdSend.codProcessoPenalidadeSpecified = True
 
                                             loEdRet = loServiceProc.consultaSimples(loEdSend)
+                                            CGpnGen.FechaCliente(loServiceProc)
 
                                             If Not loAndProcEd.detalhesResultadoED Is Nothing Then
                                                 If Not loAndProcEd.detalhesResultadoED.julgamentoED Is Nothing Then
@@ -1128,6 +1140,7 @@ Public Class frmDetalhesProcesso
                                             loEdSend.codProcessoPenalidadeSpecified = True
 
                                             loEdRet = loServiceProc.consultaSimples(loEdSend)
+                                            CGpnGen.FechaCliente(loServiceProc)
 
                                             If Not loAndProcEd.detalhesResultadoED Is Nothing Then
                                                 If Not loAndProcEd.detalhesResultadoED.julgamentoED Is Nothing Then
@@ -1505,7 +1518,11 @@ Public Class frmDetalhesProcesso
 
 
             'Chama o servico de consulta
-            loEdRet = loService.consultaSimples(loEdSend)
+            Try
+                loEdRet = loService.consultaSimples(loEdSend)
+            Finally
+                CGpnGen.FechaCliente(loService)
+            End Try
 
             ' The flag is True for case types 9 and 10. moEhAutomatico carries what the
             ' constructor found about event 101.
