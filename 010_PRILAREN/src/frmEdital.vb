@@ -11,10 +11,11 @@ Public Class frmEdital
 
         ' Add any initialization after the InitializeComponent() call.
 
+        Dim gpnEditalRN As GpnEditalRNImplClient = Nothing
         Try
             If editalED IsNot Nothing Then
 
-                Dim gpnEditalRN As GpnEditalRNImplClient = New GpnEditalRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnEdital"))
+                gpnEditalRN = New GpnEditalRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnEdital"))
                 CGpnGen.gSubSetaDadosSessao(gpnEditalRN)
                 ' The argument is replaced by the service's detailed record.
                 editalED = gpnEditalRN.consultaDetalhesEdital(editalED)
@@ -64,6 +65,8 @@ Public Class frmEdital
         Catch ex As Exception
             ' Fields filled before a failure keep their values.
             Call TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(gpnEditalRN)
         End Try
     End Sub
 End Class
