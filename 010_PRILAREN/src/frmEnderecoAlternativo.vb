@@ -98,6 +98,7 @@ Public Class frmEnderecoAlternativo
             Dim loED As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED
 
             loED = moRN.consulta(EnderecoED)
+            ZALVORO.CGpnGen.FechaCliente(moRN)
             If Not loED Is Nothing Then
                 prEndereco.Text = loED.endereco
                 prMunicipio.Text = loED.municipio
@@ -110,6 +111,7 @@ Public Class frmEnderecoAlternativo
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             CFunGen.TrataErro(ex)
         End Try
 
@@ -152,7 +154,9 @@ Public Class frmEnderecoAlternativo
 
                     ' ValidaDados has already ensured the CEP is non-empty and 8 characters long
                     ' before PreencheED converts it.
-                    mEnderecoAlternativoED = moRN.inclui(PreencheED)
+                    Dim loNovoED As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED = PreencheED()
+                    If Not loNovoED Is Nothing Then mEnderecoAlternativoED = moRN.inclui(loNovoED)
+                    ZALVORO.CGpnGen.FechaCliente(moRN)
 
                     If Not mEnderecoAlternativoED Is Nothing Then
                         goGeral.FunGen.Aviso("Endereço Alternativo incluído com sucesso.", Nothing)
