@@ -44,9 +44,10 @@ Public Class frmEtapa
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
 
+        Dim oCampanhaWS As GpnEtapaWS.GpnEtapaRNImplClient = Nothing
         Try
             If valida() Then
-                Dim oCampanhaWS As New GpnEtapaWS.GpnEtapaRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnEtapa"))
+                oCampanhaWS = New GpnEtapaWS.GpnEtapaRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnEtapa"))
                 CGpnGen.gSubSetaDadosSessao(oCampanhaWS)
 
                 moEtapaED.codEtapa = CInt(prCodigo.Text.Trim())
@@ -74,6 +75,8 @@ Public Class frmEtapa
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(oCampanhaWS)
         End Try
 
     End Sub
@@ -86,7 +89,7 @@ Public Class frmEtapa
                 Return False
             End If
 
-            If prDescricao.Text = "" Then
+            If prDescricao.Text.Trim() = "" Then
                 goGeral.FunGen.Aviso("Campo descrição é obrigatório.", prDescricao)
                 Return False
             End If
