@@ -23,8 +23,8 @@ Public Class frmEvento
                     Me.Text = "Novo Evento"
                     prOperador.Visible = False
                     prUltimaAlteracao.Visible = False
-                    goGeral.ShowForm(Me, True)
                     rbExecAutomaticaS.Checked = True
+                    goGeral.ShowForm(Me, True)
                 Case "A"
                     Me.Text = "Editar Evento"
                     prCodigo.ReadOnly = True
@@ -57,8 +57,9 @@ Public Class frmEvento
     End Sub
 
     Private Sub CarregaCombo()
+        Dim oclient As ZALVORO.GpnEtapaWS.GpnEtapaRNImplClient = Nothing
         Try
-            Dim oclient As New ZALVORO.GpnEtapaWS.GpnEtapaRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEtapa"))
+            oclient = New ZALVORO.GpnEtapaWS.GpnEtapaRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEtapa"))
 
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oclient)
 
@@ -67,6 +68,7 @@ Public Class frmEvento
 
 
             Dim result As ZALVORO.GpnEtapaWS.etapaED() = oclient.lista(etapa, propsLista)
+            ZALVORO.CGpnGen.FechaCliente(oclient)
             ' If the service returns no stages, the list stays empty, and Validar then blocks
             ' saving.
             prEtapa.Clear()
@@ -75,15 +77,17 @@ Public Class frmEvento
                 prEtapa.DisplayMember = "descricao"
             End If
         Catch ex As Exception
+            If oclient IsNot Nothing Then oclient.Abort()
             CFunGen.TrataErro(ex)
         End Try
     End Sub
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As EventArgs) Handles prOk.OKClick
+        Dim client As ZALVORO.GpnEventoWS.GpnEventoRNImplClient = Nothing
         Try
             If Validar() Then
 
-                Dim client As New ZALVORO.GpnEventoWS.GpnEventoRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEvento"))
+                client = New ZALVORO.GpnEventoWS.GpnEventoRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEvento"))
                 ZALVORO.CGpnGen.gSubSetaDadosSessao(client)
 
                 moEvento.codEvento = prCodigo.Text.Trim()
@@ -112,10 +116,12 @@ Public Class frmEvento
 
                 End If
 
+                ZALVORO.CGpnGen.FechaCliente(client)
                 mbOK = True
                 Me.Close()
             End If
         Catch ex As Exception
+            If client IsNot Nothing Then client.Abort()
             CFunGen.TrataErro(ex)
         End Try
     End Sub
@@ -155,8 +161,8 @@ Public Class frmEvento
         prCodigo.Text = moEvento.codEvento
         prDescricao.Text = moEvento.descricao
         prSituacao.Text = IIf(moEvento.indAtivo = "S", "Ativo", "Inativo")
-        ' If indExecAutomatica is neither "S" nor "N", both options stay unchecked until the user
-        ' picks one.
+        ' If indExecAutomatica is neither "S" nor "N", both options are unchecked here; a new event
+        ' then gets "S" checked by CarregaForm.
         rbExecAutomaticaS.Checked = IIf(moEvento.indExecAutomatica = "S", True, False)
         rbExecAutomaticaN.Checked = IIf(moEvento.indExecAutomatica = "N", True, False)
         If Not moEvento.etapaED Is Nothing Then
