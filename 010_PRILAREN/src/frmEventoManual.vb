@@ -80,7 +80,7 @@ Public Class frmEventoManual
 
         Dim lex As Exception
         Dim andamentoEventoED As andamentoProcessoED
-        Dim consultaProcessoPenalidadeWS As GpnProcessoPenalidadeRNImplClient
+        Dim consultaProcessoPenalidadeWS As GpnProcessoPenalidadeRNImplClient = Nothing
 
         Try
 
@@ -106,6 +106,8 @@ Public Class frmEventoManual
         Catch ex As Exception
             lex = ex
             Throw New Exception(lex.Message, lex)
+        Finally
+            CGpnGen.FechaCliente(consultaProcessoPenalidadeWS)
         End Try
 
     End Sub
@@ -201,7 +203,7 @@ Public Class frmEventoManual
         Dim mex As Exception
         Dim andamentoED As GpnProcessoPenalidadeWS.andamentoProcessoED
         Dim andamentoEventoED As GpnProcessoPenalidadeWS.andamentoProcessoED
-        Dim incluiProcessoPenalidadeWS As GpnProcessoPenalidadeRNImplClient
+        Dim incluiProcessoPenalidadeWS As GpnProcessoPenalidadeRNImplClient = Nothing
 
         Try
 
@@ -259,6 +261,8 @@ Public Class frmEventoManual
         Catch ex As Exception
             mex = ex
             Throw New Exception(mex.Message, mex)
+        Finally
+            CGpnGen.FechaCliente(incluiProcessoPenalidadeWS)
         End Try
 
     End Sub
