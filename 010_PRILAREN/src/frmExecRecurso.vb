@@ -25,19 +25,23 @@ Public Class frmExecRecurso
             Me.Text = IIf(moJulgamento Is Nothing, "Execução", "Alteração do Julgamento") & " de Recurso de PSDD " & iInstancia & "ª Instância [" & lNroReq & "]"
 
             Dim poGpnRecursoRN As New ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
-            ZALVORO.CGpnGen.gSubSetaDadosSessao(poGpnRecursoRN)
+            Try
+                ZALVORO.CGpnGen.gSubSetaDadosSessao(poGpnRecursoRN)
 
-            Dim Ped As New ZALVORO.GpnDefesaRecursoWS.defesaRecursoED
-            Ped.codProcessoPenalidade = moPpED.codProcessoPenalidade
-            ' The Specified flags must be True, or the service call leaves these fields out of the
-            ' request.
-            Ped.codProcessoPenalidadeSpecified = True
-            ' The check asks for the level after the one passed in, e.g. instance 1 is sent as 2.
-            Ped.codGddTpDefesaRecurso = CShort(iInstancia + 1)
-            Ped.codGddTpDefesaRecursoSpecified = True
-            ' This runs before the dialog opens, so a failed check throws to the caller and no
-            ' dialog appears.
-            Ped = poGpnRecursoRN.validaCondicoesParaJulgar(Ped)
+                Dim Ped As New ZALVORO.GpnDefesaRecursoWS.defesaRecursoED
+                Ped.codProcessoPenalidade = moPpED.codProcessoPenalidade
+                ' The Specified flags must be True, or the service call leaves these fields out of the
+                ' request.
+                Ped.codProcessoPenalidadeSpecified = True
+                ' The check asks for the level after the one passed in, e.g. instance 1 is sent as 2.
+                Ped.codGddTpDefesaRecurso = CShort(iInstancia + 1)
+                Ped.codGddTpDefesaRecursoSpecified = True
+                ' This runs before the dialog opens, so a failed check throws to the caller and no
+                ' dialog appears.
+                Ped = poGpnRecursoRN.validaCondicoesParaJulgar(Ped)
+            Finally
+                ZALVORO.CGpnGen.FechaCliente(poGpnRecursoRN)
+            End Try
 
             goGeral.ShowForm(Me, True)
             ' True only when the OK handler ran the appeal successfully. Cancel leaves it False.
