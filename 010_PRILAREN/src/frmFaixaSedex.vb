@@ -124,6 +124,10 @@ Public Class frmFaixaSedex
 
             JalsaRia.CFunGen.TrataErro(ex)
 
+        Finally
+
+            FechaCliente(mFaixeSedexRN)
+
         End Try
     End Sub
 
