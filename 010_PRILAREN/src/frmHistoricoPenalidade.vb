@@ -148,7 +148,12 @@ Public Class frmHistoricoPenalidade
                 ' its Specified flag is True.
                 .codProcessoPenalidadeSpecified = True
             End With
-            Dim oAndamentosEDArray() As historicoProcessoED = diCTX.listaHistoricoProcesso(poProcessoPenalidadeED)
+            Dim oAndamentosEDArray() As historicoProcessoED = Nothing
+            Try
+                oAndamentosEDArray = diCTX.listaHistoricoProcesso(poProcessoPenalidadeED)
+            Finally
+                FechaCliente(diCTX)
+            End Try
 
             If Not oAndamentosEDArray Is Nothing Then
                 If oAndamentosEDArray.Length > 0 Then
@@ -271,7 +276,12 @@ Public Class frmHistoricoPenalidade
                     .codProcessoPenalidadeSpecified = True
                 End With
 
-                Dim oVinculados As rgpnProcVincCassacaoED() = diCTX.listaDetalhesProcVinculadosCassacao(poProcessoPenalidadeED)
+                Dim oVinculados As rgpnProcVincCassacaoED() = Nothing
+                Try
+                    oVinculados = diCTX.listaDetalhesProcVinculadosCassacao(poProcessoPenalidadeED)
+                Finally
+                    FechaCliente(diCTX)
+                End Try
 
                 If Not oVinculados Is Nothing Then
                     If Not oVinculados Is Nothing Then
