@@ -63,14 +63,19 @@ Public Class frmLiberarCumprimentoPena
                 oOperacaoED.cumprimentoCondutorED.motivo = ucCumprimento.Motivo
 
                 Using oEvento As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
-                    ' Session data is applied to this client before the operation is sent.
-                    CGpnGen.gSubSetaDadosSessao(oEvento)
-                    oEvento.executaOperacao(oOperacaoED)
-                    ' This is set only after executaOperacao returns. If the call throws, it
-                    ' reaches TrataErro with mbOK False and the form still open.
-                    Me.mbOK = True
-                    goGeral.FunGen.Aviso("Cumprimento Pena liberado com sucesso.", Nothing)
-                    Me.Close()
+                    Try
+                        ' Session data is applied to this client before the operation is sent.
+                        CGpnGen.gSubSetaDadosSessao(oEvento)
+                        oEvento.executaOperacao(oOperacaoED)
+                        ' This is set only after executaOperacao returns. If the call throws, it
+                        ' reaches TrataErro with mbOK False and the form still open.
+                        Me.mbOK = True
+                        goGeral.FunGen.Aviso("Cumprimento Pena liberado com sucesso.", Nothing)
+                        Me.Close()
+                    Catch
+                        oEvento.Abort()
+                        Throw
+                    End Try
                 End Using
             ElseIf msFuncao.Equals("ANT") Then
                 Dim oPenalidade As New GpnCumprimentoCondutorWS.processoPenalidadeED
@@ -89,7 +94,12 @@ Public Class frmLiberarCumprimentoPena
 
                 Using oEvento As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
                     CGpnGen.gSubSetaDadosSessao(oEvento)
-                    oEvento.executaOperacao(oOperacaoED)
+                    Try
+                        oEvento.executaOperacao(oOperacaoED)
+                    Catch
+                        oEvento.Abort()
+                        Throw
+                    End Try
                     Me.mbOK = True
                     goGeral.FunGen.Aviso("Cumprimento Pena antecipado com sucesso.", Nothing)
                     Me.Close()
