@@ -63,12 +63,22 @@ Public Class frmListaAlegacao
                     If prLista.ItemEDSelecionado IsNot Nothing Then
                         If MsgBox("A Alegação será desativada. Confirma?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
                             Dim ClienteWS As New GpnAlegacaoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnAlegacao"))
+                            Try
                             gSubSetaDadosSessao(ClienteWS)
                             EDAlegacao = prLista.ItemEDSelecionado
                             ' The flag is set locally so the refreshed row shows "Inativo".
                             ' HabilitarBotoes then turns off edit and deactivate for that row.
+                            Dim sIndAtivo As String = EDAlegacao.indAtivo
                             EDAlegacao.indAtivo = "N"
-                            ClienteWS.desativa(EDAlegacao)
+                            Try
+                                ClienteWS.desativa(EDAlegacao)
+                            Catch
+                                EDAlegacao.indAtivo = sIndAtivo
+                                Throw
+                            End Try
+                            Finally
+                                CGpnGen.FechaCliente(ClienteWS)
+                            End Try
 
                             prLista.AtualizaElemento(EDAlegacao, prLista.LinhaSelecionada, True)
                             HabilitarBotoes()
@@ -91,6 +101,8 @@ Public Class frmListaAlegacao
                 miContinuacao = 0
             End If
             Dim ClienteWS As New GpnAlegacaoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnAlegacao"))
+            Dim edsAlegacao As alegacaoED()
+            Try
             gSubSetaDadosSessao(ClienteWS)
 
             Dim propriedadesLista As New propriedadesLista
@@ -100,7 +112,10 @@ Public Class frmListaAlegacao
             ' An empty filter lists every record, since this screen has no criteria panel.
             Dim alegacaoEDFiltro As New alegacaoED
 
-            Dim edsAlegacao As alegacaoED() = ClienteWS.lista(alegacaoEDFiltro, propriedadesLista)
+            edsAlegacao = ClienteWS.lista(alegacaoEDFiltro, propriedadesLista)
+            Finally
+                CGpnGen.FechaCliente(ClienteWS)
+            End Try
             If edsAlegacao IsNot Nothing Then
                 prLista.AddElemento(edsAlegacao, True)
                 ' The offset grows by the page size, not by the rows received. For example, it
