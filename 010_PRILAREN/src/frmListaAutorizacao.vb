@@ -99,6 +99,9 @@ Public Class frmListaAutorizacao
         Catch ex As Exception
             CFunGen.TrataErro(ex)
 
+        Finally
+            FechaCliente(oRN)
+
         End Try
 
 
@@ -144,6 +147,9 @@ Public Class frmListaAutorizacao
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+
+        Finally
+            FechaCliente(oRN)
 
         End Try
 
