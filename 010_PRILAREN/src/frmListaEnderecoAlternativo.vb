@@ -24,6 +24,7 @@ Public Class frmListaEnderecoAlternativo
     End Sub
 
     Private Sub prListaEnderecoAlternativo_BotaoLocalizarEnvia() Handles prListaEnderecoAlternativo.BotaoLocalizarEnvia
+        Dim lorefGpnEnderecoAlternativoRNImpl As ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient = Nothing
         Try
             Dim laEnderecos() As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED
             Dim loEnd As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED
@@ -32,7 +33,7 @@ Public Class frmListaEnderecoAlternativo
             ' rows.
             prListaEnderecoAlternativo.LimpaLista()
 
-            Dim lorefGpnEnderecoAlternativoRNImpl As New ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient( _
+            lorefGpnEnderecoAlternativoRNImpl = New ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient( _
                 ZALVORO.CGpnGen.GetBind, _
                 ZALVORO.CGpnGen.GetEndpointAddress("GpnEnderecoAlternativo"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(lorefGpnEnderecoAlternativoRNImpl)
@@ -63,6 +64,8 @@ Public Class frmListaEnderecoAlternativo
         Catch Exception As Exception
             ' The message is kept and the original is passed as the inner exception.
             Throw New Exception(Exception.Message, Exception)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(lorefGpnEnderecoAlternativoRNImpl)
         End Try
     End Sub
 
@@ -145,9 +148,10 @@ Public Class frmListaEnderecoAlternativo
     End Sub
 
     Private Sub Desativar()
+        Dim lorefGpnEnderecoAlternativoRNImpl As ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient = Nothing
         Try
             Dim loEnd As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED
-            Dim lorefGpnEnderecoAlternativoRNImpl As New ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient( _
+            lorefGpnEnderecoAlternativoRNImpl = New ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient( _
                 ZALVORO.CGpnGen.GetBind, _
                 ZALVORO.CGpnGen.GetEndpointAddress("GpnEnderecoAlternativo"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(lorefGpnEnderecoAlternativoRNImpl)
@@ -162,6 +166,8 @@ Public Class frmListaEnderecoAlternativo
             End If
         Catch Exception As Exception
             CFunGen.TrataErro(Exception)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(lorefGpnEnderecoAlternativoRNImpl)
         End Try
     End Sub
 
@@ -170,6 +176,7 @@ Public Class frmListaEnderecoAlternativo
             Dim loFrm As frmEnderecoAlternativo
             loFrm = New frmEnderecoAlternativo(prListaEnderecoAlternativo.ItemEDSelecionado)
             loFrm.ShowDialog()
+            loFrm.Dispose()
         Catch Exception As Exception
             CFunGen.TrataErro(Exception)
         End Try
@@ -181,6 +188,7 @@ Public Class frmListaEnderecoAlternativo
             Dim loEnd As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED
 
             loEnd = loFrm.CarregaForm()
+            loFrm.Dispose()
 
             ' Nothing adds no row.
             If Not loEnd Is Nothing Then
