@@ -64,8 +64,16 @@ Public Class frmListaEtapa
                         vEtapa = prLista.LinhaSelecionada(0).Tag
                         ' The row is marked "N" before sending, so the refreshed row shows
                         ' "Inativa" and Editar/Desativar become disabled.
+                        Dim sAtivoAnt = vEtapa.indAtivo
                         vEtapa.indAtivo = "N"
-                        MTM.desativa(vEtapa)
+                        Try
+                            MTM.desativa(vEtapa)
+                        Catch
+                            vEtapa.indAtivo = sAtivoAnt
+                            Throw
+                        Finally
+                            FechaCliente(MTM)
+                        End Try
                         prLista.AtualizaElemento(vEtapa, prLista.LinhaSelecionada, True)
                         HabilitarBotoes()
                     End If
@@ -97,7 +105,12 @@ Public Class frmListaEtapa
             lst.ordenacao(0).crescente = True
 
             Dim temp As New ZALVORO.GpnEtapaWS.etapaED
-            Dim vListaEtapas As ZALVORO.GpnEtapaWS.etapaED() = MTM.lista(temp, lst)
+            Dim vListaEtapas As ZALVORO.GpnEtapaWS.etapaED()
+            Try
+                vListaEtapas = MTM.lista(temp, lst)
+            Finally
+                FechaCliente(MTM)
+            End Try
             If vListaEtapas Is Nothing = False Then
                 prLista.AddElemento(vListaEtapas, True)
                 prLista.AjustaColunas()
