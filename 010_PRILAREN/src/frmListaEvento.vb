@@ -54,14 +54,24 @@ Public Class frmListaEvento
                 Case "btnExcluir"
                     If MsgBox("O Evento será desativada. Confirma?", vbQuestion + vbYesNo + vbDefaultButton2) = vbYes Then
                         Dim goEvento As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
-                        CGpnGen.gSubSetaDadosSessao(goEvento)
-                        oEvento = prLista.LinhaSelecionada(0).Tag
-                        ' The flag is set locally so the refreshed row shows Inativa, and
-                        ' HabilitarBotoes then disables Edit and Desativar.
-                        oEvento.indAtivo = "N"
-                        goEvento.desativa(oEvento)
-                        prLista.AtualizaElemento(oEvento, prLista.LinhaSelecionada, True)
-                        HabilitarBotoes()
+                        Try
+                            CGpnGen.gSubSetaDadosSessao(goEvento)
+                            oEvento = prLista.LinhaSelecionada(0).Tag
+                            ' The flag is set locally so the refreshed row shows Inativa, and
+                            ' HabilitarBotoes then disables Edit and Desativar.
+                            Dim sIndAtivoAnterior = oEvento.indAtivo
+                            oEvento.indAtivo = "N"
+                            Try
+                                goEvento.desativa(oEvento)
+                            Catch
+                                oEvento.indAtivo = sIndAtivoAnterior
+                                Throw
+                            End Try
+                            prLista.AtualizaElemento(oEvento, prLista.LinhaSelecionada, True)
+                            HabilitarBotoes()
+                        Finally
+                            CGpnGen.FechaCliente(goEvento)
+                        End Try
                     End If
             End Select
         Catch ex As Exception
@@ -77,6 +87,7 @@ Public Class frmListaEvento
                 miContinuacao = 0
             End If
             Dim goEvento As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
+            Try
             CGpnGen.gSubSetaDadosSessao(goEvento)
 
             Dim goPropLista As New GpnEventoWS.propriedadesLista
@@ -103,6 +114,9 @@ Public Class frmListaEvento
                 HabilitarBotoes()
                 prLista.BotaoRodapeEnable = False
             End If
+            Finally
+                CGpnGen.FechaCliente(goEvento)
+            End Try
 
 
         Catch ex As Exception
