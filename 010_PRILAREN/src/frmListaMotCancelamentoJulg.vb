@@ -69,12 +69,22 @@ Public Class frmListaMotCancelamentoJulg
                     If MsgBox("O Motivo será desativada. Confirma?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
 
                         Dim objWS As New GpnMotivoCancelamentoJulgamentoRNImplClient(GetBind(), GetEndpointAddress("GpnMotivoCancelamentoJulgamento"))
-                        gSubSetaDadosSessao(objWS)
-                        clsED = PrLista.LinhaSelecionada(0).Tag
-                        ' Set before AtualizaElemento so the row shows "Inativa". HabilitarBotoes
-                        ' then disables Edit and Deactivate for it.
-                        clsED.indAtivo = "N"
-                        objWS.desativa(clsED)
+                        Try
+                            gSubSetaDadosSessao(objWS)
+                            clsED = PrLista.LinhaSelecionada(0).Tag
+                            Dim sIndAtivo As String = clsED.indAtivo
+                            ' Set before AtualizaElemento so the row shows "Inativa". HabilitarBotoes
+                            ' then disables Edit and Deactivate for it.
+                            clsED.indAtivo = "N"
+                            Try
+                                objWS.desativa(clsED)
+                            Catch
+                                clsED.indAtivo = sIndAtivo
+                                Throw
+                            End Try
+                        Finally
+                            FechaCliente(objWS)
+                        End Try
                         PrLista.AtualizaElemento(clsED, PrLista.LinhaSelecionada, True)
                         HabilitarBotoes()
                     End If
@@ -95,15 +105,20 @@ Public Class frmListaMotCancelamentoJulg
 
 
             Dim objWS As New GpnMotivoCancelamentoJulgamentoRNImplClient(GetBind, GetEndpointAddress("GpnMotivoCancelamentoJulgamento"))
-            gSubSetaDadosSessao(objWS)
+            Dim objArrayMotCanc As motivoCancelamentoJulgamentoED()
+            Try
+                gSubSetaDadosSessao(objWS)
 
-            Dim clsLista As New propriedadesLista
-            clsLista.primeiro = miContinuacao
-            clsLista.quantidade = miQtdReg
+                Dim clsLista As New propriedadesLista
+                clsLista.primeiro = miContinuacao
+                clsLista.quantidade = miQtdReg
 
-            Dim clsED As New motivoCancelamentoJulgamentoED
+                Dim clsED As New motivoCancelamentoJulgamentoED
 
-            Dim objArrayMotCanc As motivoCancelamentoJulgamentoED() = objWS.lista(clsED, clsLista)
+                objArrayMotCanc = objWS.lista(clsED, clsLista)
+            Finally
+                FechaCliente(objWS)
+            End Try
             If Not objArrayMotCanc Is Nothing Then
                 PrLista.AddElemento(objArrayMotCanc, True)
                 ' Advances by the page size, not by the count returned, so the next request starts
