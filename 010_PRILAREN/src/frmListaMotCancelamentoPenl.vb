@@ -52,11 +52,21 @@ Public Class frmListaMotCancelamentoPenl
                     ' The second button, "No", is the default.
                     If MsgBox("O Motivo será desativada. Confirma?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
                         oRn = New ZALVORO.GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoCancelamentoPenalidade"))
-                        ZALVORO.CGpnGen.gSubSetaDadosSessao(oRn)
-                        oMotivoCancelamentoPenalidadeED = PrLista.LinhaSelecionada(0).Tag
-                        oMotivoCancelamentoPenalidadeED.indAtivo = "N"
+                        Try
+                            ZALVORO.CGpnGen.gSubSetaDadosSessao(oRn)
+                            oMotivoCancelamentoPenalidadeED = PrLista.LinhaSelecionada(0).Tag
+                            Dim sIndAtivoAnt As String = oMotivoCancelamentoPenalidadeED.indAtivo
+                            oMotivoCancelamentoPenalidadeED.indAtivo = "N"
 
-                        oRn.desativa(oMotivoCancelamentoPenalidadeED)
+                            Try
+                                oRn.desativa(oMotivoCancelamentoPenalidadeED)
+                            Catch
+                                oMotivoCancelamentoPenalidadeED.indAtivo = sIndAtivoAnt
+                                Throw
+                            End Try
+                        Finally
+                            ZALVORO.CGpnGen.FechaCliente(oRn)
+                        End Try
 
                         ' Only the row is refreshed, not the whole list. HabilitarBotoes then runs
                         ' again, and because the status is no longer "Ativa" it turns off Edit and
@@ -82,29 +92,33 @@ Public Class frmListaMotCancelamentoPenl
 
             Dim objG As ZALVORO.GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient
             objG = New ZALVORO.GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoCancelamentoPenalidade"))
-            ZALVORO.CGpnGen.gSubSetaDadosSessao(objG)
+            Try
+                ZALVORO.CGpnGen.gSubSetaDadosSessao(objG)
 
-            Dim prop As New ZALVORO.GpnMotivoCancelamentoPenalidadeWS.propriedadesLista
-            prop.primeiro = miContinuacao
-            prop.quantidade = miQtdReg
-            Dim filtro As New ZALVORO.GpnMotivoCancelamentoPenalidadeWS.motivoCancelamentoPenalidadeED
-            Dim resp() As ZALVORO.GpnMotivoCancelamentoPenalidadeWS.motivoCancelamentoPenalidadeED
+                Dim prop As New ZALVORO.GpnMotivoCancelamentoPenalidadeWS.propriedadesLista
+                prop.primeiro = miContinuacao
+                prop.quantidade = miQtdReg
+                Dim filtro As New ZALVORO.GpnMotivoCancelamentoPenalidadeWS.motivoCancelamentoPenalidadeED
+                Dim resp() As ZALVORO.GpnMotivoCancelamentoPenalidadeWS.motivoCancelamentoPenalidadeED
 
-            resp = objG.lista(filtro, prop)
-            If Not resp Is Nothing Then
-                PrLista.AddElemento(resp, True)
-                ' The offset grows by the page size, not by the rows received, so later requests
-                ' start at 50, 100, 150 and so on.
-                miContinuacao += miQtdReg
+                resp = objG.lista(filtro, prop)
+                If Not resp Is Nothing Then
+                    PrLista.AddElemento(resp, True)
+                    ' The offset grows by the page size, not by the rows received, so later requests
+                    ' start at 50, 100, 150 and so on.
+                    miContinuacao += miQtdReg
 
-                ' The "Mais" footer stays enabled only when a full page came back. Getting 50 rows
-                ' means more may follow, while 37 means the end was reached.
-                PrLista.BotaoRodapeEnable = miQtdReg = resp.Length
-                HabilitarBotoes()
-            Else
-                HabilitarBotoes()
-                PrLista.BotaoRodapeEnable = False
-            End If
+                    ' The "Mais" footer stays enabled only when a full page came back. Getting 50 rows
+                    ' means more may follow, while 37 means the end was reached.
+                    PrLista.BotaoRodapeEnable = miQtdReg = resp.Length
+                    HabilitarBotoes()
+                Else
+                    HabilitarBotoes()
+                    PrLista.BotaoRodapeEnable = False
+                End If
+            Finally
+                ZALVORO.CGpnGen.FechaCliente(objG)
+            End Try
         Catch ex As System.Exception
             Throw New System.Exception(ex.Message, ex)
         End Try
