@@ -35,7 +35,7 @@ Public Class frmListaMotEncerramentoProcPen
             propriedades1.tpEncerramentoSpecified = True
             lista = objMotEncerProcPen.lista(propriedades1, propriedades2)
 
-            If Not lista Is Nothing Then
+            If Not lista Is Nothing AndAlso lista.Length > 0 Then
                 Dim i As Integer = 0
                 For Each motEncerr As ZALVORO.GpnMotivoEncerramentoPenalidadeWS.motivoEncerramentoPenalidadeED In lista
                     PrLista1.AdicionaRegistro("descricao", i, motEncerr.descricao)
@@ -71,6 +71,8 @@ Public Class frmListaMotEncerramentoProcPen
             ' Errors are reported through TrataErro and the form is still built, possibly with an
             ' empty grid.
             Call CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(objMotEncerProcPen)
         End Try
     End Sub
 
@@ -118,6 +120,7 @@ Public Class frmListaMotEncerramentoProcPen
 
                 Case "btnDesativar"
                     Dim objMotEncProcPen As New GpnMotivoEncerramentoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoEncerramentoPenalidade"))
+                    Try
                     Call ZALVORO.CGpnGen.gSubSetaDadosSessao(objMotEncProcPen)
                     Dim msgRemover As System.Windows.Forms.DialogResult
                     msgRemover = MsgBox("O motivo de encerramento de processo penalidade manual será desativado. Confirma?", MsgBoxStyle.YesNo)
@@ -135,6 +138,9 @@ Public Class frmListaMotEncerramentoProcPen
                         Me.PrLista1.AdicionaRegistro("operador", Ind, motivoEncerrProcPen.controlePropriedades.ctrOrgAtu & "/" & motivoEncerrProcPen.controlePropriedades.ctrUsuAtu)
                         Me.PrLista1.ItemED(Ind) = motivoEncerrProcPen
                     End If
+                    Finally
+                        ZALVORO.CGpnGen.FechaCliente(objMotEncProcPen)
+                    End Try
             End Select
         Catch ex As Exception
             Call CFunGen.TrataErro(ex)
