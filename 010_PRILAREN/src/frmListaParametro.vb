@@ -68,11 +68,16 @@ Public Class frmListaParametro
             ' Without the Specified flag the number is not sent in the request.
             oValorParED.nroIntTpProcEveSpecified = True
 
-            Dim oRetLista() As GpnParametroWS.valorParametroED = oApp.listaValorParametro(oValorParED, plstedControleListagem)
+            Dim oRetLista() As GpnParametroWS.valorParametroED
+            Try
+                oRetLista = oApp.listaValorParametro(oValorParED, plstedControleListagem)
+            Finally
+                CGpnGen.FechaCliente(oApp)
+            End Try
 
             If Not oRetLista Is Nothing Then
-                For i = miContinuacao To oRetLista.Length - 1
-                    MontaLinha(oRetLista(i), i)
+                For i = 0 To oRetLista.Length - 1
+                    MontaLinha(oRetLista(i), miContinuacao + i)
                 Next
                 prLista.AjustaColunas()
                 miContinuacao = miContinuacao + miQtdReg
@@ -191,7 +196,11 @@ Public Class frmListaParametro
                         Dim oApp As New GpnParametroWS.GpnParametroRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnParametro"))
                         CGpnGen.gSubSetaDadosSessao(oApp)
 
-                        oApp.desativaValorParametro(prLista.ItemEDSelecionado)
+                        Try
+                            oApp.desativaValorParametro(prLista.ItemEDSelecionado)
+                        Finally
+                            CGpnGen.FechaCliente(oApp)
+                        End Try
 
                         ' The list reloads from the first page so the deactivated value shows its
                         ' new state.
