@@ -166,7 +166,11 @@ Public Class frmListaPena
             ocProp.quantidade = miQtdRegistros
             ocProp.primeiro = miContinuacao
 
-            ocItensEd1 = ocPenaCNH.lista(ocSolED1, ocProp)
+            Try
+                ocItensEd1 = ocPenaCNH.lista(ocSolED1, ocProp)
+            Finally
+                ZALVORO.CGpnGen.FechaCliente(ocPenaCNH)
+            End Try
 
             If Not ocItensEd1 Is Nothing Then
 
