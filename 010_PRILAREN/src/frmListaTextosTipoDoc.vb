@@ -127,7 +127,7 @@ Public Class frmListaTextosTipoDoc
                                 End If
 
                             Finally
-                                If Not (gpnTipoDocRN Is Nothing) Then DirectCast(gpnTipoDocRN, IDisposable).Dispose()
+                                CGpnGen.FechaCliente(gpnTipoDocRN)
                             End Try
 
                         Else
@@ -151,6 +151,7 @@ Public Class frmListaTextosTipoDoc
     Private Sub Desativar()
         Try
             Dim GpnTextoTipoDocRN As New GpnTextoTipoDocRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnTextoTipoDoc"))
+            Try
             Call CGpnGen.gSubSetaDadosSessao(GpnTextoTipoDocRN)
 
             Dim tgpobjTextoTipoDocED As textoTipoDocED = New textoTipoDocED
@@ -171,6 +172,9 @@ Public Class frmListaTextosTipoDoc
             ' The row is replaced in place, so a row ended in "only current" mode stays visible
             ' until the next Localizar.
             Me.prListaTextos.AtualizaElemento(tgpobjTextoTipoDocED, Me.prListaTextos.LinhaSelecionada, True)
+            Finally
+                CGpnGen.FechaCliente(GpnTextoTipoDocRN)
+            End Try
 
         Catch ex As Exception
             Call CFunGen.TrataErro(ex)
@@ -189,6 +193,7 @@ Public Class frmListaTextosTipoDoc
     Private Sub OrdenaTextos()
         Try
             Dim GpnTextoTipoDocRN As New GpnTextoTipoDocRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnTextoTipoDoc"))
+            Try
             Dim textoTipoDoc As New textoTipoDocED
             Call CGpnGen.gSubSetaDadosSessao(GpnTextoTipoDocRN)
             ' With an empty list nothing is sent, but the success notice still appears.
@@ -202,6 +207,9 @@ Public Class frmListaTextosTipoDoc
 
             Next
             Call goGeral.FunGen.Aviso("Textos ordenados com sucesso.", Nothing)
+            Finally
+                CGpnGen.FechaCliente(GpnTextoTipoDocRN)
+            End Try
         Catch ex As Exception
             Call CFunGen.TrataErro(ex)
         End Try
@@ -218,6 +226,7 @@ Public Class frmListaTextosTipoDoc
             oTexto.vigenteSpecified = True
 
             Dim GpnTextoTipoDoc As New GpnTextoTipoDocWS.GpnTextoTipoDocRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnTextoTipoDoc"))
+            Try
             Call CGpnGen.gSubSetaDadosSessao(GpnTextoTipoDoc)
 
             Dim objPropriedades As New GpnTextoTipoDocWS.propriedadesLista
@@ -263,6 +272,9 @@ Public Class frmListaTextosTipoDoc
                 Call goGeral.FunGen.Aviso("Nenhum Texto associado ao Tipo de Documento.", Nothing)
 
             End If
+            Finally
+                CGpnGen.FechaCliente(GpnTextoTipoDoc)
+            End Try
             HabilitarBotoes()
 
         Catch ex As Exception
