@@ -15,8 +15,9 @@ Public Class frmListaTipoDocExterno
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        Dim svc As GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient = Nothing
         Try
-            Dim svc As New GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(GetBind(), _
+            svc = New GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(GetBind(), _
                     GetEndpointAddress("GpnTipoDocumentoExterno"))
             gSubSetaDadosSessao(svc)
             Dim objED As New GpnTipoDocumentoExternoWS.tipoDocumentoExternoED
@@ -43,6 +44,8 @@ Public Class frmListaTipoDocExterno
         Catch ex As Exception
             ' Load errors are handed to TrataErro and the form is still created.
             TrataErro(ex)
+        Finally
+            FechaCliente(svc)
         End Try
     End Sub
 
@@ -50,6 +53,7 @@ Public Class frmListaTipoDocExterno
     ''' texto carries the menu item name, such as "btnDesativar" from the designer.
     ''' </summary>
     Private Sub PrLista1_MenuClick(ByRef texto As String) Handles PrLista1.MenuClick
+        Dim svc As GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient = Nothing
         Try
             Select Case texto
                 Case "btnNovo"
@@ -68,7 +72,7 @@ Public Class frmListaTipoDocExterno
                     End If
                 Case "btnDesativar"
                     If Not PrLista1.ItemEDSelecionado Is Nothing Then
-                        Dim svc As New GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(GetBind(), _
+                        svc = New GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(GetBind(), _
                             GetEndpointAddress("GpnTipoDocumentoExterno"))
                         gSubSetaDadosSessao(svc)
 
@@ -86,6 +90,8 @@ Public Class frmListaTipoDocExterno
             End Select
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(svc)
         End Try
     End Sub
 
