@@ -70,14 +70,21 @@ Public Class frmListaTipoDocumento
 
                 Case "btnDesativar"
                     If MsgBox("O tipo de documento será desativado. Confirma?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
-                        Dim gpnTipoDocumentoRN As New ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoDocumento"))
+                        Using gpnTipoDocumentoRN As New ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoDocumento"))
                         ZALVORO.CGpnGen.gSubSetaDadosSessao(gpnTipoDocumentoRN)
                         tipoDocumentoED = prLista.ItemEDSelecionado
                         ' The flag is set on the selected item before the call so the row can be
                         ' written back showing "Inativo". HabilitarBotoes then disables Edit and
                         ' Deactivate for it.
+                        Dim sIndAtivo As String = tipoDocumentoED.indAtivo
                         tipoDocumentoED.indAtivo = "N"
-                        gpnTipoDocumentoRN.desativa(tipoDocumentoED)
+                        Try
+                            gpnTipoDocumentoRN.desativa(tipoDocumentoED)
+                        Catch
+                            tipoDocumentoED.indAtivo = sIndAtivo
+                            Throw
+                        End Try
+                        End Using
                         prLista.ItemEDSelecionado = tipoDocumentoED
                         prLista.AjustaColunas()
                     End If
@@ -131,6 +138,7 @@ Public Class frmListaTipoDocumento
             End If
 
             gpnTipoDocumentoRN = New ZALVORO.GpnTipoDocumentoWS.GpnTipoDocumentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoDocumento"))
+            Using gpnTipoDocumentoRN
             ZALVORO.CGpnGen.gSubSetaDadosSessao(gpnTipoDocumentoRN)
 
             propriedadesLista = New ZALVORO.GpnTipoDocumentoWS.propriedadesLista
@@ -145,6 +153,7 @@ Public Class frmListaTipoDocumento
 
             gpnTipoDocumentoED = New ZALVORO.GpnTipoDocumentoWS.tipoDocumentoED
             gpnTipoDoc = gpnTipoDocumentoRN.lista(gpnTipoDocumentoED, propriedadesLista)
+            End Using
             If Not gpnTipoDoc Is Nothing Then
                 prLista.AddElemento(gpnTipoDoc, True)
                 prLista.AjustaColunas()
