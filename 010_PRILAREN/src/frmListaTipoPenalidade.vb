@@ -89,6 +89,7 @@ Public Class frmListaTipoPenalidade
 
                         'Identifica a Instância do WebService
                         Dim loService As New ZALVORO.GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidade"))
+                        Try
                         ZALVORO.CGpnGen.gSubSetaDadosSessao(loService)
 
                         ' The service receives a new object carrying only the code and indAtivo =
@@ -106,6 +107,9 @@ Public Class frmListaTipoPenalidade
                         Me.prLista.AtualizaElemento(loTipoPen, prLista.LinhaSelecionada, True)
                         prLista.AjustaColunas()
                         HabilitarBotoes()
+                        Finally
+                        ZALVORO.CGpnGen.FechaCliente(loService)
+                        End Try
                     End If
 
                 Case "btnAssociarInfracao"
@@ -141,6 +145,7 @@ Public Class frmListaTipoPenalidade
 
             'Identifica a Instância do WebService
             Dim loService As New ZALVORO.GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidade"))
+            Try
             ZALVORO.CGpnGen.gSubSetaDadosSessao(loService)
 
             'Inicializa as propriedade de controle e a ordenação
@@ -176,6 +181,9 @@ Public Class frmListaTipoPenalidade
             End If
 
             HabilitarBotoes()
+            Finally
+            ZALVORO.CGpnGen.FechaCliente(loService)
+            End Try
 
         Catch Exc As Exception
             Throw New Exception(Exc.Message, Exc)
