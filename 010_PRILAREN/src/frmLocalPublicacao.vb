@@ -9,9 +9,13 @@ Public Class frmLocalPublicacao
             Dim lEndPointAddress As ServiceModel.EndpointAddress = CGpnGen.GetEndpointAddress("GpnEdital")
 
             Dim lService As New GpnEditalWS.GpnEditalRNImplClient(lBind, lEndPointAddress)
-            CGpnGen.gSubSetaDadosSessao(lService)
+            Try
+                CGpnGen.gSubSetaDadosSessao(lService)
 
-            prLocal.Text = lService.consultaLocalPublicacao(dadosPublicacaoED)
+                prLocal.Text = lService.consultaLocalPublicacao(dadosPublicacaoED)
+            Finally
+                CGpnGen.FechaCliente(lService)
+            End Try
             prData.Text = String.Empty
             ' Blocks until the dialog closes. The same object is returned after OK or Cancel; its
             ' place and date are only set when OK passes validation.
