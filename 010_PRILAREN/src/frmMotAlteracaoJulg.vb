@@ -108,7 +108,7 @@ Public Class frmMotAlteracaoJulg
                 Return False
             End If
 
-            If Me.prDescricao.Text = "" Then
+            If Me.prDescricao.Text.Trim = "" Then
                 goGeral.FunGen.Aviso("Descrição deve ser informado.", Nothing)
                 Return False
             End If
@@ -121,7 +121,7 @@ Public Class frmMotAlteracaoJulg
     End Function
 
     Private Sub prOK_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOK.OKClick
-        Dim oMotAlteraJulgWS As ZALVORO.GpnMotivoAlteracaoJulgamentoWS.GpnMotivoAlteracaoJulgamentoRNImplClient
+        Dim oMotAlteraJulgWS As ZALVORO.GpnMotivoAlteracaoJulgamentoWS.GpnMotivoAlteracaoJulgamentoRNImplClient = Nothing
 
         Try
             If Validar() Then
@@ -158,6 +158,8 @@ Public Class frmMotAlteracaoJulg
             End If
         Catch ex As Exception
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oMotAlteraJulgWS)
         End Try
     End Sub
 End Class
