@@ -69,7 +69,7 @@ Public Class frmMotCancelamentoJulg
                 Return False
             End If
 
-            If prDescricao.Text = "" Then
+            If prDescricao.Text.Trim = "" Then
                 goGeral.FunGen.Aviso("Descrição deve ser informado.", Nothing)
                 Return False
             End If
@@ -86,28 +86,32 @@ Public Class frmMotCancelamentoJulg
         Try
             If Validar() Then
                 Dim oGpnRN As New GpnMotivoCancelamentoJulgamentoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnMotivoCancelamentoJulgamento"))
-                CGpnGen.gSubSetaDadosSessao(oGpnRN)
+                Try
+                    CGpnGen.gSubSetaDadosSessao(oGpnRN)
 
-                moMotCancelJulg.descricao = prDescricao.Text.Trim
+                    moMotCancelJulg.descricao = prDescricao.Text.Trim
 
-                If Me.msFuncao = "I" Then
-                    ' New reasons are always saved as active.
-                    moMotCancelJulg.indAtivo = "S"
-                    ' The object returned by the service replaces the local one.
-                    moMotCancelJulg = oGpnRN.inclui(moMotCancelJulg)
-                    goGeral.FunGen.Aviso("Motivo de cancelamento incluído com sucesso.", Nothing)
+                    If Me.msFuncao = "I" Then
+                        ' New reasons are always saved as active.
+                        moMotCancelJulg.indAtivo = "S"
+                        ' The object returned by the service replaces the local one.
+                        moMotCancelJulg = oGpnRN.inclui(moMotCancelJulg)
+                        goGeral.FunGen.Aviso("Motivo de cancelamento incluído com sucesso.", Nothing)
 
-                ElseIf Me.msFuncao = "A" Then
-                    ' Setting the Specified flag makes the serializer send nroIntMotCancJulg with
-                    ' the update. Without it the key is left out of the message.
-                    moMotCancelJulg.nroIntMotCancJulgSpecified = True
-                    oGpnRN.altera(moMotCancelJulg)
-                    goGeral.FunGen.Aviso("Motivo de cancelamento alterado com sucesso.", Nothing)
-                End If
+                    ElseIf Me.msFuncao = "A" Then
+                        ' Setting the Specified flag makes the serializer send nroIntMotCancJulg with
+                        ' the update. Without it the key is left out of the message.
+                        moMotCancelJulg.nroIntMotCancJulgSpecified = True
+                        oGpnRN.altera(moMotCancelJulg)
+                        goGeral.FunGen.Aviso("Motivo de cancelamento alterado com sucesso.", Nothing)
+                    End If
 
-                ' This is reached only after the service call succeeds. An exception skips it,
-                ' leaves the form open and keeps mbOK False.
-                mbOK = True
+                    ' This is reached only after the service call succeeds. An exception skips it,
+                    ' leaves the form open and keeps mbOK False.
+                    mbOK = True
+                Finally
+                    CGpnGen.FechaCliente(oGpnRN)
+                End Try
 
                 Me.Close()
             End If
