@@ -92,7 +92,7 @@ Public Class frmMotCancelamentoPenl
                 Return False
             End If
 
-            If Me.prDescricao.Text = "" Then
+            If Me.prDescricao.Text.Trim() = "" Then
                 goGeral.FunGen.Aviso("Descrição deve ser informado.")
                 Return False
             End If
@@ -109,6 +109,7 @@ Public Class frmMotCancelamentoPenl
         Try
             If Validar() Then
                 Dim oSrvGpnMotivoCancelPenl As New GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient(GetBind, GetEndpointAddress("GpnMotivoCancelamentoPenalidade"))
+                Try
                 gSubSetaDadosSessao(oSrvGpnMotivoCancelPenl)
 
                 moMotCancelPenl.descricao = Me.prDescricao.Text.Trim()
@@ -128,6 +129,9 @@ Public Class frmMotCancelamentoPenl
                         oSrvGpnMotivoCancelPenl.altera(moMotCancelPenl)
                         goGeral.FunGen.Aviso("Motivo de cancelamento alterado com sucesso.")
                 End Select
+                Finally
+                    FechaCliente(oSrvGpnMotivoCancelPenl)
+                End Try
 
                 mbOK = True
 
