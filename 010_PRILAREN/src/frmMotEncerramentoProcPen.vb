@@ -51,7 +51,7 @@ Public Class frmMotEncerramentoProcPen
     End Function
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
-        Dim oMotEncerramentoWS As ZALVORO.GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient
+        Dim oMotEncerramentoWS As ZALVORO.GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient = Nothing
 
         Try
             oMotEncerramentoWS = New ZALVORO.GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoEncerramentoPenalidade"))
@@ -73,8 +73,14 @@ Public Class frmMotEncerramentoProcPen
 
                 Case "A"
                     If Me.ValidaCampos() Then
+                        Dim sDescricaoAnterior As String = moMotEncerramentoEDWS.descricao
                         moMotEncerramentoEDWS.descricao = prDescricao.Text.Trim()
-                        moMotEncerramentoEDWS = oMotEncerramentoWS.altera(moMotEncerramentoEDWS)
+                        Try
+                            moMotEncerramentoEDWS = oMotEncerramentoWS.altera(moMotEncerramentoEDWS)
+                        Catch
+                            moMotEncerramentoEDWS.descricao = sDescricaoAnterior
+                            Throw
+                        End Try
 
                         goGeral.FunGen.Aviso("Motivo Encerramento Penalidade alterado com sucesso!", Nothing)
                         mbOk = True
@@ -86,6 +92,8 @@ Public Class frmMotEncerramentoProcPen
             End Select
         Catch ex As Exception
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oMotEncerramentoWS)
         End Try
     End Sub
 
