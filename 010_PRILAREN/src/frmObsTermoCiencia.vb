@@ -93,7 +93,11 @@ Public Class frmObsTermoCiencia
                 _OleED.observacao = ucCumprimento.Motivo
 
                 Me.Cursor = Cursors.WaitCursor
-                _Web.cancelaTermoCiencia(_OleED)
+                Try
+                    _Web.cancelaTermoCiencia(_OleED)
+                Finally
+                    ZALVORO.CGpnGen.FechaCliente(_Web)
+                End Try
 
                 Me.Cursor = Cursors.Default
                 Me.Close()
@@ -127,7 +131,11 @@ Public Class frmObsTermoCiencia
                 Dim oPDF As GpnDocumentoArmazenadoWS.pdfED
 
                 Me.Cursor = Cursors.WaitCursor
-                oPDF = _Web.geraDocumentoNaoArmazenado(_OleED, True)
+                Try
+                    oPDF = _Web.geraDocumentoNaoArmazenado(_OleED, True)
+                Finally
+                    ZALVORO.CGpnGen.FechaCliente(_Web)
+                End Try
                 Me.Cursor = Cursors.Default
 
                 ' The timestamp has one-second resolution, so two emissions of the same process in
@@ -158,7 +166,11 @@ Public Class frmObsTermoCiencia
                                 _daEneed.codProcessoPenalidadeSpecified = True
 
                                 Me.Cursor = Cursors.WaitCursor
-                                _WebTermo.confirmaTermoCiencia(_daEneed)
+                                Try
+                                    _WebTermo.confirmaTermoCiencia(_daEneed)
+                                Finally
+                                    ZALVORO.CGpnGen.FechaCliente(_WebTermo)
+                                End Try
                                 Me.Cursor = Cursors.Default
                                 ' The form closes only after a confirmed signature. Otherwise it
                                 ' stays open after printing.
@@ -190,6 +202,7 @@ Public Class frmObsTermoCiencia
             ' Only an exactly empty reason is rejected. A reason of spaces passes.
             If ucCumprimento.Motivo = String.Empty Then
                 goGeral.FunGen.Aviso("Informe o motivo.", ucCumprimento)
+                mbOK = False
             Else
                 bValido = True
             End If
