@@ -55,9 +55,9 @@ Public Class frmObservacaoCondutor
     End Function
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim oGpnObservacaoCondutorRNImpl As GpnObservacaoCondutorRNImplClient = Nothing
         Try
 
-            Dim oGpnObservacaoCondutorRNImpl As GpnObservacaoCondutorRNImplClient
             oGpnObservacaoCondutorRNImpl = New GpnObservacaoCondutorRNImplClient(GetBind(), GetEndpointAddress("GpnObservacaoCondutor"))
             gSubSetaDadosSessao(oGpnObservacaoCondutorRNImpl)
 
@@ -72,10 +72,11 @@ Public Class frmObservacaoCondutor
                     mObsCondED.dthInicioVigencia = DateTime.Now
                     mObsCondED.indAtivo = "A"
 
-                    ' The service result replaces the held note. If it is Nothing, the dialog
-                    ' stays open and mbOk stays False.
-                    mObsCondED = oGpnObservacaoCondutorRNImpl.inclui(mObsCondED)
-                    If Not (mObsCondED Is Nothing) Then
+                    ' The service result replaces the held note when it is not Nothing. If it is
+                    ' Nothing, the dialog stays open and mbOk stays False.
+                    retObsCondED = oGpnObservacaoCondutorRNImpl.inclui(mObsCondED)
+                    If Not (retObsCondED Is Nothing) Then
+                        mObsCondED = retObsCondED
                         goGeral.FunGen.Aviso("Registro incluído com sucesso", Nothing)
                         mbOk = True
                         Me.Close()
@@ -89,8 +90,9 @@ Public Class frmObservacaoCondutor
 
                     mObsCondED.observacao = prObservacao.Text
 
-                    mObsCondED = oGpnObservacaoCondutorRNImpl.altera(mObsCondED)
-                    If Not (mObsCondED Is Nothing) Then
+                    retObsCondED = oGpnObservacaoCondutorRNImpl.altera(mObsCondED)
+                    If Not (retObsCondED Is Nothing) Then
+                        mObsCondED = retObsCondED
                         goGeral.FunGen.Aviso("Registro alterado com sucesso", Nothing)
                         mbOk = True
                         Me.Close()
@@ -106,6 +108,8 @@ Public Class frmObservacaoCondutor
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(oGpnObservacaoCondutorRNImpl)
         End Try
     End Sub
 
