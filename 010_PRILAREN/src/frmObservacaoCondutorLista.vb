@@ -19,7 +19,7 @@ Public Class frmObservacaoCondutorLista
 		Dim obsCondutorED() As ZALVORO.GpnObservacaoCondutorWS.observacaoCondutorED
 		Dim obsCondutorED1 As ZALVORO.GpnObservacaoCondutorWS.observacaoCondutorED
 		Dim obsCondutorLPL As ZALVORO.GpnObservacaoCondutorWS.propriedadesLista
-		Dim clienteGpnWs As ZALVORO.GpnObservacaoCondutorWS.GpnObservacaoCondutorRNImplClient
+		Dim clienteGpnWs As ZALVORO.GpnObservacaoCondutorWS.GpnObservacaoCondutorRNImplClient = Nothing
 
 		Try
 			clienteGpnWs = New ZALVORO.GpnObservacaoCondutorWS.GpnObservacaoCondutorRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnObservacaoCondutor"))
@@ -47,6 +47,8 @@ Public Class frmObservacaoCondutorLista
 			Call Modulo.goGeral.ShowForm(CType(Me, System.Windows.Forms.Form), bModal)
 		Catch ex As Exception
 			Call JalsaRia.CFunGen.TrataErro(ex)
+		Finally
+			ZALVORO.CGpnGen.FechaCliente(clienteGpnWs)
 		End Try
 	End Sub
 
@@ -129,7 +131,7 @@ Public Class frmObservacaoCondutorLista
 
 	Private Sub BotaoExcluir(ByVal obsCondutorED As ZALVORO.GpnObservacaoCondutorWS.observacaoCondutorED)
 		Dim obsCondutorED1 As ZALVORO.GpnObservacaoCondutorWS.observacaoCondutorED
-		Dim clienteGpnWs As ZALVORO.GpnObservacaoCondutorWS.GpnObservacaoCondutorRNImplClient
+		Dim clienteGpnWs As ZALVORO.GpnObservacaoCondutorWS.GpnObservacaoCondutorRNImplClient = Nothing
 
 		Try
 			clienteGpnWs = New ZALVORO.GpnObservacaoCondutorWS.GpnObservacaoCondutorRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnObservacaoCondutor"))
@@ -145,6 +147,8 @@ Public Class frmObservacaoCondutorLista
 			End If
 		Catch ex As Exception
 			Call JalsaRia.CFunGen.TrataErro(ex)
+		Finally
+			ZALVORO.CGpnGen.FechaCliente(clienteGpnWs)
 		End Try
 	End Sub
 
