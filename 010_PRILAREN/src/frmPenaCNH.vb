@@ -115,6 +115,7 @@ Public Class frmPenaCNH
     End Function
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
+        Dim oGpn As GpnPenaCnhRNImplClient = Nothing
         Try
             ' When validation fails the form stays open so the user can correct the data.
             If Not ucPenaCNH.Valida() Then
@@ -122,7 +123,7 @@ Public Class frmPenaCNH
             End If
 
             moPenaCnhED = New PenaCnhED()
-            Dim oGpn As New GpnPenaCnhRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnPenaCnh"))
+            oGpn = New GpnPenaCnhRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnPenaCnh"))
 
             ' Session data must be set on the client before the service call.
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oGpn)
@@ -146,6 +147,8 @@ Public Class frmPenaCNH
             Me.Close()
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oGpn)
         End Try
     End Sub
 
