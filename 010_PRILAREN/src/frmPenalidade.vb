@@ -20,6 +20,7 @@ Public Class frmPenalidade
                 prTxtTipo.Text = .tipoProcessoFormatado
             End With
             Dim oSrv As New GpnPenaCnhWS.GpnPenaCnhRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnPenaCnh"))
+            Try
             CGpnGen.gSubSetaDadosSessao(oSrv)
 
             Dim oPenID As New GpnPenaCnhWS.processoPenalidadeED
@@ -60,6 +61,9 @@ Public Class frmPenalidade
 
                 End If
             End If
+            Finally
+                CGpnGen.FechaCliente(oSrv)
+            End Try
             Call goGeral.ShowForm(Me, False)
             Me.WindowState = FormWindowState.Normal
         Catch ex As Exception
