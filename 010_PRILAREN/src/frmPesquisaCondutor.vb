@@ -177,6 +177,7 @@ Public Class frmPesquisaCondutor
         Try
             Dim cpCondutor As New GpnCondutorWS.GpnCondutorRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnCondutor"))
             CGpnGen.gSubSetaDadosSessao(cpCondutor)
+            CGpnGen.FechaCliente(cpCondutor)
             Dim CriteriosED As New GpnCondutorWS.condutorGpnED() With {.tipoConsultaSpecified = True}
             lblAviso.Text = ""
             ' The warning, its blinking, the list and the selected driver are reset before
@@ -343,8 +344,10 @@ Public Class frmPesquisaCondutor
     End Sub
 
     Private Sub VerificaProcCassacaoCond(ByVal iCodIndiv As Integer)
+        Dim cpImpedimentoGidHab As GpnImpedimentoGidHabWS.GpnImpedimentoGidHabRNImplClient = Nothing
+        Dim cpProcessoPenalidade As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient = Nothing
         Try
-            Dim cpImpedimentoGidHab As New GpnImpedimentoGidHabWS.GpnImpedimentoGidHabRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnImpedimentoGidHab"))
+            cpImpedimentoGidHab = New GpnImpedimentoGidHabWS.GpnImpedimentoGidHabRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnImpedimentoGidHab"))
             CGpnGen.gSubSetaDadosSessao(cpImpedimentoGidHab)
 
             Dim oImpedimentoED As New GpnImpedimentoGidHabWS.impedimentoGidHabED
@@ -356,7 +359,7 @@ Public Class frmPesquisaCondutor
                 lblAviso.Text = "Importante: Condutor cassado."
                 Timer1.Start()
             Else
-                Dim cpProcessoPenalidade As New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+                cpProcessoPenalidade = New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
                 CGpnGen.gSubSetaDadosSessao(cpProcessoPenalidade)
 
                 Dim oProcessoPenalidadeED As New GpnProcessoPenalidadeWS.processoPenalidadeED
@@ -373,6 +376,9 @@ Public Class frmPesquisaCondutor
             End If
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(cpProcessoPenalidade)
+            CGpnGen.FechaCliente(cpImpedimentoGidHab)
         End Try
     End Sub
 
