@@ -84,6 +84,7 @@ Partial Public Class frmPesquisaPenalidade
             ' ---------------------------------------------------------
             ' Viabiliza lista de condutor(es)/permissionário(s)
             ' ---------------------------------------------------------
+            tabCriterios.Visible = False
             tabCriterios = Nothing
         End If
 
