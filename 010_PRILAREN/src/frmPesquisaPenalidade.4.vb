@@ -386,13 +386,15 @@ Partial Public Class frmPesquisaPenalidade
     ''' </summary>
     Private Sub Localizar(ByVal bMais As Boolean)
 
+        Dim GpnServico As GpnProcessoPenalidadeRNImplClient = Nothing
+
         Try
 
             ' Validation runs before the service client is created, so an invalid search makes no
             ' call.
             If Not ValidaCriterios() Then Exit Sub
 
-            Dim GpnServico As New GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+            GpnServico = New GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
 
             ' Session data is applied to the client before the call.
             CGpnGen.gSubSetaDadosSessao(GpnServico)
@@ -455,6 +457,10 @@ Partial Public Class frmPesquisaPenalidade
             mbPesquisando = False
             Me.Cursor = Cursors.Default
             Throw New Exception(ex.Message, ex)
+
+        Finally
+
+            CGpnGen.FechaCliente(GpnServico)
 
         End Try
 
