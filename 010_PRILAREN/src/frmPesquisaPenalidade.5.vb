@@ -20,7 +20,7 @@ Partial Public Class frmPesquisaPenalidade
     ''' </summary>
     Private Sub prLista_AntesAbrirSubMenu(ByVal sToolName As String) Handles prLista.AntesAbrirSubMenu
 
-        Dim oRNWS As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient
+        Dim oRNWS As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient = Nothing
         Dim oAcao As GpnProcessoPenalidadeWS.acaoBotaoJulgamentoED
         Dim oProcesso As GpnProcessoPenalidadeWS.processoPenalidadeED
 
@@ -251,7 +251,7 @@ Partial Public Class frmPesquisaPenalidade
 
             Case "btnNotEdital"
 
-                Dim oRNWSEdital As GpnEditalWS.GpnEditalRNImplClient
+                Dim oRNWSEdital As GpnEditalWS.GpnEditalRNImplClient = Nothing
                 Dim oRetEditais As GpnEditalWS.editaisProcessoED
                 Dim oProcessoEdital As GpnEditalWS.processoPenalidadeED
 
@@ -338,6 +338,7 @@ Partial Public Class frmPesquisaPenalidade
                     ' empty because it was cleared before the call.
                     prLista.ItemMenu("btnNotEditalComCump").Enabled = False
                 End Try
+                FechaCliente(oRNWSEdital)
             Case "btnTermoCiencia"
                 Dim oAcaoTermoCien As GpnProcessoPenalidadeWS.acaoBotaoEmissaoTermoCienciaED
 
@@ -375,6 +376,8 @@ Partial Public Class frmPesquisaPenalidade
                 End Try
 
         End Select
+
+        FechaCliente(oRNWS)
 
     End Sub
 
