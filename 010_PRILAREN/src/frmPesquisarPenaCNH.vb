@@ -249,7 +249,7 @@ Public Class frmPesquisarPenaCNH
 
         Dim bind As System.ServiceModel.Channels.Binding
         Dim endPoint As System.ServiceModel.EndpointAddress
-        Dim _Servico As GpnPenaCnhWS.GpnPenaCnhRNImplClient
+        Dim _Servico As GpnPenaCnhWS.GpnPenaCnhRNImplClient = Nothing
         Dim i As Integer
 
         Try
@@ -289,11 +289,11 @@ Public Class frmPesquisarPenaCNH
             End With
 
             'seta tipo de suspensao
-            If optIndeterminado.Checked Then
-                ' When neither option is checked, the field is left unset and the term does not
-                ' filter.
+            If optIndeterminado.Enabled AndAlso optIndeterminado.Checked Then
+                ' When neither option is checked, or they are disabled (a type without
+                ' suspension), the field is left unset and the term does not filter.
                 oPenaCriteriosED.indPrazoIndeterminado = "S"
-            ElseIf optDeterminado.Checked Then
+            ElseIf optDeterminado.Enabled AndAlso optDeterminado.Checked Then
                 oPenaCriteriosED.indPrazoIndeterminado = "N"
             End If
 
@@ -439,6 +439,8 @@ Public Class frmPesquisarPenaCNH
             prLista.AjustaColunas()
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(_Servico)
         End Try
     End Sub
 
