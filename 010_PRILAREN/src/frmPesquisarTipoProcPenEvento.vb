@@ -12,6 +12,7 @@ Public Class frmPesquisarTipoProcPenEvento
 
             Dim poServico As ZALVORO.GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient
             poServico = New ZALVORO.GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidade"))
+            Try
             ZALVORO.CGpnGen.gSubSetaDadosSessao(poServico)
 
             Dim ed As New ZALVORO.GpnTipoProcessoPenalidadeWS.tipoProcessoPenalidadeED
@@ -31,6 +32,9 @@ Public Class frmPesquisarTipoProcPenEvento
             ' Parâmetros stays disabled until a search fills the list, whatever the permission
             ' result above.
             PrLista1.ItemMenu("btnParametros").Enabled = False
+            Finally
+                ZALVORO.CGpnGen.FechaCliente(poServico)
+            End Try
         Catch ex As Exception
             Call JalsaRia.CFunGen.TrataErro(ex)
         End Try
@@ -42,6 +46,7 @@ Public Class frmPesquisarTipoProcPenEvento
 
             Dim poServico As ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient
             poServico = New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidadeEvento"))
+            Try
             ZALVORO.CGpnGen.gSubSetaDadosSessao(poServico)
 
             Dim ed As New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.tipoProcessoPenalidadeEventoED
@@ -70,6 +75,9 @@ Public Class frmPesquisarTipoProcPenEvento
             End If
             ' Parâmetros is enabled only when the search returned at least one row.
             PrLista1.ItemMenu("btnParametros").Enabled = (PrLista1.DgvListaNroRegistros > 0)
+            Finally
+                ZALVORO.CGpnGen.FechaCliente(poServico)
+            End Try
         Catch ex As Exception
             Call JalsaRia.CFunGen.TrataErro(ex)
         End Try
