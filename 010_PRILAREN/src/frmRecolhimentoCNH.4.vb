@@ -128,7 +128,7 @@ Partial Public Class frmRecolhimentoCNH
         'Homologação de recolhimento por Apreensão, Destruição ou Furto/Roubo
         If mIndRecolhe = "1" Or mIndRecolhe = "3" Then
             'Definir se CNH informada no recolhimento é a mais atual
-            oParametro.ultimaViaEmitida = (CInt(prNroDocHomolog.Text) = mRecExecED.recCnhED.cnhNroForm)
+            oParametro.ultimaViaEmitida = (CInt(If(miTipoRecolhe = 1, prNroDocHomolog.Text, prNroFormCnhIdent.Text)) = mRecExecED.recCnhED.cnhNroForm)
             oParametro.ultimaViaEmitidaSpecified = True
         Else
             'Apreensão
