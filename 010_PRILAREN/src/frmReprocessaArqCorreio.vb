@@ -4,8 +4,9 @@ Public Class frmReprocessaArqCorreio
 
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim wse As ZALVORO.GpnCorreiosWS.GpnCorreiosRNImplClient = Nothing
         Try
-            Dim wse As New ZALVORO.GpnCorreiosWS.GpnCorreiosRNImplClient(ZALVORO.CGpnGen.GetBind, _
+            wse = New ZALVORO.GpnCorreiosWS.GpnCorreiosRNImplClient(ZALVORO.CGpnGen.GetBind, _
                              ZALVORO.CGpnGen.GetEndpointAddress("GpnCorreios"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(wse)
             Dim xEd As New ZALVORO.GpnCorreiosWS.correiosED
@@ -20,6 +21,8 @@ Public Class frmReprocessaArqCorreio
         Catch excp As Exception
             ' The original exception is kept as InnerException, with the same message.
             Throw New Exception(excp.Message, excp)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(wse)
         End Try
     End Sub
 End Class
