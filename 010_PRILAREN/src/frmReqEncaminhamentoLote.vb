@@ -173,8 +173,8 @@ Public Class frmReqEncaminhamentoLote
     End Sub
 
     Private Sub prLista_BotaoLocalizarEnvia() Handles prLista.BotaoLocalizarEnvia
+        Dim goGpdReq As ZALVORO.GpnGpdWS.GpnGpdRNImplClient = Nothing
         Try
-            Dim goGpdReq As ZALVORO.GpnGpdWS.GpnGpdRNImplClient
             Dim vParam As ZALVORO.GpnGpdWS.requerimentoGpdED()
             Dim vPar As ZALVORO.GpnGpdWS.requerimentoGpdPesqED
             Dim vvCdServico, vvCdServVinc As Object
@@ -285,6 +285,8 @@ Public Class frmReqEncaminhamentoLote
             ' Re-enables Localizar so the user can search again after a failure.
             prLista.BotaoLocalizarEnable = True
             Throw New Exception(ex.Message, ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(goGpdReq)
         End Try
     End Sub
 
