@@ -53,8 +53,9 @@ Public Class frmRota
     End Function
 
     Private Sub PopulaComboEventoDestino()
+        Dim oClient As ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient = Nothing
         Try
-            Dim oClient As New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidadeEvento"))
+            oClient = New ZALVORO.GpnTipoProcessoPenalidadeEventoWS.GpnTipoProcessoPenalidadeEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoProcessoPenalidadeEvento"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oClient)
 
             'Monta o dto.
@@ -94,6 +95,8 @@ Public Class frmRota
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oClient)
         End Try
     End Sub
 
@@ -139,6 +142,7 @@ Public Class frmRota
     End Function
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
+        Dim oClient As ZALVORO.GpnRotaWS.GpnRotaRNImplClient = Nothing
         Try
             If ValidaTela() Then
                 'Montando novo dto.
@@ -154,7 +158,7 @@ Public Class frmRota
                     .nroIntTpProcEveDestSpecified = True
                 End With
 
-                Dim oClient As New ZALVORO.GpnRotaWS.GpnRotaRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnRota"))
+                oClient = New ZALVORO.GpnRotaWS.GpnRotaRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnRota"))
                 ZALVORO.CGpnGen.gSubSetaDadosSessao(oClient)
                 moRotaED = oClient.inclui(moRotaED)
                 ' The stored route is read back so that the dto returned to the caller comes from
@@ -169,6 +173,8 @@ Public Class frmRota
             ' Errors are handled here rather than rethrown, so the dialog stays open and mbOK
             ' stays False.
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oClient)
         End Try
     End Sub
 
