@@ -30,9 +30,9 @@ Public Class frmSelMotAltJulg
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        Try
+        Dim oRNGPNMotAltJulg As ZALVORO.GpnMotivoAlteracaoJulgamentoWS.GpnMotivoAlteracaoJulgamentoRNImplClient = Nothing
 
-            Dim oRNGPNMotAltJulg As ZALVORO.GpnMotivoAlteracaoJulgamentoWS.GpnMotivoAlteracaoJulgamentoRNImplClient
+        Try
 
             'Instanciar a regra de negócios
             oRNGPNMotAltJulg = New ZALVORO.GpnMotivoAlteracaoJulgamentoWS.GpnMotivoAlteracaoJulgamentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoAlteracaoJulgamento"))
@@ -68,6 +68,10 @@ Public Class frmSelMotAltJulg
         Catch oExcept As Exception
 
             Throw New Exception(oExcept.Message, oExcept)
+
+        Finally
+
+            ZALVORO.CGpnGen.FechaCliente(oRNGPNMotAltJulg)
 
         End Try
 
