@@ -143,6 +143,7 @@ Public Class frmSolicitarEventoAutomatico
                     Next
 
                     oRN = New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
+                    Try
                     gSubSetaDadosSessao(oRN)
 
                     oED = New GpnEventoWS.eventoAutomaticoED()
@@ -157,6 +158,9 @@ Public Class frmSolicitarEventoAutomatico
                     ' The service's report is shown as returned. Index 1 is the Resultado tab,
                     ' which exists only in EventoAutomatico mode.
                     Me.txtResultado.Text = oRN.executaEventoAutomatico(oED)
+                    Finally
+                        CGpnGen.FechaCliente(oRN)
+                    End Try
 
                     'Exibe resultado
                     Me.tbcSolicitacaoEvtAuto.SelectedIndex = 1
@@ -291,7 +295,7 @@ Public Class frmSolicitarEventoAutomatico
             Me.lbxProcessos.Items.Clear()
             Me.lbxProcessos.Items.AddRange(oListTexto.ToArray)
         Catch ex As Exception
-            Throw New Exception(ex.Message, ex)
+            CFunGen.TrataErro(ex)
         End Try
     End Sub
 
