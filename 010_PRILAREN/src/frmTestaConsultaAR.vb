@@ -17,6 +17,7 @@ Public Class frmTestaConsultaAR
     End Sub
 
     Private Sub btnTestar_Click(sender As System.Object, e As System.EventArgs) Handles btnTestar.Click
+        Dim ws As GpnInformacaoPostalRNImplClient = Nothing
         Try
 
             txtResultados.Text = ""
@@ -36,7 +37,7 @@ Public Class frmTestaConsultaAR
                 AddResultado("Cod. Processo: " & prCodProcesso.Text)
             End If
 
-            Dim ws = New ZALVORO.GpnInformacaoPostalWS.GpnInformacaoPostalRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnInformacaoPostal"))
+            ws = New ZALVORO.GpnInformacaoPostalWS.GpnInformacaoPostalRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnInformacaoPostal"))
 
             CGpnGen.gSubSetaDadosSessao(ws)
 
@@ -74,6 +75,8 @@ Public Class frmTestaConsultaAR
                         Dim ListDocEct As docEctED() = wsDoc.listaDocEct(Doc)
                     Catch ex As Exception
                         AddResultado(ex.Message, 2)
+                    Finally
+                        CGpnGen.FechaCliente(wsDoc)
                     End Try
 
                     ' There is no prompt after the last AR. Answering No skips the remaining ARs
@@ -101,6 +104,8 @@ Public Class frmTestaConsultaAR
             AddResultado(ex.Message)
             btnTestar.Enabled = True
             Cursor = Cursors.Default
+        Finally
+            CGpnGen.FechaCliente(ws)
         End Try
 
     End Sub
