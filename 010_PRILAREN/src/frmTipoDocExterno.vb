@@ -31,8 +31,9 @@ Public Class frmTipoDocExterno
     End Function
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim gpnRN As ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient = Nothing
         Try
-            Dim gpnRN As New ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoDocumentoExterno"))
+            gpnRN = New ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoDocumentoExterno"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(gpnRN)
 
             ' Whitespace-only input counts as empty, but the text is stored untrimmed. On an empty
@@ -64,6 +65,8 @@ Public Class frmTipoDocExterno
             End If
         Catch ex As Exception
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(gpnRN)
         End Try
     End Sub
 
