@@ -148,7 +148,7 @@ Public Class ucAcidenteGrave
             If detalhesResED IsNot Nothing Then
 
                 If detalhesResED.penaCnhJudicialED IsNot Nothing Then
-                    ucpPenaJudicial.Refresh(detalhesResED.penaCnhED, "")
+                    ucpPenaJudicial.Refresh(detalhesResED.penaCnhJudicialED, "")
                 End If
 
                 If detalhesResED.documentoExternoED IsNot Nothing Then
@@ -368,7 +368,11 @@ Public Class ucAcidenteGrave
 
                     Me.Cursor = Cursors.WaitCursor
 
-                    oPena = oServ.consultaPenaDefaultPorTipoProcessoPenalidade(oTppGpnWS, RecuperarQtdRodasCondutor())
+                    Try
+                        oPena = oServ.consultaPenaDefaultPorTipoProcessoPenalidade(oTppGpnWS, RecuperarQtdRodasCondutor())
+                    Finally
+                        CGpnGen.FechaCliente(oServ)
+                    End Try
                     Me.Cursor = Cursors.Default
 
                     If oPena IsNot Nothing Then
@@ -614,10 +618,12 @@ Public Class ucAcidenteGrave
                 bAlterouLista = True
             Else
                 'Testa se alterou o número de registro da lista
-                If Not penaCNHJud.examePenaCnhLista.Length = moProcessoPenalidade.penaCnhJudicialED.examePenaCnhLista.Length Then
+                Dim nQtdNova As Integer = If(penaCNHJud.examePenaCnhLista Is Nothing, 0, penaCNHJud.examePenaCnhLista.Length)
+                Dim nQtdOriginal As Integer = If(moProcessoPenalidade.penaCnhJudicialED.examePenaCnhLista Is Nothing, 0, moProcessoPenalidade.penaCnhJudicialED.examePenaCnhLista.Length)
+                If Not nQtdNova = nQtdOriginal Then
                     ' Different exam counts always mean a change.
                     bAlterouLista = True
-                Else
+                ElseIf nQtdNova > 0 Then
                     'Testa se houve alteração na lista na etapa ou se marcou como pago o indicador de pagamento
                     For Each oExamePenaCNH As GpnPenaCnhWS.examePenaCnhED In penaCNHJud.examePenaCnhLista
                         ' Matching is by stage and payment flag, and it is not one-to-one. With
@@ -701,6 +707,10 @@ Public Class ucAcidenteGrave
                     End If
 
                     'Documento Externo
+                    If .documentoExternoED Is Nothing Then
+                        .documentoExternoED = New GpnProcessoPenalidadeManualWS.documentoExternoED
+                        .documentoExternoED.tipoDocumentoExternoED = New GpnProcessoPenalidadeManualWS.tipoDocumentoExternoED
+                    End If
                     With .documentoExternoED
                         'Testa se há alteração no tpDocumentoExterno
                         If .tipoDocumentoExternoED.nroIntTpDocExterno <> prTipoDocumento.SelectedItem.nroIntTpDocExterno Then
@@ -784,7 +794,7 @@ Public Class ucAcidenteGrave
                         End If
 
                         'Testa alteração do fato descrito
-                        If .descricaoFato.Trim() <> prTxtDescricao.Text.Trim() Then
+                        If If(.descricaoFato, String.Empty).Trim() <> prTxtDescricao.Text.Trim() Then
                             .nroIntDocExterno = Nothing
                             .nroIntDocExternoSpecified = False
                             .descricaoFato = prTxtDescricao.Text.Trim()
