@@ -398,7 +398,7 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
             ' The details view loads only the record's own official body instead of the full list,
             ' and puts it first and selected.
             If oMedAdmED IsNot Nothing AndAlso oMedAdmED.processoPenalidadeManualED IsNot Nothing AndAlso oMedAdmED.processoPenalidadeManualED.documentoExternoED IsNot Nothing Then
-                Dim Gpn As New GpnVaraWS.GpnVaraRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnVara"))
+                Using Gpn As New GpnVaraWS.GpnVaraRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnVara"))
 
                 CGpnGen.gSubSetaDadosSessao(Gpn)
 
@@ -413,6 +413,7 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
                     cbOrgaoOficial.SelectedIndex = 0
                     cbEmail.Text = oVaraED.emailContato
                 End If
+                End Using
             End If
 
             CGpnGen.goMontaCombo.MontaComboTpDocExt(cbTipoDocumento, True)
@@ -462,7 +463,7 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
         Try
             oCombo.Clear()
 
-            Dim gpn As New GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
+            Using gpn As New GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
 
             CGpnGen.gSubSetaDadosSessao(gpn)
 
@@ -495,6 +496,7 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
             Else
                 Throw New Exception("A consulta de Origens de Medidas Administrativas ativas retornou nula.")
             End If
+            End Using
         Catch ex As Exception
             ' Keeps the message and passes the original exception as the inner one.
             Throw New Exception(ex.Message, ex)
@@ -532,7 +534,7 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
                 ' penalty id.
                 If moTipoProcessoPenalidade.nroIntPenaCnhDefault <> Nothing Then
                     Dim oPenaCnhED As New GpnPenaCnhWS.penaCnhED
-                    Dim gpn As New GpnPenaCnhWS.GpnPenaCnhRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnPenaCnh"))
+                    Using gpn As New GpnPenaCnhWS.GpnPenaCnhRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnPenaCnh"))
 
                     CGpnGen.gSubSetaDadosSessao(gpn)
 
@@ -546,6 +548,7 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
                     If oPenaCnhED IsNot Nothing Then
                         ucpPenaAdm.Refresh(oPenaCnhED, "")
                     End If
+                    End Using
                 End If
             End If
         Catch ex As Exception
@@ -717,15 +720,16 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
 
                 End If
 
+                Dim sObs As String
                 If cbOrigem.Value = 1 OrElse cbOrigem.Value = 2 Then
-                    oPPM.observacao = preencheTextoObsMedAdm()
+                    sObs = preencheTextoObsMedAdm()
                 Else
-                    oPPM.observacao = txtObs.Text.Trim()
+                    sObs = txtObs.Text.Trim()
                 End If
 
 
-                If oPPM.observacao <> txtObs.Text Then
-                    oPPM.observacao = txtObs.Text.Trim()
+                If oPPM.observacao <> sObs Then
+                    oPPM.observacao = sObs
                     bAlterou = True
                 End If
 
@@ -1050,23 +1054,25 @@ Public Class ucAdministrativa : Implements ICadastroProcessoManual
                         grpBeneficioPrev.Enabled = True
 
 
-                        Dim gpn As New GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
+                        Using gpn As New GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
                         CGpnGen.gSubSetaDadosSessao(gpn)
 
                         Dim oPPM As New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
                         oPPM.processoPenalidadeED = New GpnProcessoPenalidadeManualWS.processoPenalidadeED
                         Dim isAux As Boolean = False
-                        If moCondutorED IsNot Nothing Then
+                        If moCondutorED IsNot Nothing AndAlso (msFuncao <> "A" OrElse mbAbriuTela) Then
                             oPPM.processoPenalidadeED.codIndivKgid251 = moCondutorED.codIndiv
                             oPPM.processoPenalidadeED.codIndivKgid251Specified = True
-                            ' Runs only when a driver was given. An active benefit only produces a
-                            ' warning; the origin selection stays as chosen.
+                            ' Runs only when a driver was given and no stored record is being
+                            ' loaded. An active benefit only produces a warning; the origin
+                            ' selection stays as chosen.
                             isAux = gpn.verificaBeneficioINSSCondutor(oPPM)
                             If isAux Then
                                 goGeral.FunGen.Aviso("Atenção condutor já possui Benefício INSS ativo no GIDHAB!" +
                                                                            vbCrLf + "Não será possível incluir Medida Administrativa Benefício Previdenciário.", Nothing)
                             End If
                         End If
+                        End Using
 
 
                     Else
