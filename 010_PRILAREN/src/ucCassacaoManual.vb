@@ -125,7 +125,7 @@ Public Class ucCassacaoManual
             If detalhesResED IsNot Nothing Then
                 'pena judicial 
                 If detalhesResED.penaCnhJudicialED IsNot Nothing Then
-                    ucpPenaJudicial.Refresh(detalhesResED.penaCnhED, "")
+                    ucpPenaJudicial.Refresh(detalhesResED.penaCnhJudicialED, "")
                 End If
 
                 If detalhesResED.documentoExternoED IsNot Nothing Then
@@ -339,6 +339,8 @@ Public Class ucCassacaoManual
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(Svc)
         End Try
     End Sub
 
@@ -428,7 +430,7 @@ Public Class ucCassacaoManual
                 Valida = False
             End If
 
-            If txtNumeroProtocolo.Text = String.Empty Then
+            If txtNumeroProtocolo.Text.Trim = String.Empty Then
                 ErrorProvider.SetError(txtNumeroProtocolo, "Campo número protocolo obrigatório.")
                 Valida = False
             End If
