@@ -55,8 +55,10 @@ Public Class ucDetalhesDevolucaoCNH
             txtSituacao.Text = goTrataBD.DescrDominio("HABSITUACAOCNH", recolhimentoED.sitFinal)
 
             If recolhimentoED.posseAtual <> String.Empty Then
+                txtPosseCNH.Visible = True
                 txtPosseCNH.Text = recolhimentoED.posseAtual
             Else
+                txtPosseCNH.Text = String.Empty
                 txtPosseCNH.Visible = False
             End If
 
