@@ -9,7 +9,7 @@ Public Class ucIdentificacao
 
         Try
 
-            Dim oGpnProcPenWS As New ZALVORO.GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
+            Using oGpnProcPenWS As New ZALVORO.GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oGpnProcPenWS)
 
             Dim oProcPenManED As New ZALVORO.GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
@@ -66,6 +66,7 @@ Public Class ucIdentificacao
                     prObservacao.Visible = False
                 End If
             End If
+            End Using
 
             'Verifica se veio de um origem automática e não é ITED
             If ehAutomatico = True And oProcPenED.codTpProcPenl <> 25 Then 'ITED
@@ -195,7 +196,7 @@ Public Class ucIdentificacao
             End If
 
             If oProcPenED.tipoProcessoPenalidadeED.codTpProcPenl = 22 Then
-                Dim oGpnProcPenalidadeWS As New ZALVORO.GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+                Using oGpnProcPenalidadeWS As New ZALVORO.GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
                 ZALVORO.CGpnGen.gSubSetaDadosSessao(oGpnProcPenalidadeWS)
                 Dim oProcPenFiltroED As New ZALVORO.GpnProcessoPenalidadeWS.processoPenalidadeED
                 prListaProcVinculados.SetTrataBD(goGeral.TrataBD)
@@ -238,6 +239,7 @@ Public Class ucIdentificacao
                         prListaProcVinculados.Item("posseReq", idx) = texto
                     Next
                 End If
+                End Using
                 ' These positions are provisional. PosicionarControles moves both lists again
                 ' whenever they hold items.
                 prLstInfracoes.Height = 170
