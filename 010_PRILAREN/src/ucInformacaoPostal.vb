@@ -62,6 +62,9 @@ Public Class ucInformacaoPostal
                 txtPlaca.Visible = True
                 txtPlaca.Text = informacaoPostalED.placaVeicOrigEnd
 
+            Else
+                txtPlaca.Visible = False
+                txtPlaca.Text = String.Empty
             End If
 
         Catch ex As Exception
