@@ -13,12 +13,13 @@ Public Class ucInfracoes
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
+        Dim oW As GpnControleInfracaoWS.GpnControleInfracaoRNImplClient = Nothing
         Try
             ' The button starts disabled so Details stays off if the call fails, returns
             ' Nothing or brings no rows. It is re-enabled only after rows are loaded.
             Me.PrLista1.ItemMenu("btnDetalhes").Enabled = False
 
-            Dim oW As GpnControleInfracaoWS.GpnControleInfracaoRNImplClient = New GpnControleInfracaoWS.GpnControleInfracaoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnControleInfracao"))
+            oW = New GpnControleInfracaoWS.GpnControleInfracaoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnControleInfracao"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oW)
 
             Dim oIn As GpnControleInfracaoWS.controleInfracaoED = New GpnControleInfracaoWS.controleInfracaoED()
@@ -73,6 +74,8 @@ Public Class ucInfracoes
 
         Catch ex As Exception
             Call TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oW)
         End Try
     End Sub
 
