@@ -15,12 +15,12 @@ Public Class ucInstauracao
             If Not andamentoProc Is Nothing Then
                 If andamentoProc.eventoED.codEvento = 109 Then
                     prDataNotificacao.Text = andamentoProc.dthEvento.ToShortDateString
-                    If Not andamentoProc.detalhesResultadoED.defesaRecursoED Is Nothing Then
+                    If Not andamentoProc.detalhesResultadoED Is Nothing AndAlso Not andamentoProc.detalhesResultadoED.defesaRecursoED Is Nothing Then
                         If andamentoProc.detalhesResultadoED.defesaRecursoED.dthLimiteSpecified Then
                             prDataLimDefesa.Text = andamentoProc.detalhesResultadoED.defesaRecursoED.dthLimite.ToShortDateString
                         End If
                     End If
-                    If Not andamentoProc.detalhesResultadoED.valorCampoLista Is Nothing Then
+                    If Not andamentoProc.detalhesResultadoED Is Nothing AndAlso Not andamentoProc.detalhesResultadoED.valorCampoLista Is Nothing Then
                         For Each valorCampo As ZALVORO.GpnDetalhesProcessoPenalidadeWS.valorCampoED In andamentoProc.detalhesResultadoED.valorCampoLista
                             ' Only codes 1 to 4 set the method. Other positive codes leave it
                             ' unchanged, and a later entry overwrites an earlier one.
