@@ -79,7 +79,7 @@ Public Class ucJulgamento
             ' removal.
             TabControl1.TabPages.RemoveByKey("tbpPena")
         Catch ex As Exception
-            Throw New Exception
+            Throw
         End Try
     End Sub
 End Class
