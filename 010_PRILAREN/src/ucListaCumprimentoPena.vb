@@ -54,10 +54,11 @@ Public Class ucListaCumprimentoPena
     End Sub
 
     Private Sub ListarCumprimento()
+        Dim oRN As ZALVORO.GpnCumprimentoCondutorWS.GpnCumprimentoCondutorRNImplClient = Nothing
         Try
 
             'Cria o objeto de negócio
-            Dim oRN As New ZALVORO.GpnCumprimentoCondutorWS.GpnCumprimentoCondutorRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnCumprimentoCondutor"))
+            oRN = New ZALVORO.GpnCumprimentoCondutorWS.GpnCumprimentoCondutorRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnCumprimentoCondutor"))
 
             'Configura os dados de sessão para a chamada do WebService
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oRN)
@@ -89,6 +90,8 @@ Public Class ucListaCumprimentoPena
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oRN)
         End Try
     End Sub
 
