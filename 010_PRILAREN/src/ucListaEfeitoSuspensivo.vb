@@ -17,14 +17,14 @@ Public Class ucListaEfeitoSuspensivo
             prLista.ItemMenu("btnIncluir").TemPermissao = goGeral.PossuiPerm("GPN", "EFEITO-SUSP", "I", Nothing)
             prLista.ItemMenu("btnLiberar").TemPermissao = goGeral.PossuiPerm("GPN", "EFEITO-SUSP", "LIB", Nothing)
 
-            ' A user counts as CETRAN when the client name contains "CETRA", or contains
-            ' "DESCETRA" while the sector contains "CETRAN".
+            ' A user counts as CETRAN when the client name contains "CETRA" but not "DESCETRA",
+            ' or contains "DESCETRA" while the sector contains "CETRAN".
             mbCETRANLogado = ((goGeral.MTM.cliente.ToString.Contains("DESCETRA")) And (goGeral.MTM.setor.ToString.Contains("CETRAN"))) Or _
-                                 goGeral.MTM.cliente.ToString.Contains("CETRA")
+                                 (goGeral.MTM.cliente.ToString.Contains("CETRA") And Not goGeral.MTM.cliente.ToString.Contains("DESCETRA"))
 
             'Verifica se o processo foi incluido na ETAPA do CETRAN
             If mbCETRANLogado Then
-                Dim oEtapa As New ZALVORO.GpnEtapaWS.GpnEtapaRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEtapa"))
+                Using oEtapa As New ZALVORO.GpnEtapaWS.GpnEtapaRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEtapa"))
                 ZALVORO.CGpnGen.gSubSetaDadosSessao(oEtapa)
 
                 Dim oEtapaED As ZALVORO.GpnEtapaWS.processoPenalidadeED = New ZALVORO.GpnEtapaWS.processoPenalidadeED
@@ -44,6 +44,7 @@ Public Class ucListaEfeitoSuspensivo
                 Next
 
                 aEtapa = Nothing
+                End Using
             End If
 
             ' This must be set before MontaTela, because MontaTela and HabilitaBotoes both read
@@ -59,7 +60,7 @@ Public Class ucListaEfeitoSuspensivo
     Private Sub MontaTela()
         Try
 
-            Dim oGpnEftSusp As New ZALVORO.GpnEfeitoSuspensivoWS.GpnEfeitoSuspensivoRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEfeitoSuspensivo"))
+            Using oGpnEftSusp As New ZALVORO.GpnEfeitoSuspensivoWS.GpnEfeitoSuspensivoRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnEfeitoSuspensivo"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(oGpnEftSusp)
 
             Dim oEftSuspED As ZALVORO.GpnEfeitoSuspensivoWS.efeitoSuspensivoED = New ZALVORO.GpnEfeitoSuspensivoWS.efeitoSuspensivoED
@@ -75,6 +76,7 @@ Public Class ucListaEfeitoSuspensivo
                 prLista.AddElemento(aEftSusp, True)
                 prLista.AjustaColunas()
             End If
+            End Using
 
             HabilitaBotoes()
 
