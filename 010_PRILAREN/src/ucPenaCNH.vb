@@ -36,7 +36,7 @@ Partial Public Class ucPenaCNH
     ''' service finds nothing.
     ''' </summary>
     Public Function ConsultaPorPena(ByVal iNroIntPenaCnh As Integer) As Boolean
-        Dim oServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient
+        Dim oServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient = Nothing
         Try
 
             oServico = New GpnPenaCnhWS.GpnPenaCnhRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnPenaCnh"))
@@ -57,6 +57,8 @@ Partial Public Class ucPenaCNH
             ' The exception is rethrown with the same message and the original as inner exception.
             ' Callers see service errors unchanged.
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oServico)
         End Try
     End Function
 
@@ -67,8 +69,8 @@ Partial Public Class ucPenaCNH
     Public Function ConsultaNroIntPena(ByVal iCodProcessoPenalidade As Long) As Integer
         Dim oPenaCnhEDCass As GpnPenaCnhWS.processoPenalidadeED
         Dim oPenaCnhEDInfra As GpnProcessoPenalidadeWS.processoPenalidadeED
-        Dim oPenaCnhServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient
-        Dim oServicoProcessoPenalidade As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient
+        Dim oPenaCnhServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient = Nothing
+        Dim oServicoProcessoPenalidade As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient = Nothing
         Dim oPenaCnhED As GpnPenaCnhWS.penaCnhED
         Try
 
@@ -117,17 +119,20 @@ Partial Public Class ucPenaCNH
                     moPenaCnhED = New GpnPenaCnhWS.penaCnhED
                     moPenaCnhED = oPenaCnhServico.consultaPenaDefaultParaProcesso(oPenaCnhEDCass)
                 End If
-                ' moPenaCnhED is checked before the local result. When nothing is found, the
-                ' function falls through to 0.
-                If moPenaCnhED IsNot Nothing Then
+                ' For types 14 and 21 the local result is used, otherwise moPenaCnhED. When nothing
+                ' is found, the function falls through to 0.
+                If oPenaCnhEDInfra.codTpProcPenl = 14 Or oPenaCnhEDInfra.codTpProcPenl = 21 Then
+                    If oPenaCnhED IsNot Nothing Then Return oPenaCnhED.nroIntPenaCnh
+                ElseIf moPenaCnhED IsNot Nothing Then
                     Return moPenaCnhED.nroIntPenaCnh
-                ElseIf oPenaCnhED IsNot Nothing Then
-                    Return oPenaCnhED.nroIntPenaCnh
                 End If
             End If
             Return 0
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oPenaCnhServico)
+            CGpnGen.FechaCliente(oServicoProcessoPenalidade)
         End Try
     End Function
 
@@ -137,7 +142,7 @@ Partial Public Class ucPenaCNH
     ''' </summary>
     Public Function ConsultaPenaDefault(ByVal iCodProcessoPenalidade As Long, ByVal iCodTpProc As Integer) As Boolean
         Dim oPenaCnhEDCass As GpnPenaCnhWS.processoPenalidadeED
-        Dim oPenaCnhServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient
+        Dim oPenaCnhServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient = Nothing
 
         Try
             oPenaCnhServico = New GpnPenaCnhWS.GpnPenaCnhRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnPenaCnh"))
@@ -163,6 +168,8 @@ Partial Public Class ucPenaCNH
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oPenaCnhServico)
         End Try
     End Function
 
@@ -225,7 +232,7 @@ Partial Public Class ucPenaCNH
     Public Function ConsultaPenaCadastradaOuInclui(ByVal TipoPenaCnhED As System.Type, ByVal TipoExamePenaCnhED As System.Type, ByVal iCodTpProcPenl As Integer) As Object
         Dim oPenaCnhACNH As GpnPenaCnhWS.penaCnhED
         Dim oPenaCnhED As Object
-        Dim oServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient
+        Dim oServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient = Nothing
         Try
 
             If Not Valida() Then Return Nothing
@@ -252,6 +259,8 @@ Partial Public Class ucPenaCNH
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oServico)
         End Try
     End Function
 
@@ -260,6 +269,7 @@ Partial Public Class ucPenaCNH
         Try
             moTipoPenaCnhED = TipoPenaCnhED
             moTipoExamePenaCnhED = TipoExamePenaCnhED
+            lstExPenaCnhED = Nothing
 
             oPenaCnhED = Activator.CreateInstance(TipoPenaCnhED)
             If Not CFunGen.DesignMode Then
@@ -795,7 +805,7 @@ Partial Public Class ucPenaCNH
 
     Private Sub MontaQTDAulas(ByVal iCodEtapaKgid602 As Integer, ByRef oLabel As Label)
         Dim oExamePenaED As GpnPenaCnhWS.examePenaCnhED
-        Dim oPenaCnhServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient
+        Dim oPenaCnhServico As GpnPenaCnhWS.GpnPenaCnhRNImplClient = Nothing
 
         Try
             ' The label is reset first, so a call that returns Nothing leaves an empty text and a
@@ -820,6 +830,8 @@ Partial Public Class ucPenaCNH
         Catch ex As Exception
             ' Errors go up to the calling event handler, which passes them to CFunGen.TrataErro.
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oPenaCnhServico)
         End Try
     End Sub
 
