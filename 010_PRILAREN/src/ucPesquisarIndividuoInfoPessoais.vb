@@ -146,7 +146,7 @@ Public Class ucPesquisarIndividuoInfoPessoais
 
             End If
 
-            If Me.prNomeCondutor.Text.Equals(String.Empty) Then
+            If Me.prNomeCondutor.Text.Trim.Equals(String.Empty) Then
                 goGeral.FunGen.Aviso("Nome deve ser informado.", Nothing)
                 Return False
 
@@ -160,8 +160,9 @@ Public Class ucPesquisarIndividuoInfoPessoais
     End Function
 
     Public Function LocalizaCondutor() As Boolean
+        Dim svcLocalizaCondutor As ZALVORO.GpnCondutorWS.GpnCondutorRNImplClient = Nothing
         Try
-            Dim svcLocalizaCondutor As New ZALVORO.GpnCondutorWS.GpnCondutorRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnCondutor"))
+            svcLocalizaCondutor = New ZALVORO.GpnCondutorWS.GpnCondutorRNImplClient(ZALVORO.CGpnGen.GetBind(), ZALVORO.CGpnGen.GetEndpointAddress("GpnCondutor"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(svcLocalizaCondutor)
             Dim lCondutor As New ZALVORO.GpnCondutorWS.condutorGpnED
             With lCondutor
@@ -252,6 +253,8 @@ Public Class ucPesquisarIndividuoInfoPessoais
 
         Catch ex As Exception
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(svcLocalizaCondutor)
         End Try
     End Function
 
