@@ -74,6 +74,7 @@ Partial Public Class ucProcessoMigrado: Implements ICadastroProcessoManual
                 End If
                 Dim gpGpnProcessoPenalidadeED As ZALVORO.GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient
                 gpGpnProcessoPenalidadeED = New ZALVORO.GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+                Try
                 ' Session data is set on the new client before its first call.
                 gSubSetaDadosSessao(gpGpnProcessoPenalidadeED)
                 Dim valorCampoED() As ZALVORO.GpnProcessoPenalidadeWS.valorCampoED = gpGpnProcessoPenalidadeED.listaValorCampoPorIntAndamento(New ZALVORO.GpnProcessoPenalidadeWS.andamentoProcessoED() With {.nroIntAndamentoSpecified = True, .nroIntAndamento = AndamentoProcessoED.nroIntAndamento})
@@ -162,6 +163,9 @@ Partial Public Class ucProcessoMigrado: Implements ICadastroProcessoManual
                             prObservacao.Text = LeValor(valorcampo, ZALVORO.Enums.enTipoValor.ALFANUMERICO)
                     End Select
                 Next
+                Finally
+                    ZALVORO.CGpnGen.FechaCliente(gpGpnProcessoPenalidadeED)
+                End Try
             End If
 
         Catch ex As Exception
@@ -208,6 +212,7 @@ Partial Public Class ucProcessoMigrado: Implements ICadastroProcessoManual
 
                 Dim gpnOcorrPolicRNImplClient As ZALVORO.GpnIspOcorrenciaWS.GpnIspOcorrenciaRNImplClient
                 gpnOcorrPolicRNImplClient = New ZALVORO.GpnIspOcorrenciaWS.GpnIspOcorrenciaRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnIspOcorrencia"))
+                Try
                 gSubSetaDadosSessao(gpnOcorrPolicRNImplClient)
 
 
@@ -241,6 +246,9 @@ Partial Public Class ucProcessoMigrado: Implements ICadastroProcessoManual
                     ZALVORO.CGpnGen.AbrirArquivo(strRelat, strNomePDF, ZALVORO.CGpnGen.PastaTemp & strNomePDF, False)
 
                 End If
+                Finally
+                    ZALVORO.CGpnGen.FechaCliente(gpnOcorrPolicRNImplClient)
+                End Try
             End If
         Catch ex As Exception
             ' Unlike the other methods, errors here end as a warning to the user and are not
