@@ -200,7 +200,7 @@ Public Class FrmAutoDetalhes
                     End If
                     If .medConsidSpecified Then
                         If Not .medicaoSpecified And Not .limiteSpecified Then
-                            txtMedConsiderada.Top = txtMedConsiderada.Top
+                            txtMedConsiderada.Top = txtMedicao.Top
                         End If
                         txtMedConsiderada.LabelText = med_cons
                         txtMedConsiderada.Text = String.Format("{0} {1}", .medConsid.ToString, unidadeED.Unidade)
