@@ -196,7 +196,7 @@ Partial Public Class FrmLoteAITInclusaoAuto
                 'Mostra medição considerada
                 If Me.mAutoED.medConsidSpecified Then
                     If Not Me.mAutoED.medicaoSpecified And Not Me.mAutoED.limiteSpecified Then
-                        Me.txtMedConsiderada.Top = Me.txtMedConsiderada.Top
+                        Me.txtMedConsiderada.Top = Me.txtMedicao.Top
                     End If
                     Me.txtMedConsiderada.LabelText = sTextoConsiderada
                     Me.txtMedConsiderada.Text = String.Format("{0} {1}", Me.mAutoED.medConsid.ToString, oUnidadeED.Unidade)
