@@ -17,7 +17,7 @@ Public Class PrCriteriosLote
     End Enum
 
     ''' <summary>
-    ''' Raised on each criterion change and on edits to most input fields.
+    ''' Raised on each criterion change and on edits to its input fields.
     ''' </summary>
     Public Event OnChanged(ByVal sender As Object, ByVal e As EventArgs)
 
@@ -270,6 +270,7 @@ Public Class PrCriteriosLote
             ' OnChanged before the final raise below.
             Me.Limpar()
 
+            Me.Height = DEFAULT_HEIGHT
             For Each ctrl In Me.Controls
                 ' This is an exact type test, so only plain Panels count and the criterion combo
                 ' is skipped.
@@ -293,6 +294,10 @@ Public Class PrCriteriosLote
     End Sub
 
     Private Sub txtOperador_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtOperador.TextChanged
+        RaiseEvent OnChanged(Me, New EventArgs)
+    End Sub
+
+    Private Sub txtAgente_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtAgente.TextChanged
         RaiseEvent OnChanged(Me, New EventArgs)
     End Sub
 
