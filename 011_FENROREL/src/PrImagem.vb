@@ -14,6 +14,7 @@ Public Class PrImagem
     Private listaImagem() As SitTalonarioWS.sitTemImagemED
 
     Private mTalonarioRN As SitTalonarioWS.TalonarioSoapClient
+    Private mImagemAtual As Bitmap
 
     ''' <summary>
     ''' Starts again at the first photo with the counts and list taken from autoED.
@@ -54,6 +55,12 @@ Public Class PrImagem
             btnAvancaFoto.Enabled = False
         End If
 
+        ' Callers clear the picture box first, so the previous copy is no longer displayed.
+        If mImagemAtual IsNot Nothing Then
+            mImagemAtual.Dispose()
+            mImagemAtual = Nothing
+        End If
+
         ' Photos with an index at or past the received count are taken as not yet received.
         If numFotoAtual >= qtdFotoReceb Then
             Me.pcbImagem.Image = My.Resources.imagem_enviada
@@ -80,6 +87,7 @@ Public Class PrImagem
                 Dim img2 As New Bitmap(img)
                 img.Dispose()
                 Me.pcbImagem.Image = img2
+                mImagemAtual = img2
 
                 ' deleta o arquivo temporario
                 If IO.File.Exists(fileName) Then IO.File.Delete(fileName)
