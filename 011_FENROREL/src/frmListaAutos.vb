@@ -201,6 +201,7 @@ Public Class FrmListaAutos
         Dim svc As TalonarioSoapClient = CType(gFunCreateObjWebService(GetType(TalonarioSoapClient)), TalonarioSoapClient)
         Dim oPropLista As New propListaED
 
+        Try
         ' A new search starts at offset 0 on an empty grid. More keeps the rows and appends after
         ' them.
         If Not bMais Then
@@ -218,6 +219,9 @@ Public Class FrmListaAutos
         moAutoPesqED.propListaED = oPropLista
 
         oListAuto = svc.listaAuto(moAutoPesqED)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(svc)
+        End Try
 
         If Not oListAuto.lista Is Nothing Then
 
