@@ -201,7 +201,7 @@ Public MustInherit Class BaseListaObjED(Of T As BaseObjED)
 
         Try
             Dim iIndiceBaseZERO As Int32 = BaseObjED.AjustaIndex(mbBaseIndiceZERO, True, iIndex)
-            Dim obj As T = Me(iIndiceBaseZERO)
+            Dim obj As T = MyBase.Item(iIndiceBaseZERO)
             Dim sName As String = obj.Name
             RemoverHandler(MyBase.Item(iIndiceBaseZERO))
             MyBase.RemoveAt(iIndiceBaseZERO)
@@ -298,7 +298,10 @@ Public MustInherit Class BaseListaObjED(Of T As BaseObjED)
         End Get
         Set(ByVal value As T)
             Try
-                MyBase.Item(IndexOf(sName)) = value
+                Dim iIndice As Int32 = IndexOf(sName)
+                RemoverHandler(MyBase.Item(iIndice))
+                MyBase.Item(iIndice) = value
+                AddHandler value.PropriedadeModificada, AddressOf subPropriedadeModificada
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
             End Try
@@ -320,7 +323,10 @@ Public MustInherit Class BaseListaObjED(Of T As BaseObjED)
         Set(ByVal value As T)
             Try
 
-                MyBase.Item(BaseObjED.AjustaIndex(mbBaseIndiceZERO, True, iIndex)) = value
+                Dim iIndiceBaseZERO As Int32 = BaseObjED.AjustaIndex(mbBaseIndiceZERO, True, iIndex)
+                RemoverHandler(MyBase.Item(iIndiceBaseZERO))
+                MyBase.Item(iIndiceBaseZERO) = value
+                AddHandler value.PropriedadeModificada, AddressOf subPropriedadeModificada
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
             End Try
