@@ -119,7 +119,7 @@ Public Class CEndereco
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         Finally
-            oRS.CloseRSet()
+            If oRS IsNot Nothing Then oRS.CloseRSet()
         End Try
 
     End Function
