@@ -35,4 +35,39 @@ Public Class EmailTests
         End Try
     End Sub
 
+    ' A client of the letters' service with the session, as the module makes it (to store the
+    ' tests' own letters).
+    Friend Shared Function ServicoOficio() As GpnOficioWS.GpnOficioRNImplClient
+        Dim oWS As New GpnOficioWS.GpnOficioRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnOficio"))
+        CGpnGen.gSubSetaDadosSessao(oWS)
+        Return oWS
+    End Function
+
+    ' The e-mail of the letter still to send of a case: of its letters, one already sent and one
+    ' not, the one not sent opens, whatever its place in the list.
+    <Fact>
+    Public Sub EmailDoOficioPendenteAbreOOficioNaoEnviado()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oWS As GpnOficioWS.GpnOficioRNImplClient = ServicoOficio()
+            Dim aOficios = {"CONDUTOR DO ENVIADO", "CONDUTOR DO PENDENTE"}.Select(
+                Function(sNome) oWS.gera(New GpnOficioWS.oficioED With {.codProcessoPenalidade = 1077, .codProcessoPenalidadeSpecified = True,
+                                                                       .siglaOficio = "OficioPadrao", .nomeCondutor = sNome, .destVocativo = "SENHOR JUIZ"})).ToArray()
+            oWS.confirmaEmailEnviado(New GpnOficioWS.oficioED With {.nroIntOficio = aOficios(0).nroIntOficio, .nroIntOficioSpecified = True,
+                                                                   .codGddSituacOfi = 2, .codGddSituacOfiSpecified = True})
+            Dim sAssunto As String = Nothing
+            sDialogos = Programa.FechaDialogos(
+                Sub() CType(Programa.Modulo(oMDI), Object).CEspecifica.fCarregaEmailOficio(New GpnOficioWS.oficioED With {.codProcessoPenalidade = 1077}),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmEmail" Then Return False
+                    sAssunto = Programa.Controle(Of prTextBox)(oJanela, "prAssunto").Text
+                    Return False
+                End Function)
+            Assert.True(sAssunto = "CONDUTOR DO PENDENTE", sAssunto & " | " & sDialogos)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
