@@ -68,4 +68,23 @@ Public Class RegrasTests
         oJanela.Close()
     End Sub
 
+    ' Maiores devedores: a quantity typed with a point (the box lets a typed point through) is
+    ' refused with the range warning, rather than passing the check and failing the search.
+    <Fact>
+    Public Sub UmaQuantidadeComPontoERecusadaNaValidacao()
+        Dim oJanela As Form = Programa.ClicaMenu("mnuGfiDvdMaioresDev")
+        Programa.Controle(Of CheckBox)(oJanela, "chkMultas").Checked = True
+        ' Each key as typed: the box's KeyPress, then the edit it lets through.
+        Dim oCaixa As TextBox = Programa.Controle(Of TextBox)(Programa.Controle(Of prTextBox)(oJanela, "txtQuantDevedores"), "TextBox1")
+        For Each c As Char In "20.5"
+            Dim e As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oCaixa, {e})
+            oCaixa.Text &= e.KeyChar
+        Next
+        Dim oLista = Programa.Controle(Of prLista)(oJanela, "prLista")
+        Assert.Contains("Favor informar a quantidade entre 10 e 10000 devedores", Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar")))
+        Assert.Equal(0, oLista.ContaItens)
+        oJanela.Close()
+    End Sub
+
 End Class
