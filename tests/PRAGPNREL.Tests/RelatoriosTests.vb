@@ -35,6 +35,8 @@ Public Class RelatoriosTests
             Assert.StartsWith("Objeto;NSA;", sLinhas(1))
             Assert.StartsWith("JR123456789BR;12;", sLinhas(2))
             Assert.Contains(";JOÃO DA SILVA;RUA DOS ANDRADAS, 100;PORTO ALEGRE;RS;90010000;20230001;705 - NOTIFICAÇÃO DE INSTAURAÇÃO", sLinhas(2))
+            ' An address with a ";" stays one quoted cell, so the cells after it keep their columns.
+            Assert.Contains(";MARIA SOUZA;""AV. JULIO DE CASTILHOS, 50; SALA 2"";CAXIAS DO SUL;RS;95010000;", sLinhas(3))
         End Using
     End Sub
 
