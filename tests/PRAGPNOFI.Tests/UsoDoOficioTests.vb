@@ -98,4 +98,27 @@ Public Class UsoDoOficioTests
         End Try
     End Sub
 
+    ' A letter with no driver (one to a body): Editar opens it with the driver's field free for
+    ' typing and the letter's other fields filled all the same; so does a module that hands such a
+    ' letter to a new one.
+    <Fact>
+    Public Sub OficioSemCondutorPreencheOsDemaisCampos()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            EmailTests.ServicoOficio().gera(New GpnOficioWS.oficioED With {.siglaOficio = "OficioPadrao", .nroSedex = "SX0001BR", .nomeDestinatario = "DR ANA LIMA",
+                                                                          .clienteAssinatura = "GPN", .usuarioAssinatura = "1234567"})
+            Dim oLista As prLista = Localiza(oMDI, Sub(oJanela) Programa.Controle(Of prTextBox)(oJanela, "prSedex").Text = "SX0001BR")
+            sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEditar"))
+            Dim oOficio As Form = oMDI.ActiveMdiChild
+            Assert.False(Programa.Controle(Of prTextBox)(oOficio, "txtCondutor").ReadOnly, sDialogos)
+            Assert.Equal("DR ANA LIMA", Programa.Controle(Of prCombo)(oOficio, "prDestinatario").Text)
+
+            sDialogos = Programa.FechaDialogos(Sub() CType(Programa.Modulo(oMDI), Object).CEspecifica.fCarregaOficio("OficioPadrao", New GpnOficioWS.oficioED With {.nomeDestinatario = "DR ANA LIMA"}))
+            Assert.True(Programa.Controle(Of prCombo)(oMDI.ActiveMdiChild, "prDestinatario").Text = "DR ANA LIMA", sDialogos)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
