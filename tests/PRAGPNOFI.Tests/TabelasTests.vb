@@ -130,4 +130,41 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' Deleting (deactivating) a row of a table when the service does not answer: the row stays
+    ' listed and its record active, so a later edit does not save it inactive.
+    <Fact>
+    Public Sub ExclusaoQueFalhouDeixaORegistroAtivo()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Dim oConfig As Configuration.ApplicationSettingsBase = GetType(CGpnGen).Assembly.GetType("ZALVORO.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Try
+            For Each aTabela As String() In {({"mnuDestinatarioVocativo", "btnExcluir"}), ({"mnuOrgaoOficial", "btnDesativar"}), ({"mnuTabTpOrgaoOficial", "btnExcluir"})}
+                CType(oMDI.AutoModulos, Object).ClickMenu(aTabela(0))
+                Application.DoEvents()
+                Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
+                If oLista.TemCriterios Then Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar"))
+                Programa.Controle(Of DataGridView)(oLista, "dgvLista").Rows(0).Selected = True
+                Dim oRegistro As Object = oLista.ItemED(0)
+                Dim iAntes As Integer = oLista.ContaItens()
+                ' Nothing answers at this address: the service's call fails.
+                For Each sNome As String In {"EnderecoServicosProducao", "EnderecoServicosDesenvolvimento", "EnderecoServicosHomologacao"}
+                    oConfig(sNome) = "http://127.0.0.1:9/"
+                Next
+                sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick(aTabela(1)),
+                                                   Function(oJanela As Form)
+                                                       Dim oSim = oJanela.Controls.OfType(Of Button).FirstOrDefault(Function(b) {"Yes", "Sim"}.Contains(b.Text.Replace("&", "")))
+                                                       If oSim Is Nothing Then Return False
+                                                       oJanela.BeginInvoke(New Action(AddressOf oSim.PerformClick))
+                                                       Return True
+                                                   End Function)
+                Programa.Servidor()
+                Assert.Equal(iAntes, oLista.ContaItens())
+                Assert.True(oRegistro.indAtivo = "S", aTabela(0) & ": " & sDialogos)
+            Next
+        Finally
+            Programa.Servidor()
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
