@@ -134,7 +134,7 @@ Partial Public Class frmOficio
             ' loaded whenever moOperacao is Editar.
             If (opcoesGeral And enumTabGeral.Condutor) = enumTabGeral.Condutor _
             OrElse (moOperacao = enumOperacao.Editar _
-               AndAlso moOficioED.nomeCondutor.Trim <> String.Empty) Then
+               AndAlso moOficioED.nomeCondutor IsNot Nothing AndAlso moOficioED.nomeCondutor.Trim <> String.Empty) Then
                 If moOperacao = enumOperacao.Editar Then
                     txtCondutor.ReadOnly = True
                 Else
