@@ -63,6 +63,40 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' A description of blanks is no description: neither the text nor the stage is saved with it.
+    <Fact>
+    Public Sub DescricaoEmBrancoNaoESalva()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim iLinhas As Integer = Programa.Chamadas().Length
+            Dim oTexto As New GpnTextoWS.textoED With {.nroIntTexto = 3, .nroIntTextoSpecified = True, .codGddTipoTexto = 1, .codGddTipoTextoSpecified = True,
+                                                       .descricao = "Cabeçalho", .texto = "Prezado condutor"}
+            sDialogos &= Programa.FechaDialogos(
+                Sub() Call (New PRILAREN.frmCadastroTexto).CarregaForm(PRILAREN.Geral.Permissoes.EDITAR, oTexto),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmCadastroTexto" Then Return False
+                    Programa.Controle(Of prTextBox)(oJanela, "txtDescricao").Text = "   "
+                    Programa.ClicaDepois(oJanela, "btnOK")
+                    Return True
+                End Function)
+            sDialogos &= Programa.FechaDialogos(
+                Sub() Call (New PRILAREN.frmEtapa).CarregaForm(New GpnEtapaWS.etapaED, "I"),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmEtapa" Then Return False
+                    Programa.Controle(Of prTextBox)(oJanela, "prCodigo").Text = "9"
+                    Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "   "
+                    Programa.ClicaDepois(oJanela, "btnOK")
+                    Return True
+                End Function)
+            Assert.Contains("A descrição deve ser informado.", sDialogos)
+            Assert.Contains("Campo descrição é obrigatório.", sDialogos)
+            Assert.DoesNotContain(Programa.Chamadas(iLinhas), Function(l) l.Contains("GpnTexto.altera") OrElse l.Contains("GpnEtapa.inclui"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
     ' The letters' module fills its combo of letter types through PRILAREN (CEspecifica, late
     ' bound): shown by description, valued by sigla.
     <Fact>
