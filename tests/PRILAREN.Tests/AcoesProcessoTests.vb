@@ -113,6 +113,32 @@ Public Class AcoesProcessoTests
         End Try
     End Sub
 
+    ' Cancela Julgamento Revelia needs the motive of the cancellation: OK with none chosen warns
+    ' and cancels nothing.
+    <Fact>
+    Public Sub CancelaReveliaSemMotivoNaoCancela()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Using oMotivos As New ZALVORO.GpnMotivoCancelamentoJulgamentoWS.GpnMotivoCancelamentoJulgamentoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnMotivoCancelamentoJulgamento"))
+                ZALVORO.CGpnGen.gSubSetaDadosSessao(oMotivos)
+                oMotivos.inclui(New ZALVORO.GpnMotivoCancelamentoJulgamentoWS.motivoCancelamentoJulgamentoED With {.nroIntMotCancJulg = 3, .nroIntMotCancJulgSpecified = True, .descricao = "REVELIA INDEVIDA", .indAtivo = "S"})
+            End Using
+            Dim oLista As prLista = ListaComProcesso(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos))
+            Dim iLog As Integer = Programa.Chamadas().Length
+            sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnCancJulgRevelia"),
+                Function(j)
+                    If j.GetType.Name <> "frmCancelarJulgamento" Then Return False
+                    Programa.ClicaDepois(j, "btnOK")
+                    Return True
+                End Function)
+            Assert.Contains("Campo Motivo Cancelamento deve ser informado.", sDialogos)
+            Assert.DoesNotContain(Programa.Chamadas(iLog), Function(l) l.Contains("GpnJulgamento.cancelaJulgamentoReveliaManual"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
     ' Encerrar takes the closure in its panel and records it as the case's
     ' manual closure, with its motive and justifying document.
     <Fact>
