@@ -95,4 +95,57 @@ Public Class DetalhesAndamentoTests
         End Try
     End Sub
 
+    ' A step whose details have no panel of their own shows what they hold: the decision (300) of a
+    ' case type with no panel, its note (field 54) alone; an e-mail's step (361) with no e-mail,
+    ' its notice.
+    <Fact>
+    Public Sub AndamentoSemPainelProprio()
+        Programa.Servidor()
+        Dim oControle = <controlePropriedades><ctrOrgInc>GPN</ctrOrgInc><ctrUsuInc>1234567</ctrUsuInc></controlePropriedades>
+        SoapServices.Registros.Carrega(Dados.Com("DetalhesSemPainel",
+            <servico nome="GpnDetalhesProcessoPenalidade">
+                <detalhesProcessoPenalidadeED>
+                    <andamentoProcessoEDlista><codEvento>300</codEvento><%= oControle %><dthEvento>2024-05-02T00:00:00</dthEvento>
+                        <eventoED><codEtapa>3</codEtapa><codEvento>300</codEvento><descricao>DECISAO</descricao></eventoED>
+                        <indAtual>N</indAtual><indCan>N</indCan><nroIntAndamento>11</nroIntAndamento></andamentoProcessoEDlista>
+                    <andamentoProcessoEDlista><codEvento>361</codEvento><%= oControle %><dthEvento>2024-05-03T00:00:00</dthEvento>
+                        <eventoED><codEtapa>3</codEtapa><codEvento>361</codEvento><descricao>EMAIL ENVIADO</descricao></eventoED>
+                        <indAtual>N</indAtual><indCan>N</indCan><nroIntAndamento>12</nroIntAndamento></andamentoProcessoEDlista>
+                    <etapaED><codEtapa>3</codEtapa><descricao>Penalidade</descricao></etapaED>
+                    <codProcessoPenalidade>1001</codProcessoPenalidade>
+                </detalhesProcessoPenalidadeED>
+            </servico>,
+            <servico nome="GpnAndamentoProcesso">
+                <andamentoProcessoED><codEvento>300</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
+                    <detalhesResultadoED><valorCampoLista><nroIntCampoAndamento>54</nroIntCampoAndamento><valorTxt>EFEITO SUSPENSIVO CONCEDIDO</valorTxt></valorCampoLista></detalhesResultadoED>
+                    <eventoED><codEtapa>3</codEtapa><codEvento>300</codEvento></eventoED><nroIntAndamento>11</nroIntAndamento>
+                    <processoPenalidadeED><codTpProcPenl>9</codTpProcPenl></processoPenalidadeED></andamentoProcessoED>
+                <andamentoProcessoED><codEvento>361</codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
+                    <detalhesResultadoED><tipoServicoGPD>EMAIL</tipoServicoGPD></detalhesResultadoED>
+                    <eventoED><codEtapa>3</codEtapa><codEvento>361</codEvento></eventoED><nroIntAndamento>12</nroIntAndamento></andamentoProcessoED>
+            </servico>))
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Programa.Controle(Of prLista)(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), "prLista")
+            oLista.AddElemento(Dados.Processo(), True)
+            oLista.SelecionarLinha(0)
+            sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnDetalhes"))
+            Dim oDetalhes As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmDetalhesProcesso")
+            Dim oArvore As TreeView = Programa.Controle(Of TreeView)(oDetalhes, "treeMenu")
+            Dim oEtapa As TreeNode = oArvore.Nodes("nodoEtapas").Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Penalidade")
+            Dim oPainel As Control = Programa.Controle(Of Control)(oDetalhes, "pnlBase")
+
+            sDialogos &= Programa.FechaDialogos(Sub() Clica(oArvore, oEtapa.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains("DECISAO"))))
+            Assert.Equal({"EFEITO SUSPENSIVO CONCEDIDO"}, oPainel.Controls.OfType(Of prTextBox).Select(Function(t) t.Text).ToArray)
+
+            sDialogos &= Programa.FechaDialogos(Sub() Clica(oArvore, oEtapa.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains("EMAIL ENVIADO"))))
+            Assert.Equal({"Não foram encontradas informações para este email."}, oPainel.Controls.OfType(Of prTextBox).Select(Function(t) t.Text).ToArray)
+            Assert.True(sDialogos = "", sDialogos)
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
 End Class
