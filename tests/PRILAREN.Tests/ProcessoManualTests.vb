@@ -1,9 +1,11 @@
+Imports System.Xml.Linq
 Imports ZALVORO.GpnProcessoPenalidadeWS
 
 ''' <summary>
 ''' The cases registered by hand: Novo records one in the panel of its type (a type instaurated by
-''' hand), Cancelar cancels a manual case with a motive. The stand-in holds, besides Dados, a driver,
-''' a type of that kind, the lists its panel offers, and the manual case 1005 with its case.
+''' hand), Cancelar cancels a manual case with a motive, Editar records what was altered. The
+''' stand-in holds, besides Dados, a driver, a type of that kind, the lists its panel offers, and the
+''' manual case 1005 with its case (Editar's, the seed's and its own).
 ''' </summary>
 Public Class ProcessoManualTests
 
@@ -105,6 +107,57 @@ Public Class ProcessoManualTests
             Assert.True(sDialogos.Contains("Processo Penalidade Manual cancelado com sucesso."), sDialogos)
             Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("GpnProcessoPenalidadeManual.cancelaProcessoPenalidadeManual: ") AndAlso
                                                        (l.Contains("removed processoPenalidadeED{") OrElse l.Contains("marked processoPenalidadeED{")) AndAlso l.Contains("codProcessoPenalidade=1005"))
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
+    ' Editar records a field altered alone: the observation of the administrative measure 1003
+    ' (the seed's, its origin cleared, so the observation is typed, not made, and the flag of its
+    ' benefit stored, so nothing else counts as altered), and the description of the fact of the
+    ' serious accident 1010 (a suspension: no exams and no description stored).
+    <Fact>
+    Public Sub EditarRegistraOCampoAlterado()
+        Dim oSemente As XElement = XElement.Load(Programa.Arquivo("Dados.xml"))
+        Dim oMedida As XElement = oSemente.Descendants("processoPenalidadeManualED").Single(Function(m) m.Element("codProcessoPenalidade").Value = "1003")
+        oMedida.Element("nroIntOrigemMedAdm").Remove()
+        oMedida.Element("indRecolhimento").AddAfterSelf(<indRequerDthCessacao>S</indRequerDthCessacao>)
+        Dim oPena = <pena><indExames>N</indExames><indPrazoIndeterminado>N</indPrazoIndeterminado><indSuspensao>S</indSuspensao><qtdMesSuspensao>6</qtdMesSuspensao></pena>.Elements()
+        oMedida.AddAfterSelf(
+            <processoPenalidadeManualED><codProcessoPenalidade>1010</codProcessoPenalidade><codTpProcPenl>25</codTpProcPenl>
+                <documentoExternoED><dthDoc>2026-03-12T00:00:00</dthDoc><nroDoc>OFICIO 9/2026</nroDoc><nroIntTpDocExterno>1</nroIntTpDocExterno><nroProcesso>0012345-67.2026</nroProcesso><nroProtocolo>20261234567</nroProtocolo>
+                    <tipoDocumentoExternoED><descricao>LAUDO MEDICO</descricao><indAtivo>S</indAtivo><nroIntTpDocExterno>1</nroIntTpDocExterno></tipoDocumentoExternoED>
+                    <varaED><descricao>1A VARA CRIMINAL</descricao><indAtivo>S</indAtivo><nroIntTipoOrgaoOficial>1</nroIntTipoOrgaoOficial><nroIntVara>1</nroIntVara></varaED></documentoExternoED>
+                <nroIntProcPenlManual>4</nroIntProcPenlManual><penaCnhJudicialED><%= oPena %></penaCnhJudicialED><penaCnhResultante><%= oPena %></penaCnhResultante>
+                <processoPenalidadeED><codIndivKgid251>5001</codIndivKgid251><codProcessoPenalidade>1010</codProcessoPenalidade><codTpProcPenl>25</codTpProcPenl>
+                    <tipoProcessoPenalidadeED><codTpProcPenl>25</codTpProcPenl><descricao>ACIDENTE GRAVE</descricao><indAtivo>S</indAtivo><tpInstauracao>2</tpInstauracao></tipoProcessoPenalidadeED></processoPenalidadeED>
+                <tpSituacao>1</tpSituacao></processoPenalidadeManualED>)
+        Dim sArquivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "PRILAREN.Tests.Editar.xml")
+        oSemente.Save(sArquivo)
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            SoapServices.Registros.Carrega(sArquivo)
+            Dim oLista As prLista = Programa.Controle(Of prLista)(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), "prLista")
+            For Each oCaso In {Tuple.Create(1003, 13, "txtObs", "observacao=EXAMES REVISTOS PELA JUNTA"), Tuple.Create(1010, 25, "prTxtDescricao", "descricaoFato=COLISAO COM VITIMA")}
+                Dim sTexto As String = oCaso.Item4.Split("="c)(1)
+                oLista.LimpaLista()
+                oLista.AddElemento(New pesquisaProcessoED With {.codProcessoPenalidade = oCaso.Item1, .codProcessoPenalidadeSpecified = True, .codigoProcessoFormatado = oCaso.Item1 & "/2026",
+                                                                .codIndiv = 5001, .codIndivSpecified = True, .codTipoProcessoPenalidade = oCaso.Item2, .codTipoProcessoPenalidadeSpecified = True}, True)
+                oLista.SelecionarLinha(0)
+                Application.DoEvents()
+                Dim iLog As Integer = Programa.Chamadas().Length
+                Dim sEditar As String = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEditar"),
+                    Function(j)
+                        If j.GetType.Name <> "frmPainelProcesso" Then Return False
+                        Programa.Controle(Of Control)(j, oCaso.Item3).Text = sTexto
+                        Programa.ClicaDepois(j, "btnOK")
+                        Return True
+                    End Function)
+                Assert.True(sEditar.Contains("Processo Penalidade alterado com sucesso."), sEditar)
+                Assert.Contains(Programa.Chamadas(iLog), Function(l) l.Contains("codigoEventoEnum=ALTERACAO_PROCESSO_MANUAL") AndAlso l.Contains(oCaso.Item4))
+            Next
         Finally
             oMDI.Dispose()
             SoapServices.Registros.Carrega(Dados.Arquivo())
