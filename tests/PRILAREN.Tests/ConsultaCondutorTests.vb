@@ -58,4 +58,24 @@ Public Class ConsultaCondutorTests
         End Try
     End Sub
 
+    ' Informações Pessoais asks for the driver's name: a name of blanks is refused, and no search is
+    ' sent.
+    <Fact>
+    Public Sub NomeEmBrancoRecusado()
+        Programa.CarregaCondutor()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oPesquisa As Form = Programa.AbreTela(oMDI, "mnuCondutor", "frmPesquisaCondutor", sDialogos)
+            Programa.Controle(Of TabControl)(oPesquisa, "tabCriterios").SelectedIndex = 2
+            Programa.Controle(Of prCombo)(oPesquisa, "prNomeCondutor").Text = "   "
+            Dim iLinhas As Integer = Programa.Chamadas().Length
+            Dim sBusca As String = Programa.FechaDialogos(Sub() Programa.Clica(Programa.Controle(Of prLista)(oPesquisa, "PrLista1"), "btnLocalizar"))
+            Assert.True(sBusca.Contains("Nome deve ser informado."), sBusca)
+            Assert.DoesNotContain(Programa.Chamadas(iLinhas), Function(l) l.Contains("GpnCondutor."))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
