@@ -148,4 +148,57 @@ Public Class DetalhesAndamentoTests
         End Try
     End Sub
 
+    ' The judgment step of a manual case shows, in its Pena Judicial, the judicial penalty of its
+    ' details (5 years), not the other one they hold (2 years): a manual cassation (type 23), and a
+    ' serious accident (type 25).
+    <Fact>
+    Public Sub JulgamentoMostraAPenaJudicial()
+        Programa.Servidor()
+        Dim oControle = <controlePropriedades><ctrOrgInc>GPN</ctrOrgInc><ctrUsuInc>1234567</ctrUsuInc></controlePropriedades>
+        Dim aoPassos = {Tuple.Create(300, 11, 23, "JULGAMENTO CASSACAO"), Tuple.Create(317, 12, 25, "JULGAMENTO ACIDENTE")}
+        Dim oSuspensao = <pena><indExames>N</indExames><indPrazoIndeterminado>N</indPrazoIndeterminado><indSuspensao>S</indSuspensao></pena>.Elements()
+        Dim oPenas = <penas><penaCnhED><%= oSuspensao %><qtdAnoSuspensao>2</qtdAnoSuspensao></penaCnhED>
+                         <penaCnhJudicialED><%= oSuspensao %><qtdAnoSuspensao>5</qtdAnoSuspensao></penaCnhJudicialED></penas>.Elements()
+        SoapServices.Registros.Carrega(Dados.Com("PenaJudicial",
+            <servico nome="GpnDetalhesProcessoPenalidade">
+                <detalhesProcessoPenalidadeED>
+                    <%= From p In aoPassos Select <andamentoProcessoEDlista><codEvento><%= p.Item1 %></codEvento><%= oControle %><dthEvento>2026-05-04T00:00:00</dthEvento>
+                            <eventoED><codEtapa>3</codEtapa><codEvento><%= p.Item1 %></codEvento><descricao><%= p.Item4 %></descricao></eventoED>
+                            <indAtual>N</indAtual><indCan>N</indCan><nroIntAndamento><%= p.Item2 %></nroIntAndamento></andamentoProcessoEDlista> %>
+                    <etapaED><codEtapa>3</codEtapa><descricao>Julgamento</descricao></etapaED>
+                    <codProcessoPenalidade>1001</codProcessoPenalidade>
+                </detalhesProcessoPenalidadeED>
+            </servico>,
+            <servico nome="GpnAndamentoProcesso">
+                <%= From p In aoPassos Select <andamentoProcessoED><codEvento><%= p.Item1 %></codEvento><codProcessoPenalidade>1001</codProcessoPenalidade><%= oControle %>
+                        <detalhesResultadoED><%= oPenas %></detalhesResultadoED>
+                        <eventoED><codEtapa>3</codEtapa><codEvento><%= p.Item1 %></codEvento></eventoED><nroIntAndamento><%= p.Item2 %></nroIntAndamento>
+                        <processoPenalidadeED><codProcessoPenalidade>1001</codProcessoPenalidade><codTpProcPenl><%= p.Item3 %></codTpProcPenl></processoPenalidadeED></andamentoProcessoED> %>
+            </servico>,
+            <servico nome="GpnTipoOrgaoOficial">
+                <tipoOrgaoOficialED><descricao>PODER JUDICIARIO</descricao><indAtivo>S</indAtivo><nroIntTipoOrgaoOficial>1</nroIntTipoOrgaoOficial><sigla>PJ</sigla></tipoOrgaoOficialED>
+            </servico>))
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Programa.Controle(Of prLista)(Programa.AbreTela(oMDI, "mnuProcessoPenalidade", "frmPesquisaPenalidade", sDialogos), "prLista")
+            oLista.AddElemento(Dados.Processo(), True)
+            oLista.SelecionarLinha(0)
+            sDialogos &= Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnDetalhes"))
+            Dim oDetalhes As Form = oMDI.MdiChildren.Single(Function(f) f.GetType.Name = "frmDetalhesProcesso")
+            Dim oArvore As TreeView = Programa.Controle(Of TreeView)(oDetalhes, "treeMenu")
+            Dim oEtapa As TreeNode = oArvore.Nodes("nodoEtapas").Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Julgamento")
+            For Each oPasso In aoPassos
+                sDialogos &= Programa.FechaDialogos(Sub() Clica(oArvore, oEtapa.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains(oPasso.Item4))))
+                Dim oPainel As Control = Programa.Controle(Of Control)(oDetalhes, "pnlBase").Controls.Cast(Of Control).SingleOrDefault(Function(c) TypeOf c Is PRILAREN.ICadastroProcessoManual)
+                Assert.True(oPainel IsNot Nothing, sDialogos)
+                Assert.Equal("5", Programa.Controle(Of Control)(oPainel, "prQtdAno").Text)
+            Next
+            Assert.True(sDialogos = "", sDialogos)
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
 End Class
