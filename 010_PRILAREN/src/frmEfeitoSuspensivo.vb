@@ -10,6 +10,7 @@ Public Class frmEfeitoSuspensivo
     Private mbCALMETEC As Boolean = False
 
     Public Function CarregaForm(ByVal sFuncao As String, ByRef oEfSuspED As ZALVORO.GpnEfeitoSuspensivoWS.efeitoSuspensivoED) As Boolean
+        Dim GpnVaraWS As ZALVORO.GpnVaraWS.GpnVaraRNImplClient = Nothing
         Try
             ' Works on a copy so the caller's object is untouched until OK succeeds.
             moEfSuspED = New ZALVORO.GpnEfeitoSuspensivoWS.efeitoSuspensivoED
@@ -45,7 +46,7 @@ Public Class frmEfeitoSuspensivo
                             ' The court may be missing from the combo list. It is fetched from the
                             ' service and added so that Value can select it.
                             If cboVara.IndexOf(oEfSuspED.documentoExternoEDInc.nroIntVara) < 0 Then
-                                Dim GpnVaraWS As New ZALVORO.GpnVaraWS.GpnVaraRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnVara"))
+                                GpnVaraWS = New ZALVORO.GpnVaraWS.GpnVaraRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnVara"))
 
                                 CGpnGen.gSubSetaDadosSessao(GpnVaraWS)
 
@@ -77,7 +78,7 @@ Public Class frmEfeitoSuspensivo
 
                     If Not oEfSuspED.documentoExternoED.nroIntVara = 0 Then
                         If cboVara.IndexOf(oEfSuspED.documentoExternoED.nroIntVara) < 0 Then
-                            Dim GpnVaraWS As New ZALVORO.GpnVaraWS.GpnVaraRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnVara"))
+                            GpnVaraWS = New ZALVORO.GpnVaraWS.GpnVaraRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnVara"))
 
                             CGpnGen.gSubSetaDadosSessao(GpnVaraWS)
 
@@ -114,6 +115,8 @@ Public Class frmEfeitoSuspensivo
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(GpnVaraWS)
         End Try
     End Function
 
@@ -133,9 +136,9 @@ Public Class frmEfeitoSuspensivo
             ' Overrides the designer setting, which is False.
             txtObs.Obrigatorio = True
 
-            ' And binds tighter than Or, so this is true when (client has DESCETRA and sector has
-            ' CETRAN) or client has CETRA.
-            mbCETRAN = goGeral.MTM.cliente.ToString.Contains("DESCETRA") And goGeral.MTM.setor.ToString.Contains("CETRAN") Or goGeral.MTM.cliente.ToString.Contains("CETRA")
+            ' True when the client has DESCETRA and the sector has CETRAN, or the client has CETRA
+            ' but not DESCETRA.
+            mbCETRAN = goGeral.MTM.cliente.ToString.Contains("DESCETRA") And goGeral.MTM.setor.ToString.Contains("CETRAN") Or (goGeral.MTM.cliente.ToString.Contains("CETRA") And Not goGeral.MTM.cliente.ToString.Contains("DESCETRA"))
             mbCALMETEC = goGeral.MTM.cliente.ToString.Contains("DESDETRA") Or goGeral.MTM.cliente.ToString.Contains("CALMETEC")
 
             ' For CETRAN the observation is the justification. ValidaTela demands it for these
@@ -150,6 +153,8 @@ Public Class frmEfeitoSuspensivo
     End Sub
 
     Private Sub prOK_OKClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prOK.OKClick
+        Dim GpnEfeitoSuspensivoWS As ZALVORO.GpnEfeitoSuspensivoWS.GpnEfeitoSuspensivoRNImplClient = Nothing
+        Dim oEventoWS As ZALVORO.GpnEventoWS.GpnEventoRNImplClient = Nothing
         Try
             If ValidaTela() Then
                 ' moEfSuspED was cloned in CarregaForm, so codProcessoPenalidade carries the case
@@ -220,12 +225,12 @@ Public Class frmEfeitoSuspensivo
                     moEfSuspED.documentoExternoED = oDocExtEd
                 End If
 
-                Dim GpnEfeitoSuspensivoWS As New ZALVORO.GpnEfeitoSuspensivoWS.GpnEfeitoSuspensivoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEfeitoSuspensivo"))
+                GpnEfeitoSuspensivoWS = New ZALVORO.GpnEfeitoSuspensivoWS.GpnEfeitoSuspensivoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEfeitoSuspensivo"))
 
                 CGpnGen.gSubSetaDadosSessao(GpnEfeitoSuspensivoWS)
 
                 If msFuncao = "I" Then
-                    Dim oEventoWS As New ZALVORO.GpnEventoWS.GpnEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEvento"))
+                    oEventoWS = New ZALVORO.GpnEventoWS.GpnEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEvento"))
 
                     CGpnGen.gSubSetaDadosSessao(oEventoWS)
 
@@ -248,7 +253,7 @@ Public Class frmEfeitoSuspensivo
 
                     goGeral.FunGen.Aviso("Efeito Suspensivo incluído com sucesso.", Nothing)
                 ElseIf msFuncao = "L" Then
-                    Dim oEventoWS As New ZALVORO.GpnEventoWS.GpnEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEvento"))
+                    oEventoWS = New ZALVORO.GpnEventoWS.GpnEventoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEvento"))
 
                     CGpnGen.gSubSetaDadosSessao(oEventoWS)
 
@@ -275,6 +280,9 @@ Public Class frmEfeitoSuspensivo
             End If
         Catch ex As Exception
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(GpnEfeitoSuspensivoWS)
+            CGpnGen.FechaCliente(oEventoWS)
         End Try
     End Sub
 
