@@ -116,4 +116,31 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' Motivos de cancelamento (de julgamento, de penalidade): Novo with a description of spaces is
+    ' refused as an empty one is, and nothing is saved.
+    <Fact>
+    Public Sub MotivoCancelamentoEmBrancoRecusado()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            For Each asTela As String() In {({"mnuMotCancelJulg", "frmListaMotCancelamentoJulg", "frmMotCancelamentoJulg"}),
+                                            ({"mnuMotCancelPenl", "frmListaMotCancelamentoPenl", "frmMotCancelamentoPenl"})}
+                Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, asTela(0), asTela(1), sDialogos))
+                Dim iLinhas As Integer = Programa.Chamadas().Length
+                Dim sAvisos As String = Programa.FechaDialogos(
+                    Sub() oLista.ItemMenuClick("btnNovo"),
+                    Function(oJanela As Form)
+                        If oJanela.GetType.Name <> asTela(2) Then Return False
+                        Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "   "
+                        Programa.ClicaDepois(oJanela, "btnOK")
+                        Return True
+                    End Function)
+                Assert.True(sAvisos.Contains("Descrição deve ser informado."), asTela(2) & ": " & sAvisos)
+                Assert.DoesNotContain(Programa.Chamadas(iLinhas), Function(l) l.Contains(".inclui"))
+            Next
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
