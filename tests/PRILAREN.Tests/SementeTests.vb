@@ -291,4 +291,35 @@ Public Class SementeTests
         End Try
     End Sub
 
+    ' Pesquisar Pena CNH: the term option checked under Suspensão, left disabled by Exames, no
+    ' longer filters, so Exames finds the exams penalty of case 1003.
+    <Fact>
+    Public Sub PenaDeExamesSemPrazoDesabilitado()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            SoapServices.Registros.Carrega(Semente())
+            Dim asPenas As String() = Nothing
+            sDialogos &= Programa.FechaDialogos(Sub() Call New PRILAREN.frmPesquisarPenaCNH().SelecionarPena(0),
+                Function(j)
+                    If j.GetType.Name <> "frmPesquisarPenaCNH" Then Return False
+                    j.BeginInvoke(New Action(
+                        Sub()
+                            Dim oTipo As prCombo = Programa.Controle(Of prCombo)(j, "cboTipoPena")
+                            oTipo.SelectedIndex = oTipo.IndexOfText("Suspensão")
+                            Programa.Controle(Of RadioButton)(j, "optIndeterminado").Checked = True
+                            oTipo.SelectedIndex = oTipo.IndexOfText("Exames")
+                            Dim oLista As prLista = Programa.Controle(Of prLista)(j, "prLista")
+                            Programa.Clica(oLista, "btnLocalizar")
+                            asPenas = Programa.Linhas(oLista, "nroIntPenaCnh")
+                        End Sub))
+                    Return True
+                End Function)
+            Assert.True(asPenas IsNot Nothing AndAlso asPenas.SequenceEqual({"4"}), sDialogos)
+        Finally
+            oMDI.Dispose()
+            SoapServices.Registros.Carrega(Dados.Arquivo())
+        End Try
+    End Sub
+
 End Class
