@@ -63,4 +63,12 @@ Partial Friend Class Hospedeiro
         Aponta(Configuracoes(GetType(ZALVORO.CGpnGen)), sEndereco)
     End Sub
 
+    ''' <summary>
+    ''' Points ZALVORO's base address at a closed port: every service call fails, as with the back
+    ''' end down, until Servidor() points it back.
+    ''' </summary>
+    Friend Shared Sub Desliga()
+        Aponta("http://127.0.0.1:9/")
+    End Sub
+
 End Class

@@ -97,6 +97,67 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' Motivo Alteração Julgamento, Novo: a description of blanks only is refused as an empty one
+    ' is, and nothing is sent to the service.
+    <Fact>
+    Public Sub MotivoSoDeEspacosRecusado()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim iLinhas As Integer = Programa.Chamadas().Length
+            sDialogos &= Programa.FechaDialogos(
+                Sub()
+                    CType(oMDI.AutoModulos, Object).ClickMenu("mnuMotAlteraJulg")
+                    Application.DoEvents()
+                End Sub,
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmMotAlteracaoJulg" Then Return False
+                    Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "   "
+                    Programa.ClicaDepois(oJanela, "btnOK")
+                    Return True
+                End Function)
+            Assert.True(sDialogos.Contains("Descrição deve ser informado."), sDialogos)
+            Assert.DoesNotContain(Programa.Chamadas(iLinhas), Function(l) l.Contains("GpnMotivoAlteracaoJulgamento.inclui"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
+    ' Motivo Cancelamento Penalidade, Desativar confirmed with the service down: the error is shown
+    ' and the row's motive stays active, as the service still holds it (a later edit sends it so).
+    <Fact>
+    Public Sub MotivoNaoDesativadoFicaAtivo()
+        Programa.Servidor()
+        SoapServices.Registros.Carrega(Dados.Com("Motivos",
+            <servico nome="GpnMotivoCancelamentoPenalidade">
+                <motivoCancelamentoPenalidadeED><descricao>ERRO DE CADASTRO</descricao><indAtivo>S</indAtivo><nroIntMotCancelPenl>1</nroIntMotCancelPenl></motivoCancelamentoPenalidadeED>
+            </servico>))
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuMotCancelPenl", "frmListaMotCancelamentoPenl", sDialogos))
+            oLista.SelecionarLinha(0)
+            Application.DoEvents()
+            Dim oSim As Func(Of Form, Boolean) =
+                Function(j)
+                    Dim oBotao As Button = j.Controls.OfType(Of Button)().FirstOrDefault(Function(b) {"Yes", "Sim"}.Contains(b.Text.Replace("&", "")))
+                    If oBotao Is Nothing Then Return False
+                    j.BeginInvoke(New Action(AddressOf oBotao.PerformClick))
+                    Return True
+                End Function
+            Programa.Desliga()
+            Try
+                sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnDesativar"), oSim)
+            Finally
+                Programa.Servidor()
+            End Try
+            Assert.True(sDialogos.Contains("Servidor indisponível"), sDialogos)
+            Assert.Equal("S", CType(oLista.ItemEDSelecionado, GpnMotivoCancelamentoPenalidadeWS.motivoCancelamentoPenalidadeED).indAtivo)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
     ' The letters' module fills its combo of letter types through PRILAREN (CEspecifica, late
     ' bound): shown by description, valued by sigla.
     <Fact>
