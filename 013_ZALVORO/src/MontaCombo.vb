@@ -23,7 +23,7 @@ Public Class MontaCombo
                                   Optional ByVal iTipoOrgao As Integer = 0, _
                                   Optional ByVal bIncluiExtras As Boolean = False)
 
-        Dim tipoOrgaoRN As GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient
+        Dim tipoOrgaoRN As GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient = Nothing
         Dim TipoOrgaoLista() As GpnTipoOrgaoOficialWS.tipoOrgaoOficialED
         Dim TipoOrgaoED As GpnTipoOrgaoOficialWS.tipoOrgaoOficialED
         Dim PropLista As GpnTipoOrgaoOficialWS.propriedadesLista
@@ -62,6 +62,8 @@ Public Class MontaCombo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(tipoOrgaoRN)
         End Try
 
     End Sub
@@ -73,7 +75,7 @@ Public Class MontaCombo
     Public Sub MontaComboOrgaoOficial(ByRef oCombo As prCombo, _
                                 Optional ByVal iTipoOrgao As Integer = 0)
 
-        Dim orgaoRN As GpnVaraWS.GpnVaraRNImplClient
+        Dim orgaoRN As GpnVaraWS.GpnVaraRNImplClient = Nothing
         Dim OrgaoLista() As GpnVaraWS.varaED
         Dim OrgaoED As GpnVaraWS.varaED
         Dim PropLista As GpnVaraWS.propriedadesLista
@@ -101,6 +103,8 @@ Public Class MontaCombo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(orgaoRN)
         End Try
 
     End Sub
@@ -111,7 +115,7 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontaComboDestinatarioOficioCFC(ByRef oCombo As prCombo, _
                                        Optional ByVal sCodEmpresa As String = "")
-        Dim DestinoRN As TelvaDor.DetProfissionalRNImplClient
+        Dim DestinoRN As TelvaDor.DetProfissionalRNImplClient = Nothing
         Dim DestinoLista() As TelvaDor.profissionalED
         Dim DestinoED As TelvaDor.profissionalPesqED
         Dim PropLista As TelvaDor.propriedadesLista
@@ -151,6 +155,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(DestinoRN)
         End Try
     End Sub
 
@@ -161,10 +167,10 @@ Public Class MontaCombo
     ''' leaving the combo empty.
     ''' </summary>
     Public Sub MontaComboAgrupadorLocalEncam(ByRef oCombo As Object, ByVal bLinhaBranco As Boolean)
+        Dim oWSGpn As GpnGpdWS.GpnGpdRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWSGpn As GpnGpdWS.GpnGpdRNImplClient
             oWSGpn = New GpnGpdWS.GpnGpdRNImplClient(GetBind, GetEndpointAddress("GpnGpd"))
             Call gSubSetaDadosSessao(oWSGpn)
 
@@ -197,6 +203,8 @@ Public Class MontaCombo
             ' InnerException. The caller sees the same message, and the first failure is still
             ' available.
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWSGpn)
         End Try
     End Sub
 
@@ -204,10 +212,10 @@ Public Class MontaCombo
     ''' Loads the active forwarding places of one group, with an optional blank first row.
     ''' </summary>
     Public Sub MontaComboLocalEncaminhamento(ByRef oCombo As Object, ByVal nroIntAgrupador As Integer, ByVal bLinhaBranco As Boolean)
+        Dim oWSGpn As GpnGpdWS.GpnGpdRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWSGpn As GpnGpdWS.GpnGpdRNImplClient
             oWSGpn = New GpnGpdWS.GpnGpdRNImplClient(GetBind, GetEndpointAddress("GpnGpd"))
             Call gSubSetaDadosSessao(oWSGpn)
 
@@ -234,6 +242,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWSGpn)
         End Try
     End Sub
 
@@ -242,10 +252,10 @@ Public Class MontaCombo
     ''' raises an exception.
     ''' </summary>
     Public Sub MontaComboMotivoCancelamentoPenalidade(ByRef oCombo As Object, ByVal bLinhaBranco As Boolean)
+        Dim oWS As GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWS As GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient
             oWS = New GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient(GetBind, GetEndpointAddress("GpnMotivoCancelamentoPenalidade"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -275,6 +285,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -283,10 +295,10 @@ Public Class MontaCombo
     ''' filter, the service operation and the blank first row.
     ''' </summary>
     Public Sub MontaComboOrigem(ByRef oCombo As Object, ByVal bLinhaBranco As Boolean, ByVal bAtivo As Boolean, ByVal bTodas As Boolean)
+        Dim oWS As GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWS As GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient
             oWS = New GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(GetBind, GetEndpointAddress("GpnProcessoPenalidadeManual"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -322,6 +334,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -339,10 +353,10 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontaComboEtapa(ByRef oCombo As Object, ByVal b1aLinhaEmBranco As Boolean,
                                Optional ByVal bSemCodigo As Boolean = False)
+        Dim oWSGpn As GpnEtapaWS.GpnEtapaRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWSGpn As GpnEtapaWS.GpnEtapaRNImplClient
             oWSGpn = New GpnEtapaWS.GpnEtapaRNImplClient(GetBind, GetEndpointAddress("GpnEtapa"))
             Call gSubSetaDadosSessao(oWSGpn)
 
@@ -375,6 +389,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWSGpn)
         End Try
 
     End Sub
@@ -428,7 +444,7 @@ Public Class MontaCombo
     ''' Loads active events, optionally for one stage. No blank first row is offered.
     ''' </summary>
     Public Sub MontaComboListaEvento(ByRef oCombo As Object, Optional ByVal iCodEtapa As Integer = 0, Optional ByVal bSemCodigo As Boolean = False)
-        Dim oWS As GpnEventoWS.GpnEventoRNImplClient
+        Dim oWS As GpnEventoWS.GpnEventoRNImplClient = Nothing
         Dim oEventos() As GpnEventoWS.eventoED
         Dim oED As GpnEventoWS.eventoED
         Dim PropLista As GpnEventoWS.propriedadesLista
@@ -465,6 +481,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -472,10 +490,10 @@ Public Class MontaCombo
     ''' Loads active penalty-closing reasons. Manual closing narrows the list by closing type.
     ''' </summary>
     Public Sub MontaComboMotEncer(ByRef oCombo As Object, Optional ByVal bEncManual As Boolean = False)
+        Dim oWS As GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWS As GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient
             oWS = New GpnMotivoEncerramentoPenalidadeWS.GpnMotivoEncerramentoPenalidadeRNImplClient(GetBind, GetEndpointAddress("GpnMotivoEncerramentoPenalidade"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -504,6 +522,8 @@ Public Class MontaCombo
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -514,9 +534,9 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontaComboTpDocExt(ByRef oCombo As prCombo, ByVal b1aLinhaEmBranco As Boolean)
 
+        Dim oWS As GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient = Nothing
         Try
             oCombo.Clear()
-            Dim oWS As GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient
             oWS = New GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(GetBind, GetEndpointAddress("GpnTipoDocumentoExterno"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -546,6 +566,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -597,12 +619,12 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontaComboVara(ByRef oCombo As prCombo, ByVal b1aLinhaEmBranco As Boolean, Optional codTipoOrgao As Integer = 0, Optional ByVal oEmail As prCombo = Nothing, Optional ByVal sSiglaSetor As String = "")
         Dim smsg As String
+        Dim oWS As GpnVaraWS.GpnVaraRNImplClient = Nothing
         Try
             oCombo.Clear()
             ' The email combo is cleared before the service call, so it is left empty if the
             ' lookup fails.
             If oEmail IsNot Nothing Then oEmail.Clear()
-            Dim oWS As GpnVaraWS.GpnVaraRNImplClient
             oWS = New GpnVaraWS.GpnVaraRNImplClient(GetBind, GetEndpointAddress("GpnVara"))
             Call gSubSetaDadosSessao(oWS)
             Dim oPropLista = New GpnVaraWS.propriedadesLista With {.ordenacao = New GpnVaraWS.ordem(0) {}}
@@ -669,6 +691,8 @@ Public Class MontaCombo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -677,10 +701,10 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontaComboTipoOrgao(ByRef oCombo As prCombo, ByVal b1aLinhaEmBranco As Boolean)
 
+        Dim oWS As GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient = Nothing
         Try
             oCombo.Clear()
 
-            Dim oWS As GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient
             oWS = New GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient(GetBind, GetEndpointAddress("GpnTipoOrgaoOficial"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -710,6 +734,8 @@ Public Class MontaCombo
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -719,11 +745,11 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontarComboMotivoCancelamentoPenalidade(oCombo As prCombo, b1aLinhaEmBranco As Boolean)
 
+        Dim oWS As GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient = Nothing
         Try
 
             oCombo.Clear()
 
-            Dim oWS As GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient
             oWS = New GpnMotivoCancelamentoPenalidadeWS.GpnMotivoCancelamentoPenalidadeRNImplClient(GetBind, GetEndpointAddress("GpnMotivoCancelamentoPenalidade"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -753,6 +779,8 @@ Public Class MontaCombo
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
@@ -767,8 +795,8 @@ Public Class MontaCombo
     ''' </summary>
     Public Sub MontaComboTPP(cboTPP As Object, iTipoInstauracao As Integer)
 
+        Dim oWS As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient = Nothing
         Try
-            Dim oWS As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient
             oWS = New GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient(GetBind, GetEndpointAddress("GpnTipoProcessoPenalidade"))
             Call gSubSetaDadosSessao(oWS)
 
@@ -806,6 +834,8 @@ Public Class MontaCombo
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
