@@ -101,9 +101,10 @@ Public Class frmOrgaoOficial
     End Sub
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim oWS As GpnVaraWS.GpnVaraRNImplClient = Nothing
         Try
             If Validar() Then
-                Dim oWS As New GpnVaraWS.GpnVaraRNImplClient(GetBind(), GetEndpointAddress("GpnVara"))
+                oWS = New GpnVaraWS.GpnVaraRNImplClient(GetBind(), GetEndpointAddress("GpnVara"))
                 Call gSubSetaDadosSessao(oWS)
 
                 mVaraED.nroIntTipoOrgaoOficial = prTipoOrgao.Value
@@ -134,6 +135,8 @@ Public Class frmOrgaoOficial
             End If
         Catch Exc As Exception
             JalsaRia.CFunGen.TrataErro(Exc)
+        Finally
+            FechaCliente(oWS)
         End Try
     End Sub
 
