@@ -80,7 +80,7 @@ Public Class frmTipoOrgaoOficial
     End Sub
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
-        Dim gpnTipoOrgaoOficialWS As ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient
+        Dim gpnTipoOrgaoOficialWS As ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient = Nothing
         Try
             Dim objeto As Object
             If Validar() Then
@@ -117,6 +117,8 @@ Public Class frmTipoOrgaoOficial
             End If
         Catch Exc As Exception
             CFunGen.TrataErro(Exc)
+        Finally
+            FechaCliente(gpnTipoOrgaoOficialWS)
         End Try
     End Sub
 
