@@ -44,7 +44,7 @@ Public Class frmListaDividaMulta
         Dim stbCriterios As StringBuilder
         Dim oFiltroED As GfiMultaDevedorWS.multaDevedorED
         Dim aDados() As GfiMultaDevedorWS.multaDevedorED
-        Dim oWsGfiMulta As GfiMultaDevedorWS.GfiMultaDevedorRNImplClient
+        Dim oWsGfiMulta As GfiMultaDevedorWS.GfiMultaDevedorRNImplClient = Nothing
 
 
         Try
@@ -125,6 +125,14 @@ Public Class frmListaDividaMulta
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            If oWsGfiMulta IsNot Nothing Then
+                Try
+                    oWsGfiMulta.Close()
+                Catch
+                    oWsGfiMulta.Abort()
+                End Try
+            End If
         End Try
     End Function
 
@@ -181,7 +189,7 @@ Public Class frmListaDividaMulta
     Public Function totalizar(Optional ByVal bIni As Boolean = False) As Boolean
         Dim oFiltroED As GfiMultaDevedorWS.multaDevedorED
         Dim aDados() As GfiMultaDevedorWS.multaDevedorED
-        Dim oWsGfiMulta As GfiMultaDevedorWS.GfiMultaDevedorRNImplClient
+        Dim oWsGfiMulta As GfiMultaDevedorWS.GfiMultaDevedorRNImplClient = Nothing
         Dim iCont As Integer
         Dim oSomatorioEDMultaCalmetec As TotalED
         Dim oSomatorioEDMultaOutras As TotalED
@@ -332,6 +340,14 @@ Public Class frmListaDividaMulta
             ' Errors are shown here and not rethrown, so the function returns False. Callers such
             ' as CarregaForm see no exception.
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            If oWsGfiMulta IsNot Nothing Then
+                Try
+                    oWsGfiMulta.Close()
+                Catch
+                    oWsGfiMulta.Abort()
+                End Try
+            End If
         End Try
 
     End Function
