@@ -12,10 +12,11 @@ Public Class frmProcessosEncaminhadosLocalLista
     End Sub
     '
     Private Sub dgProcessos_BotaoLocalizarEnvia() Handles dgProcessos.BotaoLocalizarEnvia
+        Dim proxy As ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient = Nothing
         Try
             ' AddElemento appends, so rows from the previous search are cleared first.
             LimpaLista()
-            Dim proxy As New ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnRelatorios"))
+            proxy = New ZALVORO.GpnRelatoriosWS.GpnRelatoriosRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnRelatorios"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(proxy)
             Dim vlocalEncamED As New ZALVORO.GpnRelatoriosWS.localEncamED
             ' Without the Specified flag the serializer leaves nroIntAgrup out of the request.
@@ -48,6 +49,8 @@ Public Class frmProcessosEncaminhadosLocalLista
             ' The call can fail partway through paging, so the cursor is reset here as well.
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(proxy)
         End Try
     End Sub
     '
