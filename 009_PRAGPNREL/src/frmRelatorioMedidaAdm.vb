@@ -91,12 +91,13 @@ Public Class frmRelatorioMedidaAdm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub Localizar()
+        Dim oWsMd As ZALVORO.GpnRelatoriosInfMedWS.GpnRelatoriosInfMedRNImplClient = Nothing
         Try
             ' Limpa o grid, antes de iniciar a pesquisa.
             Me.LimpaLista()
 
             ' Inicializa o objeto de lista.
-            Dim oWsMd As New ZALVORO.GpnRelatoriosInfMedWS.GpnRelatoriosInfMedRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnRelatoriosInfMed"))
+            oWsMd = New ZALVORO.GpnRelatoriosInfMedWS.GpnRelatoriosInfMedRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnRelatoriosInfMed"))
             CGpnGen.gSubSetaDadosSessao(oWsMd)
 
             'Informações gerais
@@ -197,6 +198,8 @@ Public Class frmRelatorioMedidaAdm
             ' calls.
             Cursor.Current = Cursors.Default
             FunGen.TrataErro(wex)
+        Finally
+            CGpnGen.FechaCliente(oWsMd)
         End Try
     End Sub
 
@@ -205,8 +208,9 @@ Public Class frmRelatorioMedidaAdm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub BuscaListaOrigem()
+        Dim oSrv As ZALVORO.GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient = Nothing
         Try
-            Dim oSrv As New ZALVORO.GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
+            oSrv = New ZALVORO.GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnProcessoPenalidadeManual"))
             CGpnGen.gSubSetaDadosSessao(oSrv)
 
             Dim propLista As New ZALVORO.GpnProcessoPenalidadeManualWS.propriedadesLista
@@ -234,6 +238,8 @@ Public Class frmRelatorioMedidaAdm
         Catch ex As Exception
             ' Rethrown with the same message so the caller's handler shows it.
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oSrv)
         End Try
     End Sub
 
