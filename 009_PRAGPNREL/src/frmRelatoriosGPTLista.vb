@@ -51,6 +51,7 @@ Public Class frmRelatoriosGPTLista
     End Sub
 
     Private Sub dgInstauracoesGPT_BotaoLocalizarEnvia() Handles dgInstauracoesGPT.BotaoLocalizarEnvia
+        Dim oWS As GpnQuantitativoGPTWS.GpnQuantitativoGPTRNImplClient = Nothing
         Try
             If dgInstauracoesGPT.ContaItens > 0 Then
                 dgInstauracoesGPT.LimpaLista()
@@ -60,7 +61,7 @@ Public Class frmRelatoriosGPTLista
             ' no rows return.
             AjustaCriterios()
 
-            Dim oWS As New GpnQuantitativoGPTWS.GpnQuantitativoGPTRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnQuantitativoGPT"))
+            oWS = New GpnQuantitativoGPTWS.GpnQuantitativoGPTRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnQuantitativoGPT"))
             CGpnGen.gSubSetaDadosSessao(oWS)
 
             Dim QuantitativoGPTPesqED As New GpnQuantitativoGPTWS.quantitativoGPTPesqED
@@ -104,12 +105,15 @@ Public Class frmRelatoriosGPTLista
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(oWS)
         End Try
     End Sub
 
     Private Sub GeraRelatorio()
+        Dim oWS As GpnQuantitativoGPTWS.GpnQuantitativoGPTRNImplClient = Nothing
         Try
-            Dim oWS As New GpnQuantitativoGPTWS.GpnQuantitativoGPTRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnQuantitativoGPT"))
+            oWS = New GpnQuantitativoGPTWS.GpnQuantitativoGPTRNImplClient(CGpnGen.GetBind(), CGpnGen.GetEndpointAddress("GpnQuantitativoGPT"))
             CGpnGen.gSubSetaDadosSessao(oWS)
 
             Dim QuantitativoGPTPesqED As New GpnQuantitativoGPTWS.quantitativoGPTPesqED
@@ -150,6 +154,8 @@ Public Class frmRelatoriosGPTLista
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(oWS)
         End Try
     End Sub
 
