@@ -41,9 +41,11 @@ Partial Public Class frmPesquisaPenalidade
     ''' <param name="enTipoEmissao"></param>
     ''' <remarks></remarks>
     Private Sub EmitirNotificacaoPessoal(ByVal enTipoEmissao As Enums.enTipoEmissaoNotificacaoPessoal)
+        Dim lGpnProcessoPenalidadeRNImplClient As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient = Nothing
+        Dim lGpnEventoRNClient As GpnEventoWS.GpnEventoRNImplClient = Nothing
         Try
 
-            Dim lGpnProcessoPenalidadeRNImplClient As New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+            lGpnProcessoPenalidadeRNImplClient = New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
             gSubSetaDadosSessao(lGpnProcessoPenalidadeRNImplClient)
 
             Dim lProcessoPenalidadeED As New GpnProcessoPenalidadeWS.processoPenalidadeED
@@ -142,7 +144,7 @@ Partial Public Class frmPesquisaPenalidade
                             lProcessoPenalidadeED.forma = Enums.enFormaEntregaNotificacao.ImpDiario ' PORMOTIVO DE CONDUTOR NAO FORNECER O ENDERECO
                             lProcessoPenalidadeED.formaSpecified = True
 
-                            Dim lGpnEventoRNClient As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
+                            lGpnEventoRNClient = New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
                             gSubSetaDadosSessao(lGpnEventoRNClient)
 
                             Dim lOperacaoGenED As New GpnEventoWS.operacaoED
@@ -194,6 +196,9 @@ Partial Public Class frmPesquisaPenalidade
             ' the caller to handle.
             Cursor = Cursors.Default
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(lGpnProcessoPenalidadeRNImplClient)
+            CGpnGen.FechaCliente(lGpnEventoRNClient)
         End Try
     End Sub
 
@@ -204,9 +209,11 @@ Partial Public Class frmPesquisaPenalidade
     ''' <param name="enTipoEmissao"></param>
     ''' <remarks></remarks>
     Private Sub EmitirTermoCiencia(ByVal enTipoEmissao As Enums.enEmissao)
+        Dim lGpnDocumentoArmazenadoRNImplClient As GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient = Nothing
+        Dim lGpnProcessoPenalidadeRNImplClient As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient = Nothing
         Try
 
-            Dim lGpnDocumentoArmazenadoRNImplClient As New GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDocumentoArmazenado"))
+            lGpnDocumentoArmazenadoRNImplClient = New GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDocumentoArmazenado"))
             gSubSetaDadosSessao(lGpnDocumentoArmazenadoRNImplClient)
 
             Dim lPdfED As GpnDocumentoArmazenadoWS.pdfED = Nothing
@@ -263,7 +270,7 @@ Partial Public Class frmPesquisaPenalidade
                     'o condutor assinou o termo de ciencia.
                     If enTipoEmissao = enEmissao.Emissao Then
                         If MsgBox("Condutor assinou o Termo de Ciência?", vbDefaultButton2 Or vbYesNo Or vbQuestion) = vbYes Then
-                            Dim lGpnProcessoPenalidadeRNImplClient As New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+                            lGpnProcessoPenalidadeRNImplClient = New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
                             gSubSetaDadosSessao(lGpnProcessoPenalidadeRNImplClient)
 
                             Dim lProcessoPenalidadeED As New GpnProcessoPenalidadeWS.processoPenalidadeED
@@ -291,6 +298,9 @@ Partial Public Class frmPesquisaPenalidade
         Catch ex As Exception
             Cursor = Cursors.Default
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(lGpnDocumentoArmazenadoRNImplClient)
+            CGpnGen.FechaCliente(lGpnProcessoPenalidadeRNImplClient)
         End Try
     End Sub
 
@@ -367,8 +377,10 @@ Partial Public Class frmPesquisaPenalidade
     ''' <param name="eTipoEmissaoReq"></param>
     ''' <remarks></remarks>
     Private Sub EmitirRequerimentoAntecipado(ByVal eTipoEmissaoReq As Enums.enTipoEmissaoRequerimentoAntecipacao)
+        Dim lGpnProcessoPenalidadeRNImplClient As GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient = Nothing
+        Dim lGpnEventoRNClientMain As GpnEventoWS.GpnEventoRNImplClient = Nothing
         Try
-            Dim lGpnProcessoPenalidadeRNImplClient As New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
+            lGpnProcessoPenalidadeRNImplClient = New GpnProcessoPenalidadeWS.GpnProcessoPenalidadeRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnProcessoPenalidade"))
             gSubSetaDadosSessao(lGpnProcessoPenalidadeRNImplClient)
 
             Dim lPdfED As GpnProcessoPenalidadeWS.pdfED = Nothing
@@ -446,7 +458,7 @@ Partial Public Class frmPesquisaPenalidade
 
                     If eTipoEmissaoReq = Enums.enTipoEmissaoRequerimentoAntecipacao.EMISSAO Then
                         If MsgBox("Condutor assinou o requerimento?", vbDefaultButton2 Or vbYesNo Or vbQuestion) = vbYes Then
-                            Dim lGpnEventoRNClientMain As New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
+                            lGpnEventoRNClientMain = New GpnEventoWS.GpnEventoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnEvento"))
                             gSubSetaDadosSessao(lGpnEventoRNClientMain)
 
                             Dim lOperacaoGenED As New GpnEventoWS.operacaoED()
@@ -489,6 +501,9 @@ Partial Public Class frmPesquisaPenalidade
             Cursor = Cursors.Default
             Throw New Exception(ex.Message, ex)
 
+        Finally
+            CGpnGen.FechaCliente(lGpnProcessoPenalidadeRNImplClient)
+            CGpnGen.FechaCliente(lGpnEventoRNClientMain)
         End Try
 
     End Sub
