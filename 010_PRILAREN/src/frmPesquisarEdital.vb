@@ -8,7 +8,7 @@ Public Class frmPesquisarEdital
       Dim oEditalED As GpnEditalWS.editalED
       Dim oListaEdital As GpnEditalWS.editalED()
       Dim oPropriedadesLista As GpnEditalWS.propriedadesLista
-      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient
+      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient = Nothing
 
       Try
 
@@ -88,6 +88,8 @@ Public Class frmPesquisarEdital
       Catch ex As Exception
          JalsaRia.CFunGen.TrataErro(ex)
          Me.Cursor = Cursors.Default
+      Finally
+         FechaCliente(oProxy)
       End Try
 
 
@@ -108,7 +110,7 @@ Public Class frmPesquisarEdital
 
       Dim frmEdital As frmEdital
       Dim objEditalED As GpnDocumentoArmazenadoWS.editalED
-      Dim oProxy As GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient
+      Dim oProxy As GpnDocumentoArmazenadoWS.GpnDocumentoArmazenadoRNImplClient = Nothing
       Dim objPDF As GpnDocumentoArmazenadoWS.pdfED
 
       Try
@@ -172,6 +174,8 @@ Public Class frmPesquisarEdital
 
       Catch ex As Exception
          JalsaRia.CFunGen.TrataErro(ex)
+      Finally
+         FechaCliente(oProxy)
       End Try
 
    End Sub
@@ -180,7 +184,7 @@ Public Class frmPesquisarEdital
 
       Dim listaEditais As GpnEditalWS.editalED()
       Dim editalED As GpnEditalWS.editalED
-      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient
+      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient = Nothing
       Dim frmLocal As frmLocalPublicacao
       Dim editalPublicacao As GpnEditalWS.editalED
 
@@ -244,6 +248,8 @@ Public Class frmPesquisarEdital
       Catch ex As Exception
          Me.Cursor = Cursors.Default
          JalsaRia.CFunGen.TrataErro(ex)
+      Finally
+         FechaCliente(oProxy)
       End Try
 
    End Sub
@@ -406,7 +412,7 @@ Public Class frmPesquisarEdital
 
       InitializeComponent()
 
-      Dim oProxy As GpnTipoDocumentoWS.GpnTipoDocumentoRNImplClient
+      Dim oProxy As GpnTipoDocumentoWS.GpnTipoDocumentoRNImplClient = Nothing
       Dim oListaTipoDocumento As GpnTipoDocumentoWS.tipoDocumentoED()
       Dim oTipoDocumentoED As GpnTipoDocumentoWS.tipoDocumentoED
       Dim oPropriedadesLista As GpnTipoDocumentoWS.propriedadesLista
@@ -462,6 +468,8 @@ Public Class frmPesquisarEdital
 
       Catch ex As Exception
          JalsaRia.CFunGen.TrataErro(ex)
+      Finally
+         FechaCliente(oProxy)
       End Try
 
    End Sub
@@ -515,7 +523,7 @@ Public Class frmPesquisarEdital
       Dim frmObsCancelaEdital As frmObsCancelaNotificacao
       Dim observacao As String
       Dim editalED As GpnEditalWS.editalED
-      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient
+      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient = Nothing
 
       Try
 
@@ -556,13 +564,15 @@ Public Class frmPesquisarEdital
       Catch ex As Exception
          Me.Cursor = Cursors.Default
          JalsaRia.CFunGen.TrataErro(ex)
+      Finally
+         FechaCliente(oProxy)
       End Try
 
    End Sub
 
    Private Sub ConfirmarEditais(ByVal listaSelecionados As List(Of Integer))
 
-      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient
+      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient = Nothing
       Dim editalED As GpnEditalWS.editalED
 
       Try
@@ -593,6 +603,8 @@ Public Class frmPesquisarEdital
       Catch ex As Exception
          Me.Cursor = Cursors.Default
          JalsaRia.CFunGen.TrataErro(ex)
+      Finally
+         FechaCliente(oProxy)
       End Try
 
    End Sub
@@ -605,7 +617,7 @@ Public Class frmPesquisarEdital
       Dim listaEditaisConteudoED As List(Of GpnEditalWS.editalED)
       Dim editalED As GpnEditalWS.editalED
       Dim editalArqPublicacadoED As GpnEditalWS.editalArqPublicacaoED
-      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient
+      Dim oProxy As GpnEditalWS.GpnEditalRNImplClient = Nothing
       Dim listaEditaisParaEnviar As List(Of GpnEditalWS.editalED)
 
       Try
@@ -724,6 +736,8 @@ Public Class frmPesquisarEdital
          ' The exception is wrapped and rethrown rather than shown here. The MenuClick handler's
          ' catch reports it to the user.
          Throw New Exception(ex.Message, ex)
+      Finally
+         FechaCliente(oProxy)
       End Try
    End Sub
 
