@@ -7,8 +7,8 @@ Public Class frmCancelarProcessoPenalidadeManual
 
     Private mbOK As Boolean = False
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim oDados As GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient = Nothing
         Try
-            Dim oDados As GpnProcessoPenalidadeManualWS.GpnProcessoPenalidadeManualRNImplClient
             Dim oProcessoPenalidadeManual As GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
             Dim oMotivoCancelamento As GpnMotivoCancelamentoPenalidadeWS.motivoCancelamentoPenalidadeED
             If prMotivoCancelamento.SelectedItem Is Nothing Then
@@ -51,6 +51,8 @@ Public Class frmCancelarProcessoPenalidadeManual
         Catch ex As Exception
             ' On any error, including a service fault, the form stays open and mbOK stays False.
             Call CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(oDados)
         End Try
     End Sub
 
