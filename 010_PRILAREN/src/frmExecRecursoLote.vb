@@ -103,9 +103,10 @@ Public Class frmExecRecursoLote
     End Function
 
     Private Sub prOK_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOK.OKClick
+        Dim service As ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient = Nothing
         Try
             If mbDefesa Then
-                Dim service As New ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
+                service = New ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
                 CGpnGen.gSubSetaDadosSessao(service)
 
                 ' This object is reused for every item, and only the protocol number is changed on
@@ -153,6 +154,8 @@ Public Class frmExecRecursoLote
             End If
         Catch ex As Exception
             JalsaRia.CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(service)
         End Try
     End Sub
 
@@ -192,6 +195,7 @@ Public Class frmExecRecursoLote
     End Sub
 
     Private Function CarregaReq(ByVal lNroReq As System.Int64) As Boolean
+        Dim service As ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient = Nothing
         Try
             Me.Cursor = Cursors.WaitCursor
 
@@ -232,7 +236,7 @@ Public Class frmExecRecursoLote
 
             Me.Cursor = Cursors.Default
             'Verificar Condições (defesa em aberto, data do prazo, fora do prazo)
-            Dim service As New ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
+            service = New ZALVORO.GpnDefesaRecursoWS.GpnDefesaRecursoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnDefesaRecurso"))
             CGpnGen.gSubSetaDadosSessao(service)
 
             'Metodo para consistir condições
@@ -266,6 +270,8 @@ Public Class frmExecRecursoLote
             ' other places that reset it.
             Me.Cursor = Cursors.Default
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(service)
         End Try
     End Function
 
