@@ -185,6 +185,7 @@ Public Class frmParametro
     End Sub
 
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
+        Dim EntidadeUsuario As GpnParametroWS.GpnParametroRNImplClient = Nothing
         Try
             ' ValidaTela shows its own warning and returns Nothing on the first failed check. The
             ' form then stays open.
@@ -201,7 +202,7 @@ Public Class frmParametro
                     moValorParED.nroIntValorParametroSpecified = True
                 End If
 
-                Dim EntidadeUsuario = New GpnParametroWS.GpnParametroRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnParametro"))
+                EntidadeUsuario = New GpnParametroWS.GpnParametroRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnParametro"))
 
                 CGpnGen.gSubSetaDadosSessao(EntidadeUsuario)
 
@@ -231,6 +232,8 @@ Public Class frmParametro
 
         Catch oExcess As Exception
             CFunGen.TrataErro(oExcess)
+        Finally
+            CGpnGen.FechaCliente(EntidadeUsuario)
         End Try
     End Sub
 
@@ -325,11 +328,12 @@ Public Class frmParametro
     End Function
 
     Private Sub MontaComboParametro()
+        Dim EntidadeParametro As GpnParametroWS.GpnParametroRNImplClient = Nothing
         Try
             Dim voParametroED As parametroED
             Dim voAux As parametroED()
             Dim voPpLista As GpnParametroWS.propriedadesLista
-            Dim EntidadeParametro = New GpnParametroWS.GpnParametroRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnParametro"))
+            EntidadeParametro = New GpnParametroWS.GpnParametroRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnParametro"))
 
             CGpnGen.gSubSetaDadosSessao(EntidadeParametro)
 
@@ -359,6 +363,8 @@ Public Class frmParametro
             End If
         Catch oExcept As Exception
             Throw New Exception(oExcept.Message, oExcept)
+        Finally
+            CGpnGen.FechaCliente(EntidadeParametro)
         End Try
     End Sub
 
