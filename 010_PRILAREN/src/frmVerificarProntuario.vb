@@ -20,6 +20,7 @@ Public Class frmVerificarProntuario
     End Sub
 
     Public Sub Carregaform(ByVal lCodProcessoPenalidade As Long, ByVal oPesquisaED As ZALVORO.GpnProcessoPenalidadeWS.pesquisaProcessoED)
+        Dim oGpnProcessoPenalidadeManualWS As GpnProcessoPenalidadeManualRNImplClient = Nothing
         Try
 
             ' pesquisar no BD as informações do último exame do Condutor, pelo campo CodProcessoPenalidade
@@ -31,7 +32,7 @@ Public Class frmVerificarProntuario
             CFunGen.ClonarObjeto(Me.moPesquisaED, oPesquisaED)
             ' The click handlers read this code, so Carregaform must run before the form is shown.
             Me.mlCodProcessoPenalidade = lCodProcessoPenalidade
-            Dim oGpnProcessoPenalidadeManualWS As New GpnProcessoPenalidadeManualRNImplClient(GetBind(), GetEndpointAddress("GpnProcessoPenalidadeManual"))
+            oGpnProcessoPenalidadeManualWS = New GpnProcessoPenalidadeManualRNImplClient(GetBind(), GetEndpointAddress("GpnProcessoPenalidadeManual"))
             CGpnGen.gSubSetaDadosSessao(oGpnProcessoPenalidadeManualWS)
             Dim oED As New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
             Dim oProntuarioED As New exameMedicoProntuarioED
@@ -77,6 +78,8 @@ Public Class frmVerificarProntuario
             ' The error is rethrown to the caller instead of being handled here, unlike the click
             ' handlers.
             Throw New Exception(ex.Message, ex)
+        Finally
+            CGpnGen.FechaCliente(oGpnProcessoPenalidadeManualWS)
         End Try
     End Sub
 
@@ -93,12 +96,14 @@ Public Class frmVerificarProntuario
         End Try
     End Sub
     Private Sub btnInstaurarMedida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstaurarMedida.Click
+        Dim oGpnProcessoPennalidatereManualWS As GpnProcessoPenalidadeManualRNImplClient = Nothing
+        Dim oGpnDocumentoArmazenadoWS As GpnDocumentoArmazenadoRNImplClient = Nothing
         Try
             Dim mensagem As Boolean = MessageBox.Show(Me, "Instaurar medida?", _
                                    "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes
             If (mensagem = True) Then
 
-                Dim oGpnProcessoPennalidatereManualWS As New GpnProcessoPenalidadeManualRNImplClient(GetBind(), GetEndpointAddress("GpnProcessoPenalidadeManual"))
+                oGpnProcessoPennalidatereManualWS = New GpnProcessoPenalidadeManualRNImplClient(GetBind(), GetEndpointAddress("GpnProcessoPenalidadeManual"))
                 CGpnGen.gSubSetaDadosSessao(oGpnProcessoPennalidatereManualWS)
                 Dim oED As New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
                 oED = New GpnProcessoPenalidadeManualWS.processoPenalidadeManualED
@@ -111,7 +116,7 @@ Public Class frmVerificarProntuario
                 goGeral.FunGen.Aviso("Medida instaurada com sucesso!", Nothing)
 
 
-                Dim oGpnDocumentoArmazenadoWS As New GpnDocumentoArmazenadoRNImplClient(GetBind(), GetEndpointAddress("GpnDocumentoArmazenado"))
+                oGpnDocumentoArmazenadoWS = New GpnDocumentoArmazenadoRNImplClient(GetBind(), GetEndpointAddress("GpnDocumentoArmazenado"))
                 CGpnGen.gSubSetaDadosSessao(oGpnDocumentoArmazenadoWS)
                 Dim andamentoED As New GpnDocumentoArmazenadoWS.andamentoProcessoED
 
@@ -145,6 +150,9 @@ Public Class frmVerificarProntuario
         Catch ex As Exception
             CFunGen.TrataErro(ex)
 
+        Finally
+            CGpnGen.FechaCliente(oGpnProcessoPennalidatereManualWS)
+            CGpnGen.FechaCliente(oGpnDocumentoArmazenadoWS)
         End Try
 
     End Sub
