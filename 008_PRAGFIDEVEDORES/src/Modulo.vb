@@ -112,4 +112,17 @@ Module Modulo
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Closes a service client once its calls are done. One that fails to close (a faulted
+    ''' channel) is aborted instead, so that no channel stays open. Nothing is ignored.
+    ''' </summary>
+    Public Sub FechaCliente(ByVal oCliente As ICommunicationObject)
+        If oCliente Is Nothing Then Exit Sub
+        Try
+            oCliente.Close()
+        Catch
+            oCliente.Abort()
+        End Try
+    End Sub
+
 End Module

@@ -73,13 +73,7 @@ Public Class frmListaDividaDeposito
             ' On failure the form still opens, showing whatever was filled before the error.
             CFunGen.TrataErro(ex)
         Finally
-            If clnDeposito IsNot Nothing Then
-                Try
-                    clnDeposito.Close()
-                Catch
-                    clnDeposito.Abort()
-                End Try
-            End If
+            Modulo.FechaCliente(clnDeposito)
         End Try
     End Sub
 

@@ -92,13 +92,7 @@ Public Class frmListaDividaLeilao
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         Finally
-            If ws IsNot Nothing Then
-                Try
-                    ws.Close()
-                Catch
-                    ws.Abort()
-                End Try
-            End If
+            FechaCliente(ws)
         End Try
     End Sub
 #End Region

@@ -126,13 +126,7 @@ Public Class frmListaDividaMulta
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         Finally
-            If oWsGfiMulta IsNot Nothing Then
-                Try
-                    oWsGfiMulta.Close()
-                Catch
-                    oWsGfiMulta.Abort()
-                End Try
-            End If
+            FechaCliente(oWsGfiMulta)
         End Try
     End Function
 
@@ -341,13 +335,7 @@ Public Class frmListaDividaMulta
             ' as CarregaForm see no exception.
             JalsaRia.CFunGen.TrataErro(ex)
         Finally
-            If oWsGfiMulta IsNot Nothing Then
-                Try
-                    oWsGfiMulta.Close()
-                Catch
-                    oWsGfiMulta.Abort()
-                End Try
-            End If
+            FechaCliente(oWsGfiMulta)
         End Try
 
     End Function

@@ -52,11 +52,7 @@ Partial Public Class frmListaTotalCalmetec
         Try
             aDados = oWsGfiDebito.pesquisaTotalDebito(New GfiTotalDebitoWS.totalDebitoED, New GfiTotalDebitoWS.propriedadesLista)
         Finally
-            Try
-                oWsGfiDebito.Close()
-            Catch
-                oWsGfiDebito.Abort()
-            End Try
+            FechaCliente(oWsGfiDebito)
         End Try
 
         If aDados Is Nothing Then

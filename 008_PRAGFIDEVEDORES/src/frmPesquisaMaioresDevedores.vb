@@ -373,13 +373,7 @@ Partial Public Class frmPesquisaMaioresDevedores
             Me.Cursor = Cursors.Default
             TrataErro(ex)
         Finally
-            If Not GfiTotalDevedorWSClient Is Nothing Then
-                Try
-                    GfiTotalDevedorWSClient.Close()
-                Catch
-                    GfiTotalDevedorWSClient.Abort()
-                End Try
-            End If
+            FechaCliente(GfiTotalDevedorWSClient)
         End Try
     End Sub
 

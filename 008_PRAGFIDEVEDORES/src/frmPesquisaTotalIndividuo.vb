@@ -115,13 +115,7 @@ Public Class frmPesquisaTotalIndividuo
         Catch ex As Exception
             Call TrataErro(ex)
         Finally
-            If svcGfiTotalDevedor IsNot Nothing Then
-                Try
-                    svcGfiTotalDevedor.Close()
-                Catch
-                    svcGfiTotalDevedor.Abort()
-                End Try
-            End If
+            FechaCliente(svcGfiTotalDevedor)
         End Try
     End Sub
 

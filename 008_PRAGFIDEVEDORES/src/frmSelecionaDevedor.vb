@@ -89,13 +89,7 @@ Public Class frmSelecionaDevedor
             ' The error is rethrown so the calling handler reports it.
             Throw New Exception(ex.Message, ex)
         Finally
-            If oDevedorProxy IsNot Nothing Then
-                Try
-                    oDevedorProxy.Close()
-                Catch
-                    oDevedorProxy.Abort()
-                End Try
-            End If
+            Modulo.FechaCliente(oDevedorProxy)
         End Try
     End Sub
 
