@@ -120,14 +120,13 @@ Public Class frmCancelaRecohimentoCnh
                 End Try
             Next
 
-            CGpnGen.FechaCliente(gSrvWs)
-
             txtResultado.Text = Resultado
             ' Index 1 is the Resultados tab.
             tbcSolicitacaoEvtAuto.SelectedIndex = 1
         Catch ex As Exception
-            If gSrvWs IsNot Nothing Then gSrvWs.Abort()
             CFunGen.TrataErro(ex)
+        Finally
+            CGpnGen.FechaCliente(gSrvWs)
         End Try
     End Sub
 

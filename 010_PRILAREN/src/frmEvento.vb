@@ -68,7 +68,6 @@ Public Class frmEvento
 
 
             Dim result As ZALVORO.GpnEtapaWS.etapaED() = oclient.lista(etapa, propsLista)
-            ZALVORO.CGpnGen.FechaCliente(oclient)
             ' If the service returns no stages, the list stays empty, and Validar then blocks
             ' saving.
             prEtapa.Clear()
@@ -77,8 +76,9 @@ Public Class frmEvento
                 prEtapa.DisplayMember = "descricao"
             End If
         Catch ex As Exception
-            If oclient IsNot Nothing Then oclient.Abort()
             CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(oclient)
         End Try
     End Sub
 
@@ -116,13 +116,13 @@ Public Class frmEvento
 
                 End If
 
-                ZALVORO.CGpnGen.FechaCliente(client)
                 mbOK = True
                 Me.Close()
             End If
         Catch ex As Exception
-            If client IsNot Nothing Then client.Abort()
             CFunGen.TrataErro(ex)
+        Finally
+            ZALVORO.CGpnGen.FechaCliente(client)
         End Try
     End Sub
 
