@@ -3,6 +3,7 @@ Imports System.IO
 Public Class CFunGen
     Private Shared moFunGen As Object
     Private msTituloJanelas As String
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
     ''' <summary>
     ''' Carries one keystroke check: the character, the current text, the filters and the limits.
     ''' </summary>
@@ -277,7 +278,7 @@ Public Class CFunGen
                 ' appears contiguously in one of these lists.
                 If Not "ABCDEFGHIJKLMNOPQRSTUVWXYZ".Contains(sCaractere) And _
                     Not "abcdefghijklmnopqrstuvwxyz".Contains(sCaractere) And _
-                    Not "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÓÖÙÚÛÜÇÑÝ".Contains(sCaractere) And _
+                    Not "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÕÖÙÚÛÜÇÑÝ".Contains(sCaractere) And _
                     Not "àáâãäåèéêëìíîïòóôõöùúûüçñý".Contains(sCaractere) And Not sAdicionais.Contains(sCaractere) Then
                     Return False
                 Else
@@ -286,7 +287,7 @@ Public Class CFunGen
             Else
                 If Not "ABCDEFGHIJKLMNOPQRSTUVWXYZ".Contains(sCaractere) And _
                     Not "abcdefghijklmnopqrstuvwxyz".Contains(sCaractere) And _
-                    Not "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÓÖÙÚÛÜÇÑÝ".Contains(sCaractere) And _
+                    Not "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÕÖÙÚÛÜÇÑÝ".Contains(sCaractere) And _
                     Not "àáâãäåèéêëìíîïòóôõöùúûüçñý".Contains(sCaractere) Then
                     Return False
                 Else
@@ -330,7 +331,7 @@ Public Class CFunGen
                 End If
             Case enTipo.NomePessoa
                 If "ABCDEFGHIJKLMNOPQRSTUVWXYZ".Contains(sCaracter) Or _
-                   "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÓÖÙÚÛÜÇÑÝ".Contains(sCaracter) Or _
+                   "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÕÖÙÚÛÜÇÑÝ".Contains(sCaracter) Or _
                    "0123456789".Contains(sCaracter) Or " ./&-'´,".Contains(sCaracter) Then
                     Return True
                 Else
@@ -338,7 +339,7 @@ Public Class CFunGen
                 End If
             Case enTipo.CampoObservacao
                 If "ABCDEFGHIJKLMNOPQRSTUVWXYZ".Contains(sCaracter) Or _
-                   "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÓÖÙÚÛÜÇÑÝ".Contains(sCaracter) Or _
+                   "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÕÖÙÚÛÜÇÑÝ".Contains(sCaracter) Or _
                    "abcdefghijklmnopqrstuvwxyz".Contains(sCaracter) Or _
                    "àáâãäåèéêëìíîïòóôõöùúûüçñý".Contains(sCaracter) Or _
                    "0123456789".Contains(sCaracter) Or " ./&-'´,()ºª:;".Contains(sCaracter) Then
@@ -704,8 +705,8 @@ Public Class CFunGen
                         ' gives ceil(2.5) = 3 lines, so 3 times the text height. The tallest cell
                         ' sets the row height.
                         If nWidth < nWidthTexto Then
-                            If nHeight <= nHeightTexto Then
-                                Dim NroLinhas As Short = Math.Ceiling(nWidthTexto / nWidth)
+                            Dim NroLinhas As Short = Math.Ceiling(nWidthTexto / nWidth)
+                            If nHeight < nHeightTexto * NroLinhas Then
                                 nHeight = nHeightTexto * NroLinhas
                             End If
                         Else
@@ -792,7 +793,9 @@ Public Class CFunGen
                         If GridCell.Value Is Nothing Then
                             GridCell.Value = ""
                         End If
-                        e.Graphics.DrawString(GridCell.Value.ToString.Replace(vbCrLf, " "), New Font(dgv.Font, FontStyle.Regular), New SolidBrush(GridCell.InheritedStyle.ForeColor), New RectangleF(aColumnLefts.Item(nPosRowAtual) + 10, nTopMargin, aColumnWidths.Item(nPosRowAtual), nHeight), oStringFormat)
+                        Using fntTexto As New Font(dgv.Font, FontStyle.Regular), brTexto As New SolidBrush(GridCell.InheritedStyle.ForeColor)
+                            e.Graphics.DrawString(GridCell.Value.ToString.Replace(vbCrLf, " "), fntTexto, brTexto, New RectangleF(aColumnLefts.Item(nPosRowAtual) + 10, nTopMargin, aColumnWidths.Item(nPosRowAtual), nHeight), oStringFormat)
+                        End Using
 
                     ElseIf aColumnTypes.Item(nPosRowAtual) Is GetType(DataGridViewButtonColumn) Then
                         oButton.Text = GridCell.Value.ToString()
@@ -800,6 +803,7 @@ Public Class CFunGen
                         Dim b As New Bitmap(oButton.Width, oButton.Height)
                         oButton.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
                         e.Graphics.DrawImage(b, New Point(aColumnLefts.Item(nPosRowAtual), nTopMargin))
+                        b.Dispose()
                     ElseIf aColumnTypes.Item(nPosRowAtual) Is GetType(DataGridViewCheckBoxColumn) Then
                         ' The checkbox is painted at 14x14 and centred on a white bitmap the size
                         ' of the cell.
@@ -810,15 +814,20 @@ Public Class CFunGen
                         g.FillRectangle(Brushes.White, New Rectangle(0, 0, b.Width, b.Height))
                         oCheckbox.DrawToBitmap(b, New Rectangle(CInt(((b.Width - oCheckbox.Width) / 2)), CInt(((b.Height - oCheckbox.Height) / 2)), oCheckbox.Width, oCheckbox.Height))
                         e.Graphics.DrawImage(b, New Point(aColumnLefts.Item(nPosRowAtual), nTopMargin))
+                        g.Dispose()
+                        b.Dispose()
 
                     ElseIf aColumnTypes.Item(nPosRowAtual) Is GetType(DataGridViewComboBoxColumn) Then
                         oComboBox.Size = New Size(aColumnWidths.Item(nPosRowAtual), nHeight)
                         Dim b As New Bitmap(oComboBox.Width, oComboBox.Height)
                         oComboBox.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
                         e.Graphics.DrawImage(b, New Point(aColumnLefts.Item(nPosRowAtual), nTopMargin))
+                        b.Dispose()
                         ' The text is kept 16 px narrower than the column so it does not cover the
                         ' drawn combo arrow.
-                        e.Graphics.DrawString(GridCell.Value.ToString.Replace(vbCrLf, " "), New Font(dgv.Font, FontStyle.Regular), New SolidBrush(GridCell.InheritedStyle.ForeColor), New RectangleF(aColumnLefts.Item(nPosRowAtual) + 1, nTopMargin, aColumnWidths.Item(nPosRowAtual) - 16, nHeight), oStringFormatComboBox)
+                        Using fntCombo As New Font(dgv.Font, FontStyle.Regular), brCombo As New SolidBrush(GridCell.InheritedStyle.ForeColor)
+                            e.Graphics.DrawString(GridCell.Value.ToString.Replace(vbCrLf, " "), fntCombo, brCombo, New RectangleF(aColumnLefts.Item(nPosRowAtual) + 1, nTopMargin, aColumnWidths.Item(nPosRowAtual) - 16, nHeight), oStringFormatComboBox)
+                        End Using
                     ElseIf aColumnTypes.Item(nPosRowAtual) Is GetType(DataGridViewImageColumn) Then
                         ' The image keeps its own size and is centred in the cell rectangle, not
                         ' scaled to it.
@@ -1052,7 +1061,13 @@ Public Class CFunGen
             grph.InterpolationMode = Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
             grph.DrawImage(img, offSetX, offSetY, newWidth, newHeight)
             grph.Flush()
-            Return Icon.FromHandle(bmp.GetHicon())
+            Dim hIcon As IntPtr = bmp.GetHicon()
+            Dim ico As Icon = CType(Icon.FromHandle(hIcon).Clone(), Icon)
+            ' user32 exists only on Windows; elsewhere (Mono) there is no DestroyIcon to call.
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hIcon)
+            grph.Dispose()
+            bmp.Dispose()
+            Return ico
         Catch exp As Exception
             Throw New Exception(exp.Message, exp)
         End Try
@@ -1064,7 +1079,7 @@ Public Class CFunGen
             If My.Computer.FileSystem.FileExists(fileName) Then
 
                 'Instancia o objeto stream de arquivo
-                Using fs As New FileStream(fileName, FileMode.Open)
+                Using fs As New FileStream(fileName, FileMode.Open, FileAccess.Read)
                     Dim binReader As New BinaryReader(fs)
                     Dim buncodigogeralFile() As Byte
                     ' fs.Length is converted to Integer, so files must be under 2 GB.
@@ -1093,13 +1108,14 @@ Public Class CFunGen
 
             'Rotina para gravar arquivo de saída
             'Instancia o objeto stream de arquivo
-            Dim fs As New FileStream(nomeArquivo, FileMode.CreateNew)
+            Using fs As New FileStream(nomeArquivo, FileMode.CreateNew)
 
-            'Grava o arquivo
-            fs.Write(buncodigoGeralKey, 0, buncodigoGeralKey.Length)
+                'Grava o arquivo
+                fs.Write(buncodigoGeralKey, 0, buncodigoGeralKey.Length)
 
-            'Fecha conexões de memória com o arquivo.
-            fs.Close()
+                'Fecha conexões de memória com o arquivo.
+                fs.Close()
+            End Using
             Return True
 
         Catch ex As Exception
