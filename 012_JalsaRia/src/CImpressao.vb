@@ -67,8 +67,7 @@ Public Class CImpressao
             iDiferencaDoController = 0
             iAltFrame = 0
             For Each oControle In oFrames
-                If oControle.Controls.Count > 0 Then
-                    ' The frame number only advances for frames that have child controls.
+                    ' The frame number advances for every frame.
                     miContFrame += 1
                     If listaPrincipal.Count = 0 Then
                         miTop = 10
@@ -83,6 +82,7 @@ Public Class CImpressao
                         End If
                     End If
 
+                If oControle.Controls.Count > 0 Then
                     ' Children are offset 5 below the frame's top and by the frame's own X.
                     listaAuxiliar = OrdenaControles(oControle, miContFrame, 0, CInt(miTop + 5), oControle.Location.X)
                     If listaAuxiliar.Count > 0 Then
@@ -145,13 +145,13 @@ Public Class CImpressao
                                         iAltFrame = Math.Ceiling(LarguraTexto(.GetByIndex(iCont).Text, .GetByIndex(iCont).Controle.Font) / .GetByIndex(iCont).Width)
                                     End If
                                 Else
-                                    iAltFrame = Math.Ceiling(LarguraTexto(.GetByIndex(iCont).Text, .GetByIndex(iCont).Controle.Font) / (MargemDireita - MargemEsquerda + .GetByIndex(iCont).X))
+                                    iAltFrame = Math.Ceiling(LarguraTexto(.GetByIndex(iCont).Text, .GetByIndex(iCont).Controle.Font) / (MargemDireita - MargemEsquerda - .GetByIndex(iCont).X))
                                     .GetByIndex(iCont).Width = 0
                                     .GetByIndex(iCont).Trucar = False
                                 End If
                             Else
                                 ' Here the line count is rounded, not rounded up.
-                                iAltFrame = Math.Round(LarguraTexto(.GetByIndex(iCont).Text, .GetByIndex(iCont).Controle.Font) / (MargemDireita - MargemEsquerda + .GetByIndex(iCont).X))
+                                iAltFrame = Math.Round(LarguraTexto(.GetByIndex(iCont).Text, .GetByIndex(iCont).Controle.Font) / (MargemDireita - MargemEsquerda - .GetByIndex(iCont).X))
                                 .GetByIndex(iCont).Width = 0
                                 .GetByIndex(iCont).Trucar = False
                             End If
@@ -346,7 +346,9 @@ Public Class CImpressao
                     ' ShowDialog blocks until the preview closes. The preview raises PrintPage to
                     ' render the pages.
                     .ShowDialog()
+                    .Dispose()
                 End With
+                prtdoc.Dispose()
             Else
                 prtdoc.Print()
             End If
@@ -476,10 +478,11 @@ Public Class CImpressao
                         ' A continued entry re-arms the anchor, so the entry after it is
                         ' positioned from its own Y.
                         bGambiarra = True
+                        objImp.ContinuaTexto = False
                     End If
                     PrintControls(objImp, oPrint)
-                    If objImp.ContinuaTexto Then
-                        If bGambiarra Then
+                    If objImp.ContinuaTexto Or bGambiarra Then
+                        If Not objImp.ContinuaTexto Then
                             ' Shifts everything after a continued text down by how far that text
                             ' ran. The next entry, which becomes the new anchor, then starts where
                             ' the text ended instead of at miHeader.
@@ -499,7 +502,7 @@ Public Class CImpressao
                 End If
                 ' After a PRFRAME with a title, every later entry on this and later pages is
                 ' pushed down by the title's height. YFrame is only reset in ImprimirFrames.
-                If oControle.GetType.Name.ToUpper = "PRFRAME" AndAlso m_lstTituloFrames.Item(oControle.Handle).Trim <> "" Then
+                If oControle.GetType.Name.ToUpper = "PRFRAME" AndAlso m_lstTituloFrames.ContainsKey(oControle.Handle) AndAlso m_lstTituloFrames.Item(oControle.Handle).Trim <> "" Then
                     YFrame = AlturaTexto(m_lstTituloFrames.Item(oControle.Handle), moFonteNegrito)
                 End If
                 miCont += 1
@@ -510,6 +513,7 @@ Public Class CImpressao
             If miCont = m_listaControles.Count Then
                 miCont = 0
                 miLinhaDGV = 0
+                mbPrimeiroSubImprimir = True
             End If
 
             oPrint.HasMorePages = bEhPrimeiroDoFrame
@@ -758,18 +762,24 @@ Public Class CImpressao
             If iLargura = 0 Then iLargura = MargemDireita - iX
             If bMultiLine Then
                 Dim iLen As Integer = 0
+                Dim iLenMax As Integer = 0
                 If Not bTruncar Then
-                    ' Characters per line are estimated from the width of "i", and text is split
-                    ' at that fixed count, not at word breaks. Example: 300 units with "i" 4 wide
-                    ' gives 75 characters.
+                    ' The width of "i" gives the most characters a line may take, and each line is
+                    ' then shortened until it fits the width. Text is not split at word breaks.
+                    ' Example: 300 units with "i" 4 wide allows up to 75 characters.
                     iLen = CInt(Math.Ceiling((MargemDireita - iX) / LarguraTexto("i", oFonte)))
                 Else
                     iLen = CInt(Math.Ceiling(iLargura / LarguraTexto("i", oFonte)))
                 End If
+                iLenMax = iLen
                 Do While sTexto.Length > 0
+                    iLen = iLenMax
                     If iLen > sTexto.Length Then
                         iLen = sTexto.Length
                     End If
+                    Do While iLen > 1 AndAlso LarguraTexto(sTexto.Substring(0, iLen), oFonte) > If(bTruncar, iLargura, MargemDireita - iX)
+                        iLen -= 1
+                    Loop
                     moPrint.Graphics.DrawString(sTexto.Substring(0, iLen), oFonte, Brushes.Black, iX, YAtual, New StringFormat())
                     iLenPrint = AlturaTexto(sTexto.Substring(0, iLen), oFonte)
                     YAtual += iLenPrint
@@ -935,7 +945,7 @@ Public Class CImpressao
                     End If
                     objDGVItem = LinhasCabecalho.Item(iContLocaliza)
                     If bHachura Then
-                        moPrint.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New Rectangle(CInt(MargemEsquerda), CInt(YAtual), CInt(MargemDireita - MargemEsquerda), CInt(LinhasCabecalho.Item(LinhasCabecalho.Count - 1).Linha * AlturaTexto(objDGVItem.Texto, DGV.Font))))
+                        moPrint.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(CInt(MargemEsquerda), CInt(YAtual), CInt(MargemDireita - MargemEsquerda), CInt(LinhasCabecalho.Item(LinhasCabecalho.Count - 1).Linha * AlturaTexto(objDGVItem.Texto, DGV.Font))))
                         bHachura = False
                     End If
                     ' Cells whose header sits on a later header line print one text line lower.
@@ -946,7 +956,11 @@ Public Class CImpressao
                             Exit Sub
                         End If
                     End If
-                    Linha = moDGV(objDGVItem.IndiceColuna, miLinhaDGV).Value
+                    If IsDBNull(moDGV(objDGVItem.IndiceColuna, miLinhaDGV).Value) Then
+                        Linha = ""
+                    Else
+                        Linha = moDGV(objDGVItem.IndiceColuna, miLinhaDGV).Value
+                    End If
 
                     Select Case objDGVItem.TipoColuna
                         Case "DATAGRIDVIEWTEXTBOXCELL", "DATAGRIDVIEWCOMBOBOXCELL"
@@ -954,15 +968,15 @@ Public Class CImpressao
                         Case "DATAGRIDVIEWCHECKBOXCELL"
                             Dim iHeightCheckBox As Single
                             iHeightCheckBox = AlturaTexto("XXX", DGV.Font) - 3
-                            PrintBox(objDGVItem.X + 3, YAtual + 2, iHeightCheckBox, iHeightCheckBox, DGV(objDGVItem.IndiceColuna, miLinhaDGV).Value)
+                            PrintBox(objDGVItem.X + 3, YAtual + 2, iHeightCheckBox, iHeightCheckBox, Not IsDBNull(DGV(objDGVItem.IndiceColuna, miLinhaDGV).Value) AndAlso DGV(objDGVItem.IndiceColuna, miLinhaDGV).Value)
                     End Select
                 Next
                 ' Advances by the height of the last cell's text.
                 YAtual += AlturaTexto(Linha, DGV.Font)
-                If YAtual >= MargemFinal Then
+                miLinhaDGV += 1
+                If YAtual >= MargemFinal AndAlso miLinhaDGV < DGV.RowCount Then
                     Exit Sub
                 End If
-                miLinhaDGV += 1
             Loop
             mbImpDGV = False
         Catch ex As Exception
