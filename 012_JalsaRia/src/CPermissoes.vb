@@ -434,9 +434,10 @@ Class CBtnPermissoes
             ' open it twice.
             moBtnPerm.Enabled = False
             CFunGen.MostraInfoPermissoes(moBtnPerm.Parent)
-            moBtnPerm.Enabled = True
         Catch ex As System.Exception
             CFunGen.TrataErro(ex)
+        Finally
+            moBtnPerm.Enabled = True
         End Try
     End Sub
 
