@@ -41,7 +41,7 @@ Public Class CTransacaoCOM
         Set(ByVal Value As Object)
             If sNomeCampo Is Nothing Then
                 moTrans.Cin = Value
-            ElseIf TypeOf Value Is String Or TypeOf Value Is Integer Or TypeOf Value Is Short Then
+            ElseIf TypeOf Value Is String Or TypeOf Value Is Integer Or TypeOf Value Is Short Or TypeOf Value Is Decimal Or TypeOf Value Is Long Or TypeOf Value Is Double Or TypeOf Value Is Date Or TypeOf Value Is Boolean Then
                 moTrans.Cin(sNomeCampo).valor = Value
             Else
                 moTrans.Cin(sNomeCampo).valor = Value.valor
@@ -60,7 +60,7 @@ Public Class CTransacaoCOM
         Set(ByVal Value As Object)
             If sNomeCampo Is Nothing Then
                 moTrans.Cout = Value
-            ElseIf TypeOf Value Is String Or TypeOf Value Is Integer Or TypeOf Value Is Short Then
+            ElseIf TypeOf Value Is String Or TypeOf Value Is Integer Or TypeOf Value Is Short Or TypeOf Value Is Decimal Or TypeOf Value Is Long Or TypeOf Value Is Double Or TypeOf Value Is Date Or TypeOf Value Is Boolean Then
                 moTrans.Cout(sNomeCampo).valor = Value
             Else
                 moTrans.Cout(sNomeCampo).valor = Value.valor
