@@ -176,9 +176,9 @@ Public Class CTrataMenu
         Try
 
             Select Case e.Propriedade
-                ' Unlike the standard lists, a change of Nome on a custom item does not
-                ' trigger a rebuild.
-                Case "BeginGroup", "TemPermissao", "Visible", "GerarBotao", "AlturaBotao"
+                ' A change of Nome on a custom item triggers a rebuild. Nome sets the base Name,
+                ' which reports the change as "Name".
+                Case "BeginGroup", "Name", "TemPermissao", "Visible", "GerarBotao", "AlturaBotao"
                     mbMudouMenu = True
                     RefreshMenu()
                 Case Else
@@ -439,7 +439,7 @@ Public Class CTrataMenu
     Private Sub RemoveHandlerMenuAcoes()
         Try
             If mbAddHandlerMenuAcoes Then
-                If moFormLista IsNot Nothing Then
+                If moFormLista IsNot Nothing OrElse mbListaVB6 Then
                     If moFormMDI IsNot Nothing Then
                         ' The items are moved back into the context menu before the handlers
                         ' are detached. Without this they would stay under the Actions menu.
@@ -710,7 +710,7 @@ Public Class CTrataMenu
                 bGerarB = oItemMenu.GerarBotao
                 ' In design mode only GerarBotao counts. At run time the side button is also
                 ' gated by the list's PrefForcarBotoesLaterais preference.
-                If Not CFunGen.DesignMode Then bGerarB = bGerarB And moPrLista.PrefForcarBotoesLaterais
+                If Not CFunGen.DesignMode Then bGerarB = bGerarB AndAlso moPrLista.PrefForcarBotoesLaterais
                 If bGerarB Then moPrLista.NovoBotao(oItemMenu)
             Else
                 If oItemMenu.BeginGroup Then
