@@ -8,9 +8,10 @@ Public Class frmRequisitos
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
-        Dim Preview As New PrintPreviewDialog
-        Preview.Document = PrintDocument1
-        Preview.ShowDialog()
+        Using Preview As New PrintPreviewDialog
+            Preview.Document = PrintDocument1
+            Preview.ShowDialog()
+        End Using
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -18,23 +19,25 @@ Public Class frmRequisitos
         Dim iFontSize As Integer = lblConfigMin.Font.Size
         Dim iTop As Integer
         Dim iLeft As Integer
+        Using fntBold As New Font("verdana", iFontSize, FontStyle.Bold), fntRegular As New Font("verdana", iFontSize, FontStyle.Regular)
         With e.Graphics
             iTop = e.MarginBounds.Top
             iLeft = e.MarginBounds.Left
-            .DrawString(Me.Text, New Font("verdana", iFontSize, FontStyle.Bold), Brushes.Black, iLeft, iTop)
+            .DrawString(Me.Text, fntBold, Brushes.Black, iLeft, iTop)
 
             iTop = funNovaLinha(iTop, iFontSize)
-            .DrawString(tabConfigMin.Text, New Font("verdana", iFontSize, FontStyle.Bold), Brushes.Black, iLeft, iTop)
+            .DrawString(tabConfigMin.Text, fntBold, Brushes.Black, iLeft, iTop)
             iTop = funNovaLinha(iTop, iFontSize)
-            .DrawString(lblConfigMin.Text, New Font("verdana", iFontSize, FontStyle.Regular), Brushes.Black, iLeft, iTop)
+            .DrawString(lblConfigMin.Text, fntRegular, Brushes.Black, iLeft, iTop)
             ' The label auto-sizes to its text, so its height clears the whole minimum list before
             ' the next heading.
             iTop = funNovaLinha(iTop, lblConfigMin.Height)
 
-            .DrawString(tabConfigRec.Text, New Font("verdana", iFontSize, FontStyle.Bold), Brushes.Black, iLeft, iTop)
+            .DrawString(tabConfigRec.Text, fntBold, Brushes.Black, iLeft, iTop)
             iTop = funNovaLinha(iTop, iFontSize)
-            .DrawString(lblConfigRec.Text, New Font("verdana", iFontSize, FontStyle.Regular), Brushes.Black, iLeft, iTop)
+            .DrawString(lblConfigRec.Text, fntRegular, Brushes.Black, iLeft, iTop)
         End With
+        End Using
     End Sub
 
     Private Function funNovaLinha(ByVal iTop As Integer, ByVal iHeight As Integer) As Integer
