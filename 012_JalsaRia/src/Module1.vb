@@ -15,7 +15,7 @@ Module Module1
     Public Const gsNros As String = "0123456789"
     Public Const gsABCMai As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
     Public Const gsABCMin As String = "abcdefghijklmnopqrstuvwxyz"
-    Public Const gsAcenMai As String = "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÓÖÙÚÛÜÇÑÝ"
+    Public Const gsAcenMai As String = "ÀÁÂÃÄÅÈÉÊËÌÍÎÏÒÓÔÕÖÙÚÛÜÇÑÝ"
     Public Const gsAcenMin As String = "àáâãäåèéêëìíîïòóôõöùúûüçñý"
     Public Const gsCaracEspMotorCambio As String = "-*"
     Public Const gsCaracEspMarca As String = " ./&-'´,()ºª:;"
