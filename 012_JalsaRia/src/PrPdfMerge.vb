@@ -68,6 +68,7 @@ Public Class PrPdfMerge
             oPdfContent = oPdfWriter.DirectContent
 
             If mbEnablePagination Then
+                miTotalPages = 0
                 ' PrPdfReader must be a PdfReader, since PdfStamper takes it as one.
                 For Each oDoc As PdfReader In moDocuments
                     ' Blank pages added later are not counted here or numbered. Two 3-page
@@ -83,6 +84,7 @@ Public Class PrPdfMerge
                 ' document reuses and overwrites this one path.
                 Dim fileTemp As String = msFilename.Substring(0, msFilename.Length - 4) + "_TEMP.pdf"
                 Dim streamTemp As New FileStream(fileTemp, FileMode.Create, FileAccess.Write)
+                Try
                 Dim objStamper As New PdfStamper(oDocument_Temp, streamTemp)
                 Dim iPermission As Integer = 0
                 iPermission = PdfWriter.ALLOW_PRINTING Or PdfWriter.ALLOW_MODIFY_CONTENTS Or PdfWriter.ALLOW_COPY Or PdfWriter.ALLOW_MODIFY_ANNOTATIONS Or PdfWriter.ALLOW_FILL_IN Or PdfWriter.ALLOW_SCREENREADERS Or PdfWriter.ALLOW_ASSEMBLY
@@ -137,6 +139,10 @@ Public Class PrPdfMerge
                     oPdfContent.AddTemplate(oPdfWriter.GetImportedPage(BlankDocument, 1), 0, 0)
 
                 End If
+                Finally
+                    streamTemp.Close()
+                    File.Delete(fileTemp)
+                End Try
             Next 'oDocument_Temp
 
         Catch ex As Exception
@@ -208,15 +214,18 @@ Public Class PrPdfMerge
             ' The image is scaled to fit within 670 by 590 points, keeping its aspect ratio.
             img.ScaleToFit(670, 590)
 
-            If img.Width > 550 Then
-                img.ScaleAbsoluteWidth(550)
+            If img.ScaledWidth > 550 Then
+                img.ScaleToFit(550, img.ScaledHeight)
             End If
 
             img.Alignment = Element.ALIGN_CENTER
             doc.Add(img)
         Catch docEx As iTextSharp.text.DocumentException
+            Throw
         Catch ioEx As System.IO.IOException
+            Throw
         Catch ex As Exception
+            Throw
         Finally
             doc.Close()
         End Try
