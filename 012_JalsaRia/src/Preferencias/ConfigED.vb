@@ -82,10 +82,13 @@ Namespace Preferencias
                 ' Cria caminho do Xml, para gravação
                 IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(NomeArquivo))
                 submStr = New IO.StreamWriter(NomeArquivo)
-                ' Grava
-                submState.Serialize(submStr, moConfigED)
-                ' Fecha o arquivo aberto
-                submStr.Close()
+                Try
+                    ' Grava
+                    submState.Serialize(submStr, moConfigED)
+                Finally
+                    ' Fecha o arquivo aberto
+                    submStr.Close()
+                End Try
                 Return True
             Catch ex As Exception
                 Throw New Exception("Erro no salvamento das preferências", ex)
@@ -110,10 +113,13 @@ Namespace Preferencias
                     Dim menuStream As IO.FileStream
                     ' Inicia o caminho já com o xml para que possa ser analisado pelo formatador
                     menuStream = New IO.FileStream(NomeArquivo, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
-                    ' Retorna o objeto populado com o Xml (class names (cn), with cn's props and values)
-                    moConfigED = CType(menuSerializer.Deserialize(menuStream), ConfigED)
-                    ' Fecha o canal
-                    menuStream.Close()
+                    Try
+                        ' Retorna o objeto populado com o Xml (class names (cn), with cn's props and values)
+                        moConfigED = CType(menuSerializer.Deserialize(menuStream), ConfigED)
+                    Finally
+                        ' Fecha o canal
+                        menuStream.Close()
+                    End Try
                     Return True
                 Else
                     Return False
