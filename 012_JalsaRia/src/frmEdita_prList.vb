@@ -27,13 +27,13 @@ Public Class frmEdita_prList
                     For Each oObj In oObjs
                         ' ColunaPaiAuxiliar entries are kept out of the list, so the rebuild after
                         ' OK drops them from the collection. A child's ColunaPai is cleared when
-                        ' it appears in the names of auxiliary parents read before it. The names
-                        ' are joined with no separator and matched as substrings.
+                        ' it appears in the names of auxiliary parents read before it. Each name
+                        ' is stored between separators and matched as a whole name.
                         If gTipoEdicaoPrList = enTipoEdicaoPrList.Colunas Then
                             ' nome dos objs pai
-                            If sNomeObjsPai.Contains(oObj.ColunaPai) Then oObj.ColunaPai = ""
+                            If sNomeObjsPai.Contains("|" & oObj.ColunaPai & "|") Then oObj.ColunaPai = ""
                             If oObj.Type = BaseColunaED.enTypeColunm.ColunaPaiAuxiliar Then
-                                sNomeObjsPai += oObj.Name
+                                sNomeObjsPai += "|" & oObj.Name & "|"
                             Else
                                 lstObjetos.Items.Add(oObj)
                             End If
@@ -134,11 +134,15 @@ Public Class frmEdita_prList
 
             Select Case gTipoEdicaoPrList
                 Case enTipoEdicaoPrList.Colunas
-                    ' The number is the current item count, so after removals it can repeat an
-                    ' existing name. With 3 items the new one is "Coluna3". ValidaCampos does not
-                    ' check for duplicate names.
-                    oObjNovo.Name = "Coluna" & lstObjetos.Items.Count
-                    oObjNovo.HeaderText = "Coluna" & lstObjetos.Items.Count
+                    ' The number starts at the current item count and is raised past any name
+                    ' already in the list. With 3 items the new one is "Coluna3" unless that name
+                    ' is taken. ValidaCampos does not check for duplicate names.
+                    Dim iNum As Integer = lstObjetos.Items.Count
+                    Do While NomeEmUso("Coluna" & iNum)
+                        iNum += 1
+                    Loop
+                    oObjNovo.Name = "Coluna" & iNum
+                    oObjNovo.HeaderText = "Coluna" & iNum
                     oObjNovo.Type = BaseColunaED.enTypeColunm.TextBox
 
                 Case enTipoEdicaoPrList.Menus, enTipoEdicaoPrList.Menus_Padrao
@@ -154,6 +158,13 @@ Public Class frmEdita_prList
         End Try
 
     End Sub
+
+    Private Function NomeEmUso(ByVal sNome As String) As Boolean
+        For Each oItem As Object In lstObjetos.Items
+            If oItem.Name = sNome Then Return True
+        Next
+        Return False
+    End Function
 
     ' *** Rotina: Sub btnOK_Click
     '
