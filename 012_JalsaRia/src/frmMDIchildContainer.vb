@@ -280,6 +280,7 @@ Public Class frmMDIchildContainer
             ' An empty string means no message is pending. A nonempty one is removed.
             If Not mensagem = "" Then
                 mobjClsFormsInstance.DeleteMessage()
+                MsgBox(mensagem, MsgBoxStyle.OKOnly, strprompt)
             End If
         End If
         tmr.Enabled = True
