@@ -56,6 +56,7 @@ Partial Public Class frmMDIpadrao
 
     Private mbAppInicializada As Boolean = False
     Private mbExecTimer As Boolean = False
+    Private moFundoProducao As Image
 
 #Region " QueckReference "
     'itinc - tratamento dos eventos Load, Activated, Deactivate para as diversas telas
@@ -101,9 +102,9 @@ Partial Public Class frmMDIpadrao
     ''Finalidade..: cria o formulário principal a partir do MDI Vb6
     ''--------------------------------------------------------------------------
     Public Sub New(ByRef frmMDIvb6 As Object)
-        ' Only the base Form constructor runs implicitly here, so InitializeComponent, the
-        ' goFunGen creation and the mbFirstActivated setup in the parameterless overload do not
-        ' run for a hosted instance.
+        ' InitializeComponent runs here, but the goFunGen creation and the mbFirstActivated
+        ' setup in the parameterless overload do not run for a hosted instance.
+        InitializeComponent()
         moMDIvb6 = frmMDIvb6
     End Sub
 
@@ -501,7 +502,10 @@ Partial Public Class frmMDIpadrao
 
                         ' Production uses a faded, desaturated copy of the splash picture,
                         ' centered.
-                        Me.BackgroundImage = saturation(PictureSplash.Image, 0.2F)
+                        Dim oFundoAnterior As Image = moFundoProducao
+                        moFundoProducao = saturation(PictureSplash.Image, 0.2F)
+                        Me.BackgroundImage = moFundoProducao
+                        If oFundoAnterior IsNot Nothing Then oFundoAnterior.Dispose()
                         Me.BackgroundImageLayout = ImageLayout.Center
 
                     Case 1 'Teste
@@ -577,6 +581,7 @@ Partial Public Class frmMDIpadrao
 
         g.DrawImage(img, New Rectangle(0, 0, img.Width, img.Height), 0, 0, img.Width, img.Height, GraphicsUnit.Pixel, ia)
         g.Dispose()
+        ia.Dispose()
 
         Return bm
     End Function
