@@ -371,6 +371,7 @@ Partial Public Class frmMDIpadrao
                 For x = 1 To msEventosMenus.Count
                     oItemMenu = DirectCast(msEventosMenus.Item(x), System.Windows.Forms.ToolStripItem)
                     RemoveHandler oItemMenu.Click, AddressOf Me.ItemMenuClick
+                    RemoveHandler oItemMenu.EnabledChanged, AddressOf Me.ItemMenuEnabled
                 Next
                 msEventosMenus.Clear()
             End If
@@ -740,10 +741,13 @@ ErrorHandler:
                 InfoStatus("Verificando Novas Versões", True)
                 If moSysCOM.BaixarVersao Then
                     Dim i As New CFunGen.CPaths
-                    ' If the updater starts, the window is closed without the exit question.
+                    ' If the updater starts, the window is closed without the exit question and
+                    ' the logon stops here. ExecGVPException spares the closed window the logoff
+                    ' that its callers run after a failed logon.
                     If i.ExecutaGVP(objPRP.CodeName) Then
                         bPergunta = False
                         Me.Close()
+                        Throw New ExecGVPException
                     End If
                 End If
 
