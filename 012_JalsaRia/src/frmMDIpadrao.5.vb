@@ -309,6 +309,7 @@ Err_Renamed:
             End If
             System.Windows.Forms.Cursor.Current = Cursors.Default
         Catch
+            goFunGen.TrataErro(Me.Name & ".ModulosExternosToolStripMenuItem_Click", Err)
         End Try
 
     End Sub
@@ -364,6 +365,7 @@ Err_Renamed:
     Private Sub AboutToolStripMenuItem_Click()
         Dim frm As New frmSobre(Me)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
