@@ -1207,8 +1207,11 @@ Public Class prCombo
         Try
             If mbExecChange Then Exit Sub
             mbExecChange = True
-            RaiseEvent Click(Me, e)
-            mbExecChange = False
+            Try
+                RaiseEvent Click(Me, e)
+            Finally
+                mbExecChange = False
+            End Try
         Catch exp As Exception
             CFunGen.TrataErro(exp)
         End Try
@@ -1219,8 +1222,11 @@ Public Class prCombo
         Try
             If mbExecChange Then Exit Sub
             mbExecChange = True
-            RaiseEvent SelectedIndexChanged(Me, e)
-            mbExecChange = False
+            Try
+                RaiseEvent SelectedIndexChanged(Me, e)
+            Finally
+                mbExecChange = False
+            End Try
         Catch exp As Exception
             CFunGen.TrataErro(exp)
         End Try
@@ -1232,8 +1238,11 @@ Public Class prCombo
 
             If mbExecChange Then Exit Sub
             mbExecChange = True
-            RaiseEvent SelectedValueChanged(Me, e)
-            mbExecChange = False
+            Try
+                RaiseEvent SelectedValueChanged(Me, e)
+            Finally
+                mbExecChange = False
+            End Try
         Catch exp As Exception
             CFunGen.TrataErro(exp)
         End Try
@@ -1350,6 +1359,7 @@ Public Class prCombo
 
                 ' This write is what re-enters TextChanged. The guard set above absorbs it.
                 ComboBox1.Text = str
+                ComboBox1.SelectionStart = Math.Max(0, selStart)
 
             End If
         Catch exp As Exception
