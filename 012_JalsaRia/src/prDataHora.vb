@@ -207,7 +207,7 @@ Public Class prDataHora
             End If
 
             If bVal Then
-                Dim dDat As Date = CDate(TextMask)
+                Dim dDat As Date = If(giEstilo = TipoEstilo.EstiloAno, Date.MinValue, CDate(TextMask))
                 Select Case giEstilo
                     Case TipoEstilo.EstiloDiaMesAno
                         Return dDat.ToString("yyyyMMdd")
@@ -217,7 +217,7 @@ Public Class prDataHora
                     Case TipoEstilo.EstiloDiaMes
                         Return dDat.ToString("MMdd")
                     Case TipoEstilo.EstiloAno
-                        Return dDat.ToString("0000") & "0000"
+                        Return Val(MyBase.Text).ToString("0000") & "0000"
                     Case Else
                         Return "00000000"
                 End Select
@@ -242,7 +242,7 @@ Public Class prDataHora
                     Case TipoEstilo.EstiloMesAno
                         value = value.Substring(4, 2) & "/" & value.Substring(0, 4)
                     Case TipoEstilo.EstiloDiaMes
-                        value = value.Substring(0, 2) & "/" & value.Substring(2, 2)
+                        value = value.Substring(2, 2) & "/" & value.Substring(0, 2)
                     Case TipoEstilo.EstiloAno
                         value = value.Substring(0, 4)
                     Case Else
