@@ -15,6 +15,7 @@ Partial Public Class prLista
             ' Example: text measuring 83.4 px gives a width of 89. The status label then starts 2
             ' px to its right and stretches to 2 px before lblStbBotoes.
             lblStbItensNaLista.Width = Int(oGraph.MeasureString(lblStbItensNaLista.Text, lblStbItensNaLista.Font).Width) + 6
+            oGraph.Dispose()
             lblStbInfoStatus.Left = lblStbItensNaLista.Left + lblStbItensNaLista.Width + 2
             lblStbInfoStatus.Width = lblStbBotoes.Left - 2 - lblStbInfoStatus.Left
         Catch ex As Exception
@@ -530,8 +531,8 @@ Partial Public Class prLista
     End Sub
 
     ''' <summary>
-    ''' Returns an index into moColunasED, or -1 when no column is of type CheckBox. ItemChecked and
-    ''' CheckList use the result without testing for -1, so they need such a column.
+    ''' Returns an index into moColunasED, or -1 when no column is of type CheckBox. The ItemChecked
+    ''' getter and CheckList use the result without testing for -1, so they need such a column.
     ''' </summary>
     Private Function PrimeiraColunaComCheckBox() As Integer
         Try
@@ -575,9 +576,9 @@ Partial Public Class prLista
 
         Set(ByVal value As Boolean)
             Try
-                ' Unlike the getter, the setter tests the cell type before anything else, whatever
-                ' CheckBoxes is set to.
-                If dgvLista.Columns.Item(moColunasED.Item(PrimeiraColunaComCheckBox()).Name).CellType.Name.ToUpper = "DataGridViewCheckBoxCell".ToUpper Then
+                ' Unlike the getter, the setter tests the cell type, when a CheckBox column exists,
+                ' before anything else, whatever CheckBoxes is set to.
+                If PrimeiraColunaComCheckBox() >= 0 AndAlso dgvLista.Columns.Item(moColunasED.Item(PrimeiraColunaComCheckBox()).Name).CellType.Name.ToUpper = "DataGridViewCheckBoxCell".ToUpper Then
                     ItemChecked(dgvLista.Columns.Item(moColunasED.Item(PrimeiraColunaComCheckBox()).Name).Index, iLinha) = value
                     Exit Property
                 End If
