@@ -67,7 +67,8 @@ Partial Public Class prLista
         ' width, y from iDif to iDif plus the image height.
         If e.ColumnIndex = 0 Then
             iInicial = 2
-            iLargura = iInicial + My.Resources.imgMarcarGridView.Width
+            Dim oImg As Image = My.Resources.imgMarcarGridView
+            iLargura = iInicial + oImg.Width
             Rectangle = dgvLista.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
             ' iDif starts as the bottom-aligned offset and is replaced for middle and top
             ' alignment. Example: a 22-pixel cell with a 13-pixel font gives 7 at the bottom, 4 in
@@ -86,7 +87,8 @@ Partial Public Class prLista
                 iDif = 2
             End If
             iTop = iDif
-            iFinal = iTop + My.Resources.imgMarcarGridView.Height
+            iFinal = iTop + oImg.Height
+            oImg.Dispose()
             If e.Location.X >= iInicial And e.Location.X <= iLargura And e.Location.Y >= iTop And e.Location.Y <= iFinal Then
                 Me.pItemChecado(e.RowIndex) = Not Me.pItemChecado(e.RowIndex)
                 ' PerformLayout raises the grid's Layout event, whose handler refreshes the grid
@@ -187,11 +189,13 @@ Partial Public Class prLista
         If e.CellBounds.Width >= (r1.Width + 20) Then
             oTexto = New SolidBrush(e.CellStyle.ForeColor)
             e.Graphics.DrawString(oColED.HeaderText, e.CellStyle.Font, oTexto, r2)
+            CType(oTexto, SolidBrush).Dispose()
         Else
             r1.X = e.CellBounds.Left + 3
         End If
 
         If e.CellBounds.Width >= (r1.Width + 5) Then e.Graphics.DrawImage(img, r1)
+        img.Dispose()
 
         e.Handled = True
     End Sub
@@ -218,7 +222,9 @@ Partial Public Class prLista
         oLinePen = New Pen(oWindowColor)
 
         Try
-            e.Graphics.FillRectangle(New SolidBrush(oDefaultCellStyle.BackColor), e.CellBounds)
+            Using oBackColor As New SolidBrush(oDefaultCellStyle.BackColor)
+                e.Graphics.FillRectangle(oBackColor, e.CellBounds)
+            End Using
             ' e.Handled is set below, so the grid draws no borders for this cell; grid lines
             ' appear only when m_GridLines is on.
             If Me.m_GridLines Then
@@ -238,9 +244,13 @@ Partial Public Class prLista
             Dim bItemSelecionado As Boolean = pItemChecado(e.RowIndex)
             If e.ColumnIndex <> 0 Then Exit Sub
             If bItemSelecionado Then
-                e.Graphics.DrawImage(My.Resources.imgMarcarGridView, e.CellBounds.X + 2, ajustaAlinhamento)
+                Using oImg As Image = My.Resources.imgMarcarGridView
+                    e.Graphics.DrawImage(oImg, e.CellBounds.X + 2, ajustaAlinhamento)
+                End Using
             Else
-                e.Graphics.DrawImage(My.Resources.imgDesmarcarGridView, e.CellBounds.X + 2, ajustaAlinhamento)
+                Using oImg As Image = My.Resources.imgDesmarcarGridView
+                    e.Graphics.DrawImage(oImg, e.CellBounds.X + 2, ajustaAlinhamento)
+                End Using
             End If
 
             If e.Value IsNot Nothing Then
@@ -320,18 +330,18 @@ Partial Public Class prLista
 
 #Region "Métodos de Pesquisa"
     Public Function PesquisarItem(ByVal sPesquisa As String) As Object
-        PesquisarItem(sPesquisa, "TODAS AS COLUNAS")
+        Return PesquisarItem(sPesquisa, "TODAS AS COLUNAS")
     End Function
 
     Public Function PesquisarItem(ByVal sPesquisa As String, ByVal iColuna As Integer, Optional ByVal bDiferenciarMaiuscMinusc As Boolean = False, Optional ByVal bProcurarConteudoInteiro As Boolean = False, Optional ByVal bConsideraAcentos As Boolean = False, Optional ByVal iApartirItem As Long = 0) As Object
         ValidaColuna(iColuna)
-        PesquisarItem(sPesquisa, Me.dgvLista.Columns(AjustaIndex(iColuna, True)).Name.ToString(), bProcurarConteudoInteiro, bDiferenciarMaiuscMinusc, bConsideraAcentos, False, iApartirItem)
+        Return PesquisarItem(sPesquisa, Me.dgvLista.Columns(AjustaIndex(iColuna, True)).Name.ToString(), bProcurarConteudoInteiro, bDiferenciarMaiuscMinusc, bConsideraAcentos, False, iApartirItem)
     End Function
 
     Public Function PesquisarItem(ByVal sPesquisa As String, ByVal sColuna As String) As Object
         ' The start row goes through AjustaIndex(0, False) here and back through AjustaIndex(..,
         ' True) in the search loop.
-        PesquisarItem(sPesquisa, sColuna, False, False, False, False, AjustaIndex(0, False))
+        Return PesquisarItem(sPesquisa, sColuna, False, False, False, False, AjustaIndex(0, False))
     End Function
 
     ' The flags without a start row: the search starts at the first row, as above.
@@ -367,7 +377,7 @@ Partial Public Class prLista
                             ' Without grouping, only the first match is selected and iLinhaInicial
                             ' moves past it, so calling again with the same variable finds the
                             ' next match.
-                            iLinhaInicial = AjustaIndex(iIndex + 1, True)
+                            iLinhaInicial = AjustaIndex(iIndex + 1, False)
                             Return True
                         End If
                     End If
@@ -383,7 +393,7 @@ Partial Public Class prLista
                                 Else
                                     Me.LimparSelecaoLinhas()
                                     Me.SelecionarLinha(oGridLn.Index)
-                                    iLinhaInicial = AjustaIndex(iIndex + 1, True)
+                                    iLinhaInicial = AjustaIndex(iIndex + 1, False)
                                     Return True
                                 End If
                             End If
@@ -451,7 +461,7 @@ Partial Public Class prLista
         Try
             ' The name is looked up in moColunasED, and the resulting index goes through the
             ' numeric overload.
-            OrdenarColuna(Me.moColunasED.IndexOf(sName), bAscendente)
+            OrdenarColuna(AjustaIndex(Me.moColunasED.IndexOf(sName), False), bAscendente)
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
@@ -510,7 +520,7 @@ Partial Public Class prLista
     End Sub
 
     Public Function get_ListItemBold(ByVal iLinha As Integer, ByVal iColuna As Integer) As Boolean
-        Return Me.dgvLista.Item(AjustaIndex(iColuna, True), AjustaIndex(iLinha, True)).Style.Font.Bold
+        Return Me.dgvLista.Item(AjustaIndex(iColuna, True), AjustaIndex(iLinha, True)).InheritedStyle.Font.Bold
     End Function
 
     Public Sub set_ListSelected(ByVal iColuna As Integer, ByVal sValor As String)
@@ -569,7 +579,9 @@ Partial Public Class prLista
         oColumnED.Ordenavel = bPodeOrdenar
         ' iWidth is in twips (1440 per inch) and becomes pixels through the horizontal DPI. At 96
         ' DPI, 1440 gives 96 pixels and 720 gives 48, and the default 0 gives a zero-width column.
-        oColumnED.Width = CInt(Me.CreateGraphics().DpiX * iWidth / 1440)
+        Using oGraphics As Graphics = Me.CreateGraphics()
+            oColumnED.Width = CInt(oGraphics.DpiX * iWidth / 1440)
+        End Using
         oColumnED.Visible = bVisivel
 
         ' A negative iInd appends; otherwise iInd goes through AjustaIndex(.., True) before the
@@ -615,7 +627,9 @@ Partial Public Class prLista
         oColumnED.HeaderText = sText
         oColumnED.Mascara = sTAG
         oColumnED.Ordenavel = bPodeOrdenar
-        oColumnED.Width = CInt(Me.CreateGraphics().DpiX * iWidth / 1440)
+        Using oGraphics As Graphics = Me.CreateGraphics()
+            oColumnED.Width = CInt(oGraphics.DpiX * iWidth / 1440)
+        End Using
         oColumnED.Visible = bVisivel
     End Sub
 
@@ -662,7 +676,7 @@ Partial Public Class prLista
                 ' height of 23; the other side buttons copy that size. Nothing changes when the
                 ' value is the same.
                 If miLaguraBotoesLaterais <> Value Then
-                    deslocamento = Me.btnFechar.Left - ((Value - miLaguraBotoesLaterais))
+                    deslocamento = -((Value - miLaguraBotoesLaterais))
                     miLaguraBotoesLaterais = Value
                     Me.btnFechar.Size = New Size(miLaguraBotoesLaterais, 23)
                     Me.btnFechar.Left += deslocamento
