@@ -14,7 +14,7 @@ Partial Public Class prLista : Inherits UserControl
     '----------------------------------------------------------
     '----------------------------------------------------------
     Private Sub ucLista_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim loGraphics As Graphics
+        Dim loGraphics As Graphics = Nothing
         Dim lnX1f As Single
         Dim lnY1f As Single
         Dim lnX2f As Single
@@ -185,6 +185,8 @@ Partial Public Class prLista : Inherits UserControl
 
         Catch loEx As Exception
             Call CFunGen.TrataErro(loEx)
+        Finally
+            If Not loGraphics Is Nothing Then loGraphics.Dispose()
         End Try
     End Sub
     '----------------------------------------------------------      
