@@ -10,6 +10,7 @@ Partial Public Class prLista
     Public Sub AdicionaRegistro(ByVal coluna As String, ByVal linha As Integer, ByVal conteudo As String)
         Dim lineIndexSelecionado, lineIndexAfterSelecionado As Integer
         Dim linhaTotalizacao As DataGridViewRow
+        Dim valorAnterior As Object = Nothing
         Try
             If Me.dgvLista.SelectedRows.Count > 0 Then
                 lineIndexSelecionado = Me.dgvLista.SelectedRows(0).Index
@@ -38,6 +39,10 @@ Partial Public Class prLista
                 conteudo = Me.FormatarConteudo(conteudo, coluna)
             End If
 
+            If Me.mbTotalizacaoAtiva AndAlso Me.moColunasED(coluna).Somatorio AndAlso Me.dgvLista(coluna, Me.AjustaIndex(linha, True)).Value IsNot Nothing AndAlso Me.dgvLista(coluna, Me.AjustaIndex(linha, True)).Value.ToString <> "" Then
+                valorAnterior = Me(coluna, linha)
+            End If
+
             Me.dgvLista(coluna, Me.AjustaIndex(linha, True)).Value = conteudo
 
             ' When the totals row was re-added, only the edited column's total is updated. If none
@@ -46,6 +51,9 @@ Partial Public Class prLista
                 If linhaTotalizacao IsNot Nothing Then
                     Me.dgvLista.Rows.Add(linhaTotalizacao)
                     If Me.moColunasED(coluna).Somatorio Then
+                        If valorAnterior IsNot Nothing Then
+                            Me.AtualizarTotalColuna(valorAnterior * -1, coluna)
+                        End If
                         Me.AtualizarTotalColuna(conteudo, coluna)
                     End If
                 Else
@@ -146,7 +154,7 @@ Partial Public Class prLista
             ' The offset starts at the margin. Any control of the same type as this one adds its
             ' location, and its parent becomes the only parent whose children get hidden.
             For Each control As Control In Me.ParentForm.Controls
-                If control.GetType.Equals(Me.GetType) Then
+                If control Is Me Then
                     deltaX += control.Location.X
                     deltaY += control.Location.Y
                     parentControl = control.Parent
@@ -172,9 +180,9 @@ Partial Public Class prLista
                         controlAux.Visible = False
                         If antigoX <> controlAux.Location.X Then
                             If antigoX > controlAux.Location.X Then
-                                deltaX = deltaX - (antigoY - controlAux.Location.X)
+                                deltaX = deltaX - (antigoX - controlAux.Location.X)
                             Else
-                                deltaX = deltaX + (antigoY - controlAux.Location.X)
+                                deltaX = deltaX + (antigoX - controlAux.Location.X)
                             End If
                         End If
 
@@ -219,7 +227,7 @@ Partial Public Class prLista
         Try
             If c.Controls IsNot Nothing Then
                 For Each control As Control In c.Controls
-                    If control.GetType.Equals(Me.GetType) Then
+                    If control Is Me Then
                         x += control.Location.X
                         y += control.Location.Y
                         parentControl = control.Parent
@@ -248,9 +256,9 @@ Partial Public Class prLista
                     c.Visible = False
                     If antigoX <> c.Location.X Then
                         If antigoX > c.Location.X Then
-                            x = x - (antigoY - c.Location.X)
+                            x = x - (antigoX - c.Location.X)
                         Else
-                            x += (antigoY - c.Location.X)
+                            x += (antigoX - c.Location.X)
                         End If
                     End If
 
@@ -356,7 +364,7 @@ Partial Public Class prLista
             ' built, before the list has a parent form: there is nothing of the form to clear yet.
             If Me.ParentForm IsNot Nothing Then
             For Each control As Control In Me.ParentForm.Controls
-                If control.GetType.Equals(Me.GetType) Then
+                If control Is Me Then
                     deltaX += control.Location.X
                     deltaY += control.Location.Y
 
@@ -369,7 +377,7 @@ Partial Public Class prLista
             Next
             End If
             For Each controlAux As Control In Me.Controls
-                If controlAux.Location.X > deltaX And controlAux.Location.X < deltaX + width And controlAux.Location.Y > deltaY And controlAux.Location.Y < deltaY + height Then
+                If controlAux.Location.X > miMargemPadrao And controlAux.Location.X < miMargemPadrao + width And controlAux.Location.Y > miMargemPadrao And controlAux.Location.Y < miMargemPadrao + height Then
                     LimpaCriterios(controlAux)
                 End If
             Next
