@@ -29,6 +29,8 @@ Partial Public Class prLista
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            btnLocalizar.Enabled = True
         End Try
     End Sub
 
@@ -94,9 +96,11 @@ Partial Public Class prLista
             ' MouseClick and LostFocus can both call this. The key check makes the second call do
             ' nothing.
             If Me.Controls.ContainsKey("txtSelLinha") Then
-                RemoveHandler Me.Controls.Item("txtSelLinha").LostFocus,
+                Dim oTxtSel As Control = Me.Controls.Item("txtSelLinha")
+                RemoveHandler oTxtSel.LostFocus,
                 AddressOf txtSelLinha_LostFocus
-                Me.Controls.RemoveByKey("txtSelLinha")
+                Me.Controls.Remove(oTxtSel)
+                oTxtSel.Dispose()
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -223,9 +227,9 @@ Partial Public Class prLista
                                 Try
                                     Dim oWk As Object 'Workbooks.Add
                                     Dim oWS As Object 'xlWsSheeet
-                                    Dim iRow As Int16
+                                    Dim iRow As Integer
                                     Dim iCol As Int16
-                                    Dim iRowCount As Int16 = dgvLista.RowCount - 1
+                                    Dim iRowCount As Integer = dgvLista.RowCount - 1
                                     Dim iColCount As Int16 = dgvLista.Columns.Count - 1
                                     oWk = oApp.Workbooks.Add
                                     oWS = oWk.GetType().InvokeMember("Worksheets",
