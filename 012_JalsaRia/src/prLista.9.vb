@@ -244,14 +244,22 @@ Partial Public Class prLista
                     ' header with depth 3 gives 20-pixel bands.
                     rIni.Height = CType(rIni.Height / Me.moColunasED.Profundidade, Integer)
                     rIni.Y += (rIni.Height * (Me.moColunasED.Profundidade - iNivel - 1))
+                Else
+                    rIni.Y += (rIni.Height * (iNivel - 1))
                 End If
-                rIni.Y += (rIni.Height * (iNivel - 1))
-                e.Graphics.FillRectangle(New System.Drawing.SolidBrush(Me.dgvLista.ColumnHeadersDefaultCellStyle.BackColor), rIni)
-                e.Graphics.DrawRectangle(New Pen(Me.dgvLista.BackgroundColor), rIni)
-                Dim format As New StringFormat
-                format.Alignment = StringAlignment.Center
-                format.LineAlignment = StringAlignment.Center
-                e.Graphics.DrawString(sTitulo, Me.dgvLista.ColumnHeadersDefaultCellStyle.Font, New SolidBrush(Me.dgvLista.ColumnHeadersDefaultCellStyle.ForeColor), rIni, format)
+                Using oFundo As New System.Drawing.SolidBrush(Me.dgvLista.ColumnHeadersDefaultCellStyle.BackColor)
+                    e.Graphics.FillRectangle(oFundo, rIni)
+                End Using
+                Using oBorda As New Pen(Me.dgvLista.BackgroundColor)
+                    e.Graphics.DrawRectangle(oBorda, rIni)
+                End Using
+                Using format As New StringFormat
+                    format.Alignment = StringAlignment.Center
+                    format.LineAlignment = StringAlignment.Center
+                    Using oTexto As New SolidBrush(Me.dgvLista.ColumnHeadersDefaultCellStyle.ForeColor)
+                        e.Graphics.DrawString(sTitulo, Me.dgvLista.ColumnHeadersDefaultCellStyle.Font, oTexto, rIni, format)
+                    End Using
+                End Using
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
