@@ -21,9 +21,9 @@ Friend Class prListaActionList
         ' This toggles only between Fill and None. Any other dock style, such as Top, becomes
         ' Fill.
         If (Me.objPrLista.Dock = DockStyle.Fill) Then
-            Me.objPrLista.Dock = DockStyle.None
+            Me.GetPropertyByName("Dock").SetValue(Me.objPrLista, DockStyle.None)
         Else
-            Me.objPrLista.Dock = DockStyle.Fill
+            Me.GetPropertyByName("Dock").SetValue(Me.objPrLista, DockStyle.Fill)
         End If
         ' Refresh rebuilds the panel so the dock item's text switches between dock and undock.
         Me.designerActionSvc.Refresh(Me.objPrLista)
