@@ -360,6 +360,7 @@ Public MustInherit Class prTextBase
             If CFunGen.DesignMode Then
                 Me.mbTextChangedEvent = True
             End If
+            Me.mbDigitando = False
             If Me.ComMascara Then
                 Me.MaskedTextBox1.Text = value
                 Me.MaskedTextBox1.Refresh()
@@ -502,7 +503,7 @@ Public MustInherit Class prTextBase
                     'Retornar um Space sempre que for um caractere
                     For iRetorno = iPosEntrada To 0 Step -1
                         If Not IsNumeric(Me.MaskedTextBox1.Text.Substring(iRetorno, 1)) And Not Me.MaskedTextBox1.Text.Substring(iRetorno, 1).Equals(Space(1)) Then
-                            iPosAnt = iRetorno
+                            iPosAnt = iRetorno + 1
                             Exit For
                         End If
                     Next
@@ -594,6 +595,7 @@ Public MustInherit Class prTextBase
                     Next
 
                     sender.Text = sRetorno
+                    sender.SelectionStart = Math.Max(0, iSelectionStart)
                 End If
 
             End If
