@@ -127,9 +127,9 @@ Public Class prTextBox
             If Value = 0 And mbLimpaQuandoZero = True Then
                 MyBase.Text = ""
             Else
-                ' Double.ToString uses the current culture. It reads back through the getter when
-                ' that culture writes ',' for decimals, e.g. 2.5 to "2,5" to 2.5.
-                MyBase.Text = Value.ToString
+                ' Written with ',' for decimals whatever the current culture, so it reads back
+                ' through the getter, e.g. 2.5 to "2,5" to 2.5.
+                MyBase.Text = Value.ToString(System.Globalization.CultureInfo.InvariantCulture).Replace(".", ",")
             End If
         End Set
     End Property
