@@ -204,11 +204,13 @@ Public Class prUF
         End Get
         Set(ByVal Value As String)
             ' Clearing and setting the text is done without raising Changed; the final selection
-            ' runs with bChange off, so listeners see only that step.
+            ' runs with bChange off, so listeners see only that step (raised directly when the text
+            ' already selected the item).
             bChange = True
             cmbUF.SelectedItem = ""
             Me.Text = UCase(Value)
             bChange = False
+            If UCase(Value) <> "" AndAlso cmbUF.SelectedIndex >= 0 AndAlso CStr(cmbUF.SelectedItem) = UCase(Value) Then RaiseEvent Changed(Me, System.EventArgs.Empty)
             cmbUF.SelectedItem = UCase(Value)
         End Set
 
