@@ -57,11 +57,13 @@ Public Class EmailImpl
             oEmail.Abort()
 
         Catch ex As NullReferenceException
+            Dados.RetornoED.CodMsg = String.Empty
             Dados.RetornoED.Mensagem = "Problema no retorno do serviço: " + ex.Message
             EmailEN.ObjN0007(ex)
         Catch ex As Exception
             ' The exception source is put in brackets after a blank line, so it shows apart from
             ' the message.
+            Dados.RetornoED.CodMsg = String.Empty
             Dados.RetornoED.Mensagem = ex.Message + vbCrLf + vbCrLf + "[" + ex.Source + "]"
             EmailEN.ObjN0007(ex)
         Finally
@@ -99,6 +101,7 @@ Public Class EmailImpl
 
         Catch ex As Exception
             ' Message and source are joined with no separator.
+            Dados.RetornoED.CodMsg = String.Empty
             Dados.RetornoED.Mensagem = ex.Message + ex.Source
 
         Finally
@@ -130,6 +133,7 @@ Public Class EmailImpl
             oEmail.Abort()
         Catch ex As Exception
 
+            Me.DadosRenach.RetornoED.CodMsg = String.Empty
             Me.DadosRenach.RetornoED.Mensagem = ex.Message
         Finally
             If Not oEmail Is Nothing Then oEmail.Abort()
@@ -160,6 +164,7 @@ Public Class EmailImpl
             oEmail.Abort()
         Catch ex As Exception
 
+            Me.DadosRecHab.RetornoED.CodMsg = String.Empty
             Me.DadosRecHab.RetornoED.Mensagem = ex.Message
         Finally
             If Not oEmail Is Nothing Then oEmail.Abort()
@@ -189,6 +194,7 @@ Public Class EmailImpl
             oEmail.Abort()
         Catch ex As Exception
 
+            Me.DadosHab.RetornoED.CodMsg = String.Empty
             Me.DadosHab.RetornoED.Mensagem = ex.Message
         Finally
             If Not oEmail Is Nothing Then oEmail.Abort()
@@ -216,6 +222,7 @@ Public Class EmailImpl
             oEmail.Abort()
         Catch ex As Exception
 
+            Me.DadosValCam.RetornoED.CodMsg = String.Empty
             Me.DadosValCam.RetornoED.Mensagem = ex.Message
         Finally
             If Not oEmail Is Nothing Then oEmail.Abort()
@@ -245,6 +252,7 @@ Public Class EmailImpl
 
             oEmail.Abort()
         Catch ex As Exception
+            Me.Dados.RetornoED.CodMsg = String.Empty
             Me.Dados.RetornoED.Mensagem = ex.Message
         Finally
             If Not oEmail Is Nothing Then oEmail.Abort()
@@ -268,12 +276,13 @@ Public Class EmailImpl
             Dim Ret = oEmail.origemMedidaAdmAtivos(Me._sessao, oProp)
             Me.DadosMedidaAdm.RetornoED = GerenciadorString.VerificarRetornoWebServices(Ret.RetornoED)
 
-            If Not Me.DadosMedidaAdm.RetornoED.CodMsg = "D0000" Then
-                Dados = GerenciadorBase.Parse(Of GpnED, GpnEmailWS.gpnED)(Ret)
+            If Me.DadosMedidaAdm.RetornoED.CodMsg = "D0000" Then
+                Me.DadosMedidaAdm = GerenciadorBase.Parse(Of origemMedidaAdmED, GpnEmailWS.gpnED)(Ret)
             End If
 
             oEmail.Abort()
         Catch ex As Exception
+            Me.DadosMedidaAdm.RetornoED.CodMsg = String.Empty
             Me.DadosMedidaAdm.RetornoED.Mensagem = ex.Message
         Finally
             If Not oEmail Is Nothing Then oEmail.Abort()
