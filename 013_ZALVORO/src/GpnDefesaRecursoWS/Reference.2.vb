@@ -35,6 +35,7 @@ Namespace GpnDefesaRecursoWS
             ' List(Of T) is not safe for concurrent writes, and instances can be built on several
             ' threads at once, for example while two replies are read in parallel.
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
@@ -67,6 +68,7 @@ Namespace GpnDefesaRecursoWS
         Public Sub New()
             MyBase.New
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
@@ -112,6 +114,7 @@ Namespace GpnDefesaRecursoWS
         Public Sub New()
             MyBase.New
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
@@ -155,6 +158,7 @@ Namespace GpnDefesaRecursoWS
         Public Sub New()
             MyBase.New
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
@@ -198,6 +202,7 @@ Namespace GpnDefesaRecursoWS
         Public Sub New()
             MyBase.New
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
@@ -285,6 +290,7 @@ Namespace GpnDefesaRecursoWS
         Public Sub New()
             MyBase.New
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
@@ -590,6 +596,7 @@ Namespace GpnDefesaRecursoWS
         Public Sub New()
             MyBase.New
             SyncLock __ENCList
+                If __ENCList.Count = __ENCList.Capacity Then __ENCList.RemoveAll(Function(r) Not r.IsAlive)
                 __ENCList.Add(New WeakReference(Me))
             End SyncLock
         End Sub
