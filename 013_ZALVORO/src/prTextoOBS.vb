@@ -113,8 +113,8 @@ Public Class prTextoOBS
             CType(txtOBS, JalsaRia.prTextBase).ReadOnly = bReadOnly
 
             'Oculta os labels que informam os caracteres restantes
-            lblCaracteresRestantes.Visible = Not bReadOnly
-            txtQTD.Visible = Not bReadOnly
+            lblCaracteresRestantes.Visible = (Not bReadOnly) AndAlso (miMaxLenght > 0)
+            txtQTD.Visible = (Not bReadOnly) AndAlso (miMaxLenght > 0)
         End Set
     End Property
 
