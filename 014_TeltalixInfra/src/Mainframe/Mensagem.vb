@@ -672,7 +672,7 @@ Public MustInherit Class Mensagem(Of TMsgEnvioED As New, TMsgRetornoED As New)
                                     ' every later field of this and all following occurrences only
                                     ' advances the cursor. The list still consumes qtdOcorr item
                                     ' lengths, so fields after the list stay aligned.
-                                    sCampoVazio = ProprItem.GetValue(oItem, Nothing).ToString()
+                                    sCampoVazio = Convert.ToString(ProprItem.GetValue(oItem, Nothing))
 
                                     '***************************************************************************
                                     'Tratamento realizado para campos numéricos onde a montagem do registro
