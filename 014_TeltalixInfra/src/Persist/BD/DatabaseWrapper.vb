@@ -428,7 +428,7 @@ Namespace Persist.BD
                 For Each parm In comm.Parameters
                     node = doc.CreateElement("Parameter")
                     node.SetAttribute("Name", parm.ParameterName)
-                    node.SetAttribute("Value", parm.Value)
+                    node.SetAttribute("Value", Convert.ToString(parm.Value))
                     node.SetAttribute("DbType", [Enum].GetName(GetType(System.Data.DbType), parm.DbType))
                     nodeParm.AppendChild(node)
                 Next
@@ -436,6 +436,9 @@ Namespace Persist.BD
                 ' Passing the navigator instead of a string lets XML-aware listeners write the
                 ' document as XML.
                 src.TraceData(TraceEventType.Verbose, 0, nav)
+                ' The listeners come from the configuration and are shared by every source of this
+                ' name, so they are flushed, not closed.
+                src.Flush()
             End If
         End Sub
 
