@@ -724,7 +724,7 @@ Public Class PersistBD(Of T As {BaseED, New})
             sqlCommand.Append(comm.CommandText)
             ' The batch returns the generated identity in the same call. A table without an
             ' identity column yields DBNull, which becomes 0 below.
-            sqlCommand.Append("; select @@identity")
+            sqlCommand.Append("; select SCOPE_IDENTITY()")
             comm.CommandText = sqlCommand.ToString
 
             Try
@@ -1051,6 +1051,7 @@ Public Class PersistBD(Of T As {BaseED, New})
                 comm = MontaPaginacao(comm, lstConfig)
                 ' MontaPaginacao takes lstConfig ByRef, so a Nothing passed to Lista is replaced
                 ' here by a default ListaConfig, and the later reads of lstConfig see that object.
+                If Not IsNothing(dr) AndAlso Not dr.IsClosed Then dr.Close()
                 dr = db.ExecuteReader(comm)
 
                 If dr.Read Then
@@ -1133,6 +1134,7 @@ Public Class PersistBD(Of T As {BaseED, New})
                 command.CommandText = sqlOriginal
                 command = MontaPaginacao(command, lstConfig)
                 '
+                If Not IsNothing(dr) AndAlso Not dr.IsClosed Then dr.Close()
                 dr = db.ExecuteReader(command)
                 '
                 If dr.Read Then
