@@ -50,10 +50,10 @@ Friend Module PersistBDTrataExcecao
                 Case 547
                     campos = New List(Of String)
                     campos.Add(BuscaNomeCampoSql(msg, "column"))
-                    nomeTabela = BuscaNomeCampoSql(msg, "table")
+                    nomeTabela = BuscaNomeTabelaSql(msg)
                     ' Error 547 is split by the message prefix, compared case-sensitively: text
-                    ' starting with DELETE gives CHEDelete, anything else gives CHE.
-                    If msg.StartsWith("DELETE") Then
+                    ' starting with DELETE or The DELETE gives CHEDelete, anything else gives CHE.
+                    If msg.StartsWith("DELETE") OrElse msg.StartsWith("The DELETE") Then
                         tipoErro = PersistBDExceptionType.CHEDelete
                         msgOut = "Erro de chave estrangeira na tabela " & nomeTabela & ". Registro não pode ser excluído. Coluna: " & Join(campos.ToArray, ", ")
                     Else
@@ -191,13 +191,16 @@ Friend Module PersistBDTrataExcecao
         ' times out after 60 seconds.
         Using transaction As TransactionScope = Util.Transacao.CreateTransactionScope(TransactionScopeOption.Suppress, System.Transactions.IsolationLevel.ReadCommitted, TimeSpan.FromSeconds(60))
             conn.Open()
+            Try
             Criteria(0) = sNomeConstraint.Split(".")(0)
             Criteria(2) = sNomeConstraint.Split(".")(1)
 
             Dim dt As DataTable = conn.GetSchema("PrimaryKeys", Criteria)
             VerificaConstraintCHPOracle = (dt.Rows.Count >= 1)
             dt.Dispose()
-            conn.Close()
+            Finally
+                conn.Close()
+            End Try
 
             transaction.Complete()
         End Using
@@ -213,6 +216,16 @@ Friend Module PersistBDTrataExcecao
         Dim iIniciaNomeCampo As Integer = sMessage.IndexOf(sCampo & " '")
         iIniciaNomeCampo = iIniciaNomeCampo + sCampo.Length + 2
         Dim iTerminaNomeCampo As Integer = sMessage.IndexOf("'", iIniciaNomeCampo)
+        Return sMessage.Substring(iIniciaNomeCampo, iTerminaNomeCampo - iIniciaNomeCampo)
+    End Function
+
+    ''' <summary>
+    ''' Returns the table name whether the message quotes it with single or double quotes.
+    ''' </summary>
+    Private Function BuscaNomeTabelaSql(ByVal sMessage As String) As String
+        If sMessage.IndexOf("table """) < 0 Then Return BuscaNomeCampoSql(sMessage, "table")
+        Dim iIniciaNomeCampo As Integer = sMessage.IndexOf("table """) + 7
+        Dim iTerminaNomeCampo As Integer = sMessage.IndexOf("""", iIniciaNomeCampo)
         Return sMessage.Substring(iIniciaNomeCampo, iTerminaNomeCampo - iIniciaNomeCampo)
     End Function
 
@@ -244,6 +257,7 @@ Friend Module PersistBDTrataExcecao
 
         Using transaction As TransactionScope = Util.Transacao.CreateTransactionScope(TransactionScopeOption.Suppress, System.Transactions.IsolationLevel.ReadCommitted, TimeSpan.FromSeconds(60))
             conn.Open()
+            Try
 
             Select Case tpErro
                 Case Is = PersistBDExceptionType.CHPDuplicada, _
@@ -262,7 +276,9 @@ Friend Module PersistBDTrataExcecao
                     dt.Dispose()
 
             End Select
-            conn.Close()
+            Finally
+                conn.Close()
+            End Try
 
             transaction.Complete()
         End Using
@@ -289,6 +305,7 @@ Friend Module PersistBDTrataExcecao
 
         Using transaction As TransactionScope = Util.Transacao.CreateTransactionScope(TransactionScopeOption.Suppress, System.Transactions.IsolationLevel.ReadCommitted, TimeSpan.FromSeconds(60))
             conn.Open()
+            Try
 
             Select Case tpErro
                 Case Is = PersistBDExceptionType.CHPDuplicada, _
@@ -319,14 +336,18 @@ Friend Module PersistBDTrataExcecao
                     dr = Nothing
 
                     dr = db.ExecuteReader(cmd)
-                    If dr.Read Then
+                    Try
+                    While dr.Read
                         For i = 0 To dr.FieldCount - 1
                             ' Column names are compared in upper case, so the match does not
                             ' depend on how the provider cases them.
-                            If dr.GetName(i).ToUpper = "TABLE_NAME" Then campoRetorno.Add(dr.GetValue(i).ToString)
+                            If dr.GetName(i).ToUpper = "TABLE_NAME" AndAlso campoRetorno.Count = 0 Then campoRetorno.Add(dr.GetValue(i).ToString)
                             If dr.GetName(i).ToUpper = "COLUMN_NAME" Then campoRetorno.Add(dr.GetValue(i).ToString)
                         Next
-                    End If
+                    End While
+                    Finally
+                        dr.Close()
+                    End Try
 
 
                 Case Is = PersistBDExceptionType.CHE, _
@@ -349,8 +370,9 @@ Friend Module PersistBDTrataExcecao
                 dt.Dispose()
             End If
 
-
-            conn.Close()
+            Finally
+                conn.Close()
+            End Try
             transaction.Complete()
         End Using
         Return campoRetorno
