@@ -27,9 +27,10 @@ Public Class ValorPadrao
         ElseIf GetType(T) Is GetType(Short) Then
             Return Convert.ChangeType(CShort(Short.MinValue), GetType(T))
         ElseIf GetType(T) Is GetType(Single) Then
-            ' The Single sentinel here is positive, while the Single values from Nulo and NaoNulo
-            ' are negative, so a sign test does not detect it.
-            Return Convert.ChangeType(2147483648, GetType(T))
+            ' The Single sentinel is negative, like the Double one. A Single cannot tell
+            ' -2147483648, -2147483647 and -2147483646 apart, so NaoInfo, Nulo and NaoNulo of
+            ' Single are the same value.
+            Return Convert.ChangeType(-2147483648, GetType(T))
         ElseIf GetType(T) Is GetType(Decimal) Then
             ' Decimal sentinels also step by one: -922337203685477, -922337203685476,
             ' -922337203685475.
