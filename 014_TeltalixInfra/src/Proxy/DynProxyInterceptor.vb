@@ -24,7 +24,7 @@ Public Class DynProxyInterceptor
                 usuario = ed.Credencial
                 Exit For
             ElseIf TypeOf (args(i)) Is IList Then
-                If TypeOf (args(i)(0)) Is BaseED Then
+                If CType(args(i), IList).Count > 0 AndAlso TypeOf (args(i)(0)) Is BaseED Then
                     ed = CType(args(i)(0), BaseED)
                     usuario = ed.Credencial
                     Exit For
@@ -40,7 +40,13 @@ Public Class DynProxyInterceptor
         cred = ProxyUtil.VerificaSeguranca(invocation.Method, usuario)
         If IsNothing(usuario) AndAlso Not (IsNothing(cred)) Then
             If IsNothing(ed) Then
-                args(i) = cred
+                Dim pars As ParameterInfo() = invocation.Method.GetParameters()
+                For i = 0 To CShort(Math.Min(args.Length, pars.Length) - 1)
+                    If GetType(IUsuario).IsAssignableFrom(pars(i).ParameterType) Then
+                        args(i) = cred
+                        Exit For
+                    End If
+                Next
             ElseIf TypeOf (cred) Is Credencial Then
                 ed.Credencial = CType(cred, Credencial)
             End If
@@ -52,10 +58,12 @@ Public Class DynProxyInterceptor
         Catch rne As RNException
             Dim trc As System.Diagnostics.TraceSource = Util.Trace.CreateTraceSource(invocation.Method.Module.Name)
             trc.TraceData(Diagnostics.TraceEventType.Information, 1, rne)
+            trc.Flush()
             Throw
         Catch ex As Exception
             Dim trc As System.Diagnostics.TraceSource = Util.Trace.CreateTraceSource(invocation.Method.Module.Name)
             trc.TraceData(Diagnostics.TraceEventType.Error, 1, ex)
+            trc.Flush()
             Throw
         End Try
     End Sub
