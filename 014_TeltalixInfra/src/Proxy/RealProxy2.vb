@@ -49,6 +49,7 @@ Public Class RealProxy2
             Else
                 trc.TraceData(TraceEventType.Error, 1, ex.InnerException)
             End If
+            trc.Flush()
             Return New ReturnMessage(ex.InnerException, chamada)
         End Try
     End Function
