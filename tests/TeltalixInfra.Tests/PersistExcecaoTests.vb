@@ -43,6 +43,14 @@ Public Class PersistExcecaoTests
         Assert.IsType(Of SqlException)(Traduz(TipoBDProvider.SqlClient, ErroSql(8134, "Divide by zero error encountered.")))
     End Sub
 
+    ' SQL Server 2005 and later quote the table in double quotes and begin with "The".
+    <Fact>
+    Public Sub ExclusaoBarradaPorChaveEstrangeiraNoSqlServer2005()
+        Dim che = CType(Traduz(TipoBDProvider.SqlClient, ErroSql(547, "The DELETE statement conflicted with the REFERENCE constraint ""FK_PEDIDO_CLIENTE"". The conflict occurred in database ""bd"", table ""dbo.PEDIDO"", column 'COD_CLIENTE'.")), PersistBDException)
+        Assert.Equal(PersistBDExceptionType.CHEDelete, che.TipoErro)
+        Assert.Equal("dbo.PEDIDO", che.NomeTabela)
+    End Sub
+
     <Fact>
     Public Sub ErrosDoOracleViramPersistBDException()
         Dim ora = CType(GetType(OracleException).GetConstructor(Flags, Nothing, {GetType(Integer), GetType(String)}, Nothing) _
