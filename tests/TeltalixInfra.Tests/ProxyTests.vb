@@ -9,6 +9,7 @@ End Class
 Public Interface IContaRN
     Function Debita(ByVal conta As ContaED) As Decimal
     Function Saldo(ByVal conta As ContaED) As Decimal
+    Function Total(ByVal contas As List(Of ContaED)) As Decimal
 End Interface
 
 ' Found by ProxyFactory from the interface's name (IContaRN -> ContaRN).
@@ -22,6 +23,10 @@ Public Class ContaRN
 
     Public Function Saldo(ByVal conta As ContaED) As Decimal Implements IContaRN.Saldo
         Return 100
+    End Function
+
+    Public Function Total(ByVal contas As List(Of ContaED)) As Decimal Implements IContaRN.Total
+        Return contas.Sum(Function(c) c.Valor)
     End Function
 End Class
 
@@ -43,6 +48,12 @@ Public Class ProxyTests
         Dim conta As IContaRN = CType(ProxyFactory.CreateProxy(GetType(IContaRN)), IContaRN)
         Assert.False(TypeOf conta Is ContaRN)
         VerificaProxy(conta)
+    End Sub
+
+    <Fact>
+    Public Sub ListaVaziaPassaPeloProxyDinamico()
+        Dim conta As IContaRN = CType(ProxyFactory.CreateProxy(GetType(IContaRN)), IContaRN)
+        Assert.Equal(0D, conta.Total(New List(Of ContaED)))
     End Sub
 
     <Fact>
