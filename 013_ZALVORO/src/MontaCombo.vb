@@ -797,6 +797,7 @@ Public Class MontaCombo
 
         Dim oWS As GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient = Nothing
         Try
+            cboTPP.Clear()
             oWS = New GpnTipoProcessoPenalidadeWS.GpnTipoProcessoPenalidadeRNImplClient(GetBind, GetEndpointAddress("GpnTipoProcessoPenalidade"))
             Call gSubSetaDadosSessao(oWS)
 
