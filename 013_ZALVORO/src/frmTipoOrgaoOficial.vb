@@ -91,6 +91,9 @@ Public Class frmTipoOrgaoOficial
                 objeto = gpnTipoOrgaoOficialWS
                 CGpnGen.gSubSetaDadosSessao(objeto)
                 gpnTipoOrgaoOficialWS = CType(objeto, ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient)
+                Dim sSiglaAnt As String = mTipoOrgaoED.sigla
+                Dim sDescricaoAnt As String = mTipoOrgaoED.descricao
+                Dim sIndAtivoAnt As String = mTipoOrgaoED.indAtivo
                 mTipoOrgaoED.sigla = Me.prSigla.Text
                 mTipoOrgaoED.descricao = Me.prDescricao.Text
                 If (msFuncao.Equals("I")) Then
@@ -106,7 +109,14 @@ Public Class frmTipoOrgaoOficial
                     ' The combo is editable, so any text other than exactly "Ativo" is saved as
                     ' "N".
                     mTipoOrgaoED.indAtivo = IIf(Me.prSituacao.Text = "Ativo", "S", "N")
-                    mTipoOrgaoED = gpnTipoOrgaoOficialWS.altera(mTipoOrgaoED)
+                    Try
+                        mTipoOrgaoED = gpnTipoOrgaoOficialWS.altera(mTipoOrgaoED)
+                    Catch
+                        mTipoOrgaoED.sigla = sSiglaAnt
+                        mTipoOrgaoED.descricao = sDescricaoAnt
+                        mTipoOrgaoED.indAtivo = sIndAtivoAnt
+                        Throw
+                    End Try
 
                     goGeral.FunGen.Aviso("Tipo Órgão Oficial alterado com sucesso!", Nothing)
                 End If
