@@ -107,6 +107,13 @@ Public Class frmOrgaoOficial
                 oWS = New GpnVaraWS.GpnVaraRNImplClient(GetBind(), GetEndpointAddress("GpnVara"))
                 Call gSubSetaDadosSessao(oWS)
 
+                Dim iTipoOrgaoAnt As Integer = mVaraED.nroIntTipoOrgaoOficial
+                Dim bTipoOrgaoSpecifiedAnt As Boolean = mVaraED.nroIntTipoOrgaoOficialSpecified
+                Dim oTipoOrgaoAnt As GpnVaraWS.tipoOrgaoOficialED = mVaraED.tipoOrgaoOficialED
+                Dim sDescricaoAnt As String = mVaraED.descricao
+                Dim sEmailAnt As String = mVaraED.emailContato
+                Dim aAutoridadesAnt() As GpnVaraWS.autoridadeOrgaoED = mVaraED.listaAutoridadeOrgao
+                Dim sIndAtivoAnt As String = mVaraED.indAtivo
                 mVaraED.nroIntTipoOrgaoOficial = prTipoOrgao.Value
                 mVaraED.nroIntTipoOrgaoOficialSpecified = True
                 mVaraED.tipoOrgaoOficialED = New GpnVaraWS.tipoOrgaoOficialED With {.nroIntTipoOrgaoOficial = prTipoOrgao.Value, .nroIntTipoOrgaoOficialSpecified = True, .descricao = prTipoOrgao.Text}
@@ -125,7 +132,18 @@ Public Class frmOrgaoOficial
                     goGeral.FunGen.Aviso("Órgão Oficial incluído com sucesso!", Nothing)
                 Else
                     mVaraED.indAtivo = IIf(prSituacao.Text = "Ativo", "S", "N")
-                    mVaraED = oWS.altera(mVaraED)
+                    Try
+                        mVaraED = oWS.altera(mVaraED)
+                    Catch
+                        mVaraED.nroIntTipoOrgaoOficial = iTipoOrgaoAnt
+                        mVaraED.nroIntTipoOrgaoOficialSpecified = bTipoOrgaoSpecifiedAnt
+                        mVaraED.tipoOrgaoOficialED = oTipoOrgaoAnt
+                        mVaraED.descricao = sDescricaoAnt
+                        mVaraED.emailContato = sEmailAnt
+                        mVaraED.listaAutoridadeOrgao = aAutoridadesAnt
+                        mVaraED.indAtivo = sIndAtivoAnt
+                        Throw
+                    End Try
                     goGeral.FunGen.Aviso("Órgão Oficial alterado com sucesso!", Nothing)
                 End If
                 ' Set only after the service call returns, so a failed call leaves the form open
