@@ -94,6 +94,9 @@ Public Class frmSetor
                 Exit Sub
             End If
 
+            Dim sDescricaoAnt As String = moSetorED.descricao
+            Dim sEmailAnt As String = moSetorED.email
+            Dim sIndAtivoAnt As String = moSetorED.indAtivo
             If prDescricao.Text <> "" Then
                 moSetorED.descricao = prDescricao.Text
             Else
@@ -142,7 +145,15 @@ Public Class frmSetor
                     Exit Sub
                 End If
 
-                Dim oRetorno As GpnSetorWS.setorED = GpnSetorWS.altera(moSetorED)
+                Dim oRetorno As GpnSetorWS.setorED
+                Try
+                    oRetorno = GpnSetorWS.altera(moSetorED)
+                Catch
+                    moSetorED.descricao = sDescricaoAnt
+                    moSetorED.email = sEmailAnt
+                    moSetorED.indAtivo = sIndAtivoAnt
+                    Throw
+                End Try
                 If Not oRetorno Is Nothing Then
                     moSetorED = oRetorno
                     CGpnGen.goGeral.FunGen.Aviso("Setor alterado com sucesso.", Nothing)
