@@ -167,4 +167,41 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' Editing a row of a table when the service does not answer, then leaving the window: the
+    ' row's record keeps its saved values, so Detalhes and a later edit don't show the unsaved ones.
+    <Fact>
+    Public Sub AlteracaoQueFalhouDeixaORegistro()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Dim oConfig As Configuration.ApplicationSettingsBase = GetType(CGpnGen).Assembly.GetType("ZALVORO.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Try
+            For Each aTabela As String() In {({"mnuTabTpOrgaoOficial", "frmTipoOrgaoOficial", "btnOK"}), ({"mnuOrgaoOficial", "frmOrgaoOficial", "btnOK"}), ({"mnuTabSetor", "frmSetor", "prOk"})}
+                CType(oMDI.AutoModulos, Object).ClickMenu(aTabela(0))
+                Application.DoEvents()
+                Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
+                If oLista.TemCriterios Then Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar"))
+                Programa.Controle(Of DataGridView)(oLista, "dgvLista").Rows(0).Selected = True
+                Dim oRegistro As Object = oLista.ItemED(0)
+                Dim sDescricao As String = oRegistro.descricao
+                sDialogos = Programa.FechaDialogos(Sub() oLista.ItemMenuClick("btnEditar"),
+                                                   Function(oJanela As Form)
+                                                       If oJanela.GetType.Name <> aTabela(1) Then Return False
+                                                       Programa.Controle(Of prTextBox)(oJanela, "prDescricao").Text = "NAO GRAVADO"
+                                                       ' Nothing answers at this address: the save fails.
+                                                       For Each sNome As String In {"EnderecoServicosProducao", "EnderecoServicosDesenvolvimento", "EnderecoServicosHomologacao"}
+                                                           oConfig(sNome) = "http://127.0.0.1:9/"
+                                                       Next
+                                                       Programa.ClicaDepois(oJanela, aTabela(2))
+                                                       Return True
+                                                   End Function)
+                Programa.Servidor()
+                Assert.Contains("Servidor indisponível", sDialogos)
+                Assert.True(sDescricao = oRegistro.descricao, aTabela(0) & ": " & sDialogos)
+            Next
+        Finally
+            Programa.Servidor()
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
