@@ -12,6 +12,7 @@ Public Class FunGenTests
     <InlineData("1", "", True, CFunGen.enTipo.Alfabetico, "")>
     <InlineData(" ", "ab", True, CFunGen.enTipo.AlfabeticoComEspacos, " ")>
     <InlineData("ç", "", False, CFunGen.enTipo.Alfanumerico, "c")>
+    <InlineData("Õ", "CAM", True, CFunGen.enTipo.Alfabetico, "Õ")>
     Public Sub CadaTipoDeCampoAceitaSeusCaracteres(ByVal sCaracter As String, ByVal sTexto As String, ByVal bAceitaAcentos As Boolean, ByVal eTipo As CFunGen.enTipo, ByVal sEsperado As String)
         Assert.Equal(sEsperado, CFunGen.ValidaCaractere(sCaracter, sTexto, bAceitaAcentos, eTipo))
     End Sub
