@@ -136,4 +136,34 @@ Public Class JanelaPrincipalTests
         End Try
     End Sub
 
+    ' With a new version to download, the logon starts the updater and the window closes, with no
+    ' error shown.
+    <Fact>
+    Public Sub NovaVersaoFechaAJanelaSemErro()
+        Dim sGVP As String = New CFunGen.CPaths().CaminhoModulo("GVP") & "GVP.EXE"
+        IO.File.WriteAllText(sGVP, "#!/bin/sh" & vbLf)
+        Process.Start("chmod", "+x " & sGVP).WaitForExit()
+        Dim oSysCOM As Object = CFunGen.pSysComInterno
+        oSysCOM.BaixarVersao = True
+        Dim oMDI As New MDI
+        Try
+            Dim sDialogos As String = JanelasTests.FechaDialogos(
+                Sub()
+                    oMDI.Show()
+                    Dim tLimite As Date = Now.AddSeconds(20)
+                    Do While Not oMDI.IsDisposed And Now < tLimite
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(20)
+                    Loop
+                End Sub)
+
+            Assert.True(oMDI.IsDisposed)
+            Assert.Equal("", sDialogos)
+        Finally
+            oSysCOM.BaixarVersao = False
+            IO.File.Delete(sGVP)
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
