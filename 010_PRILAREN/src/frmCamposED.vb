@@ -61,6 +61,7 @@ Public Class frmCamposED
     End Function
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim oAnterior As Object = Nothing
         Try
             For Each oCampo As KeyValuePair(Of String, JalsaRia.prTextBox) In moCampos
                 If moObrigatorios.Contains(oCampo.Key) AndAlso oCampo.Value.Text.Trim = String.Empty Then
@@ -68,6 +69,9 @@ Public Class frmCamposED
                     Return
                 End If
             Next
+            ' The record is the caller's (the list row's): until it is saved, its old values are kept.
+            oAnterior = Activator.CreateInstance(moED.GetType)
+            JalsaRia.CFunGen.ClonarObjeto(oAnterior, moED)
             For Each oCampo As KeyValuePair(Of String, JalsaRia.prTextBox) In moCampos
                 Dim oPropriedade As Reflection.PropertyInfo = moED.GetType.GetProperty(oCampo.Key)
                 If oCampo.Value.Text.Trim = String.Empty AndAlso oPropriedade.PropertyType IsNot GetType(String) Then Continue For
@@ -76,11 +80,13 @@ Public Class frmCamposED
                 If oEspecificado IsNot Nothing Then oEspecificado.SetValue(moED, True, Nothing)
             Next
             Dim oRetorno As Object = Grava(moED, msFuncao)
+            oAnterior = Nothing
             If oRetorno IsNot Nothing AndAlso oRetorno IsNot moED Then JalsaRia.CFunGen.ClonarObjeto(moED, oRetorno)
             goGeral.FunGen.Aviso(IIf(msFuncao = "I", "Registro incluído com sucesso!", "Registro alterado com sucesso!"), Nothing)
             mbOK = True
             Me.Close()
         Catch ex As Exception
+            If oAnterior IsNot Nothing Then JalsaRia.CFunGen.ClonarObjeto(moED, oAnterior)
             JalsaRia.CFunGen.TrataErro(ex)
         End Try
     End Sub
