@@ -32,6 +32,7 @@ Public Class frmTipoDocExterno
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
         Dim gpnRN As ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient = Nothing
+        Dim sDescricaoAnt As String
         Try
             gpnRN = New ZALVORO.GpnTipoDocumentoExternoWS.GpnTipoDocumentoExternoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnTipoDocumentoExterno"))
             ZALVORO.CGpnGen.gSubSetaDadosSessao(gpnRN)
@@ -43,7 +44,8 @@ Public Class frmTipoDocExterno
                     oTpDocExternoED = New ZALVORO.GpnTipoDocumentoExternoWS.tipoDocumentoExternoED
                 End If
                 ' When editing, this is the caller's own object, so its description changes before
-                ' the save and stays changed if the save fails.
+                ' the save; a failed save gives it back its old one.
+                sDescricaoAnt = oTpDocExternoED.descricao
                 oTpDocExternoED.descricao = prDescricao.Text
             Else
                 goGeral.FunGen.Aviso("Descrição deve ser informada.", Nothing)
@@ -58,7 +60,12 @@ Public Class frmTipoDocExterno
                 mOK = True
                 Me.Close()
             Else
-                oTpDocExternoED = gpnRN.altera(oTpDocExternoED)
+                Try
+                    oTpDocExternoED = gpnRN.altera(oTpDocExternoED)
+                Catch
+                    oTpDocExternoED.descricao = sDescricaoAnt
+                    Throw
+                End Try
                 goGeral.FunGen.Aviso("Registro alterado com sucesso!", Nothing)
                 mOK = True
                 Me.Close()
