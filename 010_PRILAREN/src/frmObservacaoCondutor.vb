@@ -88,9 +88,15 @@ Public Class frmObservacaoCondutor
 
                 If ValidaCampos() Then
 
+                    Dim sObservacaoAnt As String = mObsCondED.observacao
                     mObsCondED.observacao = prObservacao.Text
 
-                    retObsCondED = oGpnObservacaoCondutorRNImpl.altera(mObsCondED)
+                    Try
+                        retObsCondED = oGpnObservacaoCondutorRNImpl.altera(mObsCondED)
+                    Catch
+                        mObsCondED.observacao = sObservacaoAnt
+                        Throw
+                    End Try
                     If Not (retObsCondED Is Nothing) Then
                         mObsCondED = retObsCondED
                         goGeral.FunGen.Aviso("Registro alterado com sucesso", Nothing)
