@@ -56,7 +56,7 @@ Public Class frmAutorizacao
 
                 Else
                     ' In edit mode Valida writes into the caller's record, which is then sent as
-                    ' is.
+                    ' is; a failed save gives it back its old values.
                     moAutorizacao = ed
                     goGeral.ShowForm(Me, True)
                     If mbOk Then
@@ -93,8 +93,15 @@ Public Class frmAutorizacao
                     End If
                 End If
             ElseIf msFuncao = "A" Then
+                Dim oAnterior As New GpnAutorizacaoWS.autorizacaoED
+                CFunGen.ClonarObjeto(oAnterior, moAutorizacao)
                 If Me.Valida() Then
-                    ws.altera(moAutorizacao)
+                    Try
+                        ws.altera(moAutorizacao)
+                    Catch
+                        CFunGen.ClonarObjeto(moAutorizacao, oAnterior)
+                        Throw
+                    End Try
                     If Not moAutorizacao Is Nothing Then
                         goGeral.FunGen.Aviso("Registro alterado com sucesso", Nothing)
                         ' The record is read again so the caller receives the server's stored
