@@ -81,12 +81,20 @@ Public Class frmListaAutorizacao
             ' Only the selected item is cancelled, even though the list allows multi-select.
             eAutorizacao = prListaAutorizacao.ItemEDSelecionado
 
+            Dim dPrazoAnt As Date = eAutorizacao.dthPrazoValidade
+            Dim bPrazoSpecifiedAnt As Boolean = eAutorizacao.dthPrazoValidadeSpecified
             ' Assigning Nothing gives the empty Date value, and setting the Specified flag makes
             ' the proxy send the field, so the service sees the deadline cleared rather than
             ' omitted.
             eAutorizacao.dthPrazoValidade = Nothing
             eAutorizacao.dthPrazoValidadeSpecified = True
-            oRN.altera(eAutorizacao)
+            Try
+                oRN.altera(eAutorizacao)
+            Catch
+                eAutorizacao.dthPrazoValidade = dPrazoAnt
+                eAutorizacao.dthPrazoValidadeSpecified = bPrazoSpecifiedAnt
+                Throw
+            End Try
 
             goGeral.FunGen.Aviso("Registro cancelado com sucesso", Nothing)
 
