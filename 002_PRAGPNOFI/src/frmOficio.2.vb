@@ -270,9 +270,12 @@ Partial Public Class frmOficio
             Dim oFrmEmail As frmEmail
             Dim ret As GpnOficioWS.oficioED
             Dim oManGpnOficio As GpnOficioWS.GpnOficioRNImplClient
+            Dim oAnterior As New GpnOficioWS.oficioED
 
             If Not Me.moOficioED Is Nothing Then
                 oOficioED = Me.moOficioED
+                ' The list's record: a failed generation gives it back its old values.
+                CFunGen.ClonarObjeto(oAnterior, oOficioED)
             End If
 
             oOficioED = Me.PopulaCamposOficio(oOficioED)
@@ -355,6 +358,8 @@ Partial Public Class frmOficio
                         End If
 
                     End If
+                ElseIf Not Me.moOficioED Is Nothing Then
+                    CFunGen.ClonarObjeto(Me.moOficioED, oAnterior)
                 End If
             End If
 
