@@ -204,4 +204,43 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' Editing a row of a table when the service does not answer, then leaving the window: the
+    ' row's record keeps its saved values, so Detalhes and a later edit don't show the unsaved ones.
+    <Fact>
+    Public Sub AlteracaoQueFalhouDeixaORegistro()
+        Programa.Servidor()
+        SoapServices.Registros.Carrega(Dados.Com("Autorizacao",
+            <servico nome="GpnAutorizacao">
+                <autorizacaoED><codGddTpAutorizacao>1</codGddTpAutorizacao><codProcessoPenalidade>1001</codProcessoPenalidade><dthPrazoValidade>2030-01-31T00:00:00</dthPrazoValidade><nroIntAutorizacao>1</nroIntAutorizacao><observacao>LIBERADA</observacao></autorizacaoED>
+            </servico>))
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            For Each asTela As String() In {({"mnuTabTipoDocumento", "frmListaTipoDocumento", "frmTipoDocumento", "prDescricao", "descricao"}),
+                                            ({"mnuTabTipoDocExterno", "frmListaTipoDocExterno", "frmTipoDocExterno", "prDescricao", "descricao"}),
+                                            ({"mnuAutorizacao", "frmListaAutorizacao", "frmAutorizacao", "prObs", "observacao"})}
+                Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, asTela(0), asTela(1), sDialogos))
+                oLista.SelecionarLinha(0)
+                Application.DoEvents()
+                Dim oRegistro As Object = oLista.ItemEDSelecionado
+                Dim sAntes As String = CallByName(oRegistro, asTela(4), CallType.Get)
+                Dim sAvisos As String = Programa.FechaDialogos(
+                    Sub() oLista.ItemMenuClick("btnEditar"),
+                    Function(oJanela As Form)
+                        If oJanela.GetType.Name <> asTela(2) Then Return False
+                        Programa.Controle(Of prTextBox)(oJanela, asTela(3)).Text = "NAO GRAVADO"
+                        Programa.Desliga()
+                        Programa.ClicaDepois(oJanela, "btnOK")
+                        Return True
+                    End Function)
+                Programa.Servidor()
+                Assert.True(sAvisos.Contains("Servidor indisponível"), asTela(2) & ": " & sAvisos)
+                Assert.Equal(sAntes, CallByName(oRegistro, asTela(4), CallType.Get))
+            Next
+        Finally
+            Programa.Servidor()
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
