@@ -169,6 +169,20 @@ Public Class prListaTests
         Assert.Throws(Of Exception)(Sub() moLista.RemoveRegistro(1))
     End Sub
 
+    ' A value written over another takes the old one out of the total.
+    <Fact>
+    Public Sub TotalizacaoTrocaOValorSobrescrito()
+        Dim oValor As ColunaED = Coluna("valor")
+        oValor.Somatorio = True
+        moLista.Colunas.AddRange(New ColunaED() {oValor})
+        moLista.TotalizacaoAtiva = True
+
+        moLista.AdicionaRegistro("valor", 0, "10")
+        moLista.AdicionaRegistro("valor", 0, "4")
+
+        Assert.Equal("4", moLista("valor", 1))
+    End Sub
+
     ' A column's settings reach the grid; numbers sort by value, not as text; a grouped search
     ' brings the rows found to the top.
     <Fact>
