@@ -49,6 +49,27 @@ Public Class JanelasTests
         End Using
     End Sub
 
+    ' A selection handler that fails once (its service down) does not stop the combo from
+    ' reporting the next selection.
+    <Fact>
+    Public Sub ComboSegueAvisandoDepoisDeUmErro()
+        Using oForm As New Form
+            Dim oCombo As New prCombo
+            oForm.Controls.Add(oCombo)
+            oForm.Show()
+            oCombo.AddItem("RS")
+            oCombo.AddItem("SC")
+            Dim iAvisos As Integer = 0
+            AddHandler oCombo.SelectedIndexChanged, Sub()
+                                                        iAvisos += 1
+                                                        If iAvisos = 1 Then Throw New Exception("Serviço indisponível")
+                                                    End Sub
+            FechaDialogos(Sub() oCombo.SelectedIndex = 0)
+            oCombo.SelectedIndex = 1
+            Assert.Equal(2, iAvisos)
+        End Using
+    End Sub
+
     Public Class ItemDescrito
         Public Property descricao As String
     End Class
