@@ -94,9 +94,8 @@ Public Class frmSetor
                 Exit Sub
             End If
 
-            Dim sDescricaoAnt As String = moSetorED.descricao
-            Dim sEmailAnt As String = moSetorED.email
-            Dim sIndAtivoAnt As String = moSetorED.indAtivo
+            Dim oAnterior As New GpnSetorWS.setorED
+            JalsaRia.CFunGen.ClonarObjeto(oAnterior, moSetorED)
             If prDescricao.Text <> "" Then
                 moSetorED.descricao = prDescricao.Text
             Else
@@ -149,9 +148,7 @@ Public Class frmSetor
                 Try
                     oRetorno = GpnSetorWS.altera(moSetorED)
                 Catch
-                    moSetorED.descricao = sDescricaoAnt
-                    moSetorED.email = sEmailAnt
-                    moSetorED.indAtivo = sIndAtivoAnt
+                    JalsaRia.CFunGen.ClonarObjeto(moSetorED, oAnterior)
                     Throw
                 End Try
                 If Not oRetorno Is Nothing Then

@@ -107,13 +107,8 @@ Public Class frmOrgaoOficial
                 oWS = New GpnVaraWS.GpnVaraRNImplClient(GetBind(), GetEndpointAddress("GpnVara"))
                 Call gSubSetaDadosSessao(oWS)
 
-                Dim iTipoOrgaoAnt As Integer = mVaraED.nroIntTipoOrgaoOficial
-                Dim bTipoOrgaoSpecifiedAnt As Boolean = mVaraED.nroIntTipoOrgaoOficialSpecified
-                Dim oTipoOrgaoAnt As GpnVaraWS.tipoOrgaoOficialED = mVaraED.tipoOrgaoOficialED
-                Dim sDescricaoAnt As String = mVaraED.descricao
-                Dim sEmailAnt As String = mVaraED.emailContato
-                Dim aAutoridadesAnt() As GpnVaraWS.autoridadeOrgaoED = mVaraED.listaAutoridadeOrgao
-                Dim sIndAtivoAnt As String = mVaraED.indAtivo
+                Dim oAnterior As New GpnVaraWS.varaED
+                JalsaRia.CFunGen.ClonarObjeto(oAnterior, mVaraED)
                 mVaraED.nroIntTipoOrgaoOficial = prTipoOrgao.Value
                 mVaraED.nroIntTipoOrgaoOficialSpecified = True
                 mVaraED.tipoOrgaoOficialED = New GpnVaraWS.tipoOrgaoOficialED With {.nroIntTipoOrgaoOficial = prTipoOrgao.Value, .nroIntTipoOrgaoOficialSpecified = True, .descricao = prTipoOrgao.Text}
@@ -135,13 +130,7 @@ Public Class frmOrgaoOficial
                     Try
                         mVaraED = oWS.altera(mVaraED)
                     Catch
-                        mVaraED.nroIntTipoOrgaoOficial = iTipoOrgaoAnt
-                        mVaraED.nroIntTipoOrgaoOficialSpecified = bTipoOrgaoSpecifiedAnt
-                        mVaraED.tipoOrgaoOficialED = oTipoOrgaoAnt
-                        mVaraED.descricao = sDescricaoAnt
-                        mVaraED.emailContato = sEmailAnt
-                        mVaraED.listaAutoridadeOrgao = aAutoridadesAnt
-                        mVaraED.indAtivo = sIndAtivoAnt
+                        JalsaRia.CFunGen.ClonarObjeto(mVaraED, oAnterior)
                         Throw
                     End Try
                     goGeral.FunGen.Aviso("Órgão Oficial alterado com sucesso!", Nothing)

@@ -91,9 +91,8 @@ Public Class frmTipoOrgaoOficial
                 objeto = gpnTipoOrgaoOficialWS
                 CGpnGen.gSubSetaDadosSessao(objeto)
                 gpnTipoOrgaoOficialWS = CType(objeto, ZALVORO.GpnTipoOrgaoOficialWS.GpnTipoOrgaoOficialRNImplClient)
-                Dim sSiglaAnt As String = mTipoOrgaoED.sigla
-                Dim sDescricaoAnt As String = mTipoOrgaoED.descricao
-                Dim sIndAtivoAnt As String = mTipoOrgaoED.indAtivo
+                Dim oAnterior As New ZALVORO.GpnTipoOrgaoOficialWS.tipoOrgaoOficialED
+                CFunGen.ClonarObjeto(oAnterior, mTipoOrgaoED)
                 mTipoOrgaoED.sigla = Me.prSigla.Text
                 mTipoOrgaoED.descricao = Me.prDescricao.Text
                 If (msFuncao.Equals("I")) Then
@@ -112,9 +111,7 @@ Public Class frmTipoOrgaoOficial
                     Try
                         mTipoOrgaoED = gpnTipoOrgaoOficialWS.altera(mTipoOrgaoED)
                     Catch
-                        mTipoOrgaoED.sigla = sSiglaAnt
-                        mTipoOrgaoED.descricao = sDescricaoAnt
-                        mTipoOrgaoED.indAtivo = sIndAtivoAnt
+                        CFunGen.ClonarObjeto(mTipoOrgaoED, oAnterior)
                         Throw
                     End Try
 
