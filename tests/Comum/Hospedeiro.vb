@@ -194,7 +194,7 @@ Partial Friend Class Hospedeiro
     Friend Shared Function ClicaMenu(ByVal sMenu As String) As Form
         Dim oMDI As MDI = Principal()
         Dim aAntes As Form() = oMDI.MdiChildren
-        CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
+        oMDI.AutoModulos.ClickMenu(sMenu)
         Application.DoEvents()
         Return oMDI.MdiChildren.Except(aAntes).Single
     End Function
