@@ -123,8 +123,7 @@ Public Module CGpnGen
     Public Function GetEndpointAddress(ByVal tipoWS As String) As System.ServiceModel.EndpointAddress
         Try
             Dim partEnd As String = "[nome_ws]RNImpl/[nome_ws]RNImplService"
-            Dim addressEndPoint As New System.ServiceModel.EndpointAddress(EnderecoBase() & Replace(partEnd, "[nome_ws]", tipoWS))
-            Return addressEndPoint
+            Return New System.ServiceModel.EndpointAddress(EnderecoBase() & Replace(partEnd, "[nome_ws]", tipoWS))
         Catch ex As Exception
             Throw New Exception("Erro na tentativa de setar a localização do servidor!", ex)
         End Try
