@@ -379,7 +379,7 @@ namespace SoapServices
 
         /// <summary>
         /// lanca… dates what it records: its date named after it (dataLancamentoNotificacao) is now.
-        /// With a true beside the EDs (frmLancamentoNotificacaoPessoal.vb:164, the Cancelamento
+        /// With a true beside the EDs (frmLancamentoNotificacaoPessoal's flag, the Cancelamento
         /// screen) it undoes it: the fields named after it (tipoLancamento and that date) are emptied.
         /// </summary>
         static void Lanca(XElement dados, Type tipo, string op, bool desfaz)
