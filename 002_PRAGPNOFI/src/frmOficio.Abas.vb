@@ -258,8 +258,8 @@ Partial Public Class frmOficio
         End If
         ' The X position returns to 5 after a line break, so an X of 5 means the row is still
         ' empty. This keeps repeated breaks from leaving blank rows.
-        If bQuebraLinha AndAlso ControleGeralPos.X <> 5 Then _
-            ControleGeralPos = New Point(5, ControleGeralPos.Y + YIncremento)
+        If bQuebraLinha AndAlso ControleGeralPos.X <> XPrimeiraColuna Then _
+            ControleGeralPos = New Point(XPrimeiraColuna, ControleGeralPos.Y + YIncremento)
     End Sub
 
 #End Region
