@@ -259,7 +259,7 @@ Public Class frmEmail
                     moOficioRN2 = New GpnOficioRNImplClient(GetBind, GetEndpointAddress("GpnOficio"))
                     gSubSetaDadosSessao(moOficioRN2)
 
-                    moOficioED.codGddSituacOfi = 2
+                    moOficioED.codGddSituacOfi = e_gddSituacOfi.OfiEmailEnviado
                     moOficioED.codGddSituacOfiSpecified = True
 
                     moOficioED = moOficioRN2.confirmaEmailEnviado(moOficioED)

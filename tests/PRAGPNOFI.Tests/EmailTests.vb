@@ -55,7 +55,7 @@ Public Class EmailTests
                 Function(sNome) oWS.gera(New GpnOficioWS.oficioED With {.codProcessoPenalidade = 1077, .codProcessoPenalidadeSpecified = True,
                                                                        .siglaOficio = "OficioPadrao", .nomeCondutor = sNome, .destVocativo = "SENHOR JUIZ"})).ToArray()
             oWS.confirmaEmailEnviado(New GpnOficioWS.oficioED With {.nroIntOficio = aOficios(0).nroIntOficio, .nroIntOficioSpecified = True,
-                                                                   .codGddSituacOfi = 2, .codGddSituacOfiSpecified = True})
+                                                                   .codGddSituacOfi = CGpnGen.e_gddSituacOfi.OfiEmailEnviado, .codGddSituacOfiSpecified = True})
             Dim sAssunto As String = Nothing
             sDialogos = Programa.FechaDialogos(
                 Sub() CType(Programa.Modulo(oMDI), Object).CEspecifica.fCarregaEmailOficio(New GpnOficioWS.oficioED With {.codProcessoPenalidade = 1077}),
