@@ -12,7 +12,7 @@ Public Class MenusTests
             sDialogos &= Programa.FechaDialogos(
                 Sub()
                     For Each sMenu As String In aMenus
-                        CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
+                        oMDI.AutoModulos.ClickMenu(sMenu)
                         Application.DoEvents()
                     Next
                 End Sub)

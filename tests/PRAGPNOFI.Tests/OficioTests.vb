@@ -79,7 +79,7 @@ Public Class OficioTests
     Public Sub OficioGeradoDoPreview()
         Dim oMDI As Programa.MDI = Abre()
         Try
-            CType(oMDI.AutoModulos, Object).ClickMenu("mnuOficio")
+            oMDI.AutoModulos.ClickMenu("mnuOficio")
             Application.DoEvents()
             Dim oLista As prLista = Programa.Controle(Of prLista)(oMDI.ActiveMdiChild, "prPesqOficio")
             Dim sDialogos As String = Programa.FechaDialogos(

@@ -7,7 +7,7 @@ Public Class PesquisaOficioTests
 
     ' Runs the search of the letters' window with the code typed as the user types it.
     Private Shared Function Localiza(ByVal oMDI As Programa.MDI, ByVal sCodigo As String, ByRef oLista As prLista) As String
-        CType(oMDI.AutoModulos, Object).ClickMenu("mnuOficio")
+        oMDI.AutoModulos.ClickMenu("mnuOficio")
         Application.DoEvents()
         Dim oJanela As Form = oMDI.ActiveMdiChild
         Programa.Controle(Of prTextBox)(oJanela, "prCodOficio").Text = sCodigo

@@ -11,7 +11,7 @@ Public Class TabelasTests
     Private Shared Function Inclui(ByVal oMDI As Programa.MDI, ByVal sMenu As String, ByVal sJanela As String, ByVal sBotaoOK As String,
                                    ByVal preenche As Action(Of Form), ByRef iAntes As Integer) As prLista
         Dim sDialogos As String = ""
-        CType(oMDI.AutoModulos, Object).ClickMenu(sMenu)
+        oMDI.AutoModulos.ClickMenu(sMenu)
         Application.DoEvents()
         Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
         iAntes = oLista.ContaItens()
@@ -110,7 +110,7 @@ Public Class TabelasTests
         Dim sDialogos As String = ""
         Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
         Try
-            CType(oMDI.AutoModulos, Object).ClickMenu("mnuTabSetor")
+            oMDI.AutoModulos.ClickMenu("mnuTabSetor")
             Application.DoEvents()
             Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
             Dim iLog As Integer = Programa.Chamadas().Length
@@ -139,7 +139,7 @@ Public Class TabelasTests
         Dim oConfig As Configuration.ApplicationSettingsBase = GetType(CGpnGen).Assembly.GetType("ZALVORO.My.MySettings").GetProperty("Default").GetValue(Nothing)
         Try
             For Each aTabela As String() In {({"mnuDestinatarioVocativo", "btnExcluir"}), ({"mnuOrgaoOficial", "btnDesativar"}), ({"mnuTabTpOrgaoOficial", "btnExcluir"})}
-                CType(oMDI.AutoModulos, Object).ClickMenu(aTabela(0))
+                oMDI.AutoModulos.ClickMenu(aTabela(0))
                 Application.DoEvents()
                 Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
                 If oLista.TemCriterios Then Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar"))
@@ -176,7 +176,7 @@ Public Class TabelasTests
         Dim oConfig As Configuration.ApplicationSettingsBase = GetType(CGpnGen).Assembly.GetType("ZALVORO.My.MySettings").GetProperty("Default").GetValue(Nothing)
         Try
             For Each aTabela As String() In {({"mnuTabTpOrgaoOficial", "frmTipoOrgaoOficial", "btnOK"}), ({"mnuOrgaoOficial", "frmOrgaoOficial", "btnOK"}), ({"mnuTabSetor", "frmSetor", "prOk"})}
-                CType(oMDI.AutoModulos, Object).ClickMenu(aTabela(0))
+                oMDI.AutoModulos.ClickMenu(aTabela(0))
                 Application.DoEvents()
                 Dim oLista As prLista = Programa.Primeiro(Of prLista)(oMDI.ActiveMdiChild)
                 If oLista.TemCriterios Then Programa.FechaDialogos(Sub() Programa.Clica(oLista, "btnLocalizar"))

@@ -8,7 +8,7 @@ Public Class UsoDoOficioTests
     ' Opens the letters' search, fills its criteria as the user does, searches and selects the
     ' first letter listed.
     Private Shared Function Localiza(ByVal oMDI As Programa.MDI, ByVal oCriterios As Action(Of Form)) As prLista
-        CType(oMDI.AutoModulos, Object).ClickMenu("mnuOficio")
+        oMDI.AutoModulos.ClickMenu("mnuOficio")
         Application.DoEvents()
         Dim oJanela As Form = oMDI.ActiveMdiChild
         oCriterios(oJanela)
