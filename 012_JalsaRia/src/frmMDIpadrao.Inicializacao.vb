@@ -498,7 +498,7 @@ Partial Public Class frmMDIpadrao
 
                 'Só mude o papel de parede
                 Select Case iAmbiente
-                    Case 0 'Produção
+                    Case ObveTra.enumAmbiente.Producao 'Produção
 
                         ' Production uses a faded, desaturated copy of the splash picture,
                         ' centered.
@@ -508,10 +508,10 @@ Partial Public Class frmMDIpadrao
                         If oFundoAnterior IsNot Nothing Then oFundoAnterior.Dispose()
                         Me.BackgroundImageLayout = ImageLayout.Center
 
-                    Case 1 'Teste
+                    Case ObveTra.enumAmbiente.Desenvolvimento 'Teste
                         Me.BackgroundImage = Me.picTeste.Image
                         Me.BackgroundImageLayout = ImageLayout.Stretch
-                    Case 2 'Treinamento
+                    Case ObveTra.enumAmbiente.Treinamento 'Treinamento
                         Me.BackgroundImage = Me.picTreinamento.Image
                         Me.BackgroundImageLayout = ImageLayout.Stretch
 
