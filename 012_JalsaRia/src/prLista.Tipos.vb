@@ -215,8 +215,8 @@ Partial Public Class prLista
 
             If Not mbTotalizacaoAtiva Or ContaItens() = 0 Or dgvLista.ColumnCount = 0 Then Exit Sub
 
-            Dim iTotal As Integer = dgvLista.Rows.Add()
-            Dim oLinhaTotal As DataGridViewRow = dgvLista.Rows(iTotal)
+            Dim iLinhaTotal As Integer = dgvLista.Rows.Add()
+            Dim oLinhaTotal As DataGridViewRow = dgvLista.Rows(iLinhaTotal)
             oLinhaTotal.Tag = LINHA_TOTALIZADOR
             oLinhaTotal.ReadOnly = True
             oLinhaTotal.DefaultCellStyle.Font = New Font(dgvLista.Font, FontStyle.Bold)
@@ -224,7 +224,7 @@ Partial Public Class prLista
             For Each oColuna As ColunaED In moColunasED
                 If oColuna.Somatorio And dgvLista.Columns.Contains(oColuna.Name) Then
                     Dim dTotal As Double = 0
-                    For iLinha As Integer = 0 To iTotal - 1
+                    For iLinha As Integer = 0 To iLinhaTotal - 1
                         Dim oValor As Object = dgvLista(oColuna.Name, iLinha).Value
                         If oValor IsNot Nothing AndAlso IsNumeric(oValor) Then dTotal += CDbl(oValor)
                     Next
@@ -242,19 +242,19 @@ Partial Public Class prLista
     ''' </summary>
     Private Sub AtualizarTotalColuna(ByVal valor As Object, ByVal coluna As Object)
         Try
-            Dim iTotal As Integer = -1
+            Dim iLinhaTotal As Integer = -1
             For iLinha As Integer = dgvLista.RowCount - 1 To 0 Step -1
                 If VerificarLinhaTotalizador(iLinha) Then
-                    iTotal = iLinha
+                    iLinhaTotal = iLinha
                     Exit For
                 End If
             Next
-            If iTotal < 0 Then
+            If iLinhaTotal < 0 Then
                 TotalizarLista()
                 Exit Sub
             End If
 
-            Dim oCelula As DataGridViewCell = dgvLista.Rows(iTotal).Cells(coluna)
+            Dim oCelula As DataGridViewCell = dgvLista.Rows(iLinhaTotal).Cells(coluna)
             Dim dTotal As Double = 0
             If oCelula.Value IsNot Nothing AndAlso IsNumeric(oCelula.Value) Then dTotal = CDbl(oCelula.Value)
             If valor IsNot Nothing AndAlso IsNumeric(valor) Then dTotal += CDbl(valor)
