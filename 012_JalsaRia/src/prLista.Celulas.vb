@@ -676,7 +676,7 @@ Partial Public Class prLista
                 ' height of 23; the other side buttons copy that size. Nothing changes when the
                 ' value is the same.
                 If miLaguraBotoesLaterais <> Value Then
-                    deslocamento = -((Value - miLaguraBotoesLaterais))
+                    deslocamento = -(Value - miLaguraBotoesLaterais)
                     miLaguraBotoesLaterais = Value
                     Me.btnFechar.Size = New Size(miLaguraBotoesLaterais, 23)
                     Me.btnFechar.Left += deslocamento
