@@ -219,7 +219,7 @@ Err_Renamed:
                 Case "mnuBtnEsconderCriteriosListaAoLocalizar"
                     ' The flags are opposite: a checked item clears NaoAutoOcultarPainelCriterios,
                     ' while the saved preference stores Checked as it is.
-                    goInterface.NaoAutoOcultarPainelCriterios = CBool(Not mnuBtnEsconderCriteriosListaAoLocalizar.Checked)
+                    goInterface.NaoAutoOcultarPainelCriterios = Not mnuBtnEsconderCriteriosListaAoLocalizar.Checked
                     If objPref().CarregaPreferencias Then objPref().Configuracoes.EsconderPainelCriteriosAoLocalizar = mnuBtnEsconderCriteriosListaAoLocalizar.Checked
                     objPref().SalvaPreferencias()
                 Case "mnuCascadeToolStripMenuItem"

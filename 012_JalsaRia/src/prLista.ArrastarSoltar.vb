@@ -110,7 +110,7 @@ Partial Public Class prLista
                     e.UseDefaultCursors = False
 
                     Windows.Forms.Cursor.Current = New _
-                        Cursor(CType(New Bitmap(moListaDragImage), Bitmap).GetHicon)
+                        Cursor(New Bitmap(moListaDragImage).GetHicon)
 
                 End If
             End If

@@ -368,7 +368,7 @@ Partial Public Class prLista
                 If sColuna.ToUpper() <> "TODAS AS COLUNAS" Then
                     ' Cells with no value are skipped, and both the search text and the cell text
                     ' are trimmed before comparing.
-                    If oGridLn.Cells(sColuna).Value IsNot Nothing AndAlso CompararTextoDaPesquisa(sPesquisa.Trim(), CStr(oGridLn.Cells(sColuna).Value.ToString().Trim()), bPalavraInteira, bDifMaiusMinus, bConsiderarAcentos) Then
+                    If oGridLn.Cells(sColuna).Value IsNot Nothing AndAlso CompararTextoDaPesquisa(sPesquisa.Trim(), oGridLn.Cells(sColuna).Value.ToString().Trim(), bPalavraInteira, bDifMaiusMinus, bConsiderarAcentos) Then
                         If bAgrupar Then
                             LstIndex.Add(oGridLn.Index)
                         Else
@@ -384,7 +384,7 @@ Partial Public Class prLista
                 Else
                     For Each oGridCell In oGridLn.Cells
                         If oGridCell.Value IsNot Nothing Then
-                            If CompararTextoDaPesquisa(sPesquisa.Trim(), CStr(oGridCell.Value.ToString().Trim()), bPalavraInteira, bDifMaiusMinus, bConsiderarAcentos) Then
+                            If CompararTextoDaPesquisa(sPesquisa.Trim(), oGridCell.Value.ToString().Trim(), bPalavraInteira, bDifMaiusMinus, bConsiderarAcentos) Then
                                 If bAgrupar Then
                                     LstIndex.Add(oGridLn.Index)
                                     ' Exit For stops at the first matching cell, so each row

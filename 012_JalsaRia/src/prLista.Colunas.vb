@@ -374,8 +374,8 @@ Partial Public Class prLista
             Else
                 If Not Node.Tag Is Nothing Then
                     ' A leaf's span is the single grid column that has the same name.
-                    CType(Node.Tag, ColunaED).ColunaInicial = DirectCast(dgvLista.Columns(CType(Node.Tag, ColunaED).Name), System.Windows.Forms.DataGridViewColumn).Index
-                    CType(Node.Tag, ColunaED).ColunaFinal = DirectCast(dgvLista.Columns(CType(Node.Tag, ColunaED).Name), System.Windows.Forms.DataGridViewColumn).Index
+                    CType(Node.Tag, ColunaED).ColunaInicial = dgvLista.Columns(CType(Node.Tag, ColunaED).Name).Index
+                    CType(Node.Tag, ColunaED).ColunaFinal = dgvLista.Columns(CType(Node.Tag, ColunaED).Name).Index
                 End If
             End If
         Catch ex As Exception

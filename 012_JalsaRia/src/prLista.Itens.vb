@@ -536,7 +536,7 @@ Partial Public Class prLista
 
 			' TypeName gives "String()" or "String(,)", so any string array takes this branch.
 			' Here it must be two-dimensional or CType throws.
-			If CStr(TypeName(oElem)).ToUpper.IndexOf("STRING(") >= 0 Then
+			If TypeName(oElem).ToUpper.IndexOf("STRING(") >= 0 Then
 
 				bAddElementoArray = True
 				sArray = CType(oElem, String(,))
@@ -600,7 +600,7 @@ Partial Public Class prLista
 			mbExecutaEventoSelectChange = True
 			m_habilitandoItensMenu = True
 
-			If CStr(TypeName(oElem)).ToUpper.IndexOf("STRING(") >= 0 Then
+			If TypeName(oElem).ToUpper.IndexOf("STRING(") >= 0 Then
 
 				bAddElementoArray = True
 				sArray = oElem
@@ -664,7 +664,7 @@ Partial Public Class prLista
 
 			' Same TypeName test. Here the array is one-dimensional, element i goes to column i,
 			' and element 0 is ignored with one-based indexes.
-			If CStr(TypeName(oElem)).ToUpper.IndexOf("STRING(") >= 0 Then
+			If TypeName(oElem).ToUpper.IndexOf("STRING(") >= 0 Then
 
 				Dim sArray() As String
 				sArray = oElem
