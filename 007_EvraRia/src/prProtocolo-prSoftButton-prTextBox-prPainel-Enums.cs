@@ -165,7 +165,7 @@ namespace EvraRia
         public virtual extern event __prTextBox_KeyUpEventHandler KeyUp;
     }
 
-#if EVRARIA_OTHER_BUILDS // another build of _prPainel; the build takes EvraRia.7.cs (prPainel___v0)
+#if EVRARIA_OTHER_BUILDS // another build of _prPainel; the build takes prPainel.cs (prPainel___v0)
     /// <summary>
     /// ComConversionLoss records that some type information was lost when the library was imported.
     /// Properties here appear as explicit get_ and set_ methods, each pair sharing one DispId.

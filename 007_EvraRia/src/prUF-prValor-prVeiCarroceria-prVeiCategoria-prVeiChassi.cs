@@ -4,7 +4,7 @@ namespace EvraRia {
   using System.Runtime.CompilerServices;
   using System.Reflection;
 
-#if EVRARIA_OTHER_BUILDS // another build of _prUF; the build takes Interop.EvraRia.26.cs (prUF___v0)
+#if EVRARIA_OTHER_BUILDS // another build of _prUF; the build takes prUF-Enums.cs (prUF___v0)
   /// <summary>
   /// Hidden dual dispinterface for a control; the Guid must match the registered type library or
   /// QueryInterface fails. DefaultMember maps a bare reference to the control onto Text (DispId 0).
