@@ -1,6 +1,6 @@
-// The coclass interfaces of the EvraRia interop, which no file of the first commit holds: each
-// joins the class interface _X (the one build of it that the project takes) with the event
-// interface of the class, under the GUID of _X, as the callers and the XClass files name them.
+// The coclass interfaces of the EvraRia interop: each joins the class interface _X (the one
+// build of it that the project takes) with the event interface of the class, under the GUID of
+// _X, as the callers and the XClass files name them.
 namespace EvraRia
 {
     using System.Runtime.InteropServices;

@@ -1,7 +1,7 @@
-// Event plumbing of the EvraRia interop that no file of the first commit holds, written from the
-// sink helpers and the event providers: the source interfaces of the controls that raise no event,
-// the event interfaces __X_Event (one event per method of the sink helper), and the other half of
-// each event provider (the interface's events, joined to its add_/remove_ methods, and Finalize).
+// Event plumbing of the EvraRia interop, written from the sink helpers and the event providers:
+// the source interfaces of the controls that raise no event, the event interfaces __X_Event (one
+// event per method of the sink helper), and the other half of each event provider (the
+// interface's events, joined to its add_/remove_ methods, and Finalize).
 namespace EvraRia
 {
     using System;
