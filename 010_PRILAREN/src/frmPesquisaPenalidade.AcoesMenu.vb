@@ -130,11 +130,11 @@ Partial Public Class frmPesquisaPenalidade
                         End Function)
 
                 Case "btnEncRecDefesa"
-                    EncaminharRequerimento(oProcesso, 201, "Defesa")
+                    EncaminharRequerimento(oProcesso, enCodEvento.PROTOCOLO_DEFESA, "Defesa")
                 Case "btnEncRecRecurso1"
-                    EncaminharRequerimento(oProcesso, 401, "Recurso 1ª Instância")
+                    EncaminharRequerimento(oProcesso, enCodEvento.PROTOCOLO_RECURSO_JARI, "Recurso 1ª Instância")
                 Case "btnEncRecRecurso2"
-                    EncaminharRequerimento(oProcesso, 501, "Recurso 2ª Instância")
+                    EncaminharRequerimento(oProcesso, enCodEvento.PROTOCOLO_RECURSO_CETRAN, "Recurso 2ª Instância")
 
                 Case "btnLibCumprPena"
                     If (New frmLiberarCumprimentoPena).CarregarForm(oProcesso, "LIB") Then AtualizaRegistroLinhaSelecionada()
@@ -192,7 +192,7 @@ Partial Public Class frmPesquisaPenalidade
             Return
         End If
         Dim iCodServ As Integer = goGPDLib.BuscaCodServico(oProcesso.tipoServicoGpd)
-        If (New frmExecRecurso).CarregaForm(oProcesso.nroRequerimentoGpd, iCodServ, IIf(oProcesso.codEtapaAtual = 5, 2, 1), oProcesso, oJulgamento) Then AtualizaRegistroLinhaSelecionada()
+        If (New frmExecRecurso).CarregaForm(oProcesso.nroRequerimentoGpd, iCodServ, IIf(oProcesso.codEtapaAtual = enCodEtapa.RECURSO_CETRAN, 2, 1), oProcesso, oJulgamento) Then AtualizaRegistroLinhaSelecionada()
     End Sub
 
     ''' <summary>
@@ -260,9 +260,9 @@ Partial Public Class frmPesquisaPenalidade
         Using oServico As New GpnJulgamentoWS.GpnJulgamentoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnJulgamento"))
             CGpnGen.gSubSetaDadosSessao(oServico)
             Select Case oProcesso.codEtapaAtual
-                Case 4
+                Case enCodEtapa.RECURSO_JARI
                     Return oServico.consultaJulgamentoRecurso1InstanciaAtivo(oFiltro)
-                Case 5
+                Case enCodEtapa.RECURSO_CETRAN
                     Return oServico.consultaJulgamentoRecurso2InstanciaAtivo(oFiltro)
                 Case Else
                     Return oServico.consultaJulgamentoDefesaAtivo(oFiltro)
