@@ -33,7 +33,7 @@ Public Class frmAndamentosProcessoLista
         prListaAndamentos.LimpaLista()
         Dim sCodigo As String = cmbCodProcPen.Text.Replace("/", "").Replace("-", "").Trim()
         If Not IsNumeric(sCodigo) Then
-            goGeral.FunGen.Aviso("Informe o Código do Processo.", CType(cmbCodProcPen, Control))
+            goGeral.FunGen.Aviso("Informe o Código do Processo.", cmbCodProcPen)
         Else
             Using oServico As New GpnAndamentoProcessoRNImplClient(CGpnGen.GetBind, CGpnGen.GetEndpointAddress("GpnAndamentoProcesso"))
                 CGpnGen.gSubSetaDadosSessao(oServico)
