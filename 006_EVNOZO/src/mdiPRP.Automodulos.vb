@@ -63,7 +63,7 @@ Partial Public Class mdiPRP : Inherits JalsaRia.frmMDIpadrao
             Me.HabilitaItemMenu(Me.mnuManutAndamentosProcesso, moAMGpnTab, "mnuManutAndamentosProcesso")
 
             Me.HabilitaItemMenu(Me.mnuManutCumprimentoCondutor, moAMGpnTab, "mnuManutCumprimentoCondutor")
-            Me.HabilitaItemMenu(Me.mnuManutCumprimentoProcesso, moAMGpnTab, "mnuManutCumprimentoCondutor")
+            Me.HabilitaItemMenu(Me.mnuManutCumprimentoProcesso, moAMGpnTab, "mnuManutCumprimentoProcesso")
 
             ' The parent menu is set only after its three children. If HabilitaBand looks at the
             ' children, moving this line earlier would judge the menu before they are final.
