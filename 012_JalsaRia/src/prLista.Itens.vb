@@ -680,7 +680,7 @@ Partial Public Class prLista
 
 				For i = iColuna To sArray.Length - 1
 
-					AdicionaRegistro(i, AjustaIndex(iLinha, True), sArray(i))
+					AdicionaRegistro(i, iLinha, sArray(i))
 
 				Next
 

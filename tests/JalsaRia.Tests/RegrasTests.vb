@@ -220,6 +220,19 @@ Public Class prListaTests
 
     End Sub
 
+    ' With one-based indexes, a string array given for row 2 fills row 2 from its element 1 on.
+    <Fact>
+    Public Sub VetorDeTextoAtualizaALinhaDadaNaBaseUm()
+        moLista.LinhaColunaBaseZERO = False
+        moLista.Colunas.AddRange(New ColunaED() {Coluna("placa"), Coluna("cor")})
+        moLista.AdicionaRegistro("placa", 1, "ABC1234")
+        moLista.AdicionaRegistro("placa", 2, "DEF5678")
+
+        moLista.AtualizaElemento(New String() {"", "GHI9012", "AZUL"}, 2)
+
+        Assert.Equal({"ABC1234", "GHI9012", "AZUL"}, {moLista("placa", 1), moLista("placa", 2), moLista("cor", 2)})
+    End Sub
+
 End Class
 
 Public Class ArquivoIniTests
