@@ -527,7 +527,7 @@ Partial Public Class prLista
 			Dim coluna, Iniciocoluna As Integer
 
 			If dgvLista.AllowUserToAddRows = True Then
-				InsertElemento(ContaItens(), oElem, bGuardarElementoNoRowTag)
+				InsertElemento(AjustaIndex(ContaItens(), False), oElem, bGuardarElementoNoRowTag)
 				Exit Sub
 			End If
 

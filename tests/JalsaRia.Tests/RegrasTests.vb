@@ -220,6 +220,18 @@ Public Class prListaTests
 
     End Sub
 
+    ' A record shown in the list: its properties fill the columns of the same DataPropertyName.
+    Public Class Debito
+        Public Property Placa As String
+        Public Property Valor As Double
+    End Class
+
+    Private Shared Function ColunaDe(ByVal sPropriedade As String) As ColunaED
+        Dim oColuna As ColunaED = Coluna(sPropriedade.ToLower)
+        oColuna.DataPropertyName = sPropriedade
+        Return oColuna
+    End Function
+
     ' With one-based indexes, a string array given for row 2 fills row 2 from its element 1 on.
     <Fact>
     Public Sub VetorDeTextoAtualizaALinhaDadaNaBaseUm()
@@ -231,6 +243,21 @@ Public Class prListaTests
         moLista.AtualizaElemento(New String() {"", "GHI9012", "AZUL"}, 2)
 
         Assert.Equal({"ABC1234", "GHI9012", "AZUL"}, {moLista("placa", 1), moLista("placa", 2), moLista("cor", 2)})
+    End Sub
+
+    ' With one-based indexes and rows added by the user on, each record added goes after the others.
+    <Fact>
+    Public Sub RegistroAcrescentadoVaiAoFimComInclusaoPeloUsuarioNaBaseUm()
+        moLista.LinhaColunaBaseZERO = False
+        moLista.PermitirInclusaoLinhasPeloUsuario = True
+        moLista.Colunas.AddRange(New ColunaED() {ColunaDe("Placa")})
+
+        For Each sPlaca As String In {"ABC1234", "DEF5678", "GHI9012"}
+            moLista.AddElemento(New Debito With {.Placa = sPlaca})
+        Next
+
+        Assert.Equal(3, moLista.ContaItens())
+        Assert.Equal({"ABC1234", "DEF5678", "GHI9012"}, {moLista("placa", 1), moLista("placa", 2), moLista("placa", 3)})
     End Sub
 
 End Class
