@@ -393,7 +393,7 @@ Partial Public Class prLista
 	Public Property ItemED(ByVal iIndex As Integer) As Object
 		Get
 
-			If Not VerificarLinhaTotalizador(iIndex) Then
+			If Not VerificarLinhaTotalizador(AjustaIndex(iIndex, True)) Then
 
 				Return dgvLista.Rows(AjustaIndex(iIndex, True)).Tag
 

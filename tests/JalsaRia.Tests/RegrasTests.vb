@@ -260,6 +260,26 @@ Public Class prListaTests
         Assert.Equal({"ABC1234", "DEF5678", "GHI9012"}, {moLista("placa", 1), moLista("placa", 2), moLista("placa", 3)})
     End Sub
 
+    ' With one-based indexes and totals on, the last record is read by its index; the totals row
+    ' after it holds none.
+    <Fact>
+    Public Sub RegistroLidoPeloIndiceNaBaseUmComTotais()
+        Dim oValor As ColunaED = ColunaDe("Valor")
+        oValor.Somatorio = True
+        moLista.LinhaColunaBaseZERO = False
+        moLista.Colunas.AddRange(New ColunaED() {oValor})
+        moLista.TotalizacaoAtiva = True
+        Dim oPrimeiro As New Debito With {.Valor = 10}
+        Dim oSegundo As New Debito With {.Valor = 5}
+
+        moLista.AddElemento(oPrimeiro, True)
+        moLista.AddElemento(oSegundo, True)
+
+        Assert.Same(oPrimeiro, moLista.ItemED(1))
+        Assert.Same(oSegundo, moLista.ItemED(2))
+        Assert.Null(moLista.ItemED(3))
+    End Sub
+
 End Class
 
 Public Class ArquivoIniTests
