@@ -460,7 +460,8 @@ Partial Public Class prLista
             End If
 
             'Verificação se é um totalizador
-            If VerificarLinhaTotalizador(e.RowIndex1) Or VerificarLinhaTotalizador(e.RowIndex2) Then e.SortResult = 0
+            ' The totals row stays last: the grid reverses SortResult in a descending sort.
+            If VerificarLinhaTotalizador(e.RowIndex1) <> VerificarLinhaTotalizador(e.RowIndex2) Then e.SortResult = IIf(VerificarLinhaTotalizador(e.RowIndex1) Xor dgvLista.SortOrder = SortOrder.Descending, 1, -1)
             ' Without Handled = True the grid ignores SortResult and uses its own comparison.
             e.Handled = True
         Catch ex As Exception

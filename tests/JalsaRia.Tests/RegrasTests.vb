@@ -280,6 +280,33 @@ Public Class prListaTests
         Assert.Null(moLista.ItemED(3))
     End Sub
 
+    ' Sorting keeps the totals row last, ascending or descending: against any row it compares
+    ' greater, and the grid reverses that for a descending sort. Mono's grid sorts without asking
+    ' the list, so the test asks it as the grid does.
+    <Fact>
+    Public Sub OrdenacaoDeixaALinhaDeTotaisPorUltimo()
+        Dim oValor As ColunaED = Coluna("valor")
+        oValor.Somatorio = True
+        moLista.Colunas.AddRange(New ColunaED() {Coluna("nome"), oValor})
+        moLista.TotalizacaoAtiva = True
+        moLista.AdicionaRegistro("nome", 0, "a")
+        moLista.AdicionaRegistro("valor", 0, "10")
+        moLista.AdicionaRegistro("nome", 1, "b")
+        moLista.AdicionaRegistro("valor", 1, "5")
+
+        Dim oGrade As DataGridView = Grade()
+        For Each bAscendente As Boolean In {True, False}
+            moLista.OrdenarColuna("valor", bAscendente)
+            Dim iTotais As Integer = oGrade.Rows.Cast(Of DataGridViewRow).Single(Function(r) "TOTALIZADOR".Equals(r.Tag)).Index
+            For Each iLinha As Integer In Enumerable.Range(0, oGrade.RowCount).Where(Function(i) i <> iTotais)
+                Dim oArgs As New DataGridViewSortCompareEventArgs(oGrade.Columns("valor"), oGrade("valor", iLinha).Value, oGrade("valor", iTotais).Value, iLinha, iTotais)
+                GetType(DataGridView).GetMethod("OnSortCompare", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oGrade, {oArgs})
+                Assert.True(oArgs.Handled)
+                Assert.Equal(If(bAscendente, -1, 1), oArgs.SortResult)
+            Next
+        Next
+    End Sub
+
 End Class
 
 Public Class ArquivoIniTests
