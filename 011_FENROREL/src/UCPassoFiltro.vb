@@ -56,7 +56,7 @@ Public Class UCPassoFiltro
     Public Function Salvar() As Boolean Implements PRInfraStr.Controls.Wizards.IprWizard.Salvar
 
         Dim moEditPesq As New SitTalonarioWS.autoPesqED
-        moEditPesq.codOat = 288010
+        moEditPesq.codOat = prLocOAT.CodOrgao
         ' Each Specified flag must be True or the serializer leaves the matching value field out
         ' of the request.
         moEditPesq.codOatSpecified = True
@@ -64,6 +64,15 @@ Public Class UCPassoFiltro
         moEditPesq.tpListaSpecified = True
         moEditPesq.indSituacao = 3
         moEditPesq.indSituacaoSpecified = True
+        ' The period is optional: a date left empty is not sent.
+        If Not String.IsNullOrEmpty(prDthInicio.Text) Then
+            moEditPesq.dtInfrIni = CDate(FunGen.ForData(prDthInicio.SAMD))
+            moEditPesq.dtInfrIniSpecified = True
+        End If
+        If Not String.IsNullOrEmpty(prDthFim.Text) Then
+            moEditPesq.dtInfrFim = CDate(FunGen.ForData(prDthFim.SAMD))
+            moEditPesq.dtInfrFimSpecified = True
+        End If
 
         moAnaliseAutoVO.AutoPesqED = moEditPesq
 

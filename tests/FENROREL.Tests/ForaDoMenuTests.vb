@@ -42,4 +42,20 @@ Public Class ForaDoMenuTests
         End Using
     End Sub
 
+    ' The wizard's filter step: the search kept is of the issuing body and the period picked.
+    <Fact>
+    Public Sub PassoDeFiltroGuardaOOrgaoEOPeriodoEscolhidos()
+        Dim oModulo = Hospedeiro.Modulo
+        Using oFiltro As New FENROREL.UCPassoFiltro
+            Dim oPasso As PRInfraStr.Controls.Wizards.IprWizard = oFiltro
+            oPasso.Carregar()
+            Hospedeiro.Controle(Of PRInfraStr.Controls.Infracoes.SitLocalizaOrgao)(oFiltro, "prLocOAT").CodOrgao = 121100
+            Hospedeiro.Controle(Of JalsaRia.prDataHora)(oFiltro, "prDthInicio").Text = "01/03/2026"
+            Hospedeiro.Controle(Of JalsaRia.prDataHora)(oFiltro, "prDthFim").Text = "31/03/2026"
+            Assert.True(oPasso.Validar() AndAlso oPasso.Salvar())
+            Dim oPesquisa = oFiltro.AnaliseAuto.AutoPesqED
+            Assert.Equal("121100|01/03/2026|31/03/2026|True|True", String.Join("|", oPesquisa.codOat, oPesquisa.dtInfrIni.ToString("dd/MM/yyyy"), oPesquisa.dtInfrFim.ToString("dd/MM/yyyy"), oPesquisa.dtInfrIniSpecified, oPesquisa.dtInfrFimSpecified))
+        End Using
+    End Sub
+
 End Class
