@@ -610,7 +610,7 @@ Public Class frmListaDividaMulta
             sTexto.AppendLine(sLinha)
 
             sLinha = ""
-            For iLin = 0 To oLista.ContaItens
+            For iLin = 0 To oLista.ContaItens - 1
                 For Each oCol In oLista.ColunasVisiveis
                     If sLinha.Equals("") Then
                         sLinha = oLista.Item(oCol.Name, iLin)

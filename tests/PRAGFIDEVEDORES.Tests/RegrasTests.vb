@@ -43,6 +43,28 @@ Public Class RegrasTests
         End Using
     End Sub
 
+    ' The fines' summary copied where Excel is not installed: its header and rows reach the
+    ' clipboard, with the totals row shown and with it turned off.
+    <Fact>
+    Public Sub OResumoDasMultasECopiadoSemExcel()
+        Programa.Modulo()
+        Using oJanela As New PRAGFIDEVEDORES.frmListaDividaMulta
+            Assert.Equal("", Programa.FechaDialogos(Sub() oJanela.CarregaForm(#5/31/2024#, 4, 11122233344, "JOSE DA SILVA", 1)))
+            Dim oResumo = Programa.Controle(Of prLista)(oJanela, "prlMultasTotal")
+            ' The form's own copy of the summary's "Copiar para Excel" item.
+            Dim oCopia = GetType(PRAGFIDEVEDORES.frmListaDividaMulta).GetMethod("prlMultasDesvinc_MenuClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each bTotal As Boolean In {True, False}
+                If Not bTotal Then oResumo.ItemMenuClick("btnTotalizacao")
+                Clipboard.Clear()
+                Assert.Equal("", Programa.FechaDialogos(Sub() oCopia.Invoke(oJanela, {"btnCopiarExcel"})))
+                Assert.Equal(String.Join(Environment.NewLine, {"Tipo de débito|OTR Responsável|Não prescrita Cobrável (quantidade)|Não prescrita Cobrável (valor)|Prescrita (quantidade)|Prescrita (valor)",
+                                                               "4 - MULTAS DESVINCULADAS|CALMETEC|" & V(1) & "|" & CStr(215.5) & "|" & V(1) & "|" & CStr(100),
+                                                               "4 - MULTAS DESVINCULADAS|OUTROS|" & V(1) & "|" & CStr(85.25) & "|" & V(0) & "|" & CStr(0), "", ""}),
+                             Clipboard.GetText().Replace(vbTab, "|"))
+            Next
+        End Using
+    End Sub
+
     ' Deposit debts of a debtor: collectable is removal and storage up to 30 days; the debt adds
     ' the 31-90 and over-90 days' storage.
     <Fact>
