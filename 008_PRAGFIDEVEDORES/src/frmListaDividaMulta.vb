@@ -545,7 +545,8 @@ Public Class frmListaDividaMulta
             Cursor.Current = Cursors.WaitCursor
 
 
-            iQtdeLinhas = oLista.ContaItens
+            ' The last row index, as iQtdeColunas below is the last column index.
+            iQtdeLinhas = oLista.ContaItens - 1
             ' This is the last visible column index, not the count. For example, 6 visible columns
             ' give 5, and the loop runs 0 to 5.
             iQtdeColunas = oLista.ColunasVisiveis.Count - 1
@@ -570,7 +571,7 @@ Public Class frmListaDividaMulta
                     Next iLin
                 Next iCol
                 ' iLin ends one past its loop limit. With ContaItens = 2 and iLinha = 1, iLin ends
-                ' at 3 and iLinha becomes 1 + 3 + 2 = 6. If there are no columns, iLin stays 0.
+                ' at 2 and iLinha becomes 1 + 2 + 2 = 5. If there are no columns, iLin stays 0.
                 iLinha = iLinha + iLin + 2
                 .Cells.Columns.AutoFit()
                 .Cells.Select()
