@@ -182,7 +182,7 @@ Public Class prRichTextBox
             End If
 
             ' A blank size falls back to 12. Non-numeric text makes Convert.ToSingle throw, using
-            ' the current culture's decimal separator, and the error is rethrown wrapped.
+            ' the current culture's decimal separator, and a size of 0 makes New Font throw.
             If cboFontSize.Text.Trim() = "" Then
                 cboFontSize.Text = "12"
             End If
@@ -197,7 +197,8 @@ Public Class prRichTextBox
                 .Select(iInicio, iInteresse + 1 - iInicio)
             End With
         Catch ex As Exception
-            Throw New Exception(ex.Message, ex)
+            ' Such a size is not applied: the text keeps its font and the selection is restored.
+            Me.rtbTextArea.Select(iInicio, iInteresse + 1 - iInicio)
         End Try
     End Sub
 
