@@ -47,15 +47,15 @@ Partial Public Class prLista
                 ' A clicked cell's value goes into the history named by the column's
                 ' Historico_PRCombos, trimmed. Header clicks (row -1) and row-header clicks
                 ' (column -1) are skipped.
-                If moColunasED(e.ColumnIndex).Historico_PRCombos.Trim <> "" Then
+                If moColunasED(dgvLista.Columns(e.ColumnIndex).Name).Historico_PRCombos.Trim <> "" Then
 
                     If e.RowIndex >= 0 Then
 
                         Historico_PRCombos = New cComboHistorico
 
-                        If Not moColunasED(e.ColumnIndex).Historico_PRCombos Is Nothing And Not dgvLista.Item(e.ColumnIndex, e.RowIndex) Is Nothing Then
+                        If Not moColunasED(dgvLista.Columns(e.ColumnIndex).Name).Historico_PRCombos Is Nothing And Not dgvLista.Item(e.ColumnIndex, e.RowIndex) Is Nothing Then
 
-                            Historico_PRCombos.GravaHistorico(moColunasED(e.ColumnIndex).Historico_PRCombos.Trim, Historico_PRCombos.AtualizaHistorico(dgvLista.Item(e.ColumnIndex, e.RowIndex).Value, moColunasED(e.ColumnIndex).Historico_PRCombos.Trim))
+                            Historico_PRCombos.GravaHistorico(moColunasED(dgvLista.Columns(e.ColumnIndex).Name).Historico_PRCombos.Trim, Historico_PRCombos.AtualizaHistorico(dgvLista.Item(e.ColumnIndex, e.RowIndex).Value, moColunasED(dgvLista.Columns(e.ColumnIndex).Name).Historico_PRCombos.Trim))
 
                         End If
 

@@ -1,0 +1,55 @@
+Imports System.Reflection
+
+''' <summary>
+''' The list's clicks and side buttons: a cell click that keeps the column's history, a row-header
+''' click that prepares a drag, and the Localizar button of a dialog without Ajuda.
+''' </summary>
+Public Class ListaCliquesTests
+
+    Private Shared Function Coluna(ByVal sNome As String, Optional ByVal sPai As String = "") As ColunaED
+        Return New ColunaED With {.Name = sNome, .HeaderText = sNome, .ColunaPai = sPai, .Type = BaseColunaED.enTypeColunm.TextBox}
+    End Function
+
+    Private Shared Function Grade(ByVal oLista As prLista) As DataGridView
+        Return CType(oLista.Controls.Find("dgvLista", True).Single(), DataGridView)
+    End Function
+
+    ' Raises the grid's own event, as a click of the user does.
+    Private Shared Sub Dispara(ByVal oGrade As DataGridView, ByVal sEvento As String, ByVal oArgs As EventArgs)
+        GetType(DataGridView).GetMethod("On" & sEvento, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {oArgs.GetType()}, Nothing).Invoke(oGrade, {oArgs})
+    End Sub
+
+    ' A cell click keeps the value in the history its column names (Historico_PRCombos): the grid's
+    ' column, found by name, also where the list counts from one or holds a header band's parent.
+    <Theory>
+    <InlineData(False, False)>
+    <InlineData(True, True)>
+    Public Sub CliqueNaCelulaGuardaOHistoricoDaColuna(ByVal bCabecalhoMultiLinha As Boolean, ByVal bBaseZero As Boolean)
+        Dim sHistorico As String = "TesteCliqueLista" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using oForm As New Form
+            Dim oLista As New prLista With {.Dock = DockStyle.Fill}
+            oForm.Controls.Add(oLista)
+            oForm.Show()
+            oLista.CabecalhoMultiLinha = bCabecalhoMultiLinha
+            oLista.LinhaColunaBaseZERO = bBaseZero
+            Dim oPlaca As ColunaED = Coluna("placa", If(bCabecalhoMultiLinha, "veiculo", ""))
+            oPlaca.Historico_PRCombos = sHistorico
+            If bCabecalhoMultiLinha Then
+                oLista.Colunas.AddRange(New ColunaED() {Coluna("veiculo"), oPlaca, Coluna("nome", "veiculo")})
+            Else
+                oLista.Colunas.AddRange(New ColunaED() {oPlaca, Coluna("nome")})
+            End If
+            Dim iPrimeira As Integer = If(bBaseZero, 0, 1)
+            oLista.AdicionaRegistro("placa", iPrimeira, "ABC1234")
+            oLista.AdicionaRegistro("nome", iPrimeira, "JOSE DA SILVA")
+
+            Dim oGrade As DataGridView = Grade(oLista)
+            Dim sDialogos As String = JanelasTests.FechaDialogos(Sub() Dispara(oGrade, "CellClick", New DataGridViewCellEventArgs(oGrade.Columns("placa").Index, 0)))
+
+            Assert.Equal("", sDialogos)
+            Assert.Equal({"ABC1234"}, New cComboHistorico().CarregaHistorico(sHistorico))
+            Call New cComboHistorico().LimpaHistorico(sHistorico)
+        End Using
+    End Sub
+
+End Class
