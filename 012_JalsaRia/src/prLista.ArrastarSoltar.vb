@@ -166,8 +166,9 @@ Partial Public Class prLista
                 If Not lRowHitIndex < 0 Then
 
                     ' Clicks on a checkbox column, or on the first column when mbCheckBoxes is
-                    ' set, do not prepare a drag, so the click can toggle the box.
-                    If TypeOf dgvLista.Columns(lColumnHitIndex) Is DataGridViewCheckBoxColumn Or (mbCheckBoxes = True And lColumnHitIndex = 0) Then
+                    ' set, do not prepare a drag, so the click can toggle the box. A row-header
+                    ' click (column -1) prepares one.
+                    If lColumnHitIndex >= 0 AndAlso (TypeOf dgvLista.Columns(lColumnHitIndex) Is DataGridViewCheckBoxColumn Or (mbCheckBoxes = True And lColumnHitIndex = 0)) Then
 
                     Else
 

@@ -52,4 +52,29 @@ Public Class ListaCliquesTests
         End Using
     End Sub
 
+    ' With drop on, a press on a row's header selects that row and prepares its drag.
+    <Fact>
+    Public Sub CliqueNoCabecalhoDaLinhaPreparaOArrasto()
+        Using oForm As New Form With {.Size = New Drawing.Size(600, 400)}
+            Dim oLista As New prLista With {.Dock = DockStyle.Fill, .AllowDrop = True}
+            oForm.Controls.Add(oLista)
+            oForm.Show()
+            oLista.Colunas.AddRange(New ColunaED() {Coluna("nome")})
+            oLista.AdicionaRegistro("nome", 0, "a")
+            oLista.AdicionaRegistro("nome", 1, "b")
+            Dim oItens As ArrayList = Nothing
+            AddHandler oLista.ListaDragLeave, Sub(sender As Object, e As prLista.ListaDragLeaveEventArgs) oItens = e.Info.Itens
+
+            Dim oGrade As DataGridView = Grade(oLista)
+            Dim oCabecalho As Drawing.Rectangle = oGrade.GetCellDisplayRectangle(-1, 1, False)
+            Dim oPonto As New Drawing.Point(oCabecalho.Left + oCabecalho.Width \ 2, oCabecalho.Top + oCabecalho.Height \ 2)
+            Assert.Equal(DataGridViewHitTestType.RowHeader, oGrade.HitTest(oPonto.X, oPonto.Y).Type)
+            Dim sDialogos As String = JanelasTests.FechaDialogos(Sub() Dispara(oGrade, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, oPonto.X, oPonto.Y, 0)))
+
+            Assert.Equal("", sDialogos)
+            Assert.Equal({1}, oItens.Cast(Of Integer))
+            Assert.True(oGrade.Rows(1).Selected)
+        End Using
+    End Sub
+
 End Class
