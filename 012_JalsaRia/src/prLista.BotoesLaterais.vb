@@ -148,7 +148,7 @@ Partial Public Class prLista
                 If TemCriterios And mbBarraCriteriosVisivel Then
                     If mbBotaoLocalizarVisible Then
                         btnLocalizar.Visible = True
-                        btnLocalizar.Location = New Point(btnFechar.Location.X,  btnAjuda.Location.Y + btnAjuda.Height + miMargemPadrao + 5)
+                        btnLocalizar.Location = New Point(btnFechar.Location.X,  iAlturaIni + 5)
                         iAlturaIni = btnLocalizar.Location.Y + btnLocalizar.Height + miMargemPadrao
                     Else
                         btnLocalizar.Visible = False

@@ -77,4 +77,26 @@ Public Class ListaCliquesTests
         End Using
     End Sub
 
+    ' A dialog without Ajuda puts Localizar under Cancelar, as far below it as it goes under Ajuda
+    ' when Ajuda is shown.
+    <Fact>
+    Public Sub DialogoSemAjudaPoeLocalizarAbaixoDeCancelar()
+        Using oForm As New Form With {.Size = New Drawing.Size(600, 400)}
+            Dim oLista As New prLista With {.Dock = DockStyle.Fill, .TemCriterios = True, .AlturaCriterio = 150}
+            oForm.Controls.Add(oLista)
+            oForm.Show()
+            oLista.BotaoLocalizarVisible = True
+            oLista.BotoesFecharAjuda = True
+            oLista.Dialogo = True
+            Dim oBotao As Func(Of String, Control) = Function(sNome) oLista.Controls.Find(sNome, True).Single()
+            Dim iEspaco As Integer = oBotao("btnLocalizar").Top - oBotao("btnAjuda").Bottom
+
+            oLista.BotoesFecharAjuda = False
+
+            Assert.False(oBotao("btnAjuda").Visible)
+            Assert.True(oBotao("btnLocalizar").Visible)
+            Assert.Equal(oBotao("btnCancelar").Bottom + iEspaco, oBotao("btnLocalizar").Top)
+        End Using
+    End Sub
+
 End Class
