@@ -370,8 +370,9 @@ Public Class CImpressao
             Dim miHeaderDeslocamento As Single = 0  'Fornece a margem superior dos itens do frames principal deslocada pela altura dos componentes do cabecalho
 
             ' Orientation is applied from mbPaisagem on every page. OrdenaControles can turn it on
-            ' while the list is built below, on the first page.
-            oPrint.PageSettings.PrinterSettings.DefaultPageSettings.Landscape = mbPaisagem
+            ' while the list is built below, on the first page: each page takes its settings from
+            ' the document's defaults before this event, so the change reaches the pages after it.
+            CType(sender, PrintDocument).DefaultPageSettings.Landscape = mbPaisagem
             oPrint.PageSettings.Landscape = mbPaisagem
             moPrint = oPrint
             moSender = sender
