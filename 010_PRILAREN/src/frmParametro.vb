@@ -187,6 +187,12 @@ Public Class frmParametro
     Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOk.OKClick
         Dim EntidadeUsuario As GpnParametroWS.GpnParametroRNImplClient = Nothing
         Try
+            ' In details mode OK reads "Fechar": it only closes, with nothing to validate or save.
+            If msFuncao = "D" Then
+                Me.Close()
+                Exit Sub
+            End If
+
             ' ValidaTela shows its own warning and returns Nothing on the first failed check. The
             ' form then stays open.
             moValorParED = ValidaTela()

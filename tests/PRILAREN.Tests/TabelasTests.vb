@@ -243,4 +243,31 @@ Public Class TabelasTests
         End Try
     End Sub
 
+    ' Parâmetro, Detalhes of a date value already past: Fechar closes the window, with no warning
+    ' of the edit's checks.
+    <Fact>
+    Public Sub DetalhesDeDataPassadaFecha()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oEvento As New GpnTipoProcessoPenalidadeEventoWS.tipoProcessoPenalidadeEventoED With {.codEvento = 201, .nroIntTpProcEve = 2, .nroIntTpProcEveSpecified = True,
+                .tipoProcessoPenalidadeED = New GpnTipoProcessoPenalidadeEventoWS.tipoProcessoPenalidadeED With {.codTpProcPenl = 1, .descricao = "SUSPENSAO"},
+                .eventoED = New GpnTipoProcessoPenalidadeEventoWS.eventoED With {.descricao = "REQUERIMENTO DE DEFESA", .codEtapa = 2,
+                    .etapaED = New GpnTipoProcessoPenalidadeEventoWS.etapaED With {.descricao = "DEFESA PREVIA"}}}
+            Dim oValor As New GpnParametroWS.valorParametroED With {.nroIntValorParametro = 3, .valorDth = New Date(2024, 6, 30), .valorDthSpecified = True,
+                .dthInicioVigencia = New Date(2024, 2, 1), .controlePropriedades = New GpnParametroWS.controlePropriedadesOrg With {.ctrOrgAtu = "GPN"},
+                .parametroED = New GpnParametroWS.parametroED With {.nroIntParametro = 3, .nome = "DATA_DEFESA", .descricao = "DATA LIMITE DA DEFESA", .tpFormato = 1}}
+            Dim oTela As New PRILAREN.frmParametro
+            sDialogos &= Programa.FechaDialogos(
+                Sub()
+                    oTela.CarregaForm(oValor, oEvento, "D")
+                    Programa.Clica(oTela, "btnOK")
+                End Sub)
+            Assert.True(sDialogos = "", sDialogos)
+            Assert.True(oTela.IsDisposed)
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
