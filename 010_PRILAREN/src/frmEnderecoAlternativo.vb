@@ -152,8 +152,8 @@ Public Class frmEnderecoAlternativo
                         New ZALVORO.GpnEnderecoAlternativoWS.GpnEnderecoAlternativoRNImplClient(ZALVORO.CGpnGen.GetBind, ZALVORO.CGpnGen.GetEndpointAddress("GpnEnderecoAlternativo"))
                     ZALVORO.CGpnGen.gSubSetaDadosSessao(moRN)
 
-                    ' ValidaDados has already ensured the CEP is non-empty and 8 characters long
-                    ' before PreencheED converts it.
+                    ' ValidaDados has already ensured the CEP is exactly 8 digits before
+                    ' PreencheED converts it.
                     Dim loNovoED As ZALVORO.GpnEnderecoAlternativoWS.enderecoAlternativoED = PreencheED()
                     If Not loNovoED Is Nothing Then mEnderecoAlternativoED = moRN.inclui(loNovoED)
                     ZALVORO.CGpnGen.FechaCliente(moRN)
@@ -214,7 +214,7 @@ Public Class frmEnderecoAlternativo
                 goGeral.FunGen.Aviso("UF deve ser informada.", prUF)
             ElseIf prCEP.Text.Trim.Equals(String.Empty) Then
                 goGeral.FunGen.Aviso("CEP deve ser informado.", prCEP)
-            ElseIf prCEP.Text.Trim.Length < 8 Then
+            ElseIf Not prCEP.Text.Trim Like "########" Then
                 goGeral.FunGen.Aviso("CEP inválido.", prCEP)
             ElseIf prJustificativa.Text.Trim.Length < 8 Then
                 goGeral.FunGen.Aviso("Justificativa deve ser informada.", prJustificativa)

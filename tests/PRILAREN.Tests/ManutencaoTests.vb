@@ -251,4 +251,42 @@ Public Class ManutencaoTests
         End Try
     End Sub
 
+    ' Endereço Alternativo, Novo: a CEP of eight characters that are not all digits (a point typed
+    ' in it) is refused, and nothing is sent to the service.
+    <Fact>
+    Public Sub CepQueNaoSoDigitosRecusado()
+        CarregaRegistros()
+        Dim sDialogos As String = ""
+        Dim oMDI As Programa.MDI = Programa.Abre(sDialogos)
+        Try
+            Dim oLista As prLista = Programa.Primeiro(Of prLista)(Programa.AbreTela(oMDI, "mnuEnderecoAlternativo", "frmListaEnderecoAlternativo", sDialogos))
+            Dim iLinhas As Integer = Programa.Chamadas().Length
+            sDialogos &= Programa.FechaDialogos(
+                Sub() oLista.ItemMenuClick("btnNovo"),
+                Function(oJanela As Form)
+                    If oJanela.GetType.Name <> "frmEnderecoAlternativo" Then Return False
+                    ' The driver JOSE DA SILVA, as the driver search ("...") leaves him chosen.
+                    oJanela.GetType.GetField("miCodIndiv", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(oJanela, 5001)
+                    Programa.Controle(Of Control)(oJanela, "txtCondutor").Text = "JOSE DA SILVA"
+                    Programa.Controle(Of prTextBox)(oJanela, "prEndereco").Text = "RUA DO PORTO, 77"
+                    Programa.Controle(Of prTextBox)(oJanela, "prMunicipio").Text = "SANTOS"
+                    Programa.Controle(Of prTextBox)(oJanela, "prUF").Text = "SP"
+                    ' Each key as typed: the box's KeyPress, then the edit it lets through.
+                    Dim oCep As TextBox = Programa.Controle(Of TextBox)(Programa.Controle(Of prTextBox)(oJanela, "prCEP"), "TextBox1")
+                    For Each c As Char In "0131.010"
+                        Dim e As New KeyPressEventArgs(c)
+                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oCep, {e})
+                        oCep.Text &= e.KeyChar
+                    Next
+                    Programa.Controle(Of prTextBox)(oJanela, "prJustificativa").Text = "Endereco de trabalho"
+                    Programa.ClicaDepois(oJanela, "btnOK")
+                    Return True
+                End Function)
+            Assert.True(sDialogos.Contains("CEP inválido."), sDialogos)
+            Assert.DoesNotContain(Programa.Chamadas(iLinhas), Function(l) l.Contains("GpnEnderecoAlternativo.inclui"))
+        Finally
+            oMDI.Dispose()
+        End Try
+    End Sub
+
 End Class
