@@ -6,10 +6,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class ListaCliquesTests
 
-    Private Shared Function Coluna(ByVal sNome As String, Optional ByVal sPai As String = "") As ColunaED
-        Return New ColunaED With {.Name = sNome, .HeaderText = sNome, .ColunaPai = sPai, .Type = BaseColunaED.enTypeColunm.TextBox}
-    End Function
-
     Private Shared Function Grade(ByVal oLista As prLista) As DataGridView
         Return CType(oLista.Controls.Find("dgvLista", True).Single(), DataGridView)
     End Function
@@ -32,12 +28,12 @@ Public Class ListaCliquesTests
             oForm.Show()
             oLista.CabecalhoMultiLinha = bCabecalhoMultiLinha
             oLista.LinhaColunaBaseZERO = bBaseZero
-            Dim oPlaca As ColunaED = Coluna("placa", If(bCabecalhoMultiLinha, "veiculo", ""))
+            Dim oPlaca As ColunaED = prListaTests.Coluna("placa", If(bCabecalhoMultiLinha, "veiculo", ""))
             oPlaca.Historico_PRCombos = sHistorico
             If bCabecalhoMultiLinha Then
-                oLista.Colunas.AddRange(New ColunaED() {Coluna("veiculo"), oPlaca, Coluna("nome", "veiculo")})
+                oLista.Colunas.AddRange(New ColunaED() {prListaTests.Coluna("veiculo"), oPlaca, prListaTests.Coluna("nome", "veiculo")})
             Else
-                oLista.Colunas.AddRange(New ColunaED() {oPlaca, Coluna("nome")})
+                oLista.Colunas.AddRange(New ColunaED() {oPlaca, prListaTests.Coluna("nome")})
             End If
             Dim iPrimeira As Integer = If(bBaseZero, 0, 1)
             oLista.AdicionaRegistro("placa", iPrimeira, "ABC1234")
@@ -59,7 +55,7 @@ Public Class ListaCliquesTests
             Dim oLista As New prLista With {.Dock = DockStyle.Fill, .AllowDrop = True}
             oForm.Controls.Add(oLista)
             oForm.Show()
-            oLista.Colunas.AddRange(New ColunaED() {Coluna("nome")})
+            oLista.Colunas.AddRange(New ColunaED() {prListaTests.Coluna("nome")})
             oLista.AdicionaRegistro("nome", 0, "a")
             oLista.AdicionaRegistro("nome", 1, "b")
             Dim oItens As ArrayList = Nothing

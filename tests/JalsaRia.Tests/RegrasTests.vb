@@ -125,7 +125,7 @@ Public Class prListaTests
         Thread.CurrentThread.CurrentCulture = moCulturaOriginal
     End Sub
 
-    Private Shared Function Coluna(ByVal sNome As String, Optional ByVal sPai As String = "") As ColunaED
+    Friend Shared Function Coluna(ByVal sNome As String, Optional ByVal sPai As String = "") As ColunaED
         Dim oColuna As New ColunaED
         oColuna.Name = sNome
         oColuna.HeaderText = sNome
